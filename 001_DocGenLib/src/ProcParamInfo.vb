@@ -1,0 +1,40 @@
+''' <summary>
+''' Read-only view of one row reached through ExtTemplate. Values are read from the row on every
+''' access, never copied.
+''' </summary>
+Public Class ProcParamInfo
+    Private _Row As DocGenDBLib.DocGenData.ProcParamInfo_tblRow
+
+    ''' <summary>
+    ''' The cast does no range check, so a stored value outside DocGenParamDBType passes through
+    ''' unchanged.
+    ''' </summary>
+    Public ReadOnly Property DBType() As DocGenParamDBType
+        Get
+            DBType = CType(_Row.DBDataType, DocGenParamDBType)
+        End Get
+    End Property
+
+    Public ReadOnly Property ParamName() As String
+        Get
+            ParamName = _Row.ParamName
+        End Get
+    End Property
+
+    Public ReadOnly Property TableName() As String
+        Get
+            TableName = _Row.DBTableName
+        End Get
+    End Property
+
+    Public ReadOnly Property DBFieldName() As String
+        Get
+            DBFieldName = _Row.DBFieldName
+        End Get
+    End Property
+
+    Public Sub New(ByVal aRow As DocGenDBLib.DocGenData.ProcParamInfo_tblRow)
+        _Row = aRow
+    End Sub
+
+End Class

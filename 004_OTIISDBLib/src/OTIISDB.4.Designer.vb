@@ -1,0 +1,74 @@
+Imports System.Data.SqlClient
+
+Partial Public Class OTIISDB
+    Inherits System.ComponentModel.Component
+
+    Friend WithEvents SqlSelectCommand206 As System.Data.SqlClient.SqlCommand
+    Friend WithEvents SqlInsertCommand182 As System.Data.SqlClient.SqlCommand
+    Friend WithEvents SqlUpdateCommand182 As System.Data.SqlClient.SqlCommand
+    Friend WithEvents SqlDeleteCommand182 As System.Data.SqlClient.SqlCommand
+    Friend WithEvents sdaClientPaymentContact As System.Data.SqlClient.SqlDataAdapter
+    Friend WithEvents SqlSelectCommand207 As System.Data.SqlClient.SqlCommand
+    Friend WithEvents SqlInsertCommand183 As System.Data.SqlClient.SqlCommand
+    Friend WithEvents SqlUpdateCommand183 As System.Data.SqlClient.SqlCommand
+    Friend WithEvents SqlDeleteCommand183 As System.Data.SqlClient.SqlCommand
+    Friend WithEvents SqlSelectCommand185 As System.Data.SqlClient.SqlCommand
+    Friend WithEvents SqlInsertCommand165 As System.Data.SqlClient.SqlCommand
+    Friend WithEvents SqlUpdateCommand165 As System.Data.SqlClient.SqlCommand
+    Friend WithEvents SqlDeleteCommand165 As System.Data.SqlClient.SqlCommand
+    Friend WithEvents sdaSiteEmail As System.Data.SqlClient.SqlDataAdapter
+    Friend WithEvents SqlSelectCommand208 As System.Data.SqlClient.SqlCommand
+    Friend WithEvents SqlInsertCommand184 As System.Data.SqlClient.SqlCommand
+    Friend WithEvents SqlUpdateCommand184 As System.Data.SqlClient.SqlCommand
+    Friend WithEvents SqlDeleteCommand184 As System.Data.SqlClient.SqlCommand
+    Friend WithEvents sdaViewInvoiceBalance As System.Data.SqlClient.SqlDataAdapter
+    Friend WithEvents SqlSelectCommand209 As System.Data.SqlClient.SqlCommand
+    Friend WithEvents sdaClientBadDebt As System.Data.SqlClient.SqlDataAdapter
+    Friend WithEvents SqlSelectCommand210 As System.Data.SqlClient.SqlCommand
+    Friend WithEvents SqlInsertCommand185 As System.Data.SqlClient.SqlCommand
+    Friend WithEvents SqlUpdateCommand185 As System.Data.SqlClient.SqlCommand
+    Friend WithEvents SqlDeleteCommand185 As System.Data.SqlClient.SqlCommand
+    Friend WithEvents sdaDiskUsageCustomRate As System.Data.SqlClient.SqlDataAdapter
+    Friend WithEvents SqlSelectCommand211 As System.Data.SqlClient.SqlCommand
+    Friend WithEvents SqlInsertCommand186 As System.Data.SqlClient.SqlCommand
+    Friend WithEvents SqlUpdateCommand186 As System.Data.SqlClient.SqlCommand
+    Friend WithEvents SqlDeleteCommand186 As System.Data.SqlClient.SqlCommand
+    Friend WithEvents sdaDiskUsageDefaultRate As System.Data.SqlClient.SqlDataAdapter
+    Friend WithEvents SqlSelectCommand212 As System.Data.SqlClient.SqlCommand
+    Friend WithEvents SqlInsertCommand187 As System.Data.SqlClient.SqlCommand
+    Friend WithEvents SqlUpdateCommand187 As System.Data.SqlClient.SqlCommand
+    Friend WithEvents SqlDeleteCommand187 As System.Data.SqlClient.SqlCommand
+    Friend WithEvents sdaDiskUsageVirtualPackageComp As System.Data.SqlClient.SqlDataAdapter
+    Friend WithEvents SqlSelectCommand213 As System.Data.SqlClient.SqlCommand
+    Friend WithEvents SqlInsertCommand188 As System.Data.SqlClient.SqlCommand
+    Friend WithEvents SqlUpdateCommand188 As System.Data.SqlClient.SqlCommand
+    Friend WithEvents SqlDeleteCommand188 As System.Data.SqlClient.SqlCommand
+    Friend WithEvents sdaNonOtiisGroupAccountSummary As System.Data.SqlClient.SqlDataAdapter
+    Friend WithEvents sdaGlobalClient As System.Data.SqlClient.SqlDataAdapter
+    Friend WithEvents sdaGlobalClientLink As System.Data.SqlClient.SqlDataAdapter
+    Friend WithEvents SqlSelectCommand216 As System.Data.SqlClient.SqlCommand
+    Friend WithEvents SqlInsertCommand191 As System.Data.SqlClient.SqlCommand
+    Friend WithEvents SqlUpdateCommand191 As System.Data.SqlClient.SqlCommand
+    Friend WithEvents SqlDeleteCommand191 As System.Data.SqlClient.SqlCommand
+    Friend WithEvents SqlSelectCommand214 As System.Data.SqlClient.SqlCommand
+    Friend WithEvents SqlInsertCommand189 As System.Data.SqlClient.SqlCommand
+    Friend WithEvents SqlUpdateCommand189 As System.Data.SqlClient.SqlCommand
+    Friend WithEvents SqlDeleteCommand189 As System.Data.SqlClient.SqlCommand
+    Friend WithEvents SqlSelectCommand217 As System.Data.SqlClient.SqlCommand
+    Friend WithEvents SqlInsertCommand192 As System.Data.SqlClient.SqlCommand
+    Friend WithEvents sdaView_SecurityDeposit As System.Data.SqlClient.SqlDataAdapter
+    Friend WithEvents SqlSelectCommand215 As System.Data.SqlClient.SqlCommand
+    Friend WithEvents SqlInsertCommand190 As System.Data.SqlClient.SqlCommand
+    Friend WithEvents SqlUpdateCommand190 As System.Data.SqlClient.SqlCommand
+    Friend WithEvents SqlDeleteCommand190 As System.Data.SqlClient.SqlCommand
+    Friend WithEvents SqlSelectCommand218 As System.Data.SqlClient.SqlCommand
+    Friend WithEvents SqlInsertCommand193 As System.Data.SqlClient.SqlCommand
+    Friend WithEvents SqlUpdateCommand192 As System.Data.SqlClient.SqlCommand
+    Friend WithEvents SqlDeleteCommand192 As System.Data.SqlClient.SqlCommand
+    Friend WithEvents sdaPaymentMerchant As System.Data.SqlClient.SqlDataAdapter
+    Friend WithEvents SqlCommand1 As System.Data.SqlClient.SqlCommand
+    Friend WithEvents SqlCommand2 As System.Data.SqlClient.SqlCommand
+    Friend WithEvents SqlCommand3 As System.Data.SqlClient.SqlCommand
+    Friend WithEvents SqlCommand4 As System.Data.SqlClient.SqlCommand
+    Friend WithEvents sdaPaymentGateway As System.Data.SqlClient.SqlDataAdapter
+End Class

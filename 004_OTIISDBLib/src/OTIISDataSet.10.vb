@@ -1,0 +1,6 @@
+Partial Class OTIISDataSet
+    Partial Class tblTaskTimerGroupDataTable
+
+    End Class
+
+End Class

@@ -1,0 +1,8 @@
+Imports OTIISSystemLib
+Imports OTIISDBLib
+Imports ElmeZo
+
+Public Class CGlobals
+
+
+End Class

@@ -1,0 +1,54 @@
+Partial Public Class frmMain
+    Inherits System.Windows.Forms.Form
+
+    Friend WithEvents mnuBookingTransaction As System.Windows.Forms.MenuItem
+    Friend WithEvents mnuCopyItems As System.Windows.Forms.MenuItem
+    Friend WithEvents mnuUpdateDataVer As System.Windows.Forms.MenuItem
+    Friend WithEvents MenuItem92 As System.Windows.Forms.MenuItem
+    Friend WithEvents MenuItem93 As System.Windows.Forms.MenuItem
+    Friend WithEvents mnuLocalMarket As System.Windows.Forms.MenuItem
+    Friend WithEvents MenuItem95 As System.Windows.Forms.MenuItem
+    Friend WithEvents mnuPeriodStatus As System.Windows.Forms.MenuItem
+    Friend WithEvents mnuRequestSiteDoc As System.Windows.Forms.MenuItem
+    Friend WithEvents MenuItem96 As System.Windows.Forms.MenuItem
+    Friend WithEvents mnuDTManualItem As System.Windows.Forms.MenuItem
+    Friend WithEvents mnuDeliveryOption As System.Windows.Forms.MenuItem
+    Friend WithEvents MenuItem97 As System.Windows.Forms.MenuItem
+    Friend WithEvents mnuDepositIncrease_ As System.Windows.Forms.MenuItem
+    Friend WithEvents MenuItem98 As System.Windows.Forms.MenuItem
+    Friend WithEvents mnuViewWirelessUser As System.Windows.Forms.MenuItem
+    Friend WithEvents MenuItem99 As System.Windows.Forms.MenuItem
+    Friend WithEvents mnuViewSuite As System.Windows.Forms.MenuItem
+    Friend WithEvents mnuBookingView As System.Windows.Forms.MenuItem
+    Friend WithEvents MenuItem101 As System.Windows.Forms.MenuItem
+    Friend WithEvents MenuItem100 As System.Windows.Forms.MenuItem
+    Friend WithEvents mnuGlobalUserSearch As System.Windows.Forms.MenuItem
+    Friend WithEvents MenuItem102 As System.Windows.Forms.MenuItem
+    Friend WithEvents mnuGlobalClientSearch As System.Windows.Forms.MenuItem
+    Friend WithEvents MenuItem103 As System.Windows.Forms.MenuItem
+    Friend WithEvents mnuBatchWithHoldingTax As System.Windows.Forms.MenuItem
+    Friend WithEvents MenuItem104 As System.Windows.Forms.MenuItem
+    Friend WithEvents mnuExchangeHistory As System.Windows.Forms.MenuItem
+    Friend WithEvents menuItem62 As System.Windows.Forms.MenuItem
+    Friend WithEvents mnuAfterHourCharge As System.Windows.Forms.MenuItem
+    Friend WithEvents MenuItem105 As System.Windows.Forms.MenuItem
+    Friend WithEvents mnuSelectProduct As System.Windows.Forms.MenuItem
+    Friend WithEvents mnuViewVirtualPackage As System.Windows.Forms.MenuItem
+    Friend WithEvents mnuSelectPromotion As System.Windows.Forms.MenuItem
+    Friend WithEvents mnuCopyDTManualItem As System.Windows.Forms.MenuItem
+    Friend WithEvents MenuItem106 As System.Windows.Forms.MenuItem
+    Friend WithEvents mnuSelectServiceTax As System.Windows.Forms.MenuItem
+    Friend WithEvents mnuViewServiceTaxRate As System.Windows.Forms.MenuItem
+    Friend WithEvents MenuItem107 As System.Windows.Forms.MenuItem
+    Friend WithEvents mnuOnlineSale As System.Windows.Forms.MenuItem
+    Friend WithEvents mnuExtensionPool As System.Windows.Forms.MenuItem
+    Friend WithEvents MenuItem109 As System.Windows.Forms.MenuItem
+    Friend WithEvents mnuViewOnlineEnquiry As System.Windows.Forms.MenuItem
+    Friend WithEvents MenuItem110 As System.Windows.Forms.MenuItem
+    Friend WithEvents MenuItem112 As System.Windows.Forms.MenuItem
+    Friend WithEvents mnuDashboard As System.Windows.Forms.MenuItem
+    Friend WithEvents mnuRegExt As System.Windows.Forms.MenuItem
+    Friend WithEvents mnuDial1 As System.Windows.Forms.MenuItem
+    Friend WithEvents MenuItem113 As System.Windows.Forms.MenuItem
+    Friend WithEvents mnuRemovePhone As System.Windows.Forms.MenuItem
+End Class

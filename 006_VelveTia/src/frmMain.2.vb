@@ -1,0 +1,12 @@
+Imports OTIISSystemLib.Constants
+Imports OTIISSystemLib.Access
+Imports OTIISSystemLib.Classes
+Imports ElmeZo.Classes
+
+Partial Public Class frmMain
+    Inherits System.Windows.Forms.Form
+
+#Region " Windows Form Designer generated code "
+
+#End Region
+End Class

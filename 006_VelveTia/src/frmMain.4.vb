@@ -1,0 +1,12 @@
+Option Strict Off
+Option Explicit On
+Imports OTIISSystemLib.Constant
+
+Partial Public Class frmMain
+    Inherits System.Windows.Forms.Form
+
+#Region " Windows Form Designer generated code "
+
+#End Region
+
+End Class

@@ -1,0 +1,184 @@
+<Global.Microsoft.VisualBasic.CompilerServices.DesignerGenerated()> _
+Partial Class frmReportByClientAndPeriod
+    Inherits System.Windows.Forms.Form
+
+    'Form overrides dispose to clean up the component list.
+    <System.Diagnostics.DebuggerNonUserCode()> _
+    Protected Overrides Sub Dispose(ByVal disposing As Boolean)
+        If disposing AndAlso components IsNot Nothing Then
+            components.Dispose()
+        End If
+        MyBase.Dispose(disposing)
+    End Sub
+
+    'Required by the Windows Form Designer
+    Private components As System.ComponentModel.IContainer
+
+    Friend WithEvents StatusBar1 As System.Windows.Forms.StatusBar
+    Friend WithEvents StatusBarPanel1 As System.Windows.Forms.StatusBarPanel
+    Friend WithEvents btnCancel As System.Windows.Forms.Button
+    Friend WithEvents btnOK As System.Windows.Forms.Button
+    Friend WithEvents Label3 As System.Windows.Forms.Label
+    Friend WithEvents txtClient As System.Windows.Forms.TextBox
+    Friend WithEvents Label2 As System.Windows.Forms.Label
+    Friend WithEvents btnSearchClient As System.Windows.Forms.Button
+    Friend WithEvents cboPeriod As System.Windows.Forms.ComboBox
+    Friend WithEvents txtClientName As System.Windows.Forms.TextBox
+    Friend WithEvents Label1 As System.Windows.Forms.Label
+    'NOTE: The following procedure is required by the Windows Form Designer
+    'It can be modified using the Windows Form Designer.  
+    'Do not modify it using the code editor.
+    <System.Diagnostics.DebuggerStepThrough()> _
+    Private Sub InitializeComponent()
+        Dim resources As System.ComponentModel.ComponentResourceManager = New System.ComponentModel.ComponentResourceManager(GetType(frmReportByClientAndPeriod))
+        Me.StatusBar1 = New System.Windows.Forms.StatusBar
+        Me.StatusBarPanel1 = New System.Windows.Forms.StatusBarPanel
+        Me.btnCancel = New System.Windows.Forms.Button
+        Me.btnOK = New System.Windows.Forms.Button
+        Me.cboPeriod = New System.Windows.Forms.ComboBox
+        Me.Label3 = New System.Windows.Forms.Label
+        Me.txtClient = New System.Windows.Forms.TextBox
+        Me.Label2 = New System.Windows.Forms.Label
+        Me.btnSearchClient = New System.Windows.Forms.Button
+        Me.txtClientName = New System.Windows.Forms.TextBox
+        Me.Label1 = New System.Windows.Forms.Label
+        CType(Me.StatusBarPanel1, System.ComponentModel.ISupportInitialize).BeginInit()
+        Me.SuspendLayout()
+        '
+        'StatusBar1
+        '
+        Me.StatusBar1.Location = New System.Drawing.Point(0, 107)
+        Me.StatusBar1.Name = "StatusBar1"
+        Me.StatusBar1.Panels.AddRange(New System.Windows.Forms.StatusBarPanel() {Me.StatusBarPanel1})
+        Me.StatusBar1.ShowPanels = True
+        Me.StatusBar1.Size = New System.Drawing.Size(282, 20)
+        Me.StatusBar1.TabIndex = 30
+        Me.StatusBar1.Text = "StatusBar1"
+        '
+        'StatusBarPanel1
+        '
+        Me.StatusBarPanel1.AutoSize = System.Windows.Forms.StatusBarPanelAutoSize.Spring
+        Me.StatusBarPanel1.Name = "StatusBarPanel1"
+        Me.StatusBarPanel1.Text = "StatusBarPanel1"
+        Me.StatusBarPanel1.Width = 266
+        '
+        'btnCancel
+        '
+        Me.btnCancel.Anchor = CType((System.Windows.Forms.AnchorStyles.Bottom Or System.Windows.Forms.AnchorStyles.Right), System.Windows.Forms.AnchorStyles)
+        Me.btnCancel.DialogResult = System.Windows.Forms.DialogResult.Cancel
+        Me.btnCancel.Location = New System.Drawing.Point(194, 78)
+        Me.btnCancel.Name = "btnCancel"
+        Me.btnCancel.Size = New System.Drawing.Size(88, 24)
+        Me.btnCancel.TabIndex = 29
+        Me.btnCancel.Text = "Cancel"
+        '
+        'btnOK
+        '
+        Me.btnOK.Anchor = CType((System.Windows.Forms.AnchorStyles.Bottom Or System.Windows.Forms.AnchorStyles.Right), System.Windows.Forms.AnchorStyles)
+        Me.btnOK.Location = New System.Drawing.Point(98, 78)
+        Me.btnOK.Name = "btnOK"
+        Me.btnOK.Size = New System.Drawing.Size(88, 24)
+        Me.btnOK.TabIndex = 28
+        Me.btnOK.Text = "OK"
+        '
+        'cboPeriod
+        '
+        Me.cboPeriod.DropDownStyle = System.Windows.Forms.ComboBoxStyle.DropDownList
+        Me.cboPeriod.Location = New System.Drawing.Point(112, 16)
+        Me.cboPeriod.Name = "cboPeriod"
+        Me.cboPeriod.Size = New System.Drawing.Size(168, 22)
+        Me.cboPeriod.TabIndex = 26
+        '
+        'Label3
+        '
+        Me.Label3.BorderStyle = System.Windows.Forms.BorderStyle.FixedSingle
+        Me.Label3.Location = New System.Drawing.Point(112, 0)
+        Me.Label3.Name = "Label3"
+        Me.Label3.Size = New System.Drawing.Size(168, 16)
+        Me.Label3.TabIndex = 24
+        Me.Label3.Text = "Period "
+        Me.Label3.TextAlign = System.Drawing.ContentAlignment.MiddleLeft
+        '
+        'txtClient
+        '
+        Me.txtClient.BackColor = System.Drawing.Color.White
+        Me.txtClient.BorderStyle = System.Windows.Forms.BorderStyle.FixedSingle
+        Me.txtClient.ForeColor = System.Drawing.SystemColors.ControlText
+        Me.txtClient.Location = New System.Drawing.Point(0, 16)
+        Me.txtClient.MaxLength = 6
+        Me.txtClient.Name = "txtClient"
+        Me.txtClient.Size = New System.Drawing.Size(88, 20)
+        Me.txtClient.TabIndex = 21
+        Me.txtClient.Text = "txtClient"
+        '
+        'Label2
+        '
+        Me.Label2.BorderStyle = System.Windows.Forms.BorderStyle.FixedSingle
+        Me.Label2.Location = New System.Drawing.Point(0, 0)
+        Me.Label2.Name = "Label2"
+        Me.Label2.Size = New System.Drawing.Size(112, 16)
+        Me.Label2.TabIndex = 19
+        Me.Label2.Text = "Client"
+        Me.Label2.TextAlign = System.Drawing.ContentAlignment.MiddleLeft
+        '
+        'btnSearchClient
+        '
+        Me.btnSearchClient.Image = CType(resources.GetObject("btnSearchClient.Image"), System.Drawing.Image)
+        Me.btnSearchClient.Location = New System.Drawing.Point(88, 16)
+        Me.btnSearchClient.Name = "btnSearchClient"
+        Me.btnSearchClient.Size = New System.Drawing.Size(24, 20)
+        Me.btnSearchClient.TabIndex = 22
+        '
+        'txtClientName
+        '
+        Me.txtClientName.BackColor = System.Drawing.Color.White
+        Me.txtClientName.BorderStyle = System.Windows.Forms.BorderStyle.FixedSingle
+        Me.txtClientName.ForeColor = System.Drawing.SystemColors.ControlText
+        Me.txtClientName.Location = New System.Drawing.Point(0, 56)
+        Me.txtClientName.MaxLength = 6
+        Me.txtClientName.Name = "txtClientName"
+        Me.txtClientName.Size = New System.Drawing.Size(280, 20)
+        Me.txtClientName.TabIndex = 32
+        Me.txtClientName.Text = "txtClientName"
+        '
+        'Label1
+        '
+        Me.Label1.BorderStyle = System.Windows.Forms.BorderStyle.FixedSingle
+        Me.Label1.Location = New System.Drawing.Point(0, 40)
+        Me.Label1.Name = "Label1"
+        Me.Label1.Size = New System.Drawing.Size(280, 16)
+        Me.Label1.TabIndex = 31
+        Me.Label1.Text = "Client Name"
+        Me.Label1.TextAlign = System.Drawing.ContentAlignment.MiddleLeft
+        '
+        'frmReportByClientAndPeriod
+        '
+        Me.AcceptButton = Me.btnOK
+        Me.AutoScaleBaseSize = New System.Drawing.Size(5, 13)
+        Me.CancelButton = Me.btnCancel
+        Me.ClientSize = New System.Drawing.Size(282, 127)
+        Me.Controls.Add(Me.txtClientName)
+        Me.Controls.Add(Me.Label1)
+        Me.Controls.Add(Me.StatusBar1)
+        Me.Controls.Add(Me.btnCancel)
+        Me.Controls.Add(Me.btnOK)
+        Me.Controls.Add(Me.cboPeriod)
+        Me.Controls.Add(Me.Label3)
+        Me.Controls.Add(Me.txtClient)
+        Me.Controls.Add(Me.Label2)
+        Me.Controls.Add(Me.btnSearchClient)
+        Me.Font = New System.Drawing.Font("Arial", 8.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
+        Me.FormBorderStyle = System.Windows.Forms.FormBorderStyle.FixedSingle
+        Me.Icon = CType(resources.GetObject("$this.Icon"), System.Drawing.Icon)
+        Me.MaximizeBox = False
+        Me.MinimizeBox = False
+        Me.Name = "frmReportByClientAndPeriod"
+        Me.StartPosition = System.Windows.Forms.FormStartPosition.CenterScreen
+        Me.Text = "O.T.I.I.S - Report By Client And Period -"
+        CType(Me.StatusBarPanel1, System.ComponentModel.ISupportInitialize).EndInit()
+        Me.ResumeLayout(False)
+        Me.PerformLayout()
+
+    End Sub
+
+End Class
