@@ -73,6 +73,18 @@ Partial Public Class ActivityBar
         t.IsBackground = True
         t.Start()
     End Sub
+    Private Sub Activate()
+        ' Moves the block across the bar, back and forth when reversing, until StopActivity.
+        rect = New Rectangle(0, 2, _blockWidth, Me.Height - 4)
+        Do
+            If _reversing Then rect.X -= 2 Else rect.X += 2
+            If rect.Right >= Me.Width OrElse rect.X <= 0 Then
+                If _reverse Then _reversing = Not _reversing Else rect.X = 0
+            End If
+            Me.Invalidate()
+            Thread.Sleep(Math.Max(_Speed, 1))
+        Loop
+    End Sub
     Public Sub StopActivity()
         ' t is cleared after the first pass, so the loop body runs at most once. It does nothing
         ' if Start was never called.

@@ -1,0 +1,14 @@
+#!/usr/bin/env bash
+# Builds the solution and runs the xunit tests under Mono inside xvfb-run.
+set -euo pipefail
+cd "$(dirname "$0")/.."
+dotnet build OTIIS.sln -nologo -v q
+export MONO_IOMAP=all
+cd tests/bin/Debug/net48
+set +e
+xvfb-run -a mono runner/xunit.console.exe Tests.dll -xml results.xml "$@" | tee output.txt
+rc=${PIPESTATUS[0]}
+set -e
+sed -n 's/.*Total: \([0-9]*\), Errors: \([0-9]*\), Failed: \([0-9]*\), Skipped: \([0-9]*\).*/\1 \2 \3 \4/p' output.txt |
+  awk '{t+=$1; e+=$2; f+=$3; s+=$4} END {printf "%d passed, %d failed, %d skipped\n", t-e-f-s, f+e, s}'
+exit $rc
