@@ -25,7 +25,7 @@ Namespace My
         
         <Global.System.Configuration.ApplicationScopedSettingAttribute(),  _
          Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
-         Global.System.Configuration.DefaultSettingValueAttribute("Data Source=10.0.254.120;Initial Catalog=TELTELIN_WEB;User ID=sa;Password=PASSWORD_PLACEHOLDER"),  _
+         Global.System.Configuration.DefaultSettingValueAttribute("Data Source=127.0.0.1,14330;Initial Catalog=TELTELIN_WEB;User ID=otiis;Password=otiis"),  _
          Global.System.Configuration.SpecialSettingAttribute(Global.System.Configuration.SpecialSetting.ConnectionString)>  _
         Public ReadOnly Property TELTELIN_WEBConnectionString() As String
             Get
@@ -35,7 +35,7 @@ Namespace My
         
         <Global.System.Configuration.ApplicationScopedSettingAttribute(),  _
          Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
-         Global.System.Configuration.DefaultSettingValueAttribute("Data Source=10.0.100.22;Initial Catalog=TELTELIN_OTIIS;User ID=sa;Password=PASSWORD_PLACEHOLDER"),  _
+         Global.System.Configuration.DefaultSettingValueAttribute("Data Source=127.0.0.1,14330;Initial Catalog=TELTELIN_OTIIS;User ID=otiis;Password=otiis"),  _
          Global.System.Configuration.SpecialSettingAttribute(Global.System.Configuration.SpecialSetting.ConnectionString)>  _
         Public ReadOnly Property TELTELIN_OTIISConnectionString() As String
             Get
@@ -45,7 +45,7 @@ Namespace My
         
         <Global.System.Configuration.ApplicationScopedSettingAttribute(),  _
          Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
-         Global.System.Configuration.DefaultSettingValueAttribute("Data Source=10.0.254.120;Initial Catalog=TELTELIN_OTIIS;User ID=sa;Password=PASSWORD_PLACEHOLDER"),  _
+         Global.System.Configuration.DefaultSettingValueAttribute("Data Source=127.0.0.1,14330;Initial Catalog=TELTELIN_OTIIS;User ID=otiis;Password=otiis"),  _
          Global.System.Configuration.SpecialSettingAttribute(Global.System.Configuration.SpecialSetting.ConnectionString)>  _
         Public ReadOnly Property TELTELIN_OTIISConnectionString1() As String
             Get
@@ -55,7 +55,7 @@ Namespace My
         
         <Global.System.Configuration.ApplicationScopedSettingAttribute(),  _
          Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
-         Global.System.Configuration.DefaultSettingValueAttribute("Data Source=10.0.254.172;Initial Catalog=TELTELIN_WEB;User ID=sa;Password=PASSWORD_PLACEHOLDER"),  _
+         Global.System.Configuration.DefaultSettingValueAttribute("Data Source=127.0.0.1,14330;Initial Catalog=TELTELIN_WEB;User ID=otiis;Password=otiis"),  _
          Global.System.Configuration.SpecialSettingAttribute(Global.System.Configuration.SpecialSetting.ConnectionString)>  _
         Public ReadOnly Property TELTELIN_WEBConnectionString1() As String
             Get

@@ -1,0 +1,95 @@
+Imports System.Data.SqlClient
+
+''' <summary>
+''' One column of a row that another user changed meanwhile: the value read, the value set here and
+''' the value now on the server.
+''' </summary>
+Public Class ConcurrentDataCell
+    Public DataColumnName As String
+    Public OriginalData As Object
+    Public CurrentData As Object
+    Public DataOnServer As Object
+    Public IsPrimaryKey As Boolean
+    Public ReadOnly Property IsDifferent() As Boolean
+        Get
+            Return Not Object.Equals(OriginalData, DataOnServer) OrElse Not Object.Equals(OriginalData, CurrentData)
+        End Get
+    End Property
+End Class
+
+''' <summary>
+''' The cells of a row whose update failed on a concurrency check.
+''' </summary>
+Public Class ConcurrentDataRow
+    Private _TableName As String
+    Private _Cells As New ArrayList
+    Public ReadOnly Property TableName() As String
+        Get
+            Return _TableName
+        End Get
+    End Property
+    Public ReadOnly Property ConcurrentCellCount() As Integer
+        Get
+            Return _Cells.Count
+        End Get
+    End Property
+    Public Function GetConcurrentCell(ByVal index As Integer) As ConcurrentDataCell
+        Return CType(_Cells(index), ConcurrentDataCell)
+    End Function
+    Sub New(ByVal row As DataRow)
+        _TableName = row.Table.TableName
+        Dim version As DataRowVersion = IIf(row.RowState = DataRowState.Deleted, DataRowVersion.Original, DataRowVersion.Current)
+        For Each col As DataColumn In row.Table.Columns
+            Dim cell As New ConcurrentDataCell
+            cell.DataColumnName = col.ColumnName
+            cell.IsPrimaryKey = Array.IndexOf(row.Table.PrimaryKey, col) >= 0
+            If row.HasVersion(DataRowVersion.Original) Then cell.OriginalData = row(col, DataRowVersion.Original)
+            cell.CurrentData = row(col, version)
+            _Cells.Add(cell)
+        Next
+    End Sub
+    ''' <summary>
+    ''' Selects the row on the server by its primary key.
+    ''' </summary>
+    Public Function GetSelectCmdWithParam(ByVal conn As SqlConnection) As SqlCommand
+        Dim cmd As New SqlCommand()
+        cmd.Connection = conn
+        Dim where As String = String.Empty
+        For Each cell As ConcurrentDataCell In _Cells
+            If cell.IsPrimaryKey Then
+                If where <> String.Empty Then where &= " AND "
+                where &= "[" & cell.DataColumnName & "] = @" & cell.DataColumnName
+                cmd.Parameters.AddWithValue("@" & cell.DataColumnName, IIf(cell.OriginalData Is Nothing, cell.CurrentData, cell.OriginalData))
+            End If
+        Next
+        cmd.CommandText = "SELECT * FROM [dbo].[" & _TableName & "] WHERE " & where
+        Return cmd
+    End Function
+End Class
+
+''' <summary>
+''' Raised when a row could not be saved because another user changed it since it was read.
+''' </summary>
+Public Class ConcurrentUpdateException
+    Inherits Exception
+    Private _ConcurrentDataRow As ConcurrentDataRow
+    Private _Topic As String
+    Public ReadOnly Property ConcurrentDataRow() As ConcurrentDataRow
+        Get
+            Return _ConcurrentDataRow
+        End Get
+    End Property
+    Public ReadOnly Property Topic() As String
+        Get
+            Return _Topic
+        End Get
+    End Property
+    Sub New(ByVal ConcurrentDataRow As ConcurrentDataRow, ByVal Topic As String)
+        MyBase.New("The " & Topic & " data you are saving has been changed by another user since you loaded it.")
+        _ConcurrentDataRow = ConcurrentDataRow
+        _Topic = Topic
+    End Sub
+    Public Function GetDescription(ByVal ColumnName As String) As String
+        Return "The field '" & ColumnName & "' of " & _Topic & " was changed by another user. Choose whether to save your value or keep the other user's."
+    End Function
+End Class
