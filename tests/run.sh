@@ -4,6 +4,12 @@ set -euo pipefail
 cd "$(dirname "$0")/.."
 dotnet build OTIIS.sln -nologo -v q
 export MONO_IOMAP=all
+# The stand-ins the tests talk to, on 127.0.0.1.
+pids=()
+trap 'kill ${pids[@]} 2>/dev/null || true' EXIT
+export DOCGEN_STORE=$(mktemp -d)
+stubs/DocGenServer/start.sh "$DOCGEN_STORE" 18080 3 > "$DOCGEN_STORE.log" 2>&1 & pids+=($!)
+for i in $(seq 50); do curl -sf http://127.0.0.1:18080/ >/dev/null && break; sleep 0.2; done
 cd tests/bin/Debug/net48
 set +e
 xvfb-run -a mono runner/xunit.console.exe Tests.dll -xml results.xml "$@" | tee output.txt

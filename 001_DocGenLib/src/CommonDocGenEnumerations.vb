@@ -69,6 +69,48 @@ Public Enum DocGenCategoryType
     ReportByCountryAndDate = 66
     ReportBySiteAndClientTypeAndStatusAndDateAndAssignTo = 67
     ReportByProspect = 68
+    ' Names the client reads for the categories above.
+    AgreementTerminationLetter = TenancyAgreementProposal
+    InvoiceBatch = InvoiceDetails
+    InvoiceBatchPreview = InvoiceDetailPreview
+    ReportByActivity = ReportByActivityGroup
+    ReportByCurrency = ReportByCurrencyAndPeriod
+    ReportByLanguage = ReportByLanguageCode
+    ReportByLocation = ReportByLocationOnly
+    ReportByPeriod = ReportByPeriodOnly
+    ReportBySiteAndClientType = ReportBySiteAndClientTypeAndPeriod
+    ReportBySiteAndPeriodCode = ReportBySiteAndPeriod
+    ReportBySiteAndFuturePeriodCode = ReportBySiteAndFuturePeriod
+    ReportBySiteAndDateRangeAndUsername = ReportBySiteAndUsername
+    ReportBySiteAndOpenPeriod = ReportBySiteAndCurrentPeriod
+    ReportBySiteAndDateRangeAndClientTypeAndEnquriryStatus = ReportBySiteEnquiryStatusClientTypeAndDateRange
+    ReportBySiteAndDateAndClientTypeAndEnquriryStatusAndAssignTo = ReportBySiteAndClientTypeAndStatusAndDateAndAssignTo
+    ReportByCountryAndPeriodCode = ReportByCountryAndPeriod
+    ReportByCountryAndPeriodRangeAndItemCharge = ReportByCountryAndPeriodRangeAndItem
+    ReportByCountryAndActivityItemAndPeriod = ReportByCountryAndActivityAndItemAndPeriod
+    ReportByCountryAndDateRangeAndClientTypeAndEnquriryStatus = ReportByCountryEnquiryStatusClientTypeAndDateRange
+    ReportByCountryAndDateAndAssignTo = ReportByCountryAndDate
+    ReportByClientOnly = ReportByClient
+    ReportByClientAndDateRange = ReportByClientAndDate
+    InvoiceReportByClientAndOpenPeriod = ReportByClientAndCurrentPeriod
+    ReportByCurrentUserAndDateRange = ReportByUsernameAndDateRange
+    ReportByCurrentUserAndOpenPeriod = ReportByUsernameAndPeriod
+    ReportByItemAndDateRange = ItemChargeReportbyDate
+    ReportByItemAndPeriod = ItemChargeReportbyPeriod
+    ReportByItemAndPeriodRange = ReportByActivityAndClientAndPeriodRange
+    ReportByInternetSummaryBillingPeriod = InternetUsageReport
+    ReportByLocationAndBillingPeriod = InternetUsageViewReport
+    ReportByInternetUsageDetail = InternetUsageByVLAN
+    ReportByInternetDailyUsage = InternetDailyUsageReport
+    ReportByInternetDailyUsageAllLocation = InternetDailyUsageAllLocationReport
+    ReportByVlanAndLocationAndDateRange = ReportByLocationAndVLANAndDateRange
+    ReportVOAgreement = ReportByProspect
+    ' Categories with no number above.
+    ContractDocument = 69
+    EventDocument = 70
+    ExpatMovementDocument = 71
+    InvoiceReportBySiteAndOpenPeriod = 72
+    ReportByActivityItem = 73
 End Enum
 
 ''' <summary>
@@ -80,11 +122,24 @@ Public Enum DocGenDocType
 End Enum
 
 ''' <summary>
+''' The name DocGenSystem filters templates by: a letter is a document.
+''' </summary>
+Public Enum DocGenDocumentType
+    Letter = DocGenDocType.Document
+    Report = DocGenDocType.Report
+End Enum
+
+''' <summary>
 ''' Members are lower case, so ToString gives "pdf" and "xls". Renaming them changes that text.
 ''' </summary>
 Public Enum DocGenExtensionType
     pdf = 5
     xls = 4
+    doc = 3
+    WORD = doc
+    xml = 13
+    ' Flag added to a format for a synchronous request.
+    Sync = 128
 End Enum
 
 ''' <summary>
@@ -111,4 +166,8 @@ Public Enum DocGenRequestType
     Client = 1
     Enquiry = 2
     Site = 3
+    Report = 4
+    AutoOnly = Client
+    EnquiryBook = Enquiry
+    SiteDocument = Site
 End Enum
