@@ -9,7 +9,10 @@ pids=()
 trap 'kill ${pids[@]} 2>/dev/null || true' EXIT
 export DOCGEN_STORE=$(mktemp -d)
 stubs/DocGenServer/start.sh "$DOCGEN_STORE" 18080 3 > "$DOCGEN_STORE.log" 2>&1 & pids+=($!)
-for i in $(seq 50); do curl -sf http://127.0.0.1:18080/ >/dev/null && break; sleep 0.2; done
+stubs/UpdateServer/start.sh 18081 > "$DOCGEN_STORE.update.log" 2>&1 & pids+=($!)
+for port in 18080 18081; do
+  for i in $(seq 100); do curl -sf http://127.0.0.1:$port/ >/dev/null && break; sleep 0.2; done
+done
 cd tests/bin/Debug/net48
 set +e
 xvfb-run -a mono runner/xunit.console.exe Tests.dll -xml results.xml "$@" | tee output.txt

@@ -114,7 +114,7 @@ Module InitialiseConfig
                 .WriteElementString(COL_UPDATE_FILENAME, CONST_UPDATE_FILENAME)
                 .WriteElementString(COL_USER_NAME, CONST_USER_NAME)
                 .WriteElementString(COL_USER_AUTH, EncryptionString.EncryptStringMultiPass(CONST_USER_AUTH, 3))
-                .WriteElementString(COL_TEST_SITE, CONST_TEST_SITE)
+                .WriteElementString(COL_TEST_SITE, If(ConfigurationManager.AppSettings(COL_TEST_SITE), CONST_TEST_SITE))
                 .WriteElementString(COL_LOCAL_FILE, String.Empty)
                 .WriteElementString(COL_SOURCE_NET, CType(1, String))
 
