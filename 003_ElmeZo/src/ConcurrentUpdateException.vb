@@ -89,7 +89,39 @@ Public Class ConcurrentUpdateException
         _ConcurrentDataRow = ConcurrentDataRow
         _Topic = Topic
     End Sub
+    ''' <summary>
+    ''' The user who changed the row on the server, as its UpdatedBy column reads now.
+    ''' </summary>
+    Public ReadOnly Property Updatedby() As String
+        Get
+            For i As Integer = 0 To _ConcurrentDataRow.ConcurrentCellCount - 1
+                Dim cell As ConcurrentDataCell = _ConcurrentDataRow.GetConcurrentCell(i)
+                If cell.DataColumnName.Trim.ToUpper = "UPDATEDBY" AndAlso cell.DataOnServer IsNot Nothing Then Return cell.DataOnServer.ToString
+            Next
+            Return String.Empty
+        End Get
+    End Property
     Public Function GetDescription(ByVal ColumnName As String) As String
         Return "The field '" & ColumnName & "' of " & _Topic & " was changed by another user. Choose whether to save your value or keep the other user's."
     End Function
+End Class
+
+''' <summary>
+''' The change a user chose to force onto the server after a conflict.
+''' </summary>
+Public Class ConcurrentData
+    Private _UpdateCmd As String
+    Sub New(ByVal UpdateCmd As String)
+        _UpdateCmd = UpdateCmd
+    End Sub
+    Public ReadOnly Property UpdateCmd() As String
+        Get
+            Return _UpdateCmd
+        End Get
+    End Property
+    Public ReadOnly Property HasDataToUpdate() As Boolean
+        Get
+            Return Not String.IsNullOrEmpty(_UpdateCmd)
+        End Get
+    End Property
 End Class

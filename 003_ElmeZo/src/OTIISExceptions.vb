@@ -158,3 +158,31 @@ Public Class ResourceAlreadyBookedException
         MyBase.New("The resource is already booked for this time.")
     End Sub
 End Class
+
+Public Class SiteNotAllocatedException
+    Inherits Exception
+    Private _username As String
+    Public ReadOnly Property Username() As String
+        Get
+            Return _username
+        End Get
+    End Property
+    Sub New(ByVal username As String)
+        MyBase.New("User '" & username & "' has no site allocated. Please ask your administrator to allocate a site.")
+        _username = username
+    End Sub
+End Class
+
+Public Class InvalidDebtorFileFormatException
+    Inherits Exception
+    Sub New(ByVal message As String)
+        MyBase.New(message)
+    End Sub
+End Class
+
+Public Class PymentTransactionFailedException
+    Inherits Exception
+    Sub New()
+        MyBase.New("The payment transaction failed.")
+    End Sub
+End Class

@@ -7,8 +7,6 @@ Partial Public Class CommentsDataSet
     '''<summary>
     '''Represents the strongly named DataTable class.
     '''</summary>
-    <Global.System.Serializable(),  _
-     Global.System.Xml.Serialization.XmlSchemaProviderAttribute("GetTypedTableSchema")>  _
     Partial Public Class tblCommentsVariationDataTable
         Inherits Global.System.Data.DataTable
         

@@ -125,7 +125,7 @@ Public Class OTIISCBSDB
         '
         'SqlConnection1
         '
-        Me.SqlConnection1.ConnectionString = "Data Source=10.0.254.172;Initial Catalog=TELTELIN_OTIIS;User ID=sa"
+        Me.SqlConnection1.ConnectionString = Global.OTIISDBLib.My.MySettings.Default.TELTELIN_OTIISConnectionString
         Me.SqlConnection1.FireInfoMessageEventOnUserErrors = False
         '
         'sdaAccountPeriod

@@ -396,7 +396,7 @@ Partial Public Class OTIISDB
         '
         'SqlConnection1
         '
-        Me.SqlConnection1.ConnectionString = "Data Source=sqlhost.example\support;Initial Catalog=TELTELIN_OTIIS;User ID=sa;Password=<password>"
+        Me.SqlConnection1.ConnectionString = Global.OTIISDBLib.My.MySettings.Default.TELTELIN_OTIISConnectionString
         Me.SqlConnection1.FireInfoMessageEventOnUserErrors = False
         '
         'sdaActivityGroup

@@ -325,7 +325,7 @@ Partial Public Class OTIISDataSet
     '''<summary>
     '''Represents strongly named DataRow class.
     '''</summary>
-    Public Class tblClientBankAccountRow
+    Partial Public Class tblClientBankAccountRow
         Inherits Global.System.Data.DataRow
         
         Private tabletblClientBankAccount As tblClientBankAccountDataTable

@@ -166,8 +166,7 @@ Public Class OTIISEnquiryDB
         '
         'SqlConnection1
         '
-        Me.SqlConnection1.ConnectionString = "workstation id=""devbox.example"";packet size=4096;user id=sa;data source=""10.0.254.120"";" & _
-        "persist security info=False;initial catalog=TELTELIN_OTIIS"
+        Me.SqlConnection1.ConnectionString = Global.OTIISDBLib.My.MySettings.Default.TELTELIN_OTIISConnectionString
         '
         'sdaEnquiry
         '

@@ -145,8 +145,7 @@ Namespace ExtensionFreeTrialDataSetTableAdapters
          Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
         Private Sub InitConnection()
             Me._connection = New Global.System.Data.SqlClient.SqlConnection()
-            Me._connection.ConnectionString = "Data Source=10.0.254.172;Initial Catalog=TELTELIN_OTIIS;Persist Security Info=True;Us"& _ 
-                "er ID=sa;Password=<password>"
+            Me._connection.ConnectionString = Global.OTIISDBLib.My.MySettings.Default.TELTELIN_OTIISConnectionString
         End Sub
         
         <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
@@ -165,8 +164,7 @@ Namespace ExtensionFreeTrialDataSetTableAdapters
                 "      view_AllProspect"
             Me._commandCollection(0).CommandType = Global.System.Data.CommandType.Text
             Me._commandCollection(1) = New Global.System.Data.SqlClient.SqlCommand()
-            Me._commandCollection(1).Connection = New Global.System.Data.SqlClient.SqlConnection("Data Source=10.0.254.120;Initial Catalog=TELTELIN_OTIIS;User ID=sa;Password=<passwo"& _ 
-                "rd>;Connect Timeout=0;Packet Size=4096;Workstation ID=workstation.example")
+            Me._commandCollection(1).Connection = New Global.System.Data.SqlClient.SqlConnection(Global.OTIISDBLib.My.MySettings.Default.TELTELIN_OTIISConnectionString)
             Me._commandCollection(1).CommandText = "SELECT Address, AltCompanyName, AltFirstName, AltLastName, AssignTo, City, CityCod"& _ 
                 "e, ClientID, ClientTypeDesc, ClientTypeID, Comments, Country, DateCreated, DateEx"& _ 
                 "pired, Email, EnquirySourceDetailID, EnquirySourceID, EnquirySourceNote, ExtSiteI"& _ 
@@ -186,8 +184,7 @@ Namespace ExtensionFreeTrialDataSetTableAdapters
             Me._commandCollection(1).Parameters.Add(New Global.System.Data.SqlClient.SqlParameter("@DateTo", Global.System.Data.SqlDbType.DateTime, 8, Global.System.Data.ParameterDirection.Input, 0, 0, "DateCreated", Global.System.Data.DataRowVersion.Current, false, Nothing, "", "", ""))
             Me._commandCollection(1).Parameters.Add(New Global.System.Data.SqlClient.SqlParameter("@Criteria", Global.System.Data.SqlDbType.NVarChar, 100, Global.System.Data.ParameterDirection.Input, 0, 0, "AltCompanyName", Global.System.Data.DataRowVersion.Current, false, Nothing, "", "", ""))
             Me._commandCollection(2) = New Global.System.Data.SqlClient.SqlCommand()
-            Me._commandCollection(2).Connection = New Global.System.Data.SqlClient.SqlConnection("Data Source=10.0.254.120;Initial Catalog=TELTELIN_OTIIS;User ID=sa;Password=<passwo"& _ 
-                "rd>;Connect Timeout=0;Packet Size=4096;Workstation ID=workstation.example")
+            Me._commandCollection(2).Connection = New Global.System.Data.SqlClient.SqlConnection(Global.OTIISDBLib.My.MySettings.Default.TELTELIN_OTIISConnectionString)
             Me._commandCollection(2).CommandText = "SELECT Address, AltCompanyName, AltFirstName, AltLastName, AssignTo, City, CityCod"& _ 
                 "e, ClientID, ClientTypeDesc, ClientTypeID, Comments, Country, DateCreated, DateEx"& _ 
                 "pired, Email, EnquirySourceDetailID, EnquirySourceID, EnquirySourceNote, ExtSiteI"& _ 
@@ -207,8 +204,7 @@ Namespace ExtensionFreeTrialDataSetTableAdapters
             Me._commandCollection(2).Parameters.Add(New Global.System.Data.SqlClient.SqlParameter("@CityCode", Global.System.Data.SqlDbType.VarChar, 4, Global.System.Data.ParameterDirection.Input, 0, 0, "CityCode", Global.System.Data.DataRowVersion.Current, false, Nothing, "", "", ""))
             Me._commandCollection(2).Parameters.Add(New Global.System.Data.SqlClient.SqlParameter("@Criteria", Global.System.Data.SqlDbType.NVarChar, 100, Global.System.Data.ParameterDirection.Input, 0, 0, "AltCompanyName", Global.System.Data.DataRowVersion.Current, false, Nothing, "", "", ""))
             Me._commandCollection(3) = New Global.System.Data.SqlClient.SqlCommand()
-            Me._commandCollection(3).Connection = New Global.System.Data.SqlClient.SqlConnection("Data Source=10.0.254.120;Initial Catalog=TELTELIN_OTIIS;User ID=sa;Password=<passwo"& _ 
-                "rd>;Connect Timeout=0;Packet Size=4096;Workstation ID=workstation.example")
+            Me._commandCollection(3).Connection = New Global.System.Data.SqlClient.SqlConnection(Global.OTIISDBLib.My.MySettings.Default.TELTELIN_OTIISConnectionString)
             Me._commandCollection(3).CommandText = "SELECT Address, AltCompanyName, AltFirstName, AltLastName, AssignTo, City, CityCod"& _ 
                 "e, ClientID, ClientTypeDesc, ClientTypeID, Comments, Country, DateCreated, DateEx"& _ 
                 "pired, Email, EnquirySourceDetailID, EnquirySourceID, EnquirySourceNote, ExtSiteI"& _ 
@@ -219,8 +215,7 @@ Namespace ExtensionFreeTrialDataSetTableAdapters
             Me._commandCollection(3).CommandType = Global.System.Data.CommandType.Text
             Me._commandCollection(3).Parameters.Add(New Global.System.Data.SqlClient.SqlParameter("@ClientID", Global.System.Data.SqlDbType.VarChar, 20, Global.System.Data.ParameterDirection.Input, 0, 0, "ClientID", Global.System.Data.DataRowVersion.Current, false, Nothing, "", "", ""))
             Me._commandCollection(4) = New Global.System.Data.SqlClient.SqlCommand()
-            Me._commandCollection(4).Connection = New Global.System.Data.SqlClient.SqlConnection("Data Source=10.0.254.120;Initial Catalog=TELTELIN_OTIIS;User ID=sa;Password=<passwo"& _ 
-                "rd>;Connect Timeout=0;Packet Size=4096;Workstation ID=workstation.example")
+            Me._commandCollection(4).Connection = New Global.System.Data.SqlClient.SqlConnection(Global.OTIISDBLib.My.MySettings.Default.TELTELIN_OTIISConnectionString)
             Me._commandCollection(4).CommandText = "SELECT Address, AltCompanyName, AltFirstName, AltLastName, AssignTo, City, CityCod"& _ 
                 "e, ClientID, ClientTypeDesc, ClientTypeID, Comments, Country, DateCreated, DateEx"& _ 
                 "pired, Email, EnquirySourceDetailID, EnquirySourceID, EnquirySourceNote, ExtSiteI"& _ 

@@ -132,8 +132,7 @@ Namespace ExtensionFreeTrialDataSetTableAdapters
          Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
         Private Sub InitConnection()
             Me._connection = New Global.System.Data.SqlClient.SqlConnection()
-            Me._connection.ConnectionString = "Data Source=10.0.254.120;Initial Catalog=TELTELIN_OTIIS;User ID=sa;Password=<password>"& _ 
-                ";Connect Timeout=0;Packet Size=4096;Workstation ID=SVC-HO-ITS15"
+            Me._connection.ConnectionString = Global.OTIISDBLib.My.MySettings.Default.TELTELIN_OTIISConnectionString
         End Sub
         
         <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _

@@ -2,7 +2,6 @@ Option Strict Off
 Option Explicit On
 
 Imports OTIISDBLib
-Namespace Global.IxleLor
 Partial Public Class CBSDataSet
     Inherits Global.System.Data.DataSet
     
@@ -10,17 +9,11 @@ Partial Public Class CBSDataSet
         Inherits Global.System.Data.DataTable
         Implements Global.System.Collections.IEnumerable
         
-        Private columnTaxCode As Global.System.Data.DataColumn
         
-        Private columnName As Global.System.Data.DataColumn
         
-        Private columnDescription As Global.System.Data.DataColumn
         
-        Private columnCountryCode As Global.System.Data.DataColumn
         
-        Private columnTaxLevel As Global.System.Data.DataColumn
         
-        Private columnRoundDown As Global.System.Data.DataColumn
         
         <Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
         Public Event tblTaxRowChanged As tblTaxRowChangeEventHandler
@@ -239,21 +232,13 @@ Partial Public Class CBSDataSet
         Inherits Global.System.Data.DataTable
         Implements Global.System.Collections.IEnumerable
         
-        Private columnTaxRateRef As Global.System.Data.DataColumn
         
-        Private columnTaxRate As Global.System.Data.DataColumn
         
-        Private columnDateEffective As Global.System.Data.DataColumn
         
-        Private columnDateEnd As Global.System.Data.DataColumn
         
-        Private columnMutiphier As Global.System.Data.DataColumn
         
-        Private columnCountryCode As Global.System.Data.DataColumn
         
-        Private columnTaxLevel As Global.System.Data.DataColumn
         
-        Private columnTaxCode As Global.System.Data.DataColumn
         
         <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
          Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
@@ -414,4 +399,3 @@ Partial Public Class CBSDataSet
     End Class
     
 End Class
-End Namespace

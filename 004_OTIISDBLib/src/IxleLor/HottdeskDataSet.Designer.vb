@@ -1,5 +1,4 @@
 Imports OTIISDBLib
-Namespace Global.IxleLor
 Partial Public Class HottdeskDataSet
     Inherits Global.System.Data.DataSet
     
@@ -119,19 +118,12 @@ Partial Public Class HottdeskDataSet
         Inherits Global.System.Data.DataTable
         Implements Global.System.Collections.IEnumerable
         
-        Private columnBookingItemID As Global.System.Data.DataColumn
         
-        Private columnSiteID As Global.System.Data.DataColumn
         
-        Private columnResourceID As Global.System.Data.DataColumn
         
-        Private columnItemIDUnit As Global.System.Data.DataColumn
         
-        Private columnItemIDFlatRate As Global.System.Data.DataColumn
         
-        Private columnItemIDWeekEnd As Global.System.Data.DataColumn
         
-        Private columnItemIDAfterHour As Global.System.Data.DataColumn
         
         <Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
         Public Event tblBookingItemAvailableRowChanging As tblBookingItemAvailableRowChangeEventHandler
@@ -344,4 +336,3 @@ Partial Public Class HottdeskDataSet
     End Class
     
 End Class
-End Namespace

@@ -3,7 +3,6 @@ Option Explicit On
 
 
 Imports OTIISDBLib
-Namespace Global.IxleLor
 Partial Public Class VOProsectClientDataSet
     Inherits Global.System.Data.DataSet
     
@@ -11,15 +10,10 @@ Partial Public Class VOProsectClientDataSet
         Inherits Global.System.Data.DataTable
         Implements Global.System.Collections.IEnumerable
         
-        Private columnPurchaseID As Global.System.Data.DataColumn
         
-        Private columnNoOfMonth As Global.System.Data.DataColumn
         
-        Private columnDiscountRate As Global.System.Data.DataColumn
         
-        Private columnMonthIndex As Global.System.Data.DataColumn
         
-        Private columnDateCreated As Global.System.Data.DataColumn
         
         <Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
         Public Event view_VOProspectPurchaseDiscountRowChanged As view_VOProspectPurchaseDiscountRowChangeEventHandler
@@ -363,4 +357,3 @@ Partial Public Class VOProsectClientDataSet
     End Class
     
 End Class
-End Namespace
