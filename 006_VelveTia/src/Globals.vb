@@ -335,6 +335,13 @@ Module Globals
 
     End Sub
 
+    ''' <summary>
+    ''' The server clock of OTIISSystemLib, reached as Globals.OTIISServerTime from the forms.
+    ''' </summary>
+    Friend Function OTIISServerTime() As Date
+        Return OTIISSystemLib.Globals.OTIISServerTime
+    End Function
+
     Friend ReadOnly Property theSystem() As OTIISSystem
         Get
             Return _theSystem

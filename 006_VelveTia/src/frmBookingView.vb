@@ -283,7 +283,7 @@ Partial Public Class frmBookingView
         Dim MySearchForm As New frmSearchClientCredential
         MySearchForm.ShowClientCredential()
         If MySearchForm.DialogResult = DialogResult.OK Then
-            If MySearchForm.CurrentMode = frmSearchClientCredential.Mode.SelectClientContact Then
+            If MySearchForm.CurrentMode = frmSearchClientCredential.Mode.SelectClientUser Then
                 txtClientName.Text = MySearchForm.SelectedContact.Client.CompanyName
                 txtUsername.Text = MySearchForm.SelectedContact.MyCredential.username
                 _Contact = MySearchForm.SelectedContact

@@ -437,7 +437,7 @@ Partial Public Class frmClientSetUpWizard
         If CurrentMode = Mode.FreeTrial Then
             UpdateFreeTrialExtension()
 
-        ElseIf CurrentMode = Mode.Default Then
+        ElseIf CurrentMode = Mode.Normal Then
             UpdateExtension()
         End If
         ' SmartOffice clients get suite leases and the smart office allocation. Every other
@@ -478,7 +478,7 @@ Partial Public Class frmClientSetUpWizard
         ' Despite the name, this only creates hot desk allocations: credentials not skipped,
         ' default mode, and hot desk not skipped.
         If chkSkipCredential.Checked = False Then
-            If CurrentMode = Mode.Default Then
+            If CurrentMode = Mode.Normal Then
                 If chkSkipHottdesk.Checked = False Then CreateAllHottdeskAllocation()
             End If
         End If

@@ -385,7 +385,7 @@ Partial Public Class frmClientSetUpWizard
         ' In AddClient mode the username is rebuilt from the first letter of the first name
         ' and the whole last name, in lower case. This replaces anything already typed on the
         ' credential page.
-        If CurrentMode = Mode.AddClient Then
+        If CurrentMode = Mode.Normal Then
             txtCredentialUsername.Text = Microsoft.VisualBasic.Left(txtFirstname.Text.ToLower, 1) + txtLastname.Text.Trim.ToLower
         End If
         Return True
@@ -623,7 +623,7 @@ Partial Public Class frmClientSetUpWizard
                 If CurrentMode = Mode.FreeTrial Then
                     txtExtItem.SelectAll()
                     txtExtItem.Focus()
-                ElseIf CurrentMode = Mode.AddClient Then
+                ElseIf CurrentMode = Mode.Normal Then
                     txtExtension.SelectAll()
                     txtExtension.Focus()
                 End If

@@ -570,7 +570,7 @@ Partial Public Class frmMain
             Dim selectReceipt As New frmSelectReceipt
             selectReceipt.MdiParent = Me
             selectReceipt.ShowAllCurrentReceipt()
-        ElseIf (CType(GetOpenForm(GetType(frmSelectReceipt)), frmSelectReceipt)).CurrentMode <> Mode.ViewOnly Then
+        ElseIf (CType(GetOpenForm(GetType(frmSelectReceipt)), frmSelectReceipt)).CurrentMode <> frmSelectReceipt.Mode.Receipt Then
             Dim selectReceipt As New frmSelectReceipt
             selectReceipt.MdiParent = Me
             selectReceipt.Text = "O.T.I.I.S -Select Receipt-"

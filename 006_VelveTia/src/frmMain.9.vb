@@ -621,7 +621,9 @@ Partial Public Class frmMain
 #Region "SetXXX and GetXXX support function"
 
     Private Sub frmMain_Load(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MyBase.Load
+        LoadForm()
         CheckPasswordAging()
+        LoadDocGenListener()
     End Sub
 
     Private Sub frmMain_Closing(ByVal sender As Object, ByVal e As System.ComponentModel.CancelEventArgs) Handles Me.Closing

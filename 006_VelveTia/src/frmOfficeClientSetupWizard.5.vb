@@ -441,7 +441,7 @@ Partial Public Class frmOfficeClientSetupWizard
             If OTIISMessageBox.Show("Are you sure to remove this VLAN allocation?", "Remove VLAN Allocation", MessageBoxButtons.YesNo, MessageBoxIcon.Question, MessageBoxDefaultButton.Button2) = Windows.Forms.DialogResult.Yes Then
                 ' Wrapping the view row and deleting it removes the allocation from the list
                 ' behind the grid.
-                Dim TheVLANToDelete As ProposedVLANAllocation = New ProposedVLANAllocation(_MyVLANAllocationView(dgVLANAllocation.CurrentRowIndex).Row)
+                Dim TheVLANToDelete As OTIISSystemLib.ProposedVLANAllocation = New OTIISSystemLib.ProposedVLANAllocation(_MyVLANAllocationView(dgVLANAllocation.CurrentRowIndex).Row)
                 TheVLANToDelete.Delete()
             End If
         End If

@@ -147,7 +147,7 @@ Partial Public Class frmOfficeClientSetupWizard
 
 	Private Sub LoadPaymentContactList()
 		cboPaymentContact.Items.Clear()
-		For Each ProposedContact As ProposedContact In ProposedContactList.GetProposedContactList
+		For Each ProposedContact As OTIISSystemLib.ProposedContact In ProposedContactList.GetProposedContactList
 			cboPaymentContact.Items.Add(ProposedContact.Firstname & ProposedContact.Lastname)
 		Next
 
@@ -608,7 +608,7 @@ Partial Public Class frmOfficeClientSetupWizard
 
 	Private Sub LoadPhoneInvoiceItems()
 
-		For Each Phone As ProposedExtensionAllocation In ProposedContactList.GetAllProposedExtensionAllocationList
+		For Each Phone As OTIISSystemLib.ProposedExtensionAllocation In ProposedContactList.GetAllProposedExtensionAllocationList
 			ProposedContactList.AddProposedInvoiceItem(CurrentSite.GetAvailableItem(Phone.ItemID), _
 					Phone.Price, _
 					1, _
@@ -620,7 +620,7 @@ Partial Public Class frmOfficeClientSetupWizard
 
 	Private Sub LoadVLANInvoiceItems()
 
-		For Each ProposedVLAN As ProposedVLANAllocation In ProposedContactList.GetAllProposedVLANAllocationList
+		For Each ProposedVLAN As OTIISSystemLib.ProposedVLANAllocation In ProposedContactList.GetAllProposedVLANAllocationList
 			ProposedContactList.AddProposedInvoiceItem(ProposedVLAN.Item, _
 					ProposedVLAN.Price, _
 					ProposedVLAN.Qty, _

@@ -266,7 +266,7 @@ Public Class frmOnlineBookingView
         aForm.ShowClientCredential()
         If aForm.DialogResult = DialogResult.OK Then
             ' Only contacts found in client mode are taken; otherwise the current client stays.
-            If aForm.CurrentMode = frmSearchClientCredential.Mode.ClientMode Then
+            If aForm.CurrentMode = frmSearchClientCredential.Mode.SelectClientUser Then
                 txtClientName.Text = aForm.SelectedContact.Client.CompanyName
                 txtUsername.Text = aForm.SelectedContact.MyCredential.username
                 txtEmail.Text = aForm.SelectedContact.Email

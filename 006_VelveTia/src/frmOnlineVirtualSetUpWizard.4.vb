@@ -218,6 +218,17 @@ Partial Public Class frmOnlineVirtualSetUpWizard
     End Sub
 
     'Wizard Navigator tab (Page)
+    ' Each page's Tag holds its position in _PageList.
+    Private Enum TabItem
+        StartPage
+        ClientCodePage
+        PrimaryContactPage
+        ContactDetailsPage
+        AddressPage
+        VirtualOfficePage
+        ExtensionPage
+    End Enum
+
     Private Function ValidatePage(ByVal Page As System.Windows.Forms.TabPage) As Boolean
         ' The page is chosen by comparing its Tag with the TabItem value as a string. Unknown tags
         ' always pass.

@@ -57,7 +57,7 @@ Partial Public Class frmProposedTenancyWizard
         ' The fields are filled only on the first visit. Later edits to the tenant page are not
         ' copied again, and entries made here survive going back and forth.
         If _IsGuarantorPageLoaded = False Then
-            If Me.CurrentMode = Mode.Create Then
+            If Me.CurrentMode = Mode.Add Then
                 ' In Create mode the guarantor defaults to the tenant's own details.
                 Me.txtGrAddressLine1.Text = Me.txtAddressLine1.Text
                 Me.txtGrAddressLine2.Text = Me.txtAddressLine2.Text
@@ -127,7 +127,7 @@ Partial Public Class frmProposedTenancyWizard
         cboTypeofID.Items.Add("- Select -")
         cboTypeofID.Items.Add("Passport")
         cboTypeofID.Items.Add("Drivers License")
-        If Me.CurrentMode = Mode.Create Then
+        If Me.CurrentMode = Mode.Add Then
             Me.cboTypeofID.SelectedIndex = 0
         Else
             ' The stored TypeOfID is an index into the list built above, so the order of Items.Add
@@ -169,7 +169,7 @@ Partial Public Class frmProposedTenancyWizard
         ' _IsBankPageLoaded is set only in ValidateBankDetailPage. Until the user passes this
         ' page, every call refills these fields.
         If _IsBankPageLoaded = False Then
-            If Me.CurrentMode = Mode.Create Then
+            If Me.CurrentMode = Mode.Add Then
                 Me.txtBankName.Text = String.Empty
                 Me.txtAccountName.Text = String.Empty
                 Me.txtAccountnumber.Text = String.Empty
@@ -235,7 +235,7 @@ Partial Public Class frmProposedTenancyWizard
     End Sub
 
     Private Sub ReloadSuitePage()
-        If Me.CurrentMode = Mode.Create Then
+        If Me.CurrentMode = Mode.Add Then
             Me.txtNoOfPeople.Text = 1
             Me.dtpStartDate.Value = Today.Date
             Me.dtpMoveInDate.Value = Today.Date
@@ -343,7 +343,7 @@ Partial Public Class frmProposedTenancyWizard
         For i As Integer = 1 To 24
             Me.cboTerm.Items.Add(i)
         Next
-        If Me.CurrentMode = Mode.Create Then
+        If Me.CurrentMode = Mode.Add Then
             If SelectedProposal Is Nothing Then
                 ' Index 11 holds 12, so a new tenancy defaults to a 12-month term.
                 Me.cboTerm.SelectedIndex = 11
@@ -360,7 +360,7 @@ Partial Public Class frmProposedTenancyWizard
         For i As Integer = 1 To 12
             Me.cboNoticePeriod.Items.Add(i)
         Next
-        If Me.CurrentMode = Mode.Create Then
+        If Me.CurrentMode = Mode.Add Then
             ' Index 1 holds 2, so the notice period defaults to 2 months.
             Me.cboNoticePeriod.SelectedIndex = 1
         Else

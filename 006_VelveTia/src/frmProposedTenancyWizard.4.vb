@@ -5,7 +5,7 @@ Partial Public Class frmProposedTenancyWizard
         If Not _IsDealPageLoaded Then
             'This is the initial load
 
-            If CurrentMode = ObjectMode.Add Then
+            If CurrentMode = Mode.Add Then
                 ReLoadDealPage()
             Else
                 ReLoadTenancyDealPage()
@@ -175,7 +175,7 @@ Partial Public Class frmProposedTenancyWizard
         'Set default value for the monthly list
         'Make the 1st combo be the contract term
         'Make the 2nd and 3rd combo be zero
-        If CurrentMode = ObjectMode.Add Then
+        If CurrentMode = Mode.Add Then
 
             SetSelectedMonthForPeriodDL(CInt(cboTerm.SelectedItem), 1)
             SetSelectedMonthForPeriodDL(0, 2)
@@ -361,7 +361,7 @@ Partial Public Class frmProposedTenancyWizard
             cboSecurityDeposit.Items.Add(i)
         Next
 
-        If CurrentMode = ObjectMode.Add Then
+        If CurrentMode = Mode.Add Then
             ' Index 1 selects a deposit term of 2.
             cboSecurityDeposit.SelectedIndex = 1 'html version add 1 to deposit term
         Else
@@ -675,7 +675,7 @@ Partial Public Class frmProposedTenancyWizard
         ' Comments are loaded only on the first visit, so later edits survive moving back and
         ' forth between pages.
         If Not _IsRentPageLoaded Then
-            If CurrentMode = ObjectMode.Add Then
+            If CurrentMode = Mode.Add Then
                 ' define a textbox for holding comments
                 txtComments.Text = String.Empty
             Else

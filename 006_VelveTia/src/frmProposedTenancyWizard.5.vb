@@ -166,7 +166,7 @@ Partial Public Class frmProposedTenancyWizard
         End If
 
         LoadSuiteInovoiceLineItems()
-        Dim i As Integer = MySuiteList.Count + 1
+        Dim i As Integer = SelectedSuiteList.Count + 1
         For Each MyDefaultCapexItem As AvailableItem In MyDefaultInvoiceLineItems
             ' The last argument is the display-quantity flag: only charges that are not Single
             ' show their quantity.

@@ -22,15 +22,6 @@ Partial Public Class frmProposedTenancyWizard
 
 #Region "Controls and Fields"
 
-    ''' <summary>
-    ''' Holds all wizard pages, found by Tag. The tab control holds only the pages reached so far.
-    ''' </summary>
-    Private MyPageList As System.Collections.ArrayList
-    ''' <summary>
-    ''' The page most recently reached. GetNextPage and GetPrevPage count from its Tag.
-    ''' </summary>
-    Private CurrentPage As System.Windows.Forms.TabPage
-    Private MyProposedTenancy As OTIISSystemLib.ProposedTenancy
 #End Region
 
 #Region "Columns Layout"

@@ -1,6 +1,6 @@
 Imports OTIISSystemLib
 
-Public Class frmReportBySiteAndDate
+Partial Public Class frmReportBySiteAndDate
     Private _Report As DocGenLib.DocTemplate
     Private _DocParamArr As ArrayList
     Private _SiteList As ArrayList

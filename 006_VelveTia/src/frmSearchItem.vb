@@ -72,7 +72,7 @@ Public Class frmSearchItem
     ''' </summary>
     Friend ReadOnly Property SelectedItemMaster() As ItemMaster
         Get
-            Return GetItemMaster(_AvailableItem.ItemID)
+            Return theSystem.GetItemMaster(_AvailableItem.ItemID)
         End Get
     End Property
 

@@ -1,0 +1,182 @@
+<Global.Microsoft.VisualBasic.CompilerServices.DesignerGenerated()> _
+Partial Class frmDepositIncrease
+    Inherits System.Windows.Forms.Form
+
+    'Form overrides dispose to clean up the component list.
+    <System.Diagnostics.DebuggerNonUserCode()> _
+    Protected Overrides Sub Dispose(ByVal disposing As Boolean)
+        If disposing AndAlso components IsNot Nothing Then
+            components.Dispose()
+        End If
+        MyBase.Dispose(disposing)
+    End Sub
+
+    'Required by the Windows Form Designer
+    Private components As System.ComponentModel.IContainer
+
+    'NOTE: The following procedure is required by the Windows Form Designer
+    'It can be modified using the Windows Form Designer.
+    'Do not modify it using the code editor.
+    <System.Diagnostics.DebuggerStepThrough()> _
+    Private Sub InitializeComponent()
+        Me.Label1 = New System.Windows.Forms.Label
+        Me.txtClient = New System.Windows.Forms.TextBox
+        Me.Label2 = New System.Windows.Forms.Label
+        Me.txtDepositHeld = New System.Windows.Forms.TextBox
+        Me.Label3 = New System.Windows.Forms.Label
+        Me.txtAverage = New System.Windows.Forms.TextBox
+        Me.Label4 = New System.Windows.Forms.Label
+        Me.txtProposedAmt = New System.Windows.Forms.TextBox
+        Me.Label5 = New System.Windows.Forms.Label
+        Me.chkBill = New System.Windows.Forms.CheckBox
+        Me.lblMsg = New System.Windows.Forms.Label
+        Me.btnOK = New System.Windows.Forms.Button
+        Me.btnCancel = New System.Windows.Forms.Button
+        Me.SuspendLayout()
+        '
+        'Label1
+        '
+        Me.Label1.Location = New System.Drawing.Point(8, 12)
+        Me.Label1.Name = "Label1"
+        Me.Label1.Size = New System.Drawing.Size(110, 16)
+        Me.Label1.TabIndex = 0
+        Me.Label1.Text = "Client"
+        '
+        'txtClient
+        '
+        Me.txtClient.Location = New System.Drawing.Point(120, 10)
+        Me.txtClient.Name = "txtClient"
+        Me.txtClient.ReadOnly = True
+        Me.txtClient.Size = New System.Drawing.Size(220, 20)
+        Me.txtClient.TabIndex = 1
+        '
+        'Label2
+        '
+        Me.Label2.Location = New System.Drawing.Point(8, 38)
+        Me.Label2.Name = "Label2"
+        Me.Label2.Size = New System.Drawing.Size(110, 16)
+        Me.Label2.TabIndex = 2
+        Me.Label2.Text = "Deposit Held"
+        '
+        'txtDepositHeld
+        '
+        Me.txtDepositHeld.Location = New System.Drawing.Point(120, 36)
+        Me.txtDepositHeld.Name = "txtDepositHeld"
+        Me.txtDepositHeld.ReadOnly = True
+        Me.txtDepositHeld.Size = New System.Drawing.Size(100, 20)
+        Me.txtDepositHeld.TabIndex = 3
+        '
+        'Label3
+        '
+        Me.Label3.Location = New System.Drawing.Point(8, 64)
+        Me.Label3.Name = "Label3"
+        Me.Label3.Size = New System.Drawing.Size(110, 16)
+        Me.Label3.TabIndex = 4
+        Me.Label3.Text = "Average"
+        '
+        'txtAverage
+        '
+        Me.txtAverage.Location = New System.Drawing.Point(120, 62)
+        Me.txtAverage.Name = "txtAverage"
+        Me.txtAverage.ReadOnly = True
+        Me.txtAverage.Size = New System.Drawing.Size(100, 20)
+        Me.txtAverage.TabIndex = 5
+        '
+        'Label4
+        '
+        Me.Label4.Location = New System.Drawing.Point(8, 90)
+        Me.Label4.Name = "Label4"
+        Me.Label4.Size = New System.Drawing.Size(110, 16)
+        Me.Label4.TabIndex = 6
+        Me.Label4.Text = "Proposed Amount"
+        '
+        'txtProposedAmt
+        '
+        Me.txtProposedAmt.Location = New System.Drawing.Point(120, 88)
+        Me.txtProposedAmt.Name = "txtProposedAmt"
+        Me.txtProposedAmt.Size = New System.Drawing.Size(100, 20)
+        Me.txtProposedAmt.TabIndex = 7
+        '
+        'Label5
+        '
+        Me.Label5.Location = New System.Drawing.Point(8, 116)
+        Me.Label5.Name = "Label5"
+        Me.Label5.Size = New System.Drawing.Size(110, 16)
+        Me.Label5.TabIndex = 8
+        Me.Label5.Text = "Bill"
+        '
+        'chkBill
+        '
+        Me.chkBill.Location = New System.Drawing.Point(120, 114)
+        Me.chkBill.Name = "chkBill"
+        Me.chkBill.Size = New System.Drawing.Size(100, 20)
+        Me.chkBill.TabIndex = 9
+        '
+        'lblMsg
+        '
+        Me.lblMsg.ForeColor = System.Drawing.Color.Red
+        Me.lblMsg.Location = New System.Drawing.Point(8, 142)
+        Me.lblMsg.Name = "lblMsg"
+        Me.lblMsg.Size = New System.Drawing.Size(168, 30)
+        Me.lblMsg.TabIndex = 10
+        '
+        'btnOK
+        '
+        Me.btnOK.Location = New System.Drawing.Point(184, 144)
+        Me.btnOK.Name = "btnOK"
+        Me.btnOK.Size = New System.Drawing.Size(80, 24)
+        Me.btnOK.TabIndex = 11
+        Me.btnOK.Text = "OK"
+        '
+        'btnCancel
+        '
+        Me.btnCancel.Location = New System.Drawing.Point(272, 144)
+        Me.btnCancel.Name = "btnCancel"
+        Me.btnCancel.Size = New System.Drawing.Size(80, 24)
+        Me.btnCancel.TabIndex = 12
+        Me.btnCancel.Text = "Cancel"
+        '
+        'frmDepositIncrease
+        '
+        Me.AcceptButton = Me.btnOK
+        Me.AutoScaleBaseSize = New System.Drawing.Size(5, 13)
+        Me.CancelButton = Me.btnCancel
+        Me.ClientSize = New System.Drawing.Size(360, 176)
+        Me.Controls.Add(Me.btnCancel)
+        Me.Controls.Add(Me.btnOK)
+        Me.Controls.Add(Me.lblMsg)
+        Me.Controls.Add(Me.chkBill)
+        Me.Controls.Add(Me.Label5)
+        Me.Controls.Add(Me.txtProposedAmt)
+        Me.Controls.Add(Me.Label4)
+        Me.Controls.Add(Me.txtAverage)
+        Me.Controls.Add(Me.Label3)
+        Me.Controls.Add(Me.txtDepositHeld)
+        Me.Controls.Add(Me.Label2)
+        Me.Controls.Add(Me.txtClient)
+        Me.Controls.Add(Me.Label1)
+        Me.Font = New System.Drawing.Font("Arial", 8.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
+        Me.FormBorderStyle = System.Windows.Forms.FormBorderStyle.FixedDialog
+        Me.MaximizeBox = False
+        Me.MinimizeBox = False
+        Me.Name = "frmDepositIncrease"
+        Me.StartPosition = System.Windows.Forms.FormStartPosition.CenterScreen
+        Me.Text = "O.T.I.I.S -Deposit Increase-"
+        Me.ResumeLayout(False)
+        Me.PerformLayout()
+
+    End Sub
+    Friend WithEvents Label1 As System.Windows.Forms.Label
+    Friend WithEvents txtClient As System.Windows.Forms.TextBox
+    Friend WithEvents Label2 As System.Windows.Forms.Label
+    Friend WithEvents txtDepositHeld As System.Windows.Forms.TextBox
+    Friend WithEvents Label3 As System.Windows.Forms.Label
+    Friend WithEvents txtAverage As System.Windows.Forms.TextBox
+    Friend WithEvents Label4 As System.Windows.Forms.Label
+    Friend WithEvents txtProposedAmt As System.Windows.Forms.TextBox
+    Friend WithEvents Label5 As System.Windows.Forms.Label
+    Friend WithEvents chkBill As System.Windows.Forms.CheckBox
+    Friend WithEvents lblMsg As System.Windows.Forms.Label
+    Friend WithEvents btnOK As System.Windows.Forms.Button
+    Friend WithEvents btnCancel As System.Windows.Forms.Button
+End Class
