@@ -1,0 +1,220 @@
+' The codes of the lookup tables (tblItemType, tblChargeType, tblClientType, ...) as the client
+' names them. Names that callers use for the same code share its value.
+
+Public Enum OTIISItemType
+    Suite = 1 : SuiteRent = 1 : RentItem = 1 : RentalItem = 1
+    Extension = 2 : ExtensionItem = 2 : Phone = 2 : PhoneLine = 2 : PhonesAndFax = 2
+    VLAN = 3 : Internet = 3
+    VirtualOffice = 4 : Virtual = 4 : VirtualItem = 4 : VOItem = 4
+    Deposit = 5 : DepositItem = 5 : SecurityDepoist = 5 : Suite_Deposit = 5
+    OneOff = 6 : Miscellaneous = 6
+    OutGoing = 7 : OTIISOutgoing = 7
+    SmartOffice = 8
+    BizLite = 9
+    VPN = 10 : OTIISIPVPNAccess = 10
+    OTIISIPAccess = 11
+    InterceptNo = 12
+    CourierCharge = 13
+    SERVICECHARGE = 14
+    LoyaltyProduct = 15 : LoyaltyCreditProduct = 15
+    DedicatedDeskItem = 16
+    FOOD = 17
+    Session = 18
+    Card = 19
+    SmartServeOfficeSolution = 20
+    SmartOfficeDataConnection = 21
+    SmartOfficePOTSConnection = 22
+    SmartOfficeOtherItems = 23
+    SmartOfficeSubscriptionItems = 24
+    VirtualOfficeCoworking = 25
+End Enum
+
+Public Enum OTIISChargeType
+    Recurring = 1 : OTIISRecurring = 1
+    OneOff = 2 : Onetime = 2 : [Single] = 2 : Individual = 2 : OTIISTransaction = 2 : Charge = 2
+    ChargeByUnit = 3 : CHARGE_BY_UNIT = 3 : Consumable = 3 : Consumption = 3
+End Enum
+
+Public Enum OTIISChargeUnit
+    Daily = 1
+    Weekly = 2
+    Monthly = 3
+End Enum
+
+Public Enum OTIISClientType
+    Normal = 1 : Client = 1 : ClientClient = 1 : Normal_Lease = 1 : Normal_Office = 1 : Office = 1 : eStandardOffices = 1
+    Virtual = 2 : VirtualClient = 2 : ClientWithVirtualOffice = 2
+    Hottdesk = 3
+    SmartOffice = 4
+    Reseller = 5 : ClientReseller = 5
+    ClientInHouse = 6
+    Corporate = 7
+    RegionalOffice = 8
+    ConferenceClient = 9
+    External = 10
+    Floor = 11
+    Normal_NoApplication = 12
+End Enum
+
+Public Enum OTIISPeriodStatus
+    Updatable = 1
+    osOpen = 2
+    osClosing = 3
+    osClosed = 4
+End Enum
+
+Public Enum OTIISJournalType
+    CreditNote = 1
+    SecurityDepositTransfer = 2
+End Enum
+
+Public Enum OTIISPaymentMethod
+    CreditCard = 1 : Credit = 1
+    PDS = 2
+    VisaON = 3
+End Enum
+
+Public Enum OTIISTransactionType
+    Task = 1 : TaskRecord = 1
+    RecurringCharge = 2
+    CallDetailRecord = 3
+    InternetUsage = 4
+    CourierTransaction = 5
+    CreditNote = 6 : Credit = 6
+End Enum
+
+Public Enum OTIISExternalTransType
+    CallBilling = 1 : [Call] = 1
+    InternetBilling = 2 : Internet = 2
+End Enum
+
+Public Enum OTIISNetBillingType
+    Fixed = 1
+    Voluntary = 2
+    CallBilling = 3
+    IPCamaraBilling = 4
+End Enum
+
+Public Enum OTIISLanguage
+    English = 1 : ENG = 1
+End Enum
+
+Public Enum OTIISContactMethodType
+    Email = 1
+End Enum
+
+Public Enum OTIISCreditCardType
+    AmericanExpress = 1 : AMEX = 1
+    DinersClub = 2 : DINERS = 2
+End Enum
+
+Public Enum OTIISExpiryDateFormat
+    dtMMYY = 1
+    dtMMYY_NoDash = 2
+    dtYYMM = 3
+    dtYYMM_NoDash = 4
+End Enum
+
+Public Enum OTIISEnquiryType
+    SERVICED_OFFICE = 1
+    VIRTUAL_OFFICE = 2
+End Enum
+
+Public Enum OTIISEnquiryStatus
+    Submitted = 1
+End Enum
+
+Public Enum OTIISPackageStatus
+    Inactive = 0
+    Active = 1
+End Enum
+
+Public Enum OTIISProposalItemType
+    ExecutiveDesk = 1
+    ExecutiveChair = 2
+    VisitorChairs = 3
+    FilingCabinet = 4
+    HotDeskStorage = 5
+    PhoneConnection = 6
+    SmartOffice = 7
+End Enum
+
+Public Enum OTIISRecurringType
+    RecurringAllocation = 1
+    ExtensionAllocation = 2
+    VirtualOfficeAllocation = 3
+    HotDeskClientPackage = 4
+    SmartOfficeClientPackage = 5
+End Enum
+
+Public Enum OTIISResourceStatus
+    Inactive = 0 : Unavailable = 0 : Offline = 0
+    Active = 1 : Available = 1 : Bookable = 1 : READY = 1
+    NEW_ = 2
+    Deleted = 3
+End Enum
+
+Public Enum OTIISResourceType
+    SecretaryService = 1 : SECRETARIALSERVICES = 1
+End Enum
+
+Public Enum OTIISSetUpFeeType
+    VirtualOfficeSetUpFee = 1
+    CoworkingSetUpFee = 2
+    SFSuiteOff = 3
+    MeetingRoom = 4
+    SecretaryService = 5
+End Enum
+
+Public Enum OTIISSiteReportType
+    Company = 1
+    Franchise = 2
+End Enum
+
+Public Enum OTIISSiteType
+    VirtualOffice = 2
+    ChineseMedicinesCentre = 3
+    Physio = 4
+End Enum
+
+Public Enum OTIISMode
+    AddAddress = 1
+    EditClient = 2
+End Enum
+
+Public Enum OTIISOfficeSetupWizardMode
+    ProspectOnly = 1
+    WithoutTenancy = 2
+End Enum
+
+Public Enum OutStandingType
+    Current = 0
+    Days30 = 1 : Within30days = 1 : eDays30 = 1
+    Days60 = 2 : Within60days = 2 : eDays60 = 2
+    Day90over = 3 : Over90days = 3 : eDays90 = 3
+End Enum
+
+Public Enum TaskTimerStatus
+    Active = 1
+    Paused = 2
+    Finished = 3
+End Enum
+
+Public Enum CreditCardPaymentResultType
+    UnProcessed = 0
+    Submitted = 1
+    Approved = 2 : Success = 2 : PaymentTransactionSuccessful = 2
+    Declined = 3 : PaymentTransationDeclined = 3
+    Rejected = 4 : PaymentTransationRejected = 4
+    Failed = 5 : [Error] = 5 : PaymentTransationFailed = 5
+    Unknown = 6
+End Enum
+
+Public Enum CreditCardPaymentTransactionType
+    Sale = 1
+End Enum
+
+Public Enum GuarantorDocumentType
+    Passport = 1
+    DrivingLicence = 2
+End Enum

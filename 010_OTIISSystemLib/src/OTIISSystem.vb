@@ -1,0 +1,432 @@
+Imports System.IO
+Imports System.Configuration
+Imports System.Data.SqlClient
+Imports Microsoft.Win32
+Imports ValbeRel.Utils
+
+''' <summary>
+''' The business system the client keeps as theSystem: it logs the user in, loads the user's
+''' DataSet from the database through OTIISDB (connection string from the program's settings),
+''' hands out the domain objects over its rows, and saves the changes back with SaveChanges.
+''' </summary>
+Partial Public Class OTIISSystem
+
+    Friend Shared _Current As OTIISSystem
+    Private Shared _SharedDB As OTIISDB
+    Private Shared _ServerTimeOffset As TimeSpan
+
+    Private Const REGISTRYKEY As String = "Software\Obretro\O.T.I.I.S"
+    Private Const OTIISDIRECTORY As String = "\My Documents\O.T.I.I.S"
+
+    Private _DB As OTIISDB
+    Private _Data As OTIISDataSet
+    Private _Username As String
+    Private _Password As String
+    Private _CurrentUser As User
+    Private _CurrentSite As Site
+    Private _RefreshAfterSave As Boolean
+
+#Region "Settings and environment checks (Shared)"
+
+    ''' <summary>The connection string of the program's settings (AppSetting ConnectionString, as OTIISDB reads it).</summary>
+    Friend Shared ReadOnly Property ConnectionString() As String
+        Get
+            Return ConfigurationManager.AppSettings("ConnectionString")
+        End Get
+    End Property
+
+    Friend Shared ReadOnly Property SharedDB() As OTIISDB
+        Get
+            If _SharedDB Is Nothing Then _SharedDB = New OTIISDB(ConnectionString)
+            Return _SharedDB
+        End Get
+    End Property
+
+    ''' <summary>The server the client talks to, as named in its messages.</summary>
+    Public Shared ReadOnly Property WebServiceDisco() As String
+        Get
+            Return New SqlConnectionStringBuilder(ConnectionString).DataSource
+        End Get
+    End Property
+
+    ''' <summary>Drops the shared connection so that the next call opens a new one.</summary>
+    Public Shared Sub ResetWebService()
+        If _SharedDB IsNot Nothing Then _SharedDB.Dispose()
+        _SharedDB = Nothing
+    End Sub
+
+    Public Shared ReadOnly Property LogFileDir() As String
+        Get
+            Return Environment.GetEnvironmentVariable("USERPROFILE") & OTIISDIRECTORY & "\LOG\OTIISClient"
+        End Get
+    End Property
+
+    Public Shared ReadOnly Property CSVFileDefaultFilePath() As String
+        Get
+            Dim dir As New DirectoryInfo(Environment.GetEnvironmentVariable("USERPROFILE") & OTIISDIRECTORY & "\CSV")
+            If Not dir.Exists Then dir.Create()
+            Return dir.FullName & Path.DirectorySeparatorChar
+        End Get
+    End Property
+
+    Private Shared Function ReadLoginSetting(ByVal Name As String) As String
+        Dim key As RegistryKey = Registry.CurrentUser.OpenSubKey(REGISTRYKEY)
+        If key Is Nothing Then Return String.Empty
+        Try
+            Return CStr(key.GetValue(Name, String.Empty))
+        Finally
+            key.Close()
+        End Try
+    End Function
+
+    Private Shared Sub WriteLoginSetting(ByVal Name As String, ByVal Value As String)
+        Dim key As RegistryKey = Registry.CurrentUser.CreateSubKey(REGISTRYKEY)
+        Try
+            key.SetValue(Name, Value)
+        Finally
+            key.Close()
+        End Try
+    End Sub
+
+    Public Shared ReadOnly Property LastLoginUsername() As String
+        Get
+            Return ReadLoginSetting("LastLoginUsername")
+        End Get
+    End Property
+
+    Public Shared ReadOnly Property LastLoginSiteID() As String
+        Get
+            Return ReadLoginSetting("LastLoginSiteID")
+        End Get
+    End Property
+
+    Public Shared Function CheckOS() As String
+        Dim os As OperatingSystem = Environment.OSVersion
+        If os.Platform = PlatformID.Win32S OrElse os.Platform = PlatformID.Win32Windows OrElse os.Platform = PlatformID.WinCE Then
+            Throw New PlatformNotSupportedException(os.VersionString & " is not supported by O.T.I.I.S Client")
+        End If
+        Return os.VersionString & " detected"
+    End Function
+
+    Public Shared Function CheckMemory(ByVal RequiredMB As Decimal) As String
+        Return New SystemDiagnostic().CheckMemory(RequiredMB)
+    End Function
+
+    Public Shared Function CheckFreeDiskSpace(ByVal RequiredMB As Decimal) As String
+        Return New SystemDiagnostic().CheckFreeDiskSpace(RequiredMB)
+    End Function
+
+    Public Shared Function CheckResolution(ByVal Width As Integer, ByVal Height As Integer) As String
+        Return New SystemDiagnostic().CheckResolution(Width, Height)
+    End Function
+
+    ''' <summary>Requests the page of the AppSetting InternetTestSite.</summary>
+    Public Shared Function CheckInternetConnection() As String
+        Return New SystemDiagnostic().CheckInternetConnection(ConfigurationManager.AppSettings("InternetTestSite"))
+    End Function
+
+    ''' <summary>Opens a connection to the O.T.I.I.S database; failure is reported as a network error.</summary>
+    Public Shared Function CheckOTIISWebService() As String
+        Dim conn As New SqlConnection(ConnectionString)
+        Try
+            conn.Open()
+            Return "Connection to O.T.I.I.S Server " & conn.DataSource & " has been found-"
+        Catch ex As SqlException
+            Throw New System.Net.WebException("Could not connect to O.T.I.I.S Server " & WebServiceDisco & vbNewLine & ex.Message, System.Net.WebExceptionStatus.ConnectFailure)
+        Finally
+            conn.Close()
+        End Try
+    End Function
+
+    ''' <summary>
+    ''' Compares this client's file version with Current_Version of VersionInfo.xml on the update
+    ''' server (AppSetting Base_Url, as the updater reads it); a different version throws.
+    ''' </summary>
+    Public Shared Function CheckVersion(ByVal StartupPath As String) As String
+        Dim exe As String = Path.Combine(StartupPath, Path.GetFileName(Reflection.Assembly.GetEntryAssembly().Location))
+        Dim installed As String = FileVersionInfo.GetVersionInfo(exe).FileVersion
+        Dim ds As New DataSet
+        ds.ReadXml(ConfigurationManager.AppSettings("Base_Url") & "VersionInfo.xml", XmlReadMode.InferSchema)
+        Dim current As String = CStr(ds.Tables(0).Rows(0)("Current_Version"))
+        If current <> installed Then
+            Throw New ApplicationException("O.T.I.I.S Client version " & current & " is available (installed: " & installed & ")")
+        End If
+        Return "O.T.I.I.S Client version " & installed & " is up to date"
+    End Function
+
+    Public Shared Function ValidateUsername(ByVal Username As String) As Boolean
+        Return OTIISDB.ValidateUsername(Username, ConnectionString)
+    End Function
+
+    Public Shared Function ValidatePassword(ByVal NewPassword As String) As Boolean
+        Return SharedDB.ValidatePassword(NewPassword)
+    End Function
+
+    ''' <summary>
+    ''' Checks the user name and password against the database. A wrong pair returns False; a user
+    ''' not activated raises ElmeZo.UserNotActivatedException. The accepted name is remembered.
+    ''' </summary>
+    Public Shared Function Login(ByVal Username As String, ByVal Password As String, ByVal UseDirectDBAccess As Boolean) As Boolean
+        If Not SharedDB.Login(Username, Password) Then Return False
+        WriteLoginSetting("LastLoginUsername", Username)
+        Return True
+    End Function
+
+    ''' <summary>The database server's time, kept as an offset from the local clock.</summary>
+    Friend Shared ReadOnly Property ServerTime() As Date
+        Get
+            Return Now.Add(_ServerTimeOffset)
+        End Get
+    End Property
+
+    Private Shared Sub ReadServerTime()
+        Dim conn As New SqlConnection(ConnectionString)
+        Try
+            conn.Open()
+            _ServerTimeOffset = CDate(New SqlCommand("SELECT GETDATE()", conn).ExecuteScalar()) - Now
+        Finally
+            conn.Close()
+        End Try
+    End Sub
+
+#End Region
+
+#Region "Loading and saving"
+
+    ''' <summary>Loads the user's DataSet for the last site used (or the user's default site), which becomes the current site.</summary>
+    Public Sub New(ByVal Username As String, ByVal Password As String, ByVal UseDirectDBAccess As Boolean)
+        _Username = Username
+        _Password = Password
+        _DB = New OTIISDB(ConnectionString)
+        _Data = New OTIISDataSet
+        _Current = Me
+        ReadServerTime()
+        Dim SiteID As String = LastLoginSiteID
+        If SiteID Is Nothing OrElse SiteID.Length <> 5 Then SiteID = _DB.GetDefaultSiteID(Username)
+        LoadData(_DB.GetDataSetForUser(Username, Password, SiteID), False)
+        _CurrentUser = New User(FirstRow("tblUser", "Username=" & Q(Username)))
+        _CurrentSite = _CurrentUser.GetAllocatedSite(SiteID)
+    End Sub
+
+    Friend ReadOnly Property Data() As OTIISDataSet
+        Get
+            Return _Data
+        End Get
+    End Property
+
+    Friend ReadOnly Property DB() As OTIISDB
+        Get
+            Return _DB
+        End Get
+    End Property
+
+    Friend ReadOnly Property Username() As String
+        Get
+            Return _Username
+        End Get
+    End Property
+
+    ''' <summary>
+    ''' Copies the tables read from the database into the typed DataSet, column by name. With
+    ''' SiteChange only the tables that came back are replaced; otherwise the whole DataSet is.
+    ''' </summary>
+    Private Sub LoadData(ByVal Source As DataSet, ByVal SiteChange As Boolean, Optional ByVal Append As Boolean = False)
+        _Data.EnforceConstraints = False
+        If Not SiteChange Then _Data.Clear()
+        For Each src As DataTable In Source.Tables
+            Dim dst As DataTable = _Data.Tables(src.TableName)
+            If dst Is Nothing Then
+                _Data.Tables.Add(src.Copy())
+                Continue For
+            End If
+            If Not Append Then dst.Clear()
+            For Each c As DataColumn In src.Columns
+                If Not dst.Columns.Contains(c.ColumnName) Then dst.Columns.Add(c.ColumnName, c.DataType)
+            Next
+            dst.BeginLoadData()
+            Dim pk As DataColumn() = dst.PrimaryKey
+            For Each r As DataRow In src.Rows
+                If Append AndAlso pk.Length > 0 AndAlso Array.TrueForAll(pk, Function(c) src.Columns.Contains(c.ColumnName)) AndAlso dst.Rows.Find(Array.ConvertAll(pk, Function(c) r(c.ColumnName))) IsNot Nothing Then Continue For
+                Dim n As DataRow = dst.NewRow()
+                For Each c As DataColumn In src.Columns
+                    n(c.ColumnName) = r(c)
+                Next
+                dst.Rows.Add(n)
+            Next
+            dst.EndLoadData()
+            dst.AcceptChanges()
+        Next
+        If Not SiteChange Then _Data.AcceptChanges()
+        _Data.EnforceConstraints = True
+    End Sub
+
+    ''' <summary>Replaces the tables that Source holds (data read on demand), or with Append adds the rows not yet there, and returns the DataSet.</summary>
+    Friend Function LoadTables(ByVal Source As DataSet, Optional ByVal Append As Boolean = False) As OTIISDataSet
+        LoadData(Source, True, Append)
+        Return _Data
+    End Function
+
+    ''' <summary>Saves the changes of the named tables at once.</summary>
+    Friend Sub SaveTable(ByVal ParamArray TableNames As String())
+        Dim changes As New DataSet
+        For Each name As String In TableNames
+            Dim c As DataTable = _Data.Tables(name).GetChanges()
+            If c IsNot Nothing Then changes.Tables.Add(c)
+        Next
+        If changes.Tables.Count = 0 Then Return
+        _DB.SaveChanges(changes)
+        For Each name As String In TableNames
+            _Data.Tables(name).AcceptChanges()
+        Next
+    End Sub
+
+    Public ReadOnly Property CurrentUser() As User
+        Get
+            Return _CurrentUser
+        End Get
+    End Property
+
+    Public Property CurrentSite() As Site
+        Get
+            Return _CurrentSite
+        End Get
+        Set(ByVal Value As Site)
+            _CurrentSite = Value
+        End Set
+    End Property
+
+    ''' <summary>
+    ''' Reloads the data of SiteID. SiteChange reloads only the site's client and debtor tables
+    ''' (GetDataSetForSiteChange); otherwise the whole DataSet is read again.
+    ''' </summary>
+    Public Sub Refresh(ByVal SiteID As String, ByVal SiteChange As Boolean)
+        If SiteChange Then
+            LoadData(_DB.GetDataSetForSiteChange(_Username, _Password, SiteID), True)
+        Else
+            LoadData(_DB.GetDataSetForUser(_Username, _Password, SiteID), False)
+        End If
+        _CurrentUser = New User(FirstRow("tblUser", "Username=" & Q(_Username)))
+        _CurrentSite = GetSite(SiteID)
+        _RefreshAfterSave = False
+    End Sub
+
+    Public ReadOnly Property HasChanges() As Boolean
+        Get
+            Return _Data.HasChanges()
+        End Get
+    End Property
+
+    ''' <summary>True after a save that inserted rows, whose keys the server gives: the data must be reloaded.</summary>
+    Public ReadOnly Property RefreshAfterSave() As Boolean
+        Get
+            Return _RefreshAfterSave
+        End Get
+    End Property
+
+    ''' <summary>
+    ''' Sends the changed rows to the database in one transaction (OTIISDB.SaveChanges). The
+    ''' ElmeZo exceptions it raises (suite or extension in use, concurrent update...) reach the
+    ''' caller with the local changes kept.
+    ''' </summary>
+    Public Sub SaveChanges()
+        Dim changes As DataSet = _Data.GetChanges()
+        If changes Is Nothing Then Return
+        Dim added As DataSet = _Data.GetChanges(DataRowState.Added)
+        If _CurrentSite IsNot Nothing AndAlso _CurrentSite.GetOpenPeriod IsNot Nothing Then
+            _DB.SaveChanges(changes, _CurrentSite.SiteID, _CurrentSite.GetOpenPeriod.PeriodCode)
+        Else
+            _DB.SaveChanges(changes)
+        End If
+        _Data.AcceptChanges()
+        _RefreshAfterSave = added IsNot Nothing
+    End Sub
+
+    Public Sub RejectChanges()
+        _Data.RejectChanges()
+    End Sub
+
+    Public Sub UpdateLastLoginSiteID()
+        If _CurrentSite IsNot Nothing Then WriteLoginSetting("LastLoginSiteID", _CurrentSite.SiteID)
+    End Sub
+
+    ''' <summary>Throws away the local change to the rows of TableName whose Column holds Value.</summary>
+    Public Sub RemoveInvalidEntry(ByVal TableName As String, ByVal Column As String, ByVal Value As Object)
+        RejectRows(TableName, Column & "=" & Q(Value))
+    End Sub
+
+    Private Sub RejectRows(ByVal TableName As String, ByVal Filter As String)
+        For Each r As DataRow In Tbl(TableName).Select(Filter, "", DataViewRowState.Added Or DataViewRowState.ModifiedCurrent)
+            r.RejectChanges()
+        Next
+    End Sub
+
+    Public Sub RemoveInvalidLease(ByVal SiteID As String, ByVal SuiteNo As String)
+        RejectRows("tblLease", "SiteID=" & Q(SiteID) & " AND SuiteNo=" & Q(SuiteNo))
+        RejectRows("tblActiveSuite", "SiteID=" & Q(SiteID) & " AND SuiteNo=" & Q(SuiteNo))
+    End Sub
+
+    Public Sub RemoveInvalidExtensionAllocation(ByVal LocationCode As String, ByVal ExtensionNo As String)
+        RejectRows("tblExtensionAllocation", "LocationCode=" & Q(LocationCode) & " AND Extension=" & Q(ExtensionNo))
+        RejectRows("tblActiveExtension", "LocationCode=" & Q(LocationCode) & " AND Extension=" & Q(ExtensionNo))
+    End Sub
+
+    Public Sub RemoveInvalidVLANAllocation(ByVal LocationCode As String, ByVal VLAN As String)
+        RejectRows("tblVLANAllocation", "LocationCode=" & Q(LocationCode) & " AND VLAN=" & Q(VLAN))
+        RejectRows("tblActiveVLAN", "LocationCode=" & Q(LocationCode) & " AND VLAN=" & Q(VLAN))
+    End Sub
+
+    Public Sub RemoveInvalidReceipt(ByVal ReceiptNo As Integer)
+        RejectRows("tblReceiptAllocation", "ReceiptNo=" & ReceiptNo)
+        RejectRows("tblReceipt", "ReceiptNo=" & ReceiptNo)
+    End Sub
+
+    Public Sub UndoChangeOnSuiteAllocation(ByVal RefNo As Object, ByVal SuiteNo As Object, ByVal SiteID As String, ByVal ClientID As Object)
+        RejectRows("tblLease", "RefNo=" & Q(RefNo))
+        RejectRows("tblActiveSuite", "SiteID=" & Q(SiteID) & " AND SuiteNo=" & Q(SuiteNo))
+    End Sub
+
+    ''' <summary>Writes the local values of the conflicting row over the server's (ElmeZo.ConcurrentUpdateException).</summary>
+    Public Sub SaveConcurrentData(ByVal ex As Exception)
+        Dim cex As Object = ex
+        _DB.ForceConcurrentDataUpdate(cex.ConcurrentDataRow)
+        RejectRows(cex.ConcurrentDataRow.TableName, "")
+    End Sub
+
+    ''' <summary>Keeps the server's data: the local changes to the conflicting table are dropped.</summary>
+    Public Sub UndoChangeOnConcurrentData(ByVal ex As Exception)
+        Dim cex As Object = ex
+        RejectRows(cex.ConcurrentDataRow.TableName, "")
+    End Sub
+
+    Public Function GetBackUpFileDirectory() As String
+        Dim dir As New DirectoryInfo(Environment.GetEnvironmentVariable("USERPROFILE") & OTIISDIRECTORY & "\BackUp")
+        If Not dir.Exists Then dir.Create()
+        Return dir.FullName
+    End Function
+
+    ''' <summary>Writes the unsaved changes, with their original values, to an XML file in the back-up folder.</summary>
+    Public Sub GenerateBackUpFile()
+        Dim changes As DataSet = _Data.GetChanges()
+        If changes Is Nothing Then Return
+        changes.WriteXml(Path.Combine(GetBackUpFileDirectory(), _Username & "-" & Now.ToString("yyyyMMddHHmmss") & ".xml"), XmlWriteMode.DiffGram)
+    End Sub
+
+    ''' <summary>Merges the changes of a back-up file into the loaded data, to be saved with SaveChanges.</summary>
+    Public Sub LoadBackUpFile(ByVal FileName As String)
+        Dim changes As DataSet = _Data.Clone()
+        changes.EnforceConstraints = False
+        changes.ReadXml(FileName, XmlReadMode.DiffGram)
+        _Data.Merge(changes, True, MissingSchemaAction.Ignore)
+    End Sub
+
+    Public Sub UpdateDataVersion()
+        OTIISDB.UpdateDataVersion(ConnectionString)
+    End Sub
+
+    Public Sub UpdateExchangeRate(ByVal PeriodCode As String)
+        _DB.UpdateExchangeRate(PeriodCode)
+    End Sub
+
+#End Region
+
+End Class

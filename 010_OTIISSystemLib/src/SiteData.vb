@@ -1,0 +1,227 @@
+''' <summary>The site's items, clients, suites, extensions, VLANs, resources and their lists.</summary>
+Partial Public Class Site
+
+    Friend Function SiteFilter() As String
+        Return "SiteID=" & Q(SiteID)
+    End Function
+
+#Region "Items"
+
+    Private Function ItemRows() As DataRow()
+        Return Rows("tblAvailableItem", SiteFilter(), "ItemID")
+    End Function
+
+    Public ReadOnly Property AvailableItemCount() As Integer
+        Get
+            Return ItemRows().Length
+        End Get
+    End Property
+
+    Public Function GetAvailableItem(ByVal Index As Integer) As AvailableItem
+        Return New AvailableItem(ItemRows()(Index))
+    End Function
+
+    ''' <summary>The item by its ItemID, Nothing when the site does not offer it.</summary>
+    Public Function GetAvailableItem(ByVal ItemID As String) As AvailableItem
+        Return AvailableItem.Find(SiteID, ItemID)
+    End Function
+
+    Public Function GetAvailableItemByCode(ByVal ItemCode As String) As AvailableItem
+        Dim m As DataRow = FirstRow("tblItemMaster", "ItemCode=" & Q(ItemCode))
+        If m Is Nothing Then Return Nothing
+        Return AvailableItem.Find(SiteID, m("ItemID"))
+    End Function
+
+    ''' <summary>The first item of the type that the site offers.</summary>
+    Public Function GetAvailableItemByType(ByVal ItemType As OTIISItemType) As AvailableItem
+        For Each m As DataRow In Rows("tblItemMaster", "ItemType=" & CInt(ItemType), "ItemCode")
+            Dim a As AvailableItem = AvailableItem.Find(SiteID, m("ItemID"))
+            If a IsNot Nothing Then Return a
+        Next
+        Return Nothing
+    End Function
+
+    ''' <summary>Puts a catalogue item on the site at the price offset.</summary>
+    Public Sub SetUpAvailableItem(ByVal Item As ItemMaster, ByVal OffSet As Decimal)
+        Dim r As DataRow = FirstRow("tblAvailableItem", SiteFilter() & " AND ItemID=" & Q(Item.ItemID))
+        If r Is Nothing Then
+            r = NewRow("tblAvailableItem")
+            r("SiteID") = SiteID
+            r("ItemID") = Item.ItemID
+            r("CountryCode") = Country.CountryCode
+            AddRow(r)
+        End If
+        r("OffSet") = OffSet
+    End Sub
+
+    Public Sub SetUpAvailableItem(ByVal Price As ItemPrice, ByVal OffSet As Decimal)
+        SetUpAvailableItem(Price.ItemMaster, OffSet)
+    End Sub
+
+    Public Sub RemoveAvailableItem(ByVal ItemID As String)
+        Dim r As DataRow = FirstRow("tblAvailableItem", SiteFilter() & " AND ItemID=" & Q(ItemID))
+        If r IsNot Nothing Then r.Delete()
+    End Sub
+
+    ''' <summary>The available items whose catalogue item is of a virtual-office type.</summary>
+    Private Function VirtualOfficeItems() As List(Of AvailableItem)
+        Return Wrap(ItemRows(), Function(r) New AvailableItem(r)).FindAll(Function(a) a.ItemType = OTIISItemType.VirtualOffice)
+    End Function
+
+    Public ReadOnly Property AvailableVirtualOfficeCount() As Integer
+        Get
+            Return VirtualOfficeItems().Count
+        End Get
+    End Property
+
+    Public Function GetAllAvailableVirtualOffice() As DataView
+        Dim ids As New List(Of String)
+        For Each a As AvailableItem In VirtualOfficeItems()
+            ids.Add(Q(a.ItemID))
+        Next
+        If ids.Count = 0 Then Return View("tblItemMaster", "1=0")
+        Return View("tblItemMaster", "ItemID IN (" & String.Join(",", ids.ToArray()) & ")", "ItemCode")
+    End Function
+
+    ''' <summary>The item that the site charges as set-up fee of the type (tblSiteSetUpFee).</summary>
+    Public Function GetSetUpFeeItem(ByVal SetUpFeeType As OTIISSetUpFeeType) As AvailableItem
+        Dim r As DataRow = FirstRow("tblSiteSetUpFee", SiteFilter() & " AND SetUpTypeID=" & CInt(SetUpFeeType))
+        If r Is Nothing Then Return Nothing
+        Return GetAvailableItem(CStr(r("ItemID")))
+    End Function
+
+    Public Function IsSetUpFeeRequired(ByVal SetUpFeeType As OTIISSetUpFeeType) As Boolean
+        Return GetSetUpFeeItem(SetUpFeeType) IsNot Nothing
+    End Function
+
+#End Region
+
+#Region "Clients"
+
+    Private Function ClientRows() As DataRow()
+        Return Rows("tblClient", "DefaultSite=" & Q(SiteID) & " AND Terminated=False", "ClientCode")
+    End Function
+
+    Public ReadOnly Property ClientCount() As Integer
+        Get
+            Return ClientRows().Length
+        End Get
+    End Property
+
+    Public Function GetClient(ByVal Index As Integer) As Client
+        Return New Client(ClientRows()(Index))
+    End Function
+
+    Public Function GetClient(ByVal ClientID As String) As Client
+        Return Client.Find(ClientID)
+    End Function
+
+    Public Function GetClientByCode(ByVal ClientCode As String) As Client
+        Dim r As DataRow = FirstRow("tblClient", "ClientCode=" & Q(ClientCode))
+        If r Is Nothing Then Return Nothing
+        Return New Client(r)
+    End Function
+
+    Public Function IsClientExisting(ByVal ClientCode As String) As Boolean
+        Return GetClientByCode(ClientCode) IsNot Nothing OrElse Sys.DB.IsClientExisting(ClientCode, SiteID)
+    End Function
+
+    ''' <summary>A new client of the site with the code, added to the DataSet by AddClient.</summary>
+    Public Function GetNewClientObject(ByVal ClientCode As String) As Client
+        Dim r As DataRow = NewRow("tblClient")
+        r("ClientID") = Guid.NewGuid().ToString()
+        r("ClientCode") = ClientCode
+        r("CompanyName") = String.Empty
+        r("DefaultSite") = SiteID
+        r("DefaultLanguage") = Country.Language
+        r("ClientType") = CInt(OTIISClientType.Normal)
+        r("Suspend") = False
+        r("Terminated") = False
+        r("ExcludeInterest") = False
+        r("LoyaltyCredit") = 0D
+        r("DateCreated") = OTIISSystem.ServerTime
+        r("Createdby") = Sys.Username
+        OTIISObject.Stamp(r)
+        Return New Client(r)
+    End Function
+
+    Public Sub AddClient(ByVal Client As Client)
+        If Client._Row.RowState = DataRowState.Detached Then AddRow(Client._Row)
+    End Sub
+
+    Public Function GetAllClientList(ByVal Criteria As String) As DataView
+        Return View("tblClient", AndFilter("DefaultSite=" & Q(SiteID), LikeFilter(Criteria, "ClientCode", "CompanyName", "AltCompanyName")), "ClientCode")
+    End Function
+
+    ''' <summary>Clients of other sites travelling to this one.</summary>
+    Public Function GetAllTravellingClients(Optional ByVal Criteria As String = "") As DataView
+        Dim ids As New List(Of String)
+        For Each r As DataRow In Rows("tblClientOnTravel", SiteFilter())
+            ids.Add(Q(r("ClientID")))
+        Next
+        If ids.Count = 0 Then Return View("tblClient", "1=0")
+        Return View("tblClient", AndFilter("ClientID IN (" & String.Join(",", ids.ToArray()) & ")", LikeFilter(Criteria, "ClientCode", "CompanyName")), "ClientCode")
+    End Function
+
+    Public Function GetArchivedClientList() As ArchiveClientView
+        Return New ArchiveClientView(Sys.DB.GetArchivedClients(SiteID).Tables("tblClient"))
+    End Function
+
+    ''' <summary>Drops the local changes of the prospect that was being turned into the client.</summary>
+    Public Sub RejectChangesOnProspect(ByVal ClientID As String)
+        For Each r As DataRow In Tbl("tblClient").Select("ClientID=" & Q(ClientID), "", DataViewRowState.Added Or DataViewRowState.ModifiedCurrent)
+            r.RejectChanges()
+        Next
+    End Sub
+
+#End Region
+
+
+
+#Region "Team and users"
+
+    Public Function GetAllAllocatedUsers() As ArrayList
+        Dim l As New ArrayList
+        For Each r As DataRow In Rows("tblUserOnSite", SiteFilter())
+            Dim u As User = Sys.GetUser(CStr(r("Username")))
+            If u IsNot Nothing Then l.Add(u)
+        Next
+        Return l
+    End Function
+
+    Public Function GetObretroTeam(ByVal Username As String) As ObretroTeam
+        Dim r As DataRow = FirstRow("tblObretroTeam", SiteFilter() & " AND Username=" & Q(Username))
+        If r Is Nothing Then Return Nothing
+        Return New ObretroTeam(r)
+    End Function
+
+    Public Function GetAllObretroTeam() As DataView
+        Return View("tblObretroTeam", SiteFilter(), "Username")
+    End Function
+
+    Public Function GetAllObretroTeam(ByVal GroupID As Integer) As DataView
+        Return View("tblObretroTeam", SiteFilter() & " AND GroupID=" & GroupID, "Username")
+    End Function
+
+    Public Sub AddObretroTeam(ByVal User As User, ByVal Email As String, ByVal Extension As String)
+        Dim r As DataRow = NewRow("tblObretroTeam")
+        r("SiteID") = SiteID
+        r("Username") = User.Username
+        r("Firstname") = User.Firstname
+        r("Lastname") = User.Lastname
+        r("AltFirstname") = User.AltFirstname
+        r("AltLastname") = User.AltLastName
+        r("Email") = Email
+        r("Extension") = Extension
+        If User.TaskTimerGroup IsNot Nothing Then r("GroupID") = User.TaskTimerGroup.GroupID
+        AddRow(r)
+    End Sub
+
+    Public Sub RemoveObretroTeam(ByVal Team As ObretroTeam)
+        Team._Row.Delete()
+    End Sub
+
+#End Region
+
+End Class
+
