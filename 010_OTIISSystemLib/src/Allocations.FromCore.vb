@@ -202,7 +202,7 @@ Partial Public Class BookingHolidayRuleView
 End Class
 
 ''' <summary>Terminated clients of a site, read from the database (GetArchivedClients).</summary>
-Public Class ArchiveClientView
+Partial Public Class ArchiveClientView
     Inherits OTIISDataView
 
     Friend Sub New(ByVal Table As DataTable)

@@ -676,7 +676,7 @@ Partial Public Class Client
 End Class
 
 ''' <summary>A sub-client (a department or person billed under a client) (tblSubClient).</summary>
-Public Class SubClient
+Partial Public Class SubClient
     Inherits OTIISObject
 
     Public Sub New(ByVal Row As OTIISDataSet.tblSubClientRow)
@@ -707,7 +707,7 @@ Public Class SubClient
 End Class
 
 ''' <summary>An address of a client (tblAddress): primary, invoice or mail forwarding.</summary>
-Public Class Address
+Partial Public Class Address
     Inherits OTIISObject
 
     Friend Sub New(ByVal Row As DataRow)

@@ -1,5 +1,5 @@
 ''' <summary>A unit that recurring charges are billed by (tblChargeUnit).</summary>
-Public Class ChargeUnit
+Partial Public Class ChargeUnit
     Inherits OTIISObject
 
     Friend Sub New(ByVal Row As DataRow)
@@ -20,7 +20,7 @@ Public Class ChargeUnit
 End Class
 
 ''' <summary>How an item is charged (tblChargeType).</summary>
-Public Class ChargeType
+Partial Public Class ChargeType
     Inherits OTIISObject
 
     Friend Sub New(ByVal Row As DataRow)
@@ -41,7 +41,7 @@ Public Class ChargeType
 End Class
 
 ''' <summary>A type of client (tblClientType).</summary>
-Public Class ClientType
+Partial Public Class ClientType
     Inherits OTIISObject
 
     Friend Sub New(ByVal Row As DataRow)
@@ -62,7 +62,7 @@ Public Class ClientType
 End Class
 
 ''' <summary>A credit card the sites accept (tblCreditCard).</summary>
-Public Class CreditCardType
+Partial Public Class CreditCardType
     Inherits OTIISObject
 
     Friend Sub New(ByVal Row As DataRow)
@@ -83,7 +83,7 @@ Public Class CreditCardType
 End Class
 
 ''' <summary>A type of journal (tblJournalType).</summary>
-Public Class JournalType
+Partial Public Class JournalType
     Inherits OTIISObject
 
     Friend Sub New(ByVal Row As DataRow)
@@ -104,7 +104,7 @@ Public Class JournalType
 End Class
 
 ''' <summary>A method a receipt is paid or refunded by (tblPaymentMethod).</summary>
-Public Class PaymentMethod
+Partial Public Class PaymentMethod
     Inherits OTIISObject
 
     Friend Sub New(ByVal Row As DataRow)
@@ -125,7 +125,7 @@ Public Class PaymentMethod
 End Class
 
 ''' <summary>A way a client pays its invoices (tblPaymentType).</summary>
-Public Class PaymentType
+Partial Public Class PaymentType
     Inherits OTIISObject
 
     Friend Sub New(ByVal Row As DataRow)
@@ -146,7 +146,7 @@ Public Class PaymentType
 End Class
 
 ''' <summary>A department of a client's staff (tblDepartment).</summary>
-Public Class Department
+Partial Public Class Department
     Inherits OTIISObject
 
     Friend Sub New(ByVal Row As DataRow)
@@ -173,7 +173,7 @@ Public Class Department
 End Class
 
 ''' <summary>A status of an enquiry (tblEnquiryStatus).</summary>
-Public Class EnquiryStatus
+Partial Public Class EnquiryStatus
     Inherits OTIISObject
 
     Friend Sub New(ByVal Row As DataRow)
@@ -194,7 +194,7 @@ Public Class EnquiryStatus
 End Class
 
 ''' <summary>A source of an enquiry (tblEnquirySource).</summary>
-Public Class EnquirySource
+Partial Public Class EnquirySource
     Inherits OTIISObject
 
     Friend Sub New(ByVal Row As DataRow)
@@ -215,7 +215,7 @@ Public Class EnquirySource
 End Class
 
 ''' <summary>A type of bookable resource (tblResourceType).</summary>
-Public Class ResourceType
+Partial Public Class ResourceType
     Inherits OTIISObject
 
     Friend Sub New(ByVal Row As DataRow)
@@ -242,7 +242,7 @@ Public Class ResourceType
 End Class
 
 ''' <summary>A type of business of a card holder (tblTypeOfBusiness).</summary>
-Public Class BusinesssType
+Partial Public Class BusinesssType
     Inherits OTIISObject
 
     Friend Sub New(ByVal Row As DataRow)
@@ -263,7 +263,7 @@ Public Class BusinesssType
 End Class
 
 ''' <summary>A way invoices are delivered (tblDeliveryMethod).</summary>
-Public Class DeliveryMethod
+Partial Public Class DeliveryMethod
     Inherits OTIISObject
 
     Friend Sub New(ByVal Row As DataRow)

@@ -115,7 +115,7 @@ Partial Public Class Contact
     End Property
 
     ''' <summary>Links the portal user name to the client's contact (a new credential when the name is new).</summary>
-    Public Sub AssociateUserNameWithContact(ByVal ClientID As String, ByVal ContactNo As Integer, ByVal Username As String, ByVal Email As String)
+    Public Shared Sub AssociateUserNameWithContact(ByVal ClientID As String, ByVal ContactNo As Integer, ByVal Username As String, ByVal Email As String)
         PersonalCredential.Create(Username, True)
         Dim link As DataRow = FirstRow("tblClientCredential", "ClientID=" & Q(ClientID) & " AND ContactNo=" & ContactNo)
         If link Is Nothing Then
@@ -128,7 +128,8 @@ Partial Public Class Contact
         End If
         link("Username") = Username
         Stamp(link)
-        If Email IsNot Nothing AndAlso Email.Length > 0 Then Me.Email = Email
+        Dim c As DataRow = FirstRow("tblContact", "ClientID=" & Q(ClientID) & " AND ContactNo=" & ContactNo)
+        If c IsNot Nothing AndAlso Email IsNot Nothing AndAlso Email.Length > 0 Then c("ContactEmail") = Email
     End Sub
 
     Public Sub CreatePersonalCredential(ByVal Username As String, ByVal Active As Boolean)
@@ -163,7 +164,7 @@ Partial Public Class Contact
 End Class
 
 ''' <summary>A contact's entry in the virtual contact list (tblVCLSContact).</summary>
-Public Class VCLSContact
+Partial Public Class VCLSContact
     Inherits OTIISObject
 
     Friend Sub New(ByVal Row As DataRow)
@@ -255,34 +256,34 @@ Partial Public Class Country
     End Function
 
     ''' <summary>The base price of the item in the country with its taxes (0 or Nothing: none) and charge unit.</summary>
-    Public Sub AddItemPrice(ByVal ItemID As String, ByVal BasePrice As Decimal, ByVal ChargeUnit As ChargeUnit)
+    Public Sub AddItemPrice(ByVal ItemID As String, ByVal BasePrice As Decimal, ByVal ChargeUnit As Object)
         AddItemPriceWithLoyaltyCredit(ItemID, BasePrice, Nothing, Nothing, ChargeUnit, 0D)
     End Sub
 
-    Public Sub AddItemPrice(ByVal ItemID As String, ByVal BasePrice As Decimal, ByVal TaxCode As Integer, ByVal ChargeUnit As ChargeUnit)
+    Public Sub AddItemPrice(ByVal ItemID As String, ByVal BasePrice As Decimal, ByVal TaxCode As Integer, ByVal ChargeUnit As Object)
         AddItemPriceWithLoyaltyCredit(ItemID, BasePrice, TaxCode, Nothing, ChargeUnit, 0D)
     End Sub
 
-    Public Sub AddItemPrice(ByVal ItemID As String, ByVal BasePrice As Decimal, ByVal TaxCode As Integer, ByVal WithHoldingTaxCode As Integer, ByVal ChargeUnit As ChargeUnit)
+    Public Sub AddItemPrice(ByVal ItemID As String, ByVal BasePrice As Decimal, ByVal TaxCode As Integer, ByVal WithHoldingTaxCode As Integer, ByVal ChargeUnit As Object)
         AddItemPriceWithLoyaltyCredit(ItemID, BasePrice, TaxCode, WithHoldingTaxCode, ChargeUnit, 0D)
     End Sub
 
-    Public Sub AddItemPriceWithLoyaltyCredit(ByVal ItemID As String, ByVal BasePrice As Decimal, ByVal ChargeUnit As ChargeUnit, ByVal LoyaltyCreditRate As Decimal)
+    Public Sub AddItemPriceWithLoyaltyCredit(ByVal ItemID As String, ByVal BasePrice As Decimal, ByVal ChargeUnit As Object, ByVal LoyaltyCreditRate As Decimal)
         AddItemPriceWithLoyaltyCredit(ItemID, BasePrice, Nothing, Nothing, ChargeUnit, LoyaltyCreditRate)
     End Sub
 
-    Public Sub AddItemPriceWithLoyaltyCredit(ByVal ItemID As String, ByVal BasePrice As Decimal, ByVal TaxCode As Integer, ByVal ChargeUnit As ChargeUnit, ByVal LoyaltyCreditRate As Decimal)
+    Public Sub AddItemPriceWithLoyaltyCredit(ByVal ItemID As String, ByVal BasePrice As Decimal, ByVal TaxCode As Integer, ByVal ChargeUnit As Object, ByVal LoyaltyCreditRate As Decimal)
         AddItemPriceWithLoyaltyCredit(ItemID, BasePrice, TaxCode, Nothing, ChargeUnit, LoyaltyCreditRate)
     End Sub
 
-    Public Sub AddItemPriceWithLoyaltyCredit(ByVal ItemID As String, ByVal BasePrice As Decimal, ByVal TaxCode As Object, ByVal WithHoldingTaxCode As Object, ByVal ChargeUnit As ChargeUnit, ByVal LoyaltyCreditRate As Decimal)
+    Public Sub AddItemPriceWithLoyaltyCredit(ByVal ItemID As String, ByVal BasePrice As Decimal, ByVal TaxCode As Object, ByVal WithHoldingTaxCode As Object, ByVal ChargeUnit As Object, ByVal LoyaltyCreditRate As Decimal)
         Dim r As DataRow = NewRow("tblItemPrice")
         r("ItemID") = ItemID
         r("CountryCode") = CountryCode
         r("BasePrice") = BasePrice
         r("TaxCode") = IIf(TaxCode Is Nothing, DBNull.Value, TaxCode)
         r("WithHoldingTax") = IIf(WithHoldingTaxCode Is Nothing, DBNull.Value, WithHoldingTaxCode)
-        r("ChargeUnit") = IIf(ChargeUnit Is Nothing, DBNull.Value, CInt(ChargeUnit?.UnitCode))
+        r("ChargeUnit") = IIf(ChargeUnit Is Nothing, DBNull.Value, IIf(TypeOf ChargeUnit Is ChargeUnit, CInt(CType(ChargeUnit, ChargeUnit)?.UnitCode), ChargeUnit))
         r("LoyaltyCreditRate") = LoyaltyCreditRate
         AddRow(r)
     End Sub
@@ -395,17 +396,26 @@ Partial Public Class ObretroTeam
         End Set
     End Property
 
-    Public ReadOnly Property TaskTimerGroup() As TaskTimerGroup
+    Public Property TaskTimerGroup() As TaskTimerGroup
         Get
             If _Row.IsNull("GroupID") Then Return Nothing
             Return OTIISSystem.GetTaskTimerGroupByID(CInt(_Row("GroupID")))
         End Get
+        Set(ByVal Value As TaskTimerGroup)
+            If Value Is Nothing Then
+                [Set]("GroupID", Nothing)
+            Else
+                [Set]("GroupID", Value.GroupID)
+            End If
+        End Set
     End Property
 
-    ''' <summary>The team member is offered as a secretary resource of the site.</summary>
-    Public ReadOnly Property SecretaryService() As Boolean
+    ''' <summary>The secretary resource of the site the team member is offered as, Nothing if none.</summary>
+    Public ReadOnly Property SecretaryService() As Resource
         Get
-            Return FirstRow("tblResource", "Username=" & Q(GetStr("Username")) & " AND SiteID=" & Q(GetStr("SiteID"))) IsNot Nothing
+            Dim r As DataRow = FirstRow("tblResource", "Username=" & Q(GetStr("Username")) & " AND SiteID=" & Q(GetStr("SiteID")))
+            If r Is Nothing Then Return Nothing
+            Return New Resource(r)
         End Get
     End Property
 
@@ -597,9 +607,9 @@ Partial Public Class Site
     End Sub
 
     ''' <summary>The clients on travel to or from the site (only those travelling when TravelOnly).</summary>
-    Public Function GetAllClientOnTravel(ByVal TravelOnly As Boolean) As DataView
-        If TravelOnly Then Return View("tblClientOnTravel", SiteFilter(), "ClientID")
-        Return View("tblClientOnTravel", "", "ClientID")
+    Public Function GetAllClientOnTravel(ByVal TravelOnly As Boolean) As ClientOnTravelView
+        If TravelOnly Then Return New ClientOnTravelView(SiteFilter())
+        Return New ClientOnTravelView("")
     End Function
 
     ''' <summary>Reads the addresses of the site's clients (GetAllAddressMasterData).</summary>
@@ -693,5 +703,290 @@ Partial Public Class Site
     ''' <summary>Removes the site when nothing refers to it (no clients, users or items).</summary>
     Public Sub Delete()
         _Row.Delete()
+    End Sub
+End Class
+
+Partial Public Class Company
+    Public Property AddressLine1() As String
+        Get
+            Return GetStr("AddressLine1")
+        End Get
+        Set(ByVal Value As String)
+            [Set]("AddressLine1", Value)
+        End Set
+    End Property
+
+    Public Property AddressLine2() As String
+        Get
+            Return GetStr("AddressLine2")
+        End Get
+        Set(ByVal Value As String)
+            [Set]("AddressLine2", Value)
+        End Set
+    End Property
+
+    Public Property AddressLine3() As String
+        Get
+            Return GetStr("AddressLine3")
+        End Get
+        Set(ByVal Value As String)
+            [Set]("AddressLine3", Value)
+        End Set
+    End Property
+
+    Public Property AltAddressLine1() As String
+        Get
+            Return GetStr("AltAddressLine1")
+        End Get
+        Set(ByVal Value As String)
+            [Set]("AltAddressLine1", Value)
+        End Set
+    End Property
+
+    Public Property AltAddressLine2() As String
+        Get
+            Return GetStr("AltAddressLine2")
+        End Get
+        Set(ByVal Value As String)
+            [Set]("AltAddressLine2", Value)
+        End Set
+    End Property
+
+    Public Property AltAddressLine3() As String
+        Get
+            Return GetStr("AltAddressLine3")
+        End Get
+        Set(ByVal Value As String)
+            [Set]("AltAddressLine3", Value)
+        End Set
+    End Property
+
+    Public Property AltName() As String
+        Get
+            Return GetStr("AltName")
+        End Get
+        Set(ByVal Value As String)
+            [Set]("AltName", Value)
+        End Set
+    End Property
+
+    Public Property AltRegisteredName() As String
+        Get
+            Return GetStr("AltRegisteredName")
+        End Get
+        Set(ByVal Value As String)
+            [Set]("AltRegisteredName", Value)
+        End Set
+    End Property
+
+    Public Property Email() As String
+        Get
+            Return GetStr("Email")
+        End Get
+        Set(ByVal Value As String)
+            [Set]("Email", Value)
+        End Set
+    End Property
+
+    Public Property Fax() As String
+        Get
+            Return GetStr("Fax")
+        End Get
+        Set(ByVal Value As String)
+            [Set]("Fax", Value)
+        End Set
+    End Property
+
+    Public Property Phone() As String
+        Get
+            Return GetStr("Phone")
+        End Get
+        Set(ByVal Value As String)
+            [Set]("Phone", Value)
+        End Set
+    End Property
+
+    Public Property PostCode() As String
+        Get
+            Return GetStr("PostCode")
+        End Get
+        Set(ByVal Value As String)
+            [Set]("PostCode", Value)
+        End Set
+    End Property
+
+    Public Property RegisteredName() As String
+        Get
+            Return GetStr("RegisteredName")
+        End Get
+        Set(ByVal Value As String)
+            [Set]("RegisteredName", Value)
+        End Set
+    End Property
+
+    Public Property RegisteredNumber() As String
+        Get
+            Return GetStr("RegisteredNumber")
+        End Get
+        Set(ByVal Value As String)
+            [Set]("RegisteredNumber", Value)
+        End Set
+    End Property
+
+    Public Property WebPage() As String
+        Get
+            Return GetStr("WebPage")
+        End Get
+        Set(ByVal Value As String)
+            [Set]("WebPage", Value)
+        End Set
+    End Property
+
+    Public Property BankAccountNo() As String
+        Get
+            Return GetStr("AccountNo")
+        End Get
+        Set(ByVal Value As String)
+            [Set]("AccountNo", Value)
+        End Set
+    End Property
+
+    Public Property BankAccoutName() As String
+        Get
+            Return GetStr("AccountName")
+        End Get
+        Set(ByVal Value As String)
+            [Set]("AccountName", Value)
+        End Set
+    End Property
+End Class
+
+Partial Public Class Client
+
+    ''' <summary>Contacts of the client whose portal credential is active.</summary>
+    Public ReadOnly Property ActiveCredentialCount() As Integer
+        Get
+            Dim n As Integer = 0
+            For i As Integer = 0 To ContactCount - 1
+                Dim c As PersonalCredential = GetContact(i).MyCredential
+                If c IsNot Nothing AndAlso c.Active Then n += 1
+            Next
+            Return n
+        End Get
+    End Property
+
+    ''' <summary>The contact that gets the payment reminders (tblClientPaymentContact), else the primary contact.</summary>
+    Public Function GetPaymentContact() As Contact
+        Dim link As DataRow = FirstRow("tblClientPaymentContact", Filter())
+        If link IsNot Nothing Then
+            Dim r As DataRow = FirstRow("tblContact", Filter() & " AND ContactNo=" & Q(link("ContactNo")))
+            If r IsNot Nothing Then Return New Contact(r)
+        End If
+        Return GetPrimaryContact()
+    End Function
+
+    ''' <summary>Withholding tax applies to the client's charges: its site's country has it and the client has a withholding ID.</summary>
+    Public ReadOnly Property ApplyWithHoldingTax() As Boolean
+        Get
+            Return DefaultSite.ApplyWithHoldingTax AndAlso WithHoldingID.Length > 0
+        End Get
+    End Property
+
+    ''' <summary>Removes the client with its contacts, sub-clients and addresses.</summary>
+    Public Sub Delete()
+        For Each t As String In New String() {"tblContact", "tblSubClient", "tblAddress", "tblClientPaymentOption", "tblClientBankAccount", "tblClientCreditCard", "tblClientGuarantor", "tblClientOnTravel"}
+            For Each r As DataRow In Rows(t, Filter())
+                r.Delete()
+            Next
+        Next
+        _Row.Delete()
+    End Sub
+End Class
+
+''' <summary>The clients on travel (tblClientOnTravel).</summary>
+Partial Public Class ClientOnTravelView
+    Inherits OTIISDataView
+
+    Friend Sub New(ByVal Filter As String)
+        MyBase.New("tblClientOnTravel", Filter, "ClientID")
+    End Sub
+
+    Public Function GetClient(ByVal Index As Integer) As Client
+        Return Client.Find(RowAt(Index)("ClientID"))
+    End Function
+End Class
+
+Partial Public Class City
+    Public ReadOnly Property TaxRegion() As TaxRegion
+        Get
+            Dim r As DataRow = FirstRow("tblTaxRegion", "TaxRegionCode=" & Q([Get]("TaxRegionCode")))
+            If r Is Nothing Then Return Nothing
+            Return New TaxRegion(r)
+        End Get
+    End Property
+End Class
+
+Partial Public Class ServiceTaxRate
+    Public ReadOnly Property ServiceTax() As ServiceTax
+        Get
+            Dim r As DataRow = FirstRow("tblServiceTax", "TaxCode=" & Q([Get]("TaxCode")))
+            If r Is Nothing Then Return Nothing
+            Return New ServiceTax(r)
+        End Get
+    End Property
+End Class
+
+Partial Public Class ClientType
+    ''' <summary>The code of the virtual-office client type, for GetClientType.</summary>
+    Public Shared ReadOnly Property Virtual() As OTIISClientType
+        Get
+            Return OTIISClientType.Virtual
+        End Get
+    End Property
+End Class
+
+Partial Public Class OTIISSystem
+    Public Function GetClientType(ByVal ID As OTIISClientType) As ClientType
+        Dim r As DataRow = FirstRow("tblClientType", "ClientType=" & CInt(ID))
+        If r Is Nothing Then Return Nothing
+        Return New ClientType(r)
+    End Function
+End Class
+
+Partial Public Class ArchiveClientView
+
+    Public Criteria As String = String.Empty
+    Public ClientType As ClientType
+    Public ShowOnlyTerminated As Boolean = True
+
+    Public Sub RefreshFilter()
+        RowFilter = AndFilter(IIf(ShowOnlyTerminated, "Terminated=True", ""), IIf(ClientType Is Nothing, "", "ClientType=" & CInt(ClientType?.ID)), LikeFilter(Criteria, "ClientCode", "CompanyName"))
+    End Sub
+
+    Public ReadOnly Property HasChanges() As Boolean
+        Get
+            Return Table.GetChanges() IsNot Nothing
+        End Get
+    End Property
+
+    ''' <summary>Saves the archived/unarchived clients at once and updates the loaded ones.</summary>
+    Public Sub UpdateChanges()
+        Dim changed As DataTable = Table.GetChanges()
+        If changed Is Nothing Then Return
+        Dim ds As New DataSet
+        ds.Tables.Add(changed)
+        Sys.DB.SaveChanges(ds)
+        For Each r As DataRow In changed.Rows
+            Dim loaded As DataRow = FirstRow("tblClient", "ClientID=" & Q(r("ClientID")))
+            If loaded IsNot Nothing Then
+                loaded("Terminated") = r("Terminated")
+                loaded.AcceptChanges()
+            End If
+        Next
+        Table.AcceptChanges()
+    End Sub
+
+    Public Sub UndoChanges()
+        Table.RejectChanges()
     End Sub
 End Class

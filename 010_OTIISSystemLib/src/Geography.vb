@@ -170,7 +170,7 @@ Partial Public Class Country
 End Class
 
 ''' <summary>A currency (tblCurrency).</summary>
-Public Class Currency
+Partial Public Class Currency
     Inherits OTIISObject
 
     Friend Sub New(ByVal Row As DataRow)
@@ -203,7 +203,7 @@ Public Class Currency
 End Class
 
 ''' <summary>A language of the texts and documents (tblLanguage).</summary>
-Public Class Language
+Partial Public Class Language
     Inherits OTIISObject
 
     Friend Sub New(ByVal Row As DataRow)
@@ -236,6 +236,10 @@ End Class
 ''' <summary>A city of a country (tblCity) and its locations.</summary>
 Partial Public Class City
     Inherits OTIISObject
+
+    Public Sub New(ByVal Row As OTIISDataSet.tblCityRow)
+        MyBase.New(Row)
+    End Sub
 
     Friend Sub New(ByVal Row As DataRow)
         MyBase.New(Row)
@@ -331,7 +335,7 @@ Partial Public Class City
 End Class
 
 ''' <summary>A state of a country for client addresses (tblState).</summary>
-Public Class State
+Partial Public Class State
     Inherits OTIISObject
 
     Friend Sub New(ByVal Row As DataRow)
@@ -352,7 +356,7 @@ Public Class State
 End Class
 
 ''' <summary>A country of the ISO list (tblISOCountry), used for card holders' addresses.</summary>
-Public Class ISOCountry
+Partial Public Class ISOCountry
     Inherits OTIISObject
 
     Friend Sub New(ByVal Row As DataRow)
@@ -377,7 +381,7 @@ Public Class ISOCountry
 End Class
 
 ''' <summary>A type of site (tblSiteType).</summary>
-Public Class SiteType
+Partial Public Class SiteType
     Inherits OTIISObject
 
     Friend Sub New(ByVal Row As DataRow)
@@ -398,8 +402,12 @@ Public Class SiteType
 End Class
 
 ''' <summary>A company of the group that runs sites (tblCompany).</summary>
-Public Class Company
+Partial Public Class Company
     Inherits OTIISObject
+
+    Public Sub New(ByVal Row As OTIISDataSet.tblCompanyRow)
+        MyBase.New(Row)
+    End Sub
 
     Friend Sub New(ByVal Row As DataRow)
         MyBase.New(Row)

@@ -69,7 +69,7 @@ Partial Public Class ActivityGroup
 End Class
 
 ''' <summary>An invoice group (tblInvoiceGroup): the heading activity groups print under.</summary>
-Public Class InvoiceGroup
+Partial Public Class InvoiceGroup
     Inherits OTIISObject
 
     Public Sub New(ByVal Row As OTIISDataSet.tblInvoiceGroupRow)
@@ -254,7 +254,7 @@ Partial Public Class ItemMaster
 End Class
 
 ''' <summary>The base price, charge unit and taxes of an item in one country (tblItemPrice).</summary>
-Public Class ItemPrice
+Partial Public Class ItemPrice
     Inherits OTIISObject
 
     Public Sub New(ByVal Row As OTIISDataSet.tblItemPriceRow)
@@ -294,6 +294,12 @@ Public Class ItemPrice
             Return ItemMaster.Find(ItemID)
         End Get
     End Property
+
+    ''' <summary>A price used as an amount is its base price.</summary>
+    Public Shared Widening Operator CType(ByVal Price As ItemPrice) As Decimal
+        If Price Is Nothing Then Return 0D
+        Return Price.BasePrice
+    End Operator
 
     Public ReadOnly Property ItemName() As String
         Get
@@ -409,7 +415,7 @@ Partial Public Class AvailableItem
         End Get
     End Property
 
-    Friend ReadOnly Property ItemPrice() As ItemPrice
+    Public ReadOnly Property ItemPrice() As ItemPrice
         Get
             Return ItemMaster.GetItemPrice(GetStr("CountryCode"))
         End Get

@@ -5,6 +5,10 @@
 Partial Public Class Location
     Inherits OTIISObject
 
+    Public Sub New(ByVal Row As OTIISDataSet.tblLocationRow)
+        MyBase.New(Row)
+    End Sub
+
     Friend Sub New(ByVal Row As DataRow)
         MyBase.New(Row)
     End Sub

@@ -2,7 +2,7 @@
 ''' The session clock: a hidden child form whose timer ticks every second with the server time
 ''' (Clock_Tick); Clock_Start reports when it was started.
 ''' </summary>
-Public Class OTIISClock
+Partial Public Class OTIISClock
     Inherits System.Windows.Forms.Form
 
     Public Event Clock_Start(ByVal StartTime As Date)

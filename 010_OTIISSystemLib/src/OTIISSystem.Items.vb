@@ -73,9 +73,9 @@ Partial Public Class OTIISSystem
         Return New ClientType(Rows("tblClientType", "", "ClientType")(Index))
     End Function
 
-    Public ReadOnly Property CreditCards() As List(Of CreditCardType)
+    Public ReadOnly Property CreditCards() As ArrayList
         Get
-            Return Wrap(Rows("tblCreditCard", "", "CardTypeID"), Function(r) New CreditCardType(r))
+            Return New ArrayList(Wrap(Rows("tblCreditCard", "", "CardTypeID"), Function(r) New CreditCardType(r)))
         End Get
     End Property
 
@@ -165,6 +165,10 @@ Partial Public Class OTIISSystem
         Return New ItemMaster(r)
     End Function
 
+    Public Function GetActivityGroup(ByVal ActivityID As String) As ActivityGroup
+        Return ActivityGroup.Find(ActivityID)
+    End Function
+
     Public Function GetActivityGroupByCode(ByVal Code As String) As ActivityGroup
         Dim r As DataRow = FirstRow("tblActivityGroup", "Code=" & Q(Code))
         If r Is Nothing Then Return Nothing
@@ -200,7 +204,7 @@ Partial Public Class OTIISSystem
     End Function
 
     ''' <summary>The cards accepted for the currency: all but those of non-PCI countries using it.</summary>
-    Public Function GetAvailableCreditCards(ByVal CurrencyCode As String) As List(Of CreditCardType)
+    Public Function GetAvailableCreditCards(ByVal CurrencyCode As String) As ArrayList
         Return CreditCards
     End Function
 
@@ -265,11 +269,27 @@ Partial Public Class OTIISSystem
         Return New AvailableItemAllocationView(Item)
     End Function
 
-    ''' <summary>Reads the item prices and the site's available items for the price-list screens.</summary>
-    Public Sub GetItemPriceListView(ByVal Site As Site)
+    ''' <summary>
+    ''' Reads the item prices and the site's available items, and returns the site's price list
+    ''' (tblAvailableItemList: item, activity, current and task-timer price, mark-up).
+    ''' </summary>
+    Public Function GetItemPriceListView(ByVal Site As Site) As DataView
         LoadTables(_DB.GetOTIISItemPriceDataSet(Date.MinValue.ToString("yyMMdd")), True)
         LoadTables(_DB.GetOTIISAvailableItemDataSet(Site.SiteID, Date.MinValue.ToString("yyMMdd")), True)
-    End Sub
+        Dim t As New DataTable("tblAvailableItemList")
+        For Each c As String In New String() {"ItemID", "ItemCode", "ItemName", "ActivityCode", "Note"}
+            t.Columns.Add(c, GetType(String))
+        Next
+        t.Columns.Add("CurrentPrice", GetType(Decimal))
+        t.Columns.Add("TaskTimerPrice", GetType(Decimal))
+        t.Columns.Add("MarkUp", GetType(Decimal))
+        t.Columns.Add("TaskTimerItem", GetType(Boolean))
+        For i As Integer = 0 To Site.AvailableItemCount - 1
+            Dim a As AvailableItem = Site.GetAvailableItem(i)
+            t.Rows.Add(a.ItemID, a.ItemCode, a.ItemName, a.ActivityCode, a.Description, a.CurrentPrice(), a.TaskTimerPrice, a._Row("MarkUp"), a.IsTaskTimerItem)
+        Next
+        Return t.DefaultView
+    End Function
 
 #End Region
 
@@ -364,7 +384,7 @@ Partial Public Class OTIISSystem
 End Class
 
 ''' <summary>The items available on the sites (tblAvailableItem), filtered by item and country.</summary>
-Public Class AvailableItemView
+Partial Public Class AvailableItemView
     Inherits OTIISDataView
 
     Friend Sub New()
@@ -386,7 +406,7 @@ Public Class AvailableItemView
 End Class
 
 ''' <summary>One row per site of the country with whether it offers the item; ApplyChanges puts the ticks into tblAvailableItem.</summary>
-Public Class AvailableItemAllocationView
+Partial Public Class AvailableItemAllocationView
     Inherits OTIISDataView
 
     Private _Item As ItemMaster
@@ -452,7 +472,7 @@ Public Class AvailableItemAllocationView
 End Class
 
 ''' <summary>Client contacts with portal credentials, filtered by site, client type and text.</summary>
-Public Class ClientCredentialView
+Partial Public Class ClientCredentialView
     Inherits OTIISDataView
 
     Public Criteria As String = String.Empty
@@ -480,7 +500,7 @@ Public Class ClientCredentialView
 End Class
 
 ''' <summary>Users with a personal credential (tblObretroCredential), filtered by site and text.</summary>
-Public Class ObretroCredentialView
+Partial Public Class ObretroCredentialView
     Inherits OTIISDataView
 
     Public Criteria As String = String.Empty

@@ -141,6 +141,10 @@ Partial Public Class OTIISSystem
         Return New TaskTimerGroup(Rows("tblTaskTimerGroup", "", "GroupID")(Index))
     End Function
 
+    Public Function GetCountry(ByVal CountryCode As String) As Country
+        Return GetCountryByCode(CountryCode)
+    End Function
+
     Friend Shared Function GetCountryByCode(ByVal CountryCode As String) As Country
         Dim r As DataRow = FirstRow("tblCountry", "CountryCode=" & Q(CountryCode))
         If r Is Nothing Then Return Nothing

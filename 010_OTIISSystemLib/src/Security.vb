@@ -3,7 +3,7 @@
 ''' subcategories (tblSecurityMatrix2) and items (tblSecurityMatrix3) its users may open, and the
 ''' report collections (tblReportSecurityMatrix) they may request.
 ''' </summary>
-Public Class SecurityGroup
+Partial Public Class SecurityGroup
     Inherits OTIISObject
 
     Friend Sub New(ByVal Row As DataRow)
@@ -16,10 +16,13 @@ Public Class SecurityGroup
         End Get
     End Property
 
-    Public ReadOnly Property GroupName() As String
+    Public Property GroupName() As String
         Get
             Return GetStr("GroupName")
         End Get
+        Set(ByVal Value As String)
+            [Set]("GroupName", Value)
+        End Set
     End Property
 
     Public ReadOnly Property Description() As String
@@ -130,7 +133,7 @@ Public Class SecurityGroup
 End Class
 
 ''' <summary>A menu category open to a security group (tblSecurityMatrix1).</summary>
-Public Class SecurityMatrix1
+Partial Public Class SecurityMatrix1
     Inherits OTIISObject
 
     Friend Sub New(ByVal Row As DataRow)
@@ -145,7 +148,7 @@ Public Class SecurityMatrix1
 End Class
 
 ''' <summary>A menu subcategory open to a security group, with the tag of its toolbar button (tblSecurityMatrix2).</summary>
-Public Class SecurityMatrix2
+Partial Public Class SecurityMatrix2
     Inherits SecurityMatrix1
 
     Friend Sub New(ByVal Row As DataRow)
@@ -166,7 +169,7 @@ Public Class SecurityMatrix2
 End Class
 
 ''' <summary>A menu item open to a security group (tblSecurityMatrix3).</summary>
-Public Class SecurityMatrix3
+Partial Public Class SecurityMatrix3
     Inherits SecurityMatrix2
 
     Friend Sub New(ByVal Row As DataRow)
@@ -181,7 +184,7 @@ Public Class SecurityMatrix3
 End Class
 
 ''' <summary>A main-menu category of the client (tblMenuList1) with its subcategories.</summary>
-Public Class MenuList1
+Partial Public Class MenuList1
     Inherits OTIISObject
 
     Friend Sub New(ByVal Row As DataRow)
@@ -216,7 +219,7 @@ Public Class MenuList1
 End Class
 
 ''' <summary>A menu subcategory (tblMenuList2) with its items.</summary>
-Public Class MenuList2
+Partial Public Class MenuList2
     Inherits OTIISObject
 
     Friend Sub New(ByVal Row As DataRow)
@@ -263,7 +266,7 @@ Public Class MenuList2
 End Class
 
 ''' <summary>A menu item (tblMenuList3).</summary>
-Public Class MenuList3
+Partial Public Class MenuList3
     Inherits MenuList2
 
     Friend Sub New(ByVal Row As DataRow)
@@ -278,7 +281,7 @@ Public Class MenuList3
 End Class
 
 ''' <summary>A collection of DocGen reports (tblReportCollection).</summary>
-Public Class ReportCollection
+Partial Public Class ReportCollection
     Inherits OTIISObject
 
     Friend Sub New(ByVal Row As DataRow)
@@ -299,7 +302,7 @@ Public Class ReportCollection
 End Class
 
 ''' <summary>A report collection a security group may request (tblReportSecurityMatrix).</summary>
-Public Class ReportAccessible
+Partial Public Class ReportAccessible
     Inherits OTIISObject
 
     Friend Sub New(ByVal Row As DataRow)

@@ -8,6 +8,10 @@ Partial Public Class Site
     Inherits OTIISObject
     Implements IComparable
 
+    Public Sub New(ByVal Row As OTIISDataSet.tblSiteRow)
+        MyBase.New(Row)
+    End Sub
+
     Friend Sub New(ByVal Row As DataRow)
         MyBase.New(Row)
     End Sub

@@ -163,8 +163,15 @@ Partial Public Class Site
         Return View("tblClient", AndFilter("ClientID IN (" & String.Join(",", ids.ToArray()) & ")", LikeFilter(Criteria, "ClientCode", "CompanyName")), "ClientCode")
     End Function
 
+    ''' <summary>The site's clients together with its archived (terminated) ones read from the database.</summary>
     Public Function GetArchivedClientList() As ArchiveClientView
-        Return New ArchiveClientView(Sys.DB.GetArchivedClients(SiteID).Tables("tblClient"))
+        Dim t As DataTable = Sys.DB.GetArchivedClients(SiteID).Tables(0)
+        t.TableName = "tblClient"
+        For Each r As DataRow In ClientRows()
+            If t.Select("ClientID=" & Q(r("ClientID"))).Length = 0 Then t.ImportRow(r)
+        Next
+        t.AcceptChanges()
+        Return New ArchiveClientView(t)
     End Function
 
     ''' <summary>Drops the local changes of the prospect that was being turned into the client.</summary>

@@ -1,6 +1,10 @@
 ''' <summary>A task-timer group of users and its price level (tblTaskTimerGroup).</summary>
-Public Class TaskTimerGroup
+Partial Public Class TaskTimerGroup
     Inherits OTIISObject
+
+    Public Sub New(ByVal Row As OTIISDataSet.tblTaskTimerGroupRow)
+        MyBase.New(Row)
+    End Sub
 
     Friend Sub New(ByVal Row As DataRow)
         MyBase.New(Row)

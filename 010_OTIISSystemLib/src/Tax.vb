@@ -2,8 +2,12 @@
 ''' A tax code of a country (tblTax) and its rates over time (tblTaxRate). Service and
 ''' withholding taxes are kept the same way in their own tables.
 ''' </summary>
-Public Class Tax
+Partial Public Class Tax
     Inherits OTIISObject
+
+    Public Sub New(ByVal Row As OTIISDataSet.tblTaxRow)
+        MyBase.New(Row)
+    End Sub
 
     Friend Sub New(ByVal Row As DataRow)
         MyBase.New(Row)
@@ -22,9 +26,9 @@ Public Class Tax
         Return New Tax(r)
     End Function
 
-    Public ReadOnly Property TaxCode() As Integer
+    Public ReadOnly Property TaxCode() As String
         Get
-            Return [Get]("TaxCode")
+            Return GetStr("TaxCode")
         End Get
     End Property
 
@@ -71,7 +75,7 @@ Public Class Tax
     End Property
 
     Friend Function RateFilter() As String
-        Dim f As String = "TaxCode=" & TaxCode
+        Dim f As String = "TaxCode=" & Q(TaxCode)
         If Tbl(RateTable).Columns.Contains("CountryCode") Then f &= " AND CountryCode=" & Q(CountryCode)
         Return f
     End Function
@@ -145,8 +149,12 @@ Public Class Tax
 End Class
 
 ''' <summary>A service tax code of a country (tblServiceTax, tblServiceTaxRate).</summary>
-Public Class ServiceTax
+Partial Public Class ServiceTax
     Inherits Tax
+
+    Public Sub New(ByVal Row As OTIISDataSet.tblServiceTaxRow)
+        MyBase.New(Row)
+    End Sub
 
     Friend Sub New(ByVal Row As DataRow)
         MyBase.New(Row)
@@ -189,8 +197,12 @@ Public Class ServiceTax
 End Class
 
 ''' <summary>A withholding tax code of a country (tblWithHoldingTax, tblWithHoldingTaxRate).</summary>
-Public Class WithHoldingTax
+Partial Public Class WithHoldingTax
     Inherits Tax
+
+    Public Sub New(ByVal Row As OTIISDataSet.tblWithHoldingTaxRow)
+        MyBase.New(Row)
+    End Sub
 
     Friend Sub New(ByVal Row As DataRow)
         MyBase.New(Row)
@@ -237,7 +249,7 @@ Public Class WithHoldingTax
 End Class
 
 ''' <summary>A rate of a tax code for a period; the current rate has no end date.</summary>
-Public Class TaxRate
+Partial Public Class TaxRate
     Inherits OTIISObject
 
     Friend Sub New(ByVal Row As DataRow)
@@ -289,15 +301,19 @@ Public Class TaxRate
     End Sub
 End Class
 
-Public Class ServiceTaxRate
+Partial Public Class ServiceTaxRate
     Inherits TaxRate
+
+    Public Sub New(ByVal Row As OTIISDataSet.tblServiceTaxRateRow)
+        MyBase.New(Row)
+    End Sub
 
     Friend Sub New(ByVal Row As DataRow)
         MyBase.New(Row)
     End Sub
 End Class
 
-Public Class WithHoldingTaxRate
+Partial Public Class WithHoldingTaxRate
     Inherits TaxRate
 
     Friend Sub New(ByVal Row As DataRow)
@@ -306,8 +322,12 @@ Public Class WithHoldingTaxRate
 End Class
 
 ''' <summary>A tax region of a country (tblTaxRegion) with its regional taxes.</summary>
-Public Class TaxRegion
+Partial Public Class TaxRegion
     Inherits OTIISObject
+
+    Public Sub New(ByVal Row As OTIISDataSet.tblTaxRegionRow)
+        MyBase.New(Row)
+    End Sub
 
     Friend Sub New(ByVal Row As DataRow)
         MyBase.New(Row)
@@ -374,7 +394,7 @@ Public Class TaxRegion
 End Class
 
 ''' <summary>A tax of a tax region (tblRegionalTax) with its rates (tblRegionalTaxRate).</summary>
-Public Class RegionalTax
+Partial Public Class RegionalTax
     Inherits OTIISObject
 
     Friend Sub New(ByVal Row As DataRow)
@@ -455,7 +475,7 @@ Public Class RegionalTax
 End Class
 
 ''' <summary>A rate of a regional tax (tblRegionalTaxRate).</summary>
-Public Class RegionalTaxRate
+Partial Public Class RegionalTaxRate
     Inherits TaxRate
 
     Friend Sub New(ByVal Row As DataRow)
@@ -475,7 +495,7 @@ Public Class RegionalTaxRate
     End Property
 End Class
 
-Public Class RegionalTaxView
+Partial Public Class RegionalTaxView
     Inherits OTIISDataView
 
     Friend Sub New(ByVal Filter As String)
@@ -487,7 +507,7 @@ Public Class RegionalTaxView
     End Function
 End Class
 
-Public Class RegionalTaxRateView
+Partial Public Class RegionalTaxRateView
     Inherits OTIISDataView
 
     Friend Sub New(ByVal Filter As String)
@@ -500,7 +520,7 @@ Public Class RegionalTaxRateView
 End Class
 
 ''' <summary>The regional tax code of each item and country (tblRegionalItemTax), edited in a grid.</summary>
-Public Class RegionalItemTaxView
+Partial Public Class RegionalItemTaxView
     Inherits OTIISDataView
 
     ''' <summary>Reads the table from the database first.</summary>
@@ -569,7 +589,8 @@ Partial Public Class Country
         FirstRow("tblTax", "CountryCode=" & Q(CountryCode) & " AND TaxCode=" & TaxCode)("RoundDown") = RoundDown
     End Sub
 
-    Public Sub AddServiceTax(ByVal TaxCode As Integer, ByVal Name As String, ByVal Description As String, ByVal TaxLevel As Integer)
+    ''' <summary>A service tax code (the round-down flag applies to the sales tax codes only).</summary>
+    Public Sub AddServiceTax(ByVal TaxCode As Integer, ByVal Name As String, ByVal Description As String, ByVal TaxLevel As Integer, Optional ByVal RoundDown As Boolean = False)
         AddCode("tblServiceTax", TaxCode, Name, Description, TaxLevel)
     End Sub
 

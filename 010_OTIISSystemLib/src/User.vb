@@ -1,9 +1,13 @@
 ''' <summary>A user of O.T.I.I.S (tblUser), its sites (tblUserOnSite), security group and task timer.</summary>
-Public Class User
+Partial Public Class User
     Inherits OTIISObject
 
     ''' <summary>Days after which a password must be changed.</summary>
     Private Const PASSWORDAGINGDAYS As Integer = 90
+
+    Public Sub New(ByVal Row As OTIISDataSet.tblUserRow)
+        MyBase.New(Row)
+    End Sub
 
     Friend Sub New(ByVal Row As DataRow)
         MyBase.New(Row)
@@ -356,7 +360,7 @@ Public Class User
 End Class
 
 ''' <summary>A personal credential of the office portal (tblPersonalCredential).</summary>
-Public Class PersonalCredential
+Partial Public Class PersonalCredential
     Inherits OTIISObject
 
     Friend Sub New(ByVal Row As DataRow)
