@@ -181,7 +181,7 @@ Partial Public Class OTIISDB
             cmdSiteID.Parameters.Add(parSiteID)
             parSiteID = New SqlParameter("@SiteID", SiteID)
             cmdSiteID.Parameters.Add(parSiteID)
-            cmdSiteID.CommandText = "SELECT SiteID FROM tblUserOnSite WHERE username=@username @SiteID=SiteID"
+            cmdSiteID.CommandText = "SELECT SiteID FROM tblUserOnSite WHERE username=@username AND @SiteID=SiteID"
             cmdSiteID.Connection = SqlConnection1
             cmdSiteID.Connection.Open()
             Return cmdSiteID.ExecuteScalar
