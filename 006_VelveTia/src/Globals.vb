@@ -20,6 +20,13 @@ Module Globals
 
     Friend Const CheckOSVersion As Boolean = True
 
+    Public Enum ERentRenewPlanCode
+        eRentUP = 1
+        eDealDefined = 2
+        eRentUpToListPrice = 3
+        eRentUpToFeasibilityPrice = 4
+    End Enum
+
     Friend _frm As frmDataTransfer
     Friend _frmSplashTimer As frmSplashTimer
 

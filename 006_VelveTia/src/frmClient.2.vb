@@ -33,7 +33,7 @@ Partial Public Class frmClient
         TabControl1.Controls.Add(tbpImage)
         TabControl1.Controls.Add(tbpWorkSmart)
 
-        Dim countryID As Integer = Globals.CurrentSite.Country
+        Dim countryID As Country = Globals.CurrentSite.Country
 
         ' This must run after InitializeComponent, because the checkbox exists only from then on.
         ' It replaces whatever visibility the designer set, so non-administrators never see the

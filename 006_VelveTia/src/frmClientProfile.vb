@@ -29,7 +29,7 @@ Public Class frmClientProfile
             txtCardHolder.Text = _Client.CreditCardHolder
             txtCardNumber.Text = _Client.CardNumberNoSpace
             If _Client.CreditCardExpiryDate > Date.MinValue Then txtExpiry.Text = Format(_Client.CreditCardExpiryDate, "MM/yy")
-            txtAddress.Text = _Client.CreditCardAddress
+            txtAddress.Text = _Client.CreditCardAddress.AddressLine1
             txtPostCode.Text = _Client.CCPostCode
         End If
         lblMsg.Text = String.Empty

@@ -148,7 +148,7 @@ Partial Public Class frmClientSetUpWizard
     Private Sub UpdateFreeTrialExtension()
 
         Dim Extension As OTIISSystemLib.Extension = CurrentSite.Location.GetExtension(txtExtension.Text.Trim)
-        Dim Contact As Contact = _Client.GetContact(0)
+        Dim Contact As OTIISSystemLib.Contact = _Client.GetContact(0)
 
         Try
             If Not Extension Is Nothing Then
@@ -171,7 +171,7 @@ Partial Public Class frmClientSetUpWizard
 
         If pExtension.Enabled Then
             Dim Extension As OTIISSystemLib.Extension
-            Dim Contact As Contact = _Client.GetContact(0)
+            Dim Contact As OTIISSystemLib.Contact = _Client.GetContact(0)
 
             Try
                 For Each ExtAlloc As ProposedExtensionAllocation In _ExtensionAllocList
@@ -211,7 +211,7 @@ Partial Public Class frmClientSetUpWizard
         End If
     End Sub
 
-    Private Sub AddExtensionAllocation(ByVal ExtItem As AvailableItem, ByVal PrimaryContact As Contact, ByVal Extension As OTIISSystemLib.Extension, ByVal ExtStartDate As Date, ByVal ExtPrice As Decimal, ByVal AcceptMarkUp As Boolean)
+    Private Sub AddExtensionAllocation(ByVal ExtItem As AvailableItem, ByVal PrimaryContact As OTIISSystemLib.Contact, ByVal Extension As OTIISSystemLib.Extension, ByVal ExtStartDate As Date, ByVal ExtPrice As Decimal, ByVal AcceptMarkUp As Boolean)
         ' The first month is always allocated without mark-up. AcceptMarkUp applies only to the
         ' open-ended record starting one month later.
         CurrentSite.AllocateExtensionForFirstMonth(ExtItem, PrimaryContact, Extension, ExtStartDate, ExtPrice, String.Empty, False _
@@ -221,7 +221,7 @@ Partial Public Class frmClientSetUpWizard
                                         , False, False)
     End Sub
 
-    Private Sub AddExtensionAllocation(ByVal ExtItem As AvailableItem, ByVal PrimaryContact As Contact, ByVal Extension As OTIISSystemLib.Extension, ByVal ExtStartDate As Date, ByVal ExtEndDate As Date, ByVal ExtPrice As Decimal, ByVal AcceptMarkUp As Boolean)
+    Private Sub AddExtensionAllocation(ByVal ExtItem As AvailableItem, ByVal PrimaryContact As OTIISSystemLib.Contact, ByVal Extension As OTIISSystemLib.Extension, ByVal ExtStartDate As Date, ByVal ExtEndDate As Date, ByVal ExtPrice As Decimal, ByVal AcceptMarkUp As Boolean)
 
         If Extension.IsInUse Then
             OTIISMessageBox.Show("This extension is already in use", "Cannot allocate extension", MessageBoxButtons.OK, MessageBoxIcon.Exclamation, MessageBoxDefaultButton.Button1)

@@ -15,8 +15,8 @@ Public Class frmContact
 
     End Sub
 
-    Private _Client As Client
-    Private _Contact As Contact
+    Private _Client As OTIISSystemLib.Client
+    Private _Contact As OTIISSystemLib.Contact
     Private WithEvents theView As DataView
     Private theHottdeskPackageView As DataView
     ''' <summary>
@@ -40,7 +40,7 @@ Public Class frmContact
     End Enum
 
 #Region "Methods - Public"
-    Friend Sub ShowAdd(ByVal aClient As Client, Optional ByVal Dialog As Boolean = False)
+    Friend Sub ShowAdd(ByVal aClient As OTIISSystemLib.Client, Optional ByVal Dialog As Boolean = False)
         CurrentMode = Mode.Add
         FormatDataGrid()
         _Contact = aClient.GetNewContactObject
@@ -85,7 +85,7 @@ Public Class frmContact
         End If
     End Sub
 
-    Friend Sub ShowEdit(ByVal aContact As Contact)
+    Friend Sub ShowEdit(ByVal aContact As OTIISSystemLib.Contact)
         CurrentMode = Mode.Edit
         FormatDataGrid()
         _Contact = aContact
@@ -131,7 +131,7 @@ Public Class frmContact
         Me.Show()
     End Sub
 
-    Friend Sub ShowEditHottdesk(ByVal aContact As Contact)
+    Friend Sub ShowEditHottdesk(ByVal aContact As OTIISSystemLib.Contact)
         CurrentMode = Mode.Edit
         FormatDataGrid()
         _Contact = aContact

@@ -14,7 +14,7 @@ Partial Public Class frmOfficeClientSetupWizard
     Private Sub UpdateVLANAllocation(ByVal newClient As Client)
         'add office connection
 
-        For Each pVLANAlloc As ProposedVLANAllocation In Me.ProposedContactList.GetAllProposedVLANAllocationList
+        For Each pVLANAlloc As OTIISSystemLib.ProposedVLANAllocation In Me.ProposedContactList.GetAllProposedVLANAllocationList
             If pVLANAlloc.FirstMonthProrata Then
                 ' A span of exactly one month from the start (e.g. 15 Mar to 14 Apr) is booked as
                 ' one connection with its own note. Any other span is split into a first month

@@ -123,7 +123,7 @@ Public Class frmReportBySiteAndUserAndPeriod
             ' The current user is skipped here because entry 1 already holds them.
             If (Globals.CurrentUser.Username <> User.Username) And _
             User.CanUseTaskTimer And _
-          (User.SecuiryGroup.GroupID <> OTIISSystemLib.SecurityGroup.GroupId.Inquiry) And _
+          (User.SecuiryGroup.GroupID <> OTIISSystemLib.SecurityGroupId.Inquiry) And _
               Not User.IsAdmin Then
                 _UserList.Add(User.Username)
                 cboUser.Items.Add(User.Username)

@@ -18,7 +18,7 @@ Public Class frmRequestDocument
     Private _Language As OTIISSystemLib.Language
     Private _Category As Category
     Private _Doc As DocTemplate
-    Private _Client As Client
+    Private _Client As OTIISSystemLib.Client
 
     Private _SiteList As ArrayList
 

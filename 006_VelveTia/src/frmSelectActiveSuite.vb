@@ -80,7 +80,7 @@ Public Class frmSelectActiveSuite
     Private Sub btnReview_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btnReview.Click
         If dgActiveSuite.CurrentRowIndex > -1 Then
             Dim selectedActiveSuite As New ActiveSuite(CType(theView(dgActiveSuite.CurrentRowIndex).Row, OTIISDataSet.tblActiveSuiteRow))
-            Dim theclient As Client = CurrentSite.GetClient(selectedActiveSuite.ClientID)
+            Dim theclient As OTIISSystemLib.Client = CurrentSite.GetClient(selectedActiveSuite.ClientID)
             ' When no client matches the suite's ClientID, the button does nothing.
             If Not theclient Is Nothing Then
                 ' A suite with no lease gets a message instead of an empty review form.

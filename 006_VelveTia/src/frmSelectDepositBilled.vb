@@ -12,7 +12,7 @@ Public Class frmSelectDepositBilled
     End Enum
 #Region "Member Variables"
     Dim _Period As AccountPeriod
-    Dim _Client As Client
+    Dim _Client As OTIISSystemLib.Client
     Dim _Item As AvailableItem
     Dim _ActivityGroup As ActivityGroup
     Dim theBilledView As DataView

@@ -19,7 +19,7 @@ Partial Public Class frmSelectJournal
     ''' Holds the client from the last successful lookup. It is Nothing while the box is empty or
     ''' the code is unknown.
     ''' </summary>
-    Private _Client As Client
+    Private _Client As OTIISSystemLib.Client
     Private theView As DataView
 
     ''' <summary>

@@ -7,7 +7,7 @@ Public Class frmSelectTaskRecord
     Inherits System.Windows.Forms.Form
     Private theView As DataView
     Private _ItemList As ArrayList
-    Private _Client As Client
+    Private _Client As OTIISSystemLib.Client
 
     ''' <summary>
     ''' Binds the full task list, then narrows it to the open period. Each MaxDate is set before its

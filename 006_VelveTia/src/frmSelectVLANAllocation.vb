@@ -10,7 +10,7 @@ Public Class frmSelectVLANAllocation
     Inherits System.Windows.Forms.Form
     Dim theView As DataView
 
-    Dim _Client As Client
+    Dim _Client As OTIISSystemLib.Client
     ''' <summary>
     ''' Index 1 is "- View All -"; index 0 and -1 (nothing selected) both show current allocations
     ''' only.

@@ -17,7 +17,7 @@ Imports ValbeRel
 Public Class frmSelectVirtualOfficeAllocation
     Inherits System.Windows.Forms.Form
     Private theView As DataView
-    Private _Client As Client
+    Private _Client As OTIISSystemLib.Client
 
     ''' <summary>
     ''' True only for index 1 ("- View All -"), so this depends on the item order added in

@@ -22,7 +22,7 @@ Public Class frmStandardDescription
 
     Friend Sub ShowEdit(ByVal theStandardDescription As StandardDescription)
         _StandardDescription = theStandardDescription
-        txtCode.Text = theStandardDescription.StandardCode.Code
+        txtCode.Text = theStandardDescription.StandardCode
         txtDescription.Text = theStandardDescription.Description
         txtRecommendedUnits.Text = CStr(theStandardDescription.RecommendedUnits)
         lblMsg.Text = String.Empty

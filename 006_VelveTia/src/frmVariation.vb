@@ -13,7 +13,7 @@ Partial Public Class frmVariation
     Private _InvoicePreview As InvoicePreview
     Private _AvailableItem As AvailableItem
     Private _ItemList As ArrayList
-    Private _Client As Client
+    Private _Client As OTIISSystemLib.Client
     Private _Invoice As Invoice
     Private Const GENERALCOMMENTS As String = "General Comments for this month"
     Private Const VARIATIONCOMMENTS As String = "Comments for Variation"

@@ -293,11 +293,11 @@ Partial Public Class WallPort
         End Set
     End Property
 
-    Public Property SuiteNo() As Integer
+    Public Property SuiteNo() As String
         Get
-            Return [Get]("SuiteNo")
+            Return GetStr("SuiteNo")
         End Get
-        Set(ByVal Value As Integer)
+        Set(ByVal Value As String)
             [Set]("SuiteNo", Value)
         End Set
     End Property

@@ -142,6 +142,66 @@ Partial Public Class Client
     End Function
 End Class
 
+Partial Public Class Client
+
+    ''' <summary>The client holds a card token (a tokenization service profile).</summary>
+    Public ReadOnly Property HasToken() As Boolean
+        Get
+            Dim r As DataRow = FirstRow("tblClientCreditCardToken", Filter())
+            Return r IsNot Nothing AndAlso CStr(NullIf(r("Token")) & "").Length > 0
+        End Get
+    End Property
+
+    ''' <summary>Reads the client's token again from the database.</summary>
+    Public Sub ReloadToken()
+        For Each r As DataRow In Rows("tblClientCreditCardToken", Filter())
+            r.Table.Rows.Remove(r)
+        Next
+        Sys.LoadTables(Sys.DB.GetClientCreditCardToken(ClientID), True)
+    End Sub
+
+    Public Sub RemoveEmptyClientCreditCardTokenRow()
+        For Each r As DataRow In Rows("tblClientCreditCardToken", Filter())
+            If CStr(NullIf(r("Token")) & "").Length = 0 Then r.Delete()
+        Next
+    End Sub
+
+    ''' <summary>Registers the card with the processor (an authorisation request without amount); its order number is the client's token.</summary>
+    Public Sub CreateClientProfile(ByVal CardHolder As String, ByVal CardNumber As String, ByVal Expiry As Date, ByVal Address As String, ByVal PostCode As String)
+        Dim r As DataRow = Submit(DefaultSite, Me, Nothing, CardNumber, CardHolder, Nothing, Expiry.ToString("yy"), Expiry.ToString("MM"), 0D, CreditCardPaymentTransactionType.Authorisation)
+        CreditCardHolder = CardHolder
+        CreditCardAddress.AddressLine1 = Address
+        CCPostCode = PostCode
+        SaveToken(CStr(r("OrderNumber")), Expiry.ToString("MMyy"))
+    End Sub
+
+    ''' <summary>The new card replaces the registered one.</summary>
+    Public Sub UpdateClientProfile(ByVal CardHolder As String, ByVal CardNumber As String, ByVal Expiry As Date, ByVal Address As String, ByVal PostCode As String)
+        CreateClientProfile(CardHolder, CardNumber, Expiry, Address, PostCode)
+    End Sub
+
+    ''' <summary>The token of the card the online applicant paid its order with.</summary>
+    Public Sub CreateClientProfileFromPaymentHistory(ByVal ProspectID As Integer)
+        Dim orders As DataTable = CType(Sys.DB.GetVOProspectDataSetByProspectID(ProspectID), VOProsectClientDataSet).view_VOProspectOnlinePurchase
+        If orders.Rows.Count = 0 OrElse orders.Rows(0).IsNull("OrderNo") Then Throw New ApplicationException("No paid order for prospect " & ProspectID)
+        Dim p As DataRow = Read("SELECT * FROM tblCreditCardPayment WHERE OrderNumber=@OrderNumber", "@OrderNumber", CInt(orders.Rows(0)("OrderNo"))).Rows(0)
+        SaveToken(CStr(p("OrderNumber")), CInt(p("ExpiryMonth")).ToString("00") & (CInt(p("ExpiryYear")) Mod 100).ToString("00"))
+    End Sub
+
+    Private Sub SaveToken(ByVal Token As String, ByVal CardExpDate As String)
+        Sys.DB.SaveClientCreditCardToken(ClientID, Token, CardExpDate)
+        ReloadToken()
+    End Sub
+End Class
+
+Partial Public Class OTIISSystem
+
+    ''' <summary>Records that the user viewed the client's card number (tblCreditCardAccessHistory).</summary>
+    Public Sub RecordCreditCard(ByVal ClientID As String)
+        _DB.RecordCCAccessHistory(_Username, ClientID)
+    End Sub
+End Class
+
 Partial Public Class Site
 
     Private _PendingCardPayments As New List(Of Object())

@@ -575,9 +575,9 @@ Partial Public Class GlobalClient
         End Set
     End Property
 
-    Public ReadOnly Property GlobalID() As Integer
+    Public ReadOnly Property GlobalID() As String
         Get
-            Return [Get]("GlobalID")
+            Return GetStr("GlobalID")
         End Get
     End Property
 

@@ -564,6 +564,7 @@ Partial Public Class Client
     Friend Const ADDRPRIMARY As Integer = 1
     Friend Const ADDRINVOICE As Integer = 2
     Friend Const ADDRMAILFORWARDING As Integer = 3
+    Friend Const ADDRCREDITCARD As Integer = 4
 
     ''' <summary>The client's address of the type, made when missing if Create.</summary>
     Friend Function GetAddress(ByVal AddressType As Integer, ByVal Create As Boolean) As Address

@@ -69,10 +69,10 @@ Partial Public Class Client
         End Get
     End Property
 
-    ''' <summary>The card holder's address as kept with the card: state, post code and country.</summary>
-    Public ReadOnly Property CreditCardAddress() As String
+    ''' <summary>The card holder's address (the client's address of the card type, made when missing).</summary>
+    Public ReadOnly Property CreditCardAddress() As Address
         Get
-            Return String.Join(" ", New String() {GetDetail("tblClientCreditCard", "ClientID", "StateCode"), GetDetail("tblClientCreditCard", "ClientID", "PostCode"), GetDetail("tblClientCreditCard", "ClientID", "CountryCode")}).Trim
+            Return GetAddress(ADDRCREDITCARD, True)
         End Get
     End Property
 
@@ -374,26 +374,8 @@ Partial Public Class ObretroTeam
 
     Public ReadOnly Property FullName() As String
         Get
-            Return (GetStr("Firstname") & " " & GetStr("Lastname")).Trim
+            Return (Firstname & " " & Lastname).Trim
         End Get
-    End Property
-
-    Public Property PersonalMessage() As String
-        Get
-            Return GetStr("PersonalMessage")
-        End Get
-        Set(ByVal Value As String)
-            [Set]("PersonalMessage", Value)
-        End Set
-    End Property
-
-    Public Property AltPersonalMessage() As String
-        Get
-            Return GetStr("AltPersonalMessage")
-        End Get
-        Set(ByVal Value As String)
-            [Set]("AltPersonalMessage", Value)
-        End Set
     End Property
 
     Public Property TaskTimerGroup() As TaskTimerGroup
@@ -402,34 +384,71 @@ Partial Public Class ObretroTeam
             Return OTIISSystem.GetTaskTimerGroupByID(CInt(_Row("GroupID")))
         End Get
         Set(ByVal Value As TaskTimerGroup)
-            If Value Is Nothing Then
-                [Set]("GroupID", Nothing)
-            Else
-                [Set]("GroupID", Value.GroupID)
-            End If
+            If Value Is Nothing Then [Set]("GroupID", Nothing) Else [Set]("GroupID", Value.GroupID)
         End Set
     End Property
 
-    ''' <summary>The secretary resource of the site the team member is offered as, Nothing if none.</summary>
+    ''' <summary>The resource that offers the member as a secretary, Nothing when not offered.</summary>
     Public ReadOnly Property SecretaryService() As Resource
         Get
-            Dim r As DataRow = FirstRow("tblResource", "Username=" & Q(GetStr("Username")) & " AND SiteID=" & Q(GetStr("SiteID")))
+            Dim r As DataRow = FirstRow("tblResource", "SiteID=" & Q([Get]("SiteID")) & " AND Username=" & Q(Username))
             If r Is Nothing Then Return Nothing
             Return New Resource(r)
         End Get
     End Property
 
-    ''' <summary>The photo of the team member (tblObretroTeamPhoto); a new one is saved at once.</summary>
+    ''' <summary>The member's message on the site's pages (tblObretroTeamMessage, read once).</summary>
+    Private Function MessageRow(ByVal Create As Boolean) As DataRow
+        Dim r As DataRow = FirstRow("tblObretroTeamMessage", "Username=" & Q(Username))
+        If r Is Nothing AndAlso Tbl("tblObretroTeamMessage").Rows.Count = 0 Then
+            MergeRows(Sys.DB.GetAllObretroTeamMessage(GetStr("SiteID")))
+            r = FirstRow("tblObretroTeamMessage", "Username=" & Q(Username))
+        End If
+        If r Is Nothing AndAlso Create Then
+            r = NewRow("tblObretroTeamMessage")
+            r("Username") = Username
+            AddRow(r)
+        End If
+        Return r
+    End Function
+
+    Public Property PersonalMessage() As String
+        Get
+            Dim r As DataRow = MessageRow(False)
+            If r Is Nothing OrElse r.IsNull("Message") Then Return String.Empty
+            Return CStr(r("Message"))
+        End Get
+        Set(ByVal Value As String)
+            MessageRow(True)("Message") = Value
+        End Set
+    End Property
+
+    Public Property AltPersonalMessage() As String
+        Get
+            Dim r As DataRow = MessageRow(False)
+            If r Is Nothing OrElse r.IsNull("AltMessage") Then Return String.Empty
+            Return CStr(r("AltMessage"))
+        End Get
+        Set(ByVal Value As String)
+            MessageRow(True)("AltMessage") = Value
+        End Set
+    End Property
+
+    ''' <summary>The member's photo, read from and saved to the database at once.</summary>
     Public Property MyPhoto() As Image
         Get
-            Dim t As DataTable = Sys.DB.GetObretroTeamPhoto(GetStr("Username")).Tables(0)
+            Dim t As DataTable = Sys.DB.GetObretroTeamPhoto(Username).Tables(0)
             If t.Rows.Count = 0 OrElse t.Rows(0).IsNull("TeamPhoto") Then Return Nothing
             Return Image.FromStream(New IO.MemoryStream(CType(t.Rows(0)("TeamPhoto"), Byte())))
         End Get
         Set(ByVal Value As Image)
-            Dim ms As New IO.MemoryStream
-            Value.Save(ms, Imaging.ImageFormat.Jpeg)
-            Sys.DB.SaveObretroTeamPhoto(GetStr("Username"), ms.ToArray())
+            Dim Bytes As Byte() = Nothing
+            If Value IsNot Nothing Then
+                Dim s As New IO.MemoryStream
+                Value.Save(s, Imaging.ImageFormat.Png)
+                Bytes = s.ToArray()
+            End If
+            Sys.DB.SaveObretroTeamPhoto(Username, Bytes)
         End Set
     End Property
 End Class
@@ -462,16 +481,22 @@ End Class
 
 Partial Public Class StandardDescription
 
-    Public ReadOnly Property Description() As String
+    Public Property Description() As String
         Get
             Return GetStr("StandardDesc")
         End Get
+        Set(ByVal Value As String)
+            [Set]("StandardDesc", Value)
+        End Set
     End Property
 
-    Public ReadOnly Property RecommendedUnits() As Integer
+    Public Property RecommendedUnits() As Integer
         Get
             Return [Get]("RecommendedUnit")
         End Get
+        Set(ByVal Value As Integer)
+            [Set]("RecommendedUnit", Value)
+        End Set
     End Property
 End Class
 
@@ -674,10 +699,10 @@ Partial Public Class Site
         Return View("tblTaskRecord", f, "DateCreated DESC")
     End Function
 
-    Public Function GetTaskRecord(ByVal TaskRecordID As Integer) As Task
+    Public Function GetTaskRecord(ByVal TaskRecordID As Integer) As TaskRecord
         Dim r As DataRow = FirstRow("tblTaskRecord", "TaskRecordID=" & TaskRecordID)
         If r Is Nothing Then Return Nothing
-        Return New Task(r)
+        Return New TaskRecord(r)
     End Function
 
 #End Region

@@ -103,10 +103,11 @@ Public Enum OTIISContactMethodType
     Email = 1
 End Enum
 
-Public Enum OTIISCreditCardType
-    AmericanExpress = 1 : AMEX = 1
-    DinersClub = 2 : DINERS = 2
-End Enum
+''' <summary>Card type IDs; a class of constants so that importing it brings AMEX/DINERS but not Enum.Format.</summary>
+Public NotInheritable Class OTIISCreditCardType
+    Public Const AmericanExpress As Integer = 1, AMEX As Integer = 1
+    Public Const DinersClub As Integer = 2, DINERS As Integer = 2
+End Class
 
 Public Enum OTIISExpiryDateFormat
     dtMMYY = 1
@@ -212,6 +213,7 @@ End Enum
 
 Public Enum CreditCardPaymentTransactionType
     Sale = 1
+    Authorisation = 2 'a card registered for a token profile, no amount
 End Enum
 
 Public Enum GuarantorDocumentType

@@ -367,7 +367,7 @@ Partial Public Class OTIISSystem
 
     Public Sub RemoveInvalidExtensionAllocation(ByVal LocationCode As String, ByVal ExtensionNo As String)
         RejectRows("tblExtensionAllocation", "LocationCode=" & Q(LocationCode) & " AND Extension=" & Q(ExtensionNo))
-        RejectRows("tblActiveExtension", "LocationCode=" & Q(LocationCode) & " AND Extension=" & Q(ExtensionNo))
+        RejectRows("tblActiveExtension", "LocationCode=" & Q(LocationCode) & " AND ExtensionNo=" & Q(ExtensionNo))
     End Sub
 
     Public Sub RemoveInvalidVLANAllocation(ByVal LocationCode As String, ByVal VLAN As String)

@@ -711,11 +711,11 @@ Partial Public Class ProposedTenancySuiteAllocation
         End Set
     End Property
 
-    Public Property SuiteNo() As Integer
+    Public Property SuiteNo() As String
         Get
-            Return [Get]("SuiteNo")
+            Return GetStr("SuiteNo")
         End Get
-        Set(ByVal Value As Integer)
+        Set(ByVal Value As String)
             [Set]("SuiteNo", Value)
         End Set
     End Property
@@ -730,11 +730,11 @@ Partial Public Class ProposedTenancySuite
         MyBase.New(Row)
     End Sub
 
-    Public Property SuiteNo() As Integer
+    Public Property SuiteNo() As String
         Get
-            Return [Get]("SuiteNo")
+            Return GetStr("SuiteNo")
         End Get
-        Set(ByVal Value As Integer)
+        Set(ByVal Value As String)
             [Set]("SuiteNo", Value)
         End Set
     End Property

@@ -1054,9 +1054,9 @@ Public Class OnlineProposal
         End Get
     End Property
 
-    Public ReadOnly Property SuiteNo() As Integer
+    Public ReadOnly Property SuiteNo() As String
         Get
-            Return [Get]("SuiteNo")
+            Return GetStr("SuiteNo")
         End Get
     End Property
 

@@ -1376,4 +1376,16 @@ Partial Public Class Client
         r("InitialTerm") = Tenancy.InitialTerm
         AddRow(r)
     End Sub
+
+    ''' <summary>Records the seller of a new office sale and the commission (tblOfficeClientSeller).</summary>
+    Public Sub AddNewOfficeClientSeller(ByVal Username As String, ByVal DateOfSale As Date, ByVal CommissionAmount As String, ByVal CommissionPaidTo As String)
+        Dim r As DataRow = NewRow("tblOfficeClientSeller")
+        r("ClientID") = ClientID
+        r("Username") = Username
+        r("DateOfSale") = DateOfSale
+        r("TypeOfSale") = 1 'a new sale
+        r("CommissionAmount") = Val(CommissionAmount)
+        r("CommissionPaidTo") = CommissionPaidTo
+        AddRow(r)
+    End Sub
 End Class

@@ -331,3 +331,8 @@ Partial Public Class ReportAccessible
         End Get
     End Property
 End Class
+
+''' <summary>GroupIDs of the standard security groups that screens test for.</summary>
+Public Enum SecurityGroupId
+    Inquiry = 6
+End Enum

@@ -176,8 +176,10 @@ Partial Public Class Site
 
     ''' <summary>Drops the local changes of the prospect that was being turned into the client.</summary>
     Public Sub RejectChangesOnProspect(ByVal ClientID As String)
-        For Each r As DataRow In Tbl("tblClient").Select("ClientID=" & Q(ClientID), "", DataViewRowState.Added Or DataViewRowState.ModifiedCurrent)
-            r.RejectChanges()
+        For Each t As String In New String() {"tblClient", "tblVirtualOfficeClientCreation"}
+            For Each r As DataRow In Tbl(t).Select("ClientID=" & Q(ClientID), "", DataViewRowState.Added Or DataViewRowState.ModifiedCurrent)
+                r.RejectChanges()
+            Next
         Next
     End Sub
 

@@ -16,16 +16,22 @@ Partial Public Class TaskTimerGroup
         End Get
     End Property
 
-    Public ReadOnly Property Title() As String
+    Public Property Title() As String
         Get
             Return GetStr("Title")
         End Get
+        Set(ByVal Value As String)
+            [Set]("Title", Value)
+        End Set
     End Property
 
-    Public ReadOnly Property Description() As String
+    Public Property Description() As String
         Get
             Return GetStr("Description")
         End Get
+        Set(ByVal Value As String)
+            [Set]("Description", Value)
+        End Set
     End Property
 End Class
 

@@ -341,6 +341,13 @@ Partial Public Class User
         Return Rows("tblTaskRecord", TaskFilter() & " AND Closed=False AND DateCreated>=" & Q(Day.Date) & " AND DateCreated<" & Q(Day.Date.AddDays(1))).Length
     End Function
 
+    ''' <summary>The billing of all the user's tasks to date.</summary>
+    Public Function TaskBillingTotal() As Decimal
+        Dim total As Object = Tbl("tblTaskRecord").Compute("SUM(BillingAmt)", TaskFilter())
+        If total Is DBNull.Value Then Return 0D
+        Return CDec(total)
+    End Function
+
     Public Function TaskBillingTotal(ByVal Day As Date) As Decimal
         Return TaskBillingTotal(Day, Day)
     End Function
