@@ -6,8 +6,10 @@ dotnet build OTIIS.sln -nologo -v q
 export MONO_IOMAP=all
 # The stand-ins the tests talk to, on 127.0.0.1.
 pids=()
-trap 'kill ${pids[@]} 2>/dev/null || true' EXIT
 export DOCGEN_STORE=$(mktemp -d)
+dbdir=$(mktemp -d)
+trap 'kill ${pids[@]} 2>/dev/null; stubs/SqlServer/stop.sh "$dbdir" >/dev/null 2>&1 || true' EXIT
+stubs/SqlServer/start.sh "$dbdir" > "$dbdir.log" 2>&1 || { cat "$dbdir.log"; exit 1; }
 stubs/DocGenServer/start.sh "$DOCGEN_STORE" 18080 3 > "$DOCGEN_STORE.log" 2>&1 & pids+=($!)
 stubs/UpdateServer/start.sh 18081 > "$DOCGEN_STORE.update.log" 2>&1 & pids+=($!)
 for port in 18080 18081; do

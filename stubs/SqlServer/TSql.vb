@@ -4,7 +4,8 @@
 ' LEN, DATALENGTH, CHARINDEX, NEWID, REPLICATE, IIF; CONVERT(type, x[, style]) and CAST(x AS type) with T-SQL types
 ' and date styles (DATE_FORMAT / STR_TO_DATE); DATEADD, DATEDIFF, DATEPART, DATENAME; TOP n -> LIMIT n;
 ' '+' next to a string -> CONCAT; backslashes in strings kept plain; WITH (NOLOCK) dropped; SET NOCOUNT/ANSI_... dropped; BEGIN/COMMIT/ROLLBACK TRAN;
-' DECLARE @v type = x -> SET @v = x; DELETE t -> DELETE FROM t; names MariaDB reserves (Terminated, OffSet) quoted;
+' DECLARE @v type = x -> SET @v = x; statements run on without ';' split; 0WHERE -> 0 WHERE; DELETE t -> DELETE FROM t;
+' names MariaDB reserves (Terminated, OffSet) quoted;
 ' in CREATE/ALTER TABLE: IDENTITY(s,i), nvarchar/ntext/money/bit/datetime/uniqueidentifier/image types, CLUSTERED.
 Imports System.Text.RegularExpressions
 
