@@ -2,13 +2,15 @@
 # Builds the solution and runs the xunit tests under Mono inside xvfb-run.
 set -euo pipefail
 cd "$(dirname "$0")/.."
+root=$(pwd)
 dotnet build OTIIS.sln -nologo -v q
 export MONO_IOMAP=all
 # The stand-ins the tests talk to, on 127.0.0.1.
 pids=()
-export DOCGEN_STORE=$(mktemp -d)
+export DOCGEN_STORE=${DOCGEN_STORE:-$(mktemp -d)}
 dbdir=$(mktemp -d)
-trap 'kill ${pids[@]} 2>/dev/null; stubs/SqlServer/stop.sh "$dbdir" >/dev/null 2>&1 || true' EXIT
+cleanup() { kill "${pids[@]}" 2>/dev/null || true; "$root/stubs/SqlServer/stop.sh" "$dbdir" >/dev/null 2>&1 || true; }
+trap cleanup EXIT
 stubs/SqlServer/start.sh "$dbdir" > "$dbdir.log" 2>&1 || { cat "$dbdir.log"; exit 1; }
 stubs/DocGenServer/start.sh "$DOCGEN_STORE" 18080 3 > "$DOCGEN_STORE.log" 2>&1 & pids+=($!)
 stubs/UpdateServer/start.sh 18081 > "$DOCGEN_STORE.update.log" 2>&1 & pids+=($!)
@@ -17,8 +19,13 @@ for port in 18080 18081; do
 done
 cd tests/bin/Debug/net48
 set +e
-xvfb-run -a mono runner/xunit.console.exe Tests.dll -xml results.xml "$@" | tee output.txt
+# DocGenLib's tests run in a process of their own: under Mono, once a SOAP client exists in the
+# runner's app domain, ConfigurationManager.AppSettings reads empty for the other tests.
+xvfb-run -a mono runner/xunit.console.exe Tests.dll -noclass Tests.DocGenLibTests -parallel none -xml results.xml "$@" | tee output.txt
 rc=${PIPESTATUS[0]}
+xvfb-run -a mono runner/xunit.console.exe Tests.dll -class Tests.DocGenLibTests -xml results-docgen.xml "$@" | tee -a output.txt
+rc2=${PIPESTATUS[0]}
+[ $rc -ne 0 ] || rc=$rc2
 set -e
 sed -n 's/.*Total: \([0-9]*\), Errors: \([0-9]*\), Failed: \([0-9]*\), Skipped: \([0-9]*\).*/\1 \2 \3 \4/p' output.txt |
   awk '{t+=$1; e+=$2; f+=$3; s+=$4} END {printf "%d passed, %d failed, %d skipped\n", t-e-f-s, f+e, s}'
