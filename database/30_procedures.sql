@@ -331,8 +331,8 @@ BEGIN
       p_DefaultLanguage, p_ClientType, 0, 0, 0, 0, 0, 0, NOW(), 'system', NOW(), 'system');
     INSERT INTO tblContact (ContactNo, ClientID, Firstname, Lastname, AltFirstname, AltLastname, ContactMobile, ContactEmail, PrimaryContact, LastUpdated)
     VALUES (1, p_ClientID, p_FirstName, p_LastName, p_AltFirstname, p_AltLastname, p_ContactMobile, p_ContactEmail, p_PrimaryContact, NOW());
-    INSERT INTO tblAddress (ClientID, AddressNo, AltAddressLine1, AltAddressLine2, AltAddressLine3, IsPrimary)
-    VALUES (p_ClientID, 1, p_AltAddressLine1, p_AltAddressLine2, p_AltAddressLine3, 1);
+    INSERT INTO tblAddress (ClientID, AddressNo, AltAddressLine1, AltAddressLine2, AltAddressLine3, AddressType, IsPrimary)
+    VALUES (p_ClientID, 1, p_AltAddressLine1, p_AltAddressLine2, p_AltAddressLine3, 1, 1);
     SET p_ResultCode = 0;
   END IF;
 END //
@@ -482,10 +482,11 @@ BEGIN
 END //
 
 CREATE PROCEDURE stp_GetInvoiceStatus(p_PeriodCode VARCHAR(6))
-  SELECT s.SiteID, s.SiteName,
-    CASE WHEN i.n > 0 THEN 'Invoiced' WHEN p.n > 0 THEN 'Previewed' ELSE 'Not generated' END AS StatusDesc,
+  SELECT s.SiteID, s.SiteName, ps.Description AS StatusDesc, a.PeriodStatus,
     IFNULL(i.DateCreated, p.DateCreated) AS DateCreated, IFNULL(i.Createdby, p.Createdby) AS Createdby
   FROM tblSite s
+    LEFT JOIN tblAccountPeriod a ON a.SiteID = s.SiteID AND a.PeriodCode = p_PeriodCode
+    LEFT JOIN tblPeriodStatus ps ON ps.PeriodStatus = a.PeriodStatus
     LEFT JOIN (SELECT SiteID, COUNT(*) n, MAX(DateCreated) DateCreated, MAX(Createdby) Createdby FROM tblInvoice
       WHERE PeriodCode = p_PeriodCode GROUP BY SiteID) i ON i.SiteID = s.SiteID
     LEFT JOIN (SELECT SiteID, COUNT(*) n, MAX(DateCreated) DateCreated, MAX(Createdby) Createdby FROM tblInvoicePreview

@@ -8,16 +8,30 @@ INSERT INTO tblLocation (LocationCode, Description, CityCode, DefaultChargePerMi
 INSERT INTO tblCompany (CompanyID, Name, RegisteredName, DefaultLanguage, Phone, CurrencyCode, AccountName, AccountNo, AddressLine1)
   VALUES ('HQ', 'Head Office', 'Head Office', 1, '+61 2 0000 0000', 'AUD', 'Head Office', '000000', 'Level 1, 1 George Street');
 INSERT INTO tblSiteType (SiteType, Description) VALUES (1, 'Office');
+INSERT INTO tblChargeUnit (UnitCode, Description) VALUES (1, 'Daily'), (2, 'Weekly'), (3, 'Monthly');
+INSERT INTO tblChargeType (ChargeType, Description) VALUES (1, 'Recurring'), (2, 'One-off'), (3, 'Consumable');
+INSERT INTO tblItemType (ItemType, Description) VALUES (1, 'Suite'), (2, 'Extension'), (3, 'VLAN'), (4, 'Virtual Office'), (5, 'Deposit'), (6, 'Miscellaneous'),
+  (7, 'Outgoing'), (8, 'Smart Office'), (9, 'BizLite'), (10, 'VPN'), (11, 'IP Access'), (12, 'Intercept No'), (13, 'Courier Charge'), (14, 'Service Charge'),
+  (15, 'Loyalty Product'), (16, 'Dedicated Desk'), (17, 'Food'), (18, 'Session'), (19, 'Card'), (20, 'Smart Serve Office Solution'),
+  (21, 'Smart Office Data Connection'), (22, 'Smart Office POTS Connection'), (23, 'Smart Office Other Items'), (24, 'Smart Office Subscription Items'), (25, 'Virtual Office Coworking');
+INSERT INTO tblAffinityRate (AffinityCode, AffinityRate) VALUES (1, 0), (2, 5), (3, 10);
+INSERT INTO tblEnquiryStatus (EnquiryStatus, Description) VALUES ('1', 'Submitted');
+INSERT INTO TELTELIN_WEB.tblProspectStatus (`Status`, Description) VALUES (1, 'Submitted');
+INSERT INTO tblClientType (ClientType, Description) VALUES (1, 'Office'), (2, 'Virtual'), (3, 'Hottdesk'), (4, 'Smart Office'), (5, 'Reseller'), (6, 'In House'),
+  (7, 'Corporate'), (8, 'Regional Office'), (9, 'Conference'), (10, 'External'), (11, 'Floor'), (12, 'Office (no application)');
 INSERT INTO tblSite (SiteID, SiteName, Description, LocationCode, SiteType, AddressLine1, PostCode, CompanyID, HottdeskCode, TaxOnTotal, TaxRate,
   CallBilling, InternetBilling, AccountSummary, CallBillingLimit, InternetBillingLimit, HottdeskVersion, ReportType, WorkstationPackagesEnabled)
-  VALUES ('SYD01', 'Sydney', 'Sydney office', 'SY1', 1, 'Level 1, 1 George Street', '2000', 'HQ', 'SY1', 0, 10, 0, 0, 0, 0, 0, 2, 1, 0);
+  VALUES ('SYD01', 'Sydney', 'Sydney office', 'SY1', 1, 'Level 1, 1 George Street', '2000', 'HQ', 'SY1', 0, 10, 0, 0, 1, 0, 0, 2, 1, 0);
+INSERT INTO tblDepartment (DepartmentCode, Description, IsDefault) VALUES ('GENERAL', 'General', 1);
 INSERT INTO tblPeriodStatus (PeriodStatus, Description) VALUES (1, 'Updatable'), (2, 'Open'), (3, 'Closing'), (4, 'Closed');
-INSERT INTO tblAccountPeriod (PeriodCode, SiteID, StartDate, EndDate, TransStartDate, RecStartDate, RecEndDate, PeriodStatus, Processed)
-  SELECT DATE_FORMAT(d, '%Y%m'), 'SYD01', d, LAST_DAY(d), d, d, LAST_DAY(d), 2, 0 FROM (SELECT DATE(DATE_FORMAT(NOW(), '%Y-%m-01')) AS d) m;
+INSERT INTO tblAccountPeriod (PeriodCode, SiteID, StartDate, EndDate, TransStartDate, TransCloseDate, RecStartDate, RecEndDate, PeriodStatus, Processed)
+  SELECT DATE_FORMAT(d, '%Y%m'), 'SYD01', d, LAST_DAY(d), d, LAST_DAY(d), d, LAST_DAY(d), 2, 0 FROM (SELECT DATE(DATE_FORMAT(NOW(), '%Y-%m-01')) AS d) m;
 INSERT INTO tblSecurityGroup (GroupID, GroupName, Description, ReportAccessLevel) VALUES (1, 'Administrators', 'Access to all menus', 1);
 INSERT INTO tblUser (Username, Firstname, Lastname, Title, `Status`, SecurityGroup, Password, DefaultLanguage, GroupID, DailyTarget, LastPasswordChange, IsAdmin, Email, SiteID)
   VALUES ('admin', 'System', 'Administrator', 'Administrator', 1, 1, 'admin', 1, NULL, 0, NOW(), 1, 'admin@localhost', 'SYD01');
 INSERT INTO tblUserOnSite (Username, SiteID) VALUES ('admin', 'SYD01');
+INSERT INTO tblReportSecurityMatrix (GroupID, CollectionID) VALUES (1, 1);
+INSERT INTO tblJournalType (JournalTypeID, Description) VALUES (1, 'Credit Note'), (2, 'Security Deposit Transfer');
 INSERT INTO tblMenuList1 (MenuList1Index, MenuName) VALUES
   (0, 'File'), (1, 'Tools'), (2, 'User Management'), (3, 'Client Management'), (4, 'Debtors'), (5, 'Document/Report'),
   (6, 'Security'), (7, 'Window'), (8, 'Help'), (9, 'TESTFORM');

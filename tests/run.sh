@@ -14,8 +14,10 @@ trap cleanup EXIT
 stubs/SqlServer/start.sh "$dbdir" > "$dbdir.log" 2>&1 || { cat "$dbdir.log"; exit 1; }
 stubs/DocGenServer/start.sh "$DOCGEN_STORE" 18080 3 > "$DOCGEN_STORE.log" 2>&1 & pids+=($!)
 stubs/UpdateServer/start.sh 18081 > "$DOCGEN_STORE.update.log" 2>&1 & pids+=($!)
-for port in 18080 18081; do
-  for i in $(seq 100); do curl -sf http://127.0.0.1:$port/ >/dev/null && break; sleep 0.2; done
+stubs/WorkSmart/start.sh "$dbdir/worksmart" 18083 > "$dbdir.worksmart.log" 2>&1 & pids+=($!)
+stubs/PhoneSystem/start.sh "$dbdir/phone" 18084 > "$dbdir.phone.log" 2>&1 & pids+=($!)
+for port in 18080 18081 18083 18084; do
+  for i in $(seq 100); do (exec 3<>"/dev/tcp/127.0.0.1/$port") 2>/dev/null && break; sleep 0.2; done
 done
 cd tests/bin/Debug/net48
 set +e

@@ -294,6 +294,7 @@ Partial Public Class OTIISDB
         End Try
 
         DeleteInvoicePreviewData(SiteID, PeriodCode, myTrans)
+        myTrans.Commit()
         SaveChanges(theChanges)
 
         Return theChanges

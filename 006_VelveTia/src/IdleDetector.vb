@@ -31,6 +31,8 @@ Public Class IdleDetector
             ' only this thread's mouse messages arrive.
             hHook = SetWindowsHookEx(WH_MOUSE, hookproc, IntPtr.Zero, AppDomain.GetCurrentThreadId())
         Catch ex As Exception
+            ' No User32.dll here (Mono): the application's own mouse messages count as activity instead.
+            If filter Is Nothing Then filter = New MouseFilter(Me) : Application.AddMessageFilter(filter)
         End Try
     End Sub
     Function MouseHookProc(ByVal nCode As Integer, ByVal wParam As IntPtr, ByVal lParam As IntPtr) As Integer
@@ -41,4 +43,16 @@ Public Class IdleDetector
         Catch ex As Exception
         End Try
     End Function
+    Private filter As MouseFilter
+    Private Class MouseFilter
+        Implements IMessageFilter
+        Private ReadOnly owner As IdleDetector
+        Sub New(ByVal owner As IdleDetector)
+            Me.owner = owner
+        End Sub
+        Function PreFilterMessage(ByRef m As Message) As Boolean Implements IMessageFilter.PreFilterMessage
+            If m.Msg = &H200 Then owner.MouseHookProc(0, IntPtr.Zero, IntPtr.Zero) ' WM_MOUSEMOVE
+            Return False
+        End Function
+    End Class
 End Class

@@ -846,7 +846,7 @@ Partial Public Class frmClient
 
         ' Without a client, both issue dates default to today.
         dtpDLIssueDate.Value = Now.Date
-        dtpPPIssueDate.Text = CStr(Now.Date)
+        dtpPPIssueDate.Value = Now.Date
 
         If Not _Client Is Nothing Then
             txtGuarantorName.Text = _Client.GuarantorName
@@ -860,8 +860,8 @@ Partial Public Class frmClient
             txtPassportNo.Text = _Client.PassportNo
             txtPPIssuePlace.Text = _Client.PassportIssuePlace
 
-            dtpDLIssueDate.Text = CStr(_Client.DriverLicenceIssueDate)
-            dtpPPIssueDate.Text = CStr(_Client.PassportIssueDate)
+            dtpDLIssueDate.Value = _Client.DriverLicenceIssueDate
+            dtpPPIssueDate.Value = _Client.PassportIssueDate
         End If
         _IsGuarantorLoaded = True
     End Sub

@@ -578,7 +578,7 @@ Partial Class frmContact
         Me.dgHottdeskPackage.ReadOnly = True
         Me.dgHottdeskPackage.Size = New System.Drawing.Size(360, 248)
         Me.dgHottdeskPackage.TabIndex = 34
-        Me.dgHottdeskPackage.TableStyles.AddRange(New System.Windows.Forms.DataGridTableStyle() {Me.DataGridTableStyle3, Me.DataGridTableStyle4})
+        Me.dgHottdeskPackage.TableStyles.AddRange(New System.Windows.Forms.DataGridTableStyle() {Me.DataGridTableStyle3})
         '
         'DataGridTableStyle3
         '
@@ -622,6 +622,7 @@ Partial Class frmContact
         Me.DataGridTableStyle4.GridColumnStyles.AddRange(New System.Windows.Forms.DataGridColumnStyle() {Me.DataGridTextBoxColumn8, Me.DataGridTextBoxColumn9, Me.DataGridTextBoxColumn10})
         Me.DataGridTableStyle4.HeaderForeColor = System.Drawing.SystemColors.ControlText
         Me.DataGridTableStyle4.MappingName = "tblHottdeskClientPackage"
+        Me.dgHottdeskPackage.TableStyles.Add(Me.DataGridTableStyle4) ' added once named: Mono refuses two unnamed styles
         '
         'DataGridTextBoxColumn8
         '
@@ -666,7 +667,7 @@ Partial Class frmContact
         Me.dgHottdeskService.ReadOnly = True
         Me.dgHottdeskService.Size = New System.Drawing.Size(360, 248)
         Me.dgHottdeskService.TabIndex = 84
-        Me.dgHottdeskService.TableStyles.AddRange(New System.Windows.Forms.DataGridTableStyle() {Me.DataGridTableStyle5, Me.DataGridTableStyle6})
+        Me.dgHottdeskService.TableStyles.AddRange(New System.Windows.Forms.DataGridTableStyle() {Me.DataGridTableStyle5})
         '
         'DataGridTableStyle5
         '
@@ -720,6 +721,7 @@ Partial Class frmContact
         Me.DataGridTableStyle6.GridColumnStyles.AddRange(New System.Windows.Forms.DataGridColumnStyle() {Me.DataGridTextBoxColumn21, Me.DataGridTextBoxColumn17, Me.DataGridTextBoxColumn18, Me.DataGridTextBoxColumn19})
         Me.DataGridTableStyle6.HeaderForeColor = System.Drawing.SystemColors.ControlText
         Me.DataGridTableStyle6.MappingName = "tblHottdeskClientService"
+        Me.dgHottdeskService.TableStyles.Add(Me.DataGridTableStyle6) ' added once named: Mono refuses two unnamed styles
         '
         'DataGridTextBoxColumn21
         '

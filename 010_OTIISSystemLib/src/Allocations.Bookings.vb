@@ -298,7 +298,7 @@ Partial Public Class BookingHolidayRule
     End Property
 End Class
 
-''' <summary>A booking of a resource (a row of tblBookingSummary: the date as yyyyMMdd, the times as HH:mm).</summary>
+''' <summary>A booking of a resource (a row of tblBookingSummary: the date as yyyyMMdd, the times as HHmm).</summary>
 Public Class BookingView
     Inherits OTIISObject
 
@@ -391,8 +391,8 @@ Public Class BookingView
         r("ClientID") = IIf(ClientID Is Nothing, DBNull.Value, ClientID)
         r("Username") = Username
         r("BookingDate") = StartTime.ToString("yyyyMMdd")
-        r("StartTime") = StartTime.ToString("HH:mm")
-        r("EndTime") = EndTime.ToString("HH:mm")
+        r("StartTime") = StartTime.ToString("HHmm")
+        r("EndTime") = EndTime.ToString("HHmm")
         r("Description") = Comments
         r("WeekEnd") = StartTime.DayOfWeek = DayOfWeek.Saturday OrElse StartTime.DayOfWeek = DayOfWeek.Sunday
         Return New BookingView(r)
@@ -430,6 +430,10 @@ Partial Public Class Site
     Public Function GetAllBookingView(ByVal Day As Date) As ArrayList
         Dim l As New ArrayList
         Dim t As DataTable = Tbl("tblBookingSummary").Clone()
+        ' read only: staff bookings have no client, new ones no update stamp yet
+        For Each c As DataColumn In t.Columns
+            c.AllowDBNull = True
+        Next
         Dim cmd As New SqlCommand("SELECT * FROM tblBookingSummary WHERE SiteID=@SiteID AND BookingDate=@BookingDate AND Canceledby IS NULL", New SqlConnection(OTIISSystem.ConnectionString))
         cmd.Parameters.AddWithValue("@SiteID", SiteID)
         cmd.Parameters.AddWithValue("@BookingDate", Day.ToString("yyyyMMdd"))
@@ -486,7 +490,7 @@ Partial Public Class OTIISSystem
 
     ''' <summary>Moves the booking to StartTime..EndTime (same day).</summary>
     Public Sub UpdateBooking(ByVal RefNo As Integer, ByVal StartTime As Date, ByVal EndTime As Date, ByVal Comments As String, ByVal IsComplimentary As Boolean, ByVal BookedBy As String)
-        _DB.UpdateBooking(RefNo, StartTime.ToString("HH:mm"), EndTime.ToString("HH:mm"), Comments, IsComplimentary, BookedBy)
+        _DB.UpdateBooking(RefNo, StartTime.ToString("HHmm"), EndTime.ToString("HHmm"), Comments, IsComplimentary, BookedBy)
     End Sub
 
     ''' <summary>Cancels the booking, recording how many minutes before its start it was cancelled.</summary>

@@ -217,6 +217,7 @@ Public MustInherit Class Allocation
         End If
         r("StartDate") = StartDate.Date
         If EndDate IsNot Nothing Then r("EndDate") = CDate(EndDate).Date
+        If Cols.Contains("LastDateBilled") Then r("LastDateBilled") = StartDate.Date.AddDays(-1) ' nothing billed yet
         r("Price") = Price
         r("ListPrice") = ListPrice
         If Cols.Contains("Note") Then r("Note") = IIf(Note Is Nothing, String.Empty, Note)

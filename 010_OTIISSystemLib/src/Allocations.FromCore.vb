@@ -104,6 +104,9 @@ Partial Public Class Site
         r("SiteID") = SiteID
         r("Note") = Note
         r("CloseAllDay") = True
+        For Each c As String In New String() {"OpenHour", "OpenMinute", "CloseHour", "CloseMinute"} ' closed all day: no hours
+            r(c) = 0S
+        Next
         Dim h As New BookingHolidayRule(r)
         h.CloseDate = CloseDate
         AddRow(r)

@@ -403,6 +403,8 @@ Partial Public Class Client
         r("LocationCode") = VLAN.LocationCode
         r("NoOfConnection") = Qty
         r("AcceptMarkup") = AcceptMarkUp
+        r("ConnectionType") = 0
+        r("ChargeType") = CInt(Sys.CurrentSite.Location.DefaultChargeType) ' the location's internet billing
         AddRow(r)
         Dim a As ActiveVLAN = VLAN.GetActiveVLAN()
         If a Is Nothing Then

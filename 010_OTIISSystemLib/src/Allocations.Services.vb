@@ -323,6 +323,7 @@ Partial Public Class Client
             r("Compliment") = 0
             r("Createdby") = Sys.Username
             r("DateCreated") = OTIISServerTime
+            OTIISObject.Stamp(r)
             AddRow(r)
         End If
         Return r

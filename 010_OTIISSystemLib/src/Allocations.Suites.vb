@@ -254,6 +254,8 @@ Partial Public Class Site
         r("ExternalView") = False
         r("AcceptMarkUp") = True
         r("MarkUp") = 0
+        r("Capacity") = 0
+        r("SquareMetre") = 0
         Dim Item As AvailableItem = GetAvailableItemByType(OTIISItemType.Suite)
         If Item IsNot Nothing Then r("ItemID") = Item.ItemID
         Return New Suite(AddRow(r))

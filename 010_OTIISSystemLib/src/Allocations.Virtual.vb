@@ -30,6 +30,8 @@ Partial Public Class VirtualSalesActive
             r(c) = _Row(c)
         Next
         r("TerminationDate") = TerminateDate.Date
+        r("Code") = 0 ' no termination reason chosen
+        r("Notes") = String.Empty
         r("Createdby") = Sys.Username
         r("DateCreated") = OTIISServerTime
         Stamp(r)

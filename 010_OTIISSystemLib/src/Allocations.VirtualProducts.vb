@@ -305,11 +305,11 @@ Partial Public Class Country
                 r = NewRow("tblVirtualOfficePromotion")
                 r("SiteID") = s.SiteID
                 r("ItemID") = Item.ItemID
-                AddRow(r)
             End If
             r("DiscountPeriod") = CShort(If(Active, DiscountPeriod, 0))
             r("DiscountRate") = DiscountRate
             r("Notes") = Notes
+            If r.RowState = DataRowState.Detached Then AddRow(r)
         Next
     End Sub
 End Class

@@ -30,6 +30,7 @@ Friend Module Allocations
             r(KeyColumn) = Key
             r("PeriodCode") = PeriodCode
             r("InvoiceNo") = InvoiceNo
+            r("AllocatedAmt") = Amount
             AddRow(r)
         End If
         r("AllocatedAmt") = Amount
@@ -507,7 +508,8 @@ Partial Public Class Transaction
 
     Public ReadOnly Property IsTravellingTransaction() As Boolean
         Get
-            Return Not _Row.IsNull("TravellingSiteID")
+            ' a charge entered at the client's own site repeats its site as the travelling site
+            Return Not _Row.IsNull("TravellingSiteID") AndAlso GetStr("TravellingSiteID") <> GetStr("SiteID")
         End Get
     End Property
 
@@ -660,7 +662,7 @@ Partial Public Class Client
         r("ReceiptDate") = TransDate
         r("AmountPaid") = Amount
         r("Notes") = Notes
-        Return AddRow(r)
+        Return r
     End Function
 
     Public Sub AddReceipt(ByVal Period As AccountPeriod, ByVal TransDate As Date, ByVal Amount As Decimal, ByVal Notes As String, ByVal Current As Decimal, ByVal Days30 As Decimal, ByVal Days60 As Decimal, ByVal Days90 As Decimal, ByVal PaymentCode As OTIISPaymentMethod, ByVal AuthorisationNo As String, Optional ByVal CardTypeID As Object = Nothing)
@@ -669,6 +671,7 @@ Partial Public Class Client
         r("PaymentCode") = CInt(PaymentCode)
         r("AuthorisationNo") = AuthorisationNo
         If CardTypeID IsNot Nothing Then r("CardTypeID") = CardTypeID
+        AddRow(r)
         AllocateAging("tblReceiptAllocation", "ReceiptNo", r("ReceiptNo"), ClientID, Period, Current, Days30, Days60, Days90)
     End Sub
 
@@ -695,6 +698,7 @@ Partial Public Class Client
     Public Sub AddJournal(ByVal Period As AccountPeriod, ByVal TransDate As Date, ByVal Amount As Decimal, ByVal Notes As String, ByVal Current As Decimal, ByVal Days30 As Decimal, ByVal Days60 As Decimal, ByVal Days90 As Decimal, ByVal Deposit As Decimal, ByVal JournalType As OTIISJournalType, Optional ByVal CreditNote As CreditNote = Nothing)
         Dim r As DataRow = NewPayment("tblJournal", Period, TransDate, Amount, Notes)
         r("JournalType") = CInt(JournalType)
+        AddRow(r)
         AllocateAging("tblJournalAllocation", "JournalNo", r("JournalNo"), ClientID, Period, Current, Days30, Days60, Days90)
         If Deposit <> 0D Then SetDeposit("tblDepositJournal", "JournalNo", r("JournalNo"), ClientID, Deposit)
     End Sub
@@ -709,6 +713,11 @@ Partial Public Class Client
         r("ItemCode") = Item.ItemCode
         r("ActivityID") = Item.ActivityID
         r("ActivityCode") = Item.ActivityCode
+        Dim g As InvoiceGroup = Item.ActivityGroup.InvoiceGroup
+        If g IsNot Nothing Then
+            r("InvoiceID") = g.InvoiceID
+            r("InvoiceGroup") = g.InvoiceCode
+        End If
         r("PeriodCode") = period.PeriodCode
         r("TransDate") = TransDate
         r("NetAmount") = NetAmount
@@ -716,6 +725,8 @@ Partial Public Class Client
         r("WithHeldTax") = DefaultSite.CalculateDecimalVal(NetAmount * Item.WithHoldingTaxRate(TransDate) / 100D)
         r("Notes") = Notes
         r("LoyaltyCredit") = LoyaltyCredit
+        ' loyalty credit turned into the note is used up
+        If LoyaltyCredit <> 0D Then Me.LoyaltyCredit -= LoyaltyCredit
         AddRow(r)
         AllocateAging("tblCreditNoteAllocation", "CreditNoteID", r("CreditNoteID"), ClientID, period, Current, Days30, Days60, Days90)
         Return New CreditNote(r)
@@ -746,6 +757,7 @@ Partial Public Class Client
         r("AmtHeld") = -Amount
         r("BilledAmt") = 0D
         r("DatePaid") = RefundDate
+        r("BillingDate") = RefundDate
         r("PeriodCode") = DefaultSite.GetOpenPeriod.PeriodCode
         r("Note") = Note
         AddRow(r)
@@ -871,6 +883,13 @@ Partial Public Class Site
         r("WithheldTax") = IIf(ApplyWithHoldingTax, CalculateDecimalVal(amount * Item.WithHoldingTaxRate(TransDate) / 100D), 0D)
         r("Description") = Description
         r("HomeCurrency") = Country.CurrencyCode
+        ' a charge entered at its own site: the travel columns repeat the site and its amounts
+        r("TravellingSiteID") = SiteID
+        r("trvCurrency") = Country.CurrencyCode
+        r("trvUnitCharge") = UnitCharge
+        r("trvBillingAmount") = amount
+        r("trvTax") = r("Tax")
+        r("ExchangeRate") = 1D
         Return r
     End Function
 
@@ -948,7 +967,7 @@ Partial Public Class Site
             Next
             _TravelRead.Add(SiteID)
         End If
-        Return View("tblCurrentTransaction", AndFilter("TravellingSiteID=" & Q(SiteID), Filter), "TransDate DESC")
+        Return View("tblCurrentTransaction", AndFilter("TravellingSiteID=" & Q(SiteID), "SiteID<>" & Q(SiteID), Filter), "TransDate DESC")
     End Function
 
     Private Shared _TravelRead As New List(Of String)
@@ -1142,7 +1161,7 @@ Partial Public Class Site
     End Sub
 
     Private Sub BuildPreview(ByVal c As Client, ByVal period As AccountPeriod)
-        Dim no As String = c.ClientID & period.PeriodCode
+        Dim no As String = SiteID & c.ClientCode & period.PeriodCode ' InvoiceNo columns hold 18 characters
         Dim cf As String = c.Filter() & " AND SiteID=" & Q(SiteID)
         Dim lineNo As Integer = 0
         Dim sources As Object()() = { _
@@ -1181,6 +1200,8 @@ Partial Public Class Site
         p("BalanceForwardTo") = CDec(p("BalanceRemaining")) + CDec(p("GrandTotal")) - c.PaidTo(period.PeriodCode)
         p("DepositHeld") = c.CurrentSecurityDepositHeld
         p("DepositOutstanding") = c.CurrentUnpaidDeposit
+        p("DepositRepaid") = SumOf("tblDepositRefunded", "RefundAmt", cf & " AND PeriodCode=" & Q(period.PeriodCode))
+        p("ReceiptFromDeposit") = c.DepositPaidNow()
         AddRow(p)
     End Sub
 
@@ -1242,10 +1263,13 @@ Partial Public Class Site
     Public Sub UpdateInvoicePreviewData()
         Dim period As AccountPeriod = GetOpenPeriod()
         Dim changes As New DataSet
-        changes.Tables.Add(Tbl("tblInvoicePreview").GetChanges())
-        If changes.Tables(0) Is Nothing Then Return
+        For Each t As String In New String() {"tblInvoicePreview", "tblInvoiceLinePreview"}
+            If Tbl(t).GetChanges() IsNot Nothing Then changes.Tables.Add(Tbl(t).GetChanges())
+        Next
+        If changes.Tables.Count = 0 Then Return
         Sys.DB.SavePreviewData(changes, SiteID, period.PeriodCode)
         Tbl("tblInvoicePreview").AcceptChanges()
+        Tbl("tblInvoiceLinePreview").AcceptChanges()
     End Sub
 
     ''' <summary>Who last stored the preview data of the open period and when.</summary>

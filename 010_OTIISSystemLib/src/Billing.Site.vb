@@ -27,7 +27,8 @@ Partial Public Class Site
         Dim period As AccountPeriod = GetOpenPeriod()
         Dim fromDate As Date = period.RecStartDate, toDate As Date = period.RecEndDate
         Dim monthDays As Integer = (toDate - fromDate).Days + 1
-        Dim refNo As Integer = Math.Min(0, CInt(IIf(Tbl("tblRecurringCharge").Rows.Count = 0, 0, Tbl("tblRecurringCharge").Compute("MIN(RefNo)", ""))))
+        Dim minRef As Object = Tbl("tblRecurringCharge").Compute("MIN(RefNo)", "")
+        Dim refNo As Integer = Math.Min(0, CInt(IIf(minRef Is DBNull.Value, 0, minRef)))
         For Each src As String() In RecurringSources
             If Tbl(src(0)) Is Nothing Then Continue For
             Dim f As String = AndFilter(SiteFilter(), "StartDate<=" & Q(toDate), "(" & src(1) & " IS NULL OR " & src(1) & ">=" & Q(fromDate) & ")")

@@ -406,7 +406,7 @@ Partial Public Class Client
 
     Public Property DriverLicenceIssueDate() As Date
         Get
-            Return GetDetail("tblClientGuarantor", "ClientID", "DLIssueDate")
+            Return If(GetDetail("tblClientGuarantor", "ClientID", "DLIssueDate"), Today) ' today when not recorded, as for enquiries
         End Get
         Set(ByVal Value As Date)
             SetDetail("tblClientGuarantor", "ClientID", "DLIssueDate", Value)
@@ -433,7 +433,7 @@ Partial Public Class Client
 
     Public Property PassportIssueDate() As Date
         Get
-            Return GetDetail("tblClientGuarantor", "ClientID", "PPIssueDate")
+            Return If(GetDetail("tblClientGuarantor", "ClientID", "PPIssueDate"), Today) ' today when not recorded, as for enquiries
         End Get
         Set(ByVal Value As Date)
             SetDetail("tblClientGuarantor", "ClientID", "PPIssueDate", Value)
@@ -477,12 +477,16 @@ Partial Public Class Client
 
     Public Property Department() As Department
         Get
-            Dim r As DataRow = FirstRow("tblDepartment", "DepartmentCode=" & Q([Get]("DepartmentCode")))
+            ' the client's department is kept in tblClientDepartment
+            Dim r As DataRow = FirstRow("tblDepartment", "DepartmentCode=" & Q(GetDetail("tblClientDepartment", "ClientID", "DepartmentCode")))
+            If r Is Nothing Then r = FirstRow("tblDepartment", "IsDefault=True") ' none chosen yet: the default one
             If r Is Nothing Then Return Nothing
             Return New Department(r)
         End Get
         Set(ByVal Value As Department)
-            [Set]("DepartmentCode", Value.DepartmentCode)
+            Dim r As DataRow = DetailRow("tblClientDepartment", "ClientID", True)
+            r("DepartmentCode") = Value.DepartmentCode
+            Stamp(r)
         End Set
     End Property
 
@@ -576,6 +580,7 @@ Partial Public Class Client
             r("AddressType") = AddressType
             r("AddressNo") = NextID("tblAddress", "AddressNo", Filter())
             r("IsPrimary") = (AddressType = ADDRPRIMARY)
+            r("AddressLine1") = String.Empty
             AddRow(r)
         End If
         Return New Address(r)
@@ -639,6 +644,8 @@ Partial Public Class Client
     End Function
 
     Public Sub AddContact(ByVal Contact As Contact)
+        ' The first contact of a client without a primary one becomes primary (frmContact shows -YES-).
+        If GetPrimaryContact() Is Nothing Then Contact._Row("PrimaryContact") = True
         If Contact._Row.RowState = DataRowState.Detached Then AddRow(Contact._Row)
     End Sub
 

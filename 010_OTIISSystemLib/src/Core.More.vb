@@ -124,10 +124,10 @@ Partial Public Class Contact
             link("DateCreated") = OTIISSystem.ServerTime
             link("ClientID") = ClientID
             link("ContactNo") = ContactNo
-            AddRow(link)
         End If
         link("Username") = Username
         Stamp(link)
+        If link.RowState = DataRowState.Detached Then AddRow(link)
         Dim c As DataRow = FirstRow("tblContact", "ClientID=" & Q(ClientID) & " AND ContactNo=" & ContactNo)
         If c IsNot Nothing AndAlso Email IsNot Nothing AndAlso Email.Length > 0 Then c("ContactEmail") = Email
     End Sub
@@ -283,7 +283,7 @@ Partial Public Class Country
         r("BasePrice") = BasePrice
         r("TaxCode") = IIf(TaxCode Is Nothing, DBNull.Value, TaxCode)
         r("WithHoldingTax") = IIf(WithHoldingTaxCode Is Nothing, DBNull.Value, WithHoldingTaxCode)
-        r("ChargeUnit") = IIf(ChargeUnit Is Nothing, DBNull.Value, IIf(TypeOf ChargeUnit Is ChargeUnit, CInt(CType(ChargeUnit, ChargeUnit)?.UnitCode), ChargeUnit))
+        r("ChargeUnit") = If(ChargeUnit Is Nothing, DBNull.Value, If(TypeOf ChargeUnit Is ChargeUnit, CType(ChargeUnit, ChargeUnit).UnitCode, CInt(ChargeUnit)))
         r("LoyaltyCreditRate") = LoyaltyCreditRate
         AddRow(r)
     End Sub
@@ -297,6 +297,7 @@ Partial Public Class Country
             r("GroupID") = Group.GroupID
             r("GroupName") = Group.Title
             r("CountryCode") = CountryCode
+            r("OffSet") = OffSet
             AddRow(r)
         End If
         r("OffSet") = OffSet
@@ -468,6 +469,7 @@ Partial Public Class StandardCode
     End Property
 
     Public Sub AddStandardDescription(ByVal Language As Language, ByVal Country As Country, ByVal Description As String, ByVal RecommendedUnits As Integer)
+        Sys.LoadStandardDescriptions()
         Dim r As DataRow = NewRow("tblStandardDescription")
         r("StandardCode") = Code
         r("DescriptionNo") = NextID("tblStandardDescription", "DescriptionNo", "StandardCode=" & Q(Code))
@@ -603,6 +605,8 @@ Partial Public Class Site
 
     ''' <summary>The addresses that get the site's mail of the application (tblSiteEmail).</summary>
     Public Function GetAllEmailList(ByVal ApplicationID As Integer) As DataView
+        ' The list is read from the database when none of the site's is loaded.
+        If Rows("tblSiteEmail", SiteFilter()).Length = 0 Then MergeRows(Sys.DB.GetSiteEmailList(SiteID))
         Return View("tblSiteEmail", SiteFilter() & " AND ApplicationID=" & ApplicationID, "Email")
     End Function
 
@@ -985,7 +989,7 @@ Partial Public Class ArchiveClientView
     Public ShowOnlyTerminated As Boolean = True
 
     Public Sub RefreshFilter()
-        RowFilter = AndFilter(IIf(ShowOnlyTerminated, "Terminated=True", ""), IIf(ClientType Is Nothing, "", "ClientType=" & CInt(ClientType?.ID)), LikeFilter(Criteria, "ClientCode", "CompanyName"))
+        RowFilter = AndFilter(IIf(ShowOnlyTerminated, "Terminated=True", ""), If(ClientType Is Nothing, "", "ClientType=" & ClientType?.ID), LikeFilter(Criteria, "ClientCode", "CompanyName"))
     End Sub
 
     Public ReadOnly Property HasChanges() As Boolean
@@ -998,8 +1002,9 @@ Partial Public Class ArchiveClientView
     Public Sub UpdateChanges()
         Dim changed As DataTable = Table.GetChanges()
         If changed Is Nothing Then Return
-        Dim ds As New DataSet
-        ds.Tables.Add(changed)
+        Dim ds As DataSet = Sys.Data.Clone() ' the database layer saves a whole OTIIS DataSet
+        changed.TableName = "tblClient"
+        ds.Tables("tblClient").Merge(changed, False, MissingSchemaAction.Ignore)
         Sys.DB.SaveChanges(ds)
         For Each r As DataRow In changed.Rows
             Dim loaded As DataRow = FirstRow("tblClient", "ClientID=" & Q(r("ClientID")))

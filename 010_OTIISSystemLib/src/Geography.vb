@@ -113,7 +113,10 @@ Partial Public Class Country
         Dim r As DataRow = NewRow("tblCity")
         r("CountryCode") = CountryCode
         r("Description") = Description
-        r("CityCode") = NextID("tblCity", "Convert(CityCode, 'System.Int32')").ToString
+        ' Cities are numbered: the first free number (codes such as SYD are skipped).
+        Dim n As Integer = 1
+        While FirstRow("tblCity", "CityCode=" & Q(n.ToString)) IsNot Nothing : n += 1 : End While
+        r("CityCode") = n.ToString
         r("TaxRegionCode") = IIf(TaxRegionCode Is Nothing, DBNull.Value, TaxRegionCode)
         AddRow(r)
     End Sub
@@ -306,6 +309,13 @@ Partial Public Class City
 
     Public Function GetLocation(ByVal Index As Integer) As Location
         Return New Location(LocationRows()(Index))
+    End Function
+
+    ''' <summary>The city's location of the code (frmLocation after AddLocation).</summary>
+    Public Function GetLocation(ByVal LocationCode As String) As Location
+        Dim r As DataRow = FirstRow("tblLocation", AndFilter("CityCode=" & Q(CityCode), "LocationCode=" & Q(LocationCode)))
+        If r Is Nothing Then Return Nothing
+        Return New Location(r)
     End Function
 
     Public Function GetAllLocations(ByVal Criteria As String) As DataView

@@ -46,21 +46,22 @@ Partial Public Class Location
         End Set
     End Property
 
+    ' tblLocation has no phone or fax column in this database: they are kept only where the table has one.
     Public Property ContactPhone() As String
         Get
-            Return GetStr("Phone")
+            Return If(_Row.Table.Columns.Contains("Phone"), GetStr("Phone"), String.Empty)
         End Get
         Set(ByVal Value As String)
-            [Set]("Phone", Value)
+            If _Row.Table.Columns.Contains("Phone") Then [Set]("Phone", Value)
         End Set
     End Property
 
     Public Property ContactFax() As String
         Get
-            Return GetStr("Fax")
+            Return If(_Row.Table.Columns.Contains("Fax"), GetStr("Fax"), String.Empty)
         End Get
         Set(ByVal Value As String)
-            [Set]("Fax", Value)
+            If _Row.Table.Columns.Contains("Fax") Then [Set]("Fax", Value)
         End Set
     End Property
 
@@ -102,10 +103,10 @@ Partial Public Class Location
 
     Public Property MinimumMBPerDay() As Decimal
         Get
-            Return [Get]("MinimumMBPerDay")
+            Return If(GetDetail("tblLocationIBSSetting", "MinMBPerDay"), 0D)
         End Get
         Set(ByVal Value As Decimal)
-            [Set]("MinimumMBPerDay", Value)
+            SetDetail("tblLocationIBSSetting", "MinMBPerDay", Value)
         End Set
     End Property
 
@@ -273,6 +274,12 @@ Partial Public Class Location
         Dim r As DataRow = NewRow("tblSite")
         r("LocationCode") = LocationCode
         r("CompanyID") = Company.CompanyID
+        r("HottdeskCode") = LocationCode
+        r("TaxOnTotal") = False
+        ' The site code is the city code and the first free two-digit number (as SYD01).
+        Dim n As Integer = 1
+        While FirstRow("tblSite", "SiteID=" & Q(_Row("CityCode").ToString & n.ToString("00"))) IsNot Nothing : n += 1 : End While
+        r("SiteID") = _Row("CityCode").ToString & n.ToString("00")
         Return New Site(r)
     End Function
 End Class

@@ -45,6 +45,10 @@ Public MustInherit Class OTIISObject
                 r("Createdby") = Sys.Username
                 r("DateCreated") = OTIISSystem.ServerTime
             End If
+            ' The other fields the table requires start blank (empty text, zero) until they are set.
+            For Each c As DataColumn In r.Table.Columns
+                If Not c.AllowDBNull AndAlso r.IsNull(c) Then r(c) = If(c.DataType Is GetType(String), String.Empty, Activator.CreateInstance(c.DataType))
+            Next
             AddRow(r)
         End If
         Return r
@@ -106,7 +110,11 @@ Friend Module DataAccess
     End Function
 
     Friend Function View(ByVal TableName As String, Optional ByVal Filter As String = "", Optional ByVal Sort As String = "") As DataView
-        Return New DataView(Tbl(TableName), Filter, Sort, DataViewRowState.CurrentRows)
+        ' lists to show: rows are added through the library, never through a grid's new-row line
+        ' (a read-only grid on an empty list that allows new rows fails on Mono when it gets the focus)
+        Dim v As New DataView(Tbl(TableName), Filter, Sort, DataViewRowState.CurrentRows)
+        v.AllowNew = False
+        Return v
     End Function
 
     Friend Function NewRow(ByVal TableName As String) As DataRow
@@ -148,7 +156,18 @@ Friend Module DataAccess
 
     ''' <summary>The next integer key of a table whose key is not an identity column.</summary>
     Friend Function NextID(ByVal TableName As String, ByVal Column As String, Optional ByVal Filter As String = "") As Integer
-        Dim m As Object = Tbl(TableName).Compute("MAX(" & Column & ")", Filter)
+        Dim m As Object
+        If Tbl(TableName).Columns.Contains(Column) Then
+            m = Tbl(TableName).Compute("MAX(" & Column & ")", Filter)
+        Else
+            ' MAX takes a column only: an expression is computed in a column of a copy of the rows the filter keeps.
+            Dim t As DataTable = Tbl(TableName).Clone()
+            For Each r As DataRow In Tbl(TableName).Select(Filter)
+                t.ImportRow(r)
+            Next
+            t.Columns.Add("NextIDValue", GetType(Integer), Column)
+            m = t.Compute("MAX(NextIDValue)", "")
+        End If
         If m Is DBNull.Value OrElse m Is Nothing Then Return 1
         Return CInt(m) + 1
     End Function
@@ -173,11 +192,12 @@ Partial Public Class OTIISDataView
     Inherits DataView
 
     Friend Sub New(ByVal TableName As String, Optional ByVal Filter As String = "", Optional ByVal Sort As String = "")
-        MyBase.New(Tbl(TableName), Filter, Sort, DataViewRowState.CurrentRows)
+        Me.New(Tbl(TableName), Filter, Sort)
     End Sub
 
     Friend Sub New(ByVal Table As DataTable, Optional ByVal Filter As String = "", Optional ByVal Sort As String = "")
         MyBase.New(Table, Filter, Sort, DataViewRowState.CurrentRows)
+        AllowNew = False ' lists to show, as View's
     End Sub
 
     Protected Function RowAt(ByVal Index As Integer) As DataRow

@@ -324,11 +324,18 @@ Partial Public Class OTIISSystem
         Return View("tblStandardCode", LikeFilter(Criteria, "StandardCode"), "StandardCode")
     End Function
 
+    ''' <summary>Reads the standard descriptions once: they are not part of the user's DataSet.</summary>
+    Friend Sub LoadStandardDescriptions()
+        If Rows("tblStandardDescription").Length = 0 Then LoadTables(_DB.GetStandardDescriptionData())
+    End Sub
+
     Public Function GetAllStandardDescription() As DataView
+        LoadStandardDescriptions()
         Return View("tblStandardDescription", "", "StandardCode, DescriptionNo")
     End Function
 
     Public Function GetAllStandardDescription(ByVal Code As String, ByVal LanguageID As Integer, ByVal CountryCode As String) As DataView
+        LoadStandardDescriptions()
         Return View("tblStandardDescription", "StandardCode=" & Q(Code) & " AND LanguageID=" & LanguageID & " AND CountryCode=" & Q(CountryCode), "DescriptionNo")
     End Function
 
@@ -356,9 +363,12 @@ Partial Public Class OTIISSystem
             r = NewRow("tblSiteContent")
             r("SiteID") = SiteID
             r("LanguageCode") = LanguageID
-            AddRow(r)
         End If
         r("SiteName") = SiteName
+        If r.RowState = DataRowState.Detached Then AddRow(r)
+        ' Site texts are written at once (stp_UpsertSiteContent); SaveChanges has no adapter for them.
+        _DB.UpdateSiteContent(SiteID, LanguageID, SiteName)
+        r.AcceptChanges()
     End Sub
 
 #End Region
@@ -392,7 +402,7 @@ Partial Public Class AvailableItemView
     End Sub
 
     Public Sub SetRowItemFilter(ByVal Item As ItemMaster, ByVal Country As Country)
-        RowFilter = AndFilter(IIf(Item Is Nothing, "", "ItemID=" & Q(Item.ItemID)), IIf(Country Is Nothing, "", "CountryCode=" & Q(Country.CountryCode)))
+        RowFilter = AndFilter(If(Item Is Nothing, "", "ItemID=" & Q(Item.ItemID)), If(Country Is Nothing, "", "CountryCode=" & Q(Country.CountryCode)))
     End Sub
 
     Public Function GetAvailableItem(ByVal Index As Integer) As AvailableItem
@@ -436,7 +446,7 @@ Partial Public Class AvailableItemAllocationView
             Table.Clear()
             For Each s As Site In Value.Sites
                 Dim a As AvailableItem = s.GetAvailableItem(_Item.ItemID)
-                Table.Rows.Add(s.SiteID, s.SiteName, a IsNot Nothing, IIf(a Is Nothing, 1D, IIf(a Is Nothing, 1D, a.OffSet)))
+                Table.Rows.Add(s.SiteID, s.SiteName, a IsNot Nothing, If(a Is Nothing, 1D, a.OffSet))
             Next
             Table.AcceptChanges()
         End Set

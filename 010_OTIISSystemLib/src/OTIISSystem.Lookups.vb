@@ -248,7 +248,11 @@ Partial Public Class OTIISSystem
     End Sub
 
     Public Function GetNewCompanyObject() As Company
-        Return New Company(NewRow("tblCompany"))
+        ' The forms give no company code: the first free number is taken.
+        Dim r As DataRow = NewRow("tblCompany"), n As Integer = 1
+        While FirstRow("tblCompany", "CompanyID=" & Q(n.ToString)) IsNot Nothing : n += 1 : End While
+        r("CompanyID") = n.ToString
+        Return New Company(r)
     End Function
 
     Public Sub AddCompany(ByVal Company As Company)
@@ -263,6 +267,10 @@ Partial Public Class OTIISSystem
         r("CurrencyCode") = CurrencyCode
         r("DefaultLanguage") = LanguageID
         r("CultureCode") = CultureCode
+        ' No interest charged until it is set; interest is calculated from the first day.
+        r("InterestRate") = 0
+        r("CalcDay") = 1
+        r("PortalCode") = 0
         AddRow(r)
     End Sub
 

@@ -28,10 +28,13 @@ Partial Public Class OTIISSystem
 
 #Region "Settings and environment checks (Shared)"
 
-    ''' <summary>The connection string of the program's settings (AppSetting ConnectionString, as OTIISDB reads it).</summary>
+    ''' <summary>The connection string of the program's settings (AppSetting ConnectionString, as OTIISDB reads it),
+    ''' read once: under Mono, in a host's app domain, AppSettings read empty once a web-service client exists.</summary>
+    Private Shared _ConnectionString As String
     Friend Shared ReadOnly Property ConnectionString() As String
         Get
-            Return ConfigurationManager.AppSettings("ConnectionString")
+            If _ConnectionString Is Nothing Then _ConnectionString = ConfigurationManager.AppSettings("ConnectionString")
+            Return _ConnectionString
         End Get
     End Property
 
@@ -199,6 +202,15 @@ Partial Public Class OTIISSystem
         _Password = Password
         _DB = New OTIISDB(ConnectionString)
         _Data = New OTIISDataSet
+        ' new rows' numbers count down from -1, so that none meets a number the database gives
+        For Each t As DataTable In _Data.Tables
+            For Each c As DataColumn In t.Columns
+                If c.AutoIncrement Then
+                    c.AutoIncrementSeed = -1
+                    c.AutoIncrementStep = -1
+                End If
+            Next
+        Next
         _Current = Me
         ReadServerTime()
         Dim SiteID As String = LastLoginSiteID
@@ -416,7 +428,7 @@ Partial Public Class OTIISSystem
         Dim changes As DataSet = _Data.Clone()
         changes.EnforceConstraints = False
         changes.ReadXml(FileName, XmlReadMode.DiffGram)
-        _Data.Merge(changes, True, MissingSchemaAction.Ignore)
+        _Data.Merge(changes, False, MissingSchemaAction.Ignore)
     End Sub
 
     Public Sub UpdateDataVersion()

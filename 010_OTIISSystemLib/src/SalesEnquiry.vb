@@ -710,7 +710,7 @@ Public Class WebEnquiryType
 
     Public ReadOnly Property EnquiryTypeID() As Integer
         Get
-            Return [Get]("EnquiryTypeID")
+            Return [Get]("EnquiryType") ' tblEnquiryType keys its rows by EnquiryType
         End Get
     End Property
 
@@ -841,7 +841,7 @@ Partial Public Class OTIISSystem
 
     Public ReadOnly Property WebEnquiryTypes() As List(Of WebEnquiryType)
         Get
-            Return Wrap(WebEnquiryBase.Tables("tblEnquiryType").Select("", "EnquiryTypeID"), Function(r) New WebEnquiryType(r))
+            Return Wrap(WebEnquiryBase.Tables("tblEnquiryType").Select("", "EnquiryType"), Function(r) New WebEnquiryType(r))
         End Get
     End Property
 

@@ -1254,13 +1254,14 @@ Public Class ProposedTenancyDefaultItemView
     Private _CountryCode As String
 
     Friend Sub New(ByVal CountryCode As String)
-        MyBase.New(New DataTable("tblProposedTenancyDefaultItemView"), "", "OrderIndex")
+        MyBase.New(New DataTable("tblProposedTenancyDefaultItemView"), "", "")
         For Each c As String In New String() {"ItemID", "ItemCode", "Description"}
             Table.Columns.Add(c, GetType(String))
         Next
         Table.Columns.Add("Qty", GetType(Integer))
         Table.Columns.Add("OrderIndex", GetType(Integer))
         Table.Columns.Add("PerPerson", GetType(Boolean))
+        Sort = "OrderIndex"
         Me.CountryCode = CountryCode
     End Sub
 

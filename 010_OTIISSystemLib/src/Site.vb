@@ -493,8 +493,10 @@ Partial Public Class Site
 
     ''' <summary>Text typed in the site's number format as an amount of its currency; empty text is 0.</summary>
     Public Function FormatDecimalValue(ByVal Text As String) As Decimal
-        If Text Is Nothing OrElse Text.Trim.Length = 0 Then Return 0D
-        Return CalculateDecimalVal(Decimal.Parse(Text.Trim, NumberStyles.Number, CultureInfo))
+        ' text that is no number (an empty or placeholder box) counts as 0, as the forms' totals expect
+        Dim value As Decimal
+        If Text Is Nothing OrElse Not Decimal.TryParse(Text.Trim, NumberStyles.Number, CultureInfo, value) Then Return 0D
+        Return CalculateDecimalVal(value)
     End Function
 
 #End Region

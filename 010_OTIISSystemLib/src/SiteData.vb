@@ -129,7 +129,7 @@ Partial Public Class Site
     ''' <summary>A new client of the site with the code, added to the DataSet by AddClient.</summary>
     Public Function GetNewClientObject(ByVal ClientCode As String) As Client
         Dim r As DataRow = NewRow("tblClient")
-        r("ClientID") = Guid.NewGuid().ToString()
+        r("ClientID") = ClientCode & SiteID ' unique: codes are unique in a site; fits the 18-character ClientID columns
         r("ClientCode") = ClientCode
         r("CompanyName") = String.Empty
         r("DefaultSite") = SiteID
@@ -139,6 +139,8 @@ Partial Public Class Site
         r("Terminated") = False
         r("ExcludeInterest") = False
         r("LoyaltyCredit") = 0D
+        r("AffinityRate") = 0
+        r("AcceptMarkUp") = False
         r("DateCreated") = OTIISSystem.ServerTime
         r("Createdby") = Sys.Username
         OTIISObject.Stamp(r)
@@ -150,7 +152,7 @@ Partial Public Class Site
     End Sub
 
     Public Function GetAllClientList(ByVal Criteria As String) As DataView
-        Return View("tblClient", AndFilter("DefaultSite=" & Q(SiteID), LikeFilter(Criteria, "ClientCode", "CompanyName", "AltCompanyName")), "ClientCode")
+        Return View("tblClient", AndFilter("DefaultSite=" & Q(SiteID), Criteria), "ClientCode") ' Criteria: the caller's filter expression
     End Function
 
     ''' <summary>Clients of other sites travelling to this one.</summary>
@@ -160,13 +162,13 @@ Partial Public Class Site
             ids.Add(Q(r("ClientID")))
         Next
         If ids.Count = 0 Then Return View("tblClient", "1=0")
-        Return View("tblClient", AndFilter("ClientID IN (" & String.Join(",", ids.ToArray()) & ")", LikeFilter(Criteria, "ClientCode", "CompanyName")), "ClientCode")
+        Return View("tblClient", AndFilter("ClientID IN (" & String.Join(",", ids.ToArray()) & ")", Criteria), "ClientCode")
     End Function
 
     ''' <summary>The site's clients together with its archived (terminated) ones read from the database.</summary>
     Public Function GetArchivedClientList() As ArchiveClientView
         Dim t As DataTable = Sys.DB.GetArchivedClients(SiteID).Tables(0)
-        t.TableName = "tblClient"
+        t.TableName = "tblArchiveClientView" ' the name frmSelectArchivedClient's grid style maps
         For Each r As DataRow In ClientRows()
             If t.Select("ClientID=" & Q(r("ClientID"))).Length = 0 Then t.ImportRow(r)
         Next

@@ -547,7 +547,10 @@ Partial Public Class Country
     End Property
 
     Public Function GetTax(ByVal Index As Integer) As Tax
-        Return New Tax(CodeRows("tblTax")(Index))
+        ' Nothing for an index past the list: the tax lists show a placeholder item for a tax-free country.
+        Dim r As DataRow() = CodeRows("tblTax")
+        If Index < 0 OrElse Index >= r.Length Then Return Nothing
+        Return New Tax(r(Index))
     End Function
 
     Public Function GetTax(ByVal TaxCode As String) As Tax
@@ -561,7 +564,10 @@ Partial Public Class Country
     End Property
 
     Public Function GetServiceTax(ByVal Index As Integer) As ServiceTax
-        Return New ServiceTax(CodeRows("tblServiceTax")(Index))
+        ' Nothing for an index past the list: the tax lists show a placeholder item for a tax-free country.
+        Dim r As DataRow() = CodeRows("tblServiceTax")
+        If Index < 0 OrElse Index >= r.Length Then Return Nothing
+        Return New ServiceTax(r(Index))
     End Function
 
     Public ReadOnly Property WithHoldingTaxCount() As Integer
@@ -571,7 +577,10 @@ Partial Public Class Country
     End Property
 
     Public Function GetWithHoldingTax(ByVal Index As Integer) As WithHoldingTax
-        Return New WithHoldingTax(CodeRows("tblWithHoldingTax")(Index))
+        ' Nothing for an index past the list: the tax lists show a placeholder item for a tax-free country.
+        Dim r As DataRow() = CodeRows("tblWithHoldingTax")
+        If Index < 0 OrElse Index >= r.Length Then Return Nothing
+        Return New WithHoldingTax(r(Index))
     End Function
 
     Private Sub AddCode(ByVal TableName As String, ByVal TaxCode As Integer, ByVal Name As String, ByVal Description As String, ByVal TaxLevel As Integer)

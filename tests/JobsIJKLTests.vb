@@ -1,0 +1,466 @@
+Imports System.Data.SqlClient
+Imports OTIISSystemLib
+
+''' Jobs J093-J122 (extensions, suites, internet, hot desks, bookings, virtual office) through the calls
+''' the client's forms make, against the database the test run starts (admin / admin, site SYD01).
+''' Each test makes its own clients (codes T<job>A, T<job>B), item and suite/extension/VLAN, and removes them.
+Public Class JobsIJKLTests
+    Private Shared ReadOnly Conn As String = Configuration.ConfigurationManager.AppSettings("ConnectionString")
+
+    Private Shared Function Scalar(ByVal Sql As String, ByVal ParamArray Values As Object()) As Object
+        Using cn As New SqlConnection(Conn), cmd As New SqlCommand(Sql, cn)
+            For i As Integer = 0 To Values.Length - 1
+                cmd.Parameters.AddWithValue("@p" & i, Values(i))
+            Next
+            cn.Open()
+            Return cmd.ExecuteScalar()
+        End Using
+    End Function
+
+    Private Shared ReadOnly ClientTables As String() = {"tblLease", "tblActiveSuite", "tblExtensionAllocation", "tblActiveExtension", "tblVLANAllocation", "tblActiveVLAN", "tblRecurringAllocation", "tblRecurringCharge", "tblClientDepartment", "tblNetbillingInfo", "tblPINCode", "tblLoyaltyCreditTransaction", "tblDiskUsageCustomRate", "tblVirtualOfficeAllocation", "tblVirtualSalesActive", "tblVirtualSales", "tblContact", "tblAddress", "tblClient"}
+
+    ''' Two clients, an item of the given type (price 100) on SYD01, extension <job number> and VLAN <last two digits>
+''' of its location, made for the test Job; old ones removed first.
+    Private Shared Function Setup(ByVal Job As String, ByVal ItemType As OTIISItemType) As OTIISSystem
+        Remove(Job)
+        Scalar("INSERT INTO tblInvoiceGroup (InvoiceID, InvoiceGroup, Description) VALUES (@p0, @p0, 'Test')", Job)
+        Scalar("INSERT INTO tblActivityGroup (ActivityID, Code, Description, InvoiceID) VALUES (@p0, @p0, 'Test', @p0)", Job)
+        Scalar("INSERT INTO tblItemMaster (ItemID, ItemCode, ItemName, ActivityID, ChargeType, ItemType, Discount, TaskTimer, LoyaltyCredit) VALUES (@p0, @p0, 'Test item', @p0, 1, @p1, 0, 0, 0)", Job, CInt(ItemType))
+        Scalar("INSERT INTO tblTax (TaxCode, Name, CountryCode, TaxLevel) VALUES (@p0, 'GST', 'AU', 1)", CInt(Job.Substring(1)))
+        Scalar("INSERT INTO tblTaxRate (TaxRate, DateEffective, Mutiphier, CountryCode, TaxLevel, TaxCode) VALUES (10, '2000-01-01', 1, 'AU', 1, @p0)", CInt(Job.Substring(1)))
+        Scalar("INSERT INTO tblItemPrice (ItemID, CountryCode, BasePrice, TaxCode, ChargeUnit, LoyaltyCreditRate) VALUES (@p0, 'AU', 100, @p1, 3, 0)", Job, CInt(Job.Substring(1)))
+        Scalar("INSERT INTO tblAvailableItem (ItemID, CountryCode, SiteID) VALUES (@p0, 'AU', 'SYD01')", Job)
+        Scalar("INSERT INTO tblExtension (ExtensionNo, LocationCode, Active, IsInterceptNo) VALUES (@p0, 'SY1', 1, 0)", Job.Substring(1))
+        Scalar("INSERT INTO tblVLAN (VLAN, LocationCode) VALUES (@p0, 'SY1')", Job.Substring(2))
+        Dim theSystem As New OTIISSystem("admin", "admin", False)
+        For Each code As String In New String() {"T" & Job & "A", "T" & Job & "B"}
+            ' as frmClient's OK button, then File > Save
+            Dim c As Client = theSystem.CurrentSite.GetNewClientObject(code)
+            c.CompanyName = "Test " & code
+            c.DefaultLanguage = theSystem.Languages(0)
+            c.ClientType = theSystem.GetClientType(0)
+            theSystem.CurrentSite.AddClient(c)
+        Next
+        theSystem.SaveChanges()
+        Return theSystem
+    End Function
+
+    Private Shared Sub Remove(ByVal Job As String)
+        For Each code As String In New String() {"T" & Job & "A", "T" & Job & "B"}
+            Dim id As Object = Scalar("SELECT ClientID FROM tblClient WHERE ClientCode=@p0", code)
+            If id Is Nothing Then Continue For
+            For Each t As String In ClientTables
+                Scalar("DELETE FROM " & t & " WHERE ClientID=@p0", id)
+            Next
+        Next
+        Scalar("DELETE FROM tblSuite WHERE SuiteNo=@p0 AND SiteID='SYD01'", CInt(Job.Substring(1)))
+        Scalar("DELETE FROM tblActiveExtension WHERE ExtensionNo=@p0 AND LocationCode='SY1'", Job.Substring(1))
+        Scalar("DELETE FROM tblExtension WHERE ExtensionNo=@p0 AND LocationCode='SY1'", Job.Substring(1))
+        Scalar("DELETE FROM tblActiveVLAN WHERE VLAN=@p0 AND LocationCode='SY1'", Job.Substring(2))
+        Scalar("DELETE FROM tblVLAN WHERE VLAN=@p0 AND LocationCode='SY1'", Job.Substring(2))
+        For Each t As String In New String() {"tblAvailableItem", "tblItemPrice", "tblItemMaster"}
+            Scalar("DELETE FROM " & t & " WHERE ItemID=@p0", Job)
+        Next
+        Scalar("DELETE FROM tblTaxRate WHERE TaxCode=@p0", CInt(Job.Substring(1)))
+        Scalar("DELETE FROM tblTax WHERE TaxCode=@p0", CInt(Job.Substring(1)))
+        Scalar("DELETE FROM tblActivityGroup WHERE ActivityID=@p0", Job)
+        Scalar("DELETE FROM tblInvoiceGroup WHERE InvoiceID=@p0", Job)
+    End Sub
+
+    <Fact>
+    Public Sub J101_J102_SuiteLeaseIsSavedTheSuiteIsRefusedToAnotherClientAndReleased()
+        Dim theSystem As OTIISSystem = Setup("J101", OTIISItemType.Suite)
+        Try
+            Dim site As Site = theSystem.CurrentSite
+            site.AddSuite("101", "Test suite", 800D, 1000D, 0D, True)
+            theSystem.SaveChanges()
+            Dim a As Client = site.GetClientByCode("TJ101A"), b As Client = site.GetClientByCode("TJ101B")
+            Dim s As Suite = site.GetSuite("101")
+            Dim start As Date = site.GetOpenPeriod.StartDate
+            ' as frmAllocateSuite: pro rata first month and continuous charge, then File > Save
+            Assert.Null(s.Client)
+            a.CreateFirstMonthLease(s, start, 900D, s.UnitPrice, start.AddMonths(6))
+            a.CreateNewlease(s, start.AddMonths(1), 900D, s.UnitPrice, start.AddMonths(6), "Rent")
+            theSystem.SaveChanges()
+            Dim again As New OTIISSystem("admin", "admin", False)
+            s = again.CurrentSite.GetSuite("101")
+            Assert.Equal(2, CInt(Scalar("SELECT COUNT(*) FROM tblLease WHERE SuiteNo=101 AND ClientID=@p0", a.ClientID)))
+            Assert.Equal(2, again.CurrentSite.GetAllSuiteAllocations().ToTable().Select("SuiteNo=101").Length)
+            ' frmAllocateSuite refuses the suite to the other client: it is occupied by TJ101A
+            Assert.Equal("TJ101A", s.Client.ClientCode)
+            Assert.False(s.Client.EqualTo(again.CurrentSite.GetClientByCode("TJ101B")))
+            ' J102: frmActiveSuite releases it; the leases end on the release day
+            s.GetActiveSuite().Release(start.AddMonths(2), True, False)
+            again.SaveChanges()
+            Assert.Equal(0, CInt(Scalar("SELECT COUNT(*) FROM tblActiveSuite WHERE SuiteNo=101")))
+            Assert.Null(New OTIISSystem("admin", "admin", False).CurrentSite.GetSuite("101").Client)
+        Finally
+            Remove("J101")
+        End Try
+    End Sub
+
+    <Fact>
+    Public Sub J093_J094_ExtensionAllocationIsSavedRefusedToAnotherClientAndKeptInUse()
+        Dim theSystem As OTIISSystem = Setup("J093", OTIISItemType.Extension)
+        Try
+            Dim site As Site = theSystem.CurrentSite
+            Dim a As Client = site.GetClientByCode("TJ093A")
+            Dim k As Contact = a.GetNewContactObject
+            k.Firstname = "Ann"
+            k.Lastname = "Lee"
+            a.AddContact(k)
+            theSystem.SaveChanges()
+            Dim x As Extension = site.Location.GetExtension("093")
+            Dim item As AvailableItem = site.GetAvailableItemByCode("J093")
+            Dim start As Date = site.GetOpenPeriod.StartDate
+            ' as frmAllocateExtension: first month pro rata and continuous charge, then File > Save
+            Assert.True(x.IsAvailableOnServer)
+            site.AllocateExtensionForFirstMonth(item, k, x, start, 50D, "First month", False, False)
+            site.AllocateExtension(item, k, x, start.AddMonths(1), 50D, "Phone", False, False, False)
+            k.Client.Department = theSystem.GetDepartment(0)
+            theSystem.SaveChanges()
+            Assert.Equal(theSystem.GetDepartment(0).DepartmentCode, CStr(Scalar("SELECT DepartmentCode FROM tblClientDepartment WHERE ClientID=@p0", a.ClientID)))
+            Assert.Equal(2, CInt(Scalar("SELECT COUNT(*) FROM tblExtensionAllocation WHERE Extension='093' AND ClientID=@p0", a.ClientID)))
+            Dim again As New OTIISSystem("admin", "admin", False)
+            x = again.CurrentSite.Location.GetExtension("093")
+            Assert.Equal(2, again.CurrentSite.GetAllExtensionAllocation(False).ToTable().Select("Extension='093'").Length)
+            ' frmAllocateExtension refuses it to the other client: taken by TJ093A, not free on the server
+            Assert.Equal("TJ093A", x.Contact.Client.ClientCode)
+            Assert.NotEqual(again.CurrentSite.GetClientByCode("TJ093B").ClientID, x.Contact.Client.ClientID)
+            Assert.False(x.IsAvailableOnServer)
+            ' J094: frmSelectActiveExtension lists it in use and will not release it while the allocation runs
+            Dim v As ActiveExtensionView = again.CurrentSite.GetAllActiveExtensionsByExtNo("093")
+            Assert.Equal(1, v.Count)
+            Assert.True(v.GetActiveExtension(0).HasOngoingAllocation)
+        Finally
+            Remove("J093")
+        End Try
+    End Sub
+
+    <Fact>
+    Public Sub J104_J105_SmartOfficeAllocationIsSavedTheVLANRefusedToAnotherClientAndReleased()
+        Dim theSystem As OTIISSystem = Setup("J104", OTIISItemType.SmartOffice)
+        Try
+            Dim site As Site = theSystem.CurrentSite
+            Dim a As Client = site.GetClientByCode("TJ104A")
+            Dim v As VLAN = site.GetVLAN("04")
+            Dim item As AvailableItem = site.GetAvailableItemByCode("J104")
+            Dim start As Date = site.GetOpenPeriod.StartDate
+            ' as frmAllocateSmartOffice: first month pro rata and continuous charge, then File > Save
+            Assert.Null(v.GetActiveVLAN)
+            a.AddSmartOfficeForFirstMonth(v, item, start, 80D, 100D, 1, 2, 1, "First Month Charge")
+            a.AddSmartOfficeConnection(v, item, start.AddMonths(1), 80D, 100D, 1, 2, 1, "Internet", False)
+            theSystem.SaveChanges()
+            Assert.Equal(2, CInt(Scalar("SELECT COUNT(*) FROM tblVLANAllocation WHERE VLAN='04' AND ClientID=@p0", a.ClientID)))
+            Dim again As New OTIISSystem("admin", "admin", False)
+            v = again.CurrentSite.GetVLAN("04")
+            ' frmAllocateSmartOffice refuses it to the other client: the VLAN is in use by TJ104A
+            Assert.Equal(a.ClientID, v.GetActiveVLAN.ClientID)
+            Assert.NotEqual(again.CurrentSite.GetClientByCode("TJ104B").ClientID, v.GetActiveVLAN.ClientID)
+            Assert.Equal(2, again.CurrentSite.GetClientByCode("TJ104A").GetNoOfConnectionOnVLAN("04"))
+            ' J105: frmSelectActiveVLAN releases it, then File > Save
+            Dim view As DataView = again.CurrentSite.GetAllActiveVLANs
+            Dim held As ActiveVLAN = Nothing
+            For i As Integer = 0 To view.Count - 1
+                If CStr(view(i)("VLAN")) = "04" Then held = New ActiveVLAN(CType(view(i).Row, OTIISDBLib.OTIISDataSet.tblActiveVLANRow))
+            Next
+            held.Release(again.CurrentSite.GetOpenPeriod.EndDate, False)
+            again.SaveChanges()
+            Assert.Equal(0, CInt(Scalar("SELECT COUNT(*) FROM tblActiveVLAN WHERE VLAN='04' AND LocationCode='SY1'")))
+        Finally
+            Remove("J104")
+        End Try
+    End Sub
+
+    <Fact>
+    Public Sub J112_J113_J118_ResourceIsAddedChargedBookedRefusedTwiceMovedAndCancelled()
+        Scalar("DELETE FROM tblResourceType WHERE ResourceTypeID=118")
+        Scalar("INSERT INTO tblResourceType (ResourceTypeID, Description, SecretaryService) VALUES (118, 'Room', 0)")
+        Dim theSystem As OTIISSystem = Setup("J118", OTIISItemType.OneOff)
+        Try
+            Dim site As Site = theSystem.CurrentSite
+            site.LoadResource()
+            ' J112, as frmResource: a bookable room charged by the unit, then File > Save
+            Dim item As AvailableItem = site.GetAvailableItemByCode("J118")
+            site.AddResource("Room J118", theSystem.GetResourceType(theSystem.ResourceTypeCount - 1), OTIISResourceStatus.Active, item, Nothing, Nothing, Nothing, Nothing, Nothing, True)
+            theSystem.SaveChanges()
+            site.LoadResource()
+            Dim room As Resource = site.Resources.Find(Function(x) x.Description = "Room J118")
+            ' J113, as frmBookingAfterHourCharge: the after-hours charge item set in the resource grid, then File > Save
+            Dim rv As DataView = site.GetAllResource()
+            For i As Integer = 0 To rv.Count - 1
+                If CStr(rv(i)("ResourceName")) = "Room J118" Then rv(i)("ItemIDAfterHour") = "J118"
+            Next
+            theSystem.SaveChanges()
+            Assert.Equal("J118", CStr(Scalar("SELECT ItemIDAfterHour FROM tblResource WHERE ResourceName='Room J118'")))
+            ' J118, as frmBookingView: 10:00-11:00 for a member of staff
+            Dim day As Date = site.GetOpenPeriod.EndDate.Date
+            Dim user As User = theSystem.CurrentUser
+            theSystem.AddBooking(site.AddBookingView(room, user, day.AddHours(10), day.AddHours(11), "Meeting"), user.Username, "admin", False, False)
+            ' the same slot again is refused
+            Assert.Throws(Of ElmeZo.ResourceAlreadyBookedException)(Sub() theSystem.AddBooking(site.AddBookingView(room, user, day.AddHours(10.5), day.AddHours(11.5), "Twice"), user.Username, "admin", False, False))
+            Dim v As BookingView = CType(site.GetAllBookingView(day)(0), BookingView)
+            Assert.Single(site.GetAllBookingView(day))
+            Assert.Equal(day.AddHours(10), v.StartTime)
+            ' moved on the calendar to 11:00-12:00, then cancelled
+            theSystem.UpdateBooking(v.RefNo, day.AddHours(11), day.AddHours(12), "Moved", False, "admin")
+            v = CType(site.GetAllBookingView(day)(0), BookingView)
+            Assert.Equal(day.AddHours(12), v.EndTime)
+            Assert.Equal("Moved", v.Comments)
+            theSystem.DeleteBooking(v.RefNo, v, day, "admin")
+            Assert.Empty(site.GetAllBookingView(day))
+        Finally
+            Scalar("DELETE FROM tblBookingSummary WHERE ResourceID IN (SELECT ResourceID FROM tblResource WHERE ResourceName='Room J118')")
+            Scalar("DELETE FROM tblResource WHERE ResourceName='Room J118'")
+            Scalar("DELETE FROM tblResourceType WHERE ResourceTypeID=118")
+            Remove("J118")
+        End Try
+    End Sub
+
+    <Fact>
+    Public Sub J103_RentReviewEndsTheLeaseAndStartsOneAtTheNewRent()
+        Dim theSystem As OTIISSystem = Setup("J103", OTIISItemType.Suite)
+        Try
+            Dim site As Site = theSystem.CurrentSite
+            site.AddSuite("103", "Test suite", 800D, 1000D, 0D, True)
+            Dim a As Client = site.GetClientByCode("TJ103A")
+            Dim start As Date = site.GetOpenPeriod.StartDate
+            a.CreateNewlease(site.GetSuite("103"), start, 900D, 1000D, start.AddMonths(6), "Rent")
+            theSystem.SaveChanges()
+            ' as frmReviewLease's Apply: the open lease ends the day before the increase
+            Dim again As New OTIISSystem("admin", "admin", False)
+            a = again.CurrentSite.GetClientByCode("TJ103A")
+            Dim l As Lease = a.GetLatestLease(again.CurrentSite.GetSuite("103").GetActiveSuite)
+            Dim increase As Date = l.DateToReview.AddMonths(1)
+            l.EndDate = increase.AddDays(-1)
+            l.Client.CreateNewlease(l.Suite, increase, 990D, l.ListPrice, increase.AddMonths(6), "Review")
+            l.UpdateReviewCount()
+            again.SaveChanges()
+            Assert.Equal(990D, CDec(Scalar("SELECT Price FROM tblLease WHERE SuiteNo=103 AND Enddate IS NULL AND ClientID=@p0", a.ClientID)))
+            Assert.Equal(increase.AddDays(-1), CDate(Scalar("SELECT Enddate FROM tblLease WHERE SuiteNo=103 AND Price=900 AND ClientID=@p0", a.ClientID)))
+            Assert.Equal(1, CInt(Scalar("SELECT ReviewCount FROM tblActiveSuite WHERE SuiteNo=103")))
+        Finally
+            Remove("J103")
+        End Try
+    End Sub
+
+    <Fact>
+    Public Sub J106_J110_J121_BillingRatePINCodeAndLoyaltyPointsAreSaved()
+        Dim theSystem As OTIISSystem = Setup("J106", OTIISItemType.SmartOffice)
+        Try
+            Dim site As Site = theSystem.CurrentSite
+            Dim a As Client = site.GetClientByCode("TJ106A")
+            Dim k As Contact = a.GetNewContactObject
+            k.Firstname = "Ann"
+            k.Lastname = "Lee"
+            a.AddContact(k)
+            ' J106 (frmNetbillingInfo), J110 (frmPINCode), J121 (frmLoyaltyCredit), then File > Save
+            a.AddNetBillingInfo(site.GetVLAN("06"), 0.5D, 0.1D, 100, 2, 1)
+            k.AddPINCode("1234", "55", site.SiteID, False)
+            site.AddLoyaltyCreditPoint(25D, site.GetOpenPeriod.PeriodCode, a, "Welcome")
+            theSystem.SaveChanges()
+            Dim again As New OTIISSystem("admin", "admin", False)
+            a = again.CurrentSite.GetClientByCode("TJ106A")
+            Assert.Equal(1, again.CurrentSite.GetAllNetBillingInfo().ToTable().Select("VLANNo='06'").Length)
+            Assert.Equal(0.5D, a.GetNetBillingInfo("06", "SY1").ChargePerMB)
+            Assert.Equal("1234", CStr(Scalar("SELECT PINCode FROM tblPINCode WHERE ClientID=@p0", a.ClientID)))
+            Assert.Equal(25D, CDec(Scalar("SELECT SUM(Amount) FROM tblLoyaltyCreditTransaction WHERE ClientID=@p0", a.ClientID)))
+            Assert.Equal(25D, a.LoyaltyCredit)
+        Finally
+            Remove("J106")
+        End Try
+    End Sub
+
+    <Fact>
+    Public Sub J114_WeeklyAndHolidayBookingRulesAreSaved()
+        Dim theSystem As New OTIISSystem("admin", "admin", False)
+        Dim day As Date = theSystem.CurrentSite.GetOpenPeriod.EndDate.Date
+        Scalar("DELETE FROM tblBookingHolidayRule WHERE SiteID='SYD01' AND Note='J114'")
+        Try
+            ' as frmSelectBookingRule's OK (Monday opens 07:30) and frmBookingRule (a holiday), then File > Save
+            theSystem.CurrentSite.GetBookingRule(DayOfWeek.Monday).OpenTime = day.AddHours(7.5)
+            theSystem.CurrentSite.AddBookingHolidayRule(day, "J114")
+            theSystem.SaveChanges()
+            Dim again As New OTIISSystem("admin", "admin", False)
+            Assert.Equal(7, again.CurrentSite.GetBookingRule(DayOfWeek.Monday).OpenTime.Hour)
+            Assert.Equal(30, again.CurrentSite.GetBookingRule(DayOfWeek.Monday).OpenTime.Minute)
+            Assert.True(again.CurrentSite.GetBookingRule(DayOfWeek.Sunday).CloseAllDay)
+            Assert.Equal("J114", again.CurrentSite.GetBookingHolidayRule(day).Note)
+        Finally
+            Scalar("DELETE FROM tblBookingHolidayRule WHERE SiteID='SYD01' AND Note='J114'")
+            Scalar("DELETE FROM tblBookingWeeklyRule WHERE SiteID='SYD01'")
+        End Try
+    End Sub
+
+    <Fact>
+    Public Sub J116_CustomDiskUsageRateIsSavedListedAndRemoved()
+        Dim theSystem As OTIISSystem = Setup("J116", OTIISItemType.OneOff)
+        Try
+            ' as frmDiskUsageClient's OK, then File > Save
+            Dim a As Client = theSystem.CurrentSite.GetClientByCode("TJ116A")
+            a.DiskUsageCustomRate = 2.5D
+            a.DiskUsageCompliment = 100
+            theSystem.SaveChanges()
+            Dim again As New OTIISSystem("admin", "admin", False)
+            Dim v As DataView = again.CurrentSite.GetAllClientsWithDiskUsageDeal()
+            Dim found As Client = Nothing
+            For i As Integer = 0 To v.Count - 1
+                Dim c As Client = again.CurrentSite.GetClient(v(i).Row.Item(0))
+                If c IsNot Nothing AndAlso c.ClientCode = "TJ116A" Then found = c
+            Next
+            Assert.Equal(2.5D, found.DiskUsageCustomRate)
+            Assert.Equal(100, found.DiskUsageCompliment)
+            ' frmSelectDiskUsageClient's Delete
+            found.RemoveDiskUsageCustomDeal()
+            again.SaveChanges()
+            Assert.Equal(0, CInt(Scalar("SELECT COUNT(*) FROM tblDiskUsageCustomRate WHERE ClientID=@p0", a.ClientID)))
+        Finally
+            Remove("J116")
+        End Try
+    End Sub
+
+    <Fact>
+    Public Sub J119_J120_VirtualOfficeMembershipAndSalesRecordAreSaved()
+        Dim theSystem As OTIISSystem = Setup("J119", OTIISItemType.VirtualOffice)
+        Try
+            Dim site As Site = theSystem.CurrentSite
+            Dim a As Client = site.GetClientByCode("TJ119A")
+            Dim item As AvailableItem = site.GetAvailableItemByCode("J119")
+            Dim start As Date = site.GetOpenPeriod.StartDate
+            ' as frmVirtualSetUpWizard (first month free), with a new sales record, then File > Save
+            a.CreateFirstMonthVirtualMemberShip(item, start, 0D, 100D, "First Month Charge")
+            a.CreateVirtualMemberShip(item, start.AddMonths(1), 90D, 100D, "", False)
+            Assert.Null(a.GetActiveVirtualSales(item.ItemID))
+            a.AddNewVirtualSales(item, 1, start)
+            theSystem.SaveChanges()
+            Dim again As New OTIISSystem("admin", "admin", False)
+            a = again.CurrentSite.GetClientByCode("TJ119A")
+            Assert.Equal(2, a.GetAllVirtualOfficeAllocation(False).Count)
+            Assert.Equal(2, again.CurrentSite.GetAllVirtualOfficeAllocation(False).ToTable().Select("ClientID='" & a.ClientID & "'").Length)
+            Assert.NotNull(a.GetActiveVirtualSales("J119"))
+            ' J120: listed by frmSelectVirtualSales, ended by frmTerminateVirtualSales, then File > Save
+            Assert.Equal(1, again.CurrentSite.GetAllVirtualSales("J119").Count)
+            a.GetActiveVirtualSales("J119").Terminate(start.AddDays(1))
+            again.SaveChanges()
+            Assert.Null(New OTIISSystem("admin", "admin", False).CurrentSite.GetClientByCode("TJ119A").GetActiveVirtualSales("J119"))
+        Finally
+            Remove("J119")
+        End Try
+    End Sub
+
+    <Fact>
+    Public Sub J095_TeamExtensionIsAllocatedAndHeld()
+        Scalar("DELETE FROM tblCBSClient WHERE SiteID='SYD01' AND CBSCode='T095'")
+        Scalar("INSERT INTO tblCBSClient (DepartmentCode, StartDate, SiteID, CBSCode, OrgName) VALUES ('GENERAL', '2000-01-01', 'SYD01', 'T095', 'Team')")
+        Dim theSystem As OTIISSystem = Setup("J095", OTIISItemType.Extension)
+        Try
+            Dim site As Site = theSystem.CurrentSite
+            Dim team As CBSClient = Nothing
+            For i As Integer = 0 To site.CBSTeamCount - 1
+                If site.GetCBSClient(i).CBSCode = "T095" Then team = site.GetCBSClient(i)
+            Next
+            ' as frmCBSTeamAllocation's OK, then File > Save
+            site.AddCBSTeamAllocation(site.Location.GetExtension("095"), team, "Reception", site.GetOpenPeriod.StartDate)
+            theSystem.SaveChanges()
+            Dim again As New OTIISSystem("admin", "admin", False)
+            Assert.True(again.CurrentSite.Location.GetExtension("095").IsUsedForCBS)
+            Assert.Equal(1, again.CurrentSite.GetAllCBSTeamAllocations().ToTable().Select("ExtensionNo='095'").Length)
+            Assert.Equal(1, CInt(Scalar("SELECT COUNT(*) FROM tblActiveExtension WHERE ExtensionNo='095' AND ClientID IS NULL")))
+        Finally
+            Scalar("DELETE FROM tblCBSTeamAllocation WHERE ExtensionNo='095'")
+            Scalar("DELETE FROM tblCBSClient WHERE SiteID='SYD01' AND CBSCode='T095'")
+            Remove("J095")
+        End Try
+    End Sub
+
+    <Fact>
+    Public Sub J111_TeamMemberIsAddedAndRemoved()
+        Scalar("DELETE FROM tblObretroTeam WHERE SiteID='SYD01' AND Username='admin'")
+        Scalar("INSERT INTO tblTaskTimerGroup (GroupID, Title, Description) VALUES (111, 'J111', 'Reception')")
+        Scalar("UPDATE tblUser SET GroupID=111 WHERE Username='admin'")
+        Try
+            ' frmObretroTeam offers users of a task timer group; as its OK and frmSelectObretroTeam's Remove, each followed by File > Save
+            Dim theSystem As New OTIISSystem("admin", "admin", False)
+            Assert.True(theSystem.CurrentUser.CanUseTaskTimer)
+            theSystem.CurrentSite.AddObretroTeam(theSystem.CurrentUser, "admin@localhost", "201")
+            theSystem.SaveChanges()
+            Dim again As New OTIISSystem("admin", "admin", False)
+            Assert.Equal("admin@localhost", CStr(Scalar("SELECT Email FROM tblObretroTeam WHERE SiteID='SYD01' AND Username='admin'")))
+            Dim team As ObretroTeam = again.CurrentSite.GetObretroTeam("admin")
+            Assert.Equal(1, again.CurrentSite.GetAllObretroTeam().Count)
+            again.CurrentSite.RemoveObretroTeam(team)
+            again.SaveChanges()
+            Assert.Equal(0, CInt(Scalar("SELECT COUNT(*) FROM tblObretroTeam WHERE SiteID='SYD01'")))
+        Finally
+            Scalar("DELETE FROM tblObretroTeam WHERE SiteID='SYD01' AND Username='admin'")
+            Scalar("UPDATE tblUser SET GroupID=NULL WHERE Username='admin'")
+            Scalar("DELETE FROM tblTaskTimerGroup WHERE GroupID=111")
+        End Try
+    End Sub
+    ' Needs the phone-system stand-in (stubs/PhoneSystem) at the AppSettings CallManagerService and SmsGatewayService.
+    <Fact>
+    Public Sub J096_J100_VirtualPhoneIsRegisteredSetAndCleared_J117_SMSIsSent()
+        Dim theSystem As OTIISSystem = Setup("J096", OTIISItemType.Extension)
+        Dim site As Site = theSystem.CurrentSite
+        Try
+            ' J096 frmRegisterPhone, J099 frmDial1, J100 frmCallForward, then J097 frmSelectPhone's Clear
+            site.RegisterVirtualPhone("096")
+            Assert.True(site.IsVirtualPhoneRegistered("096"))
+            site.UpdateDial1("096", "0291234567")
+            site.SetCallForwardAll("096", "0400000000")
+            Assert.Equal("0291234567", site.GetDial1("096"))
+            Assert.Equal("0400000000", site.GetCallForward("096"))
+            ' J117 frmSMS
+            Dim text As String = "J117 " & Guid.NewGuid().ToString("N")
+            site.SendSMS("0400000117", text)
+            Assert.Equal(1, site.GetAllSMS().ToTable().Select("Message='" & text & "'").Length)
+        Finally
+            If site.IsVirtualPhoneRegistered("096") Then site.RemovePhone(site.Location.GetExtension("096"))
+            Assert.False(site.IsVirtualPhoneRegistered("096"))
+            Remove("J096")
+        End Try
+    End Sub
+
+    <Fact>
+    Public Sub J108_J109_J115_CredentialIsCreatedFoundAndAHotDeskPackageAddedAndTerminated()
+        Scalar("INSERT INTO tblHottdeskPackage (Description, ItemID, DefaultPackage, DefaultCompUnit, Status, CountryCode) VALUES ('J108 package', 'J108', 0, 0, 1, 'AU')")
+        Dim theSystem As OTIISSystem = Setup("J108", OTIISItemType.OneOff)
+        Try
+            Dim site As Site = theSystem.CurrentSite
+            Dim a As Client = site.GetClientByCode("TJ108A")
+            Dim k As Contact = a.GetNewContactObject
+            k.Firstname = "Ann"
+            k.Lastname = "Lee"
+            a.AddContact(k)
+            theSystem.SaveChanges()
+            ' J109, as frmContact: the contact's personal credential, then File > Save
+            k.CreatePersonalCredential("tj108a.ann", True)
+            theSystem.SaveChanges()
+            Assert.Equal("tj108a.ann", CStr(Scalar("SELECT Username FROM tblClientCredential WHERE ClientID=@p0", a.ClientID)))
+            ' J115: frmSearchClientCredential finds it
+            Assert.True(theSystem.SearchClientCredential("tj108a").Count >= 1)
+            ' J108, as frmAddHottdeskClientPackage, then File > Save
+            Dim p As HottdeskPackage = Nothing
+            For i As Integer = 0 To site.HottdeskPackageCount - 1
+                If site.GetHottdeskPackage(i).ItemID = "J108" Then p = site.GetHottdeskPackage(i)
+            Next
+            k.AddHottdeskClientPackageActive(p, site.GetOpenPeriod.StartDate, 50D)
+            theSystem.SaveChanges()
+            Assert.Equal(1, CInt(Scalar("SELECT COUNT(*) FROM tblHottdeskClientPackageActive WHERE HottdeskUsername='tj108a.ann'")))
+            ' frmSelectHottdeskPackageActive's Terminate
+            Dim again As New OTIISSystem("admin", "admin", False)
+            Dim v As DataView = again.CurrentSite.GetAllHottdeskClientPacakgeActive("HottdeskUsername='tj108a.ann'")
+            Call New HottdeskClientPackageActive(CType(v(0).Row, OTIISDBLib.OTIISDataSet.tblHottdeskClientPackageActiveRow)).TerminatePackage(again.CurrentSite.GetOpenPeriod.EndDate)
+            again.SaveChanges()
+            Assert.Equal(0, CInt(Scalar("SELECT COUNT(*) FROM tblHottdeskClientPackageActive WHERE HottdeskUsername='tj108a.ann'")))
+            Assert.Equal(1, CInt(Scalar("SELECT COUNT(*) FROM tblHottdeskClientPackage WHERE HottdeskUsername='tj108a.ann' AND `Terminated`=1")))
+        Finally
+            Scalar("DELETE FROM tblHottdeskClientPackage WHERE HottdeskUsername='tj108a.ann'")
+            Scalar("DELETE FROM tblHottdeskClientPackageActive WHERE HottdeskUsername='tj108a.ann'")
+            Scalar("DELETE FROM tblClientCredential WHERE Username='tj108a.ann'")
+            Scalar("DELETE FROM tblPersonalCredential WHERE Username='tj108a.ann'")
+            Scalar("DELETE FROM tblHottdeskPackage WHERE ItemID='J108'")
+            Remove("J108")
+        End Try
+    End Sub
+End Class

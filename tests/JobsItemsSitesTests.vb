@@ -1,0 +1,396 @@
+Imports System.Data.SqlClient
+Imports OTIISSystemLib
+
+''' Jobs J016-J046 (items, prices, organisation, sites, products) through the calls the client's
+''' forms make, against the database the test run starts (setup user admin / admin, site SYD01).
+Public Class JobsItemsSitesTests
+    Private Shared ReadOnly Conn As String = Configuration.ConfigurationManager.AppSettings("ConnectionString")
+
+    Private Shared Function Scalar(ByVal Sql As String, ByVal ParamArray Values As Object()) As Object
+        Using cn As New SqlConnection(Conn), cmd As New SqlCommand(Sql, cn)
+            For i As Integer = 0 To Values.Length - 1
+                cmd.Parameters.AddWithValue("@p" & i, Values(i))
+            Next
+            cn.Open()
+            Return cmd.ExecuteScalar()
+        End Using
+    End Function
+
+    ''' As frmInvoiceGroup, frmActivityGroup and frmItemMaster's OK buttons, then File > Save.
+    Private Shared Function AddItem(ByVal theSystem As OTIISSystem, ByVal Code As String) As ItemMaster
+        theSystem.AddInvoiceGroup(Code, "Invoice group " & Code)
+        theSystem.AddActivityGroup(Code, "Activity " & Code, theSystem.GetInvoiceGroup(theSystem.InvoiceGroupCount - 1))
+        Dim Item As ItemMaster = theSystem.GetNewItemMasterObject()
+        Item.ItemCode = Code
+        Item.ItemName = "Item " & Code
+        Item.ActivityGroup = theSystem.GetActivityGroupByCode(Code)
+        Item.ChargeType = theSystem.GetChargeType(0)
+        theSystem.AddItemMaster(Item)
+        theSystem.SaveChanges()
+        Return Item
+    End Function
+
+    Private Shared Sub RemoveItem(ByVal Code As String)
+        Dim id As Object = Scalar("SELECT ItemID FROM tblItemMaster WHERE ItemCode=@p0", Code)
+        If id IsNot Nothing Then
+            For Each t As String In New String() {"tblAvailableItem", "tblItemPrice", "tblItemMaster"}
+                Scalar("DELETE FROM " & t & " WHERE ItemID=@p0", id)
+            Next
+        End If
+        Scalar("DELETE FROM tblActivityGroup WHERE Code=@p0", Code)
+        Scalar("DELETE FROM tblInvoiceGroup WHERE InvoiceGroup=@p0", Code)
+    End Sub
+
+    <Fact>
+    Public Sub J016_J018_GroupsAndItemSavedAreReadBack()
+        Dim theSystem As New OTIISSystem("admin", "admin", False)
+        RemoveItem("TJ018")
+        Try
+            AddItem(theSystem, "TJ018")
+            theSystem.Refresh("SYD01", False)
+            Dim Item As ItemMaster = theSystem.GetItemMasterByCode("TJ018")
+            Assert.Equal("Item TJ018", Item.ItemName)
+            Assert.Equal("TJ018", Item.ActivityGroup.ActivityCode)
+            Assert.Equal("Activity TJ018", theSystem.GetActivityGroupByCode("TJ018").Description)
+            Assert.Equal(1, theSystem.GetActivityGroupByCode("TJ018").GetAllItemMaster("").Count)
+        Finally
+            RemoveItem("TJ018")
+        End Try
+    End Sub
+
+    ''' As frmAddItemPrice (tax exempt, monthly) and frmAllocateItemOnSite's Apply, each followed by File > Save.
+    <Fact>
+    Public Sub J019_J020_PriceAndSiteAllocationAreSaved()
+        Dim theSystem As New OTIISSystem("admin", "admin", False)
+        RemoveItem("TJ019")
+        Try
+            Dim ID As String = AddItem(theSystem, "TJ019").ItemID
+            theSystem.GetCountry("AU").AddItemPrice(ID, 12.5D, OTIISChargeUnit.Monthly)
+            theSystem.SaveChanges()
+            theSystem.CurrentSite.SetUpAvailableItem(theSystem.GetItemMasterByCode("TJ019"), 1.2D)
+            theSystem.SaveChanges()
+            theSystem.Refresh("SYD01", False)
+            Assert.Equal(12.5D, theSystem.GetItemMasterByCode("TJ019").GetItemPrice("AU").BasePrice)
+            Assert.Equal(3, CInt(Scalar("SELECT ChargeUnit FROM tblItemPrice WHERE ItemID=@p0", ID)))
+            Dim a As AvailableItem = theSystem.CurrentSite.GetAvailableItem(ID)
+            Assert.Equal(1.2D, a.OffSet)
+            Assert.Equal(15D, a.CurrentPrice())
+            theSystem.CurrentSite.RemoveAvailableItem(ID)
+            theSystem.SaveChanges()
+            Assert.Equal(0, CInt(Scalar("SELECT COUNT(*) FROM tblAvailableItem WHERE ItemID=@p0", ID)))
+        Finally
+            RemoveItem("TJ019")
+        End Try
+    End Sub
+
+    Private Shared Sub RemoveSite(ByVal LocationCode As String, ByVal CompanyName As String)
+        Scalar("DELETE FROM tblAvailableItem WHERE SiteID IN (SELECT SiteID FROM tblSite WHERE LocationCode=@p0)", LocationCode)
+        Scalar("DELETE FROM tblSite WHERE LocationCode=@p0", LocationCode)
+        For Each t As String In New String() {"tblLocationPhoneInfo", "tblLocationIBSSetting", "tblLocation"}
+            Scalar("DELETE FROM " & t & " WHERE LocationCode=@p0", LocationCode)
+        Next
+        Scalar("DELETE FROM tblCompany WHERE Name=@p0", CompanyName)
+    End Sub
+
+    ''' As frmTeltelinCompany, frmLocation and frmSite in Add mode, then File > Save; then Copy Item to Site.
+    <Fact>
+    Public Sub J025_J026_J030_J023_NewCompanyLocationAndSiteTakeCopiedItems()
+        Dim theSystem As New OTIISSystem("admin", "admin", False)
+        RemoveSite("TJ3", "Company TJ025")
+        RemoveItem("TJ023")
+        Try
+            Dim Company As Company = theSystem.GetNewCompanyObject()
+            With Company ' the form sets each of its fields, empty or not
+                .CompanyName = "Company TJ025" : .RegisteredName = "TJ025 Pty Ltd" : .RegisteredNumber = "" : .WebPage = "" : .Email = ""
+                .Phone = "" : .Fax = "" : .BankAccountNo = "" : .BankAccoutName = "" : .AddressLine1 = "" : .AddressLine2 = "" : .AddressLine3 = ""
+                .PostCode = "" : .AltName = "" : .AltAddressLine1 = "" : .AltAddressLine2 = "" : .AltAddressLine3 = "" : .AltRegisteredName = ""
+            End With
+            Company.DefaultLanguage = CType(theSystem.Languages.Item(0), Language)
+            Company.Currency = theSystem.GetCurrency(0)
+            theSystem.AddCompany(Company)
+            Dim City As City = theSystem.GetCountry("AU").GetCity(0)
+            City.AddLocation("TJ3", "Location TJ026")
+            With City.GetLocation("TJ3") ' as frmLocation's OK
+                .ContactPhone = "02 9999 0000" : .CountryPrefix = "61" : .MinimumMBPerDay = 5D : .ProxyURL = "http://127.0.0.1:3128/"
+            End With
+            Dim Site As Site = City.GetLocation("TJ3").GetNewSiteObject(Company)
+            With Site ' the form sets each of its fields, empty or not
+                .SiteName = "Site TJ030" : .Description = "" : .WebPage = "" : .Email = "" : .Phone = "" : .Fax = "" : .PostCode = "2000"
+                .AddressLine1 = "2 George St" : .AddressLine2 = "" : .AddressLine3 = "" : .AltSiteName = "" : .AltAddressLine1 = "" : .AltAddressLine2 = ""
+                .AltAddressLine3 = "" : .AltDescription = "" : .BankName = "" : .AltBankName = "" : .AccountName = "" : .AltAccountName = "" : .BranchName = ""
+                .AltBranchName = "" : .BranchNumber = "" : .AccountType = "" : .AltAccountType = "" : .BSBNumber = "" : .AccountNo = "" : .SwiftCode = ""
+                .MerchantID = "" : .InvoiceNote = "" : .AltInvoiceNote = "" : .TerminalID = "" : .ReportType = OTIISSiteReportType.Company : .WorkstationPackagesEnabled = False
+                .ActiveSite = True : .ChargeCallBilling = False : .ChargeInternetBilling = False : .CallTransactionLimit = 0 : .InternetUsageTransactionLimit = 0 : .HottdeskVersion = 2
+            End With
+            Site.SiteType = theSystem.GetSiteType(0)
+            City.GetLocation("TJ3").AddSite(Site)
+            Dim ID As String = AddItem(theSystem, "TJ023").ItemID
+            theSystem.CurrentSite.SetUpAvailableItem(theSystem.GetItemMasterByCode("TJ023"), 1D)
+            theSystem.SaveChanges()
+            Dim NewSiteID As String = Site.SiteID
+            Assert.StartsWith("SYD", NewSiteID)
+            theSystem.CurrentSite.CopyAvailableItem(NewSiteID)
+            theSystem.SaveChanges()
+            theSystem.Refresh("SYD01", False)
+            Assert.Equal("Site TJ030", theSystem.GetSite(NewSiteID).SiteName)
+            Assert.Equal("Company TJ025", theSystem.GetSite(NewSiteID).Company.CompanyName)
+            Assert.Equal("http://127.0.0.1:3128/", Scalar("SELECT ProxyURL FROM tblLocation WHERE LocationCode='TJ3'"))
+            Assert.Equal("61", Scalar("SELECT CountryPrefix FROM tblLocationPhoneInfo WHERE LocationCode='TJ3'"))
+            Assert.Equal(5D, CDec(Scalar("SELECT MinMBPerDay FROM tblLocationIBSSetting WHERE LocationCode='TJ3'")))
+            Assert.Equal(1, CInt(Scalar("SELECT COUNT(*) FROM tblAvailableItem WHERE SiteID=@p0 AND ItemID=@p1", NewSiteID, ID)))
+        Finally
+            RemoveSite("TJ3", "Company TJ025")
+            RemoveItem("TJ023")
+        End Try
+    End Sub
+
+    ''' As frmSuite (Add) and frmSuiteMarkUp on site SYD01, each followed by File > Save.
+    <Fact>
+    Public Sub J034_SuiteAddedAndMarkedUpIsSaved()
+        Dim theSystem As New OTIISSystem("admin", "admin", False)
+        Scalar("DELETE FROM tblSuite WHERE SiteID='SYD01' AND SuiteNo=934")
+        Try
+            theSystem.CurrentSite.AddSuite("934", "Suite J034", 1000D, 1100D, 50D, True)
+            theSystem.SaveChanges()
+            theSystem.CurrentSite.ApplyGlobalMarkUp(20D, True)
+            theSystem.SaveChanges()
+            theSystem.Refresh("SYD01", False)
+            Dim s As Suite = theSystem.CurrentSite.GetSuite("934")
+            Assert.Equal("Suite J034", s.Description)
+            Assert.Equal(1200D, s.UnitPrice)
+            Assert.Equal(1200D, CDec(Scalar("SELECT RentPrice FROM tblSuite WHERE SiteID='SYD01' AND SuiteNo=934")))
+        Finally
+            Scalar("DELETE FROM tblSuite WHERE SiteID='SYD01' AND SuiteNo=934")
+        End Try
+    End Sub
+
+    ''' As frmAddExtension (Add Range) and frmExtension on location SY1, then File > Save; and frmVLANList's Import.
+    <Fact>
+    Public Sub J041_J043_ExtensionRangeIsSavedAndVLANListIsImported()
+        Dim theSystem As New OTIISSystem("admin", "admin", False)
+        Scalar("DELETE FROM tblExtension WHERE LocationCode='SY1' AND ExtensionNo LIKE '941_'")
+        Scalar("DELETE FROM tblVLAN WHERE LocationCode='SY1' AND VLAN='943'")
+        Try
+            Dim Location As Location = theSystem.CurrentSite.Location
+            Location.AddExtensionRange("9410", "9412")
+            Location.GetExtension("9411").Active = False
+            theSystem.SaveChanges()
+            Assert.Equal(3, CInt(Scalar("SELECT COUNT(*) FROM tblExtension WHERE LocationCode='SY1' AND ExtensionNo LIKE '941_'")))
+            Assert.Equal(0, CInt(Scalar("SELECT Active FROM tblExtension WHERE LocationCode='SY1' AND ExtensionNo='9411'")))
+            Scalar("INSERT INTO tblVLAN (LocationCode, VLAN, AllocatedTo) VALUES ('SY1', '943', 'TST01')")
+            Location.LoadVLANList()
+            Dim VLANs As DataView = Location.GetAllVLANs()
+            VLANs.RowFilter = "VLAN='943'"
+            Assert.Equal(1, VLANs.Count)
+            Dim theVLAN As New VLAN(VLANs(0).Row)
+            Assert.False(theVLAN.IsVLANActiveOnOtherSite())
+            theVLAN.RemoveActiveVLAN()
+            theSystem.SaveChanges()
+            Assert.Equal(DBNull.Value, Scalar("SELECT AllocatedTo FROM tblVLAN WHERE LocationCode='SY1' AND VLAN='943'"))
+        Finally
+            Scalar("DELETE FROM tblExtension WHERE LocationCode='SY1' AND ExtensionNo LIKE '941_'")
+            Scalar("DELETE FROM tblVLAN WHERE LocationCode='SY1' AND VLAN='943'")
+        End Try
+    End Sub
+
+    ''' As frmCountry (Add), frmCity (Add), frmTaskTimerGroup, frmStandardCode / frmStandardDescription and frmSiteEmail, then File > Save.
+    <Fact>
+    Public Sub J028_J029_J032_J044_J046_CodeTablesAreSaved()
+        Dim theSystem As New OTIISSystem("admin", "admin", False)
+        Dim Clean As Action = Sub()
+                                  For Each Sql As String In New String() {"DELETE FROM tblCity WHERE Description='City J029'", "DELETE FROM tblCountry WHERE CountryCode='ZJ'",
+                                      "DELETE FROM tblTaskTimerGroup WHERE Title='Group J044'", "DELETE FROM tblStandardDescription WHERE StandardCode='CODEJ046'",
+                                      "DELETE FROM tblStandardCode WHERE StandardCode='CODEJ046'", "DELETE FROM tblSiteEmail WHERE Email='j032@localhost'"}
+                                      Scalar(Sql)
+                                  Next
+                              End Sub
+        Clean()
+        Try
+            theSystem.AddCountry("ZJ", "Country J028", True, "AUD", theSystem.Languages(0).LanguageID, "en-AU")
+            theSystem.GetCountry("AU").AddCity("City J029")
+            theSystem.AddTaskTimerGroup("Group J044", "Typing team")
+            theSystem.AddStandardCode("CODEJ046")
+            theSystem.GetStandardCode("CODEJ046").AddStandardDescription(theSystem.Languages(0), theSystem.GetCountry("AU"), "Typing per page", 2)
+            theSystem.CurrentSite.AddEmail(1, "j032@localhost")
+            theSystem.SaveChanges()
+            theSystem.Refresh("SYD01", False)
+            Assert.Equal("Country J028", theSystem.GetCountry("ZJ").Description)
+            Assert.True(theSystem.GetCountry("AU").GetAllCties("City J029").Count = 1, "city")
+            Assert.True(theSystem.GetAllTaskTimerGroups().ToTable().Select("Title='Group J044'").Length = 1, "group")
+            Assert.Equal(1, theSystem.GetAllStandardDescription("CODEJ046", 1, "AU").Count)
+            Assert.Equal(1, theSystem.CurrentSite.GetAllEmailList(1).Count)
+        Finally
+            Clean()
+        End Try
+    End Sub
+
+    ''' As frmDefaultInvoiceItem (Add, twice) for Australia, then File > Save.
+    <Fact>
+    Public Sub J024_DefaultInvoiceItemsAreSavedInOrder()
+        Dim theSystem As New OTIISSystem("admin", "admin", False)
+        RemoveItem("TJ024")
+        Try
+            Dim ID As String = AddItem(theSystem, "TJ024").ItemID
+            Dim View As ProposedTenancyDefaultItemView = theSystem.GetAllDefaultProposedTenancyDefaultItems("AU")
+            View.AddDefaultItem(ID, 2, True)
+            theSystem.SaveChanges()
+            Assert.Equal(2, CInt(Scalar("SELECT DefaultQty FROM tblProposedTenancyDefaultItem WHERE CountryCode='AU' AND ItemID=@p0", ID)))
+            Assert.Equal(1, theSystem.GetAllDefaultProposedTenancyDefaultItems("AU").Count)
+        Finally
+            Scalar("DELETE FROM tblProposedTenancyDefaultItem WHERE ItemID=(SELECT ItemID FROM tblItemMaster WHERE ItemCode='TJ024')")
+            RemoveItem("TJ024")
+        End Try
+    End Sub
+
+    ''' As frmItemOnSite (offset), frmItemPriceList (load, Generate CSV) and frmTaskTimerOffset (Add).
+    <Fact>
+    Public Sub J021_J022_J045_OffsetPriceListAndTaskTimerOffset()
+        Dim theSystem As New OTIISSystem("admin", "admin", False)
+        RemoveItem("TJ022")
+        Scalar("DELETE FROM tblTaskTimerGroup WHERE Title='Group J045'")
+        Dim FileName As String = IO.Path.Combine(IO.Path.GetTempPath(), "J022_" & Guid.NewGuid().ToString("N") & ".csv")
+        Try
+            Dim ID As String = AddItem(theSystem, "TJ022").ItemID
+            theSystem.GetCountry("AU").AddItemPrice(ID, 10D, OTIISChargeUnit.Monthly)
+            theSystem.CurrentSite.SetUpAvailableItem(theSystem.GetItemMasterByCode("TJ022"), 1D)
+            theSystem.AddTaskTimerGroup("Group J045", "")
+            theSystem.SaveChanges()
+            Dim Avail As AvailableItemView = theSystem.GetAllAvailableItems()
+            Avail.SetRowItemFilter(theSystem.GetItemMasterByCode("TJ022"), Nothing)
+            Assert.Equal(1, Avail.Count)
+            Avail.SetRowItemFilter(Nothing, theSystem.GetCountry("AU"))
+            Avail.SetRowItemFilter(theSystem.GetItemMasterByCode("TJ022"), theSystem.GetCountry("AU"))
+            Avail.GetAvailableItem(0).OffSet = 1.5D
+            Avail.Update(Avail.GetAvailableItem(0))
+            theSystem.SaveChanges()
+            Assert.Equal(1.5D, CDec(Scalar("SELECT OffSet FROM tblAvailableItem WHERE SiteID='SYD01' AND ItemID=@p0", ID)))
+            Dim View As DataView = theSystem.GetItemPriceListView(theSystem.CurrentSite)
+            Assert.Equal(15D, CDec(View.ToTable().Select("ItemCode='TJ022'")(0)("CurrentPrice")))
+            theSystem.CurrentSite.GenerateItemPriceListFile(FileName, True, vbTab)
+            Assert.Contains("TJ022", IO.File.ReadAllText(FileName))
+            theSystem.Refresh("SYD01", False)
+            Dim g As Integer = theSystem.TaskTimerGroups.FindIndex(Function(x) x.Title = "Group J045")
+            theSystem.GetCountry("AU").AddTaskTimerOffSet(theSystem.GetItemMasterByCode("TJ022"), theSystem.GetTaskTimerGroup(g), 0.8D)
+            theSystem.SaveChanges()
+            Assert.Equal(0.8D, CDec(Scalar("SELECT OffSet FROM tblTaskTimerOffset WHERE ItemID=@p0", ID)))
+        Finally
+            Scalar("DELETE FROM tblTaskTimerOffset WHERE ItemID=(SELECT ItemID FROM tblItemMaster WHERE ItemCode='TJ022')")
+            Scalar("DELETE FROM tblTaskTimerGroup WHERE Title='Group J045'")
+            RemoveItem("TJ022")
+            IO.File.Delete(FileName)
+        End Try
+    End Sub
+
+    ''' As frmVirtualOffice (Add) and frmSelectExtensionPool's Reserve and Remove, each followed by File > Save.
+    <Fact>
+    Public Sub J035_J042_VirtualOfficeItemAndExtensionPool()
+        Dim theSystem As New OTIISSystem("admin", "admin", False)
+        RemoveItem("TJ035")
+        Scalar("DELETE FROM tblExtensionPool WHERE LocationCode='SY1' AND ExtensionNo='9420'")
+        Scalar("DELETE FROM tblExtension WHERE LocationCode='SY1' AND ExtensionNo='9420'")
+        Try
+            AddItem(theSystem, "TJ035").ItemType = OTIISItemType.VirtualOffice
+            theSystem.CurrentSite.Location.AddExtensionRange("9420", "9420")
+            theSystem.SaveChanges()
+            Assert.Equal(1, theSystem.GetAllVirtualOfficeItemView("TJ035").Count)
+            theSystem.CurrentSite.Location.GetExtension("9420").ExtensionPool = True
+            theSystem.SaveChanges()
+            Assert.Equal(1, CInt(Scalar("SELECT COUNT(*) FROM tblExtensionPool WHERE LocationCode='SY1' AND ExtensionNo='9420'")))
+            Assert.True(theSystem.CurrentSite.Location.GetExtension("9420").IsInPool)
+            theSystem.CurrentSite.Location.GetExtension("9420").ExtensionPool = False
+            theSystem.SaveChanges()
+            Assert.Equal(0, CInt(Scalar("SELECT COUNT(*) FROM tblExtensionPool WHERE LocationCode='SY1' AND ExtensionNo='9420'")))
+        Finally
+            RemoveItem("TJ035")
+            Scalar("DELETE FROM tblExtensionPool WHERE LocationCode='SY1' AND ExtensionNo='9420'")
+            Scalar("DELETE FROM tblExtension WHERE LocationCode='SY1' AND ExtensionNo='9420'")
+        End Try
+    End Sub
+
+    ''' As frmVirtualOfficePromotion (New, site SYD01) and frmSiteContent (site name in a language), then File > Save.
+    <Fact>
+    Public Sub J033_J039_PromotionAndSiteContentAreSaved()
+        Dim theSystem As New OTIISSystem("admin", "admin", False)
+        RemoveItem("TJ039")
+        Scalar("DELETE FROM tblSiteContent WHERE SiteID='SYD01' AND LanguageCode=1")
+        Try
+            Dim ID As String = AddItem(theSystem, "TJ039").ItemID
+            theSystem.GetCountry("AU").AddVirtualOfficePromotion(theSystem.CurrentSite, theSystem.GetItemMasterByCode("TJ039"), 3, 25D, True, "Three months")
+            theSystem.UpdateSiteName("SYD01", 1, "Sydney CBD")
+            theSystem.SaveChanges()
+            Assert.Equal(3, CInt(Scalar("SELECT DiscountPeriod FROM tblVirtualOfficePromotion WHERE SiteID='SYD01' AND ItemID=@p0", ID)))
+            Assert.Equal("Sydney CBD", Scalar("SELECT SiteName FROM tblSiteContent WHERE SiteID='SYD01' AND LanguageCode=1"))
+        Finally
+            Scalar("DELETE FROM tblVirtualOfficePromotion WHERE ItemID=(SELECT ItemID FROM tblItemMaster WHERE ItemCode='TJ039')")
+            Scalar("DELETE FROM tblSiteContent WHERE SiteID='SYD01' AND LanguageCode=1")
+            RemoveItem("TJ039")
+        End Try
+    End Sub
+
+    ''' As frmAllocateAvailableItem: tick every site of Australia for the item, Apply Changes, File > Save.
+    <Fact>
+    Public Sub J020_AllocationViewTicksAreApplied()
+        Dim theSystem As New OTIISSystem("admin", "admin", False)
+        RemoveItem("TJ020")
+        Try
+            Dim ID As String = AddItem(theSystem, "TJ020").ItemID
+            theSystem.LoadAvailableItems()
+            Dim View As AvailableItemAllocationView = theSystem.GetAllItemAllocations(theSystem.GetItemMasterByCode("TJ020"))
+            View.Country = theSystem.GetCountry("AU")
+            Assert.Equal(1, View.Count)
+            View.SelectAll()
+            View.ApplyChanges()
+            theSystem.SaveChanges()
+            Assert.Equal(1, CInt(Scalar("SELECT COUNT(*) FROM tblAvailableItem WHERE SiteID='SYD01' AND ItemID=@p0", ID)))
+        Finally
+            RemoveItem("TJ020")
+        End Try
+    End Sub
+
+    ''' As frmLocalMarket's OK on location SY1 then File > Save; and frmAccoutPeriodStatus for the open period.
+    <Fact>
+    Public Sub J027_J031_LocalMarketIsSavedAndPeriodStatusCounts()
+        Dim theSystem As New OTIISSystem("admin", "admin", False)
+        Dim Period As String = theSystem.CurrentSite.GetOpenPeriod.PeriodCode
+        Assert.Equal(1, theSystem.GetNoOfOpenPeriod(Period, "AU"))
+        Assert.Equal(0, theSystem.GetNoOfClosedPeriod(Period))
+        Assert.Equal(1, theSystem.GetAccountPeriodStatus(Period).Count)
+        Scalar("DELETE FROM tblOfficeMarket WHERE LocationCode='SY1'")
+        Try
+            With theSystem.CurrentSite.Location
+                .SecurityDeposit = .FormatDecimalValue("2000") : .InternetPrice = 60 : .LeaseRisk = "Low" : .MinOfficeSize = 10
+                .MonthlyRent = 900 : .OfficeFitOut = 5000 : .PhonePrice = 40 : .ReceptionistSalary = 50000 : .SecretarySalary = 55000
+            End With
+            theSystem.SaveChanges()
+            Assert.Equal("Low", Scalar("SELECT LeaseRisk FROM tblOfficeMarket WHERE LocationCode='SY1'"))
+            Assert.Equal(900D, CDec(Scalar("SELECT MonthlyRent FROM tblOfficeMarket WHERE LocationCode='SY1'")))
+        Finally
+            Scalar("DELETE FROM tblOfficeMarket WHERE LocationCode='SY1'")
+        End Try
+    End Sub
+
+    ''' As frmSelectVirtualSetUpFee (Virtual Office, Australia) and frmVirtualSetUpFee's OK on site SYD01, then File > Save.
+    <Fact>
+    Public Sub J040_SetUpFeeIsListedAndSet()
+        Dim theSystem As New OTIISSystem("admin", "admin", False)
+        RemoveItem("TJ040")
+        Try
+            Dim ID As String = AddItem(theSystem, "TJ040").ItemID
+            theSystem.GetCountry("AU").AddItemPrice(ID, 100D, Nothing)
+            theSystem.CurrentSite.SetUpAvailableItem(theSystem.GetItemMasterByCode("TJ040"), 1D)
+            theSystem.SaveChanges()
+            Scalar("INSERT INTO tblSiteSetUpFee (SiteID, SetUpTypeID, ItemID) VALUES ('SYD01', 1, @p0)", ID)
+            Dim View As SetUpFeeItemView = theSystem.GetAllVirtualOfficeSetUpFees()
+            View.SelectedCountry = theSystem.GetCountry("AU")
+            View.SelectedCity = Nothing
+            View.LoadFilter()
+            Assert.Equal(100D, CDec(View.ToTable().Select("SiteID='SYD01'")(0)("Price")))
+            theSystem.CurrentSite.SetSetUpFee(OTIISSetUpFeeType.VirtualOfficeSetUpFee, 150D)
+            theSystem.SaveChanges()
+            Assert.Equal(1.5D, CDec(Scalar("SELECT OffSet FROM tblAvailableItem WHERE SiteID='SYD01' AND ItemID=@p0", ID)))
+        Finally
+            Scalar("DELETE FROM tblSiteSetUpFee WHERE ItemID=(SELECT ItemID FROM tblItemMaster WHERE ItemCode='TJ040')")
+            RemoveItem("TJ040")
+        End Try
+    End Sub
+End Class

@@ -1,0 +1,281 @@
+Imports System.Data.SqlClient
+Imports OTIISSystemLib
+
+''' Jobs J047-J075 (tax, interest, courier, exchange rates, internet billing, online tools, users and
+''' security) through the business library as the client's forms call it, against the test database.
+Public Class JobsTaxAndSecurityTests
+    Private Const User As String = "admin"
+    Private Const Pass As String = "admin"
+    Private Shared ReadOnly Conn As String = Configuration.ConfigurationManager.AppSettings("ConnectionString")
+
+    Private Shared Function Scalar(ByVal Sql As String, ByVal ParamArray Values As Object()) As Object
+        Using cn As New SqlConnection(Conn), cmd As New SqlCommand(Sql, cn)
+            For i As Integer = 0 To Values.Length - 1
+                cmd.Parameters.AddWithValue("@p" & i, Values(i))
+            Next
+            cn.Open()
+            Return cmd.ExecuteScalar()
+        End Using
+    End Function
+
+    Private Shared Function Login() As OTIISSystem
+        Return New OTIISSystem(User, Pass, False)
+    End Function
+
+    <Fact>
+    Public Sub J047_J048_TaxCodeAndRate_AreSavedAndReadBack()
+        Dim s As OTIISSystem = Login()
+        Try
+            s.GetCountry("AU").AddTax(901, "JT901", "job tax", s.GetCountry("AU").TaxCount + 1, True)
+            s.SaveChanges()
+            Dim aTax As Tax = Login().GetCountry("AU").GetTax("901")
+            Assert.Equal("JT901", aTax.TaxName)
+            Assert.True(aTax.TaxRoundDown)
+            s = Login() : s.GetCountry("AU").GetTax("901").AddNewTaxRate(Today, 12.5D, 1, 1) : s.SaveChanges()
+            Assert.Equal(12.5D, CDec(Login().GetCountry("AU").GetTax("901").GetTaxRate(Today).TaxRate))
+        Finally
+            Scalar("DELETE FROM tblTaxRate WHERE CountryCode='AU' AND TaxCode=901")
+            Scalar("DELETE FROM tblTax WHERE CountryCode='AU' AND TaxCode=901")
+        End Try
+    End Sub
+
+    <Fact>
+    Public Sub J049_J050_WithHoldingTaxAndRate_AreSaved()
+        Dim s As OTIISSystem = Login()
+        Try
+            s.GetCountry("AU").AddWithHoldingTax(s.GetCountry("AU").WithHoldingTaxCount + 1, "JW902", "job wht", 1)
+            s.SaveChanges()
+            s = Login()
+            Dim w As WithHoldingTax = Nothing
+            For i As Integer = 0 To s.GetCountry("AU").WithHoldingTaxCount - 1
+                If s.GetCountry("AU").GetWithHoldingTax(i).TaxName = "JW902" Then w = s.GetCountry("AU").GetWithHoldingTax(i)
+            Next
+            Assert.NotNull(w)
+            Assert.Null(s.GetCountry("AU").GetWithHoldingTax(s.GetCountry("AU").WithHoldingTaxCount))
+            w.AddNewTaxRate(Today, 10D, 1, 1)
+            s.SaveChanges()
+            Assert.Equal(1, CInt(Scalar("SELECT COUNT(*) FROM tblWithHoldingTaxRate WHERE TaxCode IN (SELECT TaxCode FROM tblWithHoldingTax WHERE Name='JW902')")))
+        Finally
+            Scalar("DELETE FROM tblWithHoldingTaxRate WHERE TaxCode IN (SELECT TaxCode FROM tblWithHoldingTax WHERE Name='JW902')")
+            Scalar("DELETE FROM tblWithHoldingTax WHERE Name='JW902'")
+        End Try
+    End Sub
+
+    <Fact>
+    Public Sub J051_J052_ServiceTaxAndRate_AreSaved()
+        Dim s As OTIISSystem = Login()
+        Try
+            s.GetCountry("AU").AddServiceTax(s.GetCountry("AU").ServiceTaxCount + 1, "JS903", "job service tax", 1)
+            s.SaveChanges()
+            s = Login()
+            Dim st As ServiceTax = s.GetCountry("AU").GetServiceTax(s.GetCountry("AU").ServiceTaxCount - 1)
+            Assert.Equal("JS903", st.TaxName)
+            st.AddNewTaxRate(Today, 5D, 1, 1)
+            s.SaveChanges()
+            Assert.Equal(1, CInt(Scalar("SELECT COUNT(*) FROM tblServiceTaxRate WHERE TaxCode IN (SELECT TaxCode FROM tblServiceTax WHERE Name='JS903')")))
+        Finally
+            Scalar("DELETE FROM tblServiceTaxRate WHERE TaxCode IN (SELECT TaxCode FROM tblServiceTax WHERE Name='JS903')")
+            Scalar("DELETE FROM tblServiceTax WHERE Name='JS903'")
+        End Try
+    End Sub
+
+    <Fact>
+    Public Sub J053_J054_J055_TaxRegionRegionalTaxAndRate_AreSaved()
+        Dim s As OTIISSystem = Login()
+        Try
+            s.GetCountry("AU").AddTaxRegion(904, "Job region")
+            s.SaveChanges()
+            s = Login()
+            Assert.True(s.GetCountry("AU").HasTaxRegion)
+            Dim region As TaxRegion = s.GetCountry("AU").TaxRegions.Find(Function(x) x.Description = "Job region")
+            region.AddRegionalTax(905, "Job regional tax")
+            s.SaveChanges()
+            s = Login()
+            region = s.GetCountry("AU").TaxRegions.Find(Function(x) x.Description = "Job region")
+            Assert.Equal(1, region.RegionalTaxs.Count)
+            region.RegionalTaxs(0).AddRegionalTaxRate(7.5D, Today)
+            s.SaveChanges()
+            Assert.Equal(7.5D, CDec(Scalar("SELECT TaxRate FROM tblRegionalTaxRate r JOIN tblRegionalTax t ON t.TaxCode=r.TaxCode WHERE t.Name='Job regional tax'")))
+        Finally
+            Scalar("DELETE FROM tblRegionalTaxRate WHERE TaxCode IN (SELECT TaxCode FROM tblRegionalTax WHERE Name='Job regional tax')")
+            Scalar("DELETE FROM tblRegionalTax WHERE Name='Job regional tax'")
+            Scalar("DELETE FROM tblTaxRegion WHERE Description='Job region'")
+        End Try
+    End Sub
+
+    <Fact>
+    Public Sub J059_CourierZoneAndWeight_AreSaved()
+        Dim s As OTIISSystem = Login()
+        Try
+            s.GetCountry("AU").AddCourier("Job Courier", 1.5D)
+            s.SaveChanges()
+            s = Login()
+            Dim v As DataView = s.GetAllCouriers("AU", "Job Courier")
+            Assert.Equal(1, v.Count)
+            Dim c As New Courier(CType(v(0).Row, OTIISDBLib.OTIISDataSet.tblCourierRow))
+            c.AddCourierZone("JZ", "Job zone")
+            c.AddCourierWeight(2.5D, "Job weight")
+            s.SaveChanges()
+            Assert.Equal(1, CInt(Scalar("SELECT COUNT(*) FROM tblCourierZone z JOIN tblCourier c ON c.CourierCode=z.CourierCode WHERE c.Name='Job Courier'")))
+            Assert.Equal(1, CInt(Scalar("SELECT COUNT(*) FROM tblCourierWeight w JOIN tblCourier c ON c.CourierCode=w.CourierCode WHERE c.Name='Job Courier'")))
+        Finally
+            Scalar("DELETE FROM tblCourierZone WHERE CourierCode IN (SELECT CourierCode FROM tblCourier WHERE Name='Job Courier')")
+            Scalar("DELETE FROM tblCourierWeight WHERE CourierCode IN (SELECT CourierCode FROM tblCourier WHERE Name='Job Courier')")
+            Scalar("DELETE FROM tblCourier WHERE Name='Job Courier'")
+        End Try
+    End Sub
+
+    <Fact>
+    Public Sub J073_SecurityGroup_IsSaved()
+        Dim s As OTIISSystem = Login()
+        Try
+            s.AddSecurityGroup("Job Group")
+            s.SaveChanges()
+            Assert.Equal(1, CInt(Scalar("SELECT COUNT(*) FROM tblSecurityGroup WHERE GroupName='Job Group'")))
+        Finally
+            Scalar("DELETE FROM tblSecurityGroup WHERE GroupName='Job Group'")
+        End Try
+    End Sub
+    <Fact>
+    Public Sub J058_InterestRate_IsSavedForTheCountry()
+        Dim s As OTIISSystem = Login()
+        Dim oldRate As Decimal = s.GetCountry("AU").InterestRate, oldDays As Integer = s.GetCountry("AU").CalcDays
+        Try
+            s.GetCountry("AU").InterestRate = 1.75D
+            s.GetCountry("AU").CalcDays = 15
+            s.SaveChanges()
+            Assert.Equal(1.75D, Login().GetCountry("AU").InterestRate)
+            Assert.Equal(15, Login().GetCountry("AU").CalcDays)
+        Finally
+            Scalar("UPDATE tblCountry SET InterestRate=@p0, CalcDay=@p1 WHERE CountryCode='AU'", oldRate, oldDays)
+        End Try
+    End Sub
+
+    <Fact>
+    Public Sub J060_J061_ExchangeRates_AreShownAndCopiedIntoHistory()
+        Scalar("INSERT INTO tblExchangeRate (CurrencyCode, CurrencyToConv, ExchangeRate, UpdatedBy, LastUpdated) VALUES ('JOB', 'AUD', 1.2345, 'admin', @p0)", Now)
+        Try
+            Dim s As OTIISSystem = Login()
+            Assert.Equal(1, s.GetCurrentExchangeRates().ToTable.Select("CurrencyCode='JOB'").Length)
+            s.UpdateExchangeRate(Today.ToString("yyyyMM"))
+            Assert.Equal(1.2345D, CDec(Scalar("SELECT ExchangeRate FROM tblExchangeRateHistory WHERE PeriodCode=@p0 AND CurrencyCode='JOB'", Today.ToString("yyyyMM"))))
+            Assert.Equal(1, Login().GetExchangeRateHistory().ToTable.Select("CurrencyCode='JOB'").Length)
+        Finally
+            Scalar("DELETE FROM tblExchangeRateHistory WHERE CurrencyCode='JOB'")
+            Scalar("DELETE FROM tblExchangeRate WHERE CurrencyCode='JOB'")
+        End Try
+    End Sub
+
+    <Fact>
+    Public Sub J067_UpdateDataVersion_RaisesTheVersion()
+        Dim before As Integer = CInt(Scalar("SELECT COALESCE(MAX(VersionNo), 0) FROM tblDataVersion"))
+        Login().UpdateDataVersion()
+        Assert.Equal(before + 1, CInt(Scalar("SELECT MAX(VersionNo) FROM tblDataVersion")))
+    End Sub
+
+    <Fact>
+    Public Sub J071_J072_J075_NewUser_LogsInWorksInAllocatedSiteAndChangesPassword()
+        Dim s As OTIISSystem = Login()
+        Try
+            Dim u As User = s.GetNewUserObject
+            u.Username = "jobuser"
+            u.SetMyPassword("first")
+            u.Firstname = "Job" : u.Lastname = "User"
+            u.AltFirstname = "" : u.AltLastName = "" : u.Title = "" : u.AltTitle = "" : u.Email = "job@example.test"
+            u.DefaultLanguage = s.Languages.Item(0)
+            u.DailyTarget = 0 : u.IsAdmin = False
+            u.DisableTaskTimer()
+            u.SecuiryGroup = s.GetSecurityGroup(0)
+            u.UserStatus = 1
+            u.PrimarySite = s.CurrentSite
+            s.AddUser(u)
+            s.SaveChanges()
+            s = Login()
+            s.GetUser("jobuser").AllocateSite(s.CurrentSite)
+            s.SaveChanges()
+            Assert.True(OTIISSystem.Login("jobuser", "first", False))
+            Dim mine As New OTIISSystem("jobuser", "first", False)
+            Assert.Equal("SYD01", mine.CurrentUser.GetAllocatedSite(0).SiteID)
+            Assert.False(mine.CurrentUser.IsPasswordMatch("wrong"))
+            mine.CurrentUser.SetMyPassword("second")
+            mine.SaveChanges()
+            Assert.False(OTIISSystem.Login("jobuser", "first", False))
+            Assert.True(OTIISSystem.Login("jobuser", "second", False))
+        Finally
+            Scalar("DELETE FROM tblUserOnSite WHERE Username='jobuser'")
+            Scalar("DELETE FROM tblUser WHERE Username='jobuser'")
+        End Try
+    End Sub
+
+    <Fact>
+    Public Sub J074_SecurityMatrix_TicksAMenuForAGroupAndLeavesTheOthersClosed()
+        Dim s As OTIISSystem = Login()
+        Try
+            s.AddSecurityGroup("Job Matrix")
+            s.SaveChanges()
+            s = Login()
+            Dim g As SecurityGroup = Nothing
+            For i As Integer = 0 To s.SecuirytGroupCount - 1
+                If s.GetSecurityGroup(i).GroupName = "Job Matrix" Then g = s.GetSecurityGroup(i)
+            Next
+            g.AddSecurityMatrix(1)
+            g.AddSecurityMatrix(1, 2, "")
+            s.SaveChanges()
+            s = Login()
+            For i As Integer = 0 To s.SecuirytGroupCount - 1
+                If s.GetSecurityGroup(i).GroupName = "Job Matrix" Then g = s.GetSecurityGroup(i)
+            Next
+            Assert.NotNull(g.GetSecurityMatrix(1))
+            Assert.NotNull(g.GetSecurityMatrix(1, 2))
+            Assert.Null(g.GetSecurityMatrix(1, 3))
+            Assert.Null(g.GetSecurityMatrix(2))
+        Finally
+            Scalar("DELETE FROM tblSecurityMatrix2 WHERE GroupID IN (SELECT GroupID FROM tblSecurityGroup WHERE GroupName='Job Matrix')")
+            Scalar("DELETE FROM tblSecurityMatrix1 WHERE GroupID IN (SELECT GroupID FROM tblSecurityGroup WHERE GroupName='Job Matrix')")
+            Scalar("DELETE FROM tblSecurityGroup WHERE GroupName='Job Matrix'")
+        End Try
+    End Sub
+    <Fact>
+    Public Sub J062_BillingPeriod_IsAddedForALocation()
+        Dim s As OTIISSystem = Login()
+        Try
+            s.GetLocation(0).AddBillingPeriod("209903", 1.1D, 1.2D)
+            s.SaveChanges()
+            Dim p As BillingPeriod = Login().GetLocation(0).GetBillingPeriod("209903")
+            Assert.NotNull(p)
+            Assert.Equal(1.1D, CDec(p.MegMarkup))
+        Finally
+            Scalar("DELETE FROM tblBillingPeriod WHERE PeriodCode='209903'")
+        End Try
+    End Sub
+
+    <Fact>
+    Public Sub J069_BuildGroupComparisonData_RunsForAPeriod()
+        Login().BuildGroupAccountSummaryData("209904")
+        Scalar("DELETE FROM tblNonOtiisGroupAccountSummary WHERE PeriodCode='209904'")
+    End Sub
+
+    <Fact>
+    Public Sub J070_OfficeDiscountCode_IsRegisteredAndReadBack()
+        Dim s As OTIISSystem = Login()
+        Try
+            s.GetCountry("AU").AddOfficePreApproval("JB1", 12.5D, 1, 6, True)
+            s.SaveChanges()
+            Dim c As OfficePreApproval = Login().GetCountry("AU").GetOfficePreApproval("JB1")
+            Assert.NotNull(c)
+            Assert.Equal(1, Login().GetCountry("AU").GetAllOfficePreApproval(True).ToTable.Select("AuthCode='JB1'").Length)
+        Finally
+            Scalar("DELETE FROM tblOfficePreApproval WHERE AuthCode='JB1'")
+        End Try
+    End Sub
+    <Fact>
+    Public Sub J056_RegionalItemTax_GridStaysLockedAndTheViewBehindItSaves()
+        Assert.Throws(Of System.ComponentModel.LicenseException)(Function() New Xceed.Grid.GridControl())
+        Dim s As OTIISSystem = Login()
+        Dim v As New RegionalItemTaxView()
+        v.AllowNew = False
+        v.RowFilter = "CountryCode='AU'"
+        Assert.Equal(CInt(Scalar("SELECT COUNT(*) FROM tblRegionalItemTax WHERE CountryCode='AU'")), v.Count)
+        v.UpdateRegionalItemTax()
+    End Sub
+End Class
