@@ -21,13 +21,15 @@ for port in 18080 18081 18083 18084; do
 done
 cd tests/bin/Debug/net48
 set +e
-# DocGenLib's tests run in a process of their own: under Mono, once a SOAP client exists in the
-# runner's app domain, ConfigurationManager.AppSettings reads empty for the other tests.
-xvfb-run -a mono runner/xunit.console.exe Tests.dll -noclass Tests.DocGenLibTests -parallel none -xml results.xml "$@" | tee output.txt
+# The test classes that make a DocGen SOAP client run each in a process of their own: under Mono,
+# once a SOAP client exists in the runner's app domain, ConfigurationManager.AppSettings reads empty.
+soap="Tests.DocGenLibTests Tests.JobsOPTests"
+xvfb-run -a mono runner/xunit.console.exe Tests.dll $(printf -- '-noclass %s ' $soap) -parallel none -xml results.xml "$@" | tee output.txt
 rc=${PIPESTATUS[0]}
-xvfb-run -a mono runner/xunit.console.exe Tests.dll -class Tests.DocGenLibTests -xml results-docgen.xml "$@" | tee -a output.txt
-rc2=${PIPESTATUS[0]}
-[ $rc -ne 0 ] || rc=$rc2
+for c in $soap; do
+  xvfb-run -a mono runner/xunit.console.exe Tests.dll -class $c -parallel none -xml results-$c.xml "$@" | tee -a output.txt
+  r=${PIPESTATUS[0]}; [ $rc -ne 0 ] || rc=$r
+done
 set -e
 sed -n 's/.*Total: \([0-9]*\), Errors: \([0-9]*\), Failed: \([0-9]*\), Skipped: \([0-9]*\).*/\1 \2 \3 \4/p' output.txt |
   awk '{t+=$1; e+=$2; f+=$3; s+=$4} END {printf "%d passed, %d failed, %d skipped\n", t-e-f-s, f+e, s}'

@@ -201,16 +201,7 @@ Partial Public Class OTIISSystem
         _Username = Username
         _Password = Password
         _DB = New OTIISDB(ConnectionString)
-        _Data = New OTIISDataSet
-        ' new rows' numbers count down from -1, so that none meets a number the database gives
-        For Each t As DataTable In _Data.Tables
-            For Each c As DataColumn In t.Columns
-                If c.AutoIncrement Then
-                    c.AutoIncrementSeed = -1
-                    c.AutoIncrementStep = -1
-                End If
-            Next
-        Next
+        _Data = NewData()
         _Current = Me
         ReadServerTime()
         Dim SiteID As String = LastLoginSiteID
@@ -238,13 +229,29 @@ Partial Public Class OTIISSystem
         End Get
     End Property
 
+    Private Shared Function NewData() As OTIISDataSet
+        Dim d As New OTIISDataSet
+        ' new rows' numbers count down from -1, so that none meets a number the database gives
+        For Each t As DataTable In d.Tables
+            For Each c As DataColumn In t.Columns
+                If c.AutoIncrement Then
+                    c.AutoIncrementSeed = -1
+                    c.AutoIncrementStep = -1
+                End If
+            Next
+        Next
+        Return d
+    End Function
+
     ''' <summary>
     ''' Copies the tables read from the database into the typed DataSet, column by name. With
     ''' SiteChange only the tables that came back are replaced; otherwise the whole DataSet is.
     ''' </summary>
     Private Sub LoadData(ByVal Source As DataSet, ByVal SiteChange As Boolean, Optional ByVal Append As Boolean = False)
+        ' a whole reload (the windows are closed first) fills a new DataSet: the lists of closed
+        ' windows still bound to the old one are not told about it
+        If Not SiteChange Then _Data = NewData()
         _Data.EnforceConstraints = False
-        If Not SiteChange Then _Data.Clear()
         For Each src As DataTable In Source.Tables
             Dim dst As DataTable = _Data.Tables(src.TableName)
             If dst Is Nothing Then
