@@ -58,4 +58,33 @@ Public Class OTIISSystemTests
             Execute("UPDATE tblSite SET Phone=@p0 WHERE SiteID='SYD01'", If(oldPhone, CObj(DBNull.Value)))
         End Try
     End Sub
+
+    <Fact>
+    Public Sub SaveChanges_DetectsAChangeMadeMeanwhileAndKeepsTheChosenValue()
+        Execute("INSERT INTO tblGlobalClient (Description, IsBlackduck, Createdby) VALUES (@p0, 0, 'admin')", "Read by me")
+        Dim theSystem As New OTIISSystem(User, Pass, False)
+        Dim list As DataView = theSystem.GetAllGlobalClients()
+        list.RowFilter = "Description='Read by me'"
+        Dim id As String = CStr(list(0)("GlobalID"))
+        Try
+            ' Discard mine: the other user's value is taken and nothing is left to save.
+            Execute("UPDATE tblGlobalClient SET Description='Changed by the other' WHERE GlobalID=@p0", id)
+            theSystem.GetGlobalClients(id).Description = "Lost"
+            Dim ex As ElmeZo.ConcurrentUpdateException = Assert.Throws(Of ElmeZo.ConcurrentUpdateException)(Sub() theSystem.SaveChanges())
+            Assert.Equal("tblGlobalClient", ex.ConcurrentDataRow.TableName)
+            Assert.True(theSystem.HasChanges)
+            theSystem.UndoChangeOnConcurrentData(ex)
+            Assert.False(theSystem.HasChanges)
+            Assert.Equal("Changed by the other", theSystem.GetGlobalClients(id).Description)
+            ' Save mine: after the next change meanwhile, the next save writes this user's value.
+            Execute("UPDATE tblGlobalClient SET Description='Changed again' WHERE GlobalID=@p0", id)
+            theSystem.GetGlobalClients(id).Description = "Mine"
+            ex = Assert.Throws(Of ElmeZo.ConcurrentUpdateException)(Sub() theSystem.SaveChanges())
+            theSystem.SaveConcurrentData(ex)
+            theSystem.SaveChanges()
+            Assert.Equal("Mine", New OTIISSystem(User, Pass, False).GetGlobalClients(id).Description)
+        Finally
+            Execute("DELETE FROM tblGlobalClient WHERE GlobalID=@p0", id)
+        End Try
+    End Sub
 End Class

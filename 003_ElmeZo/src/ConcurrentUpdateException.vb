@@ -5,11 +5,11 @@ Imports System.Data.SqlClient
 ''' the value now on the server.
 ''' </summary>
 Public Class ConcurrentDataCell
-    Public DataColumnName As String
-    Public OriginalData As Object
-    Public CurrentData As Object
-    Public DataOnServer As Object
-    Public IsPrimaryKey As Boolean
+    Public Property DataColumnName As String
+    Public Property OriginalData As Object
+    Public Property CurrentData As Object
+    Public Property DataOnServer As Object
+    Public Property IsPrimaryKey As Boolean
     Public ReadOnly Property IsDifferent() As Boolean
         Get
             Return Not Object.Equals(OriginalData, DataOnServer) OrElse Not Object.Equals(OriginalData, CurrentData)

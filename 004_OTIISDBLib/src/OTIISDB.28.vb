@@ -26,7 +26,7 @@ Partial Public Class OTIISDB
     ''' matching cells. The exception is returned, not thrown, so the caller decides when to raise
     ''' it.
     ''' </summary>
-    Private Function GetConcurrentUpdateException(ByVal ConcurrentData As ConcurrentDataRow, ByVal Topic As String) As ConcurrentUpdateException
+    Public Function GetConcurrentUpdateException(ByVal ConcurrentData As ConcurrentDataRow, ByVal Topic As String) As ConcurrentUpdateException
 
         Dim theDataSet As New DataSet
         Try

@@ -356,8 +356,72 @@ Partial Public Class OTIISSystem
         Else
             _DB.SaveChanges(changes)
         End If
-        _Data.AcceptChanges()
+        ' Rows the adapters left changed whose server copy no longer holds the values they were
+        ' read with were changed or deleted by another user: they stay changed here, the first is reported.
+        Dim conflicts As List(Of ElmeZo.ConcurrentUpdateException) = ConcurrentUpdates(changes)
+        Dim kept As New List(Of DataRow)
+        For Each cex As ElmeZo.ConcurrentUpdateException In conflicts
+            kept.Add(LocalRow(cex.ConcurrentDataRow))
+        Next
+        For Each t As DataTable In _Data.Tables
+            For Each r As DataRow In t.Select("", "", DataViewRowState.Added Or DataViewRowState.ModifiedCurrent Or DataViewRowState.Deleted)
+                If Not kept.Contains(r) Then r.AcceptChanges()
+            Next
+        Next
         _RefreshAfterSave = added IsNot Nothing
+        If conflicts.Count > 0 Then Throw conflicts(0)
+    End Sub
+
+    Private Function ConcurrentUpdates(ByVal changes As DataSet) As List(Of ElmeZo.ConcurrentUpdateException)
+        Dim found As New List(Of ElmeZo.ConcurrentUpdateException)
+        For Each t As DataTable In changes.Tables
+            For Each r As DataRow In t.Select("", "", DataViewRowState.ModifiedCurrent Or DataViewRowState.Deleted)
+                Dim cex As ElmeZo.ConcurrentUpdateException
+                Try
+                    cex = _DB.GetConcurrentUpdateException(New ElmeZo.ConcurrentDataRow(r), t.TableName)
+                Catch ex As Exception
+                    Continue For ' not a table of the database
+                End Try
+                Dim onServer As Boolean = False, changed As Boolean = False
+                For i As Integer = 0 To cex.ConcurrentDataRow.ConcurrentCellCount - 1
+                    Dim c As ElmeZo.ConcurrentDataCell = cex.ConcurrentDataRow.GetConcurrentCell(i)
+                    If c.DataOnServer IsNot Nothing Then
+                        onServer = True
+                        If Convert.ToString(c.DataOnServer) <> Convert.ToString(c.OriginalData) Then changed = True
+                    End If
+                Next
+                If changed OrElse Not onServer Then found.Add(cex)
+            Next
+        Next
+        Return found
+    End Function
+
+    ''' <summary>The local row of a conflict, found by its primary key.</summary>
+    Private Function LocalRow(ByVal cdr As ElmeZo.ConcurrentDataRow) As DataRow
+        For Each r As DataRow In Tbl(cdr.TableName).Select("", "", DataViewRowState.ModifiedCurrent Or DataViewRowState.Deleted)
+            Dim same As Boolean = True
+            For i As Integer = 0 To cdr.ConcurrentCellCount - 1
+                Dim c As ElmeZo.ConcurrentDataCell = cdr.GetConcurrentCell(i)
+                If c.IsPrimaryKey AndAlso Not Object.Equals(r(c.DataColumnName, DataRowVersion.Original), c.OriginalData) Then same = False
+            Next
+            If same Then Return r
+        Next
+        Return Nothing
+    End Function
+
+    ''' <summary>The row takes the server's values as read, unchanged; a row gone from the server goes here too.</summary>
+    Private Sub TakeServerValues(ByVal r As DataRow, ByVal cdr As ElmeZo.ConcurrentDataRow)
+        r.RejectChanges()
+        Dim onServer As Boolean = False
+        For i As Integer = 0 To cdr.ConcurrentCellCount - 1
+            Dim c As ElmeZo.ConcurrentDataCell = cdr.GetConcurrentCell(i)
+            If c.DataOnServer IsNot Nothing Then
+                onServer = True
+                If Not c.IsPrimaryKey AndAlso Not r.Table.Columns(c.DataColumnName).ReadOnly Then r(c.DataColumnName) = c.DataOnServer
+            End If
+        Next
+        If Not onServer Then r.Delete()
+        r.AcceptChanges()
     End Sub
 
     Public Sub RejectChanges()
@@ -404,17 +468,32 @@ Partial Public Class OTIISSystem
         RejectRows("tblActiveSuite", "SiteID=" & Q(SiteID) & " AND SuiteNo=" & Q(SuiteNo))
     End Sub
 
-    ''' <summary>Writes the local values of the conflicting row over the server's (ElmeZo.ConcurrentUpdateException).</summary>
+    ''' <summary>
+    ''' Keeps the local values of the conflicting row (ElmeZo.ConcurrentUpdateException) over the
+    ''' server's: they become its read values, so the next save writes this user's values.
+    ''' </summary>
     Public Sub SaveConcurrentData(ByVal ex As Exception)
-        Dim cex As Object = ex
-        _DB.ForceConcurrentDataUpdate(cex.ConcurrentDataRow)
-        RejectRows(cex.ConcurrentDataRow.TableName, "")
+        Dim cdr As ElmeZo.ConcurrentDataRow = CType(ex, ElmeZo.ConcurrentUpdateException).ConcurrentDataRow
+        Dim r As DataRow = LocalRow(cdr)
+        If r Is Nothing Then Return
+        Dim deleted As Boolean = r.RowState = DataRowState.Deleted
+        TakeServerValues(r, cdr)
+        If r.RowState = DataRowState.Detached Then Return
+        If deleted Then
+            r.Delete()
+            Return
+        End If
+        For i As Integer = 0 To cdr.ConcurrentCellCount - 1
+            Dim c As ElmeZo.ConcurrentDataCell = cdr.GetConcurrentCell(i)
+            If Not c.IsPrimaryKey AndAlso Not r.Table.Columns(c.DataColumnName).ReadOnly AndAlso Not Object.Equals(r(c.DataColumnName), c.CurrentData) Then r(c.DataColumnName) = c.CurrentData
+        Next
     End Sub
 
-    ''' <summary>Keeps the server's data: the local changes to the conflicting table are dropped.</summary>
+    ''' <summary>Keeps the server's data: the local change to the conflicting row is dropped.</summary>
     Public Sub UndoChangeOnConcurrentData(ByVal ex As Exception)
-        Dim cex As Object = ex
-        RejectRows(cex.ConcurrentDataRow.TableName, "")
+        Dim cdr As ElmeZo.ConcurrentDataRow = CType(ex, ElmeZo.ConcurrentUpdateException).ConcurrentDataRow
+        Dim r As DataRow = LocalRow(cdr)
+        If r IsNot Nothing Then TakeServerValues(r, cdr)
     End Sub
 
     Public Function GetBackUpFileDirectory() As String
