@@ -161,7 +161,8 @@ SELECT p.ProspectID, p.CompanyName, p.AltCompanyName, p.IndustryID, p.Salutation
   p.Email, p.Phone, p.Mobile, p.Username, p.SiteID, p.LanguageID, p.DateCreated, p.ExtensionNo, p.RowGuid, vc.ClientID,
   p.PostCode, pc.Password, IFNULL(pc.Active, 0) AS Activated
 FROM TELTELIN_WEB.tblProspectClient p LEFT JOIN tblVirtualOfficeClientCreation vc ON vc.ProspectID = p.ProspectID
-  LEFT JOIN tblPersonalCredential pc ON pc.Username = p.Username;
+  LEFT JOIN tblPersonalCredential pc ON pc.Username = p.Username
+WHERE p.ProspectID NOT IN (SELECT ProspectID FROM tblVirtualOfficeProspectDeleted WHERE ProspectID IS NOT NULL);
 CREATE VIEW view_VOProspectOnlinePurchase AS
 SELECT o.PurchaseID, o.ProspectID, o.SiteID, o.CurrencyCode, o.LanguageID, o.Amount, o.OrderNo, o.PaymentDate, o.DateCreated,
   s.LocationCode, s.Phone AS ContactPhone, s.Fax AS ContactFax, s.SiteName AS LocationName, s.AddressLine1 AS Addr1,

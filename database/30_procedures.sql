@@ -503,8 +503,14 @@ END //
 
 CREATE PROCEDURE sp_UsageSummary(p_locationCode VARCHAR(3), p_periodCode VARCHAR(6))
   SELECT c.DepartmentCode AS Department, c.ClientCode, u.ClientID, u.VLAN, SUM(u.TimeUnit) AS TimeUnit, SUM(u.TimeUnit) AS TimeUsage,
-    SUM(u.Upload) AS Upload, SUM(u.Download) AS Download
+    SUM(u.Upload) AS Upload, SUM(u.Download) AS Download,
+    -- what posting prices the use with: the VLAN's billing settings, the period's mark-ups and the client's cap
+    MAX(n.ChargeType) AS ChargeType, MAX(n.ChargePerMin * COALESCE(b.TimeMarkup, 1)) AS ChargePerMin, MAX(n.ChargePerMB * COALESCE(b.MegMarkup, 1)) AS ChargePerMB,
+    COALESCE(MAX(n.Complementary), 0) AS Complementary, COALESCE(MAX(n.NoOfConnection), 0) AS NoofConnection,
+    COALESCE(MAX(n.VPNConnection), 0) AS VPNConnection, COALESCE(MAX(c.MaxChargeCap), 0) AS MaxChargeCap
   FROM tblInternetUsage u LEFT JOIN tblClient c ON c.ClientID = u.ClientID
+    LEFT JOIN tblNetbillingInfo n ON n.LocationCode = u.LocationCode AND n.VLANNo = u.VLAN AND n.ClientID = u.ClientID
+    LEFT JOIN tblBillingPeriod b ON b.LocationCode = u.LocationCode AND b.PeriodCode = u.PeriodCode
   WHERE u.LocationCode = p_locationCode AND u.PeriodCode = p_periodCode
   GROUP BY c.DepartmentCode, c.ClientCode, u.ClientID, u.VLAN //
 

@@ -32,6 +32,10 @@ INSERT INTO tblUser (Username, Firstname, Lastname, Title, `Status`, SecurityGro
 INSERT INTO tblUserOnSite (Username, SiteID) VALUES ('admin', 'SYD01');
 INSERT INTO tblReportSecurityMatrix (GroupID, CollectionID) VALUES (1, 1);
 INSERT INTO tblJournalType (JournalTypeID, Description) VALUES (1, 'Credit Note'), (2, 'Security Deposit Transfer');
+-- the invoice delivery methods, one check column each in the Invoice Delivery Matrix
+INSERT INTO tblDeliveryMethod (DeliveryCode, Name) VALUES (1, 'Courier'), (2, 'Desk'), (3, 'Email'), (4, 'Fax'), (5, 'Mail'), (6, 'Hottdesk');
+-- the kinds of proposal item (OTIISProposalItemType), each linked to an item per site in Set Proposal Item
+INSERT INTO tblProposalItemType (ProposalItemType, Description) VALUES (1, 'Executive Desk'), (2, 'Executive Chair'), (3, 'Visitor Chairs'), (4, 'Filing Cabinet'), (5, 'Hot Desk Storage'), (6, 'Phone Connection'), (7, 'Smart Office');
 INSERT INTO tblMenuList1 (MenuList1Index, MenuName) VALUES
   (0, 'File'), (1, 'Tools'), (2, 'User Management'), (3, 'Client Management'), (4, 'Debtors'), (5, 'Document/Report'),
   (6, 'Security'), (7, 'Window'), (8, 'Help'), (9, 'TESTFORM');

@@ -19,9 +19,32 @@ Public Class JobsClientTests
     Private Shared Sub Remove(ByVal ClientCode As String)
         Dim id As Object = Scalar("SELECT ClientID FROM tblClient WHERE ClientCode=@p0", ClientCode)
         If id Is Nothing Then Return
-        For Each t As String In New String() {"tblContact", "tblAddress", "tblClient"}
+        For Each t As String In New String() {"tblVirtualOfficeAllocation", "tblVirtualSalesActive", "tblVirtualPackageCount", "tblCurrentTransaction", "tblLease", "tblActiveSuite", "tblDepositBilled", "tblClientTaxNumber", "tblClientCredential", "tblVCLSContact", "tblContact", "tblAddress", "tblClient"}
             Scalar("DELETE FROM " & t & " WHERE ClientID=@p0", id)
         Next
+    End Sub
+
+    ''' Items of SYD01 (item code, item type, monthly price, ...) in their own invoice group, activity (Code) and tax, as the Tools item screens make them.
+    Private Shared Sub AddItems(ByVal Code As String, ByVal Tax As Integer, ByVal ParamArray Items As Object())
+        RemoveItems(Code, Tax)
+        Scalar("INSERT INTO tblInvoiceGroup (InvoiceID, InvoiceGroup, Description) VALUES (@p0, @p0, 'Test')", Code)
+        Scalar("INSERT INTO tblActivityGroup (ActivityID, Code, Description, InvoiceID) VALUES (@p0, @p0, 'Test', @p0)", Code)
+        Scalar("INSERT INTO tblTax (TaxCode, Name, CountryCode, TaxLevel) VALUES (@p0, 'GST', 'AU', 1)", Tax)
+        Scalar("INSERT INTO tblTaxRate (TaxRate, DateEffective, Mutiphier, CountryCode, TaxLevel, TaxCode) VALUES (10, '2000-01-01', 1, 'AU', 1, @p0)", Tax)
+        For i As Integer = 0 To Items.Length - 1 Step 3
+            Scalar("INSERT INTO tblItemMaster (ItemID, ItemCode, ItemName, ActivityID, ChargeType, ItemType, Discount, TaskTimer, LoyaltyCredit) VALUES (@p0, @p0, @p0, @p1, 1, @p2, 0, 0, 0)", Items(i), Code, Items(i + 1))
+            Scalar("INSERT INTO tblItemPrice (ItemID, CountryCode, BasePrice, TaxCode, ChargeUnit, LoyaltyCreditRate) VALUES (@p0, 'AU', @p1, @p2, 3, 0)", Items(i), Items(i + 2), Tax)
+            Scalar("INSERT INTO tblAvailableItem (ItemID, CountryCode, SiteID) VALUES (@p0, 'AU', 'SYD01')", Items(i))
+        Next
+    End Sub
+
+    Private Shared Sub RemoveItems(ByVal Code As String, ByVal Tax As Integer)
+        For Each t As String In New String() {"tblProposalItem", "tblSiteSetUpFee", "tblAvailableItem", "tblItemPrice"}
+            Scalar("DELETE FROM " & t & " WHERE ItemID IN (SELECT ItemID FROM tblItemMaster WHERE ActivityID=@p0)", Code)
+        Next
+        Scalar("DELETE FROM tblItemMaster WHERE ActivityID=@p0", Code)
+        Scalar("DELETE FROM tblActivityGroup WHERE ActivityID=@p0", Code) : Scalar("DELETE FROM tblInvoiceGroup WHERE InvoiceID=@p0", Code)
+        Scalar("DELETE FROM tblTaxRate WHERE TaxCode=@p0", Tax) : Scalar("DELETE FROM tblTax WHERE TaxCode=@p0", Tax)
     End Sub
 
     ''' As frmClient's OK button: new client, its primary contact and address, then File > Save.
@@ -137,6 +160,266 @@ Public Class JobsClientTests
                 Scalar("DELETE FROM tblClientCredential WHERE Username=@p0", code.ToLower)
                 Remove(code)
             Next
+        End Try
+    End Sub
+
+    ''' As frmClient's OK button on an opened client (the note, tax number and rate it leaves editable)
+    ''' and frmContact's OK button for its primary contact, then File > Save.
+    <Fact>
+    Public Sub J081_EditedClientAndItsContactAreSaved()
+        Dim theSystem As New OTIISSystem("admin", "admin", False)
+        Remove("TJ081B")
+        Try
+            Dim c As Client = AddClient(theSystem, "TJ081B")
+            c.ScratchPad = "Edited"
+            c.TaxNumber = "TAX-081"
+            c.AffinityRate = 5
+            c.GetPrimaryContact.ContactMobile = "0411 081 081"
+            c.GetPrimaryContact.PositionTitle = "Director"
+            theSystem.SaveChanges()
+            Assert.Equal("Edited", CStr(Scalar("SELECT ScratchPad FROM tblClient WHERE ClientCode=@p0", "TJ081B")))
+            Assert.Equal("TAX-081", CStr(Scalar("SELECT TaxFileNumber FROM tblClientTaxNumber WHERE ClientID=@p0", c.ClientID)))
+            Assert.Equal("Director", CStr(Scalar("SELECT PositionTitle FROM tblContact WHERE ClientID=@p0", c.ClientID)))
+            theSystem.Refresh("SYD01", True)
+            Assert.Equal("0411 081 081", theSystem.CurrentSite.GetClientByCode("TJ081B").GetPrimaryContact.ContactMobile)
+        Finally
+            Remove("TJ081B")
+        End Try
+    End Sub
+
+    ''' As frmClientSetUpWizard.FiniliseWizard driven twice: a virtual client (membership at half price
+    ''' for two months, virtual sales, set-up fee) and an office client (suite lease from a mid-month
+    ''' start, deposit), each followed by File > Save (the second updates the package count).
+    <Fact>
+    Public Sub J082_J090_WizardVirtualAndOfficeClientsAreSavedWithMembershipLeaseAndDeposit()
+        Dim Clean = Sub()
+                        Remove("TJ082V") : Remove("TJ082O")
+                        Scalar("DELETE FROM tblSuite WHERE SiteID='SYD01' AND SuiteNo=828")
+                        RemoveItems("TJ82", 882)
+                    End Sub
+        Clean()
+        Try
+            AddItems("TJ82", 882, "TJ82V", 4, 200, "TJ82F", 6, 99, "TJ82D", 5, 0, "TJ82S", 1, 1000)
+            Scalar("INSERT INTO tblSiteSetUpFee (SiteID, ItemID, SetUpTypeID) VALUES ('SYD01', 'TJ82F', 1)")
+            Dim theSystem As New OTIISSystem("admin", "admin", False)
+            Dim Site As Site = theSystem.CurrentSite
+            Dim s As Suite = Site.AddSuite("828", "Suite J082", 1000D, 1100D, 0D, True)
+            theSystem.SaveChanges()
+            Dim start As Date = New Date(Today.Year, Today.Month, 15)
+            For Each code As String In New String() {"TJ082V", "TJ082O"}
+                Dim c As Client = Site.GetNewClientObject(code)
+                c.CompanyName = "Wizard " & code
+                c.AltCompanyName = c.CompanyName
+                c.DefaultLanguage = theSystem.Languages(0)
+                c.ClientType = theSystem.GetClientType(If(code = "TJ082V", 1, 0))
+                Site.AddClient(c)
+                c.ActivatePaymentOption = False
+                Dim k As Contact = c.GetNewContactObject()
+                k.Firstname = "Wiz"
+                k.Email = code.ToLower & "@example.test"
+                c.AddContact(k)
+                Contact.AssociateUserNameWithContact(c.ClientID, k.ContactNo, code.ToLower, k.Email)
+                c.AddPrimaryAddress("2 Pitt St", "", "", "", "", "", "2000")
+                If code = "TJ082V" Then
+                    Dim vo As AvailableItem = Site.GetAvailableItem("TJ82V")
+                    c.CreateFirstMonthVirtualMemberShip(vo, start, 100D, 200D, "Half Price for First 2 Month")
+                    c.CreateVirtualMemberShip(vo, start.AddMonths(1), start.AddMonths(2).AddDays(-1), 100D, 200D, "Half Price for First 2 Month", False)
+                    c.CreateVirtualMemberShip(vo, start.AddMonths(2), 200D, 200D, "", False)
+                    c.AddNewVirtualSales(vo, 1, start)
+                    Dim fee As AvailableItem = Site.GetSetUpFeeItem(OTIISSetUpFeeType.VirtualOfficeSetUpFee)
+                    Site.AddTransaction(fee, c, 1, fee.CurrentPrice(0), start, "Set up fee", "")
+                Else
+                    c.CreateFirstMonthLease(s, start, 1100D, 1100D, start.AddMonths(6).AddDays(-1))
+                    c.CreateNewlease(s, start.AddMonths(1), 1100D, 1100D, start.AddMonths(6).AddDays(-1), "")
+                    c.AddDepositBilled(Site.GetAvailableItem("TJ82D"), 1100D, start, "")
+                End If
+                Site.ProcessVirtualOfficePackageCount()
+                theSystem.SaveChanges()
+            Next
+            Dim v As String = Site.GetClientByCode("TJ082V").ClientID, o As String = Site.GetClientByCode("TJ082O").ClientID
+            Assert.Equal(3, CInt(Scalar("SELECT COUNT(*) FROM tblVirtualOfficeAllocation WHERE ClientID=@p0", v)))
+            Assert.Equal(1, CInt(Scalar("SELECT COUNT(*) FROM tblVirtualSalesActive WHERE ClientID=@p0", v)))
+            Assert.Equal(99D, CDec(Scalar("SELECT BillingAmount FROM tblCurrentTransaction WHERE ClientID=@p0", v)))
+            Assert.Equal(2, CInt(Scalar("SELECT COUNT(*) FROM tblLease WHERE ClientID=@p0 AND SuiteNo=828", o)))
+            Assert.Equal(o, CStr(Scalar("SELECT ClientID FROM tblActiveSuite WHERE SuiteNo=828 AND SiteID='SYD01'")))
+            Assert.Equal(1100D, CDec(Scalar("SELECT BilledAmt FROM tblDepositBilled WHERE ClientID=@p0", o)))
+            Assert.Equal("tj082o", CStr(Scalar("SELECT Username FROM tblClientCredential WHERE ClientID=@p0", o)))
+            ' J090: View Contact (VCLS) finds the new contact's credential and its entry in the contact list
+            Dim cred As ClientCredentialView = New OTIISSystem("admin", "admin", False).SearchClientCredential("tj082o")
+            Assert.Equal(1, cred.Count)
+            Assert.NotNull(cred.GetContact(0).MyVCLSContact)
+        Finally
+            Clean()
+        End Try
+    End Sub
+
+    ''' As frmSelectWebEnquiry: the internet leads of a domain of the site's country in a date range, searched by name.
+    <Fact>
+    Public Sub J078_InternetLeadOfTheDomainIsListedAndFound()
+        Scalar("DELETE FROM tblWebEnquiry WHERE DomainCode='78'") : Scalar("DELETE FROM tblWebDomain WHERE DomainCode='78'")
+        Try
+            Scalar("INSERT INTO tblWebDomain (DomainCode, URL, CountryCode, Active) VALUES ('78', 'www.j078.test', 'AU', 1)")
+            Scalar("INSERT INTO tblWebEnquiry (Firstname, Lastname, CompanyName, PhoneNo, Email, EnquiryTypeID, DomainCode, DateCreated, Comments) VALUES ('Lee', 'Lead', 'Lead J078', '0290007801', 'lee@j078.test', '1', '78', @p0, 'Need an office')", Date.Now)
+            Dim theSystem As New OTIISSystem("admin", "admin", False)
+            Assert.Contains(theSystem.WebDomains, Function(d) d.URL = "www.j078.test" AndAlso d.CountryCode = "AU")
+            Dim v As DataView = theSystem.GetAllWebEnquiry(78, Today.AddDays(-1), Today, Nothing, "Lead J078")
+            Assert.Equal(1, v.Count)
+            Assert.Equal("lee@j078.test", CStr(v(0)("Email")))
+            Assert.Equal(0, theSystem.GetAllWebEnquiry(78, Today.AddDays(-1), Today, Nothing, "Nobody").Count)
+        Finally
+            Scalar("DELETE FROM tblWebEnquiry WHERE DomainCode='78'") : Scalar("DELETE FROM tblWebDomain WHERE DomainCode='78'")
+        End Try
+    End Sub
+
+    ''' As frmSelectDeliveryOption's Apply (Email and Itemised ticked) and frmSelectClient's mark-up grid, then File > Save.
+    <Fact>
+    Public Sub J085_J087_DeliveryOptionAndMarkUpTickAreSaved()
+        Dim theSystem As New OTIISSystem("admin", "admin", False)
+        Remove("TJ085A")
+        Try
+            Dim c As Client = AddClient(theSystem, "TJ085A")
+            Dim d As DeliveryOptionView = theSystem.CurrentSite.GetAllDeliveryOptinos()
+            d.SetRowFilter("TJ085A")
+            Assert.Equal(1, d.Count)
+            d(0)("Email") = True
+            d(0)("Itemised") = True
+            Assert.True(d.HasChanges)
+            d.UpdateChanges()
+            Dim m As DataView = theSystem.CurrentSite.GetAllClientList("ClientCode Like 'TJ085A%'")
+            m.AllowEdit = True
+            m(0)("AcceptMarkUp") = True
+            theSystem.SaveChanges()
+            Assert.Equal(1, CInt(Scalar("SELECT COUNT(*) FROM tblDeliveryOption o JOIN tblDeliveryMethod m ON m.DeliveryCode=o.DeliveryCode WHERE o.ClientID=@p0 AND m.Name='Email' AND o.Itemised=1", c.ClientID)))
+            Assert.True(CBool(Scalar("SELECT AcceptMarkUp FROM tblClient WHERE ClientID=@p0", c.ClientID)))
+        Finally
+            Scalar("DELETE FROM tblDeliveryOption WHERE ClientID=(SELECT ClientID FROM tblClient WHERE ClientCode='TJ085A')")
+            Remove("TJ085A")
+        End Try
+    End Sub
+
+    ''' As frmTerminateClient's OK (release the suites: Yes, terminate: Yes) for a client with a suite lease, then File > Save.
+    <Fact>
+    Public Sub J083_TerminationEndsTheLeaseAndReleasesTheSuite()
+        Remove("TJ083A")
+        Scalar("DELETE FROM tblSuite WHERE SiteID='SYD01' AND SuiteNo=883")
+        Try
+            AddItems("TJ83", 883, "TJ83S", 1, 1000)
+            Dim theSystem As New OTIISSystem("admin", "admin", False)
+            Dim c As Client = AddClient(theSystem, "TJ083A")
+            Dim s As Suite = theSystem.CurrentSite.AddSuite("883", "Suite J083", 1000D, 1000D, 0D, True)
+            Dim start As Date = New Date(Today.Year, Today.Month, 1)
+            c.CreateNewlease(s, start, 1000D, 1000D, start.AddMonths(6), "")
+            theSystem.SaveChanges()
+            theSystem = New OTIISSystem("admin", "admin", False)
+            c = theSystem.CurrentSite.GetClientByCode("TJ083A")
+            Dim ends As Date = start.AddMonths(2).AddDays(-1)
+            c.ReleaseAllActiveSuites(ends)
+            c.TerminateRecurringAllocation(ends, Today)
+            theSystem.SaveChanges()
+            Assert.Equal(ends, CDate(Scalar("SELECT EndDate FROM tblLease WHERE ClientID=@p0 AND SuiteNo=883", c.ClientID)))
+            Assert.Equal(0, CInt(Scalar("SELECT COUNT(*) FROM tblActiveSuite WHERE SuiteNo=883 AND SiteID='SYD01'")))
+        Finally
+            Remove("TJ083A")
+            Scalar("DELETE FROM tblSuite WHERE SiteID='SYD01' AND SuiteNo=883")
+            RemoveItems("TJ83", 883)
+        End Try
+    End Sub
+
+    ''' As frmSelectOpportunity (list of the site, virtual type) and frmSelectExtensionFreeTrials, for an
+    ''' opportunity made on the web site with a free-trial extension.
+    <Fact>
+    Public Sub J076_J079_OpportunityAndItsFreeTrialAreListed()
+        Dim Clean = Sub()
+                        Scalar("DELETE FROM [TELTELIN_WEB].dbo.tblExtensionFreeTrialClient WHERE ExtensionNo='8076'")
+                        Scalar("DELETE FROM [TELTELIN_WEB].dbo.tblProspectClient WHERE Username='tj076.ann'")
+                    End Sub
+        Clean()
+        Try
+            Scalar("INSERT INTO [TELTELIN_WEB].dbo.tblProspectClient (CompanyName, AltCompanyName, FirstName, LastName, Email, Username, SiteID, LanguageID, DateCreated, ClientTypeID, Status) VALUES ('Test J076', 'Test J076', 'Ann', 'Lee', 'ann@j076.test', 'tj076.ann', 'SYD01', 1, @p0, 2, 1)", Date.Now)
+            Dim id As Integer = CInt(Scalar("SELECT ProspectID FROM [TELTELIN_WEB].dbo.tblProspectClient WHERE Username='tj076.ann'"))
+            Scalar("INSERT INTO [TELTELIN_WEB].dbo.tblExtensionFreeTrialClient (ProspectID, ExtensionNo, SiteID, StatusID, DateExpired, DateCreated) VALUES (@p0, '8076', 'SYD01', 1, @p1, @p2)", id, Today.AddDays(14), Date.Now)
+            Dim Site As Site = New OTIISSystem("admin", "admin", False).CurrentSite
+            Dim v As ProspectView = Site.GetAllProspects("Test J076", Today.AddDays(-1), Today.AddDays(1), OTIISEnquiryType.VIRTUAL_OFFICE)
+            Assert.Equal(1, v.Count)
+            Assert.Equal("tj076.ann", CStr(v(0)("Username")))
+            Assert.Equal(0, Site.GetAllProspects("Test J076", Today.AddDays(-1), Today.AddDays(1), OTIISEnquiryType.SERVICED_OFFICE).Count)
+            Dim t As DataView = Site.GetAllExtensionFreeTrials()
+            t.RowFilter = "ProspectID=" & id
+            Assert.Equal("8076", CStr(t(0)("ExtensionNo")))
+        Finally
+            Clean()
+        End Try
+    End Sub
+
+    ''' As frmProposalItem's OK for the Phone Connection type, then File > Save; and frmSelectProposalItem's Reset.
+    <Fact>
+    Public Sub J077_ProposalItemTypeIsLinkedToAnItemAndReset()
+        RemoveItems("TJ077", 877)
+        Try
+            AddItems("TJ077", 877, "TJ077", 2, 50)
+            Scalar("DELETE FROM tblProposalItem WHERE SiteID='SYD01' AND ProposalItemType=6")
+            Dim theSystem As New OTIISSystem("admin", "admin", False)
+            Dim v As ProposalItemView = theSystem.CurrentSite.GetAllProposalItems()
+            Assert.Equal(7, v.Count)
+            v.GetProposalItem(5).SetItem(theSystem.GetItemMasterByCode("TJ077"))
+            theSystem.SaveChanges()
+            Assert.Equal("TJ077", CStr(Scalar("SELECT ItemID FROM tblProposalItem WHERE SiteID='SYD01' AND ProposalItemType=6")))
+            Assert.Equal("TJ077", theSystem.CurrentSite.GetProposalItem(OTIISProposalItemType.PhoneConnection).ItemCode)
+            theSystem.CurrentSite.GetAllProposalItems().GetProposalItem(5).Reset()
+            theSystem.SaveChanges()
+            Assert.Equal(0, CInt(Scalar("SELECT COUNT(*) FROM tblProposalItem WHERE SiteID='SYD01' AND ProposalItemType=6")))
+        Finally
+            RemoveItems("TJ077", 877)
+        End Try
+    End Sub
+
+    ''' As frmGlobalClientSearch's Search (all sites) and View, which lists the found client's allocations.
+    <Fact>
+    Public Sub J088_GlobalSearchFindsTheClientAndItsAllocations()
+        Dim theSystem As New OTIISSystem("admin", "admin", False)
+        Remove("TJ088A")
+        Try
+            AddClient(theSystem, "TJ088A")
+            Dim v As ClientGlobalListView = New OTIISSystem("admin", "admin", False).GetGlobalClientList("TJ088A")
+            Assert.Equal(1, v.Count)
+            Assert.Equal("SYD01", CStr(v(0)("SiteID")))
+            Dim c As Client = v.GetClient(0)
+            Assert.Equal("Test TJ088A", c.CompanyName)
+            Assert.Equal(0, c.LeaseCount)
+        Finally
+            Remove("TJ088A")
+        End Try
+    End Sub
+
+    ''' As frmSetTravellingSite's OK for a client travelling to another site, then its Reset in
+    ''' frmSelectTravellingClient, each followed by File > Save.
+    <Fact>
+    Public Sub J084_TravellingSiteIsChangedAndReset()
+        Dim Clean = Sub()
+                        Scalar("DELETE FROM tblClientOnTravel WHERE SiteID='TJ084' OR ClientID=(SELECT ClientID FROM tblClient WHERE ClientCode='TJ084A')")
+                        Remove("TJ084A")
+                        Scalar("DELETE FROM tblSite WHERE SiteID='TJ084'")
+                    End Sub
+        Clean()
+        Try
+            Scalar("INSERT INTO tblSite (SiteID, SiteName, Description, LocationCode, SiteType, AddressLine1, PostCode, CompanyID, HottdeskCode, TaxOnTotal, TaxRate, CallBilling, InternetBilling, AccountSummary, CallBillingLimit, InternetBillingLimit, HottdeskVersion, ReportType, WorkstationPackagesEnabled) " &
+                   "VALUES ('TJ084', 'Test 084', 'Test', 'SY1', 1, 'Street', '2000', 'HQ', 'T84', 0, 10, 0, 0, 1, 0, 0, 2, 1, 0)")
+            Dim id As String = AddClient(New OTIISSystem("admin", "admin", False), "TJ084A").ClientID
+            Scalar("INSERT INTO tblClientOnTravel (ClientID, SiteID, LastUpdated, Updatedby) VALUES (@p0, 'TJ084', @p1, 'admin')", id, Date.Now)
+            Dim theSystem As New OTIISSystem("admin", "admin", False)
+            Dim v As ClientOnTravelView = theSystem.CurrentSite.GetAllClientOnTravel(False)
+            v.RowFilter = "ClientID='" & id & "'"
+            Dim c As Client = v.GetClient(0)
+            Assert.Equal("TJ084", c.TravellingSite.SiteID)
+            c.TravellingSite = theSystem.CurrentSite
+            theSystem.SaveChanges()
+            Assert.Equal("SYD01", CStr(Scalar("SELECT SiteID FROM tblClientOnTravel WHERE ClientID=@p0", id)))
+            c.ResetTravellingSite()
+            theSystem.SaveChanges()
+            Assert.False(c.OnTravel)
+            Assert.Equal(0, CInt(Scalar("SELECT COUNT(*) FROM tblClientOnTravel WHERE ClientID=@p0", id)))
+        Finally
+            Clean()
         End Try
     End Sub
 End Class

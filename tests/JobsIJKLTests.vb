@@ -463,4 +463,138 @@ Public Class JobsIJKLTests
             Remove("J108")
         End Try
     End Sub
+
+    <Fact>
+    Public Sub J107_WirelessAccountIsFoundAndItsNamesAreSaved()
+        Dim theSystem As OTIISSystem = Setup("J107", OTIISItemType.SmartOffice)
+        Dim a As Client = theSystem.CurrentSite.GetClientByCode("TJ107A")
+        Try
+            Dim k As Contact = a.GetNewContactObject
+            k.Firstname = "Ann"
+            k.Lastname = "Lee"
+            a.AddContact(k)
+            theSystem.SaveChanges()
+            ' the wireless account and its user name, as the online sign-up writes them
+            Scalar("INSERT INTO tblWirelessUser (ClientID, ContactNo, ServiceType, DateCreated, Createdby, LastUpdated, Updatedby) VALUES (@p0, @p1, 8, @p2, 'web', @p2, 'web')", a.ClientID, k.ContactNo, Date.Now)
+            Scalar("INSERT INTO tblPersonalCredential (Username, Password, Active, DateCreated, Createdby, LastUpdated, Updatedby) VALUES ('tj107a.ann', 'x', 1, @p0, 'web', @p0, 'web')", Date.Now)
+            Scalar("INSERT INTO tblClientCredential (ClientID, ContactNo, Username, DateCreated, Createdby, LastUpdated, Updatedby) VALUES (@p0, @p1, 'tj107a.ann', @p2, 'web', @p2, 'web')", a.ClientID, k.ContactNo, Date.Now)
+            ' frmSelectWirelessUser searches by client, frmWirelessUser's OK, then File > Save
+            Dim again As New OTIISSystem("admin", "admin", False)
+            Dim v As WirelessUserView = again.CurrentSite.GetAllWilressUserAccount
+            v.SetRowFilter("ClientID") = "TJ107A"
+            Assert.Equal(1, v.Count)
+            Dim u As WirelessUser = v.GetWirelessUser(0)
+            Assert.Equal("tj107a.ann", u.Username)
+            Assert.Equal("Smart Office", u.ServiceTypeDesc)
+            u.Firstname = "Anne"
+            u.AltLastname = "Li"
+            again.SaveChanges()
+            Assert.Equal("Anne", CStr(Scalar("SELECT Firstname FROM tblContact WHERE ClientID=@p0", a.ClientID)))
+            Assert.Equal("Li", CStr(Scalar("SELECT AltLastname FROM tblContact WHERE ClientID=@p0", a.ClientID)))
+        Finally
+            Scalar("DELETE FROM tblClientCredential WHERE ClientID=@p0", a.ClientID)
+            Scalar("DELETE FROM tblPersonalCredential WHERE Username='tj107a.ann'")
+            Scalar("DELETE FROM tblWirelessUser WHERE ClientID=@p0", a.ClientID)
+            Remove("J107")
+        End Try
+    End Sub
+
+    <Fact>
+    Public Sub J122_OnlineApplicationIsFoundActivatedMadeAClientAndDeleted()
+        Remove("J122")
+        Scalar("INSERT INTO [TELTELIN_WEB].dbo.tblProspectClient (CompanyName, FirstName, LastName, Email, Username, SiteID, LanguageID, DateCreated, RowGuid) VALUES ('Test J122', 'Ann', 'Lee', 'ann@localhost', 'tj122.ann', 'SYD01', 1, @p0, @p1)", Date.Now, Guid.NewGuid.ToString)
+        Scalar("INSERT INTO tblPersonalCredential (Username, Password, Active, DateCreated, Createdby, LastUpdated, Updatedby) VALUES ('tj122.ann', 'x', 0, @p0, 'web', @p0, 'web')", Date.Now)
+        Dim theSystem As New OTIISSystem("admin", "admin", False)
+        Dim site As Site = theSystem.CurrentSite
+        Dim Find As Func(Of VirtualApplication) = Function() New VirtualApplication(CType(site.GetAllVOProspects("Test J122", Today.AddMonths(-1), Today.AddDays(1))(0).Row, OTIISDBLib.VOProsectClientDataSet.view_NewVOProspectClientRow))
+        Try
+            ' frmSelectOnlineSaleProspect: search, Activate Account
+            Dim app As VirtualApplication = Find()
+            Assert.False(app.IsActivated)
+            Assert.True(site.ActivateProspect(app))
+            app = Find()
+            Assert.True(app.IsActivated)
+            Assert.False(app.IsClientAlready)
+            ' frmOnlineVirtualSetUpWizard: the client, its primary contact with the applicant's account, then File > Save
+            Dim c As Client = site.GetNewClientObject("TJ122A")
+            c.CompanyName = app.CompanyName
+            c.DefaultLanguage = theSystem.GetLanguageByID(app.LanguageID)
+            c.ClientType = theSystem.GetClientType(ClientType.Virtual)
+            site.AddClient(c)
+            Dim k As Contact = c.GetNewContactObject
+            k.Firstname = app.Firstname
+            k.Lastname = app.Lastname
+            c.AddContact(k)
+            c.GetPrimaryContact.UpdateProspectPersonalCredential(app)
+            app.ClientID = c.ClientID
+            theSystem.SaveChanges()
+            Assert.Equal("tj122.ann", CStr(Scalar("SELECT Username FROM tblClientCredential WHERE ClientID=@p0", c.ClientID)))
+            ' listed again, it is a client already; Delete takes it off the list
+            app = Find()
+            Assert.True(app.IsClientAlready)
+            app.Delete()
+            Assert.Equal(0, site.GetAllVOProspects("Test J122", Today.AddMonths(-1), Today.AddDays(1)).Count)
+        Finally
+            Scalar("DELETE FROM tblVirtualOfficeProspectDeleted WHERE ProspectID IN (SELECT ProspectID FROM [TELTELIN_WEB].dbo.tblProspectClient WHERE Username='tj122.ann')")
+            Scalar("DELETE FROM tblVirtualOfficeClientCreation WHERE ProspectID IN (SELECT ProspectID FROM [TELTELIN_WEB].dbo.tblProspectClient WHERE Username='tj122.ann')")
+            Scalar("DELETE FROM tblClientCredential WHERE Username='tj122.ann'")
+            Scalar("DELETE FROM tblPersonalCredential WHERE Username='tj122.ann'")
+            Scalar("DELETE FROM [TELTELIN_WEB].dbo.tblProspectClient WHERE Username='tj122.ann'")
+            Remove("J122")
+        End Try
+    End Sub
+
+    ' Needs the WorkSmart stand-in (stubs/WorkSmart) at the AppSetting WorkSmartService.
+    <Fact>
+    Public Sub J098_WorkSmartDashboardShowsAndUpdatesTheRegisteredExtension()
+        Dim theSystem As OTIISSystem = Setup("J098", OTIISItemType.Extension)
+        Dim site As Site = theSystem.CurrentSite
+        Try
+            Dim k As Contact = site.GetClientByCode("TJ098A").GetNewContactObject
+            k.Firstname = "Ann"
+            k.Lastname = "Lee"
+            site.GetClientByCode("TJ098A").AddContact(k)
+            site.RemoveWorkSmartData("098")
+            ' frmDashboard on an extension WorkSmart does not know: blank, not registered
+            Dim org As WSOrganisation = site.GetWorkSmartOrgData("098")
+            Assert.False(org.IsExitsInWS)
+            Assert.Equal("", org.OrgName)
+            ' registered (frmRegisterPhone), then frmDashboard shows it; Update writes the scratch pad
+            site.RegisterVirtualClientWithWorkSmart("098", k, "Answer as Test", "")
+            org = site.GetWorkSmartOrgData("098")
+            Assert.True(org.IsExitsInWS)
+            Assert.Equal("Test TJ098A", org.OrgName)
+            Assert.Equal("Ann Lee", org.GetWSContact(0).Name)
+            org.ScratchPad = "Answer as Test Co"
+            org.CommitChanges()
+            Assert.Equal("Answer as Test Co", site.GetWorkSmartOrgData("098").ScratchPad)
+        Finally
+            site.RemoveWorkSmartData("098")
+            Remove("J098")
+        End Try
+    End Sub
+
+    <Fact>
+    Public Sub J101_ASuiteLeasedMeanwhileOnAnotherWorkstationIsRefusedOnSave()
+        Dim theSystem As OTIISSystem = Setup("J102", OTIISItemType.Suite)
+        Try
+            Dim site As Site = theSystem.CurrentSite
+            site.AddSuite("102", "Test suite", 800D, 1000D, 0D, True)
+            theSystem.SaveChanges()
+            Dim start As Date = site.GetOpenPeriod.StartDate
+            ' frmAllocateSuite leases the free suite 102 to TJ102A ...
+            site.GetClientByCode("TJ102A").CreateNewlease(site.GetSuite("102"), start, 900D, 1000D, start.AddMonths(6), "Rent")
+            ' ... while another workstation has put it in use by TJ102B
+            Scalar("INSERT INTO tblActiveSuite (SuiteNo, SiteID, ClientID, Createdby, DateCreated, DateToReview, ReviewCount) VALUES (102, 'SYD01', @p0, 'other', @p1, @p1, 0)", site.GetClientByCode("TJ102B").ClientID, start)
+            ' File > Save is refused; frmMain's save drops the refused lease and the rest saves
+            Dim ex As ElmeZo.SuiteInUseException = Assert.Throws(Of ElmeZo.SuiteInUseException)(Sub() theSystem.SaveChanges())
+            theSystem.RemoveInvalidLease(ex.SiteID, CStr(ex.SuiteNo))
+            theSystem.SaveChanges()
+            Dim again As New OTIISSystem("admin", "admin", False)
+            Assert.Equal("TJ102B", again.CurrentSite.GetSuite("102").Client.ClientCode)
+            Assert.Equal(0, CInt(Scalar("SELECT COUNT(*) FROM tblLease WHERE SuiteNo=102 AND SiteID='SYD01'")))
+        Finally
+            Remove("J102")
+        End Try
+    End Sub
 End Class

@@ -393,4 +393,78 @@ Public Class JobsItemsSitesTests
             RemoveItem("TJ040")
         End Try
     End Sub
+
+    ''' As frmInvoiceGroup (Add, twice), File > Save; then frmInvoiceGroup (Edit) in a new session, File > Save.
+    <Fact>
+    Public Sub J017_InvoiceGroupsAreAddedEditedAndReadBack()
+        Dim theSystem As New OTIISSystem("admin", "admin", False)
+        Try
+            theSystem.AddInvoiceGroup("TJ17A", "Group J017 A")
+            theSystem.AddInvoiceGroup("TJ17B", "Group J017 B")
+            theSystem.SaveChanges()
+            theSystem = New OTIISSystem("admin", "admin", False)
+            For i As Integer = 0 To theSystem.InvoiceGroupCount - 1
+                If theSystem.GetInvoiceGroup(i).InvoiceCode = "TJ17B" Then theSystem.GetInvoiceGroup(i).Description = "Group J017 B edited"
+            Next
+            theSystem.SaveChanges()
+            Assert.Equal(1, CInt(Scalar("SELECT COUNT(*) FROM tblInvoiceGroup WHERE InvoiceGroup='TJ17A'")))
+            Assert.Equal("Group J017 B edited", Scalar("SELECT Description FROM tblInvoiceGroup WHERE InvoiceGroup='TJ17B'"))
+        Finally
+            Scalar("DELETE FROM tblInvoiceGroup WHERE InvoiceGroup IN ('TJ17A', 'TJ17B')")
+        End Try
+    End Sub
+
+    ''' As frmSetUpVirtualOffice: frmAddItemPrice (Add, tax exempt) then frmItemPrice (Edit), each followed by File > Save.
+    <Fact>
+    Public Sub J036_VirtualOfficeBasePriceIsAddedThenEdited()
+        Dim theSystem As New OTIISSystem("admin", "admin", False)
+        RemoveItem("TJ036")
+        Try
+            Dim ID As String = AddItem(theSystem, "TJ036").ItemID
+            Assert.Null(theSystem.GetCountry("AU").GetItemPrice(ID)) ' the form's check that the item has no price there yet
+            theSystem.GetCountry("AU").AddItemPriceWithLoyaltyCredit(ID, 99.5D, OTIISChargeUnit.Monthly, 5D)
+            theSystem.SaveChanges()
+            theSystem = New OTIISSystem("admin", "admin", False)
+            Assert.Equal(99.5D, theSystem.GetCountry("AU").GetItemPrice(ID).BasePrice)
+            theSystem.GetCountry("AU").GetItemPrice(ID).BasePrice = 105D
+            theSystem.SaveChanges()
+            Assert.Equal(105D, CDec(Scalar("SELECT BasePrice FROM tblItemPrice WHERE CountryCode='AU' AND ItemID=@p0", ID)))
+        Finally
+            RemoveItem("TJ036")
+        End Try
+    End Sub
+
+    ''' As frmSelectVirtualOfficeProduct (search) and frmSelectVirtualOfficePackage's Select with frmVirtualOfficePackage's OK, then File > Save.
+    <Fact>
+    Public Sub J037_J038_OnlineProductIsListedAndPackageIsEdited()
+        Dim theSystem As New OTIISSystem("admin", "admin", False)
+        RemoveItem("TJ037") : RemoveItem("TJ038")
+        Try
+            AddItem(theSystem, "TJ037").ItemType = OTIISItemType.VirtualOffice
+            AddItem(theSystem, "TJ038").ItemType = OTIISItemType.VirtualOffice
+            theSystem.SaveChanges()
+            Dim Product As String = theSystem.GetItemMasterByCode("TJ037").ItemID, Package As String = theSystem.GetItemMasterByCode("TJ038").ItemID
+            Scalar("INSERT INTO tblVirtualOfficeProduct (ItemID, Description) VALUES (@p0, 'Online J037')", Product)
+            Scalar("INSERT INTO tblVirtualOfficePackagedItem (PackageID, ItemID) VALUES (@p0, @p1)", Package, Product)
+            theSystem = New OTIISSystem("admin", "admin", False)
+            Dim Products As VirtualOfficeProductView = theSystem.GetAllVirtualOfficeProducts()
+            Products.Criteria = "Online J037"
+            Assert.Equal(1, Products.Count)
+            Dim Packages As VirtualOfficePackageView = theSystem.GetAllVirtualOfficePackages()
+            For i As Integer = 0 To Packages.Count - 1
+                If CStr(Packages(i)("ItemCode")) = "TJ038" Then
+                    Packages.GetVirtualOfficePackage(i).Description = "Package J038"
+                    Packages.GetVirtualOfficePackage(i).Active = True
+                End If
+            Next
+            theSystem.SaveChanges()
+            Assert.Equal("Package J038", Scalar("SELECT Description FROM tblItemMaster WHERE ItemID=@p0", Package))
+            Assert.Equal(1, CInt(Scalar("SELECT COUNT(*) FROM tblVirtualOfficePackage WHERE ItemID=@p0", Package)))
+        Finally
+            For Each t As String In New String() {"tblVirtualOfficePackage", "tblVirtualOfficePackagedItem", "tblVirtualOfficeProduct"}
+                Scalar("DELETE FROM " & t & " WHERE ItemID IN (SELECT ItemID FROM tblItemMaster WHERE ItemCode IN ('TJ037', 'TJ038'))")
+            Next
+            RemoveItem("TJ037") : RemoveItem("TJ038")
+        End Try
+    End Sub
 End Class

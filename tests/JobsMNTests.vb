@@ -92,16 +92,21 @@ Public Class JobsMNTests
             Dim period As AccountPeriod = site.GetOpenPeriod
             c.CreateRecurringAllocation(site.GetAvailableItemByCode("J129"), period.RecStartDate.AddMonths(-1), 100D, 100D, 1, "Rent", False)
             theSystem.SaveChanges()
-            ' as Process Recurring Charge, twice: the second run replaces the first
+            ' as Process Recurring Charge, twice, then File > Save with frmMain's reload: the second run replaces the first
             For i As Integer = 1 To 2
                 site.RemoveRecurringCharge()
                 site.ProcessRecurringCharge()
                 theSystem.SaveChanges()
+                If theSystem.RefreshAfterSave Then theSystem.Refresh(site.SiteID, False)
+                site = theSystem.CurrentSite
             Next
-            ' the list the form shows after processing (the database's log-in data set does not read them back)
-            Dim v As DataView = site.GetAllRecurringCharge("ClientCode='TJ129A'")
+            ' View Recurring Charge in a new session
+            Dim v As DataView = New OTIISSystem("admin", "admin", False).CurrentSite.GetAllRecurringCharge("ClientCode='TJ129A'")
             Assert.Equal(1, v.Count)
             Assert.Equal(100D, CDec(v(0)("BillingAmount")))
+            ' a later save of another change keeps them
+            site.AddTransaction(site.GetAvailableItemByCode("J129"), site.GetClientByCode("TJ129A"), 1, 5D, period.EndDate, "Other", "")
+            theSystem.SaveChanges()
             Assert.Equal(1, CInt(Scalar("SELECT COUNT(*) FROM tblRecurringCharge WHERE ClientCode='TJ129A' AND PeriodCode=@p0", period.PeriodCode)))
             ' J130: View Recurring Charge filtered by the activity
             Assert.Equal(1, site.GetAllRecurringCharge(theSystem.GetActivityGroupByCode("J129")).Count)
@@ -284,7 +289,7 @@ Public Class JobsMNTests
             Scalar("INSERT INTO tblCreditCard (CardTypeID, Name) VALUES (9139, 'Test card')")
             Dim theSystem As New OTIISSystem("admin", "admin", False)
             Dim card As CreditCardType = theSystem.CreditCards.Cast(Of CreditCardType).First(Function(k) k.CardTypeID = 9139)
-            ' as frmCreditCardPayment's OK button: no payment processor answers, so it stays unpaid
+            ' as frmCreditCardPayment's OK button: the gateway (stand-in) declines the card, so nothing is paid
             Dim cp As CreditCardPaymentResult = theSystem.CurrentSite.GetClientByCode("TJ139A").MakeCreditCardPayment(card, "4111111111111111", "Ann Lee", "123", "30", "12", 20D)
             Assert.NotEqual(CreditCardPaymentResultType.Success, cp.ResultCode)
             Assert.Equal(20D, CDec(Scalar("SELECT PaymentAmount FROM tblCreditCardPayment WHERE OrderNumber=@p0", cp.OrderNumber)))
@@ -294,6 +299,380 @@ Public Class JobsMNTests
             Scalar("DELETE FROM tblCreditCardPayment WHERE ClientCode='TJ139A'")
             Scalar("DELETE FROM tblCreditCard WHERE CardTypeID=9139")
             Remove("J139")
+        End Try
+    End Sub
+
+    ''' Issue 16: two charges, a receipt allocated to them, a credit note, a card payment the gateway
+    ''' declines, a receipt amount frmReceipt refuses; saved and read back with the client's balance.
+    <Fact>
+    Public Sub J134_J139_J143_ChargesReceiptCreditNoteAndDeclinedCardGiveTheBalance()
+        Dim theSystem As OTIISSystem = Setup("J190")
+        Dim gateway As String = Configuration.ConfigurationManager.AppSettings("PaymentGatewayService")
+        Try
+            Scalar("INSERT INTO tblCreditCard (CardTypeID, Name) VALUES (9190, 'Test card')")
+            theSystem = New OTIISSystem("admin", "admin", False)
+            Dim site As Site = theSystem.CurrentSite
+            Dim c As Client = site.GetClientByCode("TJ190A")
+            Dim item As AvailableItem = site.GetAvailableItemByCode("J190")
+            Dim period As AccountPeriod = site.GetOpenPeriod
+            site.AddTransaction(item, c, 1, 100D, period.EndDate, "One", "", "")
+            site.AddTransaction(item, c, 1, 50D, period.EndDate, "Two", "", "")
+            ' frmReceipt (all 150 to the current invoice) and frmCreditNote
+            c.AddReceipt(period, period.EndDate, 150D, "Paid", 150D, 0D, 0D, 0D, OTIISPaymentMethod.PDS, "")
+            c.AddCreditNote(item, period.EndDate, 20D, 20D, 0D, 0D, 0D, "Credit")
+            ' frmCreditCardPayment: the gateway declines the card (no receipt) until this test approves it
+            Dim card As CreditCardType = theSystem.CreditCards.Cast(Of CreditCardType).First(Function(k) k.CardTypeID = 9190)
+            Dim cp As CreditCardPaymentResult = c.MakeCreditCardPayment(card, "4000000000000002", "Ann Lee", "123", "30", "12", 40D)
+            Assert.Equal(CreditCardPaymentResultType.Declined, cp.ResultCode)
+            Assert.Equal("05", cp.MerchantErrorCode)
+            Using wc As New Net.WebClient
+                wc.UploadValues(gateway & "approve", New Specialized.NameValueCollection From {{"CardNumber", "4000000000000002"}})
+            End Using
+            Assert.Equal(CreditCardPaymentResultType.Success, c.MakeCreditCardPayment(card, "4000000000000002", "Ann Lee", "123", "30", "12", 40D).ResultCode)
+            ' frmReceipt refuses a receipt of nothing
+            Const f As Reflection.BindingFlags = Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Instance
+            Type.GetType("VelveTia.Globals, VelveTia").GetProperty("_theSystem", Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Static).SetValue(Nothing, theSystem)
+            Using form As New VelveTia.frmReceipt
+                Dim ctl As Func(Of String, Object) = Function(n) form.GetType().GetProperty(n, f).GetValue(form)
+                form.GetType().GetMethod("ShowAdd", f).Invoke(form, Nothing)
+                CType(ctl("txtClient"), TextBox).Text = "TJ190A"
+                form.GetType().GetMethod("txtClient_Validating", f).Invoke(form, New Object() {Nothing, New ComponentModel.CancelEventArgs})
+                CType(ctl("txtNetAmount"), TextBox).Text = "0"
+                CType(ctl("btnOK"), Button).PerformClick()
+                Assert.Equal("Net Amount cannot be negative or zero value", CType(ctl("StatusBarPanel1"), StatusBarPanel).Text)
+            End Using
+            theSystem.SaveChanges()
+            Dim again As Client = New OTIISSystem("admin", "admin", False).CurrentSite.GetClientByCode("TJ190A")
+            Assert.Equal(1, again.ReceiptCount)
+            Assert.Equal(1, again.CreditNoteCount)
+            Assert.Equal(165D, CDec(Scalar("SELECT SUM(BillingAmount + Tax) FROM tblCurrentTransaction WHERE ClientCode='TJ190A'")))
+            ' nothing invoiced yet: what the receipt and the credit note pay to the current invoice
+            Assert.Equal(-170D, again.GetCurrentOutStandingBalance)
+        Finally
+            Using wc As New Net.WebClient
+                wc.UploadString(gateway & "approve?CardNumber=4000000000000002", "DELETE", "")
+            End Using
+            Scalar("DELETE FROM tblCreditCardPaymentQueue WHERE OrderNumber IN (SELECT OrderNumber FROM tblCreditCardPayment WHERE ClientCode='TJ190A')")
+            Scalar("DELETE FROM tblCreditCardPayment WHERE ClientCode='TJ190A'")
+            Scalar("DELETE FROM tblCreditCard WHERE CardTypeID=9190")
+            Remove("J190")
+        End Try
+    End Sub
+
+    <Fact>
+    Public Sub J125_TravellingClientOfAnotherSiteIsChargedForItsHomeSite()
+        Setup("J125")
+        Scalar("INSERT INTO tblSite (SiteID, SiteName, Description, LocationCode, SiteType, AddressLine1, PostCode, CompanyID, HottdeskCode, TaxOnTotal, TaxRate, CallBilling, InternetBilling, AccountSummary, CallBillingLimit, InternetBillingLimit, HottdeskVersion, ReportType, WorkstationPackagesEnabled) " &
+               "VALUES ('TJ125', 'Test 125', 'Test', 'SY1', 1, 'Street', '2000', 'HQ', 'T25', 0, 10, 0, 0, 1, 0, 0, 2, 1, 0)")
+        Try
+            Dim theSystem As New OTIISSystem("admin", "admin", False)
+            Dim home As Func(Of OTIISSystem, Site) = Function(s) Enumerable.Range(0, s.SiteCount).Select(Function(i) s.GetSite(i)).First(Function(x) x.SiteID = "TJ125")
+            Dim c As Client = home(theSystem).GetNewClientObject("TJ125B")
+            c.CompanyName = "Visitor" : c.DefaultLanguage = theSystem.Languages(0) : c.ClientType = theSystem.GetClientType(0)
+            home(theSystem).AddClient(c)
+            theSystem.SaveChanges()
+            ' a new session, as frmTravellingClientTransaction: the travel site, the client code, item, qty and price
+            theSystem = New OTIISSystem("admin", "admin", False)
+            Dim site As Site = theSystem.CurrentSite
+            site.AddTravellingClientTransaction(site.GetAvailableItemByCode("J125"), home(theSystem).GetClientByCode("TJ125B"), 2, 30D, site.GetOpenPeriod.EndDate, "Visit", "")
+            theSystem.SaveChanges()
+            Assert.Equal("TJ125 SYD01 60", CStr(Scalar("SELECT CONCAT(SiteID, ' ', TravellingSiteID, ' ', ROUND(BillingAmount)) FROM tblCurrentTransaction WHERE ClientCode='TJ125B'")))
+            Assert.Equal(1, New OTIISSystem("admin", "admin", False).CurrentSite.GetAllTravellingClientTransactions().Count)
+        Finally
+            Scalar("DELETE FROM tblCurrentTransaction WHERE ClientCode='TJ125B'")
+            Scalar("DELETE FROM tblClient WHERE ClientCode='TJ125B'")
+            Scalar("DELETE FROM tblSite WHERE SiteID='TJ125'")
+            Remove("J125")
+        End Try
+    End Sub
+
+    <Fact>
+    Public Sub J124_CourierChargeIsPricedFromTheMatrix()
+        Dim clean As Action = Sub()
+                                  For Each t As String In New String() {"tblCourierPrice", "tblCourierZone", "tblCourierWeight", "tblCourier"}
+                                      Scalar("DELETE FROM " & t & " WHERE CourierCode=9124")
+                                  Next
+                              End Sub
+        clean()
+        Setup("J124")
+        Scalar("UPDATE tblItemMaster SET ItemType=@p0 WHERE ItemID='J124'", CInt(OTIISItemType.CourierCharge))
+        Scalar("INSERT INTO tblCourier (CourierCode, Name, CountryCode, ChargeOffset) VALUES (9124, 'Test courier', 'AU', 1.5)")
+        Scalar("INSERT INTO tblCourierZone (CourierCode, ZoneCode, Description) VALUES (9124, 'A', 'City')")
+        Scalar("INSERT INTO tblCourierWeight (CourierCode, Weight, Description) VALUES (9124, 2, 'Up to 2 kg')")
+        Scalar("INSERT INTO tblCourierPrice (CourierCode, ZoneCode, Weight, StreetPrice) VALUES (9124, 'A', 2, 20)")
+        Try
+            Dim theSystem As New OTIISSystem("admin", "admin", False)
+            Dim site As Site = theSystem.CurrentSite
+            ' as frmCourierTransaction: courier, zone, weight and a 10% surcharge; 20 x 1.5 x 1.1
+            Dim k As Courier = Enumerable.Range(0, theSystem.CourierCount).Select(Function(i) theSystem.GetCourier(i)).First(Function(x) x.CourierCode = 9124)
+            Assert.Equal(33D, k.GetChargePrice(k.GetCourierZone(0), k.GetCourierWeight(0), 10D))
+            site.AddTransaction(site.GetAvailableItemByType(OTIISItemType.CourierCharge), site.GetClientByCode("TJ124A"), 1, site.GetOpenPeriod.EndDate, "Parcel", k, k.GetCourierZone(0), k.GetCourierWeight(0), 10D, "C1")
+            theSystem.SaveChanges()
+            Assert.Equal(33D, CDec(Scalar("SELECT BillingAmount FROM tblCurrentTransaction WHERE ClientCode='TJ124A' AND CourierCode=9124")))
+            Dim again As Site = New OTIISSystem("admin", "admin", False).CurrentSite
+            Assert.Equal(1, again.GetAllCourierTransactions(again.GetClientByCode("TJ124A").ClientID).Count)
+        Finally
+            clean()
+            Remove("J124")
+        End Try
+    End Sub
+
+    <Fact>
+    Public Sub J128_BookingChargeIsListedEditedAndDeleted()
+        Dim theSystem As OTIISSystem = Setup("J128")
+        Try
+            Dim site As Site = theSystem.CurrentSite
+            Dim day As Date = site.GetOpenPeriod.EndDate
+            site.AddTransaction(site.GetAvailableItemByCode("J128"), site.GetClientByCode("TJ128A"), 2, 25D, day, "Room", "")
+            site.AddTransaction(site.GetAvailableItemByCode("J128"), site.GetClientByCode("TJ128A"), 1, 5D, day, "Other", "")
+            theSystem.SaveChanges()
+            ' the booking's charge (as a booking of the resource views leaves it)
+            Scalar("UPDATE tblCurrentTransaction SET BookingNo=9128 WHERE ClientCode='TJ128A' AND Description='Room'")
+            theSystem = New OTIISSystem("admin", "admin", False)
+            ' as frmSelectBookingTransaction: filter by client and dates, then frmUpdateTransaction's OK
+            Dim v As DataView = theSystem.CurrentSite.GetAllBookingTransactions("TJ128A", day.AddDays(-1), day)
+            Assert.Equal(1, v.Count)
+            Dim t As New Transaction(v(0).Row)
+            t.UnitQty = 3
+            theSystem.SaveChanges()
+            Assert.Equal(75D, CDec(Scalar("SELECT BillingAmount FROM tblCurrentTransaction WHERE BookingNo=9128")))
+            ' Delete, File > Save
+            t.Delete()
+            theSystem.SaveChanges()
+            Assert.Equal("Other", CStr(Scalar("SELECT Description FROM tblCurrentTransaction WHERE ClientCode='TJ128A'")))
+        Finally
+            Remove("J128")
+        End Try
+    End Sub
+
+    <Fact>
+    Public Sub J132_J133_TimedTaskIsBilledInUnitsListedEditedAndDeleted()
+        Dim theSystem As OTIISSystem = Setup("J132")
+        Try
+            Dim site As Site = theSystem.CurrentSite
+            ' frmTaskTimer: New, client and item, Start, Stop after 20 minutes (two 15-minute units), Close Task, Save
+            Dim t As Task = theSystem.CurrentUser.GetNewTaskObject(site)
+            t.Client = site.GetClientByCode("TJ132A")
+            t.Item = site.GetAvailableItemByCode("J132")
+            Dim t0 As Date = Now
+            t.Start(t0)
+            t.Pause(t0.AddMinutes(20))
+            t.Description = "Typing"
+            t.CompleteTask(t0.AddMinutes(20))
+            theSystem.SaveChanges()
+            Assert.Equal("2 200 20", CStr(Scalar("SELECT CONCAT(Unit, ' ', ROUND(BillingAmt), ' ', ROUND(Tax)) FROM tblTaskRecord WHERE ClientCode='TJ132A'")))
+            ' J133 View Task Records: filter by client and user, frmTaskRecord's OK, then Delete
+            theSystem = New OTIISSystem("admin", "admin", False)
+            site = theSystem.CurrentSite
+            Dim v As DataView = site.GetAllTaskRecords(0, site.GetClientByCode("TJ132A"), Nothing, "admin", Today.AddDays(-1), Today)
+            Assert.Equal(1, v.Count)
+            Dim r As TaskRecord = site.GetTaskRecord(CInt(v(0)("TaskRecordID")))
+            r.Unit = 3
+            theSystem.SaveChanges()
+            Assert.Equal(300D, CDec(Scalar("SELECT BillingAmt FROM tblTaskRecord WHERE ClientCode='TJ132A'")))
+            r.Delete()
+            theSystem.SaveChanges()
+            Assert.Equal(0, CInt(Scalar("SELECT COUNT(*) FROM tblTaskRecord WHERE ClientCode='TJ132A'")))
+        Finally
+            Scalar("DELETE FROM tblTaskRecord WHERE ClientCode='TJ132A'")
+            Remove("J132")
+        End Try
+    End Sub
+
+    <Fact>
+    Public Sub J131_GlobalMarkUpEndsTheAllocationAndGoesOnAtTheNewPrice()
+        Dim theSystem As OTIISSystem = Setup("J131")
+        Try
+            Dim site As Site = theSystem.CurrentSite
+            Dim period As AccountPeriod = site.GetOpenPeriod
+            site.GetClientByCode("TJ131A").CreateRecurringAllocation(site.GetAvailableItemByCode("J131"), period.RecStartDate.AddMonths(-2), 100D, 100D, 1, "Rent", True)
+            theSystem.SaveChanges()
+            Scalar("UPDATE tblClient SET AcceptMarkUp=1 WHERE ClientCode='TJ131A'")
+            ' Mark Up for Recurring Items: 10% from the recurring start, Select All, Apply
+            theSystem = New OTIISSystem("admin", "admin", False)
+            site = theSystem.CurrentSite
+            Dim v As RecurringItemView = site.GetAllMarkUpRecurringItem(10D)
+            v.RowFilter = "ItemCode='J131'"
+            Assert.Equal(110D, CDec(v(0)("NewPrice")))
+            v.ApplyAll()
+            site.ProcesGlobalMarkUp(v, False, period.RecStartDate)
+            theSystem.SaveChanges()
+            Assert.Equal(110D, CDec(Scalar("SELECT Price FROM tblRecurringAllocation WHERE ClientCode='TJ131A' AND EndDate IS NULL AND StartDate=@p0", period.RecStartDate)))
+            Assert.Equal(period.RecStartDate.AddDays(-1), CDate(Scalar("SELECT EndDate FROM tblRecurringAllocation WHERE ClientCode='TJ131A' AND Price=100")))
+        Finally
+            Remove("J131")
+        End Try
+    End Sub
+
+    <Fact>
+    Public Sub J136_ProposedPaymentFileListsTheClientsBankAndAmount()
+        Dim clean As Action = Sub()
+                                  Scalar("DELETE FROM tblClientPaymentOption WHERE ClientID='TJ136ASYD01'")
+                                  Scalar("DELETE FROM tblClientBankAccount WHERE ClientID='TJ136ASYD01'")
+                                  Scalar("DELETE FROM tblPaymentType WHERE PaymentCode='Z6'")
+                              End Sub
+        clean()
+        Scalar("INSERT INTO tblPaymentType (PaymentCode, Description) VALUES ('Z6', 'Test debit')")
+        Dim theSystem As OTIISSystem = Setup("J136")
+        Dim f As String = IO.Path.GetTempFileName()
+        Try
+            ' frmClient's payment page, then File > Save
+            Dim c As Client = theSystem.CurrentSite.GetClientByCode("TJ136A")
+            c.PaymentType = theSystem.GetPaymentType("Z6")
+            c.ProposedAmount = 120D
+            c.AccountName = "Ann Lee" : c.BankBSB = "062000" : c.BankAccountNo = "1234"
+            theSystem.SaveChanges()
+            ' a new session: Export Proposed Payment, comma-delimited
+            theSystem = New OTIISSystem("admin", "admin", False)
+            Assert.Equal("1234", theSystem.CurrentSite.GetClientByCode("TJ136A").BankAccountNo)
+            theSystem.CurrentSite.GenerateProposedPaymentFile(f, Text.Encoding.UTF8, ",", OTIISExpiryDateFormat.dtMMYY, "Z6")
+            Assert.Equal("TJ136A,Ann Lee,0620001234,,120.00", IO.File.ReadAllText(f).Trim)
+        Finally
+            IO.File.Delete(f)
+            clean()
+            Remove("J136")
+        End Try
+    End Sub
+
+    <Fact>
+    Public Sub J138_BatchWithHoldingTaxReceiptPaysTheWithheldTax()
+        Dim open As AccountPeriod = Setup("J138").CurrentSite.GetOpenPeriod
+        Dim id As Object = Scalar("SELECT ClientID FROM tblClient WHERE ClientCode='TJ138A'")
+        Try
+            Scalar("INSERT INTO tblWithHoldingTax (TaxCode, Name, Description, CountryCode, TaxLevel) VALUES (9138, 'WHT', 'Test', 'AU', 1)")
+            Scalar("UPDATE tblClient SET WithholdingID='W138' WHERE ClientID=@p0", id)
+            ' last period's invoice of 110 of which the client withheld 10
+            Scalar("INSERT INTO tblInvoice (InvoiceNo, ClientID, PeriodCode, SiteID, SubTotal, Tax, GrandTotal, BalanceRemaining, LoyaltyCredit, BalanceForwarded, LessReceipt, InvoiceDate, BalanceForwardTo, WithHeldTax, DepositBilled, Createdby, DateCreated, Journal, DepositRepaid, ReceiptFromDeposit, DepositHeld) " &
+                   "VALUES ('TJ138A-1', @p0, @p1, 'SYD01', 100, 10, 110, 110, 0, 0, 0, NOW(), 110, 10, 0, 'admin', NOW(), 0, 0, 0, 0)", id, open.GetPreviousPeriod(1).PeriodCode)
+            Dim theSystem As New OTIISSystem("admin", "admin", False)
+            Assert.True(theSystem.CurrentSite.ApplyWithHoldingTax)
+            ' as frmBatchWithHoldingReceipt: clients with a tax ID, tick the client and its amount, Submit, File > Save
+            Dim v As ClientWithHoldingTaxView = theSystem.CurrentSite.GetClientWithHoldingTaxView
+            v.ShowOnlyClientWithTaxID = True
+            v.SetRowFilter()
+            v.RowFilter &= " AND ClientCode='TJ138A'"
+            Assert.Equal(10D, CDec(v(0)("WithHoldingTax")))
+            v(0)("Approved") = True
+            v(0)("AmountToAllocate") = 10D
+            v.UpdateChanges("WHT", open.EndDate)
+            theSystem.SaveChanges()
+            Assert.Equal(10D, CDec(Scalar("SELECT AmountPaid FROM tblReceipt WHERE ClientID=@p0", id)))
+            Assert.Equal(100D, New OTIISSystem("admin", "admin", False).CurrentSite.GetClientByCode("TJ138A").GetCurrentOutStandingBalance)
+        Finally
+            Scalar("DELETE FROM tblInvoice WHERE ClientID=@p0", id)
+            Scalar("DELETE FROM tblWithHoldingTax WHERE TaxCode=9138")
+            Remove("J138")
+        End Try
+    End Sub
+
+    <Fact>
+    Public Sub J141_J142_BatchCardPaymentIsQueuedListedAndCancelled()
+        Dim open As AccountPeriod = Setup("J141").CurrentSite.GetOpenPeriod
+        Dim id As Object = Scalar("SELECT ClientID FROM tblClient WHERE ClientCode='TJ141A'")
+        Dim ownCC As Boolean = CInt(Scalar("SELECT COUNT(*) FROM tblPaymentType WHERE PaymentCode='CC'")) = 0
+        Try
+            If ownCC Then Scalar("INSERT INTO tblPaymentType (PaymentCode, Description) VALUES ('CC', 'Credit card')")
+            Scalar("INSERT INTO tblCreditCard (CardTypeID, Name) VALUES (9141, 'Test card')")
+            Scalar("INSERT INTO tblInvoice (InvoiceNo, ClientID, PeriodCode, SiteID, SubTotal, Tax, GrandTotal, BalanceRemaining, LoyaltyCredit, BalanceForwarded, LessReceipt, InvoiceDate, BalanceForwardTo, WithHeldTax, DepositBilled, Createdby, DateCreated, Journal, DepositRepaid, ReceiptFromDeposit, DepositHeld) " &
+                   "VALUES ('TJ141A-1', @p0, @p1, 'SYD01', 200, 0, 200, 200, 0, 0, 0, NOW(), 200, 0, 0, 'admin', NOW(), 0, 0, 0, 0)", id, open.GetPreviousPeriod(1).PeriodCode)
+            ' the client pays by card (frmClient), File > Save
+            Dim theSystem As New OTIISSystem("admin", "admin", False)
+            Dim c As Client = theSystem.CurrentSite.GetClientByCode("TJ141A")
+            c.PaymentType = theSystem.GetPaymentType("CC")
+            c.CreditCardType = theSystem.CreditCards.Cast(Of CreditCardType).First(Function(k) k.CardTypeID = 9141)
+            c.CardNumber = "4111111111111111" : c.CreditCardHolder = "Ann Lee" : c.CreditCardExpiryDate = "12/30"
+            theSystem.SaveChanges()
+            ' Batch Credit Card Processing: all clients selected with their balance, Post Batch Payment
+            theSystem = New OTIISSystem("admin", "admin", False)
+            Dim site As Site = theSystem.CurrentSite
+            Dim v As BatchReceiptView = site.GetBatchReceiptView(True)
+            v.PaymentCode = "CC"
+            v.SelectAll()
+            v.RowFilter = "ClientCode='TJ141A'"
+            Assert.Equal(200D, CDec(v(0)("AmountToAllocate")))
+            site.AddCreditCardPayment(v.AddCreditCardPayment)
+            site.LodgeBatchCreditCardPayment()
+            Assert.Equal(1, CInt(Scalar("SELECT COUNT(*) FROM tblCreditCardPaymentQueue q JOIN tblCreditCardPayment p ON p.OrderNumber=q.OrderNumber WHERE p.ClientCode='TJ141A' AND p.PaymentAmount=200")))
+            ' J142 View CC Payment Result: the request waits for processing; Cancel Request removes it
+            Dim r As BatchCreditCardPaymentView = site.GetProcessedCreditCardPayment(Today.AddDays(-1), Today, Nothing, 0, 0)
+            r.RowFilter = "ClientCode='TJ141A'"
+            Assert.Equal(CreditCardPaymentResultType.Submitted, r.GetCreditCardPaymentResult(0).ResultCode)
+            r.DeleteCreditCardPaymentResult(0)
+            Assert.Equal(0, CInt(Scalar("SELECT COUNT(*) FROM tblCreditCardPayment WHERE ClientCode='TJ141A'")))
+        Finally
+            Scalar("DELETE FROM tblCreditCardPaymentQueue WHERE OrderNumber IN (SELECT OrderNumber FROM tblCreditCardPayment WHERE ClientCode='TJ141A')")
+            Scalar("DELETE FROM tblCreditCardPayment WHERE ClientCode='TJ141A'")
+            Scalar("DELETE FROM tblClientCreditCard WHERE ClientID=@p0", id)
+            Scalar("DELETE FROM tblClientPaymentOption WHERE ClientID=@p0", id)
+            Scalar("DELETE FROM tblInvoice WHERE ClientID=@p0", id)
+            Scalar("DELETE FROM tblCreditCard WHERE CardTypeID=9141")
+            If ownCC Then Scalar("DELETE FROM tblPaymentType WHERE PaymentCode='CC'")
+            Remove("J141")
+        End Try
+    End Sub
+
+    <Fact>
+    Public Sub J137_BatchReceiptPaysTheApprovedClientsBalance()
+        Dim open As AccountPeriod = Setup("J137").CurrentSite.GetOpenPeriod
+        Dim id As Object = Scalar("SELECT ClientID FROM tblClient WHERE ClientCode='TJ137A'")
+        Try
+            Scalar("INSERT INTO tblInvoice (InvoiceNo, ClientID, PeriodCode, SiteID, SubTotal, Tax, GrandTotal, BalanceRemaining, LoyaltyCredit, BalanceForwarded, LessReceipt, InvoiceDate, BalanceForwardTo, WithHeldTax, DepositBilled, Createdby, DateCreated, Journal, DepositRepaid, ReceiptFromDeposit, DepositHeld) " &
+                   "VALUES ('TJ137A-1', @p0, @p1, 'SYD01', 200, 0, 200, 200, 0, 0, 0, NOW(), 200, 0, 0, 'admin', NOW(), 0, 0, 0, 0)", id, open.GetPreviousPeriod(1).PeriodCode)
+            Dim theSystem As New OTIISSystem("admin", "admin", False)
+            ' as frmBatchReceipt: tick the client (its balance is proposed), OK, File > Save
+            Dim v As BatchReceiptView = theSystem.CurrentSite.GetBatchReceiptView(False)
+            v.RowFilter = "ClientCode='TJ137A'"
+            v(0)("Approved") = True
+            v.UpdateAmountToAllocate()
+            Assert.Equal(200D, v.GetTotalAllocated())
+            v.PaymentCode = "DD"
+            v.AddReceipts(open.EndDate, "Batch")
+            theSystem.SaveChanges()
+            Assert.Equal(200D, CDec(Scalar("SELECT AmountPaid FROM tblReceipt WHERE ClientID=@p0", id)))
+            Assert.Equal(0D, New OTIISSystem("admin", "admin", False).CurrentSite.GetClientByCode("TJ137A").GetCurrentOutStandingBalance)
+        Finally
+            Scalar("DELETE FROM tblInvoice WHERE ClientID=@p0", id)
+            Remove("J137")
+        End Try
+    End Sub
+
+    <Fact>
+    Public Sub J140_SignUpPaymentIsDeclinedUntilApprovedThenTheProspectKeepsTheOrder()
+        Const card As String = "4000000000000140"
+        Dim gateway As String = Configuration.ConfigurationManager.AppSettings("PaymentGatewayService")
+        Scalar("INSERT INTO tblCreditCard (CardTypeID, Name) VALUES (9140, 'Test card')")
+        Try
+            Dim theSystem As New OTIISSystem("admin", "admin", False)
+            Dim site As Site = theSystem.CurrentSite
+            Dim type As CreditCardType = theSystem.CreditCards.Cast(Of CreditCardType).First(Function(k) k.CardTypeID = 9140)
+            ' frmMakePayment's Make Payment (non-PCI): a result other than Success is shown (DisplayErrorMessage) and nothing else happens
+            Dim pay As Func(Of CreditCardPaymentResult) = Function() site.MakeCreditCardPaymentWithClientDetails(type, card, "Ann Lee", "123", "2030", "12", 99D, "Ann", "Lee", "1 George St", "Sydney", "ann@localhost", Nothing, Nothing, "2000", CreditCardPaymentTransactionType.Sale)
+            Assert.Equal(CreditCardPaymentResultType.Declined, pay().ResultCode)
+            Using wc As New Net.WebClient
+                wc.UploadValues(gateway & "approve", New Specialized.NameValueCollection From {{"CardNumber", card}})
+            End Using
+            Dim cp As CreditCardPaymentResult = pay()
+            Assert.Equal(CreditCardPaymentResultType.Success, cp.ResultCode)
+            ' then SignUpProspect: the prospect with the paid order
+            Dim p As VOProspect = site.GetNewOTIISProspectObject()
+            p.Language = theSystem.Languages(0)
+            p.AltFirstName = "Ann" : p.AltLastName = "Lee" : p.AltCompanyName = "Test J140" : p.Email = "ann@localhost"
+            p.ProvisionUsername = "tj140.ann" : p.NameOnCard = "Ann Lee" : p.CardNumber = card : p.CreditCardType = type : p.ExpiryDate = "1230"
+            p.Amount = 99D : p.OrderNo = cp.OrderNumber : p.PaymentDate = Today
+            p.Update()
+            Assert.Equal(cp.OrderNumber, CInt(Scalar("SELECT OrderNo FROM [TELTELIN_WEB].dbo.tblOnlinePurchase WHERE ProspectID=@p0", p.ProspectID)))
+        Finally
+            Using wc As New Net.WebClient
+                wc.UploadString(gateway & "approve?CardNumber=" & card, "DELETE", "")
+            End Using
+            For Each t As String In New String() {"tblOnlinePurchase", "tblProspectPaymentDetails"}
+                Scalar("DELETE FROM [TELTELIN_WEB].dbo." & t & " WHERE ProspectID IN (SELECT ProspectID FROM [TELTELIN_WEB].dbo.tblProspectClient WHERE Username='tj140.ann')")
+            Next
+            Scalar("DELETE FROM [TELTELIN_WEB].dbo.tblProspectClient WHERE Username='tj140.ann'")
+            Scalar("DELETE FROM tblCreditCardPaymentUserDetails WHERE OrderNumber IN (SELECT OrderNumber FROM tblCreditCardPayment WHERE CardTypeID=9140)")
+            Scalar("DELETE FROM tblCreditCardPaymentQueue WHERE OrderNumber IN (SELECT OrderNumber FROM tblCreditCardPayment WHERE CardTypeID=9140)")
+            Scalar("DELETE FROM tblCreditCardPayment WHERE CardTypeID=9140")
+            Scalar("DELETE FROM tblCreditCard WHERE CardTypeID=9140")
         End Try
     End Sub
 End Class

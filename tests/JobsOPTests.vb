@@ -31,8 +31,8 @@ Public Class JobsOPTests
             Dim f As String = Path.Combine(store, "templates.xml")
             Dim d As New DocGenData
             If File.Exists(f) Then d.ReadXml(f, XmlReadMode.IgnoreSchema)
-            If d.ExtTemplate_tbl.Select("ExtTemplateID=1561").Length = 0 Then
-                For Each c As Integer In New Integer() {DocGenCategoryType.Enquiry, DocGenCategoryType.ReportBySiteAndPeriod, DocGenCategoryType.Invoice}
+            If d.DocTemplate_tbl.Select("DocID=1501").Length = 0 Then
+                For Each c As Integer In New Integer() {DocGenCategoryType.Enquiry, DocGenCategoryType.ReportBySiteAndPeriod, DocGenCategoryType.Invoice, DocGenCategoryType.InvoicePreview}
                     If d.Category_tbl.Select("CategoryID=" & c).Length = 0 Then d.Category_tbl.AddCategory_tblRow(c, CType(c, DocGenCategoryType).ToString)
                 Next
                 d.DocTemplate_tbl.AddDocTemplate_tblRow(1641, "Site notice", "Notice to all tenants", "ENG", "AU", DocGenCategoryType.Enquiry, DocGenDocumentType.Letter, DocGenRequestType.SiteDocument, 1)
@@ -41,6 +41,10 @@ Public Class JobsOPTests
                 d.DocParamInfo_tbl.AddDocParamInfo_tblRow(1671, DocGenSystem.ParamNameSiteID, DocGenParamDBType.DocGenString, "tblSite", "SiteID")
                 d.DocParamInfo_tbl.AddDocParamInfo_tblRow(1671, DocGenSystem.ParamNamePeriodCode, DocGenParamDBType.DocGenString, "tblAccountPeriod", "PeriodCode")
                 d.DocParamInfo_tbl.AddDocParamInfo_tblRow(1561, "@InvoiceNo", DocGenParamDBType.DocGenString, "tblInvoice", "InvoiceNo")
+                d.DocTemplate_tbl.AddDocTemplate_tblRow(1501, "Invoice preview", "Client invoice preview", "ENG", "AU", DocGenCategoryType.InvoicePreview, DocGenDocumentType.Report, DocGenRequestType.Report, 1)
+                d.DocParamInfo_tbl.AddDocParamInfo_tblRow(1501, "@InvoiceNo", DocGenParamDBType.DocGenString, "tblInvoicePreview", "InvoiceNo")
+                d.DocTemplate_tbl.AddDocTemplate_tblRow(1621, "Client letter", "Letter to a client", "ENG", "AU", DocGenCategoryType.Enquiry, DocGenDocumentType.Letter, DocGenRequestType.Client, 1)
+                d.DocTemplate_tbl.AddDocTemplate_tblRow(1631, "Enquiry letter", "Reply to an enquiry", "ENG", "AU", DocGenCategoryType.Enquiry, DocGenDocumentType.Letter, DocGenRequestType.Enquiry, 1)
                 d.ExtTemplate_tbl.AddExtTemplate_tblRow(1561, 1561)
                 d.ProcParamInfo_tbl.AddProcParamInfo_tblRow(1561, DocGenSystem.ParamNameSiteID, DocGenParamDBType.DocGenString, "tblSite", "SiteID")
                 d.ProcParamInfo_tbl.AddProcParamInfo_tblRow(1561, DocGenSystem.ParamNamePeriodCode, DocGenParamDBType.DocGenString, "tblAccountPeriod", "PeriodCode")
@@ -133,7 +137,7 @@ Public Class JobsOPTests
                 Dim parents As String() = cols.Where(Function(x) x.Value.Contains(key) AndAlso x.Value.Contains("SiteID")).Select(Function(x) "SELECT " & key & " FROM " & x.Key & " WHERE SiteID='TS154'").ToArray
                 If parents.Length > 0 Then Scalar("DELETE FROM " & t.Key & " WHERE " & key & " IN (" & String.Join(" UNION ", parents) & ")")
             Next
-            If t.Value.Contains("InvoiceNo") Then Scalar("DELETE FROM " & t.Key & " WHERE InvoiceNo LIKE 'TS154%'")
+            If t.Value.Contains("InvoiceNo") Then Scalar("DELETE FROM " & t.Key & " WHERE InvoiceNo LIKE '%TS154%'")
         Next
         For Each t As KeyValuePair(Of String, List(Of String)) In cols
             If t.Value.Contains("ClientID") Then Scalar("DELETE FROM " & t.Key & " WHERE ClientID IN (SELECT ClientID FROM tblClient WHERE DefaultSite='TS154')")
@@ -226,7 +230,7 @@ Public Class JobsOPTests
     End Sub
 
     <Fact>
-    Public Sub J156_J157_InvoiceIsRequestedListedAndDownloadedIntoTheInvoiceFolder()
+    Public Sub J156_J157_InvoiceIsRequestedListedDownloadedIntoTheInvoiceFolderAndPrinted()
         Dim theSystem As New OTIISSystem("admin", "admin", False)
         Dim sys As DocGenSystem = NewDocGen(theSystem)
         Dim site As String = theSystem.CurrentSite.SiteID
@@ -247,6 +251,224 @@ Public Class JobsOPTests
         Dim f As String = sys.RetrieveInvoice(CInt(row("JobID")), invoiceNo, site, period, inv, True)
         Assert.True(File.Exists(f))
         Assert.Contains("@InvoiceNo = " & invoiceNo, File.ReadAllText(f))
+        ' as frmPrintInvoice's Print on the default printer: the job reaches the print-to-file queue
+        Dim prn As String = Path.Combine(Environment.GetEnvironmentVariable("PRINT_QUEUE_DIR"), "otiis.prn")
+        File.Delete(prn)
+        Using frm As New VelveTia.frmPrintInvoice
+            Dim flags As Reflection.BindingFlags = Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Instance
+            CType(GetType(VelveTia.frmPrintInvoice).GetProperty("chkPause", flags).GetValue(frm), Windows.Forms.CheckBox).Checked = False
+            GetType(VelveTia.frmPrintInvoice).GetMethod("PrintDoc", flags).Invoke(frm, New Object() {f})
+        End Using
+        For i As Integer = 1 To 50
+            If File.Exists(prn) AndAlso File.ReadAllText(prn).Contains(invoiceNo) Then Exit For
+            Threading.Thread.Sleep(200)
+        Next
+        Assert.Contains("@InvoiceNo = " & invoiceNo, File.ReadAllText(prn))
         File.Delete(f)
+    End Sub
+
+    ''' Site TS154 as the current site, with client Code and a saved charge of 100 in the open period.
+    Private Shared Function SiteWithClient(ByVal Code As String) As OTIISSystem
+        Dim theSystem As New OTIISSystem("admin", "admin", False)
+        theSystem.Refresh("TS154", False)
+        Dim c As Client = theSystem.CurrentSite.GetNewClientObject(Code)
+        c.CompanyName = "Test " & Code
+        c.DefaultLanguage = theSystem.Languages(0)
+        c.ClientType = theSystem.GetClientType(0)
+        theSystem.CurrentSite.AddClient(c)
+        theSystem.SaveChanges()
+        theSystem.Refresh("TS154", False)
+        Dim site As Site = theSystem.CurrentSite
+        Dim item As AvailableItem = site.GetAvailableItemByCode("J154")
+        site.AddTransaction(item, site.GetClientByCode(Code), 1, item.CurrentPrice, site.GetOpenPeriod.EndDate, "One", "R1", "")
+        theSystem.SaveChanges()
+        theSystem.Refresh("TS154", False)
+        Return theSystem
+    End Function
+
+    Private Shared Function JobText(ByVal requestNo As String) As String
+        Return File.ReadAllText(Path.Combine(If(Environment.GetEnvironmentVariable("DOCGEN_STORE"), "/tmp/docgen-store"), "jobs", requestNo & ".txt"))
+    End Function
+
+    <Fact>
+    Public Sub J150_J151_PreviewInvoiceRequestedByItsNumberIsListedAndDownloaded()
+        SetupSite()
+        Try
+            Dim theSystem As OTIISSystem = SiteWithClient("T150AA")
+            Dim site As Site = theSystem.CurrentSite
+            Dim period As String = site.GetOpenPeriod.PeriodCode
+            ' frmRequestInvoicePreview: load the preview data, the client's invoice number, the template
+            site.GeneratePreviewInvoices(True)
+            Dim no As String = site.GetClientByCode("T150AA").GetInvoicePreview(0).InvoiceNo
+            Dim sys As DocGenSystem = NewDocGen(theSystem)
+            Dim prev As New DocTemplate(CType(sys.GetAllInvoicePreviewTemplates(site.Country.CountryCode, "ENG")(0).Row, DocGenData.DocTemplate_tblRow))
+            Dim requestNo As String = sys.RequestReport("admin", prev.DocumentTitle, prev.DocumentID, Now, New DGParameter() {Prm(prev.GetDocParamInfo(0).ParamName, no)}, DocGenExtensionType.PDF)
+            Assert.Equal("Completed", StatusOf(sys, requestNo))
+            ' frmPrintInvoice's preview list and Download
+            Dim row As DataRowView = sys.GetCompletedPreviewInvoiceList("TS154", period).Cast(Of DataRowView).Single(Function(r) CStr(r("JobID")) = requestNo)
+            Assert.Equal(no, CStr(row("InvoiceNo")))
+            Dim f As String = sys.RetrievePreviewInvoice(CInt(row("JobID")), no, "TS154", period, prev, True)
+            Assert.Contains("@InvoiceNo = " & no, File.ReadAllText(f))
+            File.Delete(f)
+        Finally
+            RemoveSite()
+        End Try
+    End Sub
+
+    <Fact>
+    Public Sub J152_J153_VariationAndOutstandingCommentsAreKeptOnThePreviewInvoice()
+        SetupSite()
+        Try
+            Dim theSystem As OTIISSystem = SiteWithClient("T152AA")
+            Dim site As Site = theSystem.CurrentSite
+            site.GeneratePreviewInvoices(False)
+            theSystem.SaveChanges()
+            ' frmSelectVariation, then frmVariation's OK
+            Dim v As VariationSummaryView = site.GetVariationCommentsSummary()
+            v.VariationOnlyFilter = True
+            Assert.Equal(100D, CDec(v.Cast(Of DataRowView).Single()("Variation")))
+            v.GetInvoicePreview(0).Comments = "New work"
+            v.GetInvoicePreview(0).SnrComments = "Approved"
+            ' frmSelectOutstanding (all clients), then frmOutstanding's OK
+            Dim o As OutstandingSummaryView = site.GetOutstandingCommentsSummary()
+            o.FilterOnlyWithBalance = False
+            Assert.Equal(1, o.Count)
+            o.GetInvoicePreview(0).CommentsOutstanding = "Pays late"
+            Assert.Equal("New work", CStr(Scalar("SELECT Comments FROM tblComments WHERE SiteID='TS154'")))
+            Assert.Equal("Approved", CStr(Scalar("SELECT SnrComments FROM tblCommentsSnr WHERE SiteID='TS154'")))
+            Assert.Equal("Pays late", CStr(Scalar("SELECT Comments FROM tblCommentsOutstanding WHERE SiteID='TS154'")))
+            Assert.Equal("Approved", site.GetVariationCommentsSummary().GetInvoicePreview(0).SnrComments)
+        Finally
+            RemoveSite()
+        End Try
+    End Sub
+
+    <Fact>
+    Public Sub J155_ImportedCallChargeIsListedAndDeleted()
+        SetupSite()
+        Try
+            Scalar("UPDATE tblSite SET CallBilling=1, CallBillingLimit=1000 WHERE SiteID='TS154'")
+            Dim theSystem As OTIISSystem = SiteWithClient("T155AA")
+            Scalar("INSERT INTO tblCallBillingTransaction (ClientID, ClientCode, SiteID, ItemID, ItemCode, TransDate, ChargeAmount, Description, Createdby, DateEntered, Updatedby, LastUpdated, Department) " & _
+                   "VALUES ('T155AATS154', 'T155AA', 'TS154', 'J154', 'J154', @p0, 12.5, 'Call', 'import', @p0, 'import', @p0, 'ADMIN')", Today)
+            theSystem.Refresh("TS154", False)
+            Dim site As Site = theSystem.CurrentSite
+            Assert.True(site.ChargeCallBilling)
+            ' frmSelectExternalTransaction (Call): the site's rows, Delete, then File > Save
+            Dim v As DataView = site.GetAllCallBililngTransaction()
+            v.RowFilter = "SiteID='TS154'"
+            Dim t As New CallBillingTransaction(CType(v.Cast(Of DataRowView).Single().Row, OTIISDBLib.OTIISDataSet.tblCallBillingTransactionRow))
+            Assert.True(t.BillingAmount <= site.CallTransactionLimit)
+            t.Delete()
+            theSystem.SaveChanges()
+            Assert.Equal(0, CInt(Scalar("SELECT COUNT(*) FROM tblCallBillingTransaction WHERE SiteID='TS154'")))
+        Finally
+            RemoveSite()
+        End Try
+    End Sub
+
+    <Fact>
+    Public Sub J158_J159_J161_ClosedPeriodInvoiceIsFoundForSortingThenArchived()
+        SetupSite()
+        Try
+            Dim theSystem As OTIISSystem = SiteWithClient("T158AA")
+            Dim site As Site = theSystem.CurrentSite
+            Dim period As String = site.GetOpenPeriod.PeriodCode
+            site.GeneratePreviewInvoices(False)
+            site.CloseAccountingPeriod()
+            Scalar("INSERT INTO tblDeliveryOption (ClientID, DeliveryCode, Itemised) VALUES ('T158AATS154', 1, 0)")
+            theSystem.Refresh("TS154", False)
+            site = theSystem.CurrentSite
+            ' J158: frmSelectPeriod lists the closed period after the open one; SortInvoice finds the
+            ' client's downloaded invoice (<DocID>-<Lang>-<InvoiceNo>.pdf) by ClientID & PeriodCode
+            Dim periods As New ArrayList
+            For i As Integer = 0 To site.AccountPeriodCount - 1
+                periods.Add(site.GetAccountPeriod(i))
+            Next
+            periods.Sort()
+            Assert.Equal(period, CType(periods(1), AccountPeriod).PeriodCode)
+            site.LoadDeliveryOptions()
+            Dim c As Client = site.GetClientByCode("T158AA")
+            Assert.Equal(1, c.InvoiceCount)
+            Assert.Equal(1, c.DeliveryCount)
+            Dim name As String = "1561-ENG-" & CStr(Scalar("SELECT InvoiceNo FROM tblInvoice WHERE SiteID='TS154'")) & ".pdf"
+            Assert.Equal(c.ClientID & period, Left(Right(name, 21), 17))
+            ' J159 and J161: a paid invoice older than two years is archived
+            Scalar("UPDATE tblInvoice SET InvoiceDate='2020-01-31', BalanceRemaining=0 WHERE SiteID='TS154'")
+            site.ArchiveInvoiceData()
+            Assert.Equal(1, CInt(Scalar("SELECT COUNT(*) FROM tblInvoice_Archive WHERE SiteID='TS154'")))
+            Scalar("INSERT INTO tblInvoice SELECT * FROM tblInvoice_Archive WHERE SiteID='TS154'")
+            Scalar("DELETE FROM tblInvoice_Archive WHERE SiteID='TS154'")
+            site.ArchiveData()
+            Assert.Equal(0, CInt(Scalar("SELECT COUNT(*) FROM tblInvoice WHERE SiteID='TS154'")))
+            Assert.Equal(1, CInt(Scalar("SELECT COUNT(*) FROM tblInvoice_Archive WHERE SiteID='TS154'")))
+        Finally
+            RemoveSite()
+        End Try
+    End Sub
+
+    <Fact>
+    Public Sub J162_ClientDocumentIsRequestedWithTheClientAndFreeText()
+        Dim theSystem As New OTIISSystem("admin", "admin", False)
+        Dim sys As DocGenSystem = NewDocGen(theSystem)
+        ' frmRequestDocument: the client templates of the category and language, then Request
+        Dim v As DataView = sys.GetAllDocTemplates(DocGenCategoryType.Enquiry, "ENG", DocGenRequestType.AutoOnly, theSystem.CurrentSite.Country.CountryCode)
+        Dim doc As New DocTemplate(CType(v.Cast(Of DataRowView).Single(Function(r) CInt(r("DocID")) = 1621).Row, DocGenData.DocTemplate_tblRow))
+        Dim requestNo As String = sys.RequestDocument(doc.DocumentID, "admin", "T162AASYD01", "Lease renewal due", OTIISSystemLib.Globals.OTIISServerTime, "Test T162")
+        Assert.Equal("Completed", StatusOf(sys, requestNo))
+        Assert.Contains("Client ID: T162AASYD01", JobText(requestNo))
+        Assert.Contains("Free text: Lease renewal due", JobText(requestNo))
+    End Sub
+
+    <Fact>
+    Public Sub J163_EnquiryDocumentIsRequestedForTheEnquiryBook()
+        SetupSite()
+        Try
+            Scalar("INSERT INTO tblEnquiryBook (SiteID, EnquiryDate, FirstName, LastName, CompanyName, Phone, NoOfPeople, TypeOfBusiness, EnquiryStatus, DateCreated, CreatedBy, UpdatedBy, LastUpdated, AddressLine1) " & _
+                   "VALUES ('TS154', @p0, 'Ann', 'Lee', 'Prospect 163', '0299990163', 2, 1, 1, @p0, 'admin', 'admin', @p0, '1 George St')", Now)
+            Dim theSystem As New OTIISSystem("admin", "admin", False)
+            theSystem.Refresh("TS154", False)
+            Dim sys As DocGenSystem = NewDocGen(theSystem)
+            ' frmRequestEnquiryDocument: its first LoadView runs with no category chosen (-1), then the
+            ' enquiry is looked up by its reference and the document requested
+            Assert.Null(sys.GetCategory(-1))
+            Dim e As EnquiryBook = theSystem.CurrentSite.GetEnquiryBook(CStr(Scalar("SELECT MAX(EnquiryRefNo) FROM tblEnquiryBook WHERE SiteID='TS154'")))
+            Dim doc As DataRowView = sys.GetAllDocTemplates("ENG", DocGenRequestType.EnquiryBook, "AU").Cast(Of DataRowView).Single(Function(r) CInt(r("DocID")) = 1631)
+            Dim requestNo As String = sys.RequestDocument(CInt(doc("DocID")), "admin", CStr(e.EnquiryRefNo), "Thanks", OTIISSystemLib.Globals.OTIISServerTime, e.CompanyName)
+            Assert.Equal("Completed", StatusOf(sys, requestNo))
+            Assert.Contains("Client name: Prospect 163", JobText(requestNo))
+        Finally
+            RemoveSite()
+        End Try
+    End Sub
+
+    <Fact>
+    Public Sub J165_J166_DTManualItemIsSetForTheSiteCopiedToAnotherAndReset()
+        SetupSite()
+        Scalar("INSERT INTO tblDTManualItemMaster (Description) VALUES ('T165 typing')")
+        Dim id As Integer = CInt(Scalar("SELECT MAX(DTItemID) FROM tblDTManualItemMaster WHERE Description='T165 typing'"))
+        Try
+            Dim theSystem As New OTIISSystem("admin", "admin", False)
+            theSystem.Refresh("TS154", False)
+            Dim site As Site = theSystem.CurrentSite
+            ' frmSelectDTManualItem lists the merge field unset; frmDTManualItem's OK sets it; File > Save
+            Dim v As DTManualItemView = site.GetAllDTManualItem()
+            Dim i As Integer = v.Cast(Of DataRowView).ToList.FindIndex(Function(r) CInt(r("DTItemID")) = id)
+            Assert.Null(v.GetDTManualItem(i))
+            site.UpdateDTManualItem(CInt(v.GetDTManualItemMaster(i).DTItemID), site.GetAvailableItemByCode("J154"), Nothing, False)
+            theSystem.SaveChanges()
+            Assert.Equal("J154", CStr(Scalar("SELECT ItemID FROM tblDTManualItem WHERE SiteID='TS154' AND DTItemID=@p0", id)))
+            ' J166: frmCopyAvailableItem copies the site's items to SYD01
+            site.CopyDTManualItem("SYD01")
+            Assert.Equal("J154", CStr(Scalar("SELECT ItemID FROM tblDTManualItem WHERE SiteID='SYD01' AND DTItemID=@p0", id)))
+            ' Reset removes it from the site
+            site.GetAllDTManualItem().RemoveDTManualItem(i)
+            theSystem.SaveChanges()
+            Assert.Equal(0, CInt(Scalar("SELECT COUNT(*) FROM tblDTManualItem WHERE SiteID='TS154'")))
+        Finally
+            Scalar("DELETE FROM tblDTManualItem WHERE DTItemID=@p0", id)
+            Scalar("DELETE FROM tblDTManualItemMaster WHERE DTItemID=@p0", id)
+            RemoveSite()
+        End Try
     End Sub
 End Class

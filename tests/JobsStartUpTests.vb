@@ -107,4 +107,16 @@ Public Class JobsStartUpTests
         End Using
         Assert.InRange(started, serverNow.AddSeconds(-5), serverNow.AddSeconds(5))
     End Sub
+
+    ''' As frmLogin's OK with a wrong password, then with the right one; File > Refresh twice and a list the
+    ''' program reads on demand afterwards (the booking items of the hot-desk data).
+    <Fact>
+    Public Sub J002_J007_WrongPasswordIsRefusedAndRefreshCanBeRepeated()
+        Assert.ThrowsAny(Of Exception)(Function() New OTIISSystem("admin", "wrong", False))
+        Dim theSystem As New OTIISSystem("admin", "admin", False)
+        theSystem.Refresh("SYD01", False)
+        theSystem.Refresh("SYD01", True)
+        Assert.Equal(CInt(Scalar("SELECT COUNT(*) FROM tblBookingItemMaster")), theSystem.GetAllBookingItemMaster().Count)
+        Assert.Equal("SYD01", theSystem.CurrentSite.SiteID)
+    End Sub
 End Class

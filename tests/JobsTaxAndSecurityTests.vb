@@ -278,4 +278,141 @@ Public Class JobsTaxAndSecurityTests
         Assert.Equal(CInt(Scalar("SELECT COUNT(*) FROM tblRegionalItemTax WHERE CountryCode='AU'")), v.Count)
         v.UpdateRegionalItemTax()
     End Sub
+
+    ''' As frmClient's OK on site SYD01, then File > Save: the client the next jobs charge.
+    Private Shared Function AddClient(ByVal s As OTIISSystem, ByVal Code As String) As Client
+        Dim c As Client = s.CurrentSite.GetNewClientObject(Code)
+        c.CompanyName = "Test " & Code
+        c.DefaultLanguage = s.Languages(0)
+        c.ClientType = s.GetClientType(0)
+        s.CurrentSite.AddClient(c)
+        s.SaveChanges()
+        Return c
+    End Function
+
+    ''' An invoice and an activity group, both named Code, for a test's item.
+    Private Shared Sub AddGroups(ByVal Code As String)
+        Scalar("INSERT INTO tblInvoiceGroup (InvoiceID, InvoiceGroup, Description) VALUES (@p0, @p0, 'Test')", Code)
+        Scalar("INSERT INTO tblActivityGroup (ActivityID, Code, Description, InvoiceID) VALUES (@p0, @p0, 'Test', @p0)", Code)
+    End Sub
+
+    Private Shared Sub RemoveGroups(ByVal Code As String)
+        Scalar("DELETE FROM tblActivityGroup WHERE ActivityID=@p0", Code)
+        Scalar("DELETE FROM tblInvoiceGroup WHERE InvoiceID=@p0", Code)
+    End Sub
+
+    Private Shared Sub RemoveClient(ByVal Code As String)
+        For Each t As String In New String() {"tblTaxTransaction", "tblExternalTransaction", "tblContact", "tblAddress", "tblClient"}
+            Scalar("DELETE FROM " & t & " WHERE ClientID IN (SELECT ClientID FROM tblClient WHERE ClientCode=@p0)", Code)
+        Next
+    End Sub
+
+    <Fact>
+    Public Sub J057_TaxAdjustments_AreAddedEditedAndDeleted()
+        RemoveClient("TJ057A")
+        Dim s As OTIISSystem = Login()
+        Try
+            Dim c As Client = AddClient(s, "TJ057A")
+            s.CurrentSite.AddTaxTransaction(c, 12.5D, "J057 one") ' frmTaxTransaction's OK, twice, then File > Save
+            s.CurrentSite.AddTaxTransaction(c, -3.25D, "J057 two")
+            s.SaveChanges()
+            s = Login()
+            Dim v As DataView = s.CurrentSite.GetAllTaxTransaction()
+            v.RowFilter = "ClientCode='TJ057A'" : v.Sort = "Amount"
+            Assert.Equal(2, v.Count)
+            Dim Two As New TaxTransaction(CType(v(0).Row, OTIISDBLib.OTIISDataSet.tblTaxTransactionRow))
+            Dim One As New TaxTransaction(CType(v(1).Row, OTIISDBLib.OTIISDataSet.tblTaxTransactionRow))
+            One.Amount = 15D ' frmTaxTransaction (Edit), frmSelectTaxTransaction's Delete, then File > Save
+            Two.Delete()
+            s.SaveChanges()
+            Assert.Equal(15D, CDec(Scalar("SELECT SUM(Amount) FROM tblTaxTransaction WHERE ClientCode='TJ057A'")))
+            Assert.Equal(1, CInt(Scalar("SELECT COUNT(*) FROM tblTaxTransaction WHERE ClientCode='TJ057A'")))
+        Finally
+            RemoveClient("TJ057A")
+        End Try
+    End Sub
+
+    <Fact>
+    Public Sub J063_InternetUsage_IsPostedAndAManualChargeIsSaved()
+        RemoveClient("TJ063A")
+        Dim s As OTIISSystem = Login()
+        Try
+            Dim c As Client = AddClient(s, "TJ063A")
+            AddGroups("J063")
+            Scalar("INSERT INTO tblItemMaster (ItemID, ItemCode, ItemName, ActivityID, ChargeType, ItemType, Discount, TaskTimer, LoyaltyCredit) VALUES ('J063', '0J063', 'Internet J063', 'J063', 1, 3, 0, 0, 0)")
+            Scalar("INSERT INTO tblAvailableItem (ItemID, CountryCode, SiteID, OffSet) VALUES ('J063', 'AU', 'SYD01', 1)")
+            Scalar("INSERT INTO tblBillingPeriod VALUES ('209912', 'SY1', 1, 0, '1', '1', '2099-12-01', '2099-12-31')")
+            Scalar("INSERT INTO tblNetbillingInfo VALUES ('963', 'SY1', 'SYD01', @p0, 1, 0.1, 0.02, 100, 2, 0, NULL)", c.ClientID)
+            Scalar("INSERT INTO tblInternetUsage (LocationCode, PeriodCode, VLAN, ClientID, UsageDate, TimeUnit, Upload, Download) VALUES ('SY1', '209912', '963', @p0, '2099-12-05', 60, 150, 750)", c.ClientID)
+            s = Login()
+            ' frmSelectBillingData's Post: (150 + 750 - 100 free) MB at 0.02
+            Dim v As DataView = s.CurrentSite.Location.PostExternalTransactions("209912")
+            v.RowFilter = "ClientCode='TJ063A'"
+            Assert.Equal(16D, CDec(v(0)("ChargeAmount")))
+            s.CurrentSite.AddExternalTransaction(s.CurrentSite.GetClientByCode("TJ063A"), 7.5D, "J063 manual") ' frmInternetBillingTransaction's OK
+            s.SaveChanges()
+            Assert.Equal(23.5D, CDec(Scalar("SELECT SUM(ChargeAmount) FROM tblExternalTransaction WHERE ClientCode='TJ063A' AND ItemID='J063'")))
+            Assert.True(CBool(Scalar("SELECT Posted FROM tblBillingPeriod WHERE PeriodCode='209912'")))
+        Finally
+            RemoveClient("TJ063A")
+            For Each Sql As String In New String() {"DELETE FROM tblInternetUsage WHERE PeriodCode='209912'", "DELETE FROM tblNetbillingInfo WHERE VLANNo='963'",
+                "DELETE FROM tblBillingPeriod WHERE PeriodCode='209912'", "DELETE FROM tblAvailableItem WHERE ItemID='J063'", "DELETE FROM tblItemMaster WHERE ItemID='J063'"}
+                Scalar(Sql)
+            Next
+            RemoveGroups("J063")
+        End Try
+    End Sub
+
+    <Fact>
+    Public Sub J065_J066_HottdeskServiceAndPackageWithIt_AreSavedAndEditedAfterRefresh()
+        AddGroups("J066")
+        Scalar("INSERT INTO tblItemMaster (ItemID, ItemCode, ItemName, ActivityID, ChargeType, ItemType, Discount, TaskTimer, LoyaltyCredit) VALUES ('J066', 'TJ066', 'Hot desk J066', 'J066', 1, 6, 0, 0, 0)")
+        Try
+            Dim s As OTIISSystem = Login()
+            ' frmHottdeskService (Add) and frmHottdeskPackage (Add, the new service moved over), then File > Save
+            Dim Service As HottdeskService = s.AddHottdeskService("Service J065", True, Nothing)
+            s.GetCountry("AU").AddHottdeskPackage("Package J066", s.GetItemMasterByCode("TJ066"), False, OTIISPackageStatus.Active).AddHottdeskService(Service)
+            s.SaveChanges()
+            Assert.Equal(CInt(Scalar("SELECT ServiceID FROM tblHottdeskService WHERE Description='Service J065'")),
+                         CInt(Scalar("SELECT ServiceID FROM tblHottdeskServiceOnPackage WHERE PackageID=(SELECT PackageID FROM tblHottdeskPackage WHERE ItemID='J066')")))
+            s = Login()
+            s.Refresh(s.CurrentSite.SiteID, False) ' File > Refresh, then frmSelectHottdeskPackage's Select and frmHottdeskPackage's OK
+            Dim v As DataView = s.GetCountry("AU").GetAllHottdeskPackage()
+            v.RowFilter = "ItemID='J066'"
+            Dim p As New HottdeskPackage(CType(v(0).Row, OTIISDBLib.OTIISDataSet.tblHottdeskPackageRow))
+            Assert.Equal("Service J065", p.GetHottdeskService(0).Description)
+            p.Description = "Package J066 edited"
+            s.SaveChanges()
+            Assert.Equal("Package J066 edited", Scalar("SELECT Description FROM tblHottdeskPackage WHERE ItemID='J066'"))
+        Finally
+            Scalar("DELETE FROM tblHottdeskServiceOnPackage WHERE PackageID IN (SELECT PackageID FROM tblHottdeskPackage WHERE ItemID='J066')")
+            Scalar("DELETE FROM tblHottdeskPackage WHERE ItemID='J066'")
+            Scalar("DELETE FROM tblHottdeskService WHERE Description='Service J065'")
+            Scalar("DELETE FROM tblItemMaster WHERE ItemID='J066'")
+            RemoveGroups("J066")
+        End Try
+    End Sub
+
+    <Fact>
+    Public Sub J068_DebtorsFile_IsCheckedAndUploadedForAFranchiseSite()
+        Scalar("INSERT INTO tblSite (SiteID, SiteName, Description, LocationCode, SiteType, AddressLine1, PostCode, CompanyID, HottdeskCode, TaxOnTotal, TaxRate, CallBilling, InternetBilling, AccountSummary, CallBillingLimit, InternetBillingLimit, HottdeskVersion, ReportType, WorkstationPackagesEnabled) VALUES ('TJ068', 'Franchise J068', 'J068', 'SY1', 1, '9 Pitt Street', '2000', 'HQ', 'SY1', 0, 10, 0, 0, 1, 0, 0, 2, 2, 0)")
+        Dim Bad As String = IO.Path.GetTempFileName(), Good As String = IO.Path.GetTempFileName()
+        IO.File.WriteAllText(Bad, "Suite Rent" & vbTab & "1000.00" & vbLf & "SubTotal" & vbTab & "999.00" & vbLf)
+        IO.File.WriteAllText(Good, "Suite Rent" & vbTab & "1000.00" & vbLf & "Services" & vbTab & "300.00" & vbLf & "Tax" & vbTab & "130.00" & vbLf & "GrandTotal" & vbTab & "1430.00" & vbLf)
+        Try
+            Dim s As OTIISSystem = Login()
+            Dim Site As Site = Nothing ' frmLoadDebtorsFile's site list
+            For Each f As Site In s.GetFranchiseSites
+                If f.SiteID = "TJ068" Then Site = f
+            Next
+            Assert.Throws(Of ElmeZo.InvalidDebtorFileFormatException)(Function() Site.ProcessNonOtiisGASData(Bad, "209911"))
+            Site.ProcessNonOtiisGASData(Good, "209911").SaveData() ' Load File, then Save
+            Assert.True(Site.GetGroupComparisonData("209911").HasAlreadySaved)
+            Assert.Equal(1430D, CDec(Scalar("SELECT GrandTotal FROM tblNonOtiisGroupAccountSummary WHERE SiteID='TJ068' AND PeriodCode='209911'")))
+        Finally
+            IO.File.Delete(Bad) : IO.File.Delete(Good)
+            Scalar("DELETE FROM tblNonOtiisGroupAccountSummary WHERE SiteID='TJ068'")
+            Scalar("DELETE FROM tblSite WHERE SiteID='TJ068'")
+        End Try
+    End Sub
 End Class

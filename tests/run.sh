@@ -16,10 +16,15 @@ stubs/DocGenServer/start.sh "$DOCGEN_STORE" 18080 3 > "$DOCGEN_STORE.log" 2>&1 &
 stubs/UpdateServer/start.sh 18081 > "$DOCGEN_STORE.update.log" 2>&1 & pids+=($!)
 stubs/WorkSmart/start.sh "$dbdir/worksmart" 18083 > "$dbdir.worksmart.log" 2>&1 & pids+=($!)
 stubs/PhoneSystem/start.sh "$dbdir/phone" 18084 > "$dbdir.phone.log" 2>&1 & pids+=($!)
-for port in 18080 18081 18083 18084; do
+stubs/PaymentGateway/start.sh 18085 > "$dbdir.gateway.log" 2>&1 & pids+=($!)
+export PRINT_QUEUE_DIR=$dbdir/print
+stubs/PrintQueue/start.sh "$PRINT_QUEUE_DIR" > "$dbdir.print.log" 2>&1
+for port in 18080 18081 18083 18084 18085; do
   for i in $(seq 100); do (exec 3<>"/dev/tcp/127.0.0.1/$port") 2>/dev/null && break; sleep 0.2; done
 done
 cd tests/bin/Debug/net48
+# the print stand-in libshell32.so beside VelveTia.exe, also when xunit loads a shadow copy of it
+export LD_LIBRARY_PATH=$(pwd)
 set +e
 # The test classes that make a DocGen SOAP client run each in a process of their own: under Mono,
 # once a SOAP client exists in the runner's app domain, ConfigurationManager.AppSettings reads empty.

@@ -262,6 +262,8 @@ Public Class DocGenSystem
 
 
     Public Function GetCategory(ByVal idx As Integer) As Category
+        ' No category for no selection (-1): frmRequestEnquiryDocument.LoadView then shows every category.
+        If idx < 0 Then Return Nothing
         Return New Category(CType(OTIISDocGenData.Category_tbl.Rows(idx), DocGenData.Category_tblRow))
     End Function
 

@@ -1,10 +1,16 @@
 ''' <summary>An accounting period of a site (tblAccountPeriod), coded yyyyMM.</summary>
 Partial Public Class AccountPeriod
     Inherits OTIISObject
+    Implements IComparable
 
     Friend Sub New(ByVal Row As DataRow)
         MyBase.New(Row)
     End Sub
+
+    ''' <summary>Periods sort newest first (the period lists show the latest ones at the top).</summary>
+    Public Function CompareTo(ByVal obj As Object) As Integer Implements IComparable.CompareTo
+        Return String.Compare(CType(obj, AccountPeriod).PeriodCode, PeriodCode)
+    End Function
 
     Public ReadOnly Property PeriodCode() As String
         Get

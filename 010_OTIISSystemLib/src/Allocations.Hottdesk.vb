@@ -62,6 +62,7 @@ Partial Public Class HottdeskPackage
 
     Public Sub AddHottdeskService(ByVal Service As HottdeskService)
         ServiceRows()
+        EnsureRelations() ' the numbers of a new package and service, given at Save, reach their link
         Dim r As DataRow = NewRow("tblHottdeskServiceOnPackage")
         r("PackageID") = PackageID
         r("ServiceID") = CInt(Service.ServiceID)

@@ -208,10 +208,11 @@ Partial Public Class Site
                 If IsDeal AndAlso ExcludeDeal Then Continue For
                 If CDate(r("StartDate")) >= MarkUpDate Then Continue For
                 Dim n As DataRow = r.Table.NewRow()
-                n.ItemArray = r.ItemArray
+                Dim values As Object() = r.ItemArray
                 For Each col As DataColumn In r.Table.Columns
-                    If col.AutoIncrement Then n(col) = DBNull.Value
+                    If col.AutoIncrement Then values(col.Ordinal) = Nothing ' a new number
                 Next
+                n.ItemArray = values
                 n("StartDate") = MarkUpDate.Date
                 n("Price") = IIf(IsDeal, CalculateDecimalVal(Price * Item.NewPrice / IIf(Item.CurrentPrice = 0, 1, Item.CurrentPrice)), Item.NewPrice)
                 n("ListPrice") = Item.NewPrice

@@ -272,12 +272,12 @@ Partial Public Class Site
             r("DTItemID") = DTItemID
             r("SiteID") = SiteID
             r("Createdby") = Sys.Username
-            AddRow(r)
         End If
         r("ItemID") = Item.ItemID
         r("GroupID") = If(Group Is Nothing, CObj(DBNull.Value), Group.GroupID)
         r("CalcFactor") = IIf(ApplyHourlyRate, 1, 0)
         OTIISObject.Stamp(r)
+        If r.RowState = DataRowState.Detached Then AddRow(r)
     End Sub
 
     ''' <summary>Copies the site's D&T items to the target site in the database.</summary>

@@ -139,13 +139,19 @@ Public Class VirtualApplication
         End Get
     End Property
 
-    ''' <summary>The client made from the application.</summary>
+    ''' <summary>The client made from the application; setting it records the link (tblVirtualOfficeClientCreation), saved with the data.</summary>
     Public Property ClientID() As String
         Get
             Return GetStr("ClientID")
         End Get
         Set(ByVal Value As String)
             [Set]("ClientID", Value)
+            Dim r As DataRow = NewRow("tblVirtualOfficeClientCreation")
+            r("ProspectID") = ProspectID
+            r("ClientID") = Value
+            r("DateCreated") = OTIISSystem.ServerTime
+            r("CreatedBy") = Sys.Username
+            AddRow(r)
         End Set
     End Property
 

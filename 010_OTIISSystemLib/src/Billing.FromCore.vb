@@ -63,7 +63,7 @@ Friend Module Allocations
     Friend Sub EnsureRelations()
         Dim pairs As String()() = {New String() {"tblReceipt", "tblReceiptAllocation", "ReceiptNo"}, New String() {"tblReceipt", "tblDepositReceipt", "ReceiptNo"}, _
             New String() {"tblJournal", "tblJournalAllocation", "JournalNo"}, New String() {"tblJournal", "tblDepositJournal", "JournalNo"}, _
-            New String() {"tblCreditNote", "tblCreditNoteAllocation", "CreditNoteID"}}
+            New String() {"tblCreditNote", "tblCreditNoteAllocation", "CreditNoteID"}, New String() {"tblHottdeskPackage", "tblHottdeskServiceOnPackage", "PackageID"}, New String() {"tblHottdeskService", "tblHottdeskServiceOnPackage", "ServiceID"}}
         For Each p As String() In pairs
             Dim name As String = p(0) & "_" & p(1)
             If Sys.Data.Relations.Contains(name) OrElse Tbl(p(0)) Is Nothing OrElse Tbl(p(1)) Is Nothing Then Continue For
@@ -1038,6 +1038,11 @@ Partial Public Class Site
         Dim r As DataRow = NewAuditedRow("tblExternalTransaction")
         SetClient(r, Client)
         r("SiteID") = SiteID
+        Dim item As AvailableItem = GetAvailableItemByType(OTIISItemType.Internet) ' as posting the usage charges does
+        If item Is Nothing Then Throw New ApplicationException("No internet item is available on " & SiteName)
+        r("ItemID") = item.ItemID
+        r("ItemCode") = item.ItemCode
+        r("Tax") = 0D
         r("TransDate") = OTIISSystem.ServerTime.Date
         r("ChargeAmount") = Amount
         r("Description") = Note
@@ -1161,7 +1166,7 @@ Partial Public Class Site
     End Sub
 
     Private Sub BuildPreview(ByVal c As Client, ByVal period As AccountPeriod)
-        Dim no As String = SiteID & c.ClientCode & period.PeriodCode ' InvoiceNo columns hold 18 characters
+        Dim no As String = c.ClientID & period.PeriodCode ' as frmMain.SortInvoice finds the invoice files; fits the 18-character InvoiceNo
         Dim cf As String = c.Filter() & " AND SiteID=" & Q(SiteID)
         Dim lineNo As Integer = 0
         Dim sources As Object()() = { _
@@ -1256,6 +1261,9 @@ Partial Public Class Site
         End Select
         If l.IsNull("Tax") Then l("Tax") = 0D
         If l.IsNull("WithheldTax") Then l("WithheldTax") = 0D
+        ' a charge of the site's own (recurring, imported, credit note): the travelling columns repeat the home ones
+        If l.IsNull("TravellingSiteID") Then l("TravellingSiteID") = SiteID : l("trvUnitCharge") = l("UnitCharge") : l("trvBillingAmount") = l("BillingAmount") : l("trvTax") = l("Tax")
+        If l.IsNull("HomeCurrency") Then l("HomeCurrency") = Country.CurrencyCode : l("trvCurrency") = Country.CurrencyCode
         AddRow(l)
     End Sub
 

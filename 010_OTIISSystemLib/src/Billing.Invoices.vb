@@ -85,6 +85,8 @@ Partial Public Class InvoicePreview
             r("PeriodCode") = [Get]("PeriodCode")
             r("SiteID") = [Get]("SiteID")
             If ActivityID IsNot Nothing Then r("ActivityID") = CStr(ActivityID)
+            r("Createby") = Sys.Username : r("DateCreated") = OTIISSystem.ServerTime : r("Closed") = False
+            OTIISObject.Stamp(r)
             AddRow(r)
         End If
         r(Column) = Value

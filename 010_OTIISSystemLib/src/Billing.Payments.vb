@@ -111,7 +111,7 @@ Friend Module CardPayments
     End Function
 
     ''' <summary>Queues a payment of the amount by the card for the client (Nothing for a sale without client) and returns its state.</summary>
-    Friend Function Submit(ByVal Site As Site, ByVal Client As Client, ByVal CardTypeID As Object, ByVal CardNumber As String, ByVal NameOnCard As String, ByVal CVC As String, ByVal ExpiryYear As String, ByVal ExpiryMonth As String, ByVal Amount As Decimal, ByVal TransType As CreditCardPaymentTransactionType) As DataRow
+    Friend Function Submit(ByVal Site As Site, ByVal Client As Client, ByVal CardTypeID As Object, ByVal CardNumber As String, ByVal NameOnCard As String, ByVal CVC As String, ByVal ExpiryYear As String, ByVal ExpiryMonth As String, ByVal Amount As Decimal, ByVal TransType As CreditCardPaymentTransactionType, Optional ByVal Batch As Boolean = False) As DataRow
         Dim now As Date = OTIISSystem.ServerTime
         Dim period As AccountPeriod = Site.GetOpenPeriod
         Dim order As Object = Execute("INSERT INTO tblCreditCardPayment (AccountName, CardNumber, ExpiryYear, ExpiryMonth, PaymentAmount, CVC, ClientIP, CurrencyCode, PaymentDate, PaymentTime, ResultCode, CardTypeID, InvoiceNo, SiteID, ClientCode, PeriodCode, TransactionTypeID) " & _
@@ -122,8 +122,32 @@ Friend Module CardPayments
             "@CardTypeID", CardTypeID, "@InvoiceNo", If(Client Is Nothing, Nothing, Client.ClientID & period.GetPreviousPeriod(1).PeriodCode), _
             "@SiteID", Site.SiteID, "@ClientCode", If(Client Is Nothing, Nothing, Client.ClientCode), "@PeriodCode", period.PeriodCode, "@TransactionTypeID", CInt(TransType))
         Execute("INSERT INTO tblCreditCardPaymentQueue (OrderNumber) VALUES (@OrderNumber)", "@OrderNumber", CInt(order))
+        If Not Batch Then Charge(CInt(order), CardNumber, ExpiryYear, ExpiryMonth, CVC, Amount, Site.Country.CurrencyCode, TransType)
         Return Read("SELECT * FROM tblCreditCardPayment WHERE OrderNumber=@OrderNumber", "@OrderNumber", CInt(order)).Rows(0)
     End Function
+
+    ''' <summary>
+    ''' A payment made at once goes to the payment gateway (AppSetting PaymentGatewayService): its answer
+    ''' is written to the request, which leaves the queue. Without the setting it waits in the queue.
+    ''' </summary>
+    Private Sub Charge(ByVal Order As Integer, ByVal CardNumber As String, ByVal ExpiryYear As String, ByVal ExpiryMonth As String, ByVal CVC As String, ByVal Amount As Decimal, ByVal Currency As String, ByVal TransType As CreditCardPaymentTransactionType)
+        Dim url As String = OTIISSystem.PaymentGatewayUrl
+        If String.IsNullOrEmpty(url) Then Return
+        Dim request As New Specialized.NameValueCollection
+        request.Add("OrderNumber", CStr(Order)) : request.Add("CardNumber", CardNumber) : request.Add("Expiry", ExpiryYear & ExpiryMonth)
+        request.Add("CVC", CVC) : request.Add("Amount", Amount.ToString(Globalization.CultureInfo.InvariantCulture)) : request.Add("Currency", Currency)
+        request.Add("TransactionType", CStr(CInt(TransType)))
+        Dim answer As New Dictionary(Of String, String)
+        Using wc As New Net.WebClient
+            ' form fields, read without System.Web (under Mono it resets the program's AppSettings)
+            For Each field As String In Text.Encoding.ASCII.GetString(wc.UploadValues(url.TrimEnd("/"c) & "/pay", request)).Split("&"c)
+                Dim kv As String() = field.Split("="c)
+                answer(kv(0)) = Uri.UnescapeDataString(kv(kv.Length - 1).Replace("+", " "))
+            Next
+        End Using
+        Execute("UPDATE tblCreditCardPayment SET ResultCode=@ResultCode, MerchantErrorCode=@MerchantErrorCode, MerchantErrorMsg=@MerchantErrorMsg WHERE OrderNumber=@OrderNumber; DELETE FROM tblCreditCardPaymentQueue WHERE OrderNumber=@OrderNumber", _
+            "@ResultCode", CInt(answer("ResultCode")), "@MerchantErrorCode", answer("MerchantErrorCode"), "@MerchantErrorMsg", answer("MerchantErrorMsg"), "@OrderNumber", Order)
+    End Sub
 End Module
 
 Partial Public Class Client
@@ -235,7 +259,7 @@ Partial Public Class Site
     ''' <summary>Queues the requests added for the payment processor.</summary>
     Public Sub LodgeBatchCreditCardPayment()
         For Each p As Object() In _PendingCardPayments
-            Submit(Me, CType(p(0), Client), p(1), CStr(p(2)), CStr(p(3)), Nothing, CStr(p(4)), CStr(p(5)), CDec(p(6)), CreditCardPaymentTransactionType.Sale)
+            Submit(Me, CType(p(0), Client), p(1), CStr(p(2)), CStr(p(3)), Nothing, CStr(p(4)), CStr(p(5)), CDec(p(6)), CreditCardPaymentTransactionType.Sale, True)
         Next
         ClearCreditCardPayment()
     End Sub

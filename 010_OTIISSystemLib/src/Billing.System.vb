@@ -172,9 +172,17 @@ Partial Public Class Location
         Return IIf(ids.Count = 0, "1=0", "SiteID IN (" & String.Join(",", ids.ToArray()) & ")")
     End Function
 
-    ''' <summary>The internet charges posted for the location's sites.</summary>
+    ''' <summary>The internet charges of the location's sites, read again into the loaded data (its unchanged
+    ''' rows are replaced) so that charges added, edited or deleted there go out with File > Save.</summary>
     Public Function GetAllExternalTransactions() As DataView
-        Return New DataView(Sys.DB.GetInternetUsageTransactions().Tables("tblExternalTransaction"), SiteIDFilter(), "ClientCode", DataViewRowState.CurrentRows)
+        Dim t As DataTable = Tbl("tblExternalTransaction")
+        For Each r As DataRow In t.Select(SiteIDFilter(), "", DataViewRowState.Unchanged)
+            t.Rows.Remove(r)
+        Next
+        For Each r As DataRow In Sys.DB.GetInternetUsageTransactions().Tables("tblExternalTransaction").Select(SiteIDFilter())
+            If t.Rows.Find(r("RefNo")) Is Nothing Then t.ImportRow(r)
+        Next
+        Return View("tblExternalTransaction", SiteIDFilter(), "ClientCode")
     End Function
 
     ''' <summary>Internet use of the location's clients in the billing period (sp_UsageSummary).</summary>
@@ -186,10 +194,10 @@ Partial Public Class Location
     Public Function PostExternalTransactions(ByVal PeriodCode As String) As DataView
         Dim item As AvailableItem = Sys.CurrentSite.GetAvailableItemByType(OTIISItemType.Internet)
         If item Is Nothing Then Throw New ApplicationException("No internet item is available on " & Sys.CurrentSite.SiteName)
-        Dim ds As DataSet = Sys.DB.PostInternetUsageTransactions(Sys.Username, item.ItemID, item.ItemCode, LocationCode, PeriodCode)
+        Sys.DB.PostInternetUsageTransactions(Sys.Username, item.ItemID, item.ItemCode, LocationCode, PeriodCode)
         Dim bp As BillingPeriod = GetBillingPeriod(PeriodCode)
         If bp IsNot Nothing Then bp._Row("Posted") = True
-        Return New DataView(ds.Tables("tblExternalTransaction"))
+        Return GetAllExternalTransactions()
     End Function
 End Class
 
@@ -394,7 +402,7 @@ Partial Public Class Site
         For Each c As String In NonOtiisGroupAccountSummary.Categories
             If given.ContainsKey(c) Then r(c) = given(c) : subTotal += given(c)
         Next
-        Dim tax As Decimal = IIf(given.ContainsKey("Tax"), given("Tax"), 0D)
+        Dim tax As Decimal = If(given.ContainsKey("Tax"), given("Tax"), 0D)
         Dim totals As New Dictionary(Of String, Decimal) From {{"SubTotal", subTotal}, {"Tax", tax}, {"Total", subTotal + tax}, {"GrandTotal", subTotal + tax}}
         For Each k As String In totals.Keys
             If given.ContainsKey(k) AndAlso given(k) <> totals(k) Then

@@ -218,7 +218,7 @@ Public Class ClientWithHoldingTaxView
     Public Sub UpdateChanges(ByVal Note As String, ByVal ReceiptDate As Date)
         Dim period As AccountPeriod = _Site.GetOpenPeriod
         Dim m As DataRow = FirstRow("tblPaymentMethod", "Name LIKE '%Tax%'")
-        Dim method As OTIISPaymentMethod = IIf(m Is Nothing, OTIISPaymentMethod.PDS, NullIf(m("PaymentCode")))
+        Dim method As OTIISPaymentMethod = If(m Is Nothing, OTIISPaymentMethod.PDS, CType(m("PaymentCode"), OTIISPaymentMethod))
         For Each r As DataRow In Table.Rows
             If CBool(r("Approved")) AndAlso CDec(r("AmountToAllocate")) > 0D Then
                 Client.Find(r("ClientID")).AddReceipt(period, ReceiptDate.Date, CDec(r("AmountToAllocate")), Note, method)

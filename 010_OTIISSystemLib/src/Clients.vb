@@ -647,6 +647,12 @@ Partial Public Class Client
         ' The first contact of a client without a primary one becomes primary (frmContact shows -YES-).
         If GetPrimaryContact() Is Nothing Then Contact._Row("PrimaryContact") = True
         If Contact._Row.RowState = DataRowState.Detached Then AddRow(Contact._Row)
+        ' each contact has its entry in the virtual contact list, which frmContact's OK writes and View Contact shows
+        If Contact.MyVCLSContact Is Nothing Then
+            Dim v As DataRow = NewRow("tblVCLSContact")
+            v("ClientID") = ClientID : v("ContactNo") = Contact._Row("ContactNo") : v("Active") = False : v("ContactPhotoVer") = 0
+            AddRow(v)
+        End If
     End Sub
 
     Public Function GetPrimaryContact() As Contact

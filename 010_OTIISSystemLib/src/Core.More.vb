@@ -255,6 +255,13 @@ Partial Public Class Country
         Return New ItemPrice(PriceRows()(Index))
     End Function
 
+    ''' <summary>The item's base price in the country, Nothing when it has none.</summary>
+    Public Function GetItemPrice(ByVal ItemID As String) As ItemPrice
+        Dim r As DataRow = FirstRow("tblItemPrice", "CountryCode=" & Q(CountryCode) & " AND ItemID=" & Q(ItemID))
+        If r Is Nothing Then Return Nothing
+        Return New ItemPrice(r)
+    End Function
+
     ''' <summary>The base price of the item in the country with its taxes (0 or Nothing: none) and charge unit.</summary>
     Public Sub AddItemPrice(ByVal ItemID As String, ByVal BasePrice As Decimal, ByVal ChargeUnit As Object)
         AddItemPriceWithLoyaltyCredit(ItemID, BasePrice, Nothing, Nothing, ChargeUnit, 0D)

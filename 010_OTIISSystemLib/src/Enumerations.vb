@@ -43,16 +43,16 @@ End Enum
 
 Public Enum OTIISClientType
     Normal = 1 : Client = 1 : ClientClient = 1 : Normal_Lease = 1 : Normal_Office = 1 : Office = 1 : eStandardOffices = 1
+    ' the client set-up wizard names the client who leases a suite SmartOffice and Floor too
+    SmartOffice = 1 : Floor = 1
     Virtual = 2 : VirtualClient = 2 : ClientWithVirtualOffice = 2
     Hottdesk = 3
-    SmartOffice = 4
     Reseller = 5 : ClientReseller = 5
     ClientInHouse = 6
     Corporate = 7
     RegionalOffice = 8
     ConferenceClient = 9
     External = 10
-    Floor = 11
     Normal_NoApplication = 12
 End Enum
 
@@ -184,8 +184,9 @@ Public Enum OTIISMode
 End Enum
 
 Public Enum OTIISOfficeSetupWizardMode
-    ProspectOnly = 1
-    WithoutTenancy = 2
+    ' the office client wizard's index into its page lists (0: with the suite page, 1: without)
+    ProspectOnly = 0
+    WithoutTenancy = 1
 End Enum
 
 Public Enum OutStandingType

@@ -31,9 +31,13 @@ Partial Public Class OTIISSystem
     ''' <summary>The connection string of the program's settings (AppSetting ConnectionString, as OTIISDB reads it),
     ''' read once: under Mono, in a host's app domain, AppSettings read empty once a web-service client exists.</summary>
     Private Shared _ConnectionString As String
+    Friend Shared PaymentGatewayUrl As String
     Friend Shared ReadOnly Property ConnectionString() As String
         Get
-            If _ConnectionString Is Nothing Then _ConnectionString = ConfigurationManager.AppSettings("ConnectionString")
+            If _ConnectionString Is Nothing Then
+                _ConnectionString = ConfigurationManager.AppSettings("ConnectionString")
+                PaymentGatewayUrl = ConfigurationManager.AppSettings("PaymentGatewayService") ' read with it, for the same reason
+            End If
             Return _ConnectionString
         End Get
     End Property
@@ -209,6 +213,20 @@ Partial Public Class OTIISSystem
         LoadData(_DB.GetDataSetForUser(Username, Password, SiteID), False)
         _CurrentUser = New User(FirstRow("tblUser", "Username=" & Q(Username)))
         _CurrentSite = _CurrentUser.GetAllocatedSite(SiteID)
+        If _CurrentSite IsNot Nothing Then LoadRecurringCharge(_CurrentSite.SiteID)
+    End Sub
+
+    ''' <summary>
+    ''' The site's recurring charges of the open period and its clients' bank accounts, which OTIISDB's
+    ''' log-in and site-change data sets do not read (its full data set and its own unused reader
+    ''' ReadtblClientBankAccount read them, with the same filter as its other client tables).
+    ''' </summary>
+    Private Sub LoadRecurringCharge(ByVal SiteID As String)
+        Dim ds As New DataSet
+        For Each t As String In New String() {"tblRecurringCharge", "tblClientBankAccount"}
+            ds.Tables.Add(SalesQuery(t, "SELECT * FROM " & t & " WHERE ClientID IN (SELECT ClientID FROM tblClient WHERE Terminated=0 AND DefaultSite=@p0)", SiteID))
+        Next
+        LoadData(ds, True)
     End Sub
 
     Friend ReadOnly Property Data() As OTIISDataSet
@@ -319,6 +337,7 @@ Partial Public Class OTIISSystem
     ''' (GetDataSetForSiteChange); otherwise the whole DataSet is read again.
     ''' </summary>
     Public Sub Refresh(ByVal SiteID As String, ByVal SiteChange As Boolean)
+        _DB = New OTIISDB(ConnectionString) ' each load adds its site filters to the adapters' queries once
         If SiteChange Then
             LoadData(_DB.GetDataSetForSiteChange(_Username, _Password, SiteID), True)
         Else
@@ -326,6 +345,7 @@ Partial Public Class OTIISSystem
         End If
         _CurrentUser = New User(FirstRow("tblUser", "Username=" & Q(_Username)))
         _CurrentSite = GetSite(SiteID)
+        LoadRecurringCharge(SiteID)
         _RefreshAfterSave = False
     End Sub
 
@@ -352,10 +372,11 @@ Partial Public Class OTIISSystem
         If changes Is Nothing Then Return
         Dim added As DataSet = _Data.GetChanges(DataRowState.Added)
         If _CurrentSite IsNot Nothing AndAlso _CurrentSite.GetOpenPeriod IsNot Nothing Then
-            _DB.SaveChanges(changes, _CurrentSite.SiteID, _CurrentSite.GetOpenPeriod.PeriodCode)
-        Else
-            _DB.SaveChanges(changes)
+            ' not SaveChanges(changes, SiteID, PeriodCode): its SaveRecurringCharge first deletes every
+            ' recurring charge of the site, also the loaded ones that are unchanged
+            _DB.SavePreviewData(changes, _CurrentSite.SiteID, _CurrentSite.GetOpenPeriod.PeriodCode)
         End If
+        _DB.SaveChanges(changes)
         ' Rows the adapters left changed whose server copy no longer holds the values they were
         ' read with were changed or deleted by another user: they stay changed here, the first is reported.
         Dim conflicts As List(Of ElmeZo.ConcurrentUpdateException) = ConcurrentUpdates(changes)

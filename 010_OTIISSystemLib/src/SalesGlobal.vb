@@ -216,6 +216,7 @@ Partial Public Class Contact
         r("Username") = Application.Row("Username")
         r("DateCreated") = OTIISSystem.ServerTime
         r("Createdby") = Sys.Username
+        Stamp(r)
         AddRow(r)
     End Sub
 End Class

@@ -517,7 +517,10 @@ Public Class Prospect
         End Get
         Set(ByVal Value As String)
             _Row("ClientID") = Value
-            Dim r As DataRow = NewRow("tblVirtualOfficeClientCreation")
+            ' one creation row per prospect: a second setting (the wizard sets it twice) changes it
+            Dim r As DataRow = FirstRow("tblVirtualOfficeClientCreation", "ProspectID=" & ProspectID)
+            If r IsNot Nothing Then r("ClientID") = Value : Return
+            r = NewRow("tblVirtualOfficeClientCreation")
             r("ProspectID") = ProspectID
             r("ClientID") = Value
             r("DateCreated") = OTIISSystem.ServerTime

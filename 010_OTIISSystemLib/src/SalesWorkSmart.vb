@@ -35,7 +35,7 @@ Public Class WSOrganisation
 
     Public Property OrgName() As String
         Get
-            Return CStr(NullIf(Org("OrgName")))
+            Return If(IsExitsInWS, CStr(NullIf(Org("OrgName"))), String.Empty)
         End Get
         Set(ByVal Value As String)
             Org("OrgName") = Value
@@ -44,7 +44,7 @@ Public Class WSOrganisation
 
     Public Property ScratchPad() As String
         Get
-            Return CStr(NullIf(Org("ScratchPad")))
+            Return If(IsExitsInWS, CStr(NullIf(Org("ScratchPad"))), String.Empty)
         End Get
         Set(ByVal Value As String)
             Org("ScratchPad") = Value

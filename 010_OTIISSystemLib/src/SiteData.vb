@@ -85,6 +85,7 @@ Partial Public Class Site
 
     ''' <summary>The item that the site charges as set-up fee of the type (tblSiteSetUpFee).</summary>
     Public Function GetSetUpFeeItem(ByVal SetUpFeeType As OTIISSetUpFeeType) As AvailableItem
+        LoadOnce("tblSiteSetUpFee", Function() Sys.DB.GetSiteSetUpFeeItems())
         Dim r As DataRow = FirstRow("tblSiteSetUpFee", SiteFilter() & " AND SetUpTypeID=" & CInt(SetUpFeeType))
         If r Is Nothing Then Return Nothing
         Return GetAvailableItem(CStr(r("ItemID")))
@@ -117,7 +118,13 @@ Partial Public Class Site
     End Function
 
     Public Function GetClientByCode(ByVal ClientCode As String) As Client
-        Dim r As DataRow = FirstRow("tblClient", "ClientCode=" & Q(ClientCode))
+        Dim f As String = "ClientCode=" & Q(ClientCode) & " AND DefaultSite=" & Q(SiteID)
+        Dim r As DataRow = FirstRow("tblClient", f)
+        ' a client of another site (a travelling client) is read with that site's clients when first asked for
+        If r Is Nothing AndAlso Sys.CurrentSite IsNot Nothing AndAlso SiteID <> Sys.CurrentSite.SiteID Then
+            Sys.LoadTables(Sys.DB.GetOTIISClientDataSet(SiteID, "1900-01-01 00:00:00.000"), True)
+            r = FirstRow("tblClient", f)
+        End If
         If r Is Nothing Then Return Nothing
         Return New Client(r)
     End Function

@@ -61,6 +61,8 @@ Partial Public Class Task
         r("OriginalUnit") = 0
         r("UnitCharge") = 0D
         r("BillingAmt") = 0D
+        r("Tax") = 0D
+        r("LastResumeTime") = r("DateCreated")
         r("Description") = String.Empty
         AddRow(r)
         Return New Task(r)
@@ -166,6 +168,7 @@ Partial Public Class Task
 
     Private Sub UpdateBillingAmt()
         [Set]("BillingAmt", Unit * UnitCharge)
+        [Set]("Tax", If(Item Is Nothing, 0D, CDec([Get]("BillingAmt")) * Item.TaxRate(TransDate) / 100D))
         RaiseEvent UnitOrBillingAmt_Changed()
     End Sub
 

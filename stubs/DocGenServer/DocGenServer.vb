@@ -274,7 +274,8 @@ Module DocGenServer
 
     ''' <summary>
     ''' Completed jobs of the two invoice categories whose parameters name this site and period. The
-    ''' invoice number is the job's InvoiceNo parameter, or the job number when it has none.
+    ''' invoice number is the job's InvoiceNo parameter, or the job number when it has none (a job
+    ''' given only an InvoiceNo counts for the site and period its number ends with: ClientID & PeriodCode).
     ''' </summary>
     Private Function InvoiceList(ByVal tableName As String, ByVal cat1 As Integer, ByVal cat2 As Integer, ByVal siteID As String, ByVal periodCode As String) As DataSet
         Dim ds As New DataSet("InvoiceView")
@@ -287,6 +288,7 @@ Module DocGenServer
             For Each pr As DataRow In r.GetChildRows("Request-Param")
                 p(CStr(pr("Param")).TrimStart("@"c)) = CStr(If(pr("ParamValue"), ""))
             Next
+            If Not p.ContainsKey("SiteID") AndAlso p.ContainsKey("InvoiceNo") AndAlso p("InvoiceNo").EndsWith(siteID & periodCode) Then p("SiteID") = siteID : p("PeriodCode") = periodCode
             If p.ContainsKey("SiteID") AndAlso p("SiteID") = siteID AndAlso p.ContainsKey("PeriodCode") AndAlso p("PeriodCode") = periodCode Then
                 t.Rows.Add(r("RequestID"), r("DocID"), If(p.ContainsKey("InvoiceNo"), p("InvoiceNo"), CStr(r("RequestID"))), siteID, periodCode, r("ClientID"))
             End If
