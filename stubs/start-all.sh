@@ -1,7 +1,7 @@
 #!/usr/bin/env bash
 # Starts every stand-in the client talks to, all on 127.0.0.1, with their data under DIR:
 # SQL Server (14330), DocGen service (18080), update server (18081), WorkSmart (18083),
-# phone system (18084), card-payment gateway (18085), a mail server (25, python3's smtpd printing each mail to DIR/mail.log)
+# phone system (18084), card-payment gateway (18085), a mail server (25, writing each mail to DIR/mail/<n>.eml)
 # and the print-to-file queue OTIIS_File (CUPS, writing to DIR/print/otiis.prn).
 # Usage: start-all.sh [DIR]   (default /tmp/otiis-standins); start-all.sh stop [DIR] stops them.
 here="$(cd "$(dirname "$0")" && pwd)"
@@ -19,7 +19,7 @@ start WorkSmart "$here/WorkSmart/start.sh" "$dir/worksmart" 18083
 start PhoneSystem "$here/PhoneSystem/start.sh" "$dir/phone" 18084
 start PaymentGateway "$here/PaymentGateway/start.sh" 18085
 "$here/PrintQueue/start.sh" "$dir/print" > "$dir/print.log" 2>&1
-start mail python3 -W ignore -u -m smtpd -n -c DebuggingServer 127.0.0.1:25
+start MailServer "$here/MailServer/start.sh" "$dir/mail" 25
 for port in 18080 18081 18083 18084 18085 25; do
   for i in $(seq 100); do (exec 3<>"/dev/tcp/127.0.0.1/$port") 2>/dev/null && break; sleep 0.2; done
 done

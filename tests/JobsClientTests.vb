@@ -5,6 +5,8 @@ Imports OTIISSystemLib
 ''' database the test run starts (setup user admin / admin, site SYD01).
 Public Class JobsClientTests
     Private Shared ReadOnly Conn As String = Configuration.ConfigurationManager.AppSettings("ConnectionString")
+    ' Read before the first web-service client exists (see DocGenLibTests); DocGenLib keeps it.
+    Private Shared ReadOnly DocGenUrl As String = DocGenLib.DocGenSystem.DocGenWebServiceURL
 
     Private Shared Function Scalar(ByVal Sql As String, ByVal ParamArray Values As Object()) As Object
         Using cn As New SqlConnection(Conn), cmd As New SqlCommand(Sql, cn)
@@ -418,6 +420,133 @@ Public Class JobsClientTests
             theSystem.SaveChanges()
             Assert.False(c.OnTravel)
             Assert.Equal(0, CInt(Scalar("SELECT COUNT(*) FROM tblClientOnTravel WHERE ClientID=@p0", id)))
+        Finally
+            Clean()
+        End Try
+    End Sub
+
+    ''' As frmClient's check of a new client code (ValidateEntry: IsClientExisting) for a code another user
+    ''' saved meanwhile (written straight to the database here), and File > Save refusing the same code (ClientAlreadyExistException, as frmMain's SaveData).
+    <Fact>
+    Public Sub J081_DuplicateClientCodeIsRefusedByTheCheckAndOnSave()
+        Dim theSystem As New OTIISSystem("admin", "admin", False)
+        Remove("TJ081D")
+        Try
+            Assert.False(theSystem.CurrentSite.IsClientExisting("TJ081D"))
+            Scalar("INSERT INTO tblClient (ClientID, ClientCode, CompanyName, DefaultSite, ClientType, DefaultLanguage) VALUES ('TJ081DSYD01', 'TJ081D', 'Test TJ081D', 'SYD01', 1, 1)")
+            Assert.True(theSystem.CurrentSite.IsClientExisting("TJ081D"))
+            Dim c As Client = theSystem.CurrentSite.GetNewClientObject("TJ081D")
+            c.CompanyName = "Same code"
+            c.DefaultLanguage = theSystem.Languages(0)
+            c.ClientType = theSystem.GetClientType(0)
+            theSystem.CurrentSite.AddClient(c)
+            Dim ex As ElmeZo.ClientAlreadyExistException = Assert.Throws(Of ElmeZo.ClientAlreadyExistException)(Sub() theSystem.SaveChanges())
+            theSystem.RemoveInvalidEntry("tblClient", "ClientID", ex.ClientID)
+            Assert.False(theSystem.HasChanges)
+            Assert.Equal("Test TJ081D", CStr(Scalar("SELECT CompanyName FROM tblClient WHERE ClientCode=@p0", "TJ081D")))
+        Finally
+            Remove("TJ081D")
+        End Try
+    End Sub
+
+    ''' As frmGlobalClient's OK (new global client) and File > Save, then frmGlobalClientLinkView's Add
+    ''' (the client found with frmSearchClient) and Remove.
+    <Fact>
+    Public Sub J089_ClientIsLinkedToAGlobalClientListedAndRemoved()
+        Dim Clean = Sub()
+                        Scalar("DELETE FROM tblGlobalClientLink WHERE GlobalID IN (SELECT GlobalID FROM tblGlobalClient WHERE Description='Global J089')")
+                        Scalar("DELETE FROM tblGlobalClient WHERE Description='Global J089'")
+                        Remove("TJ089A")
+                    End Sub
+        Clean()
+        Try
+            Dim theSystem As New OTIISSystem("admin", "admin", False)
+            Dim c As Client = AddClient(theSystem, "TJ089A")
+            theSystem.AddGlobalClient("Global J089", False)
+            theSystem.SaveChanges()
+            theSystem = New OTIISSystem("admin", "admin", False)
+            Dim v As DataView = theSystem.GetAllGlobalClients()
+            v.RowFilter = "Description='Global J089'"
+            Assert.Equal(1, v.Count)
+            Dim g As GlobalClient = theSystem.GetGlobalClients(CStr(v(0)("GlobalID")))
+            Assert.Equal(1, g.AddGlobalClientLink(c).Count)
+            Dim links As DataView = g.GetAllGlobalClientLink()
+            Assert.Equal("Test TJ089A", CStr(links(0)("CompanyName")))
+            Assert.Equal("SYD01", CStr(links(0)("SiteID")))
+            Assert.Equal(0, g.RemoveGlobalClientLink(New GlobalClientLink(CType(links(0).Row, OTIISDBLib.GlobalClientLinkDataSet.view_GlobalClientLinkRow))).Count)
+            Assert.Equal(0, CInt(Scalar("SELECT COUNT(*) FROM tblGlobalClientLink WHERE ClientID=@p0", c.ClientID)))
+        Finally
+            Clean()
+        End Try
+    End Sub
+
+    ''' As frmProposedTenancyWizard's Confirm for an office opportunity (one suite for 12 months, no direct
+    ''' debit), then frmSelectProposedTenancy's list and Request Document: the tenancy-agreement request
+    ''' reaches the DocGen stand-in with the proposal number.
+    <Fact>
+    Public Sub J080_ProposedTenancyIsSavedListedAndItsAgreementRequested()
+        Dim Clean = Sub()
+                        For Each t As String In New String() {"tblProposedTenancySuiteAllocation", "tblProposedTenancySuite", "tblProposedTenancyInvoiceItem", "tblProposedTenancyInvoice", "tblProposedTenancyDeal", "tblProposedTenancyBankDetail", "tblProposedTenancyHOAddress", "tblProposedTenancyGuarantor", "tblProposedTenancyCommercialReference"}
+                            Scalar("DELETE FROM " & t & " WHERE TenancyProposalNo IN (SELECT TenancyProposalNo FROM tblProposedTenancy WHERE CompanyName='Test J080')")
+                        Next
+                        Scalar("DELETE FROM tblProposedTenancy WHERE CompanyName='Test J080'")
+                        Scalar("DELETE FROM [TELTELIN_WEB].dbo.tblProspectClient WHERE Username='tj080.ann'")
+                        Scalar("DELETE FROM tblSuite WHERE SiteID='SYD01' AND SuiteNo=880")
+                        RemoveItems("TJ80", 880)
+                    End Sub
+        Clean()
+        Try
+            AddItems("TJ80", 880, "TJ80S", 1, 1000)
+            Scalar("INSERT INTO [TELTELIN_WEB].dbo.tblProspectClient (CompanyName, AltCompanyName, FirstName, LastName, Email, Username, SiteID, LanguageID, DateCreated, ClientTypeID, Status) VALUES ('Test J080', 'Test J080', 'Ann', 'Lee', 'ann@j080.test', 'tj080.ann', 'SYD01', 1, @p0, 1, 1)", Date.Now)
+            Dim theSystem As New OTIISSystem("admin", "admin", False)
+            Dim Site As Site = theSystem.CurrentSite
+            Site.AddSuite("880", "Suite J080", 1100D, 1000D, 0D, True)
+            theSystem.SaveChanges()
+            Dim p As ProspectView = Site.GetAllProspects("Test J080", Today.AddDays(-1), Today.AddDays(1), OTIISEnquiryType.SERVICED_OFFICE)
+            Dim t As ProposedTenancy = New Prospect(CType(p(0).Row, OTIISDBLib.ExtensionFreeTrialDataSet.view_AllProspectRow)).GetNewProposedTenancy(Nothing)
+            t.CompanyName = "Test J080"
+            t.PhoneNo = "0290000800"
+            t.Mobile = ""
+            t.Email = "ann@j080.test"
+            t.SetNOStartDateofDebit()
+            t.StartDate = Today
+            t.MoveInDate = Today
+            t.InitialTerm = 12
+            t.NoticePeriod = 2
+            t.NoOfPeople = 2
+            t.AddSuite(1000D, 0D, 880).AddSuiteAllocation(Today, Today.AddMonths(12).AddDays(-1), 1000D)
+            t.InitialInvoice.SecurityDeposit = 2000D
+            t.InitialInvoice.SecurityDepositTerm = 2
+            t.InitialInvoice.AddInvoiceItem(Site.GetAvailableItem("TJ80S"), 1000D, 1, "Suite 880", 1, False)
+            t.Deal.DiscountTerm1 = 12
+            t.Deal.RentRenewPlanCode = 3
+            t.SaveThisProposedTenancy()
+            Dim v As ProposedTenancyView = New OTIISSystem("admin", "admin", False).CurrentSite.GetAllProposedTenancy(Today.AddDays(-1), Today.AddDays(1), "Test J080")
+            Assert.Equal(1, v.Count)
+            Dim no As Integer = v.GetProposedTenancy(0).TenancyProposalNo
+            Assert.Equal(no, t.TenancyProposalNo)
+            Assert.Equal(1000D, CDec(Scalar("SELECT Price FROM tblProposedTenancySuiteAllocation WHERE TenancyProposalNo=@p0", no)))
+            ' the tenancy-agreement template of the country and language, and Request Document with its proposal-number parameter
+            Dim store As String = If(Environment.GetEnvironmentVariable("DOCGEN_STORE"), "/tmp/docgen-store"), requestNo As Integer
+            SyncLock GetType(DocGenLibTests)
+                Dim f As String = IO.Path.Combine(store, "templates.xml"), d As New DocGenDBLib.DocGenData
+                If IO.File.Exists(f) Then d.ReadXml(f, XmlReadMode.IgnoreSchema)
+                If d.DocTemplate_tbl.Select("DocID=1801").Length = 0 Then
+                    If d.Category_tbl.Select("CategoryID=" & DocGenLib.DocGenCategoryType.TenancyAgreementProposal).Length = 0 Then d.Category_tbl.AddCategory_tblRow(DocGenLib.DocGenCategoryType.TenancyAgreementProposal, "Tenancy agreement")
+                    d.DocTemplate_tbl.AddDocTemplate_tblRow(1801, "Tenancy agreement", "Tenancy agreement proposal", "ENG", "AU", DocGenLib.DocGenCategoryType.TenancyAgreementProposal, DocGenLib.DocGenDocumentType.Letter, DocGenLib.DocGenRequestType.Report, 1)
+                    d.DocParamInfo_tbl.AddDocParamInfo_tblRow(1801, DocGenLib.DocGenSystem.ParamNameTenancyProposalNo, DocGenLib.DocGenParamDBType.DocGenInteger, "tblProposedTenancy", "TenancyProposalNo")
+                    IO.Directory.CreateDirectory(store)
+                    d.WriteXml(f, XmlWriteMode.WriteSchema)
+                End If
+                Dim sys As New DocGenLib.DocGenSystem("admin", "AU")
+                Dim doc As DocGenLib.DocTemplate = sys.GetAllTenancyAgreementTemplates("AU", "ENG").Cast(Of DocGenLib.DocTemplate).First(Function(x) x.DocumentID = 1801)
+                Dim prm As New DocGenLib.DocGenWebReference.DGParameter
+                prm.Param = doc.GetDocParamInfo(0).ParamName
+                prm.ParamValue = CStr(no)
+                requestNo = sys.RequestReport("admin", doc.DocumentTitle, doc.DocumentID, Now, New DocGenLib.DocGenWebReference.DGParameter() {prm}, DocGenLib.DocGenExtensionType.WORD)
+            End SyncLock
+            Dim job As String = IO.File.ReadAllText(IO.Path.Combine(store, "jobs", requestNo & ".txt"))
+            Assert.Contains("@TenancyProposalNo = " & no, job)
         Finally
             Clean()
         End Try

@@ -675,4 +675,51 @@ Public Class JobsMNTests
             Scalar("DELETE FROM tblCreditCard WHERE CardTypeID=9140")
         End Try
     End Sub
+
+    <Fact>
+    Public Sub J140_ActivationEmailReachesTheMailServer()
+        Dim theSystem As New OTIISSystem("admin", "admin", False)
+        Dim site As Site = theSystem.CurrentSite
+        site.Email = "sydney@localhost"
+        Dim p As VOProspect = site.GetNewOTIISProspectObject()
+        p.Language = theSystem.Languages(0)
+        p.AltFirstName = "Bea" : p.AltLastName = "Lee" : p.AltCompanyName = "Test J140" : p.Email = "bea@localhost" : p.ProvisionUsername = "tj140.bea"
+        Try
+            ' frmMakePayment's SignUpProspect: the prospect is written, then the activation e-mail is sent
+            p.Update()
+            site.SendActivationEmail(p.ProspectID, p.Language.LanguageID)
+            ' the mail server stand-in that tests/run.sh starts writes each mail to MAIL_DIR
+            Dim link As String = "http://127.0.0.1:18082/activate?id=" & Scalar("SELECT RowGuid FROM [TELTELIN_WEB].dbo.tblProspectClient WHERE ProspectID=@p0", p.ProspectID).ToString
+            Dim mail As String = IO.Directory.GetFiles(Environment.GetEnvironmentVariable("MAIL_DIR"), "*.eml").Select(Function(f) IO.File.ReadAllText(f)).Single(Function(m) m.Contains(link))
+            Assert.Contains("FROM:<sydney@localhost>", mail)
+            Assert.Contains("TO:<bea@localhost>", mail)
+            Assert.Contains("Subject: Sydney - Account activation", mail)
+            Assert.Contains("Dear Bea,", mail)
+            Assert.Contains("Your account tj140.bea at Sydney is ready.", mail)
+        Finally
+            Scalar("DELETE FROM [TELTELIN_WEB].dbo.tblProspectClient WHERE Username='tj140.bea'")
+        End Try
+    End Sub
+
+    <Fact>
+    Public Sub J081_J082_ClientGuarantorIsReadWithTheSiteAndEditedInPlace()
+        Dim theSystem As OTIISSystem = Setup("J981")
+        Try
+            ' as frmOfficeClientSetupWizard's UpdateGuarantor (frmClient's Load/UpdateGuarantor read and
+            ' write the same, but frmClient removes its Guarantor tab in every mode), then File > Save;
+            ' read and edited again after a new log-in
+            Dim c As Client = theSystem.CurrentSite.GetClientByCode("TJ981A")
+            c.GuarantorName = "Gus Lee" : c.PassportNo = "P1"
+            theSystem.SaveChanges()
+            theSystem = New OTIISSystem("admin", "admin", False)
+            c = theSystem.CurrentSite.GetClientByCode("TJ981A")
+            Assert.Equal("Gus Lee", c.GuarantorName)
+            c.GuarantorName = "Gia Lee"
+            theSystem.SaveChanges()
+            Assert.Equal("Gia Lee P1", CStr(Scalar("SELECT CONCAT(GuarantorName, ' ', PassportNo) FROM tblClientGuarantor WHERE ClientID=@p0", c.ClientID)))
+        Finally
+            Scalar("DELETE FROM tblClientGuarantor WHERE ClientID IN (SELECT ClientID FROM tblClient WHERE ClientCode='TJ981A')")
+            Remove("J981")
+        End Try
+    End Sub
 End Class

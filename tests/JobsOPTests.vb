@@ -25,7 +25,7 @@ Public Class JobsOPTests
 
     ''' The program's DocGenSystem (Globals.DocGenSystem) over the stand-in's store, holding this class's
     ''' Australian templates beside whatever the store has; written under the lock DocGenLibTests writes under.
-    Private Shared Function NewDocGen(ByVal theSystem As OTIISSystem) As DocGenSystem
+    Friend Shared Function NewDocGen(ByVal theSystem As OTIISSystem) As DocGenSystem
         SyncLock GetType(DocGenLibTests)
             Dim store As String = If(Environment.GetEnvironmentVariable("DOCGEN_STORE"), "/tmp/docgen-store")
             Dim f As String = Path.Combine(store, "templates.xml")

@@ -5,6 +5,8 @@ Imports OTIISSystemLib
 ''' main window make, against the database the test run starts (setup user admin / admin, site SYD01).
 Public Class JobsStartUpTests
     Private Shared ReadOnly Conn As String = Configuration.ConfigurationManager.AppSettings("ConnectionString")
+    ' Read before the main window's DocGen listener makes the first web-service client (see DocGenLibTests).
+    Private Shared ReadOnly DocGenUrl As String = DocGenLib.DocGenSystem.DocGenWebServiceURL
 
     Private Shared Function Scalar(ByVal Sql As String, ByVal ParamArray Values As Object()) As Object
         Using cn As New SqlConnection(Conn), cmd As New SqlCommand(Sql, cn)
@@ -118,5 +120,121 @@ Public Class JobsStartUpTests
         theSystem.Refresh("SYD01", True)
         Assert.Equal(CInt(Scalar("SELECT COUNT(*) FROM tblBookingItemMaster")), theSystem.GetAllBookingItemMaster().Count)
         Assert.Equal("SYD01", theSystem.CurrentSite.SiteID)
+    End Sub
+
+    Private Const Member As Reflection.BindingFlags = Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Public Or Reflection.BindingFlags.Instance
+    Private Const InModule As Reflection.BindingFlags = Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Static
+    Private Shared ReadOnly Program As Type = Type.GetType("VelveTia.Globals, VelveTia")
+
+    ''' frmMain as Globals.StartUpOTIIS runs it after frmLogin's OK has kept the user name and password: loaded and shown.
+    Private Shared Function OpenMain() As VelveTia.frmMain
+        Program.GetProperty("PropectUsername", InModule).SetValue(Nothing, "admin")
+        Program.GetProperty("PropectPassword", InModule).SetValue(Nothing, "admin")
+        Dim main As New VelveTia.frmMain
+        main.Show()
+        Return main
+    End Function
+
+    ''' A menu item's or the tray icon's handler of the form, as its Click runs it.
+    Private Shared Sub Click(ByVal form As Form, ByVal handler As String)
+        form.GetType().GetMethod(handler, Member).Invoke(form, New Object() {form, EventArgs.Empty})
+    End Sub
+
+    Private Shared Function Ctl(Of T)(ByVal form As Form, ByVal name As String) As T
+        Return CType(form.GetType().GetProperty(name, Member).GetValue(form), T)
+    End Function
+
+    <Fact>
+    Public Sub J003_AboutShowsProductVersionAndRequirements()
+        Using about As New VelveTia.frmAbout ' as frmLogin's About
+            Dim shown As String = Nothing
+            AddHandler about.Shown, Sub()
+                                        shown = Ctl(Of Label)(about, "lblProduct").Text & "|" & Ctl(Of Label)(about, "lblVersion").Text & "|" & Ctl(Of Label)(about, "lblRequirement").Text
+                                        about.Close()
+                                    End Sub
+            about.GetType().GetMethod("ShowAbout", Member).Invoke(about, Nothing)
+            Assert.Equal("O.T.I.I.S Client|Version " & Application.ProductVersion & "|Requires 420 MB RAM, 200 MB free disk space and a 1024 x 768 screen.", shown)
+        End Using
+    End Sub
+
+    <Fact>
+    Public Sub J010_J011_J012_J014_MainWindowHidesCascadesShowsSystemAndServerTime()
+        Dim main As VelveTia.frmMain = OpenMain()
+        Try
+            Click(main, "mnuHide_Click")
+            Assert.False(main.Visible)
+            Click(main, "OTIISTIcon_Click")
+            Assert.True(main.Visible)
+            Click(main, "mnuSysInfo_Click")
+            Dim info As Form = main.MdiChildren.Single(Function(f) TypeOf f Is VelveTia.frmSysInfo)
+            Assert.Contains("Computer Name: " & Environment.MachineName, Ctl(Of TextBox)(info, "txtInfo").Text)
+            Click(main, "mnuRequestList_Click") ' shows the listener hidden at start-up
+            Dim children As Form() = main.MdiChildren.Where(Function(f) f.Visible).ToArray
+            Assert.Equal(2, children.Length)
+            info.Location = New Point(300, 10)
+            Click(main, "mnuCascade_Click") ' each child one step further down the diagonal
+            Assert.All(children, Sub(f) Assert.Equal(f.Left, f.Top))
+            Assert.NotEqual(children(0).Location, children(1).Location)
+            Dim serverNow As Date = CDate(Scalar("SELECT GETDATE()"))
+            Dim clock As StatusBarPanel = Ctl(Of StatusBar)(main, "StatusBar1").Panels(2)
+            Dim until As Date = Now.AddSeconds(5)
+            While clock.Text = "" AndAlso Now < until
+                Application.DoEvents()
+            End While
+            Assert.InRange(CDate(clock.Text), serverNow.AddSeconds(-5), serverNow.AddSeconds(10))
+            Assert.StartsWith("Session Started @ ", Ctl(Of StatusBarPanel)(main, "StatusBarPanel1").Text)
+        Finally
+            main.Dispose()
+        End Try
+    End Sub
+
+    ''' File > Exit with a change pending: the question is answered Cancel (the program stays open), then No.
+    <Fact>
+    Public Sub J009_ExitAsksToSaveCancelKeepsTheProgramAndTheLastSiteIsStored()
+        Dim main As VelveTia.frmMain = OpenMain()
+        Dim theSystem As OTIISSystem = CType(Program.GetProperty("theSystem", InModule).GetValue(Nothing), OTIISSystem)
+        Dim oldPhone As Object = Scalar("SELECT Phone FROM tblSite WHERE SiteID='SYD01'")
+        Microsoft.Win32.Registry.CurrentUser.CreateSubKey("Software\Obretro\O.T.I.I.S").SetValue("LastLoginSiteID", "")
+        theSystem.CurrentSite.Phone = "02 9999 0009"
+        Dim answer As DialogResult, asked As Integer
+        Using t As New Timer With {.Interval = 200, .Enabled = True}
+            AddHandler t.Tick, Sub()
+                                   For Each box As Form In Application.OpenForms.Cast(Of Form).Where(Function(f) f.Text = "O.T.I.I.S - Save Changes -").ToArray
+                                       asked += 1
+                                       box.DialogResult = answer
+                                   Next
+                               End Sub
+            answer = DialogResult.Cancel
+            Click(main, "MnuExit_Click")
+            Assert.Equal(1, asked)
+            Assert.False(main.IsDisposed)
+            Assert.True(theSystem.HasChanges)
+            Assert.Equal("SYD01", OTIISSystem.LastLoginSiteID)
+            answer = DialogResult.No
+            Click(main, "MnuExit_Click")
+            Assert.Equal(2, asked)
+            Assert.True(main.IsDisposed)
+        End Using
+        Assert.Equal(oldPhone, Scalar("SELECT Phone FROM tblSite WHERE SiteID='SYD01'"))
+    End Sub
+
+    ''' The listener hidden at start-up, reloaded as after each request (Globals.RefreshDocGenListner) and shown
+    ''' by Document/Report > Request List, lists the user's new request of the DocGen stand-in.
+    <Fact>
+    Public Sub J015_RequestListShowsTheUsersNewRequest()
+        Dim main As VelveTia.frmMain = OpenMain()
+        Try
+            Dim theSystem As OTIISSystem = CType(Program.GetProperty("theSystem", InModule).GetValue(Nothing), OTIISSystem)
+            Dim requestNo As String = JobsOPTests.NewDocGen(theSystem).RequestDocument(1641, "admin", "SYD01", "J015", Globals.OTIISServerTime)
+            Program.GetMethod("RefreshDocGenListner", InModule).Invoke(Nothing, New Object() {GetType(VelveTia.frmDocGenListener), main})
+            Click(main, "mnuRequestList_Click")
+            Dim listener As Form = main.MdiChildren.Single(Function(f) TypeOf f Is VelveTia.frmDocGenListener)
+            Assert.True(listener.Visible)
+            Dim v As DataView = CType(Ctl(Of DataGrid)(listener, "dgRequest").DataSource, DataView)
+            Assert.Contains(requestNo, v.Cast(Of DataRowView).Select(Function(r) CStr(r("RequestID"))))
+            Assert.Equal("No of Request:" & v.Count, Ctl(Of StatusBarPanel)(listener, "StatusBarPanel1").Text)
+        Finally
+            main.Dispose()
+        End Try
     End Sub
 End Class

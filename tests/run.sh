@@ -17,9 +17,11 @@ stubs/UpdateServer/start.sh 18081 > "$DOCGEN_STORE.update.log" 2>&1 & pids+=($!)
 stubs/WorkSmart/start.sh "$dbdir/worksmart" 18083 > "$dbdir.worksmart.log" 2>&1 & pids+=($!)
 stubs/PhoneSystem/start.sh "$dbdir/phone" 18084 > "$dbdir.phone.log" 2>&1 & pids+=($!)
 stubs/PaymentGateway/start.sh 18085 > "$dbdir.gateway.log" 2>&1 & pids+=($!)
+export MAIL_DIR=$dbdir/mail
+stubs/MailServer/start.sh "$MAIL_DIR" 18025 > "$dbdir.mail.log" 2>&1 & pids+=($!)
 export PRINT_QUEUE_DIR=$dbdir/print
 stubs/PrintQueue/start.sh "$PRINT_QUEUE_DIR" > "$dbdir.print.log" 2>&1
-for port in 18080 18081 18083 18084 18085; do
+for port in 18080 18081 18083 18084 18085 18025; do
   for i in $(seq 100); do (exec 3<>"/dev/tcp/127.0.0.1/$port") 2>/dev/null && break; sleep 0.2; done
 done
 cd tests/bin/Debug/net48
@@ -28,7 +30,7 @@ export LD_LIBRARY_PATH=$(pwd)
 set +e
 # The test classes that make a DocGen SOAP client run each in a process of their own: under Mono,
 # once a SOAP client exists in the runner's app domain, ConfigurationManager.AppSettings reads empty.
-soap="Tests.DocGenLibTests Tests.JobsOPTests"
+soap="Tests.DocGenLibTests Tests.JobsOPTests Tests.JobsStartUpTests Tests.JobsClientTests"
 xvfb-run -a mono runner/xunit.console.exe Tests.dll $(printf -- '-noclass %s ' $soap) -parallel none -xml results.xml "$@" | tee output.txt
 rc=${PIPESTATUS[0]}
 for c in $soap; do

@@ -656,6 +656,9 @@ Partial Public Class frmProposedTenancyWizard
 
     Private ReadOnly Property MyRentAllocationList() As ArrayList
         Get
+            If _RentAllocationList Is Nothing Then
+                _RentAllocationList = New ArrayList
+            End If
             Return _RentAllocationList
         End Get
     End Property

@@ -125,10 +125,9 @@ Partial Public Class frmProposedTenancyWizard
     ''' </summary>
     Private _MyProposedTenancy As OTIISSystemLib.ProposedTenancy
     ''' <summary>
-    ''' Starts as Nothing, not as a string value. Calling String methods on it before assignment
-    ''' throws NullReferenceException.
+    ''' The template parameter's field that receives the proposal number, as in frmSelectProposedTenancy.
     ''' </summary>
-    Private DBFieldNameTenancyProposalNo As String
+    Private DBFieldNameTenancyProposalNo As String = "TenancyProposalNo"
 
     ''' <summary>
     ''' Untyped list as well: items come back as Object and must be cast.

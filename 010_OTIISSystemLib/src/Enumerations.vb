@@ -96,7 +96,7 @@ Public Enum OTIISNetBillingType
 End Enum
 
 Public Enum OTIISLanguage
-    English = 1 : ENG = 1
+    ENG = 1 : English = 1 ' ToString gives the language code (frmSelectProposedTenancy matches templates by it)
 End Enum
 
 Public Enum OTIISContactMethodType

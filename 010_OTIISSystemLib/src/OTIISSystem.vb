@@ -217,13 +217,13 @@ Partial Public Class OTIISSystem
     End Sub
 
     ''' <summary>
-    ''' The site's recurring charges of the open period and its clients' bank accounts, which OTIISDB's
-    ''' log-in and site-change data sets do not read (its full data set and its own unused reader
-    ''' ReadtblClientBankAccount read them, with the same filter as its other client tables).
+    ''' The site's recurring charges of the open period and its clients' bank accounts and guarantors, which OTIISDB's
+    ''' log-in and site-change data sets do not read (its full data set and its own unused readers
+    ''' ReadtblClientBankAccount and GetGuarantor read them, with the same filter as its other client tables).
     ''' </summary>
     Private Sub LoadRecurringCharge(ByVal SiteID As String)
         Dim ds As New DataSet
-        For Each t As String In New String() {"tblRecurringCharge", "tblClientBankAccount"}
+        For Each t As String In New String() {"tblRecurringCharge", "tblClientBankAccount", "tblClientGuarantor"}
             ds.Tables.Add(SalesQuery(t, "SELECT * FROM " & t & " WHERE ClientID IN (SELECT ClientID FROM tblClient WHERE Terminated=0 AND DefaultSite=@p0)", SiteID))
         Next
         LoadData(ds, True)

@@ -187,6 +187,7 @@ Partial Public Class ProposedTenancy
 
     Public Property StartDateOfDebit() As Date
         Get
+            If IsStartDateOfDebitNull() Then Return Today ' no direct debit: a date the wizard's picker shows unticked
             Return NullIf(Part("tblProposedTenancyBankDetail")("StartDateOfDebit"))
         End Get
         Set(ByVal Value As Date)
