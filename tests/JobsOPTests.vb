@@ -100,6 +100,20 @@ Public Class JobsOPTests
         Assert.Contains("@PeriodCode = " & period, File.ReadAllText(Path.Combine(store, "jobs", requestNo & ".txt")))
     End Sub
 
+    <Fact>
+    Public Sub J168_PendingBatchRequestIsListedAndCancelled()
+        Dim theSystem As New OTIISSystem("admin", "admin", False)
+        Dim sys As DocGenSystem = NewDocGen(theSystem)
+        ' as frmRequestInvoice's batch request, then frmBatchRequestView's list and Cancel Request
+        Dim requestNo As String = sys.RequestBatchReport("admin", "Occupancy report", 1671, Now, _
+            New DGParameter() {Prm(DocGenSystem.ParamNameSiteID, "SYD01"), Prm(DocGenSystem.ParamNamePeriodCode, theSystem.CurrentSite.GetOpenPeriod.PeriodCode)})
+        Assert.Contains(requestNo, sys.GetBatchRequestStatusView().Cast(Of DataRowView).Select(Function(r) CStr(r("RequestID"))))
+        Assert.True(sys.CurrentNoOfJob >= 1)
+        sys.CancelBatchReport(CInt(requestNo))
+        Assert.DoesNotContain(requestNo, sys.GetBatchRequestStatusView().Cast(Of DataRowView).Select(Function(r) CStr(r("RequestID"))))
+        Assert.Equal("Cancelled", StatusOf(sys, requestNo))
+    End Sub
+
     ''' Site TS154 (a copy of SYD01 with SYD01's open period), admin allocated to it, an item of price 100 (10% tax).
     Private Shared Sub SetupSite()
         RemoveSite()
