@@ -7,6 +7,10 @@ Partial Public Class OTIISDB
 
     <System.Diagnostics.DebuggerStepThrough()> Private Sub InitializeComponentPart3()
         '
+        'SqlUpdateCommand8 (sdaItemPrice): the first commit's set-up gives it its text and connection only
+        '
+        Me.SqlUpdateCommand8.Parameters.AddRange(New SqlParameter() {New SqlParameter("@ItemID", SqlDbType.VarChar, 10, colItemID), New SqlParameter("@CountryCode", SqlDbType.VarChar, 2, colCountryCode), New SqlParameter("@BasePrice", SqlDbType.Money, 8, "BasePrice"), New SqlParameter("@TaxCode", SqlDbType.Int, 4, colTaxCode), New SqlParameter("@WithHoldingTax", SqlDbType.Int, 4, colWithHoldingTax), New SqlParameter("@ChargeUnit", SqlDbType.Int, 4, colChargeUnit), New SqlParameter("@LoyaltyCreditRate", SqlDbType.Money, 8, "LoyaltyCreditRate"), New SqlParameter("@ServiceTaxCode", SqlDbType.Int, 4, colServiceTaxCode), New SqlParameter("@Original_CountryCode", SqlDbType.VarChar, 2, ParameterDirection.Input, False, 0, 0, colCountryCode, DataRowVersion.Original, Nothing), New SqlParameter("@Original_ItemID", SqlDbType.VarChar, 10, ParameterDirection.Input, False, 0, 0, colItemID, DataRowVersion.Original, Nothing)})
+        '
         'sdaLanguage
         '
         Me.sdaLanguage.DeleteCommand = Me.SqlDeleteCommand9

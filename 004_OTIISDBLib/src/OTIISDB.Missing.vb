@@ -520,15 +520,4 @@ Partial Public Class OTIISDB
     Friend Const view_VOProspectOnlinePurchase_view_VOProspectPurchaseDiscount As String = "view_VOProspectOnlinePurchase-view_VOProspectPurchaseDiscount"
     Friend Const view_VOProspectOnlinePurchase_view_VOProspectPurchaseItem As String = "view_VOProspectOnlinePurchase-view_VOProspectPurchaseItem"
 
-    ''' <summary>The item price adapter's update command is given no parameters in the designer: they are
-    ''' set from the row just before each update (the insert command's, with the original keys).</summary>
-    Private Sub sdaItemPrice_RowUpdating(ByVal sender As Object, ByVal e As System.Data.SqlClient.SqlRowUpdatingEventArgs) Handles sdaItemPrice.RowUpdating
-        If e.StatementType <> StatementType.Update Then Return
-        e.Command.Parameters.Clear()
-        For Each p As System.Data.SqlClient.SqlParameter In SqlInsertCommand8.Parameters
-            e.Command.Parameters.AddWithValue(p.ParameterName, e.Row(p.SourceColumn))
-        Next
-        e.Command.Parameters.AddWithValue("@Original_CountryCode", e.Row(colCountryCode, DataRowVersion.Original))
-        e.Command.Parameters.AddWithValue("@Original_ItemID", e.Row(colItemID, DataRowVersion.Original))
-    End Sub
 End Class

@@ -213,7 +213,7 @@ Partial Public Class OTIISSystem
         LoadData(_DB.GetDataSetForUser(Username, Password, SiteID), False)
         _CurrentUser = New User(FirstRow("tblUser", "Username=" & Q(Username)))
         _CurrentSite = _CurrentUser.GetAllocatedSite(SiteID)
-        If _CurrentSite IsNot Nothing Then LoadRecurringCharge(_CurrentSite.SiteID)
+        If _CurrentSite IsNot Nothing Then LoadSiteClientTables(_CurrentSite.SiteID)
     End Sub
 
     ''' <summary>
@@ -221,7 +221,7 @@ Partial Public Class OTIISSystem
     ''' log-in and site-change data sets do not read (its full data set and its own unused readers
     ''' ReadtblClientBankAccount and GetGuarantor read them, with the same filter as its other client tables).
     ''' </summary>
-    Private Sub LoadRecurringCharge(ByVal SiteID As String)
+    Private Sub LoadSiteClientTables(ByVal SiteID As String)
         Dim ds As New DataSet
         For Each t As String In New String() {"tblRecurringCharge", "tblClientBankAccount", "tblClientGuarantor"}
             ds.Tables.Add(SalesQuery(t, "SELECT * FROM " & t & " WHERE ClientID IN (SELECT ClientID FROM tblClient WHERE Terminated=0 AND DefaultSite=@p0)", SiteID))
@@ -345,7 +345,7 @@ Partial Public Class OTIISSystem
         End If
         _CurrentUser = New User(FirstRow("tblUser", "Username=" & Q(_Username)))
         _CurrentSite = GetSite(SiteID)
-        LoadRecurringCharge(SiteID)
+        LoadSiteClientTables(SiteID)
         _RefreshAfterSave = False
     End Sub
 
@@ -384,8 +384,8 @@ Partial Public Class OTIISSystem
         For Each cex As ElmeZo.ConcurrentUpdateException In conflicts
             kept.Add(LocalRow(cex.ConcurrentDataRow))
         Next
-        For Each t As DataTable In _Data.Tables
-            For Each r As DataRow In t.Select("", "", DataViewRowState.Added Or DataViewRowState.ModifiedCurrent Or DataViewRowState.Deleted)
+        For Each t As DataTable In changes.Tables
+            For Each r As DataRow In _Data.Tables(t.TableName).Select("", "", DataViewRowState.Added Or DataViewRowState.ModifiedCurrent Or DataViewRowState.Deleted)
                 If Not kept.Contains(r) Then r.AcceptChanges()
             Next
         Next
@@ -419,7 +419,7 @@ Partial Public Class OTIISSystem
 
     ''' <summary>The local row of a conflict, found by its primary key.</summary>
     Private Function LocalRow(ByVal cdr As ElmeZo.ConcurrentDataRow) As DataRow
-        For Each r As DataRow In Tbl(cdr.TableName).Select("", "", DataViewRowState.ModifiedCurrent Or DataViewRowState.Deleted)
+        For Each r As DataRow In _Data.Tables(cdr.TableName).Select("", "", DataViewRowState.ModifiedCurrent Or DataViewRowState.Deleted)
             Dim same As Boolean = True
             For i As Integer = 0 To cdr.ConcurrentCellCount - 1
                 Dim c As ElmeZo.ConcurrentDataCell = cdr.GetConcurrentCell(i)
