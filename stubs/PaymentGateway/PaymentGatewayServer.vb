@@ -10,21 +10,8 @@ Module PaymentGatewayServer
     Private ReadOnly Approved As New HashSet(Of String)
 
     Sub Main(ByVal args() As String)
-        Dim listener As New Net.HttpListener
-        listener.Prefixes.Add(args(0))
-        listener.Start()
         Console.WriteLine("Payment gateway stand-in listening on " & args(0))
-        Do
-            Dim ctx As Net.HttpListenerContext = listener.GetContext()
-            Try
-                Answer(ctx)
-            Catch ex As Exception
-                Console.WriteLine(ex.ToString)
-                ctx.Response.StatusCode = 500
-            Finally
-                ctx.Response.Close()
-            End Try
-        Loop
+        HttpStandIn.Serve(args(0), AddressOf Answer)
     End Sub
 
     Private Sub Answer(ByVal ctx As Net.HttpListenerContext)

@@ -12,21 +12,8 @@ Module WorkSmartServer
     Sub Main(ByVal args() As String)
         Store = Path.GetFullPath(args(1))
         Directory.CreateDirectory(Store)
-        Dim listener As New Net.HttpListener
-        listener.Prefixes.Add(args(0))
-        listener.Start()
         Console.WriteLine("WorkSmart stand-in listening on " & args(0) & " with store " & Store)
-        Do
-            Dim ctx As Net.HttpListenerContext = listener.GetContext()
-            Try
-                Answer(ctx)
-            Catch ex As Exception
-                Console.WriteLine(ex.ToString)
-                ctx.Response.StatusCode = 500
-            Finally
-                ctx.Response.Close()
-            End Try
-        Loop
+        HttpStandIn.Serve(args(0), AddressOf Answer)
     End Sub
 
     Private Function NewData() As DataSet
