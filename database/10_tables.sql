@@ -2042,6 +2042,8 @@ CREATE TABLE tblLocation (
   DefaultChargePerMB DECIMAL(19,4),
   Complementary INT,
   ChargeType INT,
+  Phone VARCHAR(20),
+  Fax VARCHAR(20),
   PRIMARY KEY (LocationCode)
 );
 CREATE TABLE tblLocationIBSSetting (

@@ -467,4 +467,31 @@ Public Class JobsItemsSitesTests
             RemoveItem("TJ037") : RemoveItem("TJ038")
         End Try
     End Sub
+
+    ''' As frmLocation's OK (Add), File > Save; then frmLocation's OK (Edit) in a new session, File > Save.
+    <Fact>
+    Public Sub J026_LocationPhoneFaxAndChargesAreSaved()
+        Dim theSystem As New OTIISSystem("admin", "admin", False)
+        Scalar("DELETE FROM tblLocation WHERE LocationCode='TJ6'")
+        Try
+            theSystem.GetCountry("AU").GetCity(0).AddLocation("TJ6", "Location J026")
+            With theSystem.GetCountry("AU").GetCity(0).GetLocation("TJ6")
+                .DefaultChargePerMB = 0.5D : .DefaultChargePerMin = 0.2D : .DefaultComplementary = 100D : .DefaultChargeType = OTIISNetBillingType.Voluntary
+                .ContactPhone = "02 9999 0026" : .ContactFax = "02 9999 0027"
+            End With
+            theSystem.SaveChanges()
+            theSystem = New OTIISSystem("admin", "admin", False)
+            With theSystem.GetCountry("AU").GetCity(0).GetLocation("TJ6")
+                Assert.Equal("02 9999 0026", .ContactPhone)
+                Assert.Equal(OTIISNetBillingType.Voluntary, .DefaultChargeType)
+                .DefaultChargePerMin = 0.3D : .ContactFax = "02 9999 0028"
+            End With
+            theSystem.SaveChanges()
+            Assert.Equal(0.3D, CDec(Scalar("SELECT DefaultChargePerMin FROM tblLocation WHERE LocationCode='TJ6'")))
+            Assert.Equal(100, CInt(Scalar("SELECT Complementary FROM tblLocation WHERE LocationCode='TJ6'")))
+            Assert.Equal("02 9999 0028", Scalar("SELECT Fax FROM tblLocation WHERE LocationCode='TJ6'"))
+        Finally
+            Scalar("DELETE FROM tblLocation WHERE LocationCode='TJ6'")
+        End Try
+    End Sub
 End Class

@@ -46,22 +46,21 @@ Partial Public Class Location
         End Set
     End Property
 
-    ' tblLocation has no phone or fax column in this database: they are kept only where the table has one.
     Public Property ContactPhone() As String
         Get
-            Return If(_Row.Table.Columns.Contains("Phone"), GetStr("Phone"), String.Empty)
+            Return GetStr("Phone")
         End Get
         Set(ByVal Value As String)
-            If _Row.Table.Columns.Contains("Phone") Then [Set]("Phone", Value)
+            [Set]("Phone", Value)
         End Set
     End Property
 
     Public Property ContactFax() As String
         Get
-            Return If(_Row.Table.Columns.Contains("Fax"), GetStr("Fax"), String.Empty)
+            Return GetStr("Fax")
         End Get
         Set(ByVal Value As String)
-            If _Row.Table.Columns.Contains("Fax") Then [Set]("Fax", Value)
+            [Set]("Fax", Value)
         End Set
     End Property
 
