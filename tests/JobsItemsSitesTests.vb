@@ -494,4 +494,31 @@ Public Class JobsItemsSitesTests
             Scalar("DELETE FROM tblLocation WHERE LocationCode='TJ6'")
         End Try
     End Sub
+
+    ''' As frmSelectLocation's Select into frmLocalMarket (shown, then OK) for two locations, then File > Save.
+    <Fact>
+    Public Sub J027_StoredLocalMarketIsShownAndEdited()
+        Dim Clean As Action = Sub()
+                                  Scalar("DELETE FROM tblOfficeMarket WHERE LocationCode IN ('SY1', 'TJ7')")
+                                  Scalar("DELETE FROM tblLocation WHERE LocationCode='TJ7'")
+                              End Sub
+        Clean()
+        Try
+            Scalar("INSERT INTO tblLocation (LocationCode, Description, CityCode) VALUES ('TJ7', 'Location J027', 'SYD')")
+            For Each Rent As Decimal In New Decimal() {900D, 950D} ' stored in one session, shown and edited in the next
+                Dim theSystem As New OTIISSystem("admin", "admin", False)
+                Dim View As DataView = theSystem.GetCountry("AU").GetAllLocations("")
+                For i As Integer = 0 To View.Count - 1
+                    Dim Location As New Location(CType(View(i).Row, OTIISDBLib.OTIISDataSet.tblLocationRow))
+                    If Rent = 950D Then Assert.Equal(900D + i, Location.MonthlyRent) ' as frmLocalMarket shows it
+                    Location.MonthlyRent = Rent + i ' as its OK
+                Next
+                theSystem.SaveChanges()
+            Next
+            Assert.Equal(950D, CDec(Scalar("SELECT MonthlyRent FROM tblOfficeMarket WHERE LocationCode='SY1'")))
+            Assert.Equal(951D, CDec(Scalar("SELECT MonthlyRent FROM tblOfficeMarket WHERE LocationCode='TJ7'")))
+        Finally
+            Clean()
+        End Try
+    End Sub
 End Class

@@ -7,6 +7,7 @@ Partial Public Class Location
 
     Public Sub New(ByVal Row As OTIISDataSet.tblLocationRow)
         MyBase.New(Row)
+        Sys.LoadTables(Sys.DB.GetOfficeMarketData(LocationCode), True) ' as the forms open it: with its local-market row (tblOfficeMarket), which the log-in does not read
     End Sub
 
     Friend Sub New(ByVal Row As DataRow)

@@ -289,9 +289,10 @@ Partial Public Class OTIISSystem
                     n(c.ColumnName) = r(c)
                 Next
                 dst.Rows.Add(n)
+                If Append Then n.AcceptChanges() ' the other rows keep their unsaved changes
             Next
             dst.EndLoadData()
-            dst.AcceptChanges()
+            If Not Append Then dst.AcceptChanges()
         Next
         If Not SiteChange Then _Data.AcceptChanges()
         _Data.EnforceConstraints = True
