@@ -521,4 +521,38 @@ Public Class JobsItemsSitesTests
             Clean()
         End Try
     End Sub
+
+    ''' As frmSite's OK (Add) twice on location SY1, spaces left blank, Hottdesk 2.7 and a service split rate, then File > Save.
+    <Fact>
+    Public Sub J030_SitesWithBlankSpacesAndSplitRateAreSaved()
+        Dim theSystem As New OTIISSystem("admin", "admin", False)
+        Dim Clean As Action = Sub()
+                                  Scalar("DELETE FROM tblServiceItemSplitRate WHERE SiteID IN (SELECT SiteID FROM tblSite WHERE SiteName LIKE 'Site J030%')")
+                                  Scalar("DELETE FROM tblSite WHERE SiteName LIKE 'Site J030%'")
+                                  RemoveItem("TJ030")
+                              End Sub
+        Clean()
+        Try
+            Dim ID As String = AddItem(theSystem, "TJ030").ItemID
+            For Each Name As String In New String() {"Site J030 A", "Site J030 B"}
+                Dim Site As Site = theSystem.CurrentSite.Location.GetNewSiteObject(theSystem.CurrentSite.Company)
+                With Site ' the form sets each of its fields: these, and the others the table requires
+                    .SiteName = Name : .ObretroSpace = "" : .CommonSpace = "" : .HottdeskVersion = Val("2.7") : .AddressLine1 = "2 George St" : .ReportType = OTIISSiteReportType.Company
+                    .ActiveSite = True : .ChargeCallBilling = False : .ChargeInternetBilling = False : .CallTransactionLimit = 0 : .InternetUsageTransactionLimit = 0 : .WorkstationPackagesEnabled = False
+                End With
+                Site.SiteType = theSystem.GetSiteType(0)
+                theSystem.CurrentSite.Location.AddSite(Site)
+                Site.AddServiceItemSplitRate(ID, Val("30"))
+            Next
+            theSystem.SaveChanges()
+            Assert.Equal(2, CInt(Scalar("SELECT COUNT(*) FROM tblServiceItemSplitRate WHERE ItemID=@p0 AND ServiceSplitRate=30", ID)))
+            theSystem.Refresh("SYD01", False)
+            Dim Saved As Site = theSystem.CurrentSite.Location.Sites.Find(Function(x) x.SiteName = "Site J030 B")
+            Assert.Equal(2.7D, Saved.HottdeskVersion)
+            Assert.Equal("", Saved.ObretroSpace)
+            Assert.Equal("TJ030", Saved.ServiceSplitItemCode)
+        Finally
+            Clean()
+        End Try
+    End Sub
 End Class

@@ -595,10 +595,10 @@ Partial Public Class Site
         If r Is Nothing Then
             r = NewRow("tblServiceItemSplitRate")
             r("SiteID") = SiteID
-            AddRow(r)
         End If
         r("ItemID") = ItemID
         r("ServiceSplitRate") = SplitRate
+        If r.RowState = DataRowState.Detached Then AddRow(r)
     End Sub
 
     Public Sub RemoveServiceItemSplitRate()

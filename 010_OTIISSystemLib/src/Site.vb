@@ -319,29 +319,29 @@ Partial Public Class Site
         End Set
     End Property
 
-    Public Property HottdeskVersion() As Integer
+    Public Property HottdeskVersion() As Decimal
         Get
             Return [Get]("HottdeskVersion")
         End Get
-        Set(ByVal Value As Integer)
+        Set(ByVal Value As Decimal)
             [Set]("HottdeskVersion", Value)
         End Set
     End Property
 
-    Public Property CommonSpace() As Decimal
+    Public Property CommonSpace() As String
         Get
-            Return [Get]("CommonSpace")
+            Return GetStr("CommonSpace")
         End Get
-        Set(ByVal Value As Decimal)
+        Set(ByVal Value As String)
             [Set]("CommonSpace", Value)
         End Set
     End Property
 
-    Public Property ObretroSpace() As Decimal
+    Public Property ObretroSpace() As String
         Get
-            Return [Get]("ObretroSpace")
+            Return GetStr("ObretroSpace")
         End Get
-        Set(ByVal Value As Decimal)
+        Set(ByVal Value As String)
             [Set]("ObretroSpace", Value)
         End Set
     End Property
