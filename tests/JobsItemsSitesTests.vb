@@ -555,4 +555,18 @@ Public Class JobsItemsSitesTests
             Clean()
         End Try
     End Sub
+
+    ''' As frmSelectSiteContent: rows stored before the session, listed for Australia and for - View All -.
+    <Fact>
+    Public Sub J033_StoredSiteContentIsListed()
+        Scalar("DELETE FROM tblSiteContent WHERE SiteName LIKE '% J033'")
+        Try
+            Scalar("INSERT INTO tblSiteContent (SiteID, LanguageCode, SiteName) VALUES ('SYD01', 1, 'Sydney J033'), ('ZZZ01', 1, 'Elsewhere J033')")
+            Dim theSystem As New OTIISSystem("admin", "admin", False)
+            Assert.Equal(1, theSystem.GetAllSiteContents(1, theSystem.GetCountry("AU"), "J033").Count)
+            Assert.Equal(2, theSystem.GetAllSiteContents(1, Nothing, "J033").Count)
+        Finally
+            Scalar("DELETE FROM tblSiteContent WHERE SiteName LIKE '% J033'")
+        End Try
+    End Sub
 End Class

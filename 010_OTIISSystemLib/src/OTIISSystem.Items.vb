@@ -353,7 +353,11 @@ Partial Public Class OTIISSystem
     End Function
 
     Public Function GetAllSiteContents(ByVal LanguageID As Integer, ByVal Country As Country, ByVal Criteria As String) As DataView
-        Return View("tblSiteContent", AndFilter("LanguageCode=" & LanguageID, Country.LocationFilter().Replace("LocationCode IN", "SiteID IN").Replace("1=0", "1=1"), LikeFilter(Criteria, "SiteID", "SiteName")), "SiteID")
+        LoadTables(_DB.GetAllSiteContents()) ' the stored texts, which the log-in does not read
+        Dim ids As New List(Of String) ' the country's sites; with no country (- View All -) every site
+        If Country IsNot Nothing Then Country.Sites.ForEach(Sub(x) ids.Add(Q(x.SiteID)))
+        Dim SiteFilter As String = IIf(Country Is Nothing, "", IIf(ids.Count = 0, "1=0", "SiteID IN (" & String.Join(",", ids.ToArray()) & ")"))
+        Return View("tblSiteContent", AndFilter("LanguageCode=" & LanguageID, SiteFilter, LikeFilter(Criteria, "SiteID", "SiteName")), "SiteID")
     End Function
 
     ''' <summary>The site's name in the language, published on the web (tblSiteContent).</summary>
