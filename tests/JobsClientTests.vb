@@ -551,4 +551,30 @@ Public Class JobsClientTests
             Clean()
         End Try
     End Sub
+
+    ''' As frmSelectProposedTenancy's Search: the form sets the language (- View All - or English)
+    ''' after each search, and the list keeps to the search text.
+    <Fact>
+    Public Sub J080_ProposedTenancyListKeepsItsSearchTextWithTheLanguage()
+        Dim Clean = Sub()
+                        Scalar("DELETE FROM tblProposedTenancy WHERE CompanyName LIKE 'Test J080S%'")
+                        Scalar("DELETE FROM [TELTELIN_WEB].dbo.tblProspectClient WHERE Username='tj080s'")
+                    End Sub
+        Clean()
+        Try
+            Scalar("INSERT INTO [TELTELIN_WEB].dbo.tblProspectClient (CompanyName, FirstName, LastName, Username, SiteID, LanguageID, DateCreated, ClientTypeID, Status) VALUES ('Test J080S', 'Ann', 'Lee', 'tj080s', 'SYD01', 1, @p0, 1, 1)", Date.Now)
+            For Each n As String In New String() {"Test J080SA", "Test J080SB"}
+                Scalar("INSERT INTO tblProposedTenancy (ProspectID, SiteID, CompanyName, PhoneNo, Mobile, Email, LanguageID) SELECT ProspectID, 'SYD01', @p0, '', '', '', 1 FROM [TELTELIN_WEB].dbo.tblProspectClient WHERE Username='tj080s'", n)
+            Next
+            Dim theSystem As New OTIISSystem("admin", "admin", False)
+            Dim v As ProposedTenancyView = theSystem.CurrentSite.GetAllProposedTenancy(Today.AddDays(-1), Today.AddDays(1), "Test J080SB")
+            For Each l As Language In New Language() {Nothing, theSystem.Languages(0)}
+                v.Language = l
+                Assert.Equal(1, v.Count)
+                Assert.Equal("Test J080SB", CStr(v(0)("CompanyName")))
+            Next
+        Finally
+            Clean()
+        End Try
+    End Sub
 End Class

@@ -881,13 +881,17 @@ End Class
 Public Class ProposedTenancyView
     Inherits OTIISDataView
 
-    Friend Sub New(ByVal Table As DataTable)
-        MyBase.New(Table, "", "TenancyProposalNo DESC")
+    Private _Criteria As String
+
+    Friend Sub New(ByVal Table As DataTable, Optional ByVal Criteria As String = "")
+        MyBase.New(Table, Criteria, "TenancyProposalNo DESC")
+        _Criteria = Criteria
     End Sub
 
+    ''' <summary>Narrows the list to a language (Nothing: all), within the search criteria.</summary>
     Public WriteOnly Property Language() As Language
         Set(ByVal Value As Language)
-            RowFilter = IIf(Value Is Nothing, "", "LanguageID=" & If(Value Is Nothing, 0, Value.LanguageID))
+            RowFilter = AndFilter(_Criteria, IIf(Value Is Nothing, "", "LanguageID=" & If(Value Is Nothing, 0, Value.LanguageID)))
         End Set
     End Property
 
@@ -1333,9 +1337,7 @@ Partial Public Class Site
     Public Function GetAllProposedTenancy(ByVal DateFrom As Date, ByVal DateTo As Date, ByVal Criteria As String) As ProposedTenancyView
         Dim ds As New ProposedTenancyDataSet
         Call New view_ProposedTenancyTableAdapter().FillBySiteAndDate(ds.view_ProposedTenancy, SiteID, DateFrom.Date, DateTo.Date.AddDays(1).AddSeconds(-1))
-        Dim v As New ProposedTenancyView(ds.view_ProposedTenancy)
-        v.RowFilter = LikeFilter(Criteria, "TenancyProposalNo", "CompanyName", "Firstname", "Lastname", "Username", "Mobile")
-        Return v
+        Return New ProposedTenancyView(ds.view_ProposedTenancy, LikeFilter(Criteria, "TenancyProposalNo", "CompanyName", "Firstname", "Lastname", "Username", "Mobile"))
     End Function
 
     ''' <summary>The site's items for the default initial-invoice items of its country, in their order.</summary>
