@@ -577,4 +577,32 @@ Public Class JobsClientTests
             Clean()
         End Try
     End Sub
+
+    ''' As frmSelectContact's View: frmVCLSContact opens for a contact with its VCLS record and for one without.
+    <Fact>
+    Public Sub J090_ViewContactOpensWithAndWithoutVCLSRecord()
+        Remove("TJ090A")
+        Try
+            Dim theSystem As New OTIISSystem("admin", "admin", False)
+            Dim c As Client = AddClient(theSystem, "TJ090A")
+            Dim k As Contact = c.GetNewContactObject
+            k.Firstname = "Bob"
+            c.AddContact(k)
+            theSystem.SaveChanges()
+            Scalar("DELETE FROM tblVCLSContact WHERE ClientID=@p0 AND ContactNo=@p1", c.ClientID, k.ContactNo)
+            theSystem = New OTIISSystem("admin", "admin", False)
+            Type.GetType("VelveTia.Globals, VelveTia").GetProperty("_theSystem", Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Static).SetValue(Nothing, theSystem)
+            c = theSystem.CurrentSite.GetClientByCode("TJ090A")
+            Const f As Reflection.BindingFlags = Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Instance
+            For i As Integer = 0 To 1
+                Using frm As New VelveTia.frmVCLSContact
+                    frm.GetType().GetMethod("ShowContact", f).Invoke(frm, New Object() {c.GetContact(i)})
+                    Assert.True(frm.Visible)
+                    Assert.Equal(If(i = 0, "Ann", "Bob"), CType(frm.GetType().GetProperty("txtFirstname", f).GetValue(frm), TextBox).Text)
+                End Using
+            Next
+        Finally
+            Remove("TJ090A")
+        End Try
+    End Sub
 End Class

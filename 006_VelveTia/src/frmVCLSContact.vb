@@ -8,8 +8,7 @@ Public Class frmVCLSContact
     Dim _FilePath As String
 
     ''' <summary>
-    ''' Fills the fields from Contact and keeps it for UpdateVCLSData. The form shows itself only
-    ''' when the contact already has a VCLS record.
+    ''' Fills the fields from Contact and keeps it for UpdateVCLSData, and shows the form.
     ''' </summary>
     Friend Sub ShowContact(ByVal Contact As OTIISSystemLib.Contact)
         _Contact = Contact
@@ -43,8 +42,8 @@ Public Class frmVCLSContact
             pbMyPhoto.Image = _Contact.MyVCLSContact.VCLSContactImage
             txtSecurityCardNo.Text = String.Empty
             StatusBarPanel1.Text = String.Empty
-            Me.Show()
         End If
+        Me.Show()
     End Sub
 
     Private Sub btnVCLSLoad_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btnVCLSLoad.Click
