@@ -605,4 +605,35 @@ Public Class JobsClientTests
             Remove("TJ090A")
         End Try
     End Sub
+
+    ''' As frmGlobalClient's OK (new global client), frmGlobalClientLinkView's Add for two clients
+    ''' before File > Save, then View Global Client's links.
+    <Fact>
+    Public Sub J089_ClientsLinkedToANewGlobalClientAreSavedWithIt()
+        Dim Clean = Sub()
+                        Scalar("DELETE FROM tblGlobalClientLink WHERE ClientID IN (SELECT ClientID FROM tblClient WHERE ClientCode IN ('TJ089B', 'TJ089C'))")
+                        Scalar("DELETE FROM tblGlobalClient WHERE Description='Global J089N'")
+                        Remove("TJ089B") : Remove("TJ089C")
+                    End Sub
+        Clean()
+        Try
+            Dim theSystem As New OTIISSystem("admin", "admin", False)
+            Dim b As Client = AddClient(theSystem, "TJ089B"), c As Client = AddClient(theSystem, "TJ089C")
+            theSystem.AddGlobalClient("Global J089N", False)
+            Dim v As DataView = theSystem.GetAllGlobalClients()
+            v.RowFilter = "Description='Global J089N'"
+            Dim g As GlobalClient = theSystem.GetGlobalClients(CStr(v(0)("GlobalID")))
+            g.AddGlobalClientLink(b)
+            g.AddGlobalClientLink(c)
+            theSystem.SaveChanges()
+            theSystem = New OTIISSystem("admin", "admin", False)
+            v = theSystem.GetAllGlobalClients()
+            v.RowFilter = "Description='Global J089N'"
+            Dim links As DataView = theSystem.GetGlobalClients(CStr(v(0)("GlobalID"))).GetAllGlobalClientLink()
+            links.Sort = "CompanyName"
+            Assert.Equal(New String() {"Test TJ089B", "Test TJ089C"}, links.Cast(Of DataRowView).Select(Function(r) CStr(r("CompanyName"))).ToArray())
+        Finally
+            Clean()
+        End Try
+    End Sub
 End Class

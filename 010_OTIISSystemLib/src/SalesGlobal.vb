@@ -12,9 +12,22 @@ Partial Public Class GlobalClient
         Return LinkView(Sys.DB.GetAllGlobalClientLinks(GlobalID))
     End Function
 
-    ''' <summary>Links a client to this global client at once; returns the links.</summary>
+    ''' <summary>
+    ''' Links a client to this global client at once; returns the links. A global client not saved
+    ''' yet keeps the link in the data, joined to it, so that File > Save writes the link under the
+    ''' number the database gives the global client.
+    ''' </summary>
     Public Function AddGlobalClientLink(ByVal Client As Client) As DataView
-        Return LinkView(Sys.DB.UpdateGlobalClientLinks(GlobalID, Client.ClientID, Sys.Username))
+        If _Row.RowState <> DataRowState.Added Then Return LinkView(Sys.DB.UpdateGlobalClientLinks(GlobalID, Client.ClientID, Sys.Username))
+        If Tbl("tblGlobalClientLink") Is Nothing Then
+            Dim t As DataTable = Sys.Data.Tables.Add("tblGlobalClientLink")
+            t.Columns.Add("ClientID", GetType(String)) : t.Columns.Add("DateCreated", GetType(Date)) : t.Columns.Add("Createdby", GetType(Byte()))
+            Sys.Data.Relations.Add(_Row.Table.Columns("GlobalID"), t.Columns.Add("GlobalID", GetType(Integer)))
+        End If
+        Dim r As DataRow = NewRow("tblGlobalClientLink")
+        r("ClientID") = Client.ClientID : r("GlobalID") = _Row("GlobalID") : r("DateCreated") = Now : r("Createdby") = Text.Encoding.ASCII.GetBytes(Sys.Username)
+        AddRow(r)
+        Return GetAllGlobalClientLink()
     End Function
 
     Public Function RemoveGlobalClientLink(ByVal Link As GlobalClientLink) As DataView
