@@ -636,4 +636,46 @@ Public Class JobsClientTests
             Clean()
         End Try
     End Sub
+
+    ''' As Finish of the Client Set Up Wizard after Create Client gave the new client the extension in
+    ''' its box: the wizard closes without a message (a refused Finish is closed after the message).
+    <Fact>
+    Public Sub J082_WizardFinishClosesWithTheNewClientsExtension()
+        Dim Clean = Sub()
+                        Scalar("DELETE FROM tblActiveExtension WHERE ExtensionNo='0882' AND LocationCode='SY1'")
+                        Scalar("DELETE FROM tblExtension WHERE ExtensionNo='0882' AND LocationCode='SY1'")
+                        Remove("TJ082E")
+                    End Sub
+        Clean()
+        Try
+            Dim theSystem As New OTIISSystem("admin", "admin", False)
+            Dim c As Client = AddClient(theSystem, "TJ082E")
+            Scalar("INSERT INTO tblExtension (ExtensionNo, LocationCode, Active, IsInterceptNo) VALUES ('0882', 'SY1', 1, 0)")
+            Scalar("INSERT INTO tblActiveExtension (ExtensionNo, LocationCode, ClientID, SiteID, ContactNo) VALUES ('0882', 'SY1', @p0, 'SYD01', 1)", c.ClientID)
+            theSystem.Refresh("SYD01", True)
+            Type.GetType("VelveTia.Globals, VelveTia").GetProperty("_theSystem", Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Static).SetValue(Nothing, theSystem)
+            Const f As Reflection.BindingFlags = Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Instance
+            Dim messages As Integer = 0
+            Using w As New VelveTia.frmClientSetUpWizard, t As New Timer With {.Interval = 300}
+                Dim ctl As Func(Of String, Object) = Function(n) w.GetType().GetProperty(n, f).GetValue(w)
+                AddHandler t.Tick, Sub()
+                                       If messages > 0 Then CType(ctl("txtExtension"), TextBox).Text = "" : w.Close()
+                                       For Each m As Form In Application.OpenForms.Cast(Of Form).Where(Function(x) x.GetType().Name = "MessageBoxForm").ToArray()
+                                           messages += 1 : m.Close()
+                                       Next
+                                   End Sub
+                AddHandler w.Shown, Sub()
+                                        CType(ctl("TabControl1"), TabControl).TabPages.AddRange(New TabPage() {CType(ctl("tbpExtension"), TabPage), CType(ctl("tbpEnd"), TabPage)}) ' the pages passed
+                                        CType(ctl("TabControl1"), TabControl).SelectedTab = CType(ctl("tbpEnd"), TabPage)
+                                        CType(ctl("txtExtension"), TextBox).Text = "0882"
+                                        t.Start()
+                                        CType(ctl("btnNext"), Button).PerformClick()
+                                    End Sub
+                w.GetType().GetMethod("ShowForm", f, Nothing, Type.EmptyTypes, Nothing).Invoke(w, Nothing)
+            End Using
+            Assert.Equal(0, messages)
+        Finally
+            Clean()
+        End Try
+    End Sub
 End Class

@@ -346,7 +346,7 @@ Partial Public Class frmClientSetUpWizard
                 End If
             End If
         Else
-            Me.Close()
+            Me.DialogResult = Windows.Forms.DialogResult.OK ' ends the dialog without validating every box again, as Mono's Close does (the new client's own extension counts as taken)
         End If
 
     End Sub
