@@ -551,4 +551,131 @@ Public Class JobsClientTests
             Clean()
         End Try
     End Sub
+
+    ''' As frmSelectProposedTenancy's Search: the form sets the language (- View All - or English)
+    ''' after each search, and the list keeps to the search text.
+    <Fact>
+    Public Sub J080_ProposedTenancyListKeepsItsSearchTextWithTheLanguage()
+        Dim Clean = Sub()
+                        Scalar("DELETE FROM tblProposedTenancy WHERE CompanyName LIKE 'Test J080S%'")
+                        Scalar("DELETE FROM [TELTELIN_WEB].dbo.tblProspectClient WHERE Username='tj080s'")
+                    End Sub
+        Clean()
+        Try
+            Scalar("INSERT INTO [TELTELIN_WEB].dbo.tblProspectClient (CompanyName, FirstName, LastName, Username, SiteID, LanguageID, DateCreated, ClientTypeID, Status) VALUES ('Test J080S', 'Ann', 'Lee', 'tj080s', 'SYD01', 1, @p0, 1, 1)", Date.Now)
+            For Each n As String In New String() {"Test J080SA", "Test J080SB"}
+                Scalar("INSERT INTO tblProposedTenancy (ProspectID, SiteID, CompanyName, PhoneNo, Mobile, Email, LanguageID) SELECT ProspectID, 'SYD01', @p0, '', '', '', 1 FROM [TELTELIN_WEB].dbo.tblProspectClient WHERE Username='tj080s'", n)
+            Next
+            Dim theSystem As New OTIISSystem("admin", "admin", False)
+            Dim v As ProposedTenancyView = theSystem.CurrentSite.GetAllProposedTenancy(Today.AddDays(-1), Today.AddDays(1), "Test J080SB")
+            For Each l As Language In New Language() {Nothing, theSystem.Languages(0)}
+                v.Language = l
+                Assert.Equal(1, v.Count)
+                Assert.Equal("Test J080SB", CStr(v(0)("CompanyName")))
+            Next
+        Finally
+            Clean()
+        End Try
+    End Sub
+
+    ''' As frmSelectContact's View: frmVCLSContact opens for a contact with its VCLS record and for one without.
+    <Fact>
+    Public Sub J090_ViewContactOpensWithAndWithoutVCLSRecord()
+        Remove("TJ090A")
+        Try
+            Dim theSystem As New OTIISSystem("admin", "admin", False)
+            Dim c As Client = AddClient(theSystem, "TJ090A")
+            Dim k As Contact = c.GetNewContactObject
+            k.Firstname = "Bob"
+            c.AddContact(k)
+            theSystem.SaveChanges()
+            Scalar("DELETE FROM tblVCLSContact WHERE ClientID=@p0 AND ContactNo=@p1", c.ClientID, k.ContactNo)
+            theSystem = New OTIISSystem("admin", "admin", False)
+            Type.GetType("VelveTia.Globals, VelveTia").GetProperty("_theSystem", Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Static).SetValue(Nothing, theSystem)
+            c = theSystem.CurrentSite.GetClientByCode("TJ090A")
+            Const f As Reflection.BindingFlags = Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Instance
+            For i As Integer = 0 To 1
+                Using frm As New VelveTia.frmVCLSContact
+                    frm.GetType().GetMethod("ShowContact", f).Invoke(frm, New Object() {c.GetContact(i)})
+                    Assert.True(frm.Visible)
+                    Assert.Equal(If(i = 0, "Ann", "Bob"), CType(frm.GetType().GetProperty("txtFirstname", f).GetValue(frm), TextBox).Text)
+                End Using
+            Next
+        Finally
+            Remove("TJ090A")
+        End Try
+    End Sub
+
+    ''' As frmGlobalClient's OK (new global client), frmGlobalClientLinkView's Add for two clients
+    ''' before File > Save, then View Global Client's links.
+    <Fact>
+    Public Sub J089_ClientsLinkedToANewGlobalClientAreSavedWithIt()
+        Dim Clean = Sub()
+                        Scalar("DELETE FROM tblGlobalClientLink WHERE ClientID IN (SELECT ClientID FROM tblClient WHERE ClientCode IN ('TJ089B', 'TJ089C'))")
+                        Scalar("DELETE FROM tblGlobalClient WHERE Description='Global J089N'")
+                        Remove("TJ089B") : Remove("TJ089C")
+                    End Sub
+        Clean()
+        Try
+            Dim theSystem As New OTIISSystem("admin", "admin", False)
+            Dim b As Client = AddClient(theSystem, "TJ089B"), c As Client = AddClient(theSystem, "TJ089C")
+            theSystem.AddGlobalClient("Global J089N", False)
+            Dim v As DataView = theSystem.GetAllGlobalClients()
+            v.RowFilter = "Description='Global J089N'"
+            Dim g As GlobalClient = theSystem.GetGlobalClients(CStr(v(0)("GlobalID")))
+            g.AddGlobalClientLink(b)
+            g.AddGlobalClientLink(c)
+            theSystem.SaveChanges()
+            theSystem = New OTIISSystem("admin", "admin", False)
+            v = theSystem.GetAllGlobalClients()
+            v.RowFilter = "Description='Global J089N'"
+            Dim links As DataView = theSystem.GetGlobalClients(CStr(v(0)("GlobalID"))).GetAllGlobalClientLink()
+            links.Sort = "CompanyName"
+            Assert.Equal(New String() {"Test TJ089B", "Test TJ089C"}, links.Cast(Of DataRowView).Select(Function(r) CStr(r("CompanyName"))).ToArray())
+        Finally
+            Clean()
+        End Try
+    End Sub
+
+    ''' As Finish of the Client Set Up Wizard after Create Client gave the new client the extension in
+    ''' its box: the wizard closes without a message (a refused Finish is closed after the message).
+    <Fact>
+    Public Sub J082_WizardFinishClosesWithTheNewClientsExtension()
+        Dim Clean = Sub()
+                        Scalar("DELETE FROM tblActiveExtension WHERE ExtensionNo='0882' AND LocationCode='SY1'")
+                        Scalar("DELETE FROM tblExtension WHERE ExtensionNo='0882' AND LocationCode='SY1'")
+                        Remove("TJ082E")
+                    End Sub
+        Clean()
+        Try
+            Dim theSystem As New OTIISSystem("admin", "admin", False)
+            Dim c As Client = AddClient(theSystem, "TJ082E")
+            Scalar("INSERT INTO tblExtension (ExtensionNo, LocationCode, Active, IsInterceptNo) VALUES ('0882', 'SY1', 1, 0)")
+            Scalar("INSERT INTO tblActiveExtension (ExtensionNo, LocationCode, ClientID, SiteID, ContactNo) VALUES ('0882', 'SY1', @p0, 'SYD01', 1)", c.ClientID)
+            theSystem.Refresh("SYD01", True)
+            Type.GetType("VelveTia.Globals, VelveTia").GetProperty("_theSystem", Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Static).SetValue(Nothing, theSystem)
+            Const f As Reflection.BindingFlags = Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Instance
+            Dim messages As Integer = 0
+            Using w As New VelveTia.frmClientSetUpWizard, t As New Timer With {.Interval = 300}
+                Dim ctl As Func(Of String, Object) = Function(n) w.GetType().GetProperty(n, f).GetValue(w)
+                AddHandler t.Tick, Sub()
+                                       If messages > 0 Then CType(ctl("txtExtension"), TextBox).Text = "" : w.Close()
+                                       For Each m As Form In Application.OpenForms.Cast(Of Form).Where(Function(x) x.GetType().Name = "MessageBoxForm").ToArray()
+                                           messages += 1 : m.Close()
+                                       Next
+                                   End Sub
+                AddHandler w.Shown, Sub()
+                                        CType(ctl("TabControl1"), TabControl).TabPages.AddRange(New TabPage() {CType(ctl("tbpExtension"), TabPage), CType(ctl("tbpEnd"), TabPage)}) ' the pages passed
+                                        CType(ctl("TabControl1"), TabControl).SelectedTab = CType(ctl("tbpEnd"), TabPage)
+                                        CType(ctl("txtExtension"), TextBox).Text = "0882"
+                                        t.Start()
+                                        CType(ctl("btnNext"), Button).PerformClick()
+                                    End Sub
+                w.GetType().GetMethod("ShowForm", f, Nothing, Type.EmptyTypes, Nothing).Invoke(w, Nothing)
+            End Using
+            Assert.Equal(0, messages)
+        Finally
+            Clean()
+        End Try
+    End Sub
 End Class
