@@ -467,4 +467,27 @@ Public Class JobsItemsSitesTests
             RemoveItem("TJ037") : RemoveItem("TJ038")
         End Try
     End Sub
+
+    ''' As frmAltDescription's OK (late bound, as the form calls it) on the group and item of frmSelectInvoiceGroup,
+    ''' frmSelectActivityGroup and frmSelectItemMaster, then File > Save; read back as the form shows it in a new session.
+    <Fact>
+    Public Sub J016_J017_J018_AltDescriptionsAreSavedAndShown()
+        Dim theSystem As New OTIISSystem("admin", "admin", False)
+        RemoveItem("TJ016")
+        Try
+            Dim Item As Object = AddItem(theSystem, "TJ016"), Activity As Object = theSystem.GetActivityGroupByCode("TJ016")
+            Item.SetAltDescription(1, "Article J018") : Activity.SetAltDescription(1, "Activite J016") : Activity.InvoiceGroup.SetAltDescription(1, "Facture J017")
+            theSystem.SaveChanges()
+            theSystem = New OTIISSystem("admin", "admin", False)
+            Item = theSystem.GetItemMasterByCode("TJ016") : Activity = theSystem.GetActivityGroupByCode("TJ016")
+            Assert.Equal("Article J018", Item.GetAltDescription(1))
+            Assert.Equal("Activite J016", Activity.GetAltDescription(1))
+            Assert.Equal("Facture J017", Activity.InvoiceGroup.GetAltDescription(1))
+        Finally
+            Scalar("DELETE FROM tblDictionary WHERE ItemID=(SELECT ItemID FROM tblItemMaster WHERE ItemCode='TJ016')")
+            Scalar("DELETE FROM tblDictionary_Activity WHERE ActivityID=(SELECT ActivityID FROM tblActivityGroup WHERE Code='TJ016')")
+            Scalar("DELETE FROM tblDictionary_Invoice WHERE InvoiceID=(SELECT InvoiceID FROM tblInvoiceGroup WHERE InvoiceGroup='TJ016')")
+            RemoveItem("TJ016")
+        End Try
+    End Sub
 End Class

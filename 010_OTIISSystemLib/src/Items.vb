@@ -66,6 +66,14 @@ Partial Public Class ActivityGroup
     Public Function GetAllItemMaster(ByVal Criteria As String) As DataView
         Return View("tblItemMaster", AndFilter("ActivityID=" & Q(ActivityID), LikeFilter(Criteria, "ItemCode", "ItemName", "Description")), "ItemCode")
     End Function
+
+    Public Function GetAltDescription(ByVal LanguageID As Integer) As String
+        Return GetAlt("tblDictionary_Activity", "ActivityID", ActivityID, LanguageID)
+    End Function
+
+    Public Sub SetAltDescription(ByVal LanguageID As Integer, ByVal Text As String)
+        SetAlt("tblDictionary_Activity", "ActivityID", ActivityID, LanguageID, Text)
+    End Sub
 End Class
 
 ''' <summary>An invoice group (tblInvoiceGroup): the heading activity groups print under.</summary>
@@ -123,6 +131,14 @@ Partial Public Class InvoiceGroup
     Public Function GetActivityGroup(ByVal Index As Integer) As ActivityGroup
         Return New ActivityGroup(ActivityRows()(Index))
     End Function
+
+    Public Function GetAltDescription(ByVal LanguageID As Integer) As String
+        Return GetAlt("tblDictionary_Invoice", "InvoiceID", InvoiceID, LanguageID)
+    End Function
+
+    Public Sub SetAltDescription(ByVal LanguageID As Integer, ByVal Text As String)
+        SetAlt("tblDictionary_Invoice", "InvoiceID", InvoiceID, LanguageID, Text)
+    End Sub
 End Class
 
 ''' <summary>An item of the catalogue (tblItemMaster) and its base prices per country (tblItemPrice).</summary>
@@ -251,6 +267,14 @@ Partial Public Class ItemMaster
     Public Function GetAllItemPrice() As DataView
         Return View("tblItemPrice", "ItemID=" & Q(ItemID), "CountryCode")
     End Function
+
+    Public Function GetAltDescription(ByVal LanguageID As Integer) As String
+        Return GetAlt("tblDictionary", "ItemID", ItemID, LanguageID)
+    End Function
+
+    Public Sub SetAltDescription(ByVal LanguageID As Integer, ByVal Text As String)
+        SetAlt("tblDictionary", "ItemID", ItemID, LanguageID, Text)
+    End Sub
 End Class
 
 ''' <summary>The base price, charge unit and taxes of an item in one country (tblItemPrice).</summary>
@@ -552,3 +576,26 @@ Partial Public Class AvailableItem
         Return CStr(r("AltDescription"))
     End Function
 End Class
+
+''' <summary>The descriptions of groups and items in other languages (tblDictionary, tblDictionary_Activity, tblDictionary_Invoice).</summary>
+Friend Module AltDescriptions
+
+    Friend Function GetAlt(ByVal TableName As String, ByVal KeyColumn As String, ByVal Key As String, ByVal LanguageID As Integer) As String
+        Dim r As DataRow = FirstRow(TableName, KeyColumn & "=" & Q(Key) & " AND LanguageID=" & LanguageID)
+        If r Is Nothing OrElse r.IsNull("AltDescription") Then Return String.Empty
+        Return CStr(r("AltDescription"))
+    End Function
+
+    Friend Sub SetAlt(ByVal TableName As String, ByVal KeyColumn As String, ByVal Key As String, ByVal LanguageID As Integer, ByVal Text As String)
+        Dim r As DataRow = FirstRow(TableName, KeyColumn & "=" & Q(Key) & " AND LanguageID=" & LanguageID)
+        If r IsNot Nothing Then
+            r("AltDescription") = Text
+            Return
+        End If
+        r = NewRow(TableName)
+        r(KeyColumn) = Key
+        r("LanguageID") = LanguageID
+        r("AltDescription") = Text
+        AddRow(r)
+    End Sub
+End Module
