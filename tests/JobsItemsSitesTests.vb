@@ -490,4 +490,30 @@ Public Class JobsItemsSitesTests
             RemoveItem("TJ016")
         End Try
     End Sub
+
+    ''' As frmSelectItemPrice, frmSelectAvailableItem / frmSelectRecurringCharge (groups, items), frmAllocateItemOnSite
+    ''' and frmSelectBillingData sort their lists of two or more (ArrayList.Sort) before they fill their combos.
+    <Fact>
+    Public Sub J019_J020_J021_J063_J129_ListsOfTwoAreSorted()
+        Dim theSystem As New OTIISSystem("admin", "admin", False)
+        RemoveItem("TJ21A") : RemoveItem("TJ21B")
+        Try
+            Dim A As ItemMaster = AddItem(theSystem, "TJ21A"), B As ItemMaster = AddItem(theSystem, "TJ21B")
+            For Each Item As ItemMaster In New ItemMaster() {A, B}
+                theSystem.GetCountry("AU").AddItemPrice(Item.ItemID, 10D, OTIISChargeUnit.Monthly)
+                theSystem.CurrentSite.SetUpAvailableItem(Item, 1D)
+            Next
+            Dim Location As Location = theSystem.CurrentSite.Location
+            Location.AddBillingPeriod("209901", 0D, 0D) : Location.AddBillingPeriod("209902", 0D, 0D)
+            For Each Pair As Object() In New Object()() {New Object() {A, B}, New Object() {A.ActivityGroup, B.ActivityGroup},
+                    New Object() {A.GetItemPrice("AU"), B.GetItemPrice("AU")}, New Object() {theSystem.CurrentSite.GetAvailableItem(A.ItemID), theSystem.CurrentSite.GetAvailableItem(B.ItemID)},
+                    New Object() {Location.GetBillingPeriod("209902"), Location.GetBillingPeriod("209901")}}
+                Dim List As New ArrayList(New Object() {Pair(1), Pair(0)})
+                List.Sort()
+                Assert.Same(Pair(0), List(0))
+            Next
+        Finally
+            RemoveItem("TJ21A") : RemoveItem("TJ21B")
+        End Try
+    End Sub
 End Class

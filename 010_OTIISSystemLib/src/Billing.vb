@@ -322,6 +322,12 @@ End Class
 ''' <summary>A billing period of call and internet charges of a location (tblBillingPeriod).</summary>
 Partial Public Class BillingPeriod
     Inherits OTIISObject
+    Implements IComparable
+
+    ''' <summary>Periods sort newest first, as AccountPeriod.</summary>
+    Public Function CompareTo(ByVal obj As Object) As Integer Implements IComparable.CompareTo
+        Return String.Compare(CType(obj, BillingPeriod).PeriodCode, PeriodCode)
+    End Function
 
     Public Sub New(ByVal Row As OTIISDataSet.tblBillingPeriodRow)
         MyBase.New(Row)

@@ -1,6 +1,12 @@
 ''' <summary>An activity group of items (tblActivityGroup) and the invoice group it prints under.</summary>
 Partial Public Class ActivityGroup
     Inherits OTIISObject
+    Implements IComparable
+
+    ''' <summary>Groups sort by code, as the pickers list them.</summary>
+    Public Function CompareTo(ByVal obj As Object) As Integer Implements IComparable.CompareTo
+        Return String.Compare(ActivityCode, CType(obj, ActivityGroup).ActivityCode)
+    End Function
 
     Public Sub New(ByVal Row As OTIISDataSet.tblActivityGroupRow)
         MyBase.New(Row)
@@ -144,6 +150,12 @@ End Class
 ''' <summary>An item of the catalogue (tblItemMaster) and its base prices per country (tblItemPrice).</summary>
 Partial Public Class ItemMaster
     Inherits OTIISObject
+    Implements IComparable
+
+    ''' <summary>Items sort by code, as the pickers list them.</summary>
+    Public Function CompareTo(ByVal obj As Object) As Integer Implements IComparable.CompareTo
+        Return String.Compare(ItemCode, CType(obj, ItemMaster).ItemCode)
+    End Function
 
     Public Sub New(ByVal Row As OTIISDataSet.tblItemMasterRow)
         MyBase.New(Row)
@@ -280,6 +292,12 @@ End Class
 ''' <summary>The base price, charge unit and taxes of an item in one country (tblItemPrice).</summary>
 Partial Public Class ItemPrice
     Inherits OTIISObject
+    Implements IComparable
+
+    ''' <summary>Prices sort by item name, as the site allocation lists them.</summary>
+    Public Function CompareTo(ByVal obj As Object) As Integer Implements IComparable.CompareTo
+        Return String.Compare(ItemName, CType(obj, ItemPrice).ItemName)
+    End Function
 
     Public Sub New(ByVal Row As OTIISDataSet.tblItemPriceRow)
         MyBase.New(Row)
@@ -410,6 +428,12 @@ End Class
 ''' </summary>
 Partial Public Class AvailableItem
     Inherits OTIISObject
+    Implements IComparable
+
+    ''' <summary>Items sort by code, as the pickers list them.</summary>
+    Public Function CompareTo(ByVal obj As Object) As Integer Implements IComparable.CompareTo
+        Return String.Compare(ItemCode, CType(obj, AvailableItem).ItemCode)
+    End Function
 
     Friend Sub New(ByVal Row As DataRow)
         MyBase.New(Row)
