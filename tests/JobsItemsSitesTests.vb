@@ -516,4 +516,29 @@ Public Class JobsItemsSitesTests
             RemoveItem("TJ21A") : RemoveItem("TJ21B")
         End Try
     End Sub
+
+    ''' As frmSelectTaskTimerGroup's Select: frmTaskTimerGroup edits the group's description and OK, then File > Save.
+    <Fact>
+    Public Sub J044_TaskTimerGroupIsEdited()
+        Dim theSystem As New OTIISSystem("admin", "admin", False)
+        Scalar("DELETE FROM tblTaskTimerGroup WHERE Title='Group J044E'")
+        Try
+            theSystem.AddTaskTimerGroup("Group J044E", "")
+            theSystem.SaveChanges()
+            theSystem.Refresh("SYD01", False)
+            Const f As Reflection.BindingFlags = Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Instance
+            Type.GetType("VelveTia.Globals, VelveTia").GetProperty("_theSystem", Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Static).SetValue(Nothing, theSystem)
+            Using form As New VelveTia.frmTaskTimerGroup
+                Dim ctl As Func(Of String, Object) = Function(n) form.GetType().GetProperty(n, f).GetValue(form)
+                form.GetType().GetMethod("ShowEdit", f).Invoke(form, New Object() {theSystem.TaskTimerGroups.Find(Function(g) g.Title = "Group J044E")})
+                CType(ctl("txtDescription"), TextBox).Text = "Typing team"
+                CType(ctl("btnOK"), Button).PerformClick()
+                Assert.Equal("", CType(ctl("lblMsg"), Label).Text)
+            End Using
+            theSystem.SaveChanges()
+            Assert.Equal("Typing team", Scalar("SELECT Description FROM tblTaskTimerGroup WHERE Title='Group J044E'"))
+        Finally
+            Scalar("DELETE FROM tblTaskTimerGroup WHERE Title='Group J044E'")
+        End Try
+    End Sub
 End Class

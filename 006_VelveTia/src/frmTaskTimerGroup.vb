@@ -28,7 +28,7 @@ Public Class frmTaskTimerGroup
             Return
         End If
         For Each theGroup As TaskTimerGroup In theSystem.TaskTimerGroups
-            If theGroup IsNot _Group AndAlso theGroup.Title.ToUpper = txtTitle.Text.Trim.ToUpper Then
+            If Not theGroup.Equals(_Group) AndAlso theGroup.Title.ToUpper = txtTitle.Text.Trim.ToUpper Then
                 lblMsg.Text = txtTitle.Text.Trim & " is already existing in the system"
                 txtTitle.Focus()
                 Return
