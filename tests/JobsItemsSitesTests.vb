@@ -541,4 +541,30 @@ Public Class JobsItemsSitesTests
             Scalar("DELETE FROM tblTaskTimerGroup WHERE Title='Group J044E'")
         End Try
     End Sub
+
+    ''' As frmSelectUser's Allocate User: frmAllocateUser for a user other than the logged-in one shows the site
+    ''' allocated to it ticked; Clear All and OK, then File > Save.
+    <Fact>
+    Public Sub J072_AnotherUsersSiteIsShownAndRemoved()
+        Scalar("DELETE FROM tblUserOnSite WHERE Username='tj072'") : Scalar("DELETE FROM tblUser WHERE Username='tj072'")
+        Try
+            Scalar("INSERT INTO tblUser (Username, Firstname, Lastname, Title, Status, SecurityGroup, Password, DefaultLanguage, DailyTarget, LastPasswordChange, IsAdmin, Email, SiteID) " &
+                   "SELECT 'tj072', Firstname, Lastname, Title, Status, SecurityGroup, Password, DefaultLanguage, DailyTarget, LastPasswordChange, 0, Email, SiteID FROM tblUser WHERE Username='admin'")
+            Scalar("INSERT INTO tblUserOnSite (Username, SiteID) VALUES ('tj072', 'SYD01')")
+            Dim theSystem As New OTIISSystem("admin", "admin", False)
+            Const f As Reflection.BindingFlags = Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Instance
+            Type.GetType("VelveTia.Globals, VelveTia").GetProperty("_theSystem", Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Static).SetValue(Nothing, theSystem)
+            Using form As New VelveTia.frmAllocateUser
+                Dim ctl As Func(Of String, Object) = Function(n) form.GetType().GetProperty(n, f).GetValue(form)
+                form.GetType().GetMethod("ShowEdit", f).Invoke(form, New Object() {theSystem.GetUser("tj072")})
+                Assert.Equal("Sydney", CType(ctl("clstAllocatedSite"), CheckedListBox).CheckedItems(0))
+                CType(ctl("btnClearAll"), Button).PerformClick()
+                CType(ctl("btnOK"), Button).PerformClick()
+            End Using
+            theSystem.SaveChanges()
+            Assert.Equal(0, CInt(Scalar("SELECT COUNT(*) FROM tblUserOnSite WHERE Username='tj072'")))
+        Finally
+            Scalar("DELETE FROM tblUserOnSite WHERE Username='tj072'") : Scalar("DELETE FROM tblUser WHERE Username='tj072'")
+        End Try
+    End Sub
 End Class

@@ -187,6 +187,8 @@ Partial Public Class User
 #Region "Sites"
 
     Private Function SiteRows() As DataRow()
+        ' the log-in loads only its own user's sites: another user's are read once, when first asked for
+        If Tbl("tblUserOnSite").Select("Username=" & Q(Username), "", DataViewRowState.CurrentRows Or DataViewRowState.Deleted).Length = 0 Then MergeRows(Sys.DB.GetUserSiteAllocation(Username))
         Return Rows("tblUserOnSite", "Username=" & Q(Username), "SiteID")
     End Function
 
@@ -202,7 +204,7 @@ Partial Public Class User
 
     ''' <summary>Nothing when the site is not allocated to the user.</summary>
     Public Function GetAllocatedSite(ByVal SiteID As String) As Site
-        If FirstRow("tblUserOnSite", "Username=" & Q(Username) & " AND SiteID=" & Q(SiteID)) Is Nothing Then Return Nothing
+        If Array.Find(SiteRows(), Function(r) CStr(r("SiteID")) = SiteID) Is Nothing Then Return Nothing
         Return OTIISSystem.GetSite(SiteID)
     End Function
 
