@@ -569,4 +569,104 @@ Public Class JobsItemsSitesTests
             Scalar("DELETE FROM tblSiteContent WHERE SiteName LIKE '% J033'")
         End Try
     End Sub
+
+    ''' As frmAltDescription's OK (late bound, as the form calls it) on the group and item of frmSelectInvoiceGroup,
+    ''' frmSelectActivityGroup and frmSelectItemMaster, then File > Save; read back as the form shows it in a new session.
+    <Fact>
+    Public Sub J016_J017_J018_AltDescriptionsAreSavedAndShown()
+        Dim theSystem As New OTIISSystem("admin", "admin", False)
+        RemoveItem("TJ016")
+        Try
+            Dim Item As Object = AddItem(theSystem, "TJ016"), Activity As Object = theSystem.GetActivityGroupByCode("TJ016")
+            Item.SetAltDescription(1, "Article J018") : Activity.SetAltDescription(1, "Activite J016") : Activity.InvoiceGroup.SetAltDescription(1, "Facture J017")
+            theSystem.SaveChanges()
+            theSystem = New OTIISSystem("admin", "admin", False)
+            Item = theSystem.GetItemMasterByCode("TJ016") : Activity = theSystem.GetActivityGroupByCode("TJ016")
+            Assert.Equal("Article J018", Item.GetAltDescription(1))
+            Assert.Equal("Activite J016", Activity.GetAltDescription(1))
+            Assert.Equal("Facture J017", Activity.InvoiceGroup.GetAltDescription(1))
+        Finally
+            Scalar("DELETE FROM tblDictionary WHERE ItemID=(SELECT ItemID FROM tblItemMaster WHERE ItemCode='TJ016')")
+            Scalar("DELETE FROM tblDictionary_Activity WHERE ActivityID=(SELECT ActivityID FROM tblActivityGroup WHERE Code='TJ016')")
+            Scalar("DELETE FROM tblDictionary_Invoice WHERE InvoiceID=(SELECT InvoiceID FROM tblInvoiceGroup WHERE InvoiceGroup='TJ016')")
+            RemoveItem("TJ016")
+        End Try
+    End Sub
+
+    ''' As frmSelectItemPrice, frmSelectAvailableItem / frmSelectRecurringCharge (groups, items), frmAllocateItemOnSite
+    ''' and frmSelectBillingData sort their lists of two or more (ArrayList.Sort) before they fill their combos.
+    <Fact>
+    Public Sub J019_J020_J021_J063_J129_ListsOfTwoAreSorted()
+        Dim theSystem As New OTIISSystem("admin", "admin", False)
+        RemoveItem("TJ21A") : RemoveItem("TJ21B")
+        Try
+            Dim A As ItemMaster = AddItem(theSystem, "TJ21A"), B As ItemMaster = AddItem(theSystem, "TJ21B")
+            For Each Item As ItemMaster In New ItemMaster() {A, B}
+                theSystem.GetCountry("AU").AddItemPrice(Item.ItemID, 10D, OTIISChargeUnit.Monthly)
+                theSystem.CurrentSite.SetUpAvailableItem(Item, 1D)
+            Next
+            Dim Location As Location = theSystem.CurrentSite.Location
+            Location.AddBillingPeriod("209901", 0D, 0D) : Location.AddBillingPeriod("209902", 0D, 0D)
+            For Each Pair As Object() In New Object()() {New Object() {A, B}, New Object() {A.ActivityGroup, B.ActivityGroup},
+                    New Object() {A.GetItemPrice("AU"), B.GetItemPrice("AU")}, New Object() {theSystem.CurrentSite.GetAvailableItem(A.ItemID), theSystem.CurrentSite.GetAvailableItem(B.ItemID)},
+                    New Object() {Location.GetBillingPeriod("209902"), Location.GetBillingPeriod("209901")}}
+                Dim List As New ArrayList(New Object() {Pair(1), Pair(0)})
+                List.Sort()
+                Assert.Same(Pair(0), List(0))
+            Next
+        Finally
+            RemoveItem("TJ21A") : RemoveItem("TJ21B")
+        End Try
+    End Sub
+
+    ''' As frmSelectTaskTimerGroup's Select: frmTaskTimerGroup edits the group's description and OK, then File > Save.
+    <Fact>
+    Public Sub J044_TaskTimerGroupIsEdited()
+        Dim theSystem As New OTIISSystem("admin", "admin", False)
+        Scalar("DELETE FROM tblTaskTimerGroup WHERE Title='Group J044E'")
+        Try
+            theSystem.AddTaskTimerGroup("Group J044E", "")
+            theSystem.SaveChanges()
+            theSystem.Refresh("SYD01", False)
+            Const f As Reflection.BindingFlags = Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Instance
+            Type.GetType("VelveTia.Globals, VelveTia").GetProperty("_theSystem", Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Static).SetValue(Nothing, theSystem)
+            Using form As New VelveTia.frmTaskTimerGroup
+                Dim ctl As Func(Of String, Object) = Function(n) form.GetType().GetProperty(n, f).GetValue(form)
+                form.GetType().GetMethod("ShowEdit", f).Invoke(form, New Object() {theSystem.TaskTimerGroups.Find(Function(g) g.Title = "Group J044E")})
+                CType(ctl("txtDescription"), TextBox).Text = "Typing team"
+                CType(ctl("btnOK"), Button).PerformClick()
+                Assert.Equal("", CType(ctl("lblMsg"), Label).Text)
+            End Using
+            theSystem.SaveChanges()
+            Assert.Equal("Typing team", Scalar("SELECT Description FROM tblTaskTimerGroup WHERE Title='Group J044E'"))
+        Finally
+            Scalar("DELETE FROM tblTaskTimerGroup WHERE Title='Group J044E'")
+        End Try
+    End Sub
+
+    ''' As frmSelectUser's Allocate User: frmAllocateUser for a user other than the logged-in one shows the site
+    ''' allocated to it ticked; Clear All and OK, then File > Save.
+    <Fact>
+    Public Sub J072_AnotherUsersSiteIsShownAndRemoved()
+        Scalar("DELETE FROM tblUserOnSite WHERE Username='tj072'") : Scalar("DELETE FROM tblUser WHERE Username='tj072'")
+        Try
+            Scalar("INSERT INTO tblUser (Username, Firstname, Lastname, Title, Status, SecurityGroup, Password, DefaultLanguage, DailyTarget, LastPasswordChange, IsAdmin, Email, SiteID) " &
+                   "SELECT 'tj072', Firstname, Lastname, Title, Status, SecurityGroup, Password, DefaultLanguage, DailyTarget, LastPasswordChange, 0, Email, SiteID FROM tblUser WHERE Username='admin'")
+            Scalar("INSERT INTO tblUserOnSite (Username, SiteID) VALUES ('tj072', 'SYD01')")
+            Dim theSystem As New OTIISSystem("admin", "admin", False)
+            Const f As Reflection.BindingFlags = Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Instance
+            Type.GetType("VelveTia.Globals, VelveTia").GetProperty("_theSystem", Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Static).SetValue(Nothing, theSystem)
+            Using form As New VelveTia.frmAllocateUser
+                Dim ctl As Func(Of String, Object) = Function(n) form.GetType().GetProperty(n, f).GetValue(form)
+                form.GetType().GetMethod("ShowEdit", f).Invoke(form, New Object() {theSystem.GetUser("tj072")})
+                Assert.Equal("Sydney", CType(ctl("clstAllocatedSite"), CheckedListBox).CheckedItems(0))
+                CType(ctl("btnClearAll"), Button).PerformClick()
+                CType(ctl("btnOK"), Button).PerformClick()
+            End Using
+            theSystem.SaveChanges()
+            Assert.Equal(0, CInt(Scalar("SELECT COUNT(*) FROM tblUserOnSite WHERE Username='tj072'")))
+        Finally
+            Scalar("DELETE FROM tblUserOnSite WHERE Username='tj072'") : Scalar("DELETE FROM tblUser WHERE Username='tj072'")
+        End Try
+    End Sub
 End Class
