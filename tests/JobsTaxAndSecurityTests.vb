@@ -118,7 +118,11 @@ Public Class JobsTaxAndSecurityTests
             s.SaveChanges()
             Assert.Equal(1, CInt(Scalar("SELECT COUNT(*) FROM tblCourierZone z JOIN tblCourier c ON c.CourierCode=z.CourierCode WHERE c.Name='Job Courier'")))
             Assert.Equal(1, CInt(Scalar("SELECT COUNT(*) FROM tblCourierWeight w JOIN tblCourier c ON c.CourierCode=w.CourierCode WHERE c.Name='Job Courier'")))
+            c.SetMatrixPrice(c.GetCourierZone(0), c.GetCourierWeight(0), 12D) ' frmCourierMatrix's Save, then File > Save
+            s.SaveChanges()
+            Assert.Equal(12D, CDec(Scalar("SELECT StreetPrice FROM tblCourierPrice p JOIN tblCourier c ON c.CourierCode=p.CourierCode WHERE c.Name='Job Courier'")))
         Finally
+            Scalar("DELETE FROM tblCourierPrice WHERE CourierCode IN (SELECT CourierCode FROM tblCourier WHERE Name='Job Courier')")
             Scalar("DELETE FROM tblCourierZone WHERE CourierCode IN (SELECT CourierCode FROM tblCourier WHERE Name='Job Courier')")
             Scalar("DELETE FROM tblCourierWeight WHERE CourierCode IN (SELECT CourierCode FROM tblCourier WHERE Name='Job Courier')")
             Scalar("DELETE FROM tblCourier WHERE Name='Job Courier'")

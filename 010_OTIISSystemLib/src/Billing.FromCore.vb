@@ -1539,6 +1539,7 @@ Partial Public Class Courier
             r("CourierCode") = CourierCode
             r("ZoneCode") = Zone.ZoneCode
             r("Weight") = Weight.Weight
+            r("StreetPrice") = Price
             AddRow(r)
         End If
         r("StreetPrice") = Price
