@@ -338,28 +338,31 @@ Public Class JobsTaxAndSecurityTests
 
     <Fact>
     Public Sub J063_InternetUsage_IsPostedAndAManualChargeIsSaved()
-        RemoveClient("TJ063A")
+        RemoveClient("TJ063A") : RemoveClient("TJ063B")
         Dim s As OTIISSystem = Login()
         Try
-            Dim c As Client = AddClient(s, "TJ063A")
+            Dim c As Client = AddClient(s, "TJ063A"), b As Client = AddClient(s, "TJ063B")
             AddGroups("J063")
             Scalar("INSERT INTO tblItemMaster (ItemID, ItemCode, ItemName, ActivityID, ChargeType, ItemType, Discount, TaskTimer, LoyaltyCredit) VALUES ('J063', '0J063', 'Internet J063', 'J063', 1, 3, 0, 0, 0)")
             Scalar("INSERT INTO tblAvailableItem (ItemID, CountryCode, SiteID, OffSet) VALUES ('J063', 'AU', 'SYD01', 1)")
             Scalar("INSERT INTO tblBillingPeriod VALUES ('209912', 'SY1', 1, 0, '1', '1', '2099-12-01', '2099-12-31')")
             Scalar("INSERT INTO tblNetbillingInfo VALUES ('963', 'SY1', 'SYD01', @p0, 1, 0.1, 0.02, 100, 2, 0, NULL)", c.ClientID)
             Scalar("INSERT INTO tblInternetUsage (LocationCode, PeriodCode, VLAN, ClientID, UsageDate, TimeUnit, Upload, Download) VALUES ('SY1', '209912', '963', @p0, '2099-12-05', 60, 150, 750)", c.ClientID)
+            Scalar("INSERT INTO tblNetbillingInfo VALUES ('964', 'SY1', 'SYD01', @p0, 1, 0.1, 0.02, 100, 2, 0, NULL)", b.ClientID)
+            Scalar("INSERT INTO tblInternetUsage (LocationCode, PeriodCode, VLAN, ClientID, UsageDate, TimeUnit, Upload, Download) VALUES ('SY1', '209912', '964', @p0, '2099-12-05', 60, 50, 150)", b.ClientID)
             s = Login()
             ' frmSelectBillingData's Post: (150 + 750 - 100 free) MB at 0.02
             Dim v As DataView = s.CurrentSite.Location.PostExternalTransactions("209912")
             v.RowFilter = "ClientCode='TJ063A'"
             Assert.Equal(16D, CDec(v(0)("ChargeAmount")))
+            Assert.Equal(2D, CDec(Scalar("SELECT ChargeAmount FROM tblExternalTransaction WHERE ClientCode='TJ063B'"))) ' the second client's too
             s.CurrentSite.AddExternalTransaction(s.CurrentSite.GetClientByCode("TJ063A"), 7.5D, "J063 manual") ' frmInternetBillingTransaction's OK
             s.SaveChanges()
             Assert.Equal(23.5D, CDec(Scalar("SELECT SUM(ChargeAmount) FROM tblExternalTransaction WHERE ClientCode='TJ063A' AND ItemID='J063'")))
             Assert.True(CBool(Scalar("SELECT Posted FROM tblBillingPeriod WHERE PeriodCode='209912'")))
         Finally
-            RemoveClient("TJ063A")
-            For Each Sql As String In New String() {"DELETE FROM tblInternetUsage WHERE PeriodCode='209912'", "DELETE FROM tblNetbillingInfo WHERE VLANNo='963'",
+            RemoveClient("TJ063A") : RemoveClient("TJ063B")
+            For Each Sql As String In New String() {"DELETE FROM tblInternetUsage WHERE PeriodCode='209912'", "DELETE FROM tblNetbillingInfo WHERE VLANNo IN ('963', '964')",
                 "DELETE FROM tblBillingPeriod WHERE PeriodCode='209912'", "DELETE FROM tblAvailableItem WHERE ItemID='J063'", "DELETE FROM tblItemMaster WHERE ItemID='J063'"}
                 Scalar(Sql)
             Next

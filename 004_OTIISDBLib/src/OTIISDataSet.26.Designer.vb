@@ -105,6 +105,8 @@ Partial Public Class OTIISDataSet
             MyBase.Columns.Add(Me.columnLastUpdated)
             Me.Constraints.Add(New Global.System.Data.UniqueConstraint("Constraint1", New Global.System.Data.DataColumn() {Me.columnRefNo}, true))
             Me.columnRefNo.AutoIncrement = true
+            Me.columnRefNo.AutoIncrementSeed = -1
+            Me.columnRefNo.AutoIncrementStep = -1
             Me.columnRefNo.AllowDBNull = false
             Me.columnRefNo.ReadOnly = true
             Me.columnRefNo.Unique = true
