@@ -376,12 +376,14 @@ Public Class JobsTaxAndSecurityTests
         Scalar("INSERT INTO tblItemMaster (ItemID, ItemCode, ItemName, ActivityID, ChargeType, ItemType, Discount, TaskTimer, LoyaltyCredit) VALUES ('J066', 'TJ066', 'Hot desk J066', 'J066', 1, 6, 0, 0, 0)")
         Try
             Dim s As OTIISSystem = Login()
-            ' frmHottdeskService (Add) and frmHottdeskPackage (Add, the new service moved over), then File > Save
-            Dim Service As HottdeskService = s.AddHottdeskService("Service J065", True, Nothing)
+            ' frmHottdeskService (Add, then Edit with a country ticked) and frmHottdeskPackage (Add, the new service moved over), then File > Save
+            Dim Service As HottdeskService = s.AddHottdeskService("Service J065", False, s.GetItemMasterByCode("TJ066"))
+            Service.AddAvailability("AU")
             s.GetCountry("AU").AddHottdeskPackage("Package J066", s.GetItemMasterByCode("TJ066"), False, OTIISPackageStatus.Active).AddHottdeskService(Service)
             s.SaveChanges()
             Assert.Equal(CInt(Scalar("SELECT ServiceID FROM tblHottdeskService WHERE Description='Service J065'")),
                          CInt(Scalar("SELECT ServiceID FROM tblHottdeskServiceOnPackage WHERE PackageID=(SELECT PackageID FROM tblHottdeskPackage WHERE ItemID='J066')")))
+            Assert.Equal("AU", Scalar("SELECT CountryCode FROM tblHottdeskServiceAvailability WHERE ServiceID=(SELECT ServiceID FROM tblHottdeskService WHERE Description='Service J065')"))
             s = Login()
             s.Refresh(s.CurrentSite.SiteID, False) ' File > Refresh, then frmSelectHottdeskPackage's Select and frmHottdeskPackage's OK
             Dim v As DataView = s.GetCountry("AU").GetAllHottdeskPackage()
@@ -394,6 +396,7 @@ Public Class JobsTaxAndSecurityTests
         Finally
             Scalar("DELETE FROM tblHottdeskServiceOnPackage WHERE PackageID IN (SELECT PackageID FROM tblHottdeskPackage WHERE ItemID='J066')")
             Scalar("DELETE FROM tblHottdeskPackage WHERE ItemID='J066'")
+            Scalar("DELETE FROM tblHottdeskServiceAvailability WHERE CountryCode='AU'")
             Scalar("DELETE FROM tblHottdeskService WHERE Description='Service J065'")
             Scalar("DELETE FROM tblItemMaster WHERE ItemID='J066'")
             RemoveGroups("J066")

@@ -118,6 +118,7 @@ Partial Public Class HottdeskService
 
     Public Sub AddAvailability(ByVal CountryCode As String)
         CountryRows()
+        EnsureRelations() ' the number of a new service, given at Save, reaches its countries
         Dim r As DataRow = NewRow("tblHottdeskServiceAvailability")
         r("ServiceID") = CInt(ServiceID)
         r("CountryCode") = CountryCode
