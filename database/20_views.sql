@@ -144,7 +144,8 @@ FROM TELTELIN_WEB.tblProspectClient p LEFT JOIN view_Site v ON v.SiteID = p.Site
   LEFT JOIN tblSite fs ON fs.SiteID = f.SiteID
   LEFT JOIN TELTELIN_WEB.tblExtensionFreeTrialStatus fst ON fst.StatusID = f.StatusID
   LEFT JOIN TELTELIN_WEB.tblProspectClientEnquirySource es ON es.ProspectID = p.ProspectID
-  LEFT JOIN TELTELIN_WEB.tblProspectLease pl ON pl.ProspectID = p.ProspectID;
+  LEFT JOIN TELTELIN_WEB.tblProspectLease pl ON pl.ProspectID = p.ProspectID
+WHERE p.ProspectID NOT IN (SELECT ProspectID FROM tblVirtualOfficeProspectDeleted WHERE ProspectID IS NOT NULL);
 CREATE VIEW view_ExtensionFreeTrialActive AS
 SELECT p.ProspectID, p.AltCompanyName, p.Salutation, p.AltFirstName, p.AltLastName, p.AltAddressLine1, p.AltAddressLine2,
   p.AltAddressLine3, p.PostCode, p.Email, p.Phone, p.Mobile, p.Username, f.SiteID, p.LanguageID, f.DateExpired,

@@ -425,4 +425,18 @@ Public Class JobsTaxAndSecurityTests
             Scalar("DELETE FROM tblSite WHERE SiteID='TJ068'")
         End Try
     End Sub
+
+    <Fact>
+    Public Sub J076_DeletedOpportunity_IsNoLongerListed()
+        Scalar("INSERT INTO [TELTELIN_WEB].dbo.tblProspectClient (CompanyName, AltCompanyName, FirstName, LastName, Email, Username, SiteID, LanguageID, DateCreated, ClientTypeID, Status) VALUES ('Test J076d', 'Test J076d', 'Ann', 'Lee', 'ann@j076.test', 'tj076.del', 'SYD01', 1, @p0, 2, 1)", Date.Now)
+        Try
+            Dim Site As Site = Login().CurrentSite
+            Dim Search = Function() Site.GetAllProspects("Test J076d", Today.AddDays(-1), Today.AddDays(1), OTIISEnquiryType.VIRTUAL_OFFICE)
+            Call New Prospect(CType(Search()(0).Row, OTIISDBLib.ExtensionFreeTrialDataSet.view_AllProspectRow)).Delete() ' frmSelectProspect's Delete, then Search
+            Assert.Equal(0, Search().Count)
+        Finally
+            Scalar("DELETE FROM tblVirtualOfficeProspectDeleted WHERE ProspectID IN (SELECT ProspectID FROM [TELTELIN_WEB].dbo.tblProspectClient WHERE Username='tj076.del')")
+            Scalar("DELETE FROM [TELTELIN_WEB].dbo.tblProspectClient WHERE Username='tj076.del'")
+        End Try
+    End Sub
 End Class
