@@ -118,7 +118,11 @@ Public Class JobsTaxAndSecurityTests
             s.SaveChanges()
             Assert.Equal(1, CInt(Scalar("SELECT COUNT(*) FROM tblCourierZone z JOIN tblCourier c ON c.CourierCode=z.CourierCode WHERE c.Name='Job Courier'")))
             Assert.Equal(1, CInt(Scalar("SELECT COUNT(*) FROM tblCourierWeight w JOIN tblCourier c ON c.CourierCode=w.CourierCode WHERE c.Name='Job Courier'")))
+            c.SetMatrixPrice(c.GetCourierZone(0), c.GetCourierWeight(0), 12D) ' frmCourierMatrix's Save, then File > Save
+            s.SaveChanges()
+            Assert.Equal(12D, CDec(Scalar("SELECT StreetPrice FROM tblCourierPrice p JOIN tblCourier c ON c.CourierCode=p.CourierCode WHERE c.Name='Job Courier'")))
         Finally
+            Scalar("DELETE FROM tblCourierPrice WHERE CourierCode IN (SELECT CourierCode FROM tblCourier WHERE Name='Job Courier')")
             Scalar("DELETE FROM tblCourierZone WHERE CourierCode IN (SELECT CourierCode FROM tblCourier WHERE Name='Job Courier')")
             Scalar("DELETE FROM tblCourierWeight WHERE CourierCode IN (SELECT CourierCode FROM tblCourier WHERE Name='Job Courier')")
             Scalar("DELETE FROM tblCourier WHERE Name='Job Courier'")
@@ -334,28 +338,31 @@ Public Class JobsTaxAndSecurityTests
 
     <Fact>
     Public Sub J063_InternetUsage_IsPostedAndAManualChargeIsSaved()
-        RemoveClient("TJ063A")
+        RemoveClient("TJ063A") : RemoveClient("TJ063B")
         Dim s As OTIISSystem = Login()
         Try
-            Dim c As Client = AddClient(s, "TJ063A")
+            Dim c As Client = AddClient(s, "TJ063A"), b As Client = AddClient(s, "TJ063B")
             AddGroups("J063")
             Scalar("INSERT INTO tblItemMaster (ItemID, ItemCode, ItemName, ActivityID, ChargeType, ItemType, Discount, TaskTimer, LoyaltyCredit) VALUES ('J063', '0J063', 'Internet J063', 'J063', 1, 3, 0, 0, 0)")
             Scalar("INSERT INTO tblAvailableItem (ItemID, CountryCode, SiteID, OffSet) VALUES ('J063', 'AU', 'SYD01', 1)")
             Scalar("INSERT INTO tblBillingPeriod VALUES ('209912', 'SY1', 1, 0, '1', '1', '2099-12-01', '2099-12-31')")
             Scalar("INSERT INTO tblNetbillingInfo VALUES ('963', 'SY1', 'SYD01', @p0, 1, 0.1, 0.02, 100, 2, 0, NULL)", c.ClientID)
             Scalar("INSERT INTO tblInternetUsage (LocationCode, PeriodCode, VLAN, ClientID, UsageDate, TimeUnit, Upload, Download) VALUES ('SY1', '209912', '963', @p0, '2099-12-05', 60, 150, 750)", c.ClientID)
+            Scalar("INSERT INTO tblNetbillingInfo VALUES ('964', 'SY1', 'SYD01', @p0, 1, 0.1, 0.02, 100, 2, 0, NULL)", b.ClientID)
+            Scalar("INSERT INTO tblInternetUsage (LocationCode, PeriodCode, VLAN, ClientID, UsageDate, TimeUnit, Upload, Download) VALUES ('SY1', '209912', '964', @p0, '2099-12-05', 60, 50, 150)", b.ClientID)
             s = Login()
             ' frmSelectBillingData's Post: (150 + 750 - 100 free) MB at 0.02
             Dim v As DataView = s.CurrentSite.Location.PostExternalTransactions("209912")
             v.RowFilter = "ClientCode='TJ063A'"
             Assert.Equal(16D, CDec(v(0)("ChargeAmount")))
+            Assert.Equal(2D, CDec(Scalar("SELECT ChargeAmount FROM tblExternalTransaction WHERE ClientCode='TJ063B'"))) ' the second client's too
             s.CurrentSite.AddExternalTransaction(s.CurrentSite.GetClientByCode("TJ063A"), 7.5D, "J063 manual") ' frmInternetBillingTransaction's OK
             s.SaveChanges()
             Assert.Equal(23.5D, CDec(Scalar("SELECT SUM(ChargeAmount) FROM tblExternalTransaction WHERE ClientCode='TJ063A' AND ItemID='J063'")))
             Assert.True(CBool(Scalar("SELECT Posted FROM tblBillingPeriod WHERE PeriodCode='209912'")))
         Finally
-            RemoveClient("TJ063A")
-            For Each Sql As String In New String() {"DELETE FROM tblInternetUsage WHERE PeriodCode='209912'", "DELETE FROM tblNetbillingInfo WHERE VLANNo='963'",
+            RemoveClient("TJ063A") : RemoveClient("TJ063B")
+            For Each Sql As String In New String() {"DELETE FROM tblInternetUsage WHERE PeriodCode='209912'", "DELETE FROM tblNetbillingInfo WHERE VLANNo IN ('963', '964')",
                 "DELETE FROM tblBillingPeriod WHERE PeriodCode='209912'", "DELETE FROM tblAvailableItem WHERE ItemID='J063'", "DELETE FROM tblItemMaster WHERE ItemID='J063'"}
                 Scalar(Sql)
             Next
@@ -369,12 +376,14 @@ Public Class JobsTaxAndSecurityTests
         Scalar("INSERT INTO tblItemMaster (ItemID, ItemCode, ItemName, ActivityID, ChargeType, ItemType, Discount, TaskTimer, LoyaltyCredit) VALUES ('J066', 'TJ066', 'Hot desk J066', 'J066', 1, 6, 0, 0, 0)")
         Try
             Dim s As OTIISSystem = Login()
-            ' frmHottdeskService (Add) and frmHottdeskPackage (Add, the new service moved over), then File > Save
-            Dim Service As HottdeskService = s.AddHottdeskService("Service J065", True, Nothing)
+            ' frmHottdeskService (Add, then Edit with a country ticked) and frmHottdeskPackage (Add, the new service moved over), then File > Save
+            Dim Service As HottdeskService = s.AddHottdeskService("Service J065", False, s.GetItemMasterByCode("TJ066"))
+            Service.AddAvailability("AU")
             s.GetCountry("AU").AddHottdeskPackage("Package J066", s.GetItemMasterByCode("TJ066"), False, OTIISPackageStatus.Active).AddHottdeskService(Service)
             s.SaveChanges()
             Assert.Equal(CInt(Scalar("SELECT ServiceID FROM tblHottdeskService WHERE Description='Service J065'")),
                          CInt(Scalar("SELECT ServiceID FROM tblHottdeskServiceOnPackage WHERE PackageID=(SELECT PackageID FROM tblHottdeskPackage WHERE ItemID='J066')")))
+            Assert.Equal("AU", Scalar("SELECT CountryCode FROM tblHottdeskServiceAvailability WHERE ServiceID=(SELECT ServiceID FROM tblHottdeskService WHERE Description='Service J065')"))
             s = Login()
             s.Refresh(s.CurrentSite.SiteID, False) ' File > Refresh, then frmSelectHottdeskPackage's Select and frmHottdeskPackage's OK
             Dim v As DataView = s.GetCountry("AU").GetAllHottdeskPackage()
@@ -387,6 +396,7 @@ Public Class JobsTaxAndSecurityTests
         Finally
             Scalar("DELETE FROM tblHottdeskServiceOnPackage WHERE PackageID IN (SELECT PackageID FROM tblHottdeskPackage WHERE ItemID='J066')")
             Scalar("DELETE FROM tblHottdeskPackage WHERE ItemID='J066'")
+            Scalar("DELETE FROM tblHottdeskServiceAvailability WHERE CountryCode='AU'")
             Scalar("DELETE FROM tblHottdeskService WHERE Description='Service J065'")
             Scalar("DELETE FROM tblItemMaster WHERE ItemID='J066'")
             RemoveGroups("J066")
@@ -413,6 +423,20 @@ Public Class JobsTaxAndSecurityTests
             IO.File.Delete(Bad) : IO.File.Delete(Good)
             Scalar("DELETE FROM tblNonOtiisGroupAccountSummary WHERE SiteID='TJ068'")
             Scalar("DELETE FROM tblSite WHERE SiteID='TJ068'")
+        End Try
+    End Sub
+
+    <Fact>
+    Public Sub J076_DeletedOpportunity_IsNoLongerListed()
+        Scalar("INSERT INTO [TELTELIN_WEB].dbo.tblProspectClient (CompanyName, AltCompanyName, FirstName, LastName, Email, Username, SiteID, LanguageID, DateCreated, ClientTypeID, Status) VALUES ('Test J076d', 'Test J076d', 'Ann', 'Lee', 'ann@j076.test', 'tj076.del', 'SYD01', 1, @p0, 2, 1)", Date.Now)
+        Try
+            Dim Site As Site = Login().CurrentSite
+            Dim Search = Function() Site.GetAllProspects("Test J076d", Today.AddDays(-1), Today.AddDays(1), OTIISEnquiryType.VIRTUAL_OFFICE)
+            Call New Prospect(CType(Search()(0).Row, OTIISDBLib.ExtensionFreeTrialDataSet.view_AllProspectRow)).Delete() ' frmSelectProspect's Delete, then Search
+            Assert.Equal(0, Search().Count)
+        Finally
+            Scalar("DELETE FROM tblVirtualOfficeProspectDeleted WHERE ProspectID IN (SELECT ProspectID FROM [TELTELIN_WEB].dbo.tblProspectClient WHERE Username='tj076.del')")
+            Scalar("DELETE FROM [TELTELIN_WEB].dbo.tblProspectClient WHERE Username='tj076.del'")
         End Try
     End Sub
 End Class
