@@ -485,4 +485,41 @@ Public Class JobsOPTests
             RemoveSite()
         End Try
     End Sub
+
+    <Fact>
+    Public Sub J145_J146_J147_BilledDepositIsEditableAndHeldDepositsOpenForViewAndRefund()
+        SetupSite()
+        Try
+            Dim theSystem As OTIISSystem = SiteWithClient("T145AA")
+            Dim c As Client = theSystem.CurrentSite.GetClientByCode("T145AA")
+            c.AddDepositBilled(theSystem.CurrentSite.GetAvailableItemByCode("J154"), 500D, theSystem.CurrentSite.GetOpenPeriod.EndDate, "Deposit")
+            theSystem.SaveChanges()
+            Scalar("INSERT INTO tblSecurityDeposit (ClientID, ClientCode, ItemID, ItemCode, SiteID, BilledAmt, DatePaid, AmtHeld, PeriodCode, BillingDate, DateCreated, Createdby, LastUpdated, Updatedby) " & _
+                   "VALUES (@p0, 'T145AA', 'J154', 'J154', 'TS154', 400, NOW(), 400, DATE_FORMAT(NOW(), '%Y%m'), NOW(), NOW(), 'admin', NOW(), 'admin')", c.ClientID)
+            theSystem.Refresh("TS154", False)
+            Const f As Reflection.BindingFlags = Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Instance
+            Type.GetType("VelveTia.Globals, VelveTia").GetProperty("_theSystem", Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Static).SetValue(Nothing, theSystem)
+            Dim ctl As Func(Of Form, String, Object) = Function(frm, n) frm.GetType().GetProperty(n, f).GetValue(frm)
+            ' a refusal's message box is closed, so that the test goes on to fail
+            Using t As New Timer With {.Interval = 200, .Enabled = True}, bill As New VelveTia.frmSelectDepositBilled
+                AddHandler t.Tick, Sub() Application.OpenForms.Cast(Of Form).Where(Function(x) x.Modal).ToList.ForEach(Sub(x) x.Close())
+                ' Bill Security Deposit, then Edit on the bill
+                bill.GetType().GetMethod("ShowAdd", f).Invoke(bill, Nothing)
+                CType(ctl(bill, "dgDepositBilled"), DataGrid).CurrentRowIndex = 0
+                bill.GetType().GetMethod("btnEdit_Click", f).Invoke(bill, New Object() {Nothing, EventArgs.Empty})
+                Assert.Equal("Edit Security Deposit", CType(ctl(bill, "StatusBarPanel1"), StatusBarPanel).Text)
+                Assert.Equal("Deposit", CType(ctl(bill, "txtNotes"), TextBox).Text)
+            End Using
+            ' View Security Deposit Held and Refund Security Deposit open on the first deposit
+            For Each show As String In New String() {"ShowSecurityDeposit", "ShowSecurityDepositForRefund"}
+                Using held As New VelveTia.frmSelectSecurityDepositHeld
+                    held.GetType().GetMethod(show, f).Invoke(held, Nothing)
+                    Assert.Equal("T145AA", CType(ctl(held, "txtClient"), TextBox).Text)
+                    Assert.Equal(400D, CDec(CType(ctl(held, "txtHeld"), TextBox).Text))
+                End Using
+            Next
+        Finally
+            RemoveSite()
+        End Try
+    End Sub
 End Class

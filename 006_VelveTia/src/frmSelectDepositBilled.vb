@@ -437,7 +437,7 @@ Public Class frmSelectDepositBilled
     Private Sub btnEdit_Click(ByVal sender As Object, ByVal e As System.EventArgs) Handles btnEdit.Click, dgDepositBilled.DoubleClick
         If Me.dgDepositBilled.CurrentRowIndex > -1 Then
             Dim _deposit As New DepositBilled(CType(Me.theBilledView(dgDepositBilled.CurrentRowIndex).Row, OTIISDataSet.tblDepositBilledRow))
-            If _deposit.Amt >= 0 Then
+            If _deposit.Amt < 0 Then
                 OTIISMessageBox.Show("This transaction is made by deposit refund and cannot be modified", _
                                      "Deposit Refund Not Editable", MessageBoxButtons.OK, MessageBoxIcon.Information, MessageBoxDefaultButton.Button1)
                 Exit Sub

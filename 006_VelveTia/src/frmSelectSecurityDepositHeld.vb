@@ -56,6 +56,7 @@ Public Class frmSelectSecurityDepositHeld
         ' follow later list changes.
         Me.theView = CurrentSite.GetSecurityDepositHeldView
         Me.dgDepositHeld.DataSource = Me.theView
+        Me.Show()
         If theView.Count > 0 Then
             Me.dgDepositHeld.CurrentRowIndex = 0
         End If
@@ -63,7 +64,6 @@ Public Class frmSelectSecurityDepositHeld
         Me.StatusBarPanel1.Text = "No of Security Deposit Held:" & theView.Count
         Me.StatusBarPanel2.Text = "Total S/D Held:" & CurrentSite.GetSecurityDepositHeldView.TotalAmount & "(" & CurrentSite.Country.Currency.CurrencyCode & ")"
         FormatDataGrid()
-        Me.Show()
         Me.dgDepositHeld.Focus()
 
     End Sub
