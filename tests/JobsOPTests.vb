@@ -522,4 +522,24 @@ Public Class JobsOPTests
             RemoveSite()
         End Try
     End Sub
+
+    <Fact>
+    Public Sub J153_ApproverCommentOnOutstandingIsKept()
+        SetupSite()
+        Try
+            Dim theSystem As OTIISSystem = SiteWithClient("T153AA")
+            Dim site As Site = theSystem.CurrentSite
+            site.GeneratePreviewInvoices(False)
+            theSystem.SaveChanges()
+            ' a comment on the preview (frmVariation's OK), then frmOutstanding's OK with only the approver comment changed
+            Dim o As OutstandingSummaryView = site.GetOutstandingCommentsSummary()
+            o.FilterOnlyWithBalance = False
+            o.GetInvoicePreview(0).Comments = "New work"
+            o.GetInvoicePreview(0).SnrCommentsOustanding = "Call first"
+            Assert.Equal("Call first", CStr(Scalar("SELECT Comments FROM tblCommentsOutstandingSnr WHERE SiteID='TS154'")))
+            Assert.Equal("Call first", site.GetOutstandingCommentsSummary().GetInvoicePreview(0).SnrCommentsOustanding)
+        Finally
+            RemoveSite()
+        End Try
+    End Sub
 End Class

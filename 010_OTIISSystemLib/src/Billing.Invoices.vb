@@ -87,6 +87,7 @@ Partial Public Class InvoicePreview
             If ActivityID IsNot Nothing Then r("ActivityID") = CStr(ActivityID)
             r("Createby") = Sys.Username : r("DateCreated") = OTIISSystem.ServerTime : r("Closed") = False
             OTIISObject.Stamp(r)
+            r(Column) = Value
             AddRow(r)
         End If
         r(Column) = Value
