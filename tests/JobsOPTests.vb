@@ -542,4 +542,28 @@ Public Class JobsOPTests
             RemoveSite()
         End Try
     End Sub
+
+    <Fact>
+    Public Sub J160_CreditJournalLowersTheOutstandingBalances()
+        SetupSite()
+        Try
+            Dim theSystem As OTIISSystem = SiteWithClient("T160AA")
+            theSystem.CurrentSite.CloseAccountingPeriod()
+            theSystem.Refresh("TS154", False)
+            Dim site As Site = theSystem.CurrentSite
+            Dim period As AccountPeriod = site.GetOpenPeriod
+            Dim c As Client = site.GetClientByCode("T160AA")
+            ' frmJournal's OK: -50 on last period's invoice of 110
+            c.AddJournal(period, period.EndDate, -50D, "Credit", 0D, -50D, 0D, 0D, 0D, theSystem.GetJournalType(0).JournalTypeID)
+            Assert.Equal(60D, c.GetCurrentOutStandingBalance)
+            Assert.Equal(60D, c.GetOutStandingBalance(period.GetPreviousPeriod(1), OutStandingType.eDays30))
+            ' the preview and the outstanding list
+            site.GeneratePreviewInvoices(False)
+            Dim o As OutstandingSummaryView = site.GetOutstandingCommentsSummary()
+            Assert.Equal(60D, CDec(o(0)("BalanceRemaining")))
+            Assert.Equal(60D, o.GetInvoicePreview(0).BalanceForwardTo)
+        Finally
+            RemoveSite()
+        End Try
+    End Sub
 End Class

@@ -575,7 +575,7 @@ Partial Public Class Client
         Return CDec(s)
     End Function
 
-    ''' <summary>What the receipts, journals and credit notes of the open period pay against the invoices.</summary>
+    ''' <summary>What the receipts and credit notes of the open period pay against the invoices, less what its journals add to them.</summary>
     Private Function PaidSince(ByVal PeriodFilter As String) As Decimal
         Dim total As Decimal = 0D
         Dim sets As String()() = {New String() {"tblReceipt", "tblReceiptAllocation", "ReceiptNo"}, New String() {"tblJournal", "tblJournalAllocation", "JournalNo"}, New String() {"tblCreditNote", "tblCreditNoteAllocation", "CreditNoteID"}}
@@ -583,7 +583,7 @@ Partial Public Class Client
         If open Is Nothing Then Return 0D
         For Each s As String() In sets
             For Each p As DataRow In Rows(s(0), Filter() & " AND PeriodCode=" & Q(open.PeriodCode))
-                total += Allocated(s(1), s(2), p(s(2)), AndFilter(PeriodFilter, "InvoiceNo<>" & Q(DEPOSITINVOICE)))
+                total += If(s(0) = "tblJournal", -1D, 1D) * Allocated(s(1), s(2), p(s(2)), AndFilter(PeriodFilter, "InvoiceNo<>" & Q(DEPOSITINVOICE)))
             Next
         Next
         Return total
