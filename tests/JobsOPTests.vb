@@ -485,4 +485,85 @@ Public Class JobsOPTests
             RemoveSite()
         End Try
     End Sub
+
+    <Fact>
+    Public Sub J145_J146_J147_BilledDepositIsEditableAndHeldDepositsOpenForViewAndRefund()
+        SetupSite()
+        Try
+            Dim theSystem As OTIISSystem = SiteWithClient("T145AA")
+            Dim c As Client = theSystem.CurrentSite.GetClientByCode("T145AA")
+            c.AddDepositBilled(theSystem.CurrentSite.GetAvailableItemByCode("J154"), 500D, theSystem.CurrentSite.GetOpenPeriod.EndDate, "Deposit")
+            theSystem.SaveChanges()
+            Scalar("INSERT INTO tblSecurityDeposit (ClientID, ClientCode, ItemID, ItemCode, SiteID, BilledAmt, DatePaid, AmtHeld, PeriodCode, BillingDate, DateCreated, Createdby, LastUpdated, Updatedby) " & _
+                   "VALUES (@p0, 'T145AA', 'J154', 'J154', 'TS154', 400, NOW(), 400, DATE_FORMAT(NOW(), '%Y%m'), NOW(), NOW(), 'admin', NOW(), 'admin')", c.ClientID)
+            theSystem.Refresh("TS154", False)
+            Const f As Reflection.BindingFlags = Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Instance
+            Type.GetType("VelveTia.Globals, VelveTia").GetProperty("_theSystem", Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Static).SetValue(Nothing, theSystem)
+            Dim ctl As Func(Of Form, String, Object) = Function(frm, n) frm.GetType().GetProperty(n, f).GetValue(frm)
+            ' a refusal's message box is closed, so that the test goes on to fail
+            Using t As New Timer With {.Interval = 200, .Enabled = True}, bill As New VelveTia.frmSelectDepositBilled
+                AddHandler t.Tick, Sub() Application.OpenForms.Cast(Of Form).Where(Function(x) x.Modal).ToList.ForEach(Sub(x) x.Close())
+                ' Bill Security Deposit, then Edit on the bill
+                bill.GetType().GetMethod("ShowAdd", f).Invoke(bill, Nothing)
+                CType(ctl(bill, "dgDepositBilled"), DataGrid).CurrentRowIndex = 0
+                bill.GetType().GetMethod("btnEdit_Click", f).Invoke(bill, New Object() {Nothing, EventArgs.Empty})
+                Assert.Equal("Edit Security Deposit", CType(ctl(bill, "StatusBarPanel1"), StatusBarPanel).Text)
+                Assert.Equal("Deposit", CType(ctl(bill, "txtNotes"), TextBox).Text)
+            End Using
+            ' View Security Deposit Held and Refund Security Deposit open on the first deposit
+            For Each show As String In New String() {"ShowSecurityDeposit", "ShowSecurityDepositForRefund"}
+                Using held As New VelveTia.frmSelectSecurityDepositHeld
+                    held.GetType().GetMethod(show, f).Invoke(held, Nothing)
+                    Assert.Equal("T145AA", CType(ctl(held, "txtClient"), TextBox).Text)
+                    Assert.Equal(400D, CDec(CType(ctl(held, "txtHeld"), TextBox).Text))
+                End Using
+            Next
+        Finally
+            RemoveSite()
+        End Try
+    End Sub
+
+    <Fact>
+    Public Sub J153_ApproverCommentOnOutstandingIsKept()
+        SetupSite()
+        Try
+            Dim theSystem As OTIISSystem = SiteWithClient("T153AA")
+            Dim site As Site = theSystem.CurrentSite
+            site.GeneratePreviewInvoices(False)
+            theSystem.SaveChanges()
+            ' a comment on the preview (frmVariation's OK), then frmOutstanding's OK with only the approver comment changed
+            Dim o As OutstandingSummaryView = site.GetOutstandingCommentsSummary()
+            o.FilterOnlyWithBalance = False
+            o.GetInvoicePreview(0).Comments = "New work"
+            o.GetInvoicePreview(0).SnrCommentsOustanding = "Call first"
+            Assert.Equal("Call first", CStr(Scalar("SELECT Comments FROM tblCommentsOutstandingSnr WHERE SiteID='TS154'")))
+            Assert.Equal("Call first", site.GetOutstandingCommentsSummary().GetInvoicePreview(0).SnrCommentsOustanding)
+        Finally
+            RemoveSite()
+        End Try
+    End Sub
+
+    <Fact>
+    Public Sub J160_CreditJournalLowersTheOutstandingBalances()
+        SetupSite()
+        Try
+            Dim theSystem As OTIISSystem = SiteWithClient("T160AA")
+            theSystem.CurrentSite.CloseAccountingPeriod()
+            theSystem.Refresh("TS154", False)
+            Dim site As Site = theSystem.CurrentSite
+            Dim period As AccountPeriod = site.GetOpenPeriod
+            Dim c As Client = site.GetClientByCode("T160AA")
+            ' frmJournal's OK: -50 on last period's invoice of 110
+            c.AddJournal(period, period.EndDate, -50D, "Credit", 0D, -50D, 0D, 0D, 0D, theSystem.GetJournalType(0).JournalTypeID)
+            Assert.Equal(60D, c.GetCurrentOutStandingBalance)
+            Assert.Equal(60D, c.GetOutStandingBalance(period.GetPreviousPeriod(1), OutStandingType.eDays30))
+            ' the preview and the outstanding list
+            site.GeneratePreviewInvoices(False)
+            Dim o As OutstandingSummaryView = site.GetOutstandingCommentsSummary()
+            Assert.Equal(60D, CDec(o(0)("BalanceRemaining")))
+            Assert.Equal(60D, o.GetInvoicePreview(0).BalanceForwardTo)
+        Finally
+            RemoveSite()
+        End Try
+    End Sub
 End Class
