@@ -237,4 +237,14 @@ Public Class JobsStartUpTests
             main.Dispose()
         End Try
     End Sub
+
+    ''' As frmLogin's OK three times (a refused password, then again): each attempt checks the internet connection
+    ''' (the client's InternetTestSite is the update server stand-in, as Base_Url here), two connections at a time per host.
+    <Fact>
+    Public Sub J002_EachLoginAttemptChecksTheInternetConnectionAgain()
+        For i As Integer = 1 To 3
+            Assert.Equal("Internet Connection has been found-", New ValbeRel.Utils.SystemDiagnostic().CheckInternetConnection(TestSite))
+        Next
+    End Sub
+    Private Shared ReadOnly TestSite As String = Configuration.ConfigurationManager.AppSettings("Base_Url")
 End Class

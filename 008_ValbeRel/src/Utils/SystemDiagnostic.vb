@@ -384,7 +384,7 @@ Namespace Utils
                 ' An invalid or relative URL makes the Uri constructor throw, and that is reported
                 ' the same way as a network failure.
                 Dim Req As System.Net.WebRequest = System.Net.WebRequest.Create(New Uri(LoadSite))
-                Req.GetResponse()
+                Req.GetResponse().Close()
                 Return "Internet Connection has been found-"
             Catch ex As Exception
                 ' Every failure, including an HTTP error status, is rethrown as ConnectFailure
