@@ -247,4 +247,29 @@ Public Class JobsStartUpTests
         Next
     End Sub
     Private Shared ReadOnly TestSite As String = Configuration.ConfigurationManager.AppSettings("Base_Url")
+
+    ''' frmMain loaded as after frmLogin's OK for a user whose password has expired; frmRenewPassword's Cancel closes it.
+    <Fact>
+    Public Sub J004_CancelOfTheRenewalClosesTheMainWindow()
+        Scalar("INSERT INTO tblUser (Username, Firstname, Lastname, Title, Status, SecurityGroup, Password, DefaultLanguage, DailyTarget, LastPasswordChange, IsAdmin, Email, SiteID) VALUES ('tj004c', 'Old', 'Password', 'Tester', 1, 1, 'old', 1, 0, '2020-01-01', 0, 'tj004c@localhost', 'SYD01')")
+        Scalar("INSERT INTO tblUserOnSite (Username, SiteID) VALUES ('tj004c', 'SYD01')")
+        Program.GetProperty("PropectUsername", InModule).SetValue(Nothing, "tj004c")
+        Program.GetProperty("PropectPassword", InModule).SetValue(Nothing, "old")
+        Dim main As New VelveTia.frmMain
+        Try
+            Using t As New Timer With {.Interval = 200, .Enabled = True}
+                AddHandler t.Tick, Sub()
+                                       For Each f As Form In Application.OpenForms.OfType(Of VelveTia.frmRenewPassword).ToArray
+                                           Ctl(Of Button)(f, "btnCancel").PerformClick()
+                                       Next
+                                   End Sub
+                Click(main, "frmMain_Load") ' as Application.Run(New frmMain) in Globals.StartUpOTIIS
+            End Using
+            Assert.True(main.IsDisposed)
+            Assert.Equal("old", Scalar("SELECT Password FROM tblUser WHERE Username='tj004c'"))
+        Finally
+            Scalar("DELETE FROM tblUserOnSite WHERE Username='tj004c'")
+            Scalar("DELETE FROM tblUser WHERE Username='tj004c'")
+        End Try
+    End Sub
 End Class

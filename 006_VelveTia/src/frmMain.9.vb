@@ -623,7 +623,7 @@ Partial Public Class frmMain
     Private Sub frmMain_Load(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MyBase.Load
         LoadForm()
         CheckPasswordAging()
-        LoadDocGenListener()
+        If Not IsDisposed Then LoadDocGenListener()
     End Sub
 
     Private Sub frmMain_Closing(ByVal sender As Object, ByVal e As System.ComponentModel.CancelEventArgs) Handles Me.Closing
