@@ -272,4 +272,18 @@ Public Class JobsStartUpTests
             Scalar("DELETE FROM tblUser WHERE Username='tj004c'")
         End Try
     End Sub
+
+    ''' As frmLogin's OK for a user with no site: refused unless he is an administrator.
+    <Fact>
+    Public Sub J005_UserWithNoSiteIsRefusedAtLogin()
+        For Each admin As Integer In New Integer() {0, 1}
+            Scalar("INSERT INTO tblUser (Username, Firstname, Lastname, Title, Status, SecurityGroup, Password, DefaultLanguage, DailyTarget, LastPasswordChange, IsAdmin, Email) VALUES (@p0, 'No', 'Site', 'Tester', 1, 1, 'nosite', 1, 0, GETDATE(), @p1, 'tj005@localhost')", "tj005" & admin, admin)
+        Next
+        Try
+            Assert.Throws(Of ElmeZo.SiteNotAllocatedException)(Function() OTIISSystem.Login("tj0050", "nosite", False))
+            Assert.True(OTIISSystem.Login("tj0051", "nosite", False))
+        Finally
+            Scalar("DELETE FROM tblUser WHERE Username LIKE 'tj005_'")
+        End Try
+    End Sub
 End Class

@@ -106,6 +106,11 @@ Public Class frmLogin
                 OTIISMessageBox.Show(exp.Message, "Failed to Login", MessageBoxButtons.OK, MessageBoxIcon.Exclamation, MessageBoxDefaultButton.Button1)
                 ResetLoginForm()
                 Exit Sub
+            Catch exp As ElmeZo.SiteNotAllocatedException
+                LoadTextLine("Login to Obretro O.T.I.I.S - Failed -", True)
+                OTIISMessageBox.Show(exp.Message, "Failed to Login", MessageBoxButtons.OK, MessageBoxIcon.Exclamation, MessageBoxDefaultButton.Button1)
+                ResetLoginForm()
+                Exit Sub
             Catch exp As System.Net.WebException
                 LoadTextLine("Login to Obretro O.T.I.I.S - Failed -", True)
                 Globals.LogErr(exp.ToString)

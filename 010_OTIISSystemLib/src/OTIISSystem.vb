@@ -171,10 +171,12 @@ Partial Public Class OTIISSystem
 
     ''' <summary>
     ''' Checks the user name and password against the database. A wrong pair returns False; a user
-    ''' not activated raises ElmeZo.UserNotActivatedException. The accepted name is remembered.
+    ''' not activated raises ElmeZo.UserNotActivatedException, one who is no administrator and has no site allocated
+    ''' ElmeZo.SiteNotAllocatedException (as OTIISDB would on loading his data). The accepted name is remembered.
     ''' </summary>
     Public Shared Function Login(ByVal Username As String, ByVal Password As String, ByVal UseDirectDBAccess As Boolean) As Boolean
         If Not SharedDB.Login(Username, Password) Then Return False
+        If SharedDB.GetDefaultSiteID(Username) Is Nothing AndAlso Not CBool(SalesExecute("SELECT IsAdmin FROM tblUser WHERE Username=@p0", Username)) Then Throw New ElmeZo.SiteNotAllocatedException(Username)
         WriteLoginSetting("LastLoginUsername", Username)
         Return True
     End Function
