@@ -237,4 +237,53 @@ Public Class JobsStartUpTests
             main.Dispose()
         End Try
     End Sub
+
+    ''' As frmLogin's OK three times (a refused password, then again): each attempt checks the internet connection
+    ''' (the client's InternetTestSite is the update server stand-in, as Base_Url here), two connections at a time per host.
+    <Fact>
+    Public Sub J002_EachLoginAttemptChecksTheInternetConnectionAgain()
+        For i As Integer = 1 To 3
+            Assert.Equal("Internet Connection has been found-", New ValbeRel.Utils.SystemDiagnostic().CheckInternetConnection(TestSite))
+        Next
+    End Sub
+    Private Shared ReadOnly TestSite As String = Configuration.ConfigurationManager.AppSettings("Base_Url")
+
+    ''' frmMain loaded as after frmLogin's OK for a user whose password has expired; frmRenewPassword's Cancel closes it.
+    <Fact>
+    Public Sub J004_CancelOfTheRenewalClosesTheMainWindow()
+        Scalar("INSERT INTO tblUser (Username, Firstname, Lastname, Title, Status, SecurityGroup, Password, DefaultLanguage, DailyTarget, LastPasswordChange, IsAdmin, Email, SiteID) VALUES ('tj004c', 'Old', 'Password', 'Tester', 1, 1, 'old', 1, 0, '2020-01-01', 0, 'tj004c@localhost', 'SYD01')")
+        Scalar("INSERT INTO tblUserOnSite (Username, SiteID) VALUES ('tj004c', 'SYD01')")
+        Program.GetProperty("PropectUsername", InModule).SetValue(Nothing, "tj004c")
+        Program.GetProperty("PropectPassword", InModule).SetValue(Nothing, "old")
+        Dim main As New VelveTia.frmMain
+        Try
+            Using t As New Timer With {.Interval = 200, .Enabled = True}
+                AddHandler t.Tick, Sub()
+                                       For Each f As Form In Application.OpenForms.OfType(Of VelveTia.frmRenewPassword).ToArray
+                                           Ctl(Of Button)(f, "btnCancel").PerformClick()
+                                       Next
+                                   End Sub
+                Click(main, "frmMain_Load") ' as Application.Run(New frmMain) in Globals.StartUpOTIIS
+            End Using
+            Assert.True(main.IsDisposed)
+            Assert.Equal("old", Scalar("SELECT Password FROM tblUser WHERE Username='tj004c'"))
+        Finally
+            Scalar("DELETE FROM tblUserOnSite WHERE Username='tj004c'")
+            Scalar("DELETE FROM tblUser WHERE Username='tj004c'")
+        End Try
+    End Sub
+
+    ''' As frmLogin's OK for a user with no site: refused unless he is an administrator.
+    <Fact>
+    Public Sub J005_UserWithNoSiteIsRefusedAtLogin()
+        For Each admin As Integer In New Integer() {0, 1}
+            Scalar("INSERT INTO tblUser (Username, Firstname, Lastname, Title, Status, SecurityGroup, Password, DefaultLanguage, DailyTarget, LastPasswordChange, IsAdmin, Email) VALUES (@p0, 'No', 'Site', 'Tester', 1, 1, 'nosite', 1, 0, GETDATE(), @p1, 'tj005@localhost')", "tj005" & admin, admin)
+        Next
+        Try
+            Assert.Throws(Of ElmeZo.SiteNotAllocatedException)(Function() OTIISSystem.Login("tj0050", "nosite", False))
+            Assert.True(OTIISSystem.Login("tj0051", "nosite", False))
+        Finally
+            Scalar("DELETE FROM tblUser WHERE Username LIKE 'tj005_'")
+        End Try
+    End Sub
 End Class
