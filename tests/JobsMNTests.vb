@@ -403,14 +403,17 @@ Public Class JobsMNTests
         Try
             Dim theSystem As New OTIISSystem("admin", "admin", False)
             Dim site As Site = theSystem.CurrentSite
-            ' as frmCourierTransaction: courier, zone, weight and a 10% surcharge; 20 x 1.5 x 1.1
+            ' as frmCourierTransaction: courier, zone, weight and a 10% surcharge, passed as 1.1; 20 x 1.5 x 1.1
             Dim k As Courier = Enumerable.Range(0, theSystem.CourierCount).Select(Function(i) theSystem.GetCourier(i)).First(Function(x) x.CourierCode = 9124)
-            Assert.Equal(33D, k.GetChargePrice(k.GetCourierZone(0), k.GetCourierWeight(0), 10D))
-            site.AddTransaction(site.GetAvailableItemByType(OTIISItemType.CourierCharge), site.GetClientByCode("TJ124A"), 1, site.GetOpenPeriod.EndDate, "Parcel", k, k.GetCourierZone(0), k.GetCourierWeight(0), 10D, "C1")
+            Assert.Equal(33D, k.GetChargePrice(k.GetCourierZone(0), k.GetCourierWeight(0), 1.1D))
+            site.AddTransaction(site.GetAvailableItemByType(OTIISItemType.CourierCharge), site.GetClientByCode("TJ124A"), 1, site.GetOpenPeriod.EndDate, "Parcel", k, k.GetCourierZone(0), k.GetCourierWeight(0), 1.1D, "C1")
             theSystem.SaveChanges()
             Assert.Equal(33D, CDec(Scalar("SELECT BillingAmount FROM tblCurrentTransaction WHERE ClientCode='TJ124A' AND CourierCode=9124")))
             Dim again As Site = New OTIISSystem("admin", "admin", False).CurrentSite
-            Assert.Equal(1, again.GetAllCourierTransactions(again.GetClientByCode("TJ124A").ClientID).Count)
+            Dim v As DataView = again.GetAllCourierTransactions(again.GetClientByCode("TJ124A").ClientID)
+            Assert.Equal(1, v.Count)
+            ' its Edit puts the surcharge in the percent box
+            Assert.Equal(10D, New Transaction(v(0).Row).SurchargeRate)
         Finally
             clean()
             Remove("J124")

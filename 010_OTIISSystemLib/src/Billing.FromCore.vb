@@ -495,7 +495,7 @@ Partial Public Class Transaction
             Dim band As DataRow = FirstRow("tblCourierWeight", "CourierCode=" & Value.CourierCode & " AND Weight=" & Q(Weight))
             If zone Is Nothing OrElse band Is Nothing Then Return
             [Set]("Cost", Value.GetMatrixPrice(New CourierZone(zone), New CourierWeight(band)))
-            UnitCharge = Site.CalculateDecimalVal(Value.GetChargePrice(New CourierZone(zone), New CourierWeight(band), SurchargeRate))
+            UnitCharge = Site.CalculateDecimalVal(Value.GetChargePrice(New CourierZone(zone), New CourierWeight(band), 1D + SurchargeRate / 100D))
         End Set
     End Property
 
@@ -917,7 +917,7 @@ Partial Public Class Site
         r("CourierCode") = Courier.CourierCode
         r("CourierZone") = Zone.ZoneCode
         r("CourierWeight") = Weight.WeightCode
-        r("Surcharge") = SurchargeRate
+        r("Surcharge") = (SurchargeRate - 1D) * 100D
         r("ReferenceNo") = ReferenceNo
         Return New Transaction(AddRow(r))
     End Function
@@ -1544,11 +1544,11 @@ Partial Public Class Courier
         r("StreetPrice") = Price
     End Sub
 
-    ''' <summary>The price charged: the street price with the courier's offset and the surcharge in %.</summary>
+    ''' <summary>The price charged: the street price with the courier's offset and the surcharge multiplier (1.1 for 10 %).</summary>
     Public Function GetChargePrice(ByVal Zone As CourierZone, ByVal Weight As CourierWeight, ByVal SurchargeRate As Decimal) As Decimal
         Dim offset As Decimal = 1D
         If Not _Row.IsNull("ChargeOffset") Then offset = CDec(_Row("ChargeOffset"))
-        Return GetMatrixPrice(Zone, Weight) * offset * (1D + SurchargeRate / 100D)
+        Return GetMatrixPrice(Zone, Weight) * offset * SurchargeRate
     End Function
 End Class
 
