@@ -725,4 +725,18 @@ Public Class JobsMNTests
             Remove("J981")
         End Try
     End Sub
+
+    <Fact>
+    Public Sub J127_TransactionsEnquiryListsTheChargesOfTheTypeChosen()
+        Const f As Reflection.BindingFlags = Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Instance
+        Type.GetType("VelveTia.Globals, VelveTia").GetProperty("_theSystem", Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Static).SetValue(Nothing, New OTIISSystem("admin", "admin", False))
+        ' Transactions Enquiry, charge type "Recurring"
+        Using form As New VelveTia.frmSelectTransaction
+            Dim ctl As Func(Of String, Object) = Function(n) form.GetType().GetProperty(n, f).GetValue(form)
+            form.GetType().GetMethod("ShowTransactions", f).Invoke(form, Nothing)
+            Dim types As ComboBox = CType(ctl("cboChargeType"), ComboBox)
+            types.SelectedIndex = types.Items.IndexOf("Recurring")
+            Assert.Equal("tblRecurringCharge", CType(CType(ctl("dgTransaction"), DataGrid).DataSource, DataView).Table.TableName)
+        End Using
+    End Sub
 End Class

@@ -77,15 +77,12 @@ Partial Public Class frmSelectTransaction
 #Region " ChargeType Handler "
 
     Private Sub LoadChargeType()
-        Dim intCounter As Integer
-        For intCounter = 0 To Globals.theSystem.ChargeTypeCount - 1
-            cboChargeType.Items.Add(Globals.theSystem.GetChargeType(intCounter).ChargeType.ToString)
-        Next
+        ' In the order UpdateView reads them: 0 consumable, 1 recurring, 2 travelling.
+        cboChargeType.Items.Add("Consumable")
+        cboChargeType.Items.Add("Recurring")
         ' The first entry is selected before "Traveling Only" is appended. Selecting it runs
         ' UpdateView, which does nothing until the activity and item lists are also selected.
         If cboChargeType.Items.Count > 0 Then cboChargeType.SelectedIndex = 0
-        ' UpdateView sends index 2 to the travelling view, so this entry reaches it only when
-        ' there are exactly two charge types.
         cboChargeType.Items.Add("Traveling Only")
     End Sub
 
