@@ -596,9 +596,11 @@ Public Class JobsMNTests
             site.AddCreditCardPayment(v.AddCreditCardPayment)
             site.LodgeBatchCreditCardPayment()
             Assert.Equal(1, CInt(Scalar("SELECT COUNT(*) FROM tblCreditCardPaymentQueue q JOIN tblCreditCardPayment p ON p.OrderNumber=q.OrderNumber WHERE p.ClientCode='TJ141A' AND p.PaymentAmount=200")))
-            ' J142 View CC Payment Result: the request waits for processing; Cancel Request removes it
-            Dim r As BatchCreditCardPaymentView = site.GetProcessedCreditCardPayment(Today.AddDays(-1), Today, Nothing, 0, 0)
-            r.RowFilter = "ClientCode='TJ141A'"
+            ' J142 View CC Payment Result, as it opens on "Batch Credit Card Processing" (index 2), result "Submitted"
+            ' (index 5): the request waits for processing; Cancel Request removes it
+            Dim r As BatchCreditCardPaymentView = site.GetProcessedCreditCardPayment(Today.AddDays(-1), Today, Nothing, 5, 2)
+            r.RefreshRowFilter()
+            r.RowFilter &= " AND ClientCode='TJ141A'"
             Assert.Equal(CreditCardPaymentResultType.Submitted, r.GetCreditCardPaymentResult(0).ResultCode)
             r.DeleteCreditCardPaymentResult(0)
             Assert.Equal(0, CInt(Scalar("SELECT COUNT(*) FROM tblCreditCardPayment WHERE ClientCode='TJ141A'")))

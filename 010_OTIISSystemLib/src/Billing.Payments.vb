@@ -77,7 +77,7 @@ Public Class BatchCreditCardPaymentView
     ''' <summary>Cancels a request the processor has not taken yet: it leaves the queue and is removed.</summary>
     Public Sub DeleteCreditCardPaymentResult(ByVal Index As Integer)
         Dim order As Integer = CInt(Me(Index)("OrderNumber"))
-        CardPayments.Execute("DELETE FROM tblCreditCardPaymentQueue WHERE OrderNumber=@OrderNumber; DELETE FROM tblCreditCardPaymentReceiptBreakDown WHERE OrderNumber=@OrderNumber; DELETE FROM tblCreditCardPayment WHERE OrderNumber=@OrderNumber AND (ResultCode IS NULL OR ResultCode<=" & CInt(CreditCardPaymentResultType.Submitted) & ")", "@OrderNumber", order)
+        CardPayments.Execute("DELETE FROM tblCreditCardPaymentQueue WHERE OrderNumber=@OrderNumber; DELETE FROM tblCreditCardPaymentReceiptBreakDown WHERE OrderNumber=@OrderNumber; DELETE FROM tblCreditCardPayment WHERE OrderNumber=@OrderNumber AND (ResultCode IS NULL OR ResultCode=" & CInt(CreditCardPaymentResultType.Submitted) & ")", "@OrderNumber", order)
         Me(Index).Row.Delete()
         Table.AcceptChanges()
     End Sub
@@ -154,7 +154,7 @@ Partial Public Class Client
 
     ''' <summary>Pays the amount by the card given (queued for the payment processor).</summary>
     Public Function MakeCreditCardPayment(ByVal CardType As CreditCardType, ByVal CardNumber As String, ByVal NameOnCard As String, ByVal CardID As String, ByVal Year As String, ByVal Month As String, ByVal Amount As Decimal) As CreditCardPaymentResult
-        Return New CreditCardPaymentResult(Submit(DefaultSite, Me, CardType.CardTypeID, CardNumber, NameOnCard, CardID, Year, Month, Amount, CreditCardPaymentTransactionType.Sale))
+        Return New CreditCardPaymentResult(Submit(DefaultSite, Me, CardType.CardTypeID, CardNumber, NameOnCard, CardID, Year, Month, Amount, CreditCardPaymentTransactionType.CurrentClient))
     End Function
 
     ''' <summary>Pays the amount with the client's stored card token (hosted payment; the step-up page is the processor's).</summary>
@@ -162,7 +162,7 @@ Partial Public Class Client
         Dim token As DataRow = FirstRow("tblClientCreditCardToken", Filter())
         If token Is Nothing Then Throw New ApplicationException("No card token is stored for " & ClientCode)
         Dim expiry As String = CStr(NullIf(token("CardExpDate")) & "")
-        Return New CreditCardPaymentResult(Submit(DefaultSite, Me, Nothing, CStr(token("Token")), CreditCardHolder, Nothing, Right(expiry, 2), Left(expiry, 2), Amount, CreditCardPaymentTransactionType.Sale))
+        Return New CreditCardPaymentResult(Submit(DefaultSite, Me, Nothing, CStr(token("Token")), CreditCardHolder, Nothing, Right(expiry, 2), Left(expiry, 2), Amount, CreditCardPaymentTransactionType.CurrentClient))
     End Function
 End Class
 
@@ -259,7 +259,7 @@ Partial Public Class Site
     ''' <summary>Queues the requests added for the payment processor.</summary>
     Public Sub LodgeBatchCreditCardPayment()
         For Each p As Object() In _PendingCardPayments
-            Submit(Me, CType(p(0), Client), p(1), CStr(p(2)), CStr(p(3)), Nothing, CStr(p(4)), CStr(p(5)), CDec(p(6)), CreditCardPaymentTransactionType.Sale, True)
+            Submit(Me, CType(p(0), Client), p(1), CStr(p(2)), CStr(p(3)), Nothing, CStr(p(4)), CStr(p(5)), CDec(p(6)), CreditCardPaymentTransactionType.Batch, True)
         Next
         ClearCreditCardPayment()
     End Sub

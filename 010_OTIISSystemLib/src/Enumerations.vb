@@ -203,18 +203,20 @@ Public Enum TaskTimerStatus
 End Enum
 
 Public Enum CreditCardPaymentResultType
-    UnProcessed = 0
-    Submitted = 1
-    Approved = 2 : Success = 2 : PaymentTransactionSuccessful = 2
-    Declined = 3 : PaymentTransationDeclined = 3
-    Rejected = 4 : PaymentTransationRejected = 4
-    Failed = 5 : [Error] = 5 : PaymentTransationFailed = 5
-    Unknown = 6
+    Approved = 1 : Success = 1 : PaymentTransactionSuccessful = 1
+    Declined = 2 : PaymentTransationDeclined = 2
+    Failed = 3 : [Error] = 3 : PaymentTransationFailed = 3
+    Unknown = 4
+    Submitted = 5
+    UnProcessed = 6
+    Rejected = 7 : PaymentTransationRejected = 7
 End Enum
 
 Public Enum CreditCardPaymentTransactionType
     Sale = 1
-    Authorisation = 2 'a card registered for a token profile, no amount
+    Batch = 2
+    CurrentClient = 3
+    Authorisation = 5 'a card registered for a token profile, no amount
 End Enum
 
 Public Enum GuarantorDocumentType

@@ -2,9 +2,9 @@
 ''' A stand-in for the card-payment gateway, not the gateway itself. POST pay (form fields
 ''' OrderNumber, CardNumber, Amount, ...) answers in form fields ResultCode, MerchantErrorCode and
 ''' MerchantErrorMsg (result codes of OTIISSystemLib's CreditCardPaymentResultType): every payment is
-''' declined (3, "05 Do not honour") unless its card number was approved before by POST approve
+''' declined (2, "05 Do not honour") unless its card number was approved before by POST approve
 ''' (field CardNumber); DELETE approve?CardNumber=... withdraws that. A payment of no positive amount
-''' is rejected (4). Argument: URL prefix (http://127.0.0.1:18085/).
+''' is rejected (7). Argument: URL prefix (http://127.0.0.1:18085/).
 ''' </summary>
 Module PaymentGatewayServer
     Private ReadOnly Approved As New HashSet(Of String)
@@ -32,12 +32,12 @@ Module PaymentGatewayServer
                 Dim amount As Decimal
                 Decimal.TryParse(fields("Amount"), Globalization.NumberStyles.Number, Globalization.CultureInfo.InvariantCulture, amount)
                 SyncLock Approved
-                    If amount <= 0 AndAlso fields("TransactionType") <> "2" Then
-                        reply = "ResultCode=4&MerchantErrorCode=13&MerchantErrorMsg=Invalid+amount"
+                    If amount <= 0 AndAlso fields("TransactionType") <> "5" Then
+                        reply = "ResultCode=7&MerchantErrorCode=13&MerchantErrorMsg=Invalid+amount"
                     ElseIf Approved.Contains(card) Then
-                        reply = "ResultCode=2&MerchantErrorCode=&MerchantErrorMsg="
+                        reply = "ResultCode=1&MerchantErrorCode=&MerchantErrorMsg="
                     Else
-                        reply = "ResultCode=3&MerchantErrorCode=05&MerchantErrorMsg=Do+not+honour"
+                        reply = "ResultCode=2&MerchantErrorCode=05&MerchantErrorMsg=Do+not+honour"
                     End If
                 End SyncLock
                 Console.WriteLine("order " & fields("OrderNumber") & " amount " & amount & ": " & reply)
