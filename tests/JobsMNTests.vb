@@ -148,9 +148,22 @@ Public Class JobsMNTests
             ' as frmCreditNote's OK button in add mode
             c.AddCreditNote(theSystem.CurrentSite.GetAvailableItemByCode("J143"), period.EndDate, 40D, 40D, 0D, 0D, 0D, "Refund")
             theSystem.SaveChanges()
-            Dim again As Client = New OTIISSystem("admin", "admin", False).CurrentSite.GetClientByCode("TJ143A")
+            theSystem = New OTIISSystem("admin", "admin", False)
+            Dim again As Client = theSystem.CurrentSite.GetClientByCode("TJ143A")
             Assert.Equal(1, again.CreditNoteCount)
             Assert.Equal(4D, CDec(again.GetAllCurrentCreditNote()(0)("Tax")))
+            ' View Credit Note, Select: frmCreditNote's ShowEdit, a gross of 88, OK, File > Save
+            Const f As Reflection.BindingFlags = Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Instance
+            Type.GetType("VelveTia.Globals, VelveTia").GetProperty("_theSystem", Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Static).SetValue(Nothing, theSystem)
+            Using form As New VelveTia.frmCreditNote
+                Dim ctl As Func(Of String, Object) = Function(n) form.GetType().GetProperty(n, f).GetValue(form)
+                form.GetType().GetMethod("ShowEdit", f).Invoke(form, New Object() {New CreditNote(again.GetAllCurrentCreditNote()(0).Row)})
+                CType(ctl("txtGrossAmt"), TextBox).Text = "88"
+                form.GetType().GetMethod("txtGrossAmt_Validating", f).Invoke(form, New Object() {Nothing, New ComponentModel.CancelEventArgs})
+                CType(ctl("btnOK"), Button).PerformClick()
+            End Using
+            theSystem.SaveChanges()
+            Assert.Equal("80.00 8.00", CStr(Scalar("SELECT CONCAT(ROUND(NetAmount, 2), ' ', ROUND(Tax, 2)) FROM tblCreditNote WHERE ClientCode='TJ143A'")))
         Finally
             Remove("J143")
         End Try

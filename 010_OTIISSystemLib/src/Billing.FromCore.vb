@@ -286,7 +286,7 @@ Partial Public Class CreditNote
 
     Public ReadOnly Property GrossAmt() As Decimal
         Get
-            Return NetAmount + Tax
+            Return NetAmount + [Get]("Tax")
         End Get
     End Property
 

@@ -137,6 +137,8 @@ Partial Public Class CreditNote
         End Get
         Set(ByVal Value As Decimal)
             [Set]("NetAmount", Value)
+            [Set]("Tax", Client.DefaultSite.CalculateDecimalVal(Value * Tax / 100D))
+            [Set]("WithHeldTax", Client.DefaultSite.CalculateDecimalVal(Value * WithHeldTax / 100D))
         End Set
     End Property
 
@@ -149,9 +151,10 @@ Partial Public Class CreditNote
         End Set
     End Property
 
+    ''' <summary>The rate in % of the item's tax on the note's date (frmCreditNote's tax-rate box); the column holds the amount.</summary>
     Public Property Tax() As Decimal
         Get
-            Return [Get]("Tax")
+            Return AvailableItem.Find(GetStr("SiteID"), [Get]("ItemID")).TaxRate(TransDate)
         End Get
         Set(ByVal Value As Decimal)
             [Set]("Tax", Value)
@@ -169,7 +172,7 @@ Partial Public Class CreditNote
 
     Public ReadOnly Property WithHeldTax() As Decimal
         Get
-            Return [Get]("WithHeldTax")
+            Return AvailableItem.Find(GetStr("SiteID"), [Get]("ItemID")).WithHoldingTaxRate(TransDate)
         End Get
     End Property
 End Class
