@@ -148,9 +148,22 @@ Public Class JobsMNTests
             ' as frmCreditNote's OK button in add mode
             c.AddCreditNote(theSystem.CurrentSite.GetAvailableItemByCode("J143"), period.EndDate, 40D, 40D, 0D, 0D, 0D, "Refund")
             theSystem.SaveChanges()
-            Dim again As Client = New OTIISSystem("admin", "admin", False).CurrentSite.GetClientByCode("TJ143A")
+            theSystem = New OTIISSystem("admin", "admin", False)
+            Dim again As Client = theSystem.CurrentSite.GetClientByCode("TJ143A")
             Assert.Equal(1, again.CreditNoteCount)
             Assert.Equal(4D, CDec(again.GetAllCurrentCreditNote()(0)("Tax")))
+            ' View Credit Note, Select: frmCreditNote's ShowEdit, a gross of 88, OK, File > Save
+            Const f As Reflection.BindingFlags = Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Instance
+            Type.GetType("VelveTia.Globals, VelveTia").GetProperty("_theSystem", Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Static).SetValue(Nothing, theSystem)
+            Using form As New VelveTia.frmCreditNote
+                Dim ctl As Func(Of String, Object) = Function(n) form.GetType().GetProperty(n, f).GetValue(form)
+                form.GetType().GetMethod("ShowEdit", f).Invoke(form, New Object() {New CreditNote(again.GetAllCurrentCreditNote()(0).Row)})
+                CType(ctl("txtGrossAmt"), TextBox).Text = "88"
+                form.GetType().GetMethod("txtGrossAmt_Validating", f).Invoke(form, New Object() {Nothing, New ComponentModel.CancelEventArgs})
+                CType(ctl("btnOK"), Button).PerformClick()
+            End Using
+            theSystem.SaveChanges()
+            Assert.Equal("80.00 8.00", CStr(Scalar("SELECT CONCAT(ROUND(NetAmount, 2), ' ', ROUND(Tax, 2)) FROM tblCreditNote WHERE ClientCode='TJ143A'")))
         Finally
             Remove("J143")
         End Try
@@ -403,14 +416,17 @@ Public Class JobsMNTests
         Try
             Dim theSystem As New OTIISSystem("admin", "admin", False)
             Dim site As Site = theSystem.CurrentSite
-            ' as frmCourierTransaction: courier, zone, weight and a 10% surcharge; 20 x 1.5 x 1.1
+            ' as frmCourierTransaction: courier, zone, weight and a 10% surcharge, passed as 1.1; 20 x 1.5 x 1.1
             Dim k As Courier = Enumerable.Range(0, theSystem.CourierCount).Select(Function(i) theSystem.GetCourier(i)).First(Function(x) x.CourierCode = 9124)
-            Assert.Equal(33D, k.GetChargePrice(k.GetCourierZone(0), k.GetCourierWeight(0), 10D))
-            site.AddTransaction(site.GetAvailableItemByType(OTIISItemType.CourierCharge), site.GetClientByCode("TJ124A"), 1, site.GetOpenPeriod.EndDate, "Parcel", k, k.GetCourierZone(0), k.GetCourierWeight(0), 10D, "C1")
+            Assert.Equal(33D, k.GetChargePrice(k.GetCourierZone(0), k.GetCourierWeight(0), 1.1D))
+            site.AddTransaction(site.GetAvailableItemByType(OTIISItemType.CourierCharge), site.GetClientByCode("TJ124A"), 1, site.GetOpenPeriod.EndDate, "Parcel", k, k.GetCourierZone(0), k.GetCourierWeight(0), 1.1D, "C1")
             theSystem.SaveChanges()
             Assert.Equal(33D, CDec(Scalar("SELECT BillingAmount FROM tblCurrentTransaction WHERE ClientCode='TJ124A' AND CourierCode=9124")))
             Dim again As Site = New OTIISSystem("admin", "admin", False).CurrentSite
-            Assert.Equal(1, again.GetAllCourierTransactions(again.GetClientByCode("TJ124A").ClientID).Count)
+            Dim v As DataView = again.GetAllCourierTransactions(again.GetClientByCode("TJ124A").ClientID)
+            Assert.Equal(1, v.Count)
+            ' its Edit puts the surcharge in the percent box
+            Assert.Equal(10D, New Transaction(v(0).Row).SurchargeRate)
         Finally
             clean()
             Remove("J124")
@@ -593,9 +609,11 @@ Public Class JobsMNTests
             site.AddCreditCardPayment(v.AddCreditCardPayment)
             site.LodgeBatchCreditCardPayment()
             Assert.Equal(1, CInt(Scalar("SELECT COUNT(*) FROM tblCreditCardPaymentQueue q JOIN tblCreditCardPayment p ON p.OrderNumber=q.OrderNumber WHERE p.ClientCode='TJ141A' AND p.PaymentAmount=200")))
-            ' J142 View CC Payment Result: the request waits for processing; Cancel Request removes it
-            Dim r As BatchCreditCardPaymentView = site.GetProcessedCreditCardPayment(Today.AddDays(-1), Today, Nothing, 0, 0)
-            r.RowFilter = "ClientCode='TJ141A'"
+            ' J142 View CC Payment Result, as it opens on "Batch Credit Card Processing" (index 2), result "Submitted"
+            ' (index 5): the request waits for processing; Cancel Request removes it
+            Dim r As BatchCreditCardPaymentView = site.GetProcessedCreditCardPayment(Today.AddDays(-1), Today, Nothing, 5, 2)
+            r.RefreshRowFilter()
+            r.RowFilter &= " AND ClientCode='TJ141A'"
             Assert.Equal(CreditCardPaymentResultType.Submitted, r.GetCreditCardPaymentResult(0).ResultCode)
             r.DeleteCreditCardPaymentResult(0)
             Assert.Equal(0, CInt(Scalar("SELECT COUNT(*) FROM tblCreditCardPayment WHERE ClientCode='TJ141A'")))
@@ -721,5 +739,19 @@ Public Class JobsMNTests
             Scalar("DELETE FROM tblClientGuarantor WHERE ClientID IN (SELECT ClientID FROM tblClient WHERE ClientCode='TJ981A')")
             Remove("J981")
         End Try
+    End Sub
+
+    <Fact>
+    Public Sub J127_TransactionsEnquiryListsTheChargesOfTheTypeChosen()
+        Const f As Reflection.BindingFlags = Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Instance
+        Type.GetType("VelveTia.Globals, VelveTia").GetProperty("_theSystem", Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Static).SetValue(Nothing, New OTIISSystem("admin", "admin", False))
+        ' Transactions Enquiry, charge type "Recurring"
+        Using form As New VelveTia.frmSelectTransaction
+            Dim ctl As Func(Of String, Object) = Function(n) form.GetType().GetProperty(n, f).GetValue(form)
+            form.GetType().GetMethod("ShowTransactions", f).Invoke(form, Nothing)
+            Dim types As ComboBox = CType(ctl("cboChargeType"), ComboBox)
+            types.SelectedIndex = types.Items.IndexOf("Recurring")
+            Assert.Equal("tblRecurringCharge", CType(CType(ctl("dgTransaction"), DataGrid).DataSource, DataView).Table.TableName)
+        End Using
     End Sub
 End Class
