@@ -597,4 +597,34 @@ Public Class JobsIJKLTests
             Remove("J102")
         End Try
     End Sub
+
+    <Fact>
+    Public Sub J109_J115_J118_CredentialScreensOpenAndTheSearchListsUsersOfEveryClientType()
+        ' frmMain's Obretro Online Account and Global User Search, and frmBookingView's user search, make these forms
+        Const f As Reflection.BindingFlags = Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Instance
+        Using a As New VelveTia.frmSelectHottdeskUser, b As New VelveTia.frmSearchClientCredential
+            Assert.Equal("tblContactView", CType(a.GetType().GetProperty("dgHottdeskUser", f).GetValue(a), DataGrid).TableStyles(1).MappingName)
+            Assert.Equal("tblObretroCredentialView", CType(b.GetType().GetProperty("dgClientCredential", f).GetValue(b), DataGrid).TableStyles(1).MappingName)
+        End Using
+        Dim theSystem As OTIISSystem = Setup("J115", OTIISItemType.OneOff)
+        Try
+            For Each code As String In New String() {"TJ115A", "TJ115B"}
+                Dim k As Contact = theSystem.CurrentSite.GetClientByCode(code).GetNewContactObject
+                k.Firstname = "Ann"
+                k.Lastname = "Lee"
+                theSystem.CurrentSite.GetClientByCode(code).AddContact(k)
+                theSystem.SaveChanges()
+                k.CreatePersonalCredential(code.ToLower & ".ann", True)
+            Next
+            theSystem.SaveChanges()
+            ' frmSearchClientCredential's search, then its ApplyFilter with "- Show All -" sites and client types
+            Dim v As ClientCredentialView = theSystem.SearchClientCredential("tj115")
+            v.RefreshRowFilter()
+            Assert.Equal(2, v.Count)
+        Finally
+            Scalar("DELETE FROM tblClientCredential WHERE Username LIKE 'tj115%'")
+            Scalar("DELETE FROM tblPersonalCredential WHERE Username LIKE 'tj115%'")
+            Remove("J115")
+        End Try
+    End Sub
 End Class

@@ -143,7 +143,7 @@ Option Strict Off
         Me.dgClientCredential.Name = "dgClientCredential"
         Me.dgClientCredential.Size = New System.Drawing.Size(808, 432)
         Me.dgClientCredential.TabIndex = 63
-        Me.dgClientCredential.TableStyles.AddRange(New System.Windows.Forms.DataGridTableStyle() {Me.DataGridTableStyle1, Me.DataGridTableStyle2})
+        Me.dgClientCredential.TableStyles.AddRange(New System.Windows.Forms.DataGridTableStyle() {Me.DataGridTableStyle1})
         '
         'DataGridTableStyle1
         '
@@ -223,6 +223,7 @@ Option Strict Off
         Me.DataGridTableStyle2.GridColumnStyles.AddRange(New System.Windows.Forms.DataGridColumnStyle() {Me.DataGridTextBoxColumn13, Me.DataGridTextBoxColumn8, Me.DataGridTextBoxColumn9, Me.DataGridTextBoxColumn10, Me.DataGridTextBoxColumn11, Me.DataGridTextBoxColumn12})
         Me.DataGridTableStyle2.HeaderForeColor = System.Drawing.SystemColors.ControlText
         Me.DataGridTableStyle2.MappingName = "tblObretroCredentialView"
+        Me.dgClientCredential.TableStyles.Add(Me.DataGridTableStyle2) ' added once named: Mono refuses two unnamed styles
         '
         'DataGridTextBoxColumn13
         '

@@ -166,7 +166,7 @@ Partial Public Class frmSelectHottdeskUser
         Me.dgHottdeskUser.Name = "dgHottdeskUser"
         Me.dgHottdeskUser.Size = New System.Drawing.Size(624, 344)
         Me.dgHottdeskUser.TabIndex = 60
-        Me.dgHottdeskUser.TableStyles.AddRange(New System.Windows.Forms.DataGridTableStyle() {Me.DataGridTableStyle1, Me.DataGridTableStyle2})
+        Me.dgHottdeskUser.TableStyles.AddRange(New System.Windows.Forms.DataGridTableStyle() {Me.DataGridTableStyle1})
         '
         'DataGridTableStyle1
         '
@@ -232,6 +232,7 @@ Partial Public Class frmSelectHottdeskUser
         Me.DataGridTableStyle2.GridColumnStyles.AddRange(New System.Windows.Forms.DataGridColumnStyle() {Me.DataGridTextBoxColumn7, Me.DataGridTextBoxColumn8, Me.DataGridTextBoxColumn9, Me.DataGridTextBoxColumn10, Me.DataGridTextBoxColumn11, Me.DataGridTextBoxColumn12})
         Me.DataGridTableStyle2.HeaderForeColor = System.Drawing.SystemColors.ControlText
         Me.DataGridTableStyle2.MappingName = "tblContactView"
+        Me.dgHottdeskUser.TableStyles.Add(Me.DataGridTableStyle2) ' added once named: Mono refuses two unnamed styles
         Me.DataGridTableStyle2.ReadOnly = True
         '
         'DataGridTextBoxColumn7

@@ -495,7 +495,7 @@ Partial Public Class ClientCredentialView
 
     Public Sub RefreshRowFilter()
         Dim ids As New List(Of String)
-        For Each c As DataRow In Rows("tblClient", AndFilter(IIf(SelectedSite Is Nothing, "", "DefaultSite=" & Q(SelectedSite?.SiteID)), IIf(SelectedClientType Is Nothing, "", "ClientType=" & CInt(SelectedClientType?.ID))))
+        For Each c As DataRow In Rows("tblClient", AndFilter(IIf(SelectedSite Is Nothing, "", "DefaultSite=" & Q(SelectedSite?.SiteID)), If(SelectedClientType Is Nothing, "", "ClientType=" & CInt(SelectedClientType?.ID))))
             ids.Add(Q(c("ClientID")))
         Next
         RowFilter = AndFilter(IIf(ids.Count = 0, "1=0", "ClientID IN (" & String.Join(",", ids.ToArray()) & ")"), LikeFilter(Criteria, "Username"))
