@@ -627,4 +627,26 @@ Public Class JobsIJKLTests
             Remove("J115")
         End Try
     End Sub
+
+    <Fact>
+    Public Sub J112_ARoomSavedActiveIsOfferedForBookingAndAnInactiveOneIsNot()
+        Scalar("DELETE FROM tblResourceType WHERE ResourceTypeID=112")
+        Scalar("INSERT INTO tblResourceType (ResourceTypeID, Description, SecretaryService) VALUES (112, 'Room', 0)")
+        Dim theSystem As New OTIISSystem("admin", "admin", False)
+        Dim site As Site = theSystem.CurrentSite
+        Try
+            ' as frmResource's OK: its status list's index (0 Active, 1 Inactive) is the status; then File > Save
+            For i As Integer = 0 To 1
+                site.AddResource("Room J112 " & i, theSystem.GetResourceType(theSystem.ResourceTypeCount - 1), CType(i, OTIISResourceStatus), Nothing, Nothing, Nothing, Nothing, Nothing, Nothing, False)
+            Next
+            theSystem.SaveChanges()
+            site.LoadResource()
+            ' frmSelectBookingView offers READY rooms, INACTIVE ones only when asked to
+            Assert.Equal(CInt(OTIISResourceStatus.READY), site.Resources.Find(Function(x) x.Description = "Room J112 0").Status)
+            Assert.Equal(CInt(OTIISResourceStatus.INACTIVE), site.Resources.Find(Function(x) x.Description = "Room J112 1").Status)
+        Finally
+            Scalar("DELETE FROM tblResource WHERE ResourceName LIKE 'Room J112%'")
+            Scalar("DELETE FROM tblResourceType WHERE ResourceTypeID=112")
+        End Try
+    End Sub
 End Class

@@ -149,10 +149,10 @@ Public Enum OTIISRecurringType
 End Enum
 
 Public Enum OTIISResourceStatus
-    Inactive = 0 : Unavailable = 0 : Offline = 0
-    Active = 1 : Available = 1 : Bookable = 1 : READY = 1
-    NEW_ = 2
-    Deleted = 3
+    Inactive = 1 : Unavailable = 1 : Offline = 1
+    Active = 0 : Available = 0 : Bookable = 0 : READY = 0
+    NEW_ = 3
+    Deleted = 2
 End Enum
 
 Public Enum OTIISResourceType
