@@ -92,7 +92,7 @@ SELECT r.*, s.LocationCode FROM tblRecurringCharge r JOIN tblSite s ON s.SiteID 
 CREATE VIEW view_InvoiceBalance AS
 SELECT InvoiceNo, SubTotal, GrandTotal, BalanceRemaining, SiteID, ClientID, PeriodCode FROM tblInvoice;
 CREATE VIEW view_LoyaltyCredit AS
-SELECT ClientID, ClientCode, CompanyName, DefaultSite AS SiteID, LoyaltyCredit FROM tblClient WHERE `Terminated` = 0;
+SELECT ClientID, ClientCode, CompanyName, AltCompanyName, ClientType, DefaultSite AS SiteID, LoyaltyCredit FROM tblClient WHERE `Terminated` = 0;
 CREATE VIEW view_SecurityDeposit AS
 SELECT c.ClientCode, c.CompanyName, c.ClientID, d.SiteID, SUM(d.BilledAmt) AS DepositBilled
 FROM tblDepositBilled d JOIN tblClient c ON c.ClientID = d.ClientID GROUP BY c.ClientCode, c.CompanyName, c.ClientID, d.SiteID;

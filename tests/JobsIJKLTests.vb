@@ -649,4 +649,17 @@ Public Class JobsIJKLTests
             Scalar("DELETE FROM tblResourceType WHERE ResourceTypeID=112")
         End Try
     End Sub
+
+    <Fact>
+    Public Sub J121_LoyaltyCreditsAreListedByClientTypeAndAlternativeName()
+        Dim theSystem As OTIISSystem = Setup("J121", OTIISItemType.OneOff)
+        Try
+            Scalar("UPDATE tblClient SET AltCompanyName=ClientCode WHERE ClientCode LIKE 'TJ121%'")
+            ' as frmSelectLoyaltyCreditPoint's search by alternative company name and client type
+            Dim v As DataView = theSystem.CurrentSite.GetAllLoyaltyCreditPoint("AltCompanyName Like 'TJ121%' AND ClientType=" & CInt(theSystem.GetClientType(0).ID))
+            Assert.Equal(2, v.Count)
+        Finally
+            Remove("J121")
+        End Try
+    End Sub
 End Class
