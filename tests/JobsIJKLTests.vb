@@ -662,4 +662,34 @@ Public Class JobsIJKLTests
             Remove("J121")
         End Try
     End Sub
+
+    <Fact>
+    Public Sub J122_CreateClientOpensTheWizardOnTheApplication()
+        Dim theSystem As OTIISSystem = Setup("J122", OTIISItemType.Extension)
+        Scalar("INSERT INTO [TELTELIN_WEB].dbo.tblProspectClient (CompanyName, FirstName, LastName, Email, Phone, Username, SiteID, LanguageID, DateCreated, RowGuid, ExtensionNo) VALUES ('Test J122W', 'Ann', 'Lee', 'ann@localhost', '0290000000', 'tj122w.ann', 'SYD01', 1, @p0, @p1, '122')", Date.Now, Guid.NewGuid.ToString)
+        Scalar("INSERT INTO [TELTELIN_WEB].dbo.tblProspectPaymentDetails (ProspectID, CardTypeID, CardHolder, ExpiryDate) SELECT ProspectID, 9122, 'Ann Lee', '12/30' FROM [TELTELIN_WEB].dbo.tblProspectClient WHERE Username='tj122w.ann'")
+        Scalar("INSERT INTO tblCreditCard (CardTypeID, Name) VALUES (9122, 'Visa')")
+        Const f As Reflection.BindingFlags = Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Instance
+        Type.GetType("VelveTia.Globals, VelveTia").GetProperty("_theSystem", Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Static).SetValue(Nothing, theSystem)
+        Try
+            ' frmSelectOnlineSaleProspect's Create Client on the application, then the wizard's Next
+            Dim app As New VirtualApplication(CType(theSystem.CurrentSite.GetAllVOProspects("Test J122W", Today.AddMonths(-1), Today.AddDays(1))(0).Row, OTIISDBLib.VOProsectClientDataSet.view_NewVOProspectClientRow))
+            Dim shown As String = Nothing
+            Using w As New VelveTia.frmOnlineVirtualSetUpWizard
+                Dim ctl As Func(Of String, Control) = Function(n) CType(w.GetType().GetProperty(n, f).GetValue(w), Control)
+                AddHandler w.Shown, Sub()
+                                        CType(ctl("btnNext"), Button).PerformClick()
+                                        shown = CType(ctl("TabControl1"), TabControl).SelectedTab.Text & "|" & ctl("txtCode").Text & "|" & ctl("txtFirstname").Text & "|" & ctl("txtExtension").Text
+                                        w.Close()
+                                    End Sub
+                w.GetType().GetMethod("ShowWizard", f).Invoke(w, New Object() {app})
+            End Using
+            Assert.Equal("Client|TESTJ1|Ann|122", shown)
+        Finally
+            Scalar("DELETE FROM [TELTELIN_WEB].dbo.tblProspectPaymentDetails WHERE CardTypeID=9122")
+            Scalar("DELETE FROM tblCreditCard WHERE CardTypeID=9122")
+            Scalar("DELETE FROM [TELTELIN_WEB].dbo.tblProspectClient WHERE Username='tj122w.ann'")
+            Remove("J122")
+        End Try
+    End Sub
 End Class
