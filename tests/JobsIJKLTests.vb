@@ -669,6 +669,7 @@ Public Class JobsIJKLTests
         Scalar("INSERT INTO [TELTELIN_WEB].dbo.tblProspectClient (CompanyName, FirstName, LastName, Email, Phone, Username, SiteID, LanguageID, DateCreated, RowGuid, ExtensionNo) VALUES ('Test J122W', 'Ann', 'Lee', 'ann@localhost', '0290000000', 'tj122w.ann', 'SYD01', 1, @p0, @p1, '122')", Date.Now, Guid.NewGuid.ToString)
         Scalar("INSERT INTO [TELTELIN_WEB].dbo.tblProspectPaymentDetails (ProspectID, CardTypeID, CardHolder, ExpiryDate) SELECT ProspectID, 9122, 'Ann Lee', '12/30' FROM [TELTELIN_WEB].dbo.tblProspectClient WHERE Username='tj122w.ann'")
         Scalar("INSERT INTO tblCreditCard (CardTypeID, Name) VALUES (9122, 'Visa')")
+        Scalar("INSERT INTO tblExtensionPool (ExtensionNo, LocationCode) VALUES ('122', 'SY1')")
         Const f As Reflection.BindingFlags = Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Instance
         Type.GetType("VelveTia.Globals, VelveTia").GetProperty("_theSystem", Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Static).SetValue(Nothing, theSystem)
         Try
@@ -685,7 +686,10 @@ Public Class JobsIJKLTests
                 w.GetType().GetMethod("ShowWizard", f).Invoke(w, New Object() {app})
             End Using
             Assert.Equal("Client|TESTJ1|Ann|122", shown)
+            ' the wizard's Create Client ends telling the extensions left in the site's online pool
+            Assert.Equal(1, New OTIISSystem("admin", "admin", False).CurrentSite.ExtensionPoolCount)
         Finally
+            Scalar("DELETE FROM tblExtensionPool WHERE ExtensionNo='122'")
             Scalar("DELETE FROM [TELTELIN_WEB].dbo.tblProspectPaymentDetails WHERE CardTypeID=9122")
             Scalar("DELETE FROM tblCreditCard WHERE CardTypeID=9122")
             Scalar("DELETE FROM [TELTELIN_WEB].dbo.tblProspectClient WHERE Username='tj122w.ann'")

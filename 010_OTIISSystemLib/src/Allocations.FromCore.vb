@@ -42,7 +42,7 @@ Partial Public Class Site
 
     Public ReadOnly Property ExtensionPoolCount() As Integer
         Get
-            Return Rows("tblExtensionPool", SiteFilter()).Length
+            Return Rows("tblExtensionPool", "LocationCode=" & Q(Location.LocationCode)).Length
         End Get
     End Property
 
