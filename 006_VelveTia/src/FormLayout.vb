@@ -1,5 +1,5 @@
 ' Layout helper of the set-up wizards' designer parts (frmClientSetUpWizard.Layout.Designer.vb,
-' frmOfficeClientSetupWizard.Layout.Designer.vb).
+' frmOfficeClientSetupWizard.Layout.Designer.vb, frmOnlineVirtualSetUpWizard.Layout.Designer.vb).
 Friend Module FormLayout
 
     ' Places a control on its parent at x, y with width w, text and (when given) height h.
