@@ -597,4 +597,103 @@ Public Class JobsIJKLTests
             Remove("J102")
         End Try
     End Sub
+
+    <Fact>
+    Public Sub J109_J115_J118_CredentialScreensOpenAndTheSearchListsUsersOfEveryClientType()
+        ' frmMain's Obretro Online Account and Global User Search, and frmBookingView's user search, make these forms
+        Const f As Reflection.BindingFlags = Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Instance
+        Using a As New VelveTia.frmSelectHottdeskUser, b As New VelveTia.frmSearchClientCredential
+            Assert.Equal("tblContactView", CType(a.GetType().GetProperty("dgHottdeskUser", f).GetValue(a), DataGrid).TableStyles(1).MappingName)
+            Assert.Equal("tblObretroCredentialView", CType(b.GetType().GetProperty("dgClientCredential", f).GetValue(b), DataGrid).TableStyles(1).MappingName)
+        End Using
+        Dim theSystem As OTIISSystem = Setup("J115", OTIISItemType.OneOff)
+        Try
+            For Each code As String In New String() {"TJ115A", "TJ115B"}
+                Dim k As Contact = theSystem.CurrentSite.GetClientByCode(code).GetNewContactObject
+                k.Firstname = "Ann"
+                k.Lastname = "Lee"
+                theSystem.CurrentSite.GetClientByCode(code).AddContact(k)
+                theSystem.SaveChanges()
+                k.CreatePersonalCredential(code.ToLower & ".ann", True)
+            Next
+            theSystem.SaveChanges()
+            ' frmSearchClientCredential's search, then its ApplyFilter with "- Show All -" sites and client types
+            Dim v As ClientCredentialView = theSystem.SearchClientCredential("tj115")
+            v.RefreshRowFilter()
+            Assert.Equal(2, v.Count)
+        Finally
+            Scalar("DELETE FROM tblClientCredential WHERE Username LIKE 'tj115%'")
+            Scalar("DELETE FROM tblPersonalCredential WHERE Username LIKE 'tj115%'")
+            Remove("J115")
+        End Try
+    End Sub
+
+    <Fact>
+    Public Sub J112_ARoomSavedActiveIsOfferedForBookingAndAnInactiveOneIsNot()
+        Scalar("DELETE FROM tblResourceType WHERE ResourceTypeID=112")
+        Scalar("INSERT INTO tblResourceType (ResourceTypeID, Description, SecretaryService) VALUES (112, 'Room', 0)")
+        Dim theSystem As New OTIISSystem("admin", "admin", False)
+        Dim site As Site = theSystem.CurrentSite
+        Try
+            ' as frmResource's OK: its status list's index (0 Active, 1 Inactive) is the status; then File > Save
+            For i As Integer = 0 To 1
+                site.AddResource("Room J112 " & i, theSystem.GetResourceType(theSystem.ResourceTypeCount - 1), CType(i, OTIISResourceStatus), Nothing, Nothing, Nothing, Nothing, Nothing, Nothing, False)
+            Next
+            theSystem.SaveChanges()
+            site.LoadResource()
+            ' frmSelectBookingView offers READY rooms, INACTIVE ones only when asked to
+            Assert.Equal(CInt(OTIISResourceStatus.READY), site.Resources.Find(Function(x) x.Description = "Room J112 0").Status)
+            Assert.Equal(CInt(OTIISResourceStatus.INACTIVE), site.Resources.Find(Function(x) x.Description = "Room J112 1").Status)
+        Finally
+            Scalar("DELETE FROM tblResource WHERE ResourceName LIKE 'Room J112%'")
+            Scalar("DELETE FROM tblResourceType WHERE ResourceTypeID=112")
+        End Try
+    End Sub
+
+    <Fact>
+    Public Sub J121_LoyaltyCreditsAreListedByClientTypeAndAlternativeName()
+        Dim theSystem As OTIISSystem = Setup("J121", OTIISItemType.OneOff)
+        Try
+            Scalar("UPDATE tblClient SET AltCompanyName=ClientCode WHERE ClientCode LIKE 'TJ121%'")
+            ' as frmSelectLoyaltyCreditPoint's search by alternative company name and client type
+            Dim v As DataView = theSystem.CurrentSite.GetAllLoyaltyCreditPoint("AltCompanyName Like 'TJ121%' AND ClientType=" & CInt(theSystem.GetClientType(0).ID))
+            Assert.Equal(2, v.Count)
+        Finally
+            Remove("J121")
+        End Try
+    End Sub
+
+    <Fact>
+    Public Sub J122_CreateClientOpensTheWizardOnTheApplication()
+        Dim theSystem As OTIISSystem = Setup("J122", OTIISItemType.Extension)
+        Scalar("INSERT INTO [TELTELIN_WEB].dbo.tblProspectClient (CompanyName, FirstName, LastName, Email, Phone, Username, SiteID, LanguageID, DateCreated, RowGuid, ExtensionNo) VALUES ('Test J122W', 'Ann', 'Lee', 'ann@localhost', '0290000000', 'tj122w.ann', 'SYD01', 1, @p0, @p1, '122')", Date.Now, Guid.NewGuid.ToString)
+        Scalar("INSERT INTO [TELTELIN_WEB].dbo.tblProspectPaymentDetails (ProspectID, CardTypeID, CardHolder, ExpiryDate) SELECT ProspectID, 9122, 'Ann Lee', '12/30' FROM [TELTELIN_WEB].dbo.tblProspectClient WHERE Username='tj122w.ann'")
+        Scalar("INSERT INTO tblCreditCard (CardTypeID, Name) VALUES (9122, 'Visa')")
+        Scalar("INSERT INTO tblExtensionPool (ExtensionNo, LocationCode) VALUES ('122', 'SY1')")
+        Const f As Reflection.BindingFlags = Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Instance
+        Type.GetType("VelveTia.Globals, VelveTia").GetProperty("_theSystem", Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Static).SetValue(Nothing, theSystem)
+        Try
+            ' frmSelectOnlineSaleProspect's Create Client on the application, then the wizard's Next
+            Dim app As New VirtualApplication(CType(theSystem.CurrentSite.GetAllVOProspects("Test J122W", Today.AddMonths(-1), Today.AddDays(1))(0).Row, OTIISDBLib.VOProsectClientDataSet.view_NewVOProspectClientRow))
+            Dim shown As String = Nothing
+            Using w As New VelveTia.frmOnlineVirtualSetUpWizard
+                Dim ctl As Func(Of String, Control) = Function(n) CType(w.GetType().GetProperty(n, f).GetValue(w), Control)
+                AddHandler w.Shown, Sub()
+                                        CType(ctl("btnNext"), Button).PerformClick()
+                                        shown = CType(ctl("TabControl1"), TabControl).SelectedTab.Text & "|" & ctl("txtCode").Text & "|" & ctl("txtFirstname").Text & "|" & ctl("txtExtension").Text
+                                        w.Close()
+                                    End Sub
+                w.GetType().GetMethod("ShowWizard", f).Invoke(w, New Object() {app})
+            End Using
+            Assert.Equal("Client|TESTJ1|Ann|122", shown)
+            ' the wizard's Create Client ends telling the extensions left in the site's online pool
+            Assert.Equal(1, New OTIISSystem("admin", "admin", False).CurrentSite.ExtensionPoolCount)
+        Finally
+            Scalar("DELETE FROM tblExtensionPool WHERE ExtensionNo='122'")
+            Scalar("DELETE FROM [TELTELIN_WEB].dbo.tblProspectPaymentDetails WHERE CardTypeID=9122")
+            Scalar("DELETE FROM tblCreditCard WHERE CardTypeID=9122")
+            Scalar("DELETE FROM [TELTELIN_WEB].dbo.tblProspectClient WHERE Username='tj122w.ann'")
+            Remove("J122")
+        End Try
+    End Sub
 End Class
