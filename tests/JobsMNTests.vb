@@ -79,6 +79,9 @@ Public Class JobsMNTests
             Assert.Equal(2, v.Count)
             Assert.Equal(250D, CDec(Scalar("SELECT SUM(BillingAmount) FROM tblCurrentTransaction WHERE ClientCode='TJ123A'")))
             Assert.Equal(25D, CDec(Scalar("SELECT SUM(Tax) FROM tblCurrentTransaction WHERE ClientCode='TJ123A'")))
+            Using f As New VelveTia.frmSearch ' frmTransaction's client, sub-client and item search
+                Assert.Equal("tblVLAN", CType(f.GetType().GetProperty("DataGrid1", Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Instance).GetValue(f), DataGrid).TableStyles(9).MappingName)
+            End Using
         Finally
             Remove("J123")
         End Try

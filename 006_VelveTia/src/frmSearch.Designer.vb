@@ -118,7 +118,6 @@ Partial Class frmSearch
         Me.DataGrid1.ReadOnly = True
         Me.DataGrid1.Size = New System.Drawing.Size(360, 368)
         Me.DataGrid1.TabIndex = 0
-        Me.DataGrid1.TableStyles.AddRange(New System.Windows.Forms.DataGridTableStyle() {Me.DataGridTableStyle1, Me.DataGridTableStyle2, Me.DataGridTableStyle3, Me.DataGridTableStyle4, Me.DataGridTableStyle5, Me.DataGridTableStyle6, Me.DataGridTableStyle7, Me.DataGridTableStyle8, Me.DataGridTableStyle9, Me.DataGridTableStyle10})
         Me.DataGrid1.TabStop = False
         '
         'DataGridTableStyle1
@@ -381,6 +380,7 @@ Partial Class frmSearch
         Me.DataGridTableStyle10.GridColumnStyles.AddRange(New System.Windows.Forms.DataGridColumnStyle() {Me.DataGridTextBoxColumn18, Me.DataGridTextBoxColumn19, Me.DataGridTextBoxColumn22})
         Me.DataGridTableStyle10.HeaderForeColor = System.Drawing.SystemColors.ControlText
         Me.DataGridTableStyle10.MappingName = "tblVLAN"
+        Me.DataGrid1.TableStyles.AddRange(New System.Windows.Forms.DataGridTableStyle() {Me.DataGridTableStyle1, Me.DataGridTableStyle2, Me.DataGridTableStyle3, Me.DataGridTableStyle4, Me.DataGridTableStyle5, Me.DataGridTableStyle6, Me.DataGridTableStyle7, Me.DataGridTableStyle8, Me.DataGridTableStyle9, Me.DataGridTableStyle10}) ' added once named: Mono refuses unnamed styles
         '
         'DataGridTextBoxColumn18
         '
