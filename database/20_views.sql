@@ -167,7 +167,7 @@ WHERE p.ProspectID NOT IN (SELECT ProspectID FROM tblVirtualOfficeProspectDelete
 CREATE VIEW view_VOProspectOnlinePurchase AS
 SELECT o.PurchaseID, o.ProspectID, o.SiteID, o.CurrencyCode, o.LanguageID, o.Amount, o.OrderNo, o.PaymentDate, o.DateCreated,
   s.LocationCode, s.Phone AS ContactPhone, s.Fax AS ContactFax, s.SiteName AS LocationName, s.AddressLine1 AS Addr1,
-  s.AddressLine2 AS Addr2, s.AddressLine3 AS Addr3, o.Deposit, o.SetUpFee
+  IFNULL(s.AddressLine2, '') AS Addr2, IFNULL(s.AddressLine3, '') AS Addr3, o.Deposit, o.SetUpFee
 FROM TELTELIN_WEB.tblOnlinePurchase o LEFT JOIN tblSite s ON s.SiteID = o.SiteID;
 CREATE VIEW view_VOProspectPaymentDetails AS
 SELECT d.ProspectID, d.CardTypeID, d.CardNumber, d.CardHolder, d.ExpiryDate, d.CardVerifyNo, d.DateCreated, p.SiteID

@@ -670,6 +670,7 @@ Public Class JobsIJKLTests
         Scalar("INSERT INTO [TELTELIN_WEB].dbo.tblProspectPaymentDetails (ProspectID, CardTypeID, CardHolder, ExpiryDate) SELECT ProspectID, 9122, 'Ann Lee', '12/30' FROM [TELTELIN_WEB].dbo.tblProspectClient WHERE Username='tj122w.ann'")
         Scalar("INSERT INTO tblCreditCard (CardTypeID, Name) VALUES (9122, 'Visa')")
         Scalar("INSERT INTO tblExtensionPool (ExtensionNo, LocationCode) VALUES ('122', 'SY1')")
+        Scalar("INSERT INTO [TELTELIN_WEB].dbo.tblOnlinePurchase (ProspectID, SiteID, CurrencyCode, LanguageID, Amount, OrderNo, DateCreated) SELECT ProspectID, 'SYD01', 'AUD', 1, 100, 9122, @p0 FROM [TELTELIN_WEB].dbo.tblProspectClient WHERE Username='tj122w.ann'", Date.Now)
         Const f As Reflection.BindingFlags = Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Instance
         Type.GetType("VelveTia.Globals, VelveTia").GetProperty("_theSystem", Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Static).SetValue(Nothing, theSystem)
         Try
@@ -690,6 +691,7 @@ Public Class JobsIJKLTests
             Assert.Equal(1, New OTIISSystem("admin", "admin", False).CurrentSite.ExtensionPoolCount)
         Finally
             Scalar("DELETE FROM tblExtensionPool WHERE ExtensionNo='122'")
+            Scalar("DELETE FROM [TELTELIN_WEB].dbo.tblOnlinePurchase WHERE OrderNo=9122")
             Scalar("DELETE FROM [TELTELIN_WEB].dbo.tblProspectPaymentDetails WHERE CardTypeID=9122")
             Scalar("DELETE FROM tblCreditCard WHERE CardTypeID=9122")
             Scalar("DELETE FROM [TELTELIN_WEB].dbo.tblProspectClient WHERE Username='tj122w.ann'")
