@@ -670,6 +670,7 @@ Public Class JobsIJKLTests
         Scalar("INSERT INTO [TELTELIN_WEB].dbo.tblProspectPaymentDetails (ProspectID, CardTypeID, CardHolder, ExpiryDate) SELECT ProspectID, 9122, 'Ann Lee', '12/30' FROM [TELTELIN_WEB].dbo.tblProspectClient WHERE Username='tj122w.ann'")
         Scalar("INSERT INTO tblCreditCard (CardTypeID, Name) VALUES (9122, 'Visa')")
         Scalar("INSERT INTO tblExtensionPool (ExtensionNo, LocationCode) VALUES ('122', 'SY1')")
+        Scalar("INSERT INTO tblActiveExtension (ExtensionNo, LocationCode, Createdby, DateCreated, SiteID, VOProspectID) SELECT '122', 'SY1', 'web', @p0, 'SYD01', ProspectID FROM [TELTELIN_WEB].dbo.tblProspectClient WHERE Username='tj122w.ann'", Date.Now)
         Scalar("INSERT INTO [TELTELIN_WEB].dbo.tblOnlinePurchase (ProspectID, SiteID, CurrencyCode, LanguageID, Amount, OrderNo, DateCreated) SELECT ProspectID, 'SYD01', 'AUD', 1, 100, 9122, @p0 FROM [TELTELIN_WEB].dbo.tblProspectClient WHERE Username='tj122w.ann'", Date.Now)
         Const f As Reflection.BindingFlags = Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Instance
         Type.GetType("VelveTia.Globals, VelveTia").GetProperty("_theSystem", Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Static).SetValue(Nothing, theSystem)
@@ -687,6 +688,14 @@ Public Class JobsIJKLTests
                 w.GetType().GetMethod("ShowWizard", f).Invoke(w, New Object() {app})
             End Using
             Assert.Equal("Client|TESTJ1|Ann|122", shown)
+            ' the wizard's Create Client gives the extension held for the application to the primary contact, then File > Save
+            Dim k As Contact = theSystem.CurrentSite.GetClientByCode("TJ122A").GetNewContactObject
+            k.Client.AddContact(k)
+            Dim x As Extension = theSystem.CurrentSite.Location.GetExtension("122")
+            x.ReleaseProspect(k)
+            x.AllocateExtension(theSystem.CurrentSite.GetAvailableItem("J122"), k, Today, 30, 30, "", False, False, False)
+            theSystem.SaveChanges()
+            Assert.True(app.IsExtensionActivated)
             ' the wizard's Create Client ends telling the extensions left in the site's online pool
             Assert.Equal(1, New OTIISSystem("admin", "admin", False).CurrentSite.ExtensionPoolCount)
         Finally

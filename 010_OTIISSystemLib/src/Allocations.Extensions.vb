@@ -160,10 +160,10 @@ Partial Public Class Extension
         Return New ExtensionAllocation(r)
     End Function
 
-    ''' <summary>Frees the extension held for an online sales prospect, for the contact to allocate it.</summary>
+    ''' <summary>Gives the extension held for an online sales prospect to the contact (the hold keeps its VOProspectID, as IsExtensionActivated reads).</summary>
     Public Sub ReleaseProspect(ByVal Contact As Contact)
         Dim r As DataRow = ActiveRow()
-        If r IsNot Nothing AndAlso r.IsNull("ClientID") Then r.Delete()
+        If r IsNot Nothing AndAlso r.IsNull("ClientID") Then AllocateActiveExtension(Contact)
     End Sub
 End Class
 
