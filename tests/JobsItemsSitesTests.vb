@@ -281,6 +281,27 @@ Public Class JobsItemsSitesTests
         End Try
     End Sub
 
+    ''' As frmTaskTimerGroup (Add, twice) and frmTaskTimerOffset (Add for each new group), then one File > Save.
+    <Fact>
+    Public Sub J045_OffsetsOfNewGroupsTakeTheirSavedGroupID()
+        Dim theSystem As New OTIISSystem("admin", "admin", False)
+        RemoveItem("TJ045")
+        Try
+            Dim Item As ItemMaster = AddItem(theSystem, "TJ045")
+            For Each Title As String In New String() {"Group J045a", "Group J045b"}
+                theSystem.AddTaskTimerGroup(Title, "")
+                theSystem.GetCountry("AU").AddTaskTimerOffSet(Item, theSystem.GetTaskTimerGroup(theSystem.TaskTimerGroups.FindIndex(Function(x) x.Title = Title)), If(Title.EndsWith("a"), 0.7D, 1.3D))
+            Next
+            theSystem.SaveChanges()
+            Assert.Equal(0.7D, CDec(Scalar("SELECT o.OffSet FROM tblTaskTimerOffSet o JOIN tblTaskTimerGroup g ON g.GroupID=o.GroupID WHERE g.Title='Group J045a' AND o.ItemID=@p0", Item.ItemID)))
+            Assert.Equal(1.3D, CDec(Scalar("SELECT o.OffSet FROM tblTaskTimerOffSet o JOIN tblTaskTimerGroup g ON g.GroupID=o.GroupID WHERE g.Title='Group J045b' AND o.ItemID=@p0", Item.ItemID)))
+        Finally
+            Scalar("DELETE FROM tblTaskTimerOffSet WHERE ItemID=(SELECT ItemID FROM tblItemMaster WHERE ItemCode='TJ045')")
+            Scalar("DELETE FROM tblTaskTimerGroup WHERE Title LIKE 'Group J045_'")
+            RemoveItem("TJ045")
+        End Try
+    End Sub
+
     ''' As frmVirtualOffice (Add) and frmSelectExtensionPool's Reserve and Remove, each followed by File > Save.
     <Fact>
     Public Sub J035_J042_VirtualOfficeItemAndExtensionPool()

@@ -63,7 +63,7 @@ Friend Module Allocations
     Friend Sub EnsureRelations()
         Dim pairs As String()() = {New String() {"tblReceipt", "tblReceiptAllocation", "ReceiptNo"}, New String() {"tblReceipt", "tblDepositReceipt", "ReceiptNo"}, _
             New String() {"tblJournal", "tblJournalAllocation", "JournalNo"}, New String() {"tblJournal", "tblDepositJournal", "JournalNo"}, _
-            New String() {"tblCreditNote", "tblCreditNoteAllocation", "CreditNoteID"}, New String() {"tblHottdeskPackage", "tblHottdeskServiceOnPackage", "PackageID"}, New String() {"tblHottdeskService", "tblHottdeskServiceOnPackage", "ServiceID"}, New String() {"tblHottdeskService", "tblHottdeskServiceAvailability", "ServiceID"}}
+            New String() {"tblCreditNote", "tblCreditNoteAllocation", "CreditNoteID"}, New String() {"tblHottdeskPackage", "tblHottdeskServiceOnPackage", "PackageID"}, New String() {"tblHottdeskService", "tblHottdeskServiceOnPackage", "ServiceID"}, New String() {"tblHottdeskService", "tblHottdeskServiceAvailability", "ServiceID"}, New String() {"tblTaskTimerGroup", "tblTaskTimerOffSet", "GroupID"}}
         For Each p As String() In pairs
             Dim name As String = p(0) & "_" & p(1)
             If Sys.Data.Relations.Contains(name) OrElse Tbl(p(0)) Is Nothing OrElse Tbl(p(1)) Is Nothing Then Continue For

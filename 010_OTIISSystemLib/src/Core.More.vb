@@ -296,6 +296,7 @@ Partial Public Class Country
     End Sub
 
     Public Sub AddTaskTimerOffSet(ByVal Item As ItemMaster, ByVal Group As TaskTimerGroup, ByVal OffSet As Decimal)
+        EnsureRelations() ' the number of a new group, given at Save, reaches its offsets
         Dim r As DataRow = FirstRow("tblTaskTimerOffSet", "ItemID=" & Q(Item.ItemID) & " AND GroupID=" & Group.GroupID & " AND CountryCode=" & Q(CountryCode))
         If r Is Nothing Then
             r = NewRow("tblTaskTimerOffSet")
