@@ -377,7 +377,6 @@ CREATE PROCEDURE stp_LoyaltyCreditByClient(p_ClientID VARCHAR(20))
 
 CREATE PROCEDURE stp_UpsertGlobalClientLink(p_GlobalID INT, p_ClientID VARCHAR(20), p_Username VARCHAR(50))
 BEGIN
-  DELETE FROM tblGlobalClientLink WHERE ClientID = p_ClientID AND GlobalID <> p_GlobalID;
   INSERT IGNORE INTO tblGlobalClientLink (ClientID, GlobalID, DateCreated, Createdby) VALUES (p_ClientID, p_GlobalID, NOW(), p_Username);
 END //
 

@@ -637,6 +637,31 @@ Public Class JobsClientTests
         End Try
     End Sub
 
+    ''' As frmGlobalClientLinkView's Add of one client to two saved global clients: the client keeps both links.
+    <Fact>
+    Public Sub J089_ClientLinkedToTwoSavedGlobalClientsKeepsBothLinks()
+        Dim Clean = Sub()
+                        Scalar("DELETE FROM tblGlobalClientLink WHERE ClientID IN (SELECT ClientID FROM tblClient WHERE ClientCode='TJ089D')")
+                        Scalar("DELETE FROM tblGlobalClient WHERE Description LIKE 'Global J089S%'")
+                        Remove("TJ089D")
+                    End Sub
+        Clean()
+        Try
+            Dim theSystem As New OTIISSystem("admin", "admin", False)
+            Dim c As Client = AddClient(theSystem, "TJ089D")
+            theSystem.AddGlobalClient("Global J089S1", False) : theSystem.AddGlobalClient("Global J089S2", False)
+            theSystem.SaveChanges()
+            theSystem = New OTIISSystem("admin", "admin", False)
+            Dim v As DataView = theSystem.GetAllGlobalClients()
+            v.RowFilter = "Description LIKE 'Global J089S%'"
+            Dim ids As String() = v.Cast(Of DataRowView).Select(Function(r) CStr(r("GlobalID"))).ToArray()
+            For Each id As String In ids : theSystem.GetGlobalClients(id).AddGlobalClientLink(c) : Next
+            Assert.Equal(2, CInt(Scalar("SELECT COUNT(*) FROM tblGlobalClientLink WHERE ClientID=@p0", c.ClientID)))
+        Finally
+            Clean()
+        End Try
+    End Sub
+
     ''' As Finish of the Client Set Up Wizard after Create Client gave the new client the extension in
     ''' its box: the wizard closes without a message (a refused Finish is closed after the message).
     <Fact>
