@@ -606,6 +606,48 @@ Public Class JobsClientTests
         End Try
     End Sub
 
+    ''' As View Contact (VCLS)'s Remove and OK for a contact without a photo and one with a photo,
+    ''' then File > Save: the note and the active flag are stored and the photo is cleared.
+    <Fact>
+    Public Sub J090_OKWithoutAPhotoStoresNoteAndActiveAndClearsThePhoto()
+        Remove("TJ090B")
+        Try
+            Dim theSystem As New OTIISSystem("admin", "admin", False)
+            Dim c As Client = AddClient(theSystem, "TJ090B")
+            Dim k As Contact = c.GetNewContactObject
+            k.Firstname = "Bob"
+            c.AddContact(k)
+            k.MyVCLSContact.VCLSContactImage = New Drawing.Bitmap(4, 4)
+            theSystem.SaveChanges()
+            theSystem = New OTIISSystem("admin", "admin", False)
+            Type.GetType("VelveTia.Globals, VelveTia").GetProperty("_theSystem", Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Static).SetValue(Nothing, theSystem)
+            c = theSystem.CurrentSite.GetClientByCode("TJ090B")
+            Const f As Reflection.BindingFlags = Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Instance
+            Dim messages As Integer = 0
+            For i As Integer = 0 To 1
+                Using frm As New VelveTia.frmVCLSContact, t As New Timer With {.Interval = 300}
+                    Dim ctl As Func(Of String, Object) = Function(n) frm.GetType().GetProperty(n, f).GetValue(frm)
+                    AddHandler t.Tick, Sub()
+                                           For Each m As Form In Application.OpenForms.Cast(Of Form).Where(Function(x) x.GetType().Name = "MessageBoxForm").ToArray()
+                                               messages += 1 : m.Close()
+                                           Next
+                                       End Sub
+                    t.Start()
+                    frm.GetType().GetMethod("ShowContact", f).Invoke(frm, New Object() {c.GetContact(i)})
+                    CType(ctl("btnVCLSRemove"), Button).PerformClick()
+                    CType(ctl("chkVCLSActive"), CheckBox).Checked = True
+                    CType(ctl("rtxtMessage"), RichTextBox).Text = "Note J090 " & i
+                    CType(ctl("btnOK"), Button).PerformClick()
+                End Using
+            Next
+            theSystem.SaveChanges()
+            Assert.Equal(0, messages)
+            Assert.Equal(2, CInt(Scalar("SELECT COUNT(*) FROM tblVCLSContact WHERE ClientID=@p0 AND Active=1 AND Note LIKE 'Note J090 _' AND ContactPhoto IS NULL", c.ClientID)))
+        Finally
+            Remove("TJ090B")
+        End Try
+    End Sub
+
     ''' As frmGlobalClient's OK (new global client), frmGlobalClientLinkView's Add for two clients
     ''' before File > Save, then View Global Client's links.
     <Fact>

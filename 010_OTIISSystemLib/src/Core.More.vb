@@ -189,7 +189,7 @@ Partial Public Class VCLSContact
         End Set
     End Property
 
-    ''' <summary>The photo; a new one is saved at once (SaveVCLSContactPhoto) with its version raised.</summary>
+    ''' <summary>The photo; a new one is saved at once (SaveVCLSContactPhoto) with its version raised; Nothing clears it.</summary>
     Public Property VCLSContactImage() As Image
         Get
             Dim b As Object = [Get]("ContactPhoto")
@@ -198,8 +198,8 @@ Partial Public Class VCLSContact
         End Get
         Set(ByVal Value As Image)
             Dim ms As New IO.MemoryStream
-            Value.Save(ms, Imaging.ImageFormat.Jpeg)
-            [Set]("ContactPhoto", ms.ToArray())
+            If Value IsNot Nothing Then Value.Save(ms, Imaging.ImageFormat.Jpeg)
+            [Set]("ContactPhoto", If(Value Is Nothing, Nothing, ms.ToArray()))
             [Set]("ContactPhotoVer", CInt(IIf([Get]("ContactPhotoVer") Is Nothing, 0, [Get]("ContactPhotoVer"))) + 1)
             Sys.DB.SaveVCLSContactPhoto(GetStr("ClientID"), CInt([Get]("ContactNo")), ms.ToArray())
         End Set
