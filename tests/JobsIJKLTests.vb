@@ -707,4 +707,30 @@ Public Class JobsIJKLTests
             Remove("J122")
         End Try
     End Sub
+
+    <Fact>
+    Public Sub J122_CreateClientGivesTheExtensionReservedFromThePool()
+        Dim theSystem As OTIISSystem = Setup("J122", OTIISItemType.Extension)
+        Scalar("INSERT INTO [TELTELIN_WEB].dbo.tblProspectClient (CompanyName, FirstName, LastName, Email, Username, SiteID, LanguageID, DateCreated, RowGuid) VALUES ('Test J122P', 'Bob', 'Lee', 'bob@localhost', 'tj122p.bob', 'SYD01', 1, @p0, @p1)", Date.Now, Guid.NewGuid.ToString)
+        Scalar("INSERT INTO tblExtensionPool (ExtensionNo, LocationCode) VALUES ('122', 'SY1')")
+        Try
+            ' the wizard's extension page reserves one of the site's online pool for the application that holds none
+            Dim app As New VirtualApplication(CType(theSystem.CurrentSite.GetAllVOProspects("Test J122P", Today.AddMonths(-1), Today.AddDays(1))(0).Row, OTIISDBLib.VOProsectClientDataSet.view_NewVOProspectClientRow))
+            app.LoadActiveExtension()
+            Assert.Equal("122", app.GetExtension())
+            ' its Create Client gives it to the primary contact (Finish takes it as the application's), then File > Save
+            Dim k As Contact = theSystem.CurrentSite.GetClientByCode("TJ122A").GetNewContactObject
+            k.Client.AddContact(k)
+            Dim x As Extension = theSystem.CurrentSite.Location.GetExtension("122")
+            x.ReleaseProspect(k)
+            x.AllocateExtension(theSystem.CurrentSite.GetAvailableItem("J122"), k, Today, 30, 30, "", False, False, False)
+            Assert.Equal(app.ProspectID, x.VOProspectID)
+            theSystem.SaveChanges()
+            Assert.True(app.IsExtensionActivated)
+        Finally
+            Scalar("DELETE FROM tblExtensionPool WHERE ExtensionNo='122'")
+            Scalar("DELETE FROM [TELTELIN_WEB].dbo.tblProspectClient WHERE Username='tj122p.bob'")
+            Remove("J122")
+        End Try
+    End Sub
 End Class

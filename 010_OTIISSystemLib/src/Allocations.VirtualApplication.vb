@@ -321,7 +321,7 @@ Public Class VirtualApplication
 
     ''' <summary>The extension of the application; one of the site's online pool is reserved for it when it has none yet.</summary>
     Public Function GetExtension() As String
-        If ExtensionNo.Length = 0 Then [Set]("ExtensionNo", Sys.DB.ReserveExtensionBySite(GetStr("SiteID"), ProspectID))
+        If ExtensionNo.Length = 0 Then [Set]("ExtensionNo", Sys.DB.ReserveExtensionBySite(GetStr("SiteID"), ProspectID)) : LoadActiveExtension()
         Return ExtensionNo
     End Function
 
