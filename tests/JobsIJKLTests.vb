@@ -712,12 +712,14 @@ Public Class JobsIJKLTests
     Public Sub J122_CreateClientGivesTheExtensionReservedFromThePool()
         Dim theSystem As OTIISSystem = Setup("J122", OTIISItemType.Extension)
         Scalar("INSERT INTO [TELTELIN_WEB].dbo.tblProspectClient (CompanyName, FirstName, LastName, Email, Username, SiteID, LanguageID, DateCreated, RowGuid) VALUES ('Test J122P', 'Bob', 'Lee', 'bob@localhost', 'tj122p.bob', 'SYD01', 1, @p0, @p1)", Date.Now, Guid.NewGuid.ToString)
-        Scalar("INSERT INTO tblExtensionPool (ExtensionNo, LocationCode) VALUES ('122', 'SY1')")
+        theSystem.CurrentSite.Location.GetExtension("122").ExtensionPool = True
+        theSystem.SaveChanges()
         Try
             ' the wizard's extension page reserves one of the site's online pool for the application that holds none
             Dim app As New VirtualApplication(CType(theSystem.CurrentSite.GetAllVOProspects("Test J122P", Today.AddMonths(-1), Today.AddDays(1))(0).Row, OTIISDBLib.VOProsectClientDataSet.view_NewVOProspectClientRow))
             app.LoadActiveExtension()
             Assert.Equal("122", app.GetExtension())
+            Assert.Equal(0, theSystem.CurrentSite.ExtensionPoolCount)
             ' its Create Client gives it to the primary contact (Finish takes it as the application's), then File > Save
             Dim k As Contact = theSystem.CurrentSite.GetClientByCode("TJ122A").GetNewContactObject
             k.Client.AddContact(k)

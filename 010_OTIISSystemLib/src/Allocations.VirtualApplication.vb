@@ -321,7 +321,12 @@ Public Class VirtualApplication
 
     ''' <summary>The extension of the application; one of the site's online pool is reserved for it when it has none yet.</summary>
     Public Function GetExtension() As String
-        If ExtensionNo.Length = 0 Then [Set]("ExtensionNo", Sys.DB.ReserveExtensionBySite(GetStr("SiteID"), ProspectID)) : LoadActiveExtension()
+        If ExtensionNo.Length = 0 Then
+            [Set]("ExtensionNo", Sys.DB.ReserveExtensionBySite(GetStr("SiteID"), ProspectID)) : LoadActiveExtension()
+            For Each r As DataRow In Rows("tblExtensionPool", "ExtensionNo=" & Q(ExtensionNo) & " AND LocationCode=" & Q(CStr(FirstRow("tblActiveExtension", "ExtensionNo=" & Q(ExtensionNo) & " AND VOProspectID=" & ProspectID)("LocationCode"))))
+                r.Table.Rows.Remove(r) ' the reservation took it out of the pool
+            Next
+        End If
         Return ExtensionNo
     End Function
 
