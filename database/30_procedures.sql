@@ -255,6 +255,7 @@ BEGIN
     INSERT INTO tblActiveExtension (ExtensionNo, LocationCode, Createdby, DateCreated, SiteID, VOProspectID)
     VALUES (p_ext, v_loc, 'system', NOW(), p_siteID, p_prospectID);
     DELETE FROM tblExtensionPool WHERE ExtensionNo = p_ext AND LocationCode = v_loc;
+    UPDATE TELTELIN_WEB.tblProspectClient SET ExtensionNo = p_ext WHERE ProspectID = p_prospectID;
   END IF;
 END //
 

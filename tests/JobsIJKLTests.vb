@@ -720,6 +720,7 @@ Public Class JobsIJKLTests
             app.LoadActiveExtension()
             Assert.Equal("122", app.GetExtension())
             Assert.Equal(0, theSystem.CurrentSite.ExtensionPoolCount)
+            Assert.Equal("122", CStr(theSystem.CurrentSite.GetAllVOProspects("Test J122P", Today.AddMonths(-1), Today.AddDays(1))(0)("ExtensionNo")))
             ' its Create Client gives it to the primary contact (Finish takes it as the application's), then File > Save
             Dim k As Contact = theSystem.CurrentSite.GetClientByCode("TJ122A").GetNewContactObject
             k.Client.AddContact(k)
