@@ -633,6 +633,30 @@ Public Class JobsMNTests
     End Sub
 
     <Fact>
+    Public Sub J142_NewClientCardPaymentIsListedAsNewClientCCPayment()
+        Scalar("INSERT INTO tblCreditCard (CardTypeID, Name) VALUES (9142, 'Test card')")
+        Try
+            Dim theSystem As New OTIISSystem("admin", "admin", False)
+            Dim site As Site = theSystem.CurrentSite
+            Dim type As CreditCardType = theSystem.CreditCards.Cast(Of CreditCardType).First(Function(k) k.CardTypeID = 9142)
+            ' New Client CC Payment's Make Payment on SYD01, a PCI-country site (frmMakePayment.ProcessPCI)
+            Dim order As Integer = site.MakeManualSalePayment(type, "4000000000000142", "Ann Lee", "123", "2030", "12", 99D, "Ann", "Lee", "1 George St", "Sydney", "ann@localhost", Nothing, Nothing, "2000", "Test J142").OrderNumber
+            ' View CC Payment Result: listed under "New Client CC Payment" (index 4), not under "Online Sales" (index 1)
+            For Each t As Integer In New Integer() {1, 4}
+                Dim r As BatchCreditCardPaymentView = site.GetProcessedCreditCardPayment(Today.AddDays(-1), Today, Nothing, 0, t)
+                r.RefreshRowFilter()
+                r.RowFilter &= " AND OrderNumber=" & order
+                Assert.Equal(If(t = 4, 1, 0), r.Count)
+            Next
+        Finally
+            Scalar("DELETE FROM tblCreditCardPaymentUserDetails WHERE OrderNumber IN (SELECT OrderNumber FROM tblCreditCardPayment WHERE CardTypeID=9142)")
+            Scalar("DELETE FROM tblCreditCardPaymentQueue WHERE OrderNumber IN (SELECT OrderNumber FROM tblCreditCardPayment WHERE CardTypeID=9142)")
+            Scalar("DELETE FROM tblCreditCardPayment WHERE CardTypeID=9142")
+            Scalar("DELETE FROM tblCreditCard WHERE CardTypeID=9142")
+        End Try
+    End Sub
+
+    <Fact>
     Public Sub J137_BatchReceiptPaysTheApprovedClientsBalance()
         Dim open As AccountPeriod = Setup("J137").CurrentSite.GetOpenPeriod
         Dim id As Object = Scalar("SELECT ClientID FROM tblClient WHERE ClientCode='TJ137A'")
@@ -667,7 +691,7 @@ Public Class JobsMNTests
             Dim site As Site = theSystem.CurrentSite
             Dim type As CreditCardType = theSystem.CreditCards.Cast(Of CreditCardType).First(Function(k) k.CardTypeID = 9140)
             ' frmMakePayment's Make Payment (non-PCI): a result other than Success is shown (DisplayErrorMessage) and nothing else happens
-            Dim pay As Func(Of CreditCardPaymentResult) = Function() site.MakeCreditCardPaymentWithClientDetails(type, card, "Ann Lee", "123", "2030", "12", 99D, "Ann", "Lee", "1 George St", "Sydney", "ann@localhost", Nothing, Nothing, "2000", CreditCardPaymentTransactionType.Sale)
+            Dim pay As Func(Of CreditCardPaymentResult) = Function() site.MakeCreditCardPaymentWithClientDetails(type, card, "Ann Lee", "123", "2030", "12", 99D, "Ann", "Lee", "1 George St", "Sydney", "ann@localhost", Nothing, Nothing, "2000", CreditCardPaymentTransactionType.NewClient)
             Assert.Equal(CreditCardPaymentResultType.Declined, pay().ResultCode)
             Using wc As New Net.WebClient
                 wc.UploadValues(gateway & "approve", New Specialized.NameValueCollection From {{"CardNumber", card}})

@@ -893,7 +893,7 @@ Public Class frmMakePayment
 
     Private Sub btnOK_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btnOK.Click
         ' PCI-country sites charge through MakeManualSalePayment, which also takes the company
-        ' name. Other sites use MakeCreditCardPaymentWithClientDetails as a sale.
+        ' name. Other sites use MakeCreditCardPaymentWithClientDetails as a new client's payment.
         If CurrentSite.Country.IsPCICountry Then
             ProcessPCI()
         Else
@@ -1027,7 +1027,7 @@ Public Class frmMakePayment
             SelectedISOCountry, _
             SelectedState, _
             txtCCPostCode.Text, _
-            OTIISSystemLib.CreditCardPaymentTransactionType.Sale _
+            OTIISSystemLib.CreditCardPaymentTransactionType.NewClient _
             )
 
                 If cp.ResultCode <> CreditCardPaymentResultType.Success Then

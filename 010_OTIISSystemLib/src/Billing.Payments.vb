@@ -292,7 +292,7 @@ Partial Public Class Site
     ''' <summary>A card payment of a sale made at the counter, with the buyer's details.</summary>
     Public Function MakeManualSalePayment(ByVal CardType As CreditCardType, ByVal CardNumber As String, ByVal NameOnCard As String, ByVal CVC As String, ByVal Year As String, ByVal Month As String, ByVal Amount As Decimal, _
             ByVal FirstName As String, ByVal LastName As String, ByVal AddressLine1 As String, ByVal AddressLine2 As String, ByVal Email As String, ByVal ISOCountry As ISOCountry, ByVal State As State, ByVal PostCode As String, ByVal CompanyName As String) As CreditCardPaymentView
-        Dim result As CreditCardPaymentResult = MakeCreditCardPaymentWithClientDetails(CardType, CardNumber, NameOnCard, CVC, Year, Month, Amount, FirstName, LastName, AddressLine1, AddressLine2, Email, ISOCountry, State, PostCode, CreditCardPaymentTransactionType.Sale)
+        Dim result As CreditCardPaymentResult = MakeCreditCardPaymentWithClientDetails(CardType, CardNumber, NameOnCard, CVC, Year, Month, Amount, FirstName, LastName, AddressLine1, AddressLine2, Email, ISOCountry, State, PostCode, CreditCardPaymentTransactionType.NewClient)
         Return New CreditCardPaymentView(Read("SELECT * FROM tblCreditCardPayment WHERE OrderNumber=@OrderNumber", "@OrderNumber", result.OrderNumber).Rows(0))
     End Function
 End Class

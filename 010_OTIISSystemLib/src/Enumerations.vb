@@ -216,6 +216,7 @@ Public Enum CreditCardPaymentTransactionType
     Sale = 1
     Batch = 2
     CurrentClient = 3
+    NewClient = 4
     Authorisation = 5 'a card registered for a token profile, no amount
 End Enum
 
