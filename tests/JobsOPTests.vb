@@ -544,6 +544,41 @@ Public Class JobsOPTests
     End Sub
 
     <Fact>
+    Public Sub J153_ClientWithoutPaymentOptionOpensAgainAfterItsPaymentNoteIsSaved()
+        SetupSite()
+        Try
+            Dim theSystem As OTIISSystem = SiteWithClient("T153AB")
+            theSystem.CurrentSite.GeneratePreviewInvoices(False)
+            theSystem.SaveChanges()
+            Const f As Reflection.BindingFlags = Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Instance
+            Dim ctl As Func(Of Form, String, Control) = Function(frm, n) CType(frm.GetType().GetProperty(n, f).GetValue(frm), Control)
+            ' View Comments for Outstanding: the client selected in frmSelectOutstanding
+            Dim show As Action(Of Form) = Sub(frm)
+                                              Dim o As OutstandingSummaryView = theSystem.CurrentSite.GetOutstandingCommentsSummary()
+                                              o.FilterOnlyWithBalance = False
+                                              frm.GetType().GetMethod("ShowOutstandingComments", f, Nothing, New Type() {GetType(OutstandingSummaryView), GetType(Integer)}, Nothing).Invoke(frm, New Object() {o, 0})
+                                          End Sub
+            ' a payment note, OK, File > Save
+            Using frm As New VelveTia.frmOutstanding
+                show(frm)
+                Assert.Equal("N/A", ctl(frm, "txtPaymentMethod").Text)
+                ctl(frm, "txtPaymentNote").Text = "Pays by cheque"
+                frm.GetType().GetMethod("btnOK_Click", f).Invoke(frm, New Object() {Nothing, EventArgs.Empty})
+            End Using
+            theSystem.SaveChanges()
+            Assert.Equal("Pays by cheque", CStr(Scalar("SELECT o.Notes FROM tblClientPaymentOption o JOIN tblClient c ON c.ClientID=o.ClientID WHERE c.ClientCode='T153AB'")))
+            ' the client selected again
+            Using frm As New VelveTia.frmOutstanding
+                show(frm)
+                Assert.Equal("N/A", ctl(frm, "txtPaymentMethod").Text)
+                Assert.Equal("Pays by cheque", ctl(frm, "txtPaymentNote").Text)
+            End Using
+        Finally
+            RemoveSite()
+        End Try
+    End Sub
+
+    <Fact>
     Public Sub J160_CreditJournalLowersTheOutstandingBalances()
         SetupSite()
         Try

@@ -503,7 +503,7 @@ Partial Public Class Client
 
     Public ReadOnly Property HasCurrentPaymentOption() As Boolean
         Get
-            Return DetailRow("tblClientPaymentOption", "ClientID") IsNot Nothing
+            Return PaymentType IsNot Nothing
         End Get
     End Property
 
