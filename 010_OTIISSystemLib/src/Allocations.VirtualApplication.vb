@@ -323,7 +323,8 @@ Public Class VirtualApplication
     Public Function GetExtension() As String
         If ExtensionNo.Length = 0 Then
             [Set]("ExtensionNo", Sys.DB.ReserveExtensionBySite(GetStr("SiteID"), ProspectID)) : LoadActiveExtension()
-            For Each r As DataRow In Rows("tblExtensionPool", "ExtensionNo=" & Q(ExtensionNo) & " AND LocationCode=" & Q(CStr(FirstRow("tblActiveExtension", "ExtensionNo=" & Q(ExtensionNo) & " AND VOProspectID=" & ProspectID)("LocationCode"))))
+            Dim held As DataRow = FirstRow("tblActiveExtension", "ExtensionNo=" & Q(ExtensionNo) & " AND VOProspectID=" & ProspectID)
+            For Each r As DataRow In Rows("tblExtensionPool", "ExtensionNo=" & Q(ExtensionNo) & " AND LocationCode=" & Q(CStr(held("LocationCode"))))
                 r.Table.Rows.Remove(r) ' the reservation took it out of the pool
             Next
         End If
