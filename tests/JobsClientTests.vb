@@ -745,4 +745,36 @@ Public Class JobsClientTests
             Clean()
         End Try
     End Sub
+
+    ''' As View Client's Payment tab (the card number without spaces, the expiry's length) and the
+    ''' virtual office wizard (the expiry's length) read a client with no card on file: one with
+    ''' nothing on file and one with a direct-debit option only.
+    <Fact>
+    Public Sub J081_J119_ClientWithoutACardOnFileHasAnEmptyCardNumberAndExpiry()
+        Dim Clean = Sub()
+                        For Each t As String In New String() {"tblClientPaymentOption", "tblClientBankAccount", "tblClientCreditCard"}
+                            Scalar("DELETE FROM " & t & " WHERE ClientID IN ('TJ081CSYD01', 'TJ081DSYD01')")
+                        Next
+                        Scalar("DELETE FROM tblPaymentType WHERE PaymentCode='D8'")
+                        Remove("TJ081C") : Remove("TJ081D")
+                    End Sub
+        Clean()
+        Scalar("INSERT INTO tblPaymentType (PaymentCode, Description) VALUES ('D8', 'Test direct debit')")
+        Try
+            Dim theSystem As New OTIISSystem("admin", "admin", False)
+            AddClient(theSystem, "TJ081C")
+            Dim d As Client = AddClient(theSystem, "TJ081D")
+            d.PaymentType = theSystem.GetPaymentType("D8")
+            d.AccountName = "Ann Lee" : d.BankBSB = "062000" : d.BankAccountNo = "1234"
+            theSystem.SaveChanges()
+            theSystem = New OTIISSystem("admin", "admin", False)
+            For Each code As String In New String() {"TJ081C", "TJ081D"}
+                Dim c As Client = theSystem.CurrentSite.GetClientByCode(code)
+                Assert.Equal(String.Empty, c.CardNumberNoSpace)
+                Assert.Equal(0, c.CreditCardExpiryDate.Length)
+            Next
+        Finally
+            Clean()
+        End Try
+    End Sub
 End Class

@@ -316,7 +316,7 @@ Partial Public Class Client
 
     Public Property CardNumber() As String
         Get
-            Return GetDetail("tblClientCreditCard", "ClientID", "CardNumber")
+            Return CStr(If(GetDetail("tblClientCreditCard", "ClientID", "CardNumber"), String.Empty))
         End Get
         Set(ByVal Value As String)
             SetDetail("tblClientCreditCard", "ClientID", "CardNumber", Value)
@@ -334,7 +334,7 @@ Partial Public Class Client
 
     Public Property CreditCardExpiryDate() As String
         Get
-            Return GetDetail("tblClientCreditCard", "ClientID", "ExpiryDate")
+            Return CStr(If(GetDetail("tblClientCreditCard", "ClientID", "ExpiryDate"), String.Empty))
         End Get
         Set(ByVal Value As String)
             SetDetail("tblClientCreditCard", "ClientID", "ExpiryDate", Value)
