@@ -777,4 +777,32 @@ Public Class JobsClientTests
             Clean()
         End Try
     End Sub
+
+    ''' As the Payment tab's Create (frmClient.btnCreate_Click): frmClientProfile opens with the card on file, its
+    ''' expiry (stored as MMYY) shown as MM/YY, and opens empty for a client with no card on file.
+    <Fact>
+    Public Sub J081_CreateProfileOpensWithTheExpiryOnFile()
+        Dim Clean = Sub()
+                        Scalar("DELETE FROM tblClientCreditCard WHERE ClientID IN ('TJ081PSYD01', 'TJ081QSYD01')")
+                        Remove("TJ081P") : Remove("TJ081Q")
+                    End Sub
+        Clean()
+        Try
+            Dim theSystem As New OTIISSystem("admin", "admin", False)
+            AddClient(theSystem, "TJ081P").CreditCardExpiryDate = "0929"
+            AddClient(theSystem, "TJ081Q")
+            theSystem.SaveChanges()
+            theSystem = New OTIISSystem("admin", "admin", False)
+            For Each c As String() In New String()() {New String() {"TJ081P", "09/29"}, New String() {"TJ081Q", ""}}
+                Using f As New VelveTia.frmClientProfile
+                    Dim flags As Reflection.BindingFlags = Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Instance
+                    GetType(VelveTia.frmClientProfile).GetField("_Client", flags).SetValue(f, theSystem.CurrentSite.GetClientByCode(c(0)))
+                    GetType(VelveTia.frmClientProfile).GetMethod("LoadClient", flags).Invoke(f, New Object() {True})
+                    Assert.Equal(c(1), f.Controls.Find("txtExpiry", True)(0).Text)
+                End Using
+            Next
+        Finally
+            Clean()
+        End Try
+    End Sub
 End Class

@@ -28,7 +28,7 @@ Public Class frmClientProfile
         If LoadClientCard Then
             txtCardHolder.Text = _Client.CreditCardHolder
             txtCardNumber.Text = _Client.CardNumberNoSpace
-            If _Client.CreditCardExpiryDate > Date.MinValue Then txtExpiry.Text = Format(_Client.CreditCardExpiryDate, "MM/yy")
+            If _Client.CreditCardExpiryDate.Length = 4 Then txtExpiry.Text = _Client.CreditCardExpiryDate.Insert(2, "/") ' stored as MMYY
             txtAddress.Text = _Client.CreditCardAddress.AddressLine1
             txtPostCode.Text = _Client.CCPostCode
         End If
