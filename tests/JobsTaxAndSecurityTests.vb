@@ -404,6 +404,49 @@ Public Class JobsTaxAndSecurityTests
     End Sub
 
     <Fact>
+    Public Sub J066_PackageOpenedFirstAfterLogInOrSave_ListsItsServicesOnlyAsOnIt()
+        AddGroups("J066")
+        Scalar("INSERT INTO tblItemMaster (ItemID, ItemCode, ItemName, ActivityID, ChargeType, ItemType, Discount, TaskTimer, LoyaltyCredit) VALUES ('J066', 'TJ066', 'Hot desk J066', 'J066', 1, 6, 0, 0, 0)")
+        Try
+            Dim s As OTIISSystem = Login()
+            Dim Desk As HottdeskService = s.AddHottdeskService("Desk J066", False, s.GetItemMasterByCode("TJ066"))
+            Dim Locker As HottdeskService = s.AddHottdeskService("Locker J066", False, s.GetItemMasterByCode("TJ066"))
+            Dim Parking As HottdeskService = s.AddHottdeskService("Parking J066", False, s.GetItemMasterByCode("TJ066"))
+            Dim a As HottdeskPackage = s.GetCountry("AU").AddHottdeskPackage("Package J066A", s.GetItemMasterByCode("TJ066"), False, OTIISPackageStatus.Active)
+            a.AddHottdeskService(Desk) : a.AddHottdeskService(Locker)
+            s.GetCountry("AU").AddHottdeskPackage("Package J066B", s.GetItemMasterByCode("TJ066"), False, OTIISPackageStatus.Active).AddHottdeskService(Parking)
+            ' the first package frmSelectHottdeskPackage opens in frmHottdeskPackage (LoadAllAllocatedServices): on it, then not on it
+            Dim Lists As Func(Of OTIISSystem, String, String) =
+                Function(sys, name)
+                    Dim v As DataView = sys.GetCountry("AU").GetAllHottdeskPackage()
+                    v.RowFilter = "Description='" & name & "'"
+                    Dim p As New HottdeskPackage(CType(v(0).Row, OTIISDBLib.OTIISDataSet.tblHottdeskPackageRow))
+                    Dim notOn As New List(Of String), onIt As New List(Of String)
+                    For i As Integer = 0 To sys.HottdeskServiceCount - 1
+                        Dim sv As HottdeskService = sys.GetHottdeskService(i)
+                        If sv.Description.EndsWith("J066") AndAlso p.GetHottdeskService(sv.ServiceID) Is Nothing Then notOn.Add(sv.Description)
+                    Next
+                    For i As Integer = 0 To p.HottdeskServiceCount - 1
+                        onIt.Add(p.GetHottdeskService(i).Description)
+                    Next
+                    Return String.Join(", ", onIt) & "; " & String.Join(", ", notOn)
+                End Function
+            s.SaveChanges() ' File > Save, which added rows: the data is reloaded
+            s.Refresh(s.CurrentSite.SiteID, False)
+            Assert.Equal("Desk J066, Locker J066; Parking J066", Lists(s, "Package J066A"))
+            Assert.Equal("Parking J066; Desk J066, Locker J066", Lists(s, "Package J066B"))
+            Assert.Equal("Parking J066; Desk J066, Locker J066", Lists(Login(), "Package J066B"))
+            Assert.Equal("Desk J066, Locker J066; Parking J066", Lists(Login(), "Package J066A"))
+        Finally
+            Scalar("DELETE FROM tblHottdeskServiceOnPackage WHERE PackageID IN (SELECT PackageID FROM tblHottdeskPackage WHERE ItemID='J066')")
+            Scalar("DELETE FROM tblHottdeskPackage WHERE ItemID='J066'")
+            Scalar("DELETE FROM tblHottdeskService WHERE ItemID='J066'")
+            Scalar("DELETE FROM tblItemMaster WHERE ItemID='J066'")
+            RemoveGroups("J066")
+        End Try
+    End Sub
+
+    <Fact>
     Public Sub J068_DebtorsFile_IsCheckedAndUploadedForAFranchiseSite()
         Scalar("INSERT INTO tblSite (SiteID, SiteName, Description, LocationCode, SiteType, AddressLine1, PostCode, CompanyID, HottdeskCode, TaxOnTotal, TaxRate, CallBilling, InternetBilling, AccountSummary, CallBillingLimit, InternetBillingLimit, HottdeskVersion, ReportType, WorkstationPackagesEnabled) VALUES ('TJ068', 'Franchise J068', 'J068', 'SY1', 1, '9 Pitt Street', '2000', 'HQ', 'SY1', 0, 10, 0, 0, 1, 0, 0, 2, 2, 0)")
         Dim Bad As String = IO.Path.GetTempFileName(), Good As String = IO.Path.GetTempFileName()

@@ -56,6 +56,7 @@ Partial Public Class HottdeskPackage
 
     ''' <summary>The service on the package, Nothing when the package lacks it.</summary>
     Public Function GetHottdeskService(ByVal ServiceID As String) As HottdeskService
+        ServiceRows()
         If FirstRow("tblHottdeskServiceOnPackage", "PackageID=" & PackageID & " AND ServiceID=" & CInt(ServiceID)) Is Nothing Then Return Nothing
         Return HottdeskService.Find(ServiceID)
     End Function
