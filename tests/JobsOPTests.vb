@@ -358,6 +358,40 @@ Public Class JobsOPTests
     End Sub
 
     <Fact>
+    Public Sub J152_J153_CommentScreensOpenedFirstAfterLogInOrSave_ListTheStoredPreviews()
+        SetupSite()
+        Try
+            SiteWithClient("T152BA")
+            Dim theSystem As OTIISSystem = SiteWithClient("T152BB")
+            ' J149 (View Preview Data), File > Save, then the comments of both clients
+            theSystem.CurrentSite.GeneratePreviewInvoices(True)
+            theSystem.SaveChanges()
+            Dim v As VariationSummaryView = theSystem.CurrentSite.GetVariationCommentsSummary()
+            Dim o As OutstandingSummaryView = theSystem.CurrentSite.GetOutstandingCommentsSummary()
+            For i As Integer = 0 To 1
+                v.GetInvoicePreview(i).Comments = "Variation " & CStr(v(i)("ClientCode"))
+                o.GetInvoicePreview(i).CommentsOutstanding = "Outstanding " & CStr(o(i)("ClientCode"))
+            Next
+            ' frmSelectVariation and frmSelectOutstanding opened first after the reload of a File > Save, and after a new log-in
+            theSystem.Refresh("TS154", False)
+            Dim fresh As New OTIISSystem("admin", "admin", False)
+            fresh.Refresh("TS154", False)
+            For Each sys As OTIISSystem In New OTIISSystem() {theSystem, fresh}
+                Assert.Equal(New String() {"T152BA: Variation T152BA 100", "T152BB: Variation T152BB 100"},
+                             sys.CurrentSite.GetVariationCommentsSummary().Cast(Of DataRowView).Select(Function(r) r("ClientCode") & ": " & r("Comments") & " " & CDec(r("ThisMonth")).ToString("0")).ToArray)
+                Assert.Equal(New String() {"T152BA: Outstanding T152BA", "T152BB: Outstanding T152BB"},
+                             sys.CurrentSite.GetOutstandingCommentsSummary().Cast(Of DataRowView).Select(Function(r) r("ClientCode") & ": " & r("Comments")).ToArray)
+            Next
+            ' the next File > Save keeps one stored preview per client
+            theSystem.SaveChanges()
+            Assert.Equal(2, CInt(Scalar("SELECT COUNT(*) FROM tblInvoicePreview WHERE SiteID='TS154'")))
+            Assert.Equal(2, CInt(Scalar("SELECT COUNT(*) FROM tblCommentsOutstanding WHERE SiteID='TS154'")))
+        Finally
+            RemoveSite()
+        End Try
+    End Sub
+
+    <Fact>
     Public Sub J155_ImportedCallChargeIsListedAndDeleted()
         SetupSite()
         Try

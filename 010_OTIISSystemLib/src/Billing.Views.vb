@@ -402,6 +402,7 @@ Public MustInherit Class PreviewSummaryView
         Table.Columns.Add("InvoiceNo", GetType(String))
         Table.Columns.Add("Comments", GetType(String))
         Table.Columns.Add("CommentsSnr", GetType(String))
+        If Not Site.IsPreviewCreated Then Site.GeneratePreviewInvoices(True)
         For Each p As DataRow In Rows("tblInvoicePreview", AndFilter(Site.SiteFilter(), "PeriodCode=" & Q(Site.GetOpenPeriod.PeriodCode)))
             Dim c As Client = Client.Find(p("ClientID"))
             If c Is Nothing Then Continue For
