@@ -745,4 +745,28 @@ Public Class JobsClientTests
             Clean()
         End Try
     End Sub
+
+    ''' As frmClient's OK with Apply Payment ticked (ValidateEntry): the card holder's country is asked only where the
+    ''' Payment tab lists the countries (a non-PCI site) and the site's country has states to check the post code against.
+    <Fact>
+    Public Sub J081_PaymentCountryIsAskedOnlyAtANonPCISiteWhoseCountryHasStates()
+        Dim clean As Action = Sub()
+                                  Scalar("DELETE FROM tblState WHERE CountryCode='AU' AND StateCode='TJ81'")
+                                  Scalar("DELETE FROM tblNonPCICountry WHERE CountryCode='AU'")
+                              End Sub
+        clean()
+        Try
+            Dim theSystem As New OTIISSystem("admin", "admin", False)
+            Assert.True(theSystem.CurrentSite.Country.IsPCICountry)
+            Assert.False(theSystem.IsISOCountryRequired("AUD"))
+            Scalar("INSERT INTO tblNonPCICountry (CountryCode) VALUES ('AU')")
+            theSystem = New OTIISSystem("admin", "admin", False)
+            Assert.False(theSystem.CurrentSite.Country.IsPCICountry)
+            Assert.False(theSystem.IsISOCountryRequired("AUD"))
+            Scalar("INSERT INTO tblState (CountryCode, StateCode, StateName) VALUES ('AU', 'TJ81', 'Test state')")
+            Assert.True(New OTIISSystem("admin", "admin", False).IsISOCountryRequired("AUD"))
+        Finally
+            clean()
+        End Try
+    End Sub
 End Class

@@ -274,10 +274,11 @@ Partial Public Class OTIISSystem
         AddRow(r)
     End Sub
 
-    ''' <summary>True when card payments in the currency need the card holder's ISO country.</summary>
+    ''' <summary>True when card details typed in for the currency need the card holder's ISO country: a country
+    ''' using it takes the card on the forms (tblNonPCICountry) and has states the post code is checked against.</summary>
     Public Function IsISOCountryRequired(ByVal CurrencyCode As String) As Boolean
         For Each r As DataRow In Rows("tblCountry", "CurrencyCode=" & Q(CurrencyCode))
-            If FirstRow("tblNonPCICountry", "CountryCode=" & Q(r("CountryCode"))) Is Nothing Then Return True
+            If FirstRow("tblNonPCICountry", "CountryCode=" & Q(r("CountryCode"))) IsNot Nothing AndAlso FirstRow("tblState", "CountryCode=" & Q(r("CountryCode"))) IsNot Nothing Then Return True
         Next
         Return False
     End Function
