@@ -769,4 +769,27 @@ Public Class JobsClientTests
             clean()
         End Try
     End Sub
+
+    ''' As frmClient's Payment tab (UpdatePaymentOption), OK and File > Save, then the client opened again
+    ''' (LoadPaymentOption): Apply Payment shows as it was saved, unticked and ticked.
+    <Fact>
+    Public Sub J081_ApplyPaymentShowsAsItWasSaved()
+        Dim theSystem As New OTIISSystem("admin", "admin", False)
+        Remove("TJ081P")
+        Try
+            AddClient(theSystem, "TJ081P")
+            For Each apply As Boolean In New Boolean() {False, True}
+                Dim c As Client = theSystem.CurrentSite.GetClientByCode("TJ081P")
+                c.ActivatePaymentOption = apply
+                c.PaymentType = theSystem.GetPaymentType(0)
+                c.ProposedAmount = 150D
+                theSystem.SaveChanges()
+                theSystem = New OTIISSystem("admin", "admin", False)
+                Assert.Equal(apply, theSystem.CurrentSite.GetClientByCode("TJ081P").HasCurrentPaymentOption)
+            Next
+        Finally
+            Scalar("DELETE FROM tblClientPaymentOption WHERE ClientID IN (SELECT ClientID FROM tblClient WHERE ClientCode='TJ081P')")
+            Remove("TJ081P")
+        End Try
+    End Sub
 End Class

@@ -535,8 +535,9 @@ Public Class JobsMNTests
         Dim theSystem As OTIISSystem = Setup("J136")
         Dim f As String = IO.Path.GetTempFileName()
         Try
-            ' frmClient's payment page, then File > Save
+            ' frmClient's payment page with Apply Payment ticked, then File > Save
             Dim c As Client = theSystem.CurrentSite.GetClientByCode("TJ136A")
+            c.ActivatePaymentOption = True
             c.PaymentType = theSystem.GetPaymentType("Z6")
             c.ProposedAmount = 120D
             c.AccountName = "Ann Lee" : c.BankBSB = "062000" : c.BankAccountNo = "1234"

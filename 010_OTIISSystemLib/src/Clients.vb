@@ -503,7 +503,7 @@ Partial Public Class Client
 
     Public ReadOnly Property HasCurrentPaymentOption() As Boolean
         Get
-            Return PaymentType IsNot Nothing
+            Return PaymentType IsNot Nothing AndAlso ActivatePaymentOption
         End Get
     End Property
 
