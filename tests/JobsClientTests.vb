@@ -792,4 +792,23 @@ Public Class JobsClientTests
             Remove("TJ081P")
         End Try
     End Sub
+
+    ''' As frmClient's Payment tab at a non-PCI site (UpdateClientCreditCard, then LoadState when opened again): the card
+    ''' holder's country and state are saved with the card and shown again.
+    <Fact>
+    Public Sub J081_CardHoldersStateIsSavedWithTheCard()
+        Dim theSystem As New OTIISSystem("admin", "admin", False)
+        Remove("TJ081S")
+        Try
+            Dim c As Client = AddClient(theSystem, "TJ081S")
+            c.ISOCountryCode = "AU"
+            c.StateCode = "NSW"
+            theSystem.SaveChanges()
+            Assert.Equal("NSW", CStr(Scalar("SELECT StateCode FROM tblClientCreditCard WHERE ClientID=@p0", c.ClientID)))
+            Assert.Equal("NSW", New OTIISSystem("admin", "admin", False).CurrentSite.GetClientByCode("TJ081S").StateCode)
+        Finally
+            Scalar("DELETE FROM tblClientCreditCard WHERE ClientID IN (SELECT ClientID FROM tblClient WHERE ClientCode='TJ081S')")
+            Remove("TJ081S")
+        End Try
+    End Sub
 End Class

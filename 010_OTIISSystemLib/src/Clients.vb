@@ -130,10 +130,10 @@ Partial Public Class Client
 
     Public Property StateCode() As String
         Get
-            Return GetStr("StateCode")
+            Return GetDetail("tblClientCreditCard", "ClientID", "StateCode")
         End Get
         Set(ByVal Value As String)
-            [Set]("StateCode", Value)
+            SetDetail("tblClientCreditCard", "ClientID", "StateCode", Value)
         End Set
     End Property
 
