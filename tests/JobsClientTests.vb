@@ -783,17 +783,17 @@ Public Class JobsClientTests
     <Fact>
     Public Sub J081_CreateProfileOpensWithTheExpiryOnFile()
         Dim Clean = Sub()
-                        Scalar("DELETE FROM tblClientCreditCard WHERE ClientID IN ('TJ081PSYD01', 'TJ081QSYD01')")
-                        Remove("TJ081P") : Remove("TJ081Q")
+                        Scalar("DELETE FROM tblClientCreditCard WHERE ClientID IN ('TJ081ESYD01', 'TJ081FSYD01')")
+                        Remove("TJ081E") : Remove("TJ081F")
                     End Sub
         Clean()
         Try
             Dim theSystem As New OTIISSystem("admin", "admin", False)
-            AddClient(theSystem, "TJ081P").CreditCardExpiryDate = "0929"
-            AddClient(theSystem, "TJ081Q")
+            AddClient(theSystem, "TJ081E").CreditCardExpiryDate = "0929"
+            AddClient(theSystem, "TJ081F")
             theSystem.SaveChanges()
             theSystem = New OTIISSystem("admin", "admin", False)
-            For Each c As String() In New String()() {New String() {"TJ081P", "09/29"}, New String() {"TJ081Q", ""}}
+            For Each c As String() In New String()() {New String() {"TJ081E", "09/29"}, New String() {"TJ081F", ""}}
                 Using f As New VelveTia.frmClientProfile
                     Dim flags As Reflection.BindingFlags = Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Instance
                     GetType(VelveTia.frmClientProfile).GetField("_Client", flags).SetValue(f, theSystem.CurrentSite.GetClientByCode(c(0)))
@@ -803,6 +803,72 @@ Public Class JobsClientTests
             Next
         Finally
             Clean()
+        End Try
+    End Sub
+
+    ''' As frmClient's OK with Apply Payment ticked (ValidateEntry): the card holder's country is asked only where the
+    ''' Payment tab lists the countries (a non-PCI site) and the site's country has states to check the post code against.
+    <Fact>
+    Public Sub J081_PaymentCountryIsAskedOnlyAtANonPCISiteWhoseCountryHasStates()
+        Dim clean As Action = Sub()
+                                  Scalar("DELETE FROM tblState WHERE CountryCode='AU' AND StateCode='TJ81'")
+                                  Scalar("DELETE FROM tblNonPCICountry WHERE CountryCode='AU'")
+                              End Sub
+        clean()
+        Try
+            Dim theSystem As New OTIISSystem("admin", "admin", False)
+            Assert.True(theSystem.CurrentSite.Country.IsPCICountry)
+            Assert.False(theSystem.IsISOCountryRequired("AUD"))
+            Scalar("INSERT INTO tblNonPCICountry (CountryCode) VALUES ('AU')")
+            theSystem = New OTIISSystem("admin", "admin", False)
+            Assert.False(theSystem.CurrentSite.Country.IsPCICountry)
+            Assert.False(theSystem.IsISOCountryRequired("AUD"))
+            Scalar("INSERT INTO tblState (CountryCode, StateCode, StateName) VALUES ('AU', 'TJ81', 'Test state')")
+            Assert.True(New OTIISSystem("admin", "admin", False).IsISOCountryRequired("AUD"))
+        Finally
+            clean()
+        End Try
+    End Sub
+
+    ''' As frmClient's Payment tab (UpdatePaymentOption), OK and File > Save, then the client opened again
+    ''' (LoadPaymentOption): Apply Payment shows as it was saved, unticked and ticked.
+    <Fact>
+    Public Sub J081_ApplyPaymentShowsAsItWasSaved()
+        Dim theSystem As New OTIISSystem("admin", "admin", False)
+        Remove("TJ081P")
+        Try
+            AddClient(theSystem, "TJ081P")
+            For Each apply As Boolean In New Boolean() {False, True}
+                Dim c As Client = theSystem.CurrentSite.GetClientByCode("TJ081P")
+                c.ActivatePaymentOption = apply
+                c.PaymentType = theSystem.GetPaymentType(0)
+                c.ProposedAmount = 150D
+                theSystem.SaveChanges()
+                theSystem = New OTIISSystem("admin", "admin", False)
+                Assert.Equal(apply, theSystem.CurrentSite.GetClientByCode("TJ081P").HasCurrentPaymentOption)
+            Next
+        Finally
+            Scalar("DELETE FROM tblClientPaymentOption WHERE ClientID IN (SELECT ClientID FROM tblClient WHERE ClientCode='TJ081P')")
+            Remove("TJ081P")
+        End Try
+    End Sub
+
+    ''' As frmClient's Payment tab at a non-PCI site (UpdateClientCreditCard, then LoadState when opened again): the card
+    ''' holder's country and state are saved with the card and shown again.
+    <Fact>
+    Public Sub J081_CardHoldersStateIsSavedWithTheCard()
+        Dim theSystem As New OTIISSystem("admin", "admin", False)
+        Remove("TJ081S")
+        Try
+            Dim c As Client = AddClient(theSystem, "TJ081S")
+            c.ISOCountryCode = "AU"
+            c.StateCode = "NSW"
+            theSystem.SaveChanges()
+            Assert.Equal("NSW", CStr(Scalar("SELECT StateCode FROM tblClientCreditCard WHERE ClientID=@p0", c.ClientID)))
+            Assert.Equal("NSW", New OTIISSystem("admin", "admin", False).CurrentSite.GetClientByCode("TJ081S").StateCode)
+        Finally
+            Scalar("DELETE FROM tblClientCreditCard WHERE ClientID IN (SELECT ClientID FROM tblClient WHERE ClientCode='TJ081S')")
+            Remove("TJ081S")
         End Try
     End Sub
 End Class

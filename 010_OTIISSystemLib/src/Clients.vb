@@ -130,10 +130,10 @@ Partial Public Class Client
 
     Public Property StateCode() As String
         Get
-            Return GetStr("StateCode")
+            Return GetDetail("tblClientCreditCard", "ClientID", "StateCode")
         End Get
         Set(ByVal Value As String)
-            [Set]("StateCode", Value)
+            SetDetail("tblClientCreditCard", "ClientID", "StateCode", Value)
         End Set
     End Property
 
@@ -503,7 +503,7 @@ Partial Public Class Client
 
     Public ReadOnly Property HasCurrentPaymentOption() As Boolean
         Get
-            Return PaymentType IsNot Nothing
+            Return PaymentType IsNot Nothing AndAlso ActivatePaymentOption
         End Get
     End Property
 
