@@ -7,6 +7,7 @@ Public Class JobsClientTests
     Private Shared ReadOnly Conn As String = Configuration.ConfigurationManager.AppSettings("ConnectionString")
     ' Read before the first web-service client exists (see DocGenLibTests); DocGenLib keeps it.
     Private Shared ReadOnly DocGenUrl As String = DocGenLib.DocGenSystem.DocGenWebServiceURL
+    Private Shared ReadOnly Gateway As String = Configuration.ConfigurationManager.AppSettings("PaymentGatewayService")
 
     Private Shared Function Scalar(ByVal Sql As String, ByVal ParamArray Values As Object()) As Object
         Using cn As New SqlConnection(Conn), cmd As New SqlCommand(Sql, cn)
@@ -802,6 +803,37 @@ Public Class JobsClientTests
                 End Using
             Next
         Finally
+            Clean()
+        End Try
+    End Sub
+
+    ''' As frmClientProfile's OK for the Payment tab's Create: a card the gateway declines is not registered (the form shows
+    ''' the gateway's message), an approved card's authorisation is stored as the client's token.
+    <Fact>
+    Public Sub J081_CreateProfileRegistersOnlyAnApprovedCard()
+        Const card As String = "4000000000000817"
+        Dim Clean = Sub()
+                        Scalar("DELETE FROM tblClientCreditCardToken WHERE ClientID='TJ081TSYD01'")
+                        Scalar("DELETE FROM tblCreditCardPaymentQueue WHERE OrderNumber IN (SELECT OrderNumber FROM tblCreditCardPayment WHERE ClientCode='TJ081T')")
+                        Scalar("DELETE FROM tblCreditCardPayment WHERE ClientCode='TJ081T'")
+                        Remove("TJ081T")
+                    End Sub
+        Clean()
+        Try
+            Dim c As Client = AddClient(New OTIISSystem("admin", "admin", False), "TJ081T")
+            Dim ex As ApplicationException = Assert.Throws(Of ApplicationException)(Sub() c.CreateClientProfile("Ann Lee", card, Today.AddYears(2), "1 George St", "2000"))
+            Assert.Equal("Do not honour", ex.Message)
+            Assert.False(c.HasToken)
+            Assert.Equal(0, CInt(Scalar("SELECT COUNT(*) FROM tblClientCreditCardToken WHERE ClientID='TJ081TSYD01'")))
+            Using wc As New Net.WebClient
+                wc.UploadValues(Gateway & "approve", New Specialized.NameValueCollection From {{"CardNumber", card}})
+            End Using
+            c.CreateClientProfile("Ann Lee", card, Today.AddYears(2), "1 George St", "2000")
+            Assert.True(c.HasToken)
+        Finally
+            Using wc As New Net.WebClient
+                wc.UploadString(Gateway & "approve?CardNumber=" & card, "DELETE", "")
+            End Using
             Clean()
         End Try
     End Sub

@@ -193,6 +193,8 @@ Partial Public Class Client
     ''' <summary>Registers the card with the processor (an authorisation request without amount); its order number is the client's token.</summary>
     Public Sub CreateClientProfile(ByVal CardHolder As String, ByVal CardNumber As String, ByVal Expiry As Date, ByVal Address As String, ByVal PostCode As String)
         Dim r As DataRow = Submit(DefaultSite, Me, Nothing, CardNumber, CardHolder, Nothing, Expiry.ToString("yy"), Expiry.ToString("MM"), 0D, CreditCardPaymentTransactionType.Authorisation)
+        Dim result As New CreditCardPaymentResult(r)
+        If result.ResultCode <> CreditCardPaymentResultType.Approved Then Throw New ApplicationException(result.MerchantErrorMsg)
         CreditCardHolder = CardHolder
         CreditCardAddress.AddressLine1 = Address
         CCPostCode = PostCode
