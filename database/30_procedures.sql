@@ -389,6 +389,8 @@ BEGIN
   DECLARE v_site VARCHAR(5);
   SELECT InvoiceNo, SiteID INTO v_inv, v_site FROM (SELECT InvoiceNo, SiteID FROM tblInvoice WHERE ClientID = p_ClientID AND PeriodCode = p_PeriodCode
     UNION ALL SELECT InvoiceNo, SiteID FROM tblInvoicePreview WHERE ClientID = p_ClientID AND PeriodCode = p_PeriodCode) i LIMIT 1;
+  -- a preview built but not stored yet: the number and site it is stored under (Site.BuildPreview)
+  IF v_inv IS NULL THEN SELECT CONCAT(ClientID, p_PeriodCode), DefaultSite INTO v_inv, v_site FROM tblClient WHERE ClientID = p_ClientID; END IF;
   IF v_inv IS NOT NULL THEN
     SET @c_sql = CONCAT('INSERT INTO ', ELT(p_CommentType, 'tblComments', 'tblCommentsSnr', 'tblCommentsOutstanding', 'tblCommentsOutstandingSnr'),
       ' (InvoiceNo, ClientID, PeriodCode, SiteID, ', IF(p_CommentType = 2, 'SnrComments', 'Comments'),
@@ -410,6 +412,8 @@ BEGIN
   DECLARE v_site VARCHAR(5);
   SELECT InvoiceNo, SiteID INTO v_inv, v_site FROM (SELECT InvoiceNo, SiteID FROM tblInvoice WHERE ClientID = p_ClientID AND PeriodCode = p_PeriodCode
     UNION ALL SELECT InvoiceNo, SiteID FROM tblInvoicePreview WHERE ClientID = p_ClientID AND PeriodCode = p_PeriodCode) i LIMIT 1;
+  -- a preview built but not stored yet: the number and site it is stored under (Site.BuildPreview)
+  IF v_inv IS NULL THEN SELECT CONCAT(ClientID, p_PeriodCode), DefaultSite INTO v_inv, v_site FROM tblClient WHERE ClientID = p_ClientID; END IF;
   IF v_inv IS NOT NULL AND p_CommentType = 2 THEN
     INSERT INTO tblCommentsVariationSnr (InvoiceNo, ActivityID, ClientID, PeriodCode, SiteID, Closed, SnrComments, Createby, DateCreated, LastUpdated, Updatedby)
     VALUES (v_inv, p_ActivityID, p_ClientID, p_PeriodCode, v_site, 0, p_Comments, p_Username, NOW(), NOW(), p_Username)

@@ -392,6 +392,36 @@ Public Class JobsOPTests
     End Sub
 
     <Fact>
+    Public Sub J152_J153_CommentsOnAPreviewNotYetStoredAreKeptAfterLogIn()
+        SetupSite()
+        Try
+            SiteWithClient("T152CA")
+            Dim theSystem As OTIISSystem = SiteWithClient("T152CB")
+            Assert.Equal(0, CInt(Scalar("SELECT COUNT(*) FROM tblInvoicePreview WHERE SiteID='TS154'")))
+            ' the period's first sitting (the preview built, not stored): frmVariation's and frmOutstanding's OK, File > Save
+            Dim v As VariationSummaryView = theSystem.CurrentSite.GetVariationCommentsSummary()
+            Dim o As OutstandingSummaryView = theSystem.CurrentSite.GetOutstandingCommentsSummary()
+            For i As Integer = 0 To 1
+                v.GetInvoicePreview(i).CommentsVariation("J154") = "Variation " & CStr(v(i)("ClientCode"))
+                o.GetInvoicePreview(i).CommentsOutstanding = "Outstanding " & CStr(o(i)("ClientCode"))
+            Next
+            theSystem.SaveChanges()
+            ' a new log-in
+            Dim fresh As New OTIISSystem("admin", "admin", False)
+            fresh.Refresh("TS154", False)
+            v = fresh.CurrentSite.GetVariationCommentsSummary()
+            Assert.Equal(New String() {"T152CA: Variation T152CA", "T152CB: Variation T152CB"},
+                         v.Cast(Of DataRowView).Select(Function(r, i) r("ClientCode") & ": " & v.GetInvoicePreview(i).GetCommentsForVariation("J154")).ToArray)
+            Assert.Equal(New String() {"T152CA: Outstanding T152CA", "T152CB: Outstanding T152CB"},
+                         fresh.CurrentSite.GetOutstandingCommentsSummary().Cast(Of DataRowView).Select(Function(r) r("ClientCode") & ": " & r("Comments")).ToArray)
+            Assert.Equal(2, CInt(Scalar("SELECT COUNT(*) FROM tblCommentsVariation WHERE SiteID='TS154' AND Comments LIKE 'Variation T152C_'")))
+            Assert.Equal(2, CInt(Scalar("SELECT COUNT(*) FROM tblCommentsOutstanding WHERE SiteID='TS154' AND Comments LIKE 'Outstanding T152C_'")))
+        Finally
+            RemoveSite()
+        End Try
+    End Sub
+
+    <Fact>
     Public Sub J155_ImportedCallChargeIsListedAndDeleted()
         SetupSite()
         Try
@@ -607,6 +637,28 @@ Public Class JobsOPTests
                 Assert.Equal("N/A", ctl(frm, "txtPaymentMethod").Text)
                 Assert.Equal("Pays by cheque", ctl(frm, "txtPaymentNote").Text)
             End Using
+        Finally
+            RemoveSite()
+        End Try
+    End Sub
+
+    <Fact>
+    Public Sub J153_OutstandingListShowsThePaymentTypeOnlyWhenItsOptionIsActivated()
+        SetupSite()
+        Try
+            SiteWithClient("T153CA")
+            Dim theSystem As OTIISSystem = SiteWithClient("T153CB")
+            ' frmClient's payment page: credit card, Apply Payment ticked for T153CB only, then File > Save
+            For Each code As String In New String() {"T153CA", "T153CB"}
+                Dim c As Client = theSystem.CurrentSite.GetClientByCode(code)
+                c.PaymentType = theSystem.GetPaymentType("CC")
+                c.ActivatePaymentOption = (code = "T153CB")
+            Next
+            theSystem.SaveChanges()
+            ' frmSelectOutstanding's PM column
+            Dim o As OutstandingSummaryView = theSystem.CurrentSite.GetOutstandingCommentsSummary()
+            o.FilterOnlyWithBalance = False
+            Assert.Equal(New String() {"T153CA: ", "T153CB: CC"}, o.Cast(Of DataRowView).Select(Function(r) r("ClientCode") & ": " & r("PaymentCode").ToString).ToArray)
         Finally
             RemoveSite()
         End Try

@@ -519,7 +519,7 @@ Public Class OutstandingSummaryView
         r("AgingBalance60") = Preview.AgingBalance60
         r("AgingBalance90") = Preview.AgingBalance90
         r("DepositHeld") = Preview.DepositHeld
-        If Client.PaymentType IsNot Nothing Then r("PaymentCode") = Client.PaymentType.PaymentCode
+        If Client.HasCurrentPaymentOption Then r("PaymentCode") = Client.PaymentType.PaymentCode
         r("Comments") = Preview.CommentsOutstanding
         r("CommentsSnr") = Preview.SnrCommentsOustanding
     End Sub
