@@ -541,6 +541,7 @@ Public Class DocGenSystem
                 fs = New FileStream(FilePath & "\" & JobID & ExtensionString, FileMode.CreateNew)
                 bw = New BinaryWriter(fs)
                 bw.Write(reportData)
+                bw.Close()
             End If
             Process.Start(FilePath & "\" & JobID & ExtensionString)
         Catch ex As Exception
