@@ -12,8 +12,8 @@ Module [Global]
 
     Private _DocGenData As DocGenData
     ''' <summary>
-    ''' LoadData assigns an empty DocGenData before fetching. If the fetch throws, later reads
-    ''' return that empty set without retrying.
+    ''' LoadData assigns an empty DocGenData before fetching. If the fetch throws, the cache is
+    ''' cleared so the next read fetches again.
     ''' </summary>
     Friend ReadOnly Property OTIISDocGenData() As DocGenData
         Get
@@ -90,7 +90,13 @@ Module [Global]
         ' Wrappers created before a reload keep pointing at rows of the disposed dataset.
         If _DocGenData IsNot Nothing Then _DocGenData.Dispose()
         _DocGenData = New DocGenData
-        _DocGenData.Merge(MyWebService.GetFullDataset)
+        Try
+            _DocGenData.Merge(MyWebService.GetFullDataset)
+        Catch
+            _DocGenData.Dispose()
+            _DocGenData = Nothing
+            Throw
+        End Try
 
     End Sub
 
