@@ -79,6 +79,7 @@ Public Class DownLoadUpdate
             testuri = New Uri(Globals.Test_Site)
             webRequest = WebRequest.Create(testuri)
             TestResponse = webRequest.GetResponse
+            TestResponse.Close()
             Return True
 
         Catch ex As Exception
@@ -120,7 +121,7 @@ Public Class DownLoadUpdate
             ret = readStream.Read(buf, 0, 10240)
             strbuf = New [String](buf, 0, ret)
             'Read the rest of stream
-            ret = readStream.Read(buf, 0, 10240)
+            strbuf &= readStream.ReadToEnd()
             readStream.Close()
             webResp.Close()
 
@@ -226,7 +227,7 @@ Public Class DownLoadUpdate
             ret = readStream.Read(buf, 0, 10240)
             strbuf = New [String](buf, 0, ret)
             'Read the rest of stream
-            ret = readStream.Read(buf, 0, 10240)
+            strbuf &= readStream.ReadToEnd()
             readStream.Close()
             webResp.Close()
 
@@ -274,17 +275,18 @@ Public Class DownLoadUpdate
     Function DownLoadFile() As Boolean
 
         Static downloadTimer As New Stopwatch
+        Dim reqstream As Stream = Nothing
+        Dim fstream As FileStream = Nothing
+        Dim webResp As HttpWebResponse = Nothing
 
         Try
 
             'Create the web request
             Dim ubound, [cbyte], byteread, i As Integer
-            Dim reqstream As Stream
-            Dim fstream As FileStream
 
             Dim webReq As HttpWebRequest = HttpWebRequest.Create(Globals.Base_Url & Globals.Update_FileName)
             webReq.Credentials = New NetworkCredential(Globals.User_Name, Globals.User_Auth)
-            Dim webResp As HttpWebResponse = webReq.GetResponse
+            webResp = webReq.GetResponse
             reqstream = webResp.GetResponseStream
 
             ' Initiliase the buffer variable to be much larger than the actual file size for the moment
@@ -351,6 +353,10 @@ Public Class DownLoadUpdate
 
             Return False
 
+        Finally
+            If fstream IsNot Nothing Then fstream.Close()
+            If reqstream IsNot Nothing Then reqstream.Close()
+            If webResp IsNot Nothing Then webResp.Close()
         End Try
 
     End Function
@@ -642,7 +648,7 @@ Public Class DownLoadUpdate
         downloadBatch.BatchTime = stopWatch.ElapsedMilliseconds
 
         'First , calculate that batches connection speed
-        If (downloadBatch.ReadNumber Mod downloadBatchSampleSize) = 0 Then
+        If (downloadBatch.ReadNumber Mod downloadBatchSampleSize) = 0 AndAlso downloadBatch.BatchTime > 0 Then
 
             Dim NetSpeed As Double = downloadBatch.BatchSize / downloadBatch.BatchTime
 
