@@ -250,7 +250,7 @@ Public Class SystemDiagnostic
             ' Bytes become whole megabytes, rounded up. For example, 8,589,934,592 bytes gives
             ' "8192".
             _TotalPhysicalMemory = Math.Ceiling(CDec(objMgmt("totalphysicalmemory").ToString) / 1024 / 1024)
-            _LogOnUser = objMgmt("Username").ToString
+            _LogOnUser = Convert.ToString(objMgmt("Username"))
             _DomainName = objMgmt("Domain").ToString
 
         Next
