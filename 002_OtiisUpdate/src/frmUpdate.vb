@@ -51,7 +51,7 @@ Public Class frmUpdate
             Label_InstalledDir.Text = Application.StartupPath
         Catch ex As Exception
             Label_InstalledDir.Text = "Error retrieving installation directory !"
-            Label_FreeSpaceMB.ForeColor = Color.FromArgb(255, 0, 0)
+            Label_InstalledDir.ForeColor = Color.FromArgb(255, 0, 0)
         End Try
 
         ' Below 10 MB the value is only shown in red and nothing is blocked.
@@ -167,6 +167,7 @@ Public Class frmUpdate
             Else
                 PopUpMessage.DisplayPopUp(3, "Local Update cannot be Found!   Please check your 'Options'.")
                 Application.Exit()
+                Exit Sub
             End If
         End If
 
@@ -220,11 +221,13 @@ Public Class frmUpdate
     Private Sub Button_About_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button_About.Click
         Dim About As New frmAbout
         About.ShowDialog()
+        About.Dispose()
     End Sub
 
     Private Sub Button_Options_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button_Options.Click
         Dim Option_Form As New frmOptions
         Option_Form.ShowDialog()
+        Option_Form.Dispose()
     End Sub
 
     Private Sub Button_Next_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button_Next.Click
@@ -301,6 +304,7 @@ Public Class frmUpdate
         Dim about As New frmNetworkConnection
 
         about.ShowDialog(Me)
+        about.Dispose()
     End Sub
 
 #End Region
