@@ -17,6 +17,7 @@ Public Class OTIISCBSDB
     End Sub
     Public Sub New()
         InitializeComponent()
+        SetConnectionString()
     End Sub
     ''' <summary>
     ''' InitializeComponent must run first because it creates SqlConnection1, which the property
@@ -31,6 +32,9 @@ Public Class OTIISCBSDB
         If disposing Then
             If Not (components Is Nothing) Then
                 components.Dispose()
+            End If
+            If Not (SqlConnection1 Is Nothing) Then
+                SqlConnection1.Dispose()
             End If
         End If
         MyBase.Dispose(disposing)
@@ -1492,8 +1496,8 @@ Public Class OTIISCBSDB
             sdaCreditNoteAllocation.Update(dsOTIIS)
             trans.Commit()
         Catch ex As Exception
-            RollBackTransaction(trans, ex)
             Globals.LogErr(ex.ToString)
+            RollBackTransaction(trans, ex)
         End Try
         Return newrowCreditNote.CreditNoteID
     End Function
@@ -1557,7 +1561,7 @@ Public Class OTIISCBSDB
             trans.Commit()
             Return True
         Catch ex As Exception
-            RollBackTransaction(trans, ex)
+            RollBackTransaction(trans, ex, False)
             Globals.LogErr(ex.ToString)
             Return False
         End Try
@@ -1603,7 +1607,7 @@ Public Class OTIISCBSDB
             trans.Commit()
             Return True
         Catch ex As Exception
-            RollBackTransaction(trans, ex)
+            RollBackTransaction(trans, ex, False)
             Globals.LogErr(ex.ToString)
             Return False
         End Try
@@ -1654,7 +1658,9 @@ Public Class OTIISCBSDB
     ''' </summary>
     Private Shared Sub RollBackTransaction(ByVal Trans As SqlTransaction, ByVal e As Exception, Optional ByVal ThrowOriginalException As Boolean = True)
         Try
-            Trans.Rollback()
+            If Trans IsNot Nothing Then Trans.Rollback()
+        Catch ex As InvalidOperationException
+            ' The transaction has already completed or been disposed; e is rethrown below.
         Catch ex As SqlException
             ' Connection is Nothing once the transaction has already been committed, rolled back
             ' or ended by the server. In that case the rollback error is dropped and e is rethrown
