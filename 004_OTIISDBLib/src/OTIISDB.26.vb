@@ -78,7 +78,7 @@ Partial Public Class OTIISDB
 
         sdaActiveSuite.UpdateCommand.Parameters.Add( _
             New SqlParameter("@Original_ClientID", SqlDbType.VarChar, 20, _
-            ParameterDirection.InputOutput, False, CType(0, Byte), CType(0, _
+            ParameterDirection.Input, False, CType(0, Byte), CType(0, _
             Byte), OTIISDB.colClientID, DataRowVersion.Original, Nothing))
         ' Binds the ReviewCount loaded into the row, not the edited value.
         sdaActiveSuite.UpdateCommand.Parameters.Add( _
