@@ -409,7 +409,14 @@ Partial Public Class OTIISDB
         ' Update sends this table's inserts, updates and deletes row by row, raising the handlers
         ' attached above for each row. It needs at least one table mapping, and its first source
         ' table names the DataSet table to save.
-        sdaAdapter.Update(theChanges, sdaAdapter.TableMappings(0).SourceTable)
+        Try
+            sdaAdapter.Update(theChanges, sdaAdapter.TableMappings(0).SourceTable)
+        Finally
+            RemoveHandler sdaAdapter.RowUpdated, AddressOf sdaAdapter_RowUpdatedLastOneWinWithIgnorePK
+            RemoveHandler sdaAdapter.RowUpdating, AddressOf sdaAdapter_RowUpdatingIgnorePKViolation
+            RemoveHandler sdaAdapter.RowUpdated, AddressOf sdaAdapter_RowUpdatedLastOneWin
+            RemoveHandler sdaAdapter.RowUpdated, AddressOf sdaAdapter_RowUpdatedIgnoreDeleteOnly
+        End Try
     End Sub
 
     Private Sub UpdatePreviewData(ByVal PreviewData As DataSet, _
@@ -444,8 +451,15 @@ Partial Public Class OTIISDB
 
             ' Update without a table name uses each adapter's mapping for the default source table
             ' "Table". Invoice headers are sent before invoice lines.
-            Me.sdaInvoicePreview.Update(PreviewData)
-            Me.sdaInvoiceLinePreview.Update(PreviewData)
+            Try
+                Me.sdaInvoicePreview.Update(PreviewData)
+                Me.sdaInvoiceLinePreview.Update(PreviewData)
+            Finally
+                RemoveHandler Me.sdaInvoicePreview.RowUpdating, AddressOf Me.sdaAdapter_RowUpdatingIgnorePKViolation
+                RemoveHandler Me.sdaInvoiceLinePreview.RowUpdating, AddressOf Me.sdaAdapter_RowUpdatingIgnorePKViolation
+                RemoveHandler Me.sdaInvoicePreview.RowUpdated, AddressOf Me.sdaAdapter_RowUpdatedLastOneWinWithIgnorePK
+                RemoveHandler Me.sdaInvoiceLinePreview.RowUpdated, AddressOf Me.sdaAdapter_RowUpdatedLastOneWinWithIgnorePK
+            End Try
         End If
     End Sub
 
