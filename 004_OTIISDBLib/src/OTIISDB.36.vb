@@ -18,20 +18,25 @@ Partial Public Class OTIISDB
         Try
             sdaClient.SelectCommand.CommandText = "SELECT * From tblClient" & WhereStr
             ' Each adapter has its own SelectCommand, so each one needs its own @SiteID parameter.
+            sdaClient.SelectCommand.Parameters.Clear()
             sdaClient.SelectCommand.Parameters.Add(New SqlParameter("@SiteID", SiteID))
             sdaClient.Fill(ds, tblClient)
             ' The child tables reuse the same WHERE clause in a subquery. Only rows belonging to
             ' the archived clients are loaded, and no child row can lack its parent in the result.
             sdaAddress.SelectCommand.CommandText = "SELECT * FROM tblAddress WHERE ClientID in ( SELECT ClientID From tblClient " & WhereStr & ")"
+            sdaAddress.SelectCommand.Parameters.Clear()
             sdaAddress.SelectCommand.Parameters.Add(New SqlParameter("@SiteID", SiteID))
             sdaAddress.Fill(ds, tblAddress)
             sdaContact.SelectCommand.CommandText = "SELECT * FROM tblContact WHERE ClientID in ( SELECT ClientID From tblClient " & WhereStr & ")"
+            sdaContact.SelectCommand.Parameters.Clear()
             sdaContact.SelectCommand.Parameters.Add(New SqlParameter("@SiteID", SiteID))
             sdaContact.Fill(ds, tblContact)
             sdaDeliveryOption.SelectCommand.CommandText = "SELECT * FROM tblDeliveryOption WHERE ClientID in ( SELECT ClientID FROM tblClient " & WhereStr & ")"
+            sdaDeliveryOption.SelectCommand.Parameters.Clear()
             sdaDeliveryOption.SelectCommand.Parameters.Add(New SqlParameter("@SiteID", SiteID))
             sdaDeliveryOption.Fill(ds, tblDeliveryOption)
             sdaPINCode.SelectCommand.CommandText = "SELECT * FROM tblPINCode WHERE ClientID in ( SELECT ClientID FROM tblClient " & WhereStr & ")"
+            sdaPINCode.SelectCommand.Parameters.Clear()
             sdaPINCode.SelectCommand.Parameters.Add(New SqlParameter("@SiteID", SiteID))
             sdaPINCode.Fill(ds, tblPINCode)
 
@@ -268,13 +273,13 @@ Partial Public Class OTIISDB
         Try
             Select Case CommentType
                 Case CommentType.Comments
-                    staComments.GetComments(InvoiceNo)
+                    Return CStr(staComments.GetComments(InvoiceNo))
                 Case CommentType.CommentsSnr
-                    staCommentsSnr.GetComments(InvoiceNo)
+                    Return CStr(staCommentsSnr.GetComments(InvoiceNo))
                 Case CommentType.CommentsOutstanding
-                    staCommentsOutstanding.GetComments(InvoiceNo)
+                    Return CStr(staCommentsOutstanding.GetComments(InvoiceNo))
                 Case CommentType.CommentsOutStandingSnr
-                    staCommentsOutstandingSnr.GetComments(InvoiceNo)
+                    Return CStr(staCommentsOutstandingSnr.GetComments(InvoiceNo))
             End Select
             Return String.Empty
         Catch ex As SqlException
