@@ -99,6 +99,8 @@ Partial Public Class OTIISDB
         Catch ex As Exception
             LogErr(ex.ToString)
             Throw ex
+        Finally
+            SqlConnection1.Close()
         End Try
     End Function
 
@@ -325,6 +327,7 @@ Partial Public Class OTIISDB
         ' Nothing. The empty check below turns that into 0. When several rows come back, only
         ' the first row's count is used.
         Dim s As String = CStr(selectcmd.ExecuteScalar)
+        selectcmd.Connection.Close()
         ' Anything that is not a number also maps to 0, so callers always get a usable count.
         If String.IsNullOrEmpty(s) OrElse Not IsNumeric(s) Then
             Return 0
@@ -354,6 +357,8 @@ Partial Public Class OTIISDB
         Catch ex As Exception
             LogErr(ex.ToString)
             Throw
+        Finally
+            SqlConnection1.Close()
         End Try
 
     End Function
@@ -379,6 +384,8 @@ Partial Public Class OTIISDB
         Catch ex As Exception
             LogErr(ex.ToString)
             Throw
+        Finally
+            SqlConnection1.Close()
         End Try
 
     End Function
@@ -466,6 +473,8 @@ Partial Public Class OTIISDB
         Catch ex As Exception
             LogErr(ex.ToString)
             Throw ex
+        Finally
+            SqlConnection1.Close()
         End Try
     End Function
     ''' <summary>
@@ -489,6 +498,8 @@ Partial Public Class OTIISDB
         Catch ex As Exception
             LogErr(ex.ToString)
             Throw ex
+        Finally
+            SqlConnection1.Close()
         End Try
     End Function
 
@@ -767,6 +778,8 @@ Partial Public Class OTIISDB
         Catch ex As Exception
             LogErr(ex.ToString)
             Throw ex
+        Finally
+            SqlConnection1.Close()
         End Try
     End Sub
     ''' <summary>
@@ -807,6 +820,7 @@ Partial Public Class OTIISDB
             ' The field is cleared whether the save commits or fails, so a later call starts a
             ' new transaction instead of reusing a finished one.
             trans = Nothing
+            Me.SqlConnection1.Close()
         End Try
     End Sub
 
