@@ -370,7 +370,7 @@ Partial Public Class OTIISDB
 #Region "  Leases  and Contact Tickler "
 
     ''' <summary>
-    ''' There is no Terminated filter, so every lease of the client is returned. The inner joins
+    ''' Terminated leases are excluded, so only the client's current leases are returned. The inner joins
     ''' drop any lease whose ItemID or ClientID has no matching row.
     ''' </summary>
     Public Function GetCurrentLeases(ByVal ClientID As String) As DataSet
@@ -381,7 +381,7 @@ Partial Public Class OTIISDB
                         "FROM tblLease v " & _
                         "INNER join tblItemMaster i on i.ItemID = v.ItemID " & _
                         "INNER join tblClient c on c.ClientID = v.ClientID " & _
-                        "WHERE v.ClientID=@ClientID", SqlConnection1)
+                        "WHERE v.ClientID=@ClientID AND v.Terminated=0", SqlConnection1)
             comGet.Parameters.Add(New SqlParameter("@ClientID", ClientID))
             Dim da As New SqlDataAdapter(comGet)
             da.Fill(ds, tblLease)
