@@ -75,12 +75,13 @@ Partial Public Class OTIISDB
         theData.Merge(theChanges, False)
         'Delete all tenant item
         For Each TenancyRow As ProposedTenancyDataSet.tblProposedTenancyRow In theData.tblProposedTenancy.Rows
+            Dim ProposalNo As Integer = CInt(TenancyRow(theData.tblProposedTenancy.TenancyProposalNoColumn, If(TenancyRow.RowState = DataRowState.Deleted, DataRowVersion.Original, DataRowVersion.Default)))
             ' Invoice items are removed before suite allocations and suites. Invoices themselves
             ' are not removed here; they are only passed to Update below.
-            staProposedTenancyInvoiceItemTableAdapter.DeleteAllProposedTenancyInvoiceItemByTenancyProposalNo(TenancyRow.TenancyProposalNo)
-            staProposedTenancyCommercialReferenceTableAdapter.DeleteAllProposedTenancyCommercialReferenceByTenancyProposalNo(TenancyRow.TenancyProposalNo)
-            staProposedTenancySuiteAllocationTableAdapter.DeleteAllProposedTenancySuiteAllocationByTenancyProposalNo(TenancyRow.TenancyProposalNo)
-            staProposedTenancySuiteTableAdapter.DeleteAllProposedTenancySuiteByTenancyProposalNo(TenancyRow.TenancyProposalNo)
+            staProposedTenancyInvoiceItemTableAdapter.DeleteAllProposedTenancyInvoiceItemByTenancyProposalNo(ProposalNo)
+            staProposedTenancyCommercialReferenceTableAdapter.DeleteAllProposedTenancyCommercialReferenceByTenancyProposalNo(ProposalNo)
+            staProposedTenancySuiteAllocationTableAdapter.DeleteAllProposedTenancySuiteAllocationByTenancyProposalNo(ProposalNo)
+            staProposedTenancySuiteTableAdapter.DeleteAllProposedTenancySuiteByTenancyProposalNo(ProposalNo)
         Next
         ' The proposal row is written first, and then its child tables. Suites are written before
         ' their allocations, and invoices before their items, so a parent row exists when its
@@ -341,6 +342,7 @@ Partial Public Class OTIISDB
         Return tsObretroTeamPhoto
     End Function
     Public Function GetObretroTeamPhotoVersion(ByVal Username As String) As Integer
+        Dim openedHere As Boolean = False
         Try
 
             Dim tsObretroTeamPhotoVersion As New ObretroTeamPhotoDataSet            
@@ -351,8 +353,11 @@ Partial Public Class OTIISDB
             objObretroTeamPhotoCommand.Parameters.Add(objObretroTeamPhotoParam)
             sdaObretroTeamPhotoVersion.SelectCommand = objObretroTeamPhotoCommand
             ' ExecuteScalar does not open the connection itself, unlike Fill, so it is opened here
-            ' and closed in Finally.
-            objObretroTeamPhotoCommand.Connection.Open()
+            ' when not already open, and then closed in Finally.
+            If objObretroTeamPhotoCommand.Connection.State <> ConnectionState.Open Then
+                objObretroTeamPhotoCommand.Connection.Open()
+                openedHere = True
+            End If
             ' When no row matches, ExecuteScalar returns Nothing and CType turns it into 0. A
             ' query failure returns -1 instead, so 0 means no photo and -1 means error.
             Dim version As Integer = CType(objObretroTeamPhotoCommand.ExecuteScalar, Integer)
@@ -364,7 +369,7 @@ Partial Public Class OTIISDB
             Return -1
 
         Finally
-            If SqlConnection1.State <> ConnectionState.Closed Then
+            If openedHere AndAlso SqlConnection1.State <> ConnectionState.Closed Then
                 SqlConnection1.Close()
             End If
         End Try
