@@ -373,6 +373,7 @@ Partial Public Class OTIISDB
     Public Function GetAllUserData(ByVal Username As String, ByVal Password As String) As DataSet
         Dim ds As New DataSet
         Try
+            If Not Login(Username, Password) Then Throw New LoginFailedException(Username)
             Dim sqlcmd As New SqlCommand("SELECT * FROM tblUser ", Me.MyConnection)
             Dim pUsername As New SqlParameter("@Username", Username)
             sqlcmd.Parameters.Add(pUsername)
@@ -668,10 +669,10 @@ Partial Public Class OTIISDB
 
             trans.Commit()
         Catch ex As Exception
-            trans.Rollback()
+            If Not trans Is Nothing AndAlso Not trans.Connection Is Nothing Then trans.Rollback()
             Throw ex
         Finally
-            If sqlcmd.Connection.State <> System.Data.ConnectionState.Closed Then sqlcmd.Connection.Close()
+            If Not sqlcmd.Connection Is Nothing AndAlso sqlcmd.Connection.State <> System.Data.ConnectionState.Closed Then sqlcmd.Connection.Close()
 
             If Not trans Is Nothing Then trans.Dispose()
             If Not Me.ds Is Nothing Then Me.ds.Dispose()
