@@ -131,7 +131,7 @@ Partial Public Class OTIISDB
             End If
         Catch ex As Exception
             LogErr(ex.ToString)
-            trans.Rollback()
+            If Not trans Is Nothing Then trans.Rollback()
             Throw ex
         Finally
             If thisconn.State <> ConnectionState.Closed Then
@@ -176,12 +176,11 @@ Partial Public Class OTIISDB
             End If
         Catch ex As Exception
             LogErr(ex.ToString)
-            trans.Rollback()
+            If Not trans Is Nothing Then trans.Rollback()
             Throw ex
         Finally
             If thisconn.State <> ConnectionState.Closed Then
                 thisconn.Close()
-                thisconn.Dispose()
             End If
             If Not (cmd Is Nothing) Then cmd.Dispose()
         End Try
