@@ -147,11 +147,11 @@ Partial Public Class OTIISDB
         Try
             myAdapter.Fill(myData)
             ' The booking count is the number of rows the procedure returns. Any exception
-            ' also returns 0, so a failure cannot be told apart from a resource with no
-            ' bookings.
+            ' is logged and passed on to the caller.
             Return myData.Tables(0).Rows.Count
         Catch myException As Exception
-            Return 0
+            LogErr(myException.ToString)
+            Throw myException
         Finally
             If Not myData Is Nothing Then
                 myData.Dispose()
@@ -174,7 +174,8 @@ Partial Public Class OTIISDB
             myAdapter.Fill(myData)
             Return myData.Tables(0).Rows.Count
         Catch myException As Exception
-            Return 0
+            LogErr(myException.ToString)
+            Throw myException
         Finally
             If Not myData Is Nothing Then
                 myData.Dispose()
@@ -203,8 +204,13 @@ Partial Public Class OTIISDB
         Dim bookSum As New DataSet
         ' Only unprocessed summary rows are returned, for clients whose default site is the
         ' given site.
-        sdaBookingSummary.SelectCommand.CommandText &= " WHERE Processed =0 AND ClientID in (SELECT ClientID FROM tblClient where DefaultSite=@SiteID)"
-        sdaBookingSummary.SelectCommand.Parameters.Add(New SqlParameter("@SiteID", SiteID))
+        Dim siteFilter As String = " WHERE Processed =0 AND ClientID in (SELECT ClientID FROM tblClient where DefaultSite=@SiteID)"
+        If Not sdaBookingSummary.SelectCommand.CommandText.EndsWith(siteFilter) Then sdaBookingSummary.SelectCommand.CommandText &= siteFilter
+        If sdaBookingSummary.SelectCommand.Parameters.Contains("@SiteID") Then
+            sdaBookingSummary.SelectCommand.Parameters("@SiteID").Value = SiteID
+        Else
+            sdaBookingSummary.SelectCommand.Parameters.Add(New SqlParameter("@SiteID", SiteID))
+        End If
 
         sdaBookingSummary.Fill(bookSum, tblBookingSummary)
 
@@ -420,7 +426,7 @@ Partial Public Class OTIISDB
             End If
         Catch myException As Exception
             LogErr(myException.ToString)
-            myTrans.Rollback()
+            If Not myTrans Is Nothing Then myTrans.Rollback()
             Throw myException
         Finally
             If myConnection.State Then
@@ -449,7 +455,7 @@ Partial Public Class OTIISDB
             myCommand.Parameters.Add(New SqlParameter("@PackageID", PackageID))
             myCommand.Parameters.Add(New SqlParameter("@StartDate", StartDate))
             myCommand.Parameters.Add(New SqlParameter("@SiteID", SiteID))
-            myCommand.Parameters.Add(New SqlParameter("@LastDateBilled", StartDate.AddDays(-1).Date))
+            myCommand.Parameters.Add(New SqlParameter("@LastBilledDate", StartDate.AddDays(-1).Date))
 
             myCommand.ExecuteNonQuery()
             myTrans.Commit()
@@ -505,7 +511,7 @@ Partial Public Class OTIISDB
             End If
         Catch myException As Exception
             LogErr(myException.ToString)
-            myTrans.Rollback()
+            If Not myTrans Is Nothing Then myTrans.Rollback()
             Throw myException
         Finally
             If myConnection.State Then
