@@ -317,15 +317,17 @@ Partial Public Class OTIISDB
         End If
 
 
-        sdaSiteView.SelectCommand.CommandText += filter
-        sdaSiteView.Fill(ds, "view_Site")
-
-        ' Restores the shared adapter's text and drops the parameter so the next call starts
-        ' unfiltered.
-        sdaSiteView.SelectCommand.CommandText = cmdText
-        If sdaSiteView.SelectCommand.Parameters.Contains("@filterValue") Then
-            sdaSiteView.SelectCommand.Parameters.RemoveAt("@filterValue")
-        End If
+        Try
+            sdaSiteView.SelectCommand.CommandText += filter
+            sdaSiteView.Fill(ds, "view_Site")
+        Finally
+            ' Restores the shared adapter's text and drops the parameter so the next call starts
+            ' unfiltered.
+            sdaSiteView.SelectCommand.CommandText = cmdText
+            If sdaSiteView.SelectCommand.Parameters.Contains("@filterValue") Then
+                sdaSiteView.SelectCommand.Parameters.RemoveAt("@filterValue")
+            End If
+        End Try
         Return ds
     End Function
 
@@ -338,10 +340,12 @@ Partial Public Class OTIISDB
         Dim cmdText As String = sdaSiteView.SelectCommand.CommandText
         Dim filter As String = " WHERE AccountSummary = 1"
 
-        sdaSiteView.SelectCommand.CommandText += filter
-        sdaSiteView.Fill(ds, "view_Site")
-
-        sdaSiteView.SelectCommand.CommandText = cmdText
+        Try
+            sdaSiteView.SelectCommand.CommandText += filter
+            sdaSiteView.Fill(ds, "view_Site")
+        Finally
+            sdaSiteView.SelectCommand.CommandText = cmdText
+        End Try
         Return ds
     End Function
 
@@ -403,15 +407,21 @@ Partial Public Class OTIISDB
         cmd.Connection = sqlConnection1
 
         'Ensure that the connection is open
+        Dim openedHere As Boolean = False
         If cmd.Connection.State <> ConnectionState.Open Then
             cmd.Connection.Open()
+            openedHere = True
         End If
         Dim result As String = String.Empty
 
 
         ' ExecuteScalar gives the first column of the first row. When no site matches, it returns
         ' Nothing.
-        Return cmd.ExecuteScalar()
+        Try
+            Return cmd.ExecuteScalar()
+        Finally
+            If openedHere Then cmd.Connection.Close()
+        End Try
 
     End Function
 #End Region
