@@ -177,7 +177,7 @@ Partial Public Class OTIISDB
 			Dim img As Byte() = Nothing
 
 			Dim obj As Object = cmd.ExecuteScalar()
-			If Not obj Is Nothing Then
+			If Not obj Is Nothing AndAlso Not obj Is DBNull.Value Then
 				img = CType(obj, Byte())
 				Return img
 			Else
