@@ -330,30 +330,44 @@ Partial Public Class OTIISDB
     End Function
     ''' <summary>
     ''' Appends a Terminated = 0 client filter to the shared adapters' select text, and the change
-    ''' stays for later fills through this instance. Each filter starts with WHERE, so the adapter
-    ''' text it extends must have none of its own.
+    ''' stays for later fills through this instance. Each filter starts with WHERE and replaces any
+    ''' WHERE clause the adapter text already has.
     ''' </summary>
     Private Sub LoadFilterForCBS()
         Dim FilterOfClient As String = " WHERE Terminated=0"
         Dim FilterOftblClientDepartment As String = " Where ClientID in (Select ClientID from tblClient where Terminated=0)"
 
-        sdaClient.SelectCommand.CommandText &= FilterOfClient
-        sdaClientDepartment.SelectCommand.CommandText &= FilterOftblClientDepartment
-        sdaContact.SelectCommand.CommandText &= FilterOftblClientDepartment ' Ok SELECT * From TblContact WHERE ClientID in (Select ClientID from tblClient where Terminated=0)
-        sdaExtensionAllocation.SelectCommand.CommandText &= FilterOftblClientDepartment ' Ok SELECT * From TblExtensionAllocation WHERE ClientID in (Select ClientID from tblClient where Terminated=0)
+        sdaClient.SelectCommand.CommandText = WithoutFilter(sdaClient.SelectCommand.CommandText) & FilterOfClient
+        sdaClientDepartment.SelectCommand.CommandText = WithoutFilter(sdaClientDepartment.SelectCommand.CommandText) & FilterOftblClientDepartment
+        sdaContact.SelectCommand.CommandText = WithoutFilter(sdaContact.SelectCommand.CommandText) & FilterOftblClientDepartment ' Ok SELECT * From TblContact WHERE ClientID in (Select ClientID from tblClient where Terminated=0)
+        sdaExtensionAllocation.SelectCommand.CommandText = WithoutFilter(sdaExtensionAllocation.SelectCommand.CommandText) & FilterOftblClientDepartment ' Ok SELECT * From TblExtensionAllocation WHERE ClientID in (Select ClientID from tblClient where Terminated=0)
 
     End Sub
     Private Sub LoadFilterForCBS(ByVal LocationCode As String)
         Dim FilterOfClient As String = " WHERE Terminated = 0 AND DefaultSite in (Select SiteID from tblSite where LocationCode=@LocationCode)"
         Dim FilterOftblClientDepartment As String = " WHERE ClientID in (SELECT ClientID from tblClient WHERE Terminated = 0 AND DefaultSite in (Select SiteID from tblSite where LocationCode=@LocationCode))"
         Dim FilterOfExtensionDivert As String = " WHERE ExtensionRefNo in (SELECT ExtensionRefNo From tblExtensionAllocation WHERE ClientID in (SELECT ClientID from tblClient WHERE Terminated = 0  AND DefaultSite in (Select SiteID from tblSite where LocationCode=@LocationCode)))"
-        sdaClient.SelectCommand.CommandText &= FilterOfClient
-        sdaContact.SelectCommand.CommandText &= FilterOftblClientDepartment ' Okey
+        sdaClient.SelectCommand.CommandText = WithoutFilter(sdaClient.SelectCommand.CommandText) & FilterOfClient
+        sdaContact.SelectCommand.CommandText = WithoutFilter(sdaContact.SelectCommand.CommandText) & FilterOftblClientDepartment ' Okey
 
-        sdaClientDepartment.SelectCommand.CommandText &= FilterOftblClientDepartment
-        sdaExtensionAllocation.SelectCommand.CommandText &= FilterOftblClientDepartment ' ok
-        sdaExtensionDivert.SelectCommand.CommandText &= FilterOfExtensionDivert 'Ok
+        sdaClientDepartment.SelectCommand.CommandText = WithoutFilter(sdaClientDepartment.SelectCommand.CommandText) & FilterOftblClientDepartment
+        sdaExtensionAllocation.SelectCommand.CommandText = WithoutFilter(sdaExtensionAllocation.SelectCommand.CommandText) & FilterOftblClientDepartment ' ok
+        sdaExtensionDivert.SelectCommand.CommandText = WithoutFilter(sdaExtensionDivert.SelectCommand.CommandText) & FilterOfExtensionDivert 'Ok
 
+    End Sub
+
+    Private Function WithoutFilter(ByVal commandText As String) As String
+        Dim pos As Integer = InStr(1, commandText, " WHERE ", CompareMethod.Text)
+        If pos > 0 Then Return Left(commandText, pos - 1)
+        Return commandText
+    End Function
+
+    Private Sub SetLocationCodeParameter(ByVal cmd As SqlCommand, ByVal LocationCode As String)
+        If cmd.Parameters.Contains("@LocationCode") Then
+            cmd.Parameters("@LocationCode").Value = LocationCode
+        Else
+            cmd.Parameters.Add(New SqlParameter("@LocationCode", LocationCode))
+        End If
     End Sub
 
     Public Function GetClientCallBillingDataSet(ByVal LocationCode As String) As DataSet
@@ -365,15 +379,15 @@ Partial Public Class OTIISDB
         LoadFilterForCBS(LocationCode)
 
         ' Then just load the information again
-        sdaClient.SelectCommand.Parameters.Add(New SqlParameter("@LocationCode", LocationCode))
-        sdaContact.SelectCommand.Parameters.Add(New SqlParameter("@LocationCode", LocationCode))
-        sdaExtensionAllocation.SelectCommand.Parameters.Add(New SqlParameter("@LocationCode", LocationCode))
-        sdaExtensionDivert.SelectCommand.Parameters.Add(New SqlParameter("@LocationCode", LocationCode))
-        sdaClientDepartment.SelectCommand.Parameters.Add(New SqlParameter("@LocationCode", LocationCode))
+        SetLocationCodeParameter(sdaClient.SelectCommand, LocationCode)
+        SetLocationCodeParameter(sdaContact.SelectCommand, LocationCode)
+        SetLocationCodeParameter(sdaExtensionAllocation.SelectCommand, LocationCode)
+        SetLocationCodeParameter(sdaExtensionDivert.SelectCommand, LocationCode)
+        SetLocationCodeParameter(sdaClientDepartment.SelectCommand, LocationCode)
         sdaClient.Fill(ds, tblClient)
         sdaClientDepartment.Fill(ds, tblClientDepartment)
         sdaContact.Fill(ds, tblContact)
-        sdaExtensionAllocation.Fill(ds, tblExternalTransaction)
+        sdaExtensionAllocation.Fill(ds, tblExtensionAllocation)
         sdaExtensionDivert.Fill(ds, tblExtensionDivert)
         Return ds
     End Function
