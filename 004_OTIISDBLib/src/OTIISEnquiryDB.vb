@@ -191,7 +191,7 @@ Public Class OTIISEnquiryDB
         "Name, @PhoneNo, @Note, @CityCode, @Status, @EnquiryType, @EnquirySource, @Create" & _
         "dby, @DateCreated, @Updatedby, @LastUpdated, @HasEnquiryBook, @DateEnquiryBookCr" & _
         "eated, @Title, @AppointDate, @FaxNo, @Email, @AddressLine1, @AddressLine2, @Addr" & _
-        "essLine3)"
+        "essLine3); SELECT * FROM tblEnquiry WHERE (EnquiryNo = SCOPE_IDENTITY())"
         Me.SqlInsertCommand1.Connection = Me.SqlConnection1
         Me.SqlInsertCommand1.Parameters.Add(New System.Data.SqlClient.SqlParameter("@Firstname", System.Data.SqlDbType.NVarChar, 100, "Firstname"))
         Me.SqlInsertCommand1.Parameters.Add(New System.Data.SqlClient.SqlParameter("@Lastname", System.Data.SqlDbType.NVarChar, 100, "Lastname"))
@@ -832,10 +832,11 @@ Public Class OTIISEnquiryDB
 
         Catch ex As Exception
             LogErr(ex.ToString)
-            trans.Rollback()
+            If Not trans Is Nothing Then trans.Rollback()
             Throw (ex)
         Finally
             trans = Nothing
+            SqlConnection1.Close()
         End Try
     End Sub
 #End Region
@@ -883,10 +884,11 @@ Public Class OTIISEnquiryDB
 
         Catch ex As Exception
             LogErr(ex.ToString)
-            trans.Rollback()
+            If Not trans Is Nothing Then trans.Rollback()
             Throw (ex)
         Finally
             trans = Nothing
+            SqlConnection1.Close()
         End Try
     End Sub
 #End Region
@@ -907,6 +909,7 @@ Public Class OTIISEnquiryDB
             cmd.ExecuteNonQuery()
         Catch ex As Exception
             LogErr(ex.ToString)
+            Throw (ex)
 
         Finally
             If cmd.Connection.State Then
@@ -931,6 +934,8 @@ Public Class OTIISEnquiryDB
                     End If
                     RollBackTransaction(trans, updateEx)
                 Case Globals.ConcurrencyResolusion.LastOneWin
+                    updateEx.Row.AcceptChanges()
+                    UpdateData(theChanges, sdaAdapter, ConcurrencyResolution)
             End Select
         End Try
     End Sub
@@ -1071,7 +1076,13 @@ Public Class OTIISEnquiryDB
         ds.Tables(0).TableName = "tblActiveSuiteView"
 
         'Fill From Enquiry
-        Dim tmpDA As New SqlDataAdapter(GetEnquiryCmd(CityCode, DateFrom, DateTo))
+        Dim cityDA As New SqlDataAdapter(New SqlCommand("SELECT CityCode FROM tblLocation WHERE LocationCode=@LocationCode", SqlConnection1))
+        cityDA.SelectCommand.Parameters.Add(New SqlParameter("@LocationCode", LocationCode))
+        Dim cityDT As New DataTable
+        cityDA.Fill(cityDT)
+        Dim locCityCode As String = String.Empty
+        If cityDT.Rows.Count > 0 Then locCityCode = Convert.ToString(cityDT.Rows(0)(0))
+        Dim tmpDA As New SqlDataAdapter(GetEnquiryCmd(locCityCode, DateFrom, DateTo))
         tmpDA.Fill(ds, tblEnquiry)
 
         Return ds
