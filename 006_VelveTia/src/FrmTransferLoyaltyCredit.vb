@@ -49,7 +49,7 @@ Partial Public Class frmTransferLoyaltyCredit
             Exit Sub
         End If
         txtClientName.Text = ""
-        txtLoyaltyCredit.Text = ""
+        txtLoyaltyCredit.Text = 0
         txtClient.Text = ""
         txtNetAmount.Text = 0
         txtNotes.Text = ""
@@ -201,7 +201,7 @@ Partial Public Class frmTransferLoyaltyCredit
             Return False
         ElseIf txtNotes.Text.Trim.Length = 0 Then
             StatusBarPanel1.Text = "Note cannot be blank"
-            txtClient.Focus()
+            txtNotes.Focus()
             Return False
         ElseIf CurrentSite.Country.Currency.UseDecimal = False And _
             InStr(txtNetAmount.Text, CurrentSite.CurrencyDecimalSeparator) > 0 Then
