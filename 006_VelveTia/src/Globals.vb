@@ -64,7 +64,7 @@ Module Globals
     Friend Const KeyEnter As Integer = 13
     Friend Const KeySpace As Integer = 32
     Friend Const Keya As Integer = 97
-    Friend Const Keyz As Integer = 126
+    Friend Const Keyz As Integer = 122
     Friend Const KeyUnderscore As Integer = 95
     Friend Const KeyDot As Integer = 46
 
@@ -250,6 +250,9 @@ Module Globals
     Friend Sub CloseSplashForm()
         'To close the form we need to invoke the Delegate
         Try
+            Do While (callHide Is Nothing OrElse Not CType(callHide.Target, Control).IsHandleCreated) AndAlso MyThread IsNot Nothing AndAlso MyThread.IsAlive
+                Thread.Sleep(10)
+            Loop
             If Not callHide Is Nothing Then
 
                 callHide.Invoke()
@@ -459,10 +462,10 @@ Module Globals
 
             If frmSiteList.DialogResult = Windows.Forms.DialogResult.OK Then
 
-                ' This reads the CurrentSite property, not theSystem.CurrentSite, so its getter
-                ' rules run here. The refresh happens only when a different site was picked;
-                ' choosing the same site keeps the loaded data.
-                If CurrentSite.SiteID <> frmSiteList.SelectedSite.SiteID Then
+                ' This reads theSystem.CurrentSite directly, so the CurrentSite getter rules do
+                ' not run here. The refresh happens when no site is set or a different site was
+                ' picked; choosing the same site keeps the loaded data.
+                If theSystem.CurrentSite Is Nothing OrElse theSystem.CurrentSite.SiteID <> frmSiteList.SelectedSite.SiteID Then
 
                     ' Reset runs before Refresh so the cached DocGenSystem is dropped and rebuilt
                     ' for the new site's country.
@@ -533,9 +536,13 @@ Module Globals
 
         For Each myProcess As Process In myProcesses
             If myProcess.Id <> CurrentProcess.Id Then
-                If myProcess.MainModule.FileName = CurrentProcess.MainModule.FileName Then
-                    Return myProcess
-                End If
+                Try
+                    If myProcess.MainModule.FileName = CurrentProcess.MainModule.FileName Then
+                        Return myProcess
+                    End If
+                Catch ex As Exception
+
+                End Try
             End If
         Next
 
@@ -852,6 +859,14 @@ Module Globals
             End If
         Next
         Return tmp
+    End Function
+
+    ''' <summary>
+    ''' Wraps the Like wildcard and bracket characters in brackets so that a search text matches
+    ''' them literally in a RowFilter: "A*1" becomes "A[*]1".
+    ''' </summary>
+    Friend Function EscapeLikeValue(ByVal value As String) As String
+        Return System.Text.RegularExpressions.Regex.Replace(value, "[*%\[\]]", "[$0]")
     End Function
 
     ''' <summary>
