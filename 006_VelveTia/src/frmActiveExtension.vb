@@ -127,6 +127,7 @@ Partial Public Class frmActiveExtension
         If frmSelectExtension.DialogResult = DialogResult.OK Then
             txtExtension.Text = frmSelectExtension.Extension.ExtensionNo
         End If
+        frmSelectExtension.Dispose()
 
     End Sub
 
