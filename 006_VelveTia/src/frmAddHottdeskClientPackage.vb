@@ -41,14 +41,14 @@ Public Class frmAddHottdeskClientPackage
             txtUsername.Text = Contact.MyCredential.username
         End If
 
-        ' Passes the client, so the client's first contact is selected.
-        LoadContact(Contact.Client)
+        ' Passes the contact, so that contact is selected.
+        LoadContact(Contact)
         LoadBaseFormActive()
     End Sub
 
     Private Sub LoadBaseFormActive()
         txtPrice.Text = ""
-        txtUsername.Text = ""
+        If cboContact.SelectedIndex = -1 Then txtUsername.Text = ""
         StatusBarPanel1.Text = ""
         ' Ends a day short of one month from today. For example, 15 March gives 15 April minus one
         ' day, which is 14 April.
@@ -76,7 +76,7 @@ Public Class frmAddHottdeskClientPackage
             txtUsername.Text = Contact.MyCredential.username
         End If
 
-        LoadContact(Contact.Client)
+        LoadContact(Contact)
         LoadBaseFormNonActive()
     End Sub
 
