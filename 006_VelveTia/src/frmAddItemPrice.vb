@@ -24,6 +24,8 @@ Public Class frmAddItemPrice
     Private _Country As OTIISSystemLib.Country
     Private _Tax As OTIISSystemLib.Tax
     Private _WithHoldingTax As OTIISSystemLib.WithHoldingTax
+    Private _TaxList As ArrayList
+    Private _WithHoldingTaxList As ArrayList
 
     Friend Sub ShowAdd(ByVal ItemMaster As OTIISSystemLib.ItemMaster)
         _ItemMaster = ItemMaster
@@ -96,9 +98,10 @@ Public Class frmAddItemPrice
         If cboCountry.SelectedIndex > -1 Then
             _Country = CType(_CountryList(cboCountry.SelectedIndex), OTIISSystemLib.Country)
 
-            cboTax.Enabled = True
+            cboTax.Enabled = Not chkTaxExempt.Checked
             chkTaxExempt.Enabled = True
             cboTax.Items.Clear()
+            _TaxList = New ArrayList
 
             For TaxCounter = 0 To _Country.TaxCount - 1
                 TempTax = _Country.GetTax(TaxCounter)
@@ -107,6 +110,7 @@ Public Class frmAddItemPrice
                     ' Currently 12%".
                     If Not TempTax.GetTaxRate(Today) Is Nothing Then
                         cboTax.Items.Add(TempTax.TaxName & " Currently " & TempTax.GetTaxRate(Today).TaxRate & "%")
+                        _TaxList.Add(TempTax)
                     End If
                 End If
             Next
@@ -139,12 +143,14 @@ Public Class frmAddItemPrice
             _Country = CType(_CountryList(cboCountry.SelectedIndex), OTIISSystemLib.Country)
             cboWithHolding.Enabled = True
             cboWithHolding.Items.Clear()
+            _WithHoldingTaxList = New ArrayList
 
             For WithHoldingTaxCounter = 0 To _Country.WithHoldingTaxCount - 1
                 TempTax = _Country.GetWithHoldingTax(WithHoldingTaxCounter)
                 If Not TempTax Is Nothing Then
                     If Not TempTax.GetWithHoldingTaxRate(Today) Is Nothing Then
                         cboWithHolding.Items.Add(TempTax.TaxName & " Currently " & TempTax.GetWithHoldingTaxRate(Today).TaxRate & "%")
+                        _WithHoldingTaxList.Add(TempTax)
                     End If
                 End If
             Next
@@ -318,12 +324,12 @@ Public Class frmAddItemPrice
             ' _Tax and _WithHoldingTax are set only here, so the add methods rely on ValidateEntry
             ' having run first. If a condition is false, the value from an earlier validation is
             ' kept.
-            If cboTax.SelectedIndex > -1 And Country.TaxCount > 0 Then
-                _Tax = Country.GetTax(cboTax.SelectedIndex)
+            If cboTax.SelectedIndex > -1 And cboTax.SelectedIndex < _TaxList.Count Then
+                _Tax = CType(_TaxList(cboTax.SelectedIndex), OTIISSystemLib.Tax)
             End If
 
-            If cboWithHolding.SelectedIndex > -1 And Country.WithHoldingTaxCount > 0 Then
-                _WithHoldingTax = Country.GetWithHoldingTax(cboWithHolding.SelectedIndex)
+            If cboWithHolding.SelectedIndex > -1 And cboWithHolding.SelectedIndex < _WithHoldingTaxList.Count Then
+                _WithHoldingTax = CType(_WithHoldingTaxList(cboWithHolding.SelectedIndex), OTIISSystemLib.WithHoldingTax)
             End If
 
             Return True
