@@ -123,8 +123,7 @@ Public Class frmAllocateAvailableItem
         If SelecedItemMaster Is Nothing Then
             Me.StatusBarPanel1.Text = "No of Item:0"
         Else
-            ' Replacing the view here does not apply pending changes on the previous one; only the
-            ' country change saves first.
+            ' Callers apply pending changes on the previous view before it is replaced here.
             theView = theSystem.GetAllItemAllocations(SelecedItemMaster)
             theView.Country = SelecedCountry
             Me.dgPriceList.DataSource = theView
@@ -162,6 +161,7 @@ Public Class frmAllocateAvailableItem
         End If
 
         If aForm.DialogResult = DialogResult.OK Then
+            If Not theView Is Nothing Then theView.ApplyChanges()
             Me.txtItem.Text = aForm.SelectedItem.ItemCode
             Me.txtItemName.Text = aForm.SelectedItem.ItemName
             LoadView()
@@ -187,6 +187,8 @@ Public Class frmAllocateAvailableItem
 
     Private Sub dgPriceList_DoubleClick(ByVal sender As Object, ByVal e As System.EventArgs) Handles dgPriceList.DoubleClick, btnSelect.Click
         If Me.dgPriceList.CurrentRowIndex > -1 Then
+            ' Pending ticks are applied before the edit, as the reload after it would drop them.
+            theView.ApplyChanges()
             Dim aItemOnSite As AvailableItem = theView.GetAvailableItem(Me.dgPriceList.CurrentRowIndex)
             If Not aItemOnSite Is Nothing Then
                 Dim aform As New frmItemOnSite
