@@ -97,6 +97,7 @@ Public Class frmAllocateItemOnSite
         LstAvailableItem.Items.Add(tmpObj.ItemName)
         LstAvailableItem.Sorted = True
         ListAvailableItemArray.Add(tmpObj)
+        ListAvailableItemArray.Sort()
 
         ' Must run before Items.Clear, which drops the selection this index comes from.
         ListItemArray.RemoveAt(LstItem.SelectedIndex)
@@ -161,6 +162,7 @@ Public Class frmAllocateItemOnSite
 
         LstItem.Items.Add(tmpObj.ItemName)
         ListItemArray.Add(tmpObj)
+        ListItemArray.Sort()
         LstItem.Sorted = True
 
         ListAvailableItemArray.RemoveAt(LstAvailableItem.SelectedIndex)
