@@ -211,7 +211,7 @@ Public Class frmAllocateRecurringItem
             txtQty.Focus()
             Return (False)
 
-        ElseIf Val(txtQty.Text.Trim) < 0 Then
+        ElseIf Val(txtQty.Text.Trim) <= 0 Then
             StatusBarPanel1.Text = "Invalid value, please enter positive numeric value"
             txtQty.Focus()
             Return (False)
