@@ -203,7 +203,7 @@ Partial Class frmAllocateSmartOffice
 
     Private Sub txtItem_Validating(ByVal sender As Object, ByVal e As System.ComponentModel.CancelEventArgs) Handles txtItem.Validating
         If txtItem.Text.Trim.Length = 0 Then Exit Sub
-        If _Item Is Nothing Then
+        If _Item Is Nothing OrElse _Item.ItemCode <> txtItem.Text.Trim Then
             _Item = CurrentSite.GetAvailableItemByCode(txtItem.Text.Trim)
         End If
         If _Item Is Nothing Then
@@ -317,7 +317,7 @@ Partial Class frmAllocateSmartOffice
                 StatusBarPanel1.Text = "VLAN is not found in the system"
                 Return False
             End If
-            If _Item Is Nothing Then
+            If _Item Is Nothing OrElse _Item.ItemCode <> txtItem.Text.Trim Then
                 _Item = CurrentSite.GetAvailableItemByCode(txtItem.Text.Trim)
             End If
             If _Item Is Nothing Then
@@ -346,7 +346,7 @@ Partial Class frmAllocateSmartOffice
         End If
         If chkCurrent.Checked Then
             Return True 'If no end date for continuous charge, there is no need to do further check
-        ElseIf Not chkCurrent.Checked AndAlso dtpEnd.Value < dtpStart.Value Then
+        ElseIf Not chkCurrent.Checked AndAlso EndDate < StartDate Then
             StatusBarPanel1.Text = "Invalid Entry. End date cannot be prior to the start date"
             ' On rejection the end date is reset to one month after the start, and OK has to be
             ' pressed again.
