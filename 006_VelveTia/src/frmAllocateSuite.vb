@@ -172,7 +172,7 @@ Public Class frmAllocateSuite
             Else
                 'no charge for 1st month. renew will be 1 month before end 
                 'or 1 month after next month, whichever is the shorter period
-                If EndDate.Subtract(StartDate).Days > EndDate.Subtract(EndDate.AddMonths(-1)).Days Then
+                If EndDate.Subtract(StartDate).Days <= EndDate.Subtract(EndDate.AddMonths(-1)).Days Then
                     dtpRenew.Value = EndDate
                 Else
                     dtpRenew.Value = EndDate.AddMonths(-1)
@@ -180,9 +180,9 @@ Public Class frmAllocateSuite
             End If
         End If
 
-        ' When start is not after end, end moves back one day less one minute, e.g. 31 Mar 00:00
-        ' becomes 30 Mar 00:01. Setting it also fires dtpEnd_ValueChanged.
-        If dtpStart.Value <= dtpEnd.Value Then dtpEnd.Value = dtpEnd.Value.AddMinutes(1).AddDays(-1)
+        ' When start is after end, end is reset to one month less a day from start, e.g. 15 Mar
+        ' gives 14 Apr. Setting it also fires dtpEnd_ValueChanged.
+        If StartDate > EndDate Then dtpEnd.Value = StartDate.AddMonths(1).AddDays(-1)
     End Sub
 
     Private Sub dtpEnd_ValueChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles dtpEnd.ValueChanged
@@ -192,6 +192,9 @@ Public Class frmAllocateSuite
             ' date.
             If chkCurrentLease.Checked Then dtpRenew.Value = StartDate.AddMonths(6)
         Catch ex As Exception
+            btnOK.Enabled = False
+            txtDescription.Text = String.Empty
+            StatusBarPanel1.Text = ex.Message
         End Try
     End Sub
 
@@ -261,7 +264,7 @@ Public Class frmAllocateSuite
                 Dim theLease As Lease = _Suite.GetLease(StartDate, EndDate)
                 If theLease Is Nothing = False Then
                     If theLease.Client.EqualTo(_Client) Then
-                        StatusBarPanel1.Text = "The Suite is already allocated to " & _Suite.GetLease(StartDate).Client.ClientCode & " for the requested period"
+                        StatusBarPanel1.Text = "The Suite is already allocated to " & theLease.Client.ClientCode & " for the requested period"
                         Return False
                     End If
                 End If
