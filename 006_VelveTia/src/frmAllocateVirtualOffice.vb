@@ -130,13 +130,17 @@ Public Class frmAllocateVirtualOffice
 
             Try
                 ' The allocation is created before the sales prompt. If the sales step throws, the
-                ' allocation already exists and the form stays open.
+                ' allocation already exists, so the form still closes.
                 CreateVirtualOfficeAllocation()
-                CreateVirtualSales()
 
             Catch ex As Exception
                 OTIISMessageBox.Show(ex.Message, "Could not create virtual office membership", MessageBoxButtons.OK, MessageBoxIcon.Information, MessageBoxDefaultButton.Button1)
                 Exit Sub
+            End Try
+            Try
+                CreateVirtualSales()
+            Catch ex As Exception
+                OTIISMessageBox.Show(ex.Message, "Could not create virtual sales", MessageBoxButtons.OK, MessageBoxIcon.Information, MessageBoxDefaultButton.Button1)
             End Try
             Me.Close()
             Me.Dispose()
