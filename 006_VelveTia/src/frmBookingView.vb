@@ -367,14 +367,14 @@ Partial Public Class frmBookingView
             ' The client overload takes no booking username. The other two pass the booking's
             ' username and the staff username. The closed-day flag of the start date's weekly rule
             ' is sent with the booking.
-            Globals.theSystem.AddBooking(_Booking, Globals.CurrentUser.MyCredential.username, chkCompliment.Checked, Globals.CurrentSite.GetBookingRule(Me.SelectedStartTime.Date.DayOfWeek).CloseAllDay)
+            Globals.theSystem.AddBooking(_Booking, Globals.CurrentUser.MyCredential.username, chkCompliment.Checked, StartDayClosed())
         ElseIf CurrentMode = Mode.AddObretro Then
             _Booking = Globals.CurrentSite.AddBookingView(Me.SelectedResource, _
                               Me.SelectedUser, _
                               Me.SelectedStartTime, _
                               Me.SelectedEndTime, _
                               txtComments.Text)
-            Globals.theSystem.AddBooking(_Booking, _Booking.Username, Globals.CurrentUser.MyCredential.username, chkCompliment.Checked, Globals.CurrentSite.GetBookingRule(Me.SelectedStartTime.Date.DayOfWeek).CloseAllDay)
+            Globals.theSystem.AddBooking(_Booking, _Booking.Username, Globals.CurrentUser.MyCredential.username, chkCompliment.Checked, StartDayClosed())
         ElseIf CurrentMode = Mode.AddProspect Then
             _Booking = Globals.CurrentSite.AddBookingView(Me.SelectedResource, _
                                             Me.SelectedProspect, _
@@ -382,9 +382,14 @@ Partial Public Class frmBookingView
                                             Me.SelectedEndTime, _
                                             txtComments.Text)
 
-            Globals.theSystem.AddBooking(_Booking, _Booking.Username, Globals.CurrentUser.MyCredential.username, chkCompliment.Checked, Globals.CurrentSite.GetBookingRule(Me.SelectedStartTime.Date.DayOfWeek).CloseAllDay)
+            Globals.theSystem.AddBooking(_Booking, _Booking.Username, Globals.CurrentUser.MyCredential.username, chkCompliment.Checked, StartDayClosed())
         End If
     End Sub
+
+    Private Function StartDayClosed() As Boolean
+        Dim _rule As BookingWeeklyRule = Globals.CurrentSite.GetBookingRule(Me.SelectedStartTime.Date.DayOfWeek)
+        Return Not _rule Is Nothing AndAlso _rule.CloseAllDay
+    End Function
 
     Private Sub UpdateBooking()
         ' Only the times, comments and complimentary flag are sent with the RefNo. The resource
@@ -415,6 +420,10 @@ Partial Public Class frmBookingView
             StatusBarPanel1.Text = "Please select user to make a booking for"
             txtUsername.SelectAll()
             txtUsername.Focus()
+            Return False
+        ElseIf Not chkAllDay.Checked AndAlso (dlstStartTime.SelectedIndex < 0 OrElse dlstEndTime.SelectedIndex < 0) Then
+            StatusBarPanel1.Text = "Invalid Start / End Time"
+            dlstStartTime.Focus()
             Return False
         ElseIf Me.SelectedStartTime >= Me.SelectedEndTime Then
             StatusBarPanel1.Text = "Invalid Start / End Time"
