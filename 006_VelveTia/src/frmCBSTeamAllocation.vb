@@ -185,7 +185,7 @@ Public Class frmCBSTeamAllocation
                     _CBSTeamAllocation.EndDate = Me.dtpEndDate.Value
                 End If
                 _CBSTeamAllocation.StartDate = Me.dtpStartDate.Value
-                _CBSTeamAllocation.ExtensionNo = Me.txtExtension.Text
+                _CBSTeamAllocation.ExtensionNo = Me.txtExtension.Text.Trim()
             End If
             Me.Close()
             Me.Dispose()
@@ -198,7 +198,7 @@ Public Class frmCBSTeamAllocation
             Me.StatusBarPanel1.Text = "Please select CBS Code"
             Me.cboCBSClient.Focus()
             Return False
-        ElseIf CurrentSite.Location.GetExtension(Me.txtExtension.Text) Is Nothing Then
+        ElseIf CurrentSite.Location.GetExtension(Me.txtExtension.Text.Trim()) Is Nothing Then
             Me.StatusBarPanel1.Text = "Please select a valid Extension"
             Me.txtExtension.SelectAll()
             Me.txtExtension.Focus()
