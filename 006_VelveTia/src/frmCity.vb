@@ -186,12 +186,12 @@ Public Class frmCity
                 cboCountry.Focus()
                 Return False
             End If
+        End If
 
-            If txtDescription.Text.Trim.Length = 0 Then
-                StatusBarPanel1.Text = "Please entery description"
-                txtDescription.Focus()
-                Return False
-            End If
+        If txtDescription.Text.Trim.Length = 0 Then
+            StatusBarPanel1.Text = "Please entery description"
+            txtDescription.Focus()
+            Return False
         End If
 
         ' More than one item means the country has regions besides the placeholder, so one must be
