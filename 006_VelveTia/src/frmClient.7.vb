@@ -239,7 +239,7 @@ Partial Public Class frmClient
 
         chkExcludeInterest.Checked = _Client.ExcludeInterest
 
-        txtTitle.Text = _Client.GetPrimaryContact.Title
+        If Not _Client.GetPrimaryContact Is Nothing Then txtTitle.Text = _Client.GetPrimaryContact.Title Else txtTitle.Text = String.Empty
         txtFilePath.Text = String.Empty
         txtWithHoldingID.Text = _Client.WithHoldingID
         ' The next line can override this setting. If the checked state changes,
@@ -285,13 +285,13 @@ Partial Public Class frmClient
         Me.sbpClient.Text = String.Empty
         Me.StatusBarPanel2.Text = "Edit Client"
 
+        Me.Show()
+
         Me.TabControl1.SelectedTab = Me.tbpClient
         Me.txtFirstName.Focus()
         ' Attached after the tab removals and the SelectedTab assignment above, so those changes
         ' never reach this subscription. It only exists in Edit mode.
         AddHandler TabControl1.SelectedIndexChanged, AddressOf TabControl1_SelectedIndexChanged
-
-        Me.Show()
 
         LoadWorkstationAvailablity()
 
@@ -410,7 +410,7 @@ Partial Public Class frmClient
         ' The package button appears only when the site enables workstation packages and the
         ' client type is Normal. It stays visible but disabled once the client already is a
         ' workstation client.
-        If Globals.CurrentSite.WorkstationPackagesEnabled AndAlso _Client.ClientType.ID = OTIISClientType.Normal Then
+        If Globals.CurrentSite.WorkstationPackagesEnabled AndAlso Not _Client Is Nothing AndAlso _Client.ClientType.ID = OTIISClientType.Normal Then
             _btnWsPackage.Visible = True
             If _Client.IsWorkstationClient Then
                 _btnWsPackage.Enabled = False
