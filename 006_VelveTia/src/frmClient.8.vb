@@ -457,6 +457,9 @@ Partial Public Class frmClient
         If cboPaymentContact.SelectedIndex > -1 Then
             ' Combo indexes equal contact indexes, because LoadPaymentContact adds one item per
             ' contact in order 0 to ContactCount - 1.
+            For i As Integer = 0 To _Client.ContactCount - 1
+                If i <> cboPaymentContact.SelectedIndex Then _Client.GetContact(i).IsPaymentContact = False
+            Next i
             theCurrentContact = _Client.GetContact(cboPaymentContact.SelectedIndex)
             theCurrentContact.IsPaymentContact = True
         End If
@@ -500,7 +503,7 @@ Partial Public Class frmClient
     Private Sub UpdateClientCreditCard()
         ' For PCI countries no raw card fields are written, because card data is held as a token
         ' profile there.
-        If Globals.CurrentSite.Country.IsPCICountry Then
+        If _Client.DefaultSite.Country.IsPCICountry Then
             'Remove ClientCreditCardToken Empty Row
             _Client.RemoveEmptyClientCreditCardTokenRow()
         Else
