@@ -247,7 +247,7 @@ Partial Public Class frmClient
     Private Function CheckCreditCardRequirements() As Boolean
         If Me.txtCardNumber.Text.Trim.Length = 0 Then
             sbpClient.Text = "Credit Card Number cannot be blank for this payment type"
-            txtAmount.Focus()
+            txtCardNumber.Focus()
             Return False
         ElseIf Me.cboMonth.SelectedIndex = -1 Then
             sbpClient.Text = "Please enter expiry date"
