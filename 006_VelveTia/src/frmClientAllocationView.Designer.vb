@@ -101,7 +101,7 @@ Partial Class frmClientAllocationView
         Me.dgSuiteAllocation.ReadOnly = True
         Me.dgSuiteAllocation.Size = New System.Drawing.Size(509, 301)
         Me.dgSuiteAllocation.TabIndex = 26
-        Me.dgSuiteAllocation.TableStyles.AddRange(New System.Windows.Forms.DataGridTableStyle() {Me.DataGridTableStyle2, Me.DataGridTableStyle1})
+        Me.dgSuiteAllocation.TableStyles.AddRange(New System.Windows.Forms.DataGridTableStyle() {Me.DataGridTableStyle2})
         '
         'DataGridTableStyle2
         '
