@@ -70,12 +70,14 @@ Public Class frmClientAllocationView
     Private Sub FormatDataGrid()
 
         ' Format all date fields as per current culture
-        For Each DTS As DataGridTableStyle In dgVirtual.TableStyles
-            ' Date columns use format "d", so this gives the site culture's short date pattern.
-            For Each col As Object In DTS.GridColumnStyles
-                If TypeOf col Is DataGridTextBoxColumn Then
-                    DirectCast(col, System.Windows.Forms.DataGridTextBoxColumn).FormatInfo = CurrentSite.CultureInfo
-                End If
+        For Each DG As DataGrid In New DataGrid() {dgVirtual, dgSuiteAllocation}
+            For Each DTS As DataGridTableStyle In DG.TableStyles
+                ' Date columns use format "d", so this gives the site culture's short date pattern.
+                For Each col As Object In DTS.GridColumnStyles
+                    If TypeOf col Is DataGridTextBoxColumn Then
+                        DirectCast(col, System.Windows.Forms.DataGridTextBoxColumn).FormatInfo = CurrentSite.CultureInfo
+                    End If
+                Next
             Next
         Next
     End Sub
