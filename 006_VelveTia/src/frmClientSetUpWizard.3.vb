@@ -676,10 +676,10 @@ Partial Public Class frmClientSetUpWizard
     End Sub
 
     Private Sub cboMonth_SelectedIndexChanged(ByVal sender As Object, ByVal e As System.EventArgs) Handles cboMonth.SelectedIndexChanged
-        ' Here the end date is the start plus the month count, with no day taken off. Start 1 Mar
-        ' with 12 months gives 1 Mar of the next year. A changed value raises dtpEnd_ValueChanged,
+        ' Here too the end date is the day before the same date N months later. Start 1 Mar
+        ' with 12 months gives 28 Feb of the next year. A changed value raises dtpEnd_ValueChanged,
         ' which resets the period split and the renew date.
-        dtpEnd.Value = dtpStart.Value.AddMonths(CType(cboMonth.SelectedItem, Integer))
+        dtpEnd.Value = dtpStart.Value.AddMonths(CType(cboMonth.SelectedItem, Integer)).AddDays(-1)
         If cboBreakDown.Items.Count > 0 Then
             ' The first period takes the whole term, but only once the breakdown list has been
             ' filled.
