@@ -384,6 +384,7 @@ Partial Public Class frmClientSetUpWizard
     End Sub
 
     Private Sub LoadDepositAmt()
+        Me.cboDepositAmt.Items.Clear()
         ' The deposit can cover 1 to 6 months.
         For n As Integer = 1 To 6
             Me.cboDepositAmt.Items.Add(n)
@@ -513,6 +514,7 @@ Partial Public Class frmClientSetUpWizard
     Private Sub LoadDepartment()
         Dim n As Integer
         Dim selectedIndex As Integer = -1
+        Me.cboDepartment.Items.Clear()
         For n = 0 To Globals.theSystem.DepartmentCount - 1
             Me.cboDepartment.Items.Add(Globals.theSystem.GetDepartment(n).DepartmentCode)
             If Globals.theSystem.GetDepartment(n).IsDefault Then
@@ -576,6 +578,7 @@ Partial Public Class frmClientSetUpWizard
             Me.txtExtension.Text = frm.Extension.ExtensionNo
 
         End If
+        frm.Dispose()
     End Sub
 
     Private Sub txtExtension_Validating(ByVal sender As Object, ByVal e As System.ComponentModel.CancelEventArgs) Handles txtExtension.Validating
@@ -641,7 +644,8 @@ Partial Public Class frmClientSetUpWizard
             Me.txtExtListPrice.Text = frm.SelectedItem.CurrentPrice()
             Me.txtExtPrice.Text = frm.SelectedItem.CurrentPrice()
         End If
-        Me.txtItem.Focus()
+        frm.Dispose()
+        Me.txtExtItem.Focus()
     End Sub
 
     Private Sub txtExtItem_Validating(ByVal sender As Object, ByVal e As System.ComponentModel.CancelEventArgs) Handles txtExtItem.Validating
@@ -681,7 +685,11 @@ Partial Public Class frmClientSetUpWizard
                         End If
                         ' Image.FromFile keeps the file locked for as long as picLogo holds the
                         ' image.
+                        Dim oldImage As Image = Me.picLogo.Image
                         Me.picLogo.Image = Image.FromFile(f.FileName, False)
+                        If Not oldImage Is Nothing Then
+                            oldImage.Dispose()
+                        End If
 
                     End If
 
