@@ -161,14 +161,14 @@ Partial Public Class frmClientSetUpWizard
     End Sub
 
 
-    Private Sub txtItem_Validating(ByVal sender As Object, ByVal e As System.ComponentModel.CancelEventArgs)
+    Private Sub txtItem_Validating(ByVal sender As Object, ByVal e As System.ComponentModel.CancelEventArgs) Handles txtItem.Validating
 
         If txtItem.Text.Trim.Length = 0 Then
             _SmartOfficeItem = Nothing
         Else
-            ' An item already held, for example from the search, is kept. The typed code is
-            ' looked up only when no item is held.
-            If _SmartOfficeItem Is Nothing Then
+            ' An item already held, for example from the search, is kept while the box still
+            ' shows its code. Otherwise the typed code is looked up.
+            If _SmartOfficeItem Is Nothing OrElse _SmartOfficeItem.ItemCode <> txtItem.Text.Trim Then
                 _SmartOfficeItem = CurrentSite.GetAvailableItemByCode(txtItem.Text.Trim)
             End If
             If Not (_SmartOfficeItem Is Nothing) Then
