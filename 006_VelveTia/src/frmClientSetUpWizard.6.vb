@@ -202,6 +202,7 @@ Partial Public Class frmClientSetUpWizard
 
             Catch ExErr As Runtime.InteropServices.ExternalException
                 LogErr(ExErr.ToString)
+                OTIISMessageBox.Show(ExErr.Message, "Cannot allocate extension", MessageBoxButtons.OK, MessageBoxIcon.Error, MessageBoxDefaultButton.Button1)
 
             Catch ex As Exception
 
@@ -448,11 +449,11 @@ Partial Public Class frmClientSetUpWizard
 
             Case Is >= 3
                 _Client.GetPrimaryContact().AddHottdeskClientPackage(MyHottdeskPackage, HottdeskStartDate, HottdeskStartDate.AddMonths(1).AddDays(-1), HottdeskPrice * DiscountRate, True)
-                ' Here the discounted middle period ends one month earlier than in the virtual
-                ' office schedule. With 3 months and a start on the 1st, the first period covers
-                ' month 1, the second covers month 2, and full price starts at month 3.
-                _Client.GetPrimaryContact().AddHottdeskClientPackage(MyHottdeskPackage, HottdeskStartDate.AddMonths(1), HottdeskStartDate.AddMonths(DiscountMonth - 1).AddDays(-1), HottdeskPrice * DiscountRate, False)
-                _Client.GetPrimaryContact().AddHottdeskClientPackageActive(MyHottdeskPackage, HottdeskStartDate.AddMonths(DiscountMonth - 1).Date, HottdeskPrice)
+                ' Here the discounted middle period ends as in the virtual office schedule.
+                ' With 3 months and a start on the 1st, the first period covers month 1, the
+                ' second covers months 2 and 3, and full price starts at month 4.
+                _Client.GetPrimaryContact().AddHottdeskClientPackage(MyHottdeskPackage, HottdeskStartDate.AddMonths(1), HottdeskStartDate.AddMonths(DiscountMonth).AddDays(-1), HottdeskPrice * DiscountRate, False)
+                _Client.GetPrimaryContact().AddHottdeskClientPackageActive(MyHottdeskPackage, HottdeskStartDate.AddMonths(DiscountMonth).Date, HottdeskPrice)
 
         End Select
     End Sub
