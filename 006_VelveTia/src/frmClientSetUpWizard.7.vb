@@ -55,7 +55,7 @@ Partial Public Class frmClientSetUpWizard
     ''' with a year item ending in 27 gives "0327".
     ''' </summary>
     Private Function GetExpiryDate() As String
-        Return Format(cboMonth.Items(cboExpiryMonth.SelectedIndex), "00") + Microsoft.VisualBasic.Right(CStr(cboExpiryYear.Items(cboExpiryYear.SelectedIndex)), 2)
+        Return Format(CInt(cboExpiryMonth.Items(cboExpiryMonth.SelectedIndex)), "00") + Microsoft.VisualBasic.Right(CStr(cboExpiryYear.Items(cboExpiryYear.SelectedIndex)), 2)
     End Function
 
 #End Region
@@ -107,7 +107,7 @@ Partial Public Class frmClientSetUpWizard
                 TabControl1.SelectedTab = tbpTerm
                 Return False
             End If
-            If ValidateSuitePage() = False Then
+            If ValidateSuiteOrVirtualPage() = False Then
                 TabControl1.SelectedTab = tbpSuite
                 Return False
             End If
@@ -497,7 +497,7 @@ Partial Public Class frmClientSetUpWizard
             Return False
         ElseIf cboLanguage.SelectedIndex = -1 Then
             ShowWarningMessage("Please select default language")
-            cboClientType.Focus()
+            cboLanguage.Focus()
             Return False
         Else
             ' The client type is looked up by combo position, so the combo's item order must
