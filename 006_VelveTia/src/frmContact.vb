@@ -628,6 +628,7 @@ Public Class frmContact
     ''' writes.
     ''' </summary>
     Private Sub UpdateVCLSData()
+        If _Contact.MyVCLSContact Is Nothing Then Exit Sub
         Try
             Me.Cursor = Cursors.WaitCursor
             UpdateVCLSImage()
