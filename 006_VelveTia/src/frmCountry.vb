@@ -161,7 +161,8 @@ Partial Public Class frmCountry
         Try
             ' GetCultureInfo throws for an unknown name, so most bad entries land in the Catch and
             ' show the exception message.
-            If Globalization.CultureInfo.GetCultureInfo(txtCultureCode.Text) Is Nothing Then
+            If txtCultureCode.Text.Trim().Length = 0 OrElse _
+                Globalization.CultureInfo.GetCultureInfo(txtCultureCode.Text) Is Nothing Then
                 sbpCountry.Text = "Invalid culture code"
                 txtCultureCode.Focus()
                 txtCultureCode.SelectAll()
