@@ -584,7 +584,7 @@ Partial Class frmCourierTransaction
         '
         Me.cboApplySurCharge.Items.AddRange(New Object() {"YES", "NO"})
         Me.cboApplySurCharge.Location = New System.Drawing.Point(528, 56)
-        Me.cboApplySurCharge.MaxLength = 2
+        Me.cboApplySurCharge.MaxLength = 3
         Me.cboApplySurCharge.Name = "cboApplySurCharge"
         Me.cboApplySurCharge.Size = New System.Drawing.Size(72, 22)
         Me.cboApplySurCharge.TabIndex = 22
