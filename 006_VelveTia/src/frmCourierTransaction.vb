@@ -358,6 +358,7 @@ Public Class frmCourierTransaction
         Me.CurrentMode = 0
         txtMode.Text = "NEW"
         Me.txtClient.ReadOnly = False
+        Me.txtClient.Enabled = True
         Me.StatusBarPanel1.Text = "Enter Transaction"
         Me.chkDateFilter.Enabled = True
         Me.txtClient.SelectAll()
@@ -439,6 +440,7 @@ Public Class frmCourierTransaction
                 txtDescription.Text = FormDesc.Desc
                 txtDescription.SelectAll()
             End If
+            FormDesc.Dispose()
         End If
     End Sub
 
@@ -718,6 +720,7 @@ Public Class frmCourierTransaction
             ' Entries dated before the picker's minimum belong to a closed period.
             If _Trans.TransDate < dtpTrans.MinDate Then
                 _Trans = Nothing
+                Me.ResetTransactionRow()
                 StatusBarPanel1.Text = "This transaction is in the previous period and cannot be modifiled"
                 Exit Sub
             End If
