@@ -18,8 +18,10 @@ Public Class frmCredential
         CurrentMode = Mode.Contact
 
         btnSync.Visible = (_Contact.MyCredential IsNot Nothing)
-        txtUsername.Text = _Contact.MyCredential.username
-        txtPassword.Text = _Contact.MyCredential.Password
+        If _Contact.MyCredential IsNot Nothing Then
+            txtUsername.Text = _Contact.MyCredential.username
+            txtPassword.Text = _Contact.MyCredential.Password
+        End If
         txtClientCode.Text = _Contact.Client.ClientCode
         txtCompanyName.Text = _Contact.Client.CompanyName
 
@@ -33,8 +35,10 @@ Public Class frmCredential
         CurrentMode = Mode.ObretroUser
 
         btnSync.Visible = (_User.MyCredential IsNot Nothing)
-        txtUsername.Text = _User.MyCredential.username
-        txtPassword.Text = _User.MyCredential.Password
+        If _User.MyCredential IsNot Nothing Then
+            txtUsername.Text = _User.MyCredential.username
+            txtPassword.Text = _User.MyCredential.Password
+        End If
         txtClientCode.Text = "N/A"
         txtCompanyName.Text = "N/A"
 
@@ -47,7 +51,7 @@ Public Class frmCredential
         _Prospect = Prospect
         CurrentMode = Mode.Prospect
 
-        btnSync.Visible = (_Prospect IsNot Nothing)
+        btnSync.Visible = False
         txtUsername.Text = _Prospect.Username
         txtPassword.Text = _Prospect.Password
         txtClientCode.Text = "N/A"
@@ -85,6 +89,7 @@ Public Class frmCredential
 
     Private Sub LoadVCLSPage()
         If _Contact.MyVCLSContact Is Nothing Then
+            DisableVCLS()
             chkVCLSActive.Checked = False
             rtxtMessage.Text = String.Empty
             Exit Sub
@@ -124,7 +129,11 @@ Public Class frmCredential
                         fs = Nothing
                     End If
 
-                    pbMyPhoto.Image = Drawing.Image.FromFile(dlgOpen.FileName, False)
+                    Dim oldImage As Drawing.Image = pbMyPhoto.Image
+                    pbMyPhoto.Image = Drawing.Image.FromStream(New MemoryStream(File.ReadAllBytes(dlgOpen.FileName)), False)
+                    If oldImage IsNot Nothing Then
+                        oldImage.Dispose()
+                    End If
                 Catch ex As Exception
                     OTIISMessageBox.Show(ex.Message, "Error in Opening File", MessageBoxButtons.OK, MessageBoxIcon.Error, MessageBoxDefaultButton.Button1)
                 Finally
@@ -179,7 +188,7 @@ Public Class frmCredential
     End Sub
 
     Private Sub btnOK_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btnOK.Click
-        If CurrentMode = Mode.Contact AndAlso _Contact.MyCredential IsNot Nothing Then
+        If CurrentMode = Mode.Contact AndAlso _Contact.MyCredential IsNot Nothing AndAlso _Contact.MyVCLSContact IsNot Nothing Then
             UpdateVCLSData()
         End If
         Close()
