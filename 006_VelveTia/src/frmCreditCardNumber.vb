@@ -41,7 +41,7 @@ Public Class frmCreditCardNumber
             Exit Sub
         End If
         Dim msg As String = "Invalid credit card number"
-        If Not IsNumeric(txtCardNumber.Text.Trim) Then
+        If Not System.Text.RegularExpressions.Regex.IsMatch(txtCardNumber.Text.Trim, "\A[0-9]+\z") Then
             sbpCreditCard.Text = msg
             txtCardNumber.SelectAll()
             txtCardNumber.Focus()
@@ -77,7 +77,7 @@ Public Class frmCreditCardNumber
         End If
         Dim msg As String = "Invalid credit card number"
 
-        If Not IsNumeric(txtCardNumber.Text.Trim) Then
+        If Not System.Text.RegularExpressions.Regex.IsMatch(txtCardNumber.Text.Trim, "\A[0-9]+\z") Then
             sbpCreditCard.Text = msg
             txtCardNumber.SelectAll()
             txtCardNumber.Focus()
