@@ -415,9 +415,9 @@ Public Class frmCreditNote
         End If
         UpdateNetAmount()
         UpdateGrossAmount()
-        ' The spread is redone only when the four allocations no longer total NetAmount; the
-        ' amount spread is GrossAmount.
-        If NetAmount <> Allocated + Allocated90 + Allocated60 + Allocated30 Then
+        ' The spread is redone only when the four allocations no longer total GrossAmount, which
+        ' is the amount spread.
+        If GrossAmount <> Allocated + Allocated90 + Allocated60 + Allocated30 Then
             AllocateNetAmountOnEach(GrossAmount)
         End If
     End Sub
@@ -475,12 +475,12 @@ Public Class frmCreditNote
 
         ' For the current bucket, the signs of the allocation and of the outstanding balance
         ' decide whether it is added back or taken off. For example, -200 outstanding with 50
-        ' allocated gives an invoice balance of -150, while 200 outstanding gives 150.
+        ' allocated gives an invoice balance of -150, while 200 outstanding gives 250.
         If _CreditNote.AllocatedAmtForCurrent > 0 Then
             If _Client.GetCurrentOutStandingBalance < 0 Then
                 IvBalance = NewBalance + Allocated
             Else
-                IvBalance = NewBalance - Allocated
+                IvBalance = NewBalance + Allocated
             End If
 
         Else
@@ -602,6 +602,7 @@ Public Class frmCreditNote
                 txtNotes.Text = frm.Desc
                 txtNotes.SelectAll()
             End If
+            frm.Dispose()
         End If
         txtNotes.Focus()
     End Sub
@@ -686,10 +687,11 @@ Public Class frmCreditNote
 
     Private Sub txtTax_TextChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles txtTax.TextChanged
         ' This also runs when the rate is set in code, such as when an item is picked or the row
-        ' is reset, so the amounts and the spread are refreshed each time.
+        ' is reset, so the amounts are refreshed each time, and the spread when it no longer
+        ' totals the gross.
         UpdateNetAmount()
         UpdateGrossAmount()
-        If NetAmount <> Allocated + Allocated90 + Allocated60 + Allocated30 Then
+        If GrossAmount <> Allocated + Allocated90 + Allocated60 + Allocated30 Then
             AllocateNetAmountOnEach(GrossAmount)
         End If
 
@@ -749,7 +751,7 @@ Public Class frmCreditNote
         UpdateNetAmount()
         UpdateGrossAmount()
 
-        If NetAmount <> Allocated + Allocated90 + Allocated60 + Allocated30 Then
+        If GrossAmount <> Allocated + Allocated90 + Allocated60 + Allocated30 Then
             AllocateNetAmountOnEach(GrossAmount)
         End If
 
@@ -762,7 +764,7 @@ Public Class frmCreditNote
         UpdateGrossAmount()
         UpdateNetAmount()
 
-        If NetAmount <> Allocated + Allocated90 + Allocated60 + Allocated30 Then
+        If GrossAmount <> Allocated + Allocated90 + Allocated60 + Allocated30 Then
             AllocateNetAmountOnEach(GrossAmount)
         End If
 
