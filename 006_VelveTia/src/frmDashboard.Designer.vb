@@ -224,7 +224,7 @@ Partial Class frmDashboard
         Me.tbpContact.Text = "Manage Your Call Transfer"
         'btnSelect
         Me.btnSelect.Anchor = CType((System.Windows.Forms.AnchorStyles.Bottom Or System.Windows.Forms.AnchorStyles.Right), System.Windows.Forms.AnchorStyles)
-        Me.btnSelect.DialogResult = System.Windows.Forms.DialogResult.Cancel
+        Me.btnSelect.DialogResult = System.Windows.Forms.DialogResult.None
         Me.btnSelect.Location = New System.Drawing.Point(312, 232)
         Me.btnSelect.Name = "btnSelect"
         Me.btnSelect.Size = New System.Drawing.Size(88, 24)
