@@ -177,7 +177,7 @@ Public Class frmDashboard
 
     Private Sub RefreshButton()
         Dim existsInWS As Boolean = MyOrg IsNot Nothing AndAlso MyOrg.IsExitsInWS
-        btnUpdateContact.Enabled = existsInWS
+        btnUpdateContact.Enabled = True
         btnSelect.Enabled = existsInWS
     End Sub
 
