@@ -173,6 +173,8 @@ Public Class frmDocGenListener
 
             ' Enable buttons
             btnDownload.Enabled = True
+            RemoveHandler btnDownload.Click, AddressOf btnDownload_Click
+            RemoveHandler dgRequest.KeyDown, AddressOf dgRequest_KeyDown
             AddHandler btnDownload.Click, AddressOf btnDownload_Click
             AddHandler dgRequest.KeyDown, AddressOf dgRequest_KeyDown
 
@@ -305,7 +307,7 @@ Public Class frmDocGenListener
     Private Function ValidateEntry() As Boolean
 
         ' CurrentRowIndex is -1 when no row is current.
-        If dgRequest.CurrentRowIndex <= -1 Then Return False
+        If dgRequest.CurrentRowIndex <= -1 OrElse theView Is Nothing Then Return False
 
         ' Only rows with StatusID 6 are downloadable. Any other value offers a refresh instead.
         If CInt(theView.Item(dgRequest.CurrentRowIndex).Row.Item("StatusID")) <> 6 Then
