@@ -52,7 +52,7 @@ Partial Public Class frmEnquiryBook
                 Dim fs As System.IO.FileStream = Nothing
                 If .CheckFileExists Then
                     Try
-                        fs = New System.IO.FileStream(.FileName, IO.FileMode.Open, IO.FileAccess.ReadWrite)
+                        fs = New System.IO.FileStream(.FileName, IO.FileMode.Open, IO.FileAccess.Read)
 
                         ' 102400 bytes is 100 * 1024, the 100KB limit given in the message. Exit
                         ' Sub inside Try still runs Finally, so the stream is closed on this path.
@@ -68,8 +68,11 @@ Partial Public Class frmEnquiryBook
                             fs = Nothing
                         End If
 
+                        Dim oldLogo As Image = Nothing
+                        If txtFilePath.Text.Length > 0 Then oldLogo = picLogo.Image
                         txtFilePath.Text = .FileName
                         picLogo.Image = Image.FromFile(.FileName, False)
+                        If Not oldLogo Is Nothing Then oldLogo.Dispose()
                     Catch ex As Exception
                         OTIISMessageBox.Show("This file cannot be loaded " & vbNewLine & ex.ToString, _
                             "Error in file loading", MessageBoxButtons.OK, MessageBoxIcon.Error, MessageBoxDefaultButton.Button1)
@@ -348,7 +351,7 @@ Partial Public Class frmEnquiryBook
         End If
 
         If txtNoOfPeople.Text.Trim.Length = 0 Then
-            Me.StatusBar1.Text = "Invalid Entry, please enter positive integer value"
+            Me.StatusBarPanel1.Text = "Invalid Entry, please enter positive integer value"
             Me.txtNoOfPeople.Focus()
             Return False
         End If
