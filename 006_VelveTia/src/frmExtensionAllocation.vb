@@ -137,7 +137,7 @@ Public Class frmExtensionAllocation
         fLaCollect.ShowAdvancedOption(_ExtensionAllocation)
         ' The advanced options may change IsCurrent or FirstMonthProrata, so the locks are read
         ' again from the allocation.
-        dtpEnd.Enabled = Not _ExtensionAllocation.IsCurrent
+        dtpEnd.Enabled = Not _ExtensionAllocation.IsCurrent AndAlso Not _ExtensionAllocation.FirstMonthProrata
         chkCurrentAllocation.Enabled = Not _ExtensionAllocation.FirstMonthProrata
     End Sub
 
