@@ -56,6 +56,10 @@ Public Class frmExtensionDivert
     Private Sub btnOK_Click(ByVal sender As System.Object, _
                             ByVal e As System.EventArgs) _
                             Handles btnOK.Click
+        If Not ValidateEntry() Then
+            Exit Sub
+        End If
+
         If CurrentMode = Mode.Add Then
             ' The number is trimmed before saving, so surrounding spaces never reach the
             ' extension.
@@ -71,6 +75,12 @@ Public Class frmExtensionDivert
 
     Private Function ValidateEntry() As Boolean
 
+        If Me.txtDivertNumber.Text.Trim = "" Then
+            Me.StatusBar1.Panels(0).Text = "Please enter call divertion number"
+            Me.txtDivertNumber.Focus()
+            Return False
+        End If
+
         If CurrentMode = Mode.Add Then
             If _ActiveExtension.GetExtensionDivert(Me.txtDivertNumber.Text.Trim) IsNot Nothing Then
                 Me.StatusBar1.Panels(0).Text = "This number has already been registered as a call divertion number"
@@ -83,6 +93,7 @@ Public Class frmExtensionDivert
             ' An unchanged number must pass, since the lookup would find this entry itself; only a
             ' changed number that another divert already uses is refused.
             If (_ExtensionDivert.DivertNumber <> Me.txtDivertNumber.Text.Trim AndAlso _
+                   _ActiveExtension IsNot Nothing AndAlso _
                    Not (_ActiveExtension.GetExtensionDivert(Me.txtDivertNumber.Text.Trim) Is Nothing)) Then
 
                 Me.StatusBar1.Panels(0).Text = "This number has already been registered as a call divertion number"
