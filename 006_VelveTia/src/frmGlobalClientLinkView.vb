@@ -90,6 +90,7 @@ Public Class frmGlobalClientLinkView
                     ' replaces theView and is rebound so later indexes match the grid.
                     theView = MyGlobalClient.RemoveGlobalClientLink(New OTIISSystemLib.GlobalClientLink(CType(theView.Item(dgClientLinkView.CurrentRowIndex).Row, OTIISDBLib.GlobalClientLinkDataSet.view_GlobalClientLinkRow)))
                     dgClientLinkView.DataSource = theView
+                    Me.StatusBarPanel1.Text = "No of Data:" & theView.Count
                 End If
             Catch ex As Exception
                 LogErr(ex.ToString)
@@ -113,6 +114,7 @@ Public Class frmGlobalClientLinkView
                 Cursor = Cursors.WaitCursor
                 theView = MyGlobalClient.AddGlobalClientLink(vwSch.Client)
                 dgClientLinkView.DataSource = theView
+                Me.StatusBarPanel1.Text = "No of Data:" & theView.Count
                 OTIISMessageBox.Show("The global link has successfully updated.", "Remove Global Link", MessageBoxButtons.OK, MessageBoxIcon.Information, MessageBoxDefaultButton.Button1)
             Catch ex As Exception
                 LogErr(ex.ToString)
