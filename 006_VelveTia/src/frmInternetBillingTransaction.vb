@@ -80,9 +80,9 @@ Public Class frmInternetBillingTransaction
     End Sub
 
     Private Sub btnOK_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btnOK.Click
+        If Not ValidateEntry() Then Exit Sub
         If CurrentMode = Mode.Add Then
-            ' Val reads only the leading number, so "12.50abc" gives 12.5 and an empty box gives
-            ' 0.
+            ' ValidateEntry has checked that the amount is numeric and not negative.
             CurrentSite.AddExternalTransaction(_Client, Val(txtChargeAmount.Text), txtNote.Text)
         ElseIf CurrentMode = Mode.Edit Then
             ' Edit changes the existing transaction object in place; nothing new is added to the
@@ -101,12 +101,12 @@ Public Class frmInternetBillingTransaction
     End Sub
 
     ''' <summary>
-    ''' Checks run in order: client at this site, amount present, numeric, not negative. The first
-    ''' failure sets the status text and focuses its field.
+    ''' Checks run in order: client at this site (when adding), amount present, numeric, not
+    ''' negative. The first failure sets the status text and focuses its field.
     ''' </summary>
     Private Function ValidateEntry() As Boolean
         _Client = CurrentSite.GetClientByCode(txtClient.Text.Trim)
-        If _Client Is Nothing Then
+        If CurrentMode = Mode.Add AndAlso _Client Is Nothing Then
             StatusBarPanel1.Text = "Client not found in the dataSet. Please log in to the site where the client exits"
             txtClient.SelectAll()
             txtClient.Focus()
@@ -127,6 +127,7 @@ Public Class frmInternetBillingTransaction
             txtChargeAmount.Focus()
             Exit Function
         End If
+        Return True
     End Function
 
     Private Sub txtChargeAmount_KeyPress(ByVal sender As Object, ByVal e As System.Windows.Forms.KeyPressEventArgs) Handles txtChargeAmount.KeyPress
