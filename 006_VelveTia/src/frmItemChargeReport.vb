@@ -334,9 +334,10 @@ Partial Public Class frmItemChargeReport
     End Sub
 
     Private Function GetSelectedClientID() As String
-        ' With no client picked through the search dialog, the parameter is sent as an empty
-        ' string; text typed into txtClient alone never sets _Client.
-        If _Client Is Nothing Then
+        ' With no client picked through the search dialog, or when txtClient no longer shows the
+        ' picked client's code, the parameter is sent as an empty string; text typed into
+        ' txtClient alone never sets _Client.
+        If _Client Is Nothing OrElse txtClient.Text.Trim() <> _Client.ClientCode Then
             Return String.Empty
         End If
         Return _Client.ClientID
