@@ -249,9 +249,9 @@ Public Class frmItemPrice
 #Region "OK_Click"
   Private Sub btnOK_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btnOK.Click
     If ValidateEntry() Then
-      ' Val reads only "." as the decimal point and stops at the first character it cannot parse.
-      ' For example, "1250.75" gives 1250.75.
-      _ItemPrice.BasePrice = Val(txtBasePrice.Text.Trim)
+      ' CDbl reads the price under the same regional settings that IsNumeric accepted it with.
+      ' For example, under a "." decimal setting, "1250.75" gives 1250.75.
+      _ItemPrice.BasePrice = CDbl(txtBasePrice.Text.Trim)
 
       If Not chkWHTaxExempt.Checked Then
         ' Combo positions map straight to country list positions because the lists were filled in
@@ -315,7 +315,7 @@ Public Class frmItemPrice
       txtBasePrice.Focus()
       Return False
     ElseIf Not _ItemPrice.Country.Currency.UseDecimal And InStr(txtBasePrice.Text, CurrentSite.CurrencyDecimalSeparator) > 0 Then
-      StatusBarPanel1.Text = "cannot use decimal value for " & CurrentSite.Country.Currency.Description
+      StatusBarPanel1.Text = "cannot use decimal value for " & _ItemPrice.Country.Currency.Description
       txtBasePrice.SelectAll()
       txtBasePrice.Focus()
       Return False
@@ -341,6 +341,10 @@ Public Class frmItemPrice
     ElseIf (Not chkWHTaxExempt.Checked AndAlso cboWithHold.SelectedIndex <= -1) Then
       StatusBarPanel1.Text = "Please select withholding tax code"
       cboWithHold.Focus()
+      Return False
+    ElseIf (Not chkServiceTaxExempt.Checked AndAlso cboServiceTax.SelectedIndex <= -1) Then
+      StatusBarPanel1.Text = "Please select service tax code"
+      cboServiceTax.Focus()
       Return False
     Else
       Return True
