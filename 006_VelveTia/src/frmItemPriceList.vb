@@ -113,6 +113,7 @@ Partial Public Class frmItemPriceList
                 LogErr(ex.ToString)
                 OTIISMessageBox.Show("Failed to load the price list from the server. Please try again later or contact your local IT Support.", "Error downloading price list", MessageBoxButtons.OK, MessageBoxIcon.Error, MessageBoxDefaultButton.Button1)
                 dgPriceList.DataSource = Nothing
+                theView = Nothing
                 StatusBarPanel1.Text = "No of Available Item:0"
                 Exit Sub
             End Try
