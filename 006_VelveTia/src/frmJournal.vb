@@ -590,6 +590,7 @@ Partial Public Class frmJournal
                 txtNotes.Text = descriptionDialog.Desc
                 txtNotes.SelectAll()
             End If
+            descriptionDialog.Dispose()
         End If
     End Sub
 
@@ -667,6 +668,8 @@ Partial Public Class frmJournal
     ''' </summary>
     Private Sub AllocateNetAmountOnEach(ByVal theNetAmount As Decimal)
         If theNetAmount > 0 Then
+            Me.AllocatedDep = 0D
+            Me.NewBalanceDep = RoundDecimal(Me.IvBalanceDep + Me.AllocatedDep)
             Me.Allocated30 = 0D
             Me.Allocated60 = 0D
             Me.Allocated90 = 0D
