@@ -129,7 +129,7 @@ Public Class frmLease
     aFrm.ShowAdvancedOption(_Lease)
 
     ' The lease may have been updated, the end date may be changed
-    dtpEnd.Enabled = (Not _Lease.IsCurrent)
+    dtpEnd.Enabled = (Not _Lease.IsCurrent) AndAlso (Not _Lease.FirstMonthProrata)
 
     ' Check if the current lease option can be changed
     chkCurrentLease.Enabled = (Not _Lease.FirstMonthProrata)
@@ -217,16 +217,16 @@ Private Sub CheckOverCharge()
       If chkCurrentLease.Checked Then
         ' A continuous charge has no end date, so the lookup uses the start date only.
         aLease = _Lease.Suite.GetLease(dtpStart.Value)
-        ' A clash counts only when the other lease has the same client and a different RefNo. The
-        ' RefNo test keeps the lease being edited from clashing with itself.
-        If aLease IsNot Nothing AndAlso aLease.Client.ClientID = _Lease.Client.ClientID AndAlso aLease.RefNo <> _Lease.RefNo Then
+        ' A clash counts when the other lease has a different client or a different RefNo. The
+        ' client and RefNo test keeps the lease being edited from clashing with itself.
+        If aLease IsNot Nothing AndAlso (aLease.Client.ClientID <> _Lease.Client.ClientID OrElse aLease.RefNo <> _Lease.RefNo) Then
           StatusBarPanel1.Text = "The Suite is allocated for the requested period and cannot be generated"
           Return False
         End If
       Else
         ' Both picker values are passed as they are, time of day included.
         aLease = _Lease.Suite.GetLease(dtpStart.Value, dtpEnd.Value)
-        If aLease IsNot Nothing AndAlso aLease.Client.ClientID = _Lease.Client.ClientID AndAlso aLease.RefNo <> _Lease.RefNo Then
+        If aLease IsNot Nothing AndAlso (aLease.Client.ClientID <> _Lease.Client.ClientID OrElse aLease.RefNo <> _Lease.RefNo) Then
           StatusBarPanel1.Text = "The Suite is allocated for the requested period and cannot be generated"
           Return False
         End If
