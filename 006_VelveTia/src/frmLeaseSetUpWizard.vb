@@ -278,8 +278,8 @@ Public Class frmLeaseSetUpWizard
     Private Sub dtpStart_ValueChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles dtpStart.ValueChanged
         Me.txtCommencementDate.Text = Me.dtpStart.Value.ToLongDateString
         ' The end date is start plus the months, less one day, so 12 months from day 1 ends on the
-        ' last day of the twelfth month. cboMonth_SelectedIndexChanged instead sets the end to
-        ' start plus the months, and the review date one month before that.
+        ' last day of the twelfth month. cboMonth_SelectedIndexChanged sets the same end date,
+        ' and the review date one month before that.
         Me.dtpEnd.Value = Me.dtpStart.Value.AddMonths(cboMonth.SelectedItem()).AddDays(-1)
         Me.dtpRenew.Value = Me.dtpEnd.Value
         UpdateDurationValue()
@@ -324,12 +324,12 @@ Public Class frmLeaseSetUpWizard
     End Sub
 
     Private Sub cboMonth_SelectedIndexChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles cboMonth.SelectedIndexChanged
-        Me.dtpEnd.Value = Me.dtpStart.Value.AddMonths(cboMonth.SelectedItem)
+        Me.dtpEnd.Value = Me.dtpStart.Value.AddMonths(cboMonth.SelectedItem).AddDays(-1)
         If Me.cboBreakDown.Items.Count > 0 Then
             Me.txtFirst.Text = cboMonth.SelectedItem
             Me.cboBreakDown.SelectedIndex = 0
         End If
-        If Me.cboMonth.SelectedIndex > 0 Then
+        If Me.cboMonth.SelectedIndex > -1 Then
             Me.txtDuration.Text = Me.cboMonth.SelectedItem
         End If
         Me.dtpRenew.Value = Me.dtpEnd.Value.AddMonths(-1)
@@ -839,7 +839,7 @@ Public Class frmLeaseSetUpWizard
 
 
     Private Function ValidateDealPage() As Boolean
-        If (Not IsNumeric(Me.txtFirst.Text)) Or Val(Me.txtFirst.Text) < 0 Then
+        If (Not IsNumeric(Me.txtFirst.Text)) Or Val(Me.txtFirst.Text) <= 0 Then
             ShowWarningMessage("Value must be positive numeric value")
             Me.txtFirst.SelectAll()
             Me.txtFirst.Focus()
