@@ -62,12 +62,13 @@ Public Class frmLocalMarket
     End Sub
 
     ''' <summary>
-    ''' These values are written straight onto the Location with no rollback, so Cancel afterwards
-    ''' cannot undo them. Val reads only the leading number and always uses a period as the decimal
-    ''' point: "12abc" gives 12, "abc" gives 0 and "1,5" gives 1.
+    ''' Once ValidateEntry passes, these values are written straight onto the Location with no
+    ''' rollback, so Cancel afterwards cannot undo them. Val reads only the leading number and
+    ''' always uses a period as the decimal point: "1,5" gives 1.
     ''' </summary>
     Private Sub btnOK_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btnOK.Click
 
+        If Not ValidateEntry() Then Exit Sub
         _Location.SecurityDeposit = _Location.FormatDecimalValue(txtDeposit.Text)
         _Location.InternetPrice = Val(txtInternet.Text)
         ' Lease Risk is stored as free text and is never parsed.
@@ -114,12 +115,6 @@ Public Class frmLocalMarket
             Exit Function
         End If
 
-        If txtLeaseRisk.Text.Trim.Length = 0 Then
-            StatusBarPanel1.Text = "Please enter Lease Risk"
-            txtLeaseRisk.Focus()
-            Exit Function
-        End If
-
         If txtMinSize.Text.Trim.Length = 0 Then
             StatusBarPanel1.Text = "Please enter minimum office size"
             txtMinSize.Focus()
@@ -158,13 +153,13 @@ Public Class frmLocalMarket
 
         If txtPhoneConnection.Text.Trim.Length = 0 Then
             StatusBarPanel1.Text = "Please enter an average phone connection fee"
-            txtOfficeFitOut.Focus()
+            txtPhoneConnection.Focus()
             Exit Function
         End If
 
         If Not IsNumeric(txtPhoneConnection.Text.Trim) OrElse Val(txtPhoneConnection.Text.Trim) < 0 Then
             StatusBarPanel1.Text = "value must be positive numeric"
-            txtOfficeFitOut.Focus()
+            txtPhoneConnection.Focus()
             Exit Function
         End If
 
@@ -176,19 +171,19 @@ Public Class frmLocalMarket
 
         If Not IsNumeric(txtReceptionist.Text.Trim) OrElse Val(txtReceptionist.Text.Trim) < 0 Then
             StatusBarPanel1.Text = "value must be positive numeric"
-            txtOfficeFitOut.Focus()
+            txtReceptionist.Focus()
             Exit Function
         End If
 
         If txtSecretary.Text.Trim.Length = 0 Then
             StatusBarPanel1.Text = "Please enter an average secretary salary"
-            txtReceptionist.Focus()
+            txtSecretary.Focus()
             Exit Function
         End If
 
         If Not IsNumeric(txtSecretary.Text.Trim) OrElse Val(txtSecretary.Text.Trim) < 0 Then
             StatusBarPanel1.Text = "value must be positive numeric"
-            txtOfficeFitOut.Focus()
+            txtSecretary.Focus()
             Exit Function
         End If
 
