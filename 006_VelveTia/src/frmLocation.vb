@@ -346,7 +346,7 @@ Public Class frmLocation
             Me.StatusBarPanel1.Text = "Please enter minimum MB to be counted for IBS"
             txtMinMBPerDay.Focus()
             Return False
-        ElseIf Not (IsNumeric(txtMinMBPerDay.Text.Trim) = True) Or Val(txtMinMBPerDay.Text.Trim) < 0 Then
+        ElseIf Not (IsNumeric(txtMinMBPerDay.Text.Trim) = True) Or InStr(txtMinMBPerDay.Text, ",") > 0 Or Val(txtMinMBPerDay.Text.Trim) < 0 Then
             Me.StatusBarPanel1.Text = "value must be positive numeric"
             txtMinMBPerDay.Focus()
             Return False
