@@ -137,7 +137,7 @@ Partial Class frmLogin
         '
         'ProgressBar1
         '
-        Me.ProgressBar1.Location = New System.Drawing.Point(32, -20)
+        Me.ProgressBar1.Location = New System.Drawing.Point(32, 16)
         Me.ProgressBar1.Name = "ProgressBar1"
         Me.ProgressBar1.Size = New System.Drawing.Size(328, 16)
         Me.ProgressBar1.TabIndex = 4
