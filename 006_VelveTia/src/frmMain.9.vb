@@ -407,6 +407,7 @@ Partial Public Class frmMain
                 .MdiParent = Me
                 .ShowRequestSingleReport()
             End With
+            Cursor = Cursors.Default
         End If
     End Sub
 
@@ -431,6 +432,7 @@ Partial Public Class frmMain
                 Cursor = Cursors.WaitCursor
                 .ShowRequests()
             End With
+            Cursor = Cursors.Default
         End If
     End Sub
 
@@ -663,6 +665,7 @@ Partial Public Class frmMain
                 Catch ex As Exception
                     LogErr(ex.ToString)
                     OTIISMessageBox.Show(ex.Message, "Error in saving data", MessageBoxButtons.OK, MessageBoxIcon.Error)
+                    e.Cancel = True
                     Exit Sub
                 Finally
                     ' Runs on every exit from the Try, including the cancel paths.
