@@ -679,7 +679,7 @@ Public Class frmMakePayment
         If chkComm.Checked Then
             CurrentDiscount = theSystem.GetVirtualOfficePromotion(MyCommunication.ItemID, CurrentSite.SiteID)
             If Not VirtualOfficeDiscount Is Nothing Then
-                If CurrentDiscount.DiscountRate > VirtualOfficeDiscount.DiscountRate Then VirtualOfficeDiscount = CurrentDiscount
+                If Not CurrentDiscount Is Nothing AndAlso CurrentDiscount.DiscountRate > VirtualOfficeDiscount.DiscountRate Then VirtualOfficeDiscount = CurrentDiscount
             ElseIf Not CurrentDiscount Is Nothing Then
                 VirtualOfficeDiscount = CurrentDiscount
             End If
@@ -688,7 +688,7 @@ Public Class frmMakePayment
         If chkMeeting.Checked Then
             CurrentDiscount = theSystem.GetVirtualOfficePromotion(MyMeeting.ItemID, CurrentSite.SiteID)
             If Not VirtualOfficeDiscount Is Nothing Then
-                If CurrentDiscount.DiscountRate > VirtualOfficeDiscount.DiscountRate Then VirtualOfficeDiscount = CurrentDiscount
+                If Not CurrentDiscount Is Nothing AndAlso CurrentDiscount.DiscountRate > VirtualOfficeDiscount.DiscountRate Then VirtualOfficeDiscount = CurrentDiscount
             ElseIf Not CurrentDiscount Is Nothing Then
                 VirtualOfficeDiscount = CurrentDiscount
             End If
@@ -697,7 +697,7 @@ Public Class frmMakePayment
         If chkPlatinum.Checked Then
             CurrentDiscount = theSystem.GetVirtualOfficePromotion(MyPlatinum.ItemID, CurrentSite.SiteID)
             If Not VirtualOfficeDiscount Is Nothing Then
-                If CurrentDiscount.DiscountRate > VirtualOfficeDiscount.DiscountRate Then VirtualOfficeDiscount = CurrentDiscount
+                If Not CurrentDiscount Is Nothing AndAlso CurrentDiscount.DiscountRate > VirtualOfficeDiscount.DiscountRate Then VirtualOfficeDiscount = CurrentDiscount
             ElseIf Not CurrentDiscount Is Nothing Then
                 VirtualOfficeDiscount = CurrentDiscount
             End If
@@ -706,7 +706,7 @@ Public Class frmMakePayment
         If chkPlatinumPlus.Checked Then
             CurrentDiscount = theSystem.GetVirtualOfficePromotion(MyPlatinumPlus.ItemID, CurrentSite.SiteID)
             If Not VirtualOfficeDiscount Is Nothing Then
-                If CurrentDiscount.DiscountRate > VirtualOfficeDiscount.DiscountRate Then VirtualOfficeDiscount = CurrentDiscount
+                If Not CurrentDiscount Is Nothing AndAlso CurrentDiscount.DiscountRate > VirtualOfficeDiscount.DiscountRate Then VirtualOfficeDiscount = CurrentDiscount
             ElseIf Not CurrentDiscount Is Nothing Then
                 VirtualOfficeDiscount = CurrentDiscount
             End If
@@ -753,7 +753,7 @@ Public Class frmMakePayment
                 ' AddDiscount receives, and a value of 0 or below gives 0, so no discount is
                 ' recorded.
                 Dim CurrentRate As Decimal = Val(CDbl(txtDiscount.Text.Trim) / 100)
-                If CurrentRate <= 0 Or CurrentRate >= 100 Then
+                If CurrentRate <= 0 Or CurrentRate >= 1 Then
                     Return 0D
                 Else
                     Return CurrentRate
@@ -968,13 +968,14 @@ Public Class frmMakePayment
 
             StatusBarPanel1.Text = "Creating new sales, please wait...."
 
+            ' Once the card is charged Make Payment is disabled, so the same entry cannot be
+            ' charged a second time from this form.
+            btnOK.Enabled = False
+
             ' The card has already been charged by this point. An exception while recording the
             ' sale reaches the outer handler, which asks staff to send the log files to support.
             SignUpProspect(cp.OrderNumber)
 
-            ' After a successful sale Make Payment is disabled, so the same entry cannot be
-            ' charged a second time from this form.
-            btnOK.Enabled = False
             btnCancel.Text = "Close"
 
             Cursor = Cursors.Default
@@ -1045,11 +1046,12 @@ Public Class frmMakePayment
 
             StatusBarPanel1.Text = "Creating new sales, please wait...."
 
+            btnOK.Enabled = False
+
             ' The non-PCI result's OrderNumber is converted with CInt. A value that is not numeric
             ' throws, and the outer handler reports it after the charge has already been made.
             SignUpProspect(CInt(cp.OrderNumber))
 
-            btnOK.Enabled = False
             btnCancel.Text = "Close"
 
             Cursor = Cursors.Default
