@@ -32,7 +32,7 @@ Public Class frmManageDepositAmt
 
     Private ReadOnly Property AmountRefund() As Decimal
         Get
-            Return CDec(Val(txtAmtRefund.Text))
+            Return CDec(txtAmtRefund.Text.Trim)
         End Get
     End Property
 
@@ -146,7 +146,7 @@ Public Class frmManageDepositAmt
     End Sub
 
     Private Sub txtAmtRefund_Validating(ByVal sender As Object, ByVal e As System.ComponentModel.CancelEventArgs) Handles txtAmtRefund.Validating
-        If Val(txtAmtRefund.Text.Trim) < Val(txtAmtRefund.Text) Then
+        If CurrentMode = Mode.Refund AndAlso Val(txtAmtRefund.Text.Trim) > _OriginalAmt Then
             StatusBarPanel1.Text = "Amount cannot be greater than the held amount"
             txtAmtRefund.SelectAll()
             txtAmtRefund.Focus()
