@@ -88,6 +88,8 @@ Public Class frmNetbillingInfo
         ' Client and VLAN stay fixed in Edit mode; ValidateEntry skips their lookups in that mode.
         btnSearchClient.Enabled = False
         btnVLAN.Enabled = False
+        txtClient.ReadOnly = True
+        txtVLAN.ReadOnly = True
 
         StatusBarPanel1.Text = ""
         Me.Show()
@@ -102,10 +104,12 @@ Public Class frmNetbillingInfo
             txtVLAN.Text = vlan.VLAN.VLAN
         End If
         txtVLAN.Focus()
+        vlan.Dispose()
     End Sub
 
     Private Sub txtVLAN_KeyDown(ByVal sender As Object, ByVal e As System.Windows.Forms.KeyEventArgs) Handles txtVLAN.KeyDown
         ' Alt+Z and F5 both open the VLAN picker.
+        If CurrentMode = Mode.Edit Then Exit Sub
         If e.Alt And e.KeyCode = Keys.Z Then
             btnVLAN_Click(sender, e)
 
@@ -128,6 +132,7 @@ Public Class frmNetbillingInfo
     End Sub
 
     Private Sub txtClient_KeyDown(ByVal sender As Object, ByVal e As System.Windows.Forms.KeyEventArgs) Handles txtClient.KeyDown
+        If CurrentMode = Mode.Edit Then Exit Sub
         If e.Alt And e.KeyCode = Keys.Z Then
             btnSearchClient_Click(sender, e)
 
@@ -303,7 +308,7 @@ Public Class frmNetbillingInfo
         ValidateDecimalKeyPress(sender, e, False)
         If e.Handled Then StatusBarPanel1.Text = "Please enter numeric value"
     End Sub
-    Private Sub txtComplementary_KeyPress(ByVal sender As System.Object, ByVal e As System.Windows.Forms.KeyPressEventArgs) Handles txtComplimentary.KeyPress, txtStandard.KeyPress, txtVLAN.KeyPress
+    Private Sub txtComplementary_KeyPress(ByVal sender As System.Object, ByVal e As System.Windows.Forms.KeyPressEventArgs) Handles txtComplimentary.KeyPress, txtStandard.KeyPress, txtVLAN.KeyPress, txtVPN.KeyPress
         ValidateIntegerKeyPress(sender, e)
         If e.Handled Then StatusBarPanel1.Text = "Please enter numeric value"
     End Sub
