@@ -16,6 +16,7 @@ Public Class frmObretroTeam
     Private _Group As TaskTimerGroup
     Private CurrentMode As Mode
     Private _FilePath As String
+    Private _PhotoRemoved As Boolean
 
 #End Region
 
@@ -46,13 +47,13 @@ Public Class frmObretroTeam
         txtFirstname.Text = String.Empty
         txtLastname.Text = String.Empty
         txtSiteID.Text = CurrentSite.SiteID
-        LoadUsers()
         LoadGroup()
         txtEmail.Text = String.Empty
         txtExtension.Text = String.Empty
         StatusBarPanel1.Text = String.Empty
         rtxtMessage.Text = String.Empty
         rtxtAltMessage.Text = String.Empty
+        LoadUsers()
 
         Me.Show()
 
@@ -227,8 +228,8 @@ Public Class frmObretroTeam
 
     Private Sub btnRemove_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btnRemove.Click
         If CurrentMode = Mode.Edit Then
-            ' In edit mode the record's photo is cleared at once, before OK is pressed.
-            _ObretroTeam.MyPhoto = Nothing
+            ' In edit mode the removal is noted here and applied to the record when OK is pressed.
+            _PhotoRemoved = True
         End If
         pbMyPhoto.Image = Nothing
     End Sub
@@ -279,6 +280,11 @@ Public Class frmObretroTeam
         If CurrentMode = Mode.Add Then
             CurrentSite.AddObretroTeam(_User, txtEmail.Text.Trim, txtExtension.Text.Trim)
             _ObretroTeam = CurrentSite.GetObretroTeam(_User.Username)
+            _ObretroTeam.AltFirstname = txtAltFirstname.Text.Trim
+            _ObretroTeam.AltLastName = txtAltLastname.Text.Trim
+            _ObretroTeam.Firstname = txtFirstname.Text.Trim
+            _ObretroTeam.Lastname = txtLastname.Text.Trim
+            _ObretroTeam.TaskTimerGroup = SelectedGroup
             _ObretroTeam.AltPersonalMessage = rtxtAltMessage.Text
             _ObretroTeam.PersonalMessage = rtxtMessage.Text
         ElseIf CurrentMode = Mode.Edit Then
@@ -295,11 +301,13 @@ Public Class frmObretroTeam
 
         'save user image
         Try
-            ' A photo is only ever assigned here. Removing it is handled by btnRemove_Click, so an
-            ' empty picture box leaves the record's photo as it is.
+            ' A photo is assigned here. An empty picture box clears the record's photo only if
+            ' btnRemove_Click was pressed; otherwise the record's photo is left as it is.
             If Not pbMyPhoto.Image Is Nothing Then
                 Me.Cursor = Cursors.WaitCursor
                 _ObretroTeam.MyPhoto = pbMyPhoto.Image
+            ElseIf _PhotoRemoved Then
+                _ObretroTeam.MyPhoto = Nothing
             End If
 
         Catch ex As Exception
