@@ -643,7 +643,11 @@ Partial Public Class frmOfficeClientSetupWizard
         End If
     End Sub
 
+    Private _AreTermPageHandlersAdded As Boolean = False
+
     Private Sub AddHandlersToTermPage()
+        If _AreTermPageHandlersAdded Then Return
+        _AreTermPageHandlersAdded = True
         AddHandler txtDeal1.TextChanged, AddressOf txtDeal1_TextChanged
         AddHandler txtDeal2.TextChanged, AddressOf txtDeal1_TextChanged
         AddHandler txtDeal3.TextChanged, AddressOf txtDeal1_TextChanged
