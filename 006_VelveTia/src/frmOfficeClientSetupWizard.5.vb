@@ -386,8 +386,8 @@ Partial Public Class frmOfficeClientSetupWizard
             ' proposal's unit price, with the item's current price kept alongside.
             For Each ITM As ProposedTenancyInvoiceItem In SelectedProposedTenancy.InitialInvoice.InvoiceItems
                 Dim AvailableItem As AvailableItem = CurrentSite.GetAvailableItem(ITM.ItemID)
-                If AvailableItem.ItemType = OTIISItemType.OTIISIPAccess OrElse _
-                    AvailableItem.ItemType = OTIISItemType.OTIISIPVPNAccess Then
+                If Not AvailableItem Is Nothing AndAlso (AvailableItem.ItemType = OTIISItemType.OTIISIPAccess OrElse _
+                    AvailableItem.ItemType = OTIISItemType.OTIISIPVPNAccess) Then
                     ProposedContactList.AddProposedVLANAllocation(SelectedVLAN, AvailableItem, dtpStartDate.Value, ITM.UnitPrice, AvailableItem.CurrentPrice, ITM.Qty, ITM.Description, True)
                 End If
             Next
@@ -484,6 +484,9 @@ Partial Public Class frmOfficeClientSetupWizard
             ElseIf CInt(txtNoOfVLAN.Text) < 0 Then
                 sbpOfficeSetUpWizard.Text = "Invalid entry, cannot contain a negative value"
                 txtNoOfVLAN.SelectAll() : txtNoOfVLAN.Focus() : Return False
+            ElseIf IsNumeric(txtNoOfVPN.Text) = False Then
+                sbpOfficeSetUpWizard.Text = "Invalid Entry, please enter numeric value"
+                txtNoOfVPN.SelectAll() : txtNoOfVPN.Focus() : Return False
             ElseIf CInt(txtNoOfVPN.Text) < 0 Then
                 sbpOfficeSetUpWizard.Text = "Invalid entry, cannot contain a negative value"
                 txtNoOfVPN.SelectAll() : txtNoOfVPN.Focus() : Return False
