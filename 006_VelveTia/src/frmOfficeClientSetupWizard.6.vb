@@ -571,16 +571,14 @@ Partial Public Class frmOfficeClientSetupWizard
 					If tmpSuite.SuiteNo = Allocation.SuiteNo Then
 						ProposedContactList.AddProposedInvoiceItem(SuiteItem, GetRent1(tmpSuite), 1, "(" & tmpSuite.SuiteNo & ") " & dtpStartDate.Value.Date.ToShortDateString & " - " & dtpStartDate.Value.Date.AddMonths(1).AddDays(-1), False, CurrentSite.Location.City.Country.Language)
 					End If
-
-
-					If SuiteInternet IsNot Nothing Then
-						TotalDiscount += tmpSuite.Outgoing
-					End If
 				Next
 			Next
 			' Internet is a single line holding the summed Outgoing, added only when that sum is
 			' above zero.
 			If SuiteInternet IsNot Nothing Then
+				For counter As Integer = 0 To Me.SelectedSuiteList.Count - 1
+					TotalDiscount += SelectedSuiteList.GetSuite(counter).Outgoing
+				Next
 				If TotalDiscount > 0 Then
 					ProposedContactList.AddProposedInvoiceItem(SuiteInternet, TotalDiscount, 1, String.Empty, False, CurrentSite.Location.City.Country.Language)
 				End If
