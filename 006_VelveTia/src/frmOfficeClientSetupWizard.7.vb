@@ -24,7 +24,7 @@ Partial Public Class frmOfficeClientSetupWizard
         ' format means no signed date.
         If Me.dtpSignedDate.CustomFormat = "'- Please Select -'" Then
             Me.sbpOfficeSetUpWizard.Text = "Please select a signed date"
-            Me.dtpDateSigned.Focus()
+            Me.dtpSignedDate.Focus()
             Return False
         End If
         Return True
@@ -259,6 +259,7 @@ Partial Public Class frmOfficeClientSetupWizard
     ''' </summary>
     Private Sub tbcOfficeClientSetUp_MouseDown(ByVal sender As Object, ByVal e As System.Windows.Forms.MouseEventArgs) Handles tbcOfficeClientSetUp.MouseDown
         MessageBox.Show("Please use navigate buttons", String.Empty, MessageBoxButtons.OK, MessageBoxIcon.Exclamation)
+        Me.tbcOfficeClientSetUp.SelectedTab = Me.CurrentPage
     End Sub
 
     Private Sub btnCreate_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btnCreate.Click
