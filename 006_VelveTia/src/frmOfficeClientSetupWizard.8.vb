@@ -16,10 +16,11 @@ Partial Public Class frmOfficeClientSetupWizard
 
         For Each pVLANAlloc As OTIISSystemLib.ProposedVLANAllocation In Me.ProposedContactList.GetAllProposedVLANAllocationList
             If pVLANAlloc.FirstMonthProrata Then
-                ' A span of exactly one month from the start (e.g. 15 Mar to 14 Apr) is booked as
-                ' one connection with its own note. Any other span is split into a first month
+                ' A span of exactly one month from the start (e.g. 15 Mar to 14 Apr), or a
+                ' non-current span shorter than that, is booked as one connection with its own
+                ' note. Any other span is split into a first month
                 ' plus the remainder starting one month after the start.
-                If pVLANAlloc.StartDate.AddMonths(1).AddDays(-1) = pVLANAlloc.EndDate Then
+                If pVLANAlloc.StartDate.AddMonths(1).AddDays(-1) = pVLANAlloc.EndDate OrElse (Not pVLANAlloc.IsCurrent AndAlso pVLANAlloc.EndDate < pVLANAlloc.StartDate.AddMonths(1).AddDays(-1)) Then
                     ' CInt throws on empty or non-numeric VLAN and VPN counts, so both boxes need
                     ' whole numbers first.
                     newClient.AddSmartOfficeConnection(pVLANAlloc.VLAN, pVLANAlloc.Item, pVLANAlloc.StartDate, pVLANAlloc.EndDate, pVLANAlloc.Price, pVLANAlloc.ListPrice, pVLANAlloc.Qty, CInt(Me.txtNoOfVLAN.Text), CInt(Me.txtNoOfVPN.Text), pVLANAlloc.Note, True)
