@@ -185,8 +185,8 @@ Partial Public Class frmOnlineVirtualSetUpWizard
             Exit Sub
         End If
 
-        ' A held item wins over the typed text; the code is looked up only when no item is held.
-        If _ExtItem Is Nothing Then _ExtItem = Globals.CurrentSite.GetAvailableItemByCode(txtExtItem.Text.Trim)
+        ' The typed code is looked up when no item is held or it differs from the held item's code.
+        If _ExtItem Is Nothing OrElse _ExtItem.ItemCode <> txtExtItem.Text.Trim Then _ExtItem = Globals.CurrentSite.GetAvailableItemByCode(txtExtItem.Text.Trim)
         If _ExtItem IsNot Nothing Then txtExtListPrice.Text = CStr(_ExtItem.CurrentPrice)
     End Sub
 
@@ -368,6 +368,8 @@ Partial Public Class frmOnlineVirtualSetUpWizard
     ''' </summary>
     Private Sub TabControl1_MouseDown(ByVal sender As Object, ByVal e As System.Windows.Forms.MouseEventArgs) Handles TabControl1.MouseDown
         OTIISMessageBox.Show("Please use navigate buttons", "", MessageBoxButtons.OK, MessageBoxIcon.Exclamation, MessageBoxDefaultButton.Button1)
+        ' The current wizard page is always the last shown tab.
+        TabControl1.SelectedIndex = TabControl1.TabCount - 1
     End Sub
 
 #End Region
