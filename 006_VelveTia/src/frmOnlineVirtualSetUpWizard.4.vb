@@ -58,11 +58,12 @@ Partial Public Class frmOnlineVirtualSetUpWizard
 
     End Sub
     ''' <summary>
-    ''' Val returns 0 for empty text and reads only the leading number, e.g. "12.5abc" gives 12.5.
+    ''' Returns 0 for empty or non-numeric text; otherwise reads the number using the current culture.
     ''' </summary>
     Private ReadOnly Property ExtPrice() As Decimal
         Get
-            Return Val(Me.txtExtPrice.Text.Trim)
+            If Not IsNumeric(Me.txtExtPrice.Text.Trim) Then Return 0
+            Return CDec(Me.txtExtPrice.Text.Trim)
         End Get
     End Property
     ''' <summary>
