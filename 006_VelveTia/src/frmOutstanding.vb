@@ -15,6 +15,7 @@ Public Class frmOutstanding
 
     Private _OriginalComment As String
     Private _OriginalApproverComment As String
+    Private _CommentsUpdateFailed As Boolean
 
     Private _CurrentView As OutstandingSummaryView
     Private ReadOnly Property CurrentView() As OutstandingSummaryView
@@ -139,6 +140,7 @@ Public Class frmOutstanding
     Private Sub UpdateComments()
         ' The payment note is written to the client before the prompt, so it is kept even when the
         ' comments are declined or unchanged.
+        _CommentsUpdateFailed = False
         _Inv.Client.PaymentNotes = txtPaymentNote.Text
         ' Both comments are compared with the values captured when this client was loaded. Only a
         ' changed field is written back, and nothing is written unless the user answers Yes.
@@ -158,6 +160,7 @@ Public Class frmOutstanding
                     End If
                 Catch ex As Exception
                     Call LogErr(ex.ToString)
+                    _CommentsUpdateFailed = True
                     OTIISMessageBox.Show("Failed to update comments, network issue prevent the update, please try again later", "Failed to update comment", MessageBoxButtons.OK, MessageBoxIcon.Exclamation, MessageBoxDefaultButton.Button1)
                 Finally
                     Me.Cursor = Cursors.Default
@@ -203,6 +206,7 @@ Public Class frmOutstanding
     Private Sub btnNextClient_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btnNext.Click
         ' Saves against the client still shown, so this must run before the index or _Inv changes.
         UpdateComments()
+        If _CommentsUpdateFailed Then Exit Sub
         Dim NextIdx As Integer = CurrentIndex + 1
         If (CurrentView.Count - 1) < NextIdx Then Exit Sub 'not suppose to happen but just in case
 
@@ -221,6 +225,7 @@ Public Class frmOutstanding
 
     Private Sub btnPrevClient_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btnPrev.Click
         UpdateComments()
+        If _CommentsUpdateFailed Then Exit Sub
         Dim NextIdx As Integer = CurrentIndex - 1
         If NextIdx < 0 Then Exit Sub
         If (CurrentView.Count - 1) < NextIdx Then Exit Sub 'not suppose to happen but just in case
