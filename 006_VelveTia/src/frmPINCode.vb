@@ -42,8 +42,8 @@ Public Class frmPINCode
         ' New PINs default to shared within the client organisation.
         chkSharedByOther.Checked = True
 
-        ' Selecting the placeholder lets the first keystroke replace it; only blank entries are
-        ' rejected on OK.
+        ' Selecting the placeholder lets the first keystroke replace it; blank or placeholder
+        ' entries are rejected on OK.
         txtPinCode.SelectAll()
         txtPinCode.Focus()
         Me.Show()
@@ -115,9 +115,13 @@ Public Class frmPINCode
 
             cboSite.Items.Add(Site.SiteID)
 
-            ' Preselects the user's current site; if it is not among the allocated sites the first
-            ' one is used.
-            If Site.SiteID = CurrentSite.SiteID Then SiteIndex = i
+            ' Preselects the PIN's own site in Edit mode, else the user's current site; if it is
+            ' not among the allocated sites the first one is used.
+            If CurrentMode = Mode.Edit Then
+                If Site.SiteID = _PINCode.SiteID Then SiteIndex = i
+            ElseIf Site.SiteID = CurrentSite.SiteID Then
+                SiteIndex = i
+            End If
         Next
 
         If cboSite.Items.Count > 0 Then
@@ -264,13 +268,15 @@ Public Class frmPINCode
         '****************************************************************************
 
 
-        If txtPinCode.Text.Trim.Length = 0 Then
+        If txtPinCode.Text.Trim.Length = 0 OrElse _
+           (CurrentMode = Mode.Add AndAlso txtPinCode.Text.Trim = "<New PIN CODE>") Then
             StatusBarPanel1.Text = "Please enter the PIN Code"
             txtPinCode.Focus()
             Return False
         End If
 
-        If txtFAXCode.Text.Trim.Length = 0 Then
+        If txtFAXCode.Text.Trim.Length = 0 OrElse _
+           (CurrentMode = Mode.Add AndAlso txtFAXCode.Text.Trim = "<New FAX CODE>") Then
             StatusBarPanel1.Text = "Please enter the FAX Code"
             txtFAXCode.Focus()
             Return False
