@@ -267,7 +267,7 @@ Partial Public Class frmPrintInvoice
 
     Private Sub ProcessDownload()
         Dim theDR As DataRow
-        If theView.Count > 0 Then
+        If Not (theView Is Nothing) AndAlso theView.Count > 0 Then
             Try
                 Cursor = Cursors.WaitCursor
                 pbPrint.Value = 0
@@ -474,7 +474,7 @@ Partial Public Class frmPrintInvoice
                     End If
                     PrintDoc(aFile)
                     i += 1
-                    StatusBarPanel1.Text = "File to printer:" & i + 1
+                    StatusBarPanel1.Text = "File to printer:" & i
                 Next
             Catch ex As System.IO.FileNotFoundException
                 LogErr(ex.ToString)
@@ -497,7 +497,13 @@ Partial Public Class frmPrintInvoice
             Try
                 Dim theDR As DataRow = Me.theView.Item(dgInvoice.CurrentRowIndex).Row
                 _Report = CType(_ReportList(cboReport.SelectedIndex), DocGenLib.DocTemplate)
-                System.Diagnostics.Process.Start(DocGenSystem.RetrieveInvoice(CInt(theDR.Item("JobID")), CStr(theDR.Item("InvoiceNo")), CurrentSite.SiteID, CStr(cboPeriod.SelectedItem), _Report, False))
+                Dim aFile As String
+                If _IsPreviewMode Then
+                    aFile = DocGenSystem.RetrievePreviewInvoice(CInt(theDR.Item("JobID")), CStr(theDR.Item("InvoiceNo")), CurrentSite.SiteID, CStr(cboPeriod.SelectedItem), _Report, False)
+                Else
+                    aFile = DocGenSystem.RetrieveInvoice(CInt(theDR.Item("JobID")), CStr(theDR.Item("InvoiceNo")), CurrentSite.SiteID, CStr(cboPeriod.SelectedItem), _Report, False)
+                End If
+                System.Diagnostics.Process.Start(aFile)
             Catch ex As Exception
                 LogErr(ex.ToString)
                 OTIISMessageBox.Show(ex.Message & vbCrLf & "Failed to open file. Please try again or contact your local support team", "Could not open file", MessageBoxButtons.OK, MessageBoxIcon.Exclamation, MessageBoxDefaultButton.Button1)
