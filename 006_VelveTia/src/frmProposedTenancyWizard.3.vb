@@ -143,7 +143,7 @@ Partial Public Class frmProposedTenancyWizard
             LoadBankDetailPage()
             ValidateGuarantorPage = True
         Else
-            If Me.cboTypeofID.SelectedIndex <= -1 Then
+            If Me.cboTypeofID.SelectedIndex <= 0 Then
                 sbpProposedTenancyWizard.Text = "Please select the type of Identification"
                 Me.cboTypeofID.SelectAll()
                 ValidateGuarantorPage = False
