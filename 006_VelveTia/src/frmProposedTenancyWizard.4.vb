@@ -270,7 +270,7 @@ Partial Public Class frmProposedTenancyWizard
             ' The pre-approval rate is a fraction and the box holds a percent, so 0.15 becomes 15.
             txtDeal1.Text = CInt(Preapproval.DiscountRate * 100)
             txtDeal2.Text = 0
-            txtRent3.Text = 0
+            txtDeal3.Text = 0
         End If
 
     End Sub
@@ -440,7 +440,7 @@ Partial Public Class frmProposedTenancyWizard
 
     Private Sub txtDeposit_KeyPress(ByVal sender As System.Object, ByVal e As System.Windows.Forms.KeyPressEventArgs) Handles txtDeposit.KeyPress
         ValidateDecimalKeyPress(sender, e, False)
-        If e.Handled OrElse Val(txtTotalDeposit.Text) < 0 Then
+        If e.Handled OrElse Val(txtDeposit.Text) < 0 Then
             sbpProposedTenancyWizard.Text = "Please enter positve numeric value"
         End If
     End Sub
@@ -723,9 +723,9 @@ Partial Public Class frmProposedTenancyWizard
                 Exit Sub
             End If
 
-            ' Starts SelectedTerm months after the start date; since validation makes the three
-            ' terms add up to SelectedTerm, this is the day after the third period ends.
-            .MyRentAllocationList.Add(New RentAllocation(Suite.SuiteNo, .dtpStartDate.Value.AddMonths(SelectedTerm).Date, Suite.ListPrice, GetRenewedRent(Suite)))
+            ' Starts ThirdTerm months after the third period begins, which is the day after the
+            ' third period ends.
+            .MyRentAllocationList.Add(New RentAllocation(Suite.SuiteNo, BreakdownDate2.AddMonths(Me.ThirdTerm).Date, Suite.ListPrice, GetRenewedRent(Suite)))
         End With
     End Sub
 
