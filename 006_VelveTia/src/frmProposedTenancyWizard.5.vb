@@ -118,7 +118,7 @@ Partial Public Class frmProposedTenancyWizard
                 SplitRateItemID = CurrentSite.MyServiceSplitRate.ItemID
             End If
             Dim Item As ProposedTenancyInvoiceLineViewItem = MyInvoiceLineView.GetItem(dgPreview.CurrentRowIndex)
-            If Item.ItemID <> MyRentalItem.ItemID AndAlso Item.ItemID <> SplitRateItemID Then
+            If (MyRentalItem Is Nothing OrElse Item.ItemID <> MyRentalItem.ItemID) AndAlso Item.ItemID <> SplitRateItemID Then
                 Dim frm As New frmProposedTenancyInvoiceItem
                 frm.MdiParent = Me.MdiParent
                 frm.ShowEdit(Item)
@@ -200,7 +200,7 @@ Partial Public Class frmProposedTenancyWizard
         For Each MyCapexItem As ProposedTenancyInvoiceItem In MyTenancyAgreement.InitialInvoice.InvoiceItems
             thisCapexItem = CurrentSite.GetAvailableItem(MyCapexItem.ItemID)
             'By pass the outgoing item (to be reaccummulated in MyInvoiceLineView)
-            If thisCapexItem.ItemID <> MyRentalItem.ItemID AndAlso thisCapexItem.ItemID <> MyOutgoingItem.ItemID AndAlso thisCapexItem.ItemID <> SplitRateItemID Then
+            If (MyRentalItem Is Nothing OrElse thisCapexItem.ItemID <> MyRentalItem.ItemID) AndAlso (MyOutgoingItem Is Nothing OrElse thisCapexItem.ItemID <> MyOutgoingItem.ItemID) AndAlso thisCapexItem.ItemID <> SplitRateItemID Then
                 MyInvoiceLineView.AddInvoiceItem(thisCapexItem, MyCapexItem.UnitPrice, GetRevisitInitialPerPersonItemQty(MyCapexItem), MyCapexItem.Description, MyCapexItem.DisplayQty)
             End If
         Next
@@ -328,10 +328,10 @@ Partial Public Class frmProposedTenancyWizard
             End If
 
             Dim Item As ProposedTenancyInvoiceLineViewItem = MyInvoiceLineView.GetItem(dgPreview.CurrentRowIndex)
-            If Item.ItemID = MyRentalItem.ItemID OrElse Item.ItemID = SplitRateItemID Then
+            If (MyRentalItem IsNot Nothing AndAlso Item.ItemID = MyRentalItem.ItemID) OrElse Item.ItemID = SplitRateItemID Then
                 btnSelectInvoiceLine.Enabled = False
                 btnRemoveInvoiceLine.Enabled = False
-            ElseIf Item.ItemID = MyOutgoingItem.ItemID Then
+            ElseIf MyOutgoingItem IsNot Nothing AndAlso Item.ItemID = MyOutgoingItem.ItemID Then
                 btnSelectInvoiceLine.Enabled = True
                 btnRemoveInvoiceLine.Enabled = False
             Else
