@@ -114,7 +114,7 @@ Partial Public Class frmProposedTenancyWizard
             MyBase.Dispose()
         Else
             'validate current page
-            If Me.ValidatePage(tbcProposedTenancy.SelectedTab) Then
+            If Me.ValidatePage(Me.CurrentPage) Then
                 ' A passed validation clears any message an earlier step left in the status panel.
                 sbpProposedTenancyWizard.Text = String.Empty
                 'Retrieve next page and show
@@ -276,6 +276,7 @@ Partial Public Class frmProposedTenancyWizard
     ''' </summary>
     Private Sub tbcProposedTenancy_MouseDown(ByVal sender As Object, ByVal e As System.Windows.Forms.MouseEventArgs) Handles tbcProposedTenancy.MouseDown
         MessageBox.Show("Please use navigate buttons", String.Empty, MessageBoxButtons.OK, MessageBoxIcon.Warning)
+        Me.tbcProposedTenancy.SelectedTab = Me.CurrentPage
     End Sub
 
     ''' <summary>
