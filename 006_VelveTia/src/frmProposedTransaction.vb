@@ -101,6 +101,7 @@ Public Class frmProposedTransaction
             txtPrice.Text = CStr(.Price)
             txtQty.Text = CStr(.Qty)
             txtDescription.Text = .Note
+            dtpTrans.Value = .TransDate
         End With
         txtQty.SelectAll()
         txtQty.Focus()
