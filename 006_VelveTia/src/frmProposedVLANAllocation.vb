@@ -152,9 +152,8 @@ Public Class frmProposedVLANAllocation
     'UAT 958
     Private Sub txtItem_Validating(ByVal sender As Object, ByVal e As CancelEventArgs) Handles txtItem.Validating
         If txtItem.Text.Trim.Length() <> 0 Then
-            ' _Item is looked up only while it is Nothing. Once it is set, it is kept until the
-            ' search dialog replaces it.
-            If _Item Is Nothing Then _Item = CurrentSite.GetAvailableItemByCode(txtItem.Text.Trim)
+            ' _Item is looked up when it is Nothing or its code differs from the typed text.
+            If _Item Is Nothing OrElse _Item.ItemCode <> txtItem.Text.Trim Then _Item = CurrentSite.GetAvailableItemByCode(txtItem.Text.Trim)
             If _Item Is Nothing Then
                 e.Cancel = True
                 txtItem.SelectAll()
@@ -192,6 +191,7 @@ Public Class frmProposedVLANAllocation
                 txtPrice.Text = ""
             End If
         End If
+        SearchItem.Dispose()
         txtItem.Focus()
     End Sub
 
@@ -271,9 +271,8 @@ Public Class frmProposedVLANAllocation
         End If
 
         If txtVLANDeal3.Text.Equals("0") = False Then
-            ' ValidateEntry forces the three periods to add up to SelectedTerm, so this starts
-            ' where the third period ends.
-            MyProposedContactView.AddProposedVLANAllocation(SelectedVLAN, SelectedVLANItem, dtpVLANStartDate.Value.AddMonths(SelectedTerm).Date, Price, ListPrice, Qty, Note, False)
+            ' This starts the day after the third period ends.
+            MyProposedContactView.AddProposedVLANAllocation(SelectedVLAN, SelectedVLANItem, StartDate.AddMonths(ThirdTerm).Date, Price, ListPrice, Qty, Note, False)
         Else
             MyProposedContactView.ChangeLastRowToOngoing()
         End If
@@ -499,7 +498,7 @@ Public Class frmProposedVLANAllocation
             Return False
         Else
             'check the item code when clicking the OK button UAT 958
-            If _Item Is Nothing Then _Item = CurrentSite.GetAvailableItemByCode(txtItem.Text.Trim)
+            _Item = CurrentSite.GetAvailableItemByCode(txtItem.Text.Trim)
             If _Item Is Nothing Then
                 'UAT 956
                 Dim panel As CustomControl.ColorPanel = Me.sbpOfficeSetUpWizard
