@@ -131,7 +131,7 @@ Public Class frmProposedVirtualPackage
             Me.StatusBarPanel1.Text = "Invalid value, please enter positive numeric value"
             Me.txtQty.Focus()
             Return False
-        ElseIf Val(Me.txtQty.Text.Trim) < 0 Then
+        ElseIf Val(Me.txtQty.Text.Trim) <= 0 Then
             Me.StatusBarPanel1.Text = "Invalid value, please enter positive numeric value"
             Me.txtQty.Focus()
             Return False
