@@ -505,7 +505,7 @@ Public Class frmReceipt
     ''' </summary>
     Private Sub cboCreditCard_SelectedIndexChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles cboCreditCard.SelectedIndexChanged
         If Me.cboPayment.SelectedIndex > 0 Then
-            If theSystem.GetPaymentMethod(Me.cboPayment.SelectedIndex - 1).PaymentCode = OTIISPaymentMethod.Credit Then
+            If CType(_PaymentList(Me.cboPayment.SelectedIndex - 1), PaymentMethod).PaymentCode = OTIISPaymentMethod.Credit Then
                 txtAuthorizationNo.TabStop = True
                 txtAuthorizationNo.Enabled = True
                 'Check if it the PCI Country
@@ -610,6 +610,9 @@ Public Class frmReceipt
         'just add the allocate amount back to the iv balance
         Allocated = _Receipt.AllocatedAmtForCurrent
         If _Receipt.AllocatedAmtForCurrent > 0 Then
+            If Not _Receipt.IsDishonoured Then
+                IvBalance = IvBalance + Allocated
+            End If
             If _Client.GetCurrentOutStandingBalance < 0 Then
                 NewBalance = IvBalance - Allocated
             Else
@@ -651,11 +654,6 @@ Public Class frmReceipt
         Else
             IvBalance90 = NewBalance90
         End If
-        'to calculate the new balance, we need to deduct again the current allocate value
-        txtAllocated30_DoubleClick(txtAllocated90, Nothing)
-        txtAllocated30_Validated(txtAllocated90, Nothing)
-
-
         'For Deposit
         AllocatedDep = _Receipt.AllocatedAmtForDeposit
         NewBalanceDep = _Client.CurrentUnpaidDeposit
@@ -664,6 +662,10 @@ Public Class frmReceipt
         Else
             IvBalanceDep = NewBalanceDep
         End If
+
+        'to calculate the new balance, we need to deduct again the current allocate value
+        txtAllocated30_DoubleClick(txtAllocated90, Nothing)
+        txtAllocated30_Validated(txtAllocated90, Nothing)
 
     End Sub
 
@@ -757,7 +759,7 @@ Public Class frmReceipt
             cboCreditCard.TabStop = False
         Else
             Dim thePaymentMethod As PaymentMethod
-            thePaymentMethod = theSystem.GetPaymentMethod(Me.cboPayment.SelectedIndex - 1)
+            thePaymentMethod = _PaymentList(Me.cboPayment.SelectedIndex - 1)
             txtAuthorizationNo.TabStop = (thePaymentMethod.PaymentCode = OTIISPaymentMethod.Credit)
             txtAuthorizationNo.Enabled = (thePaymentMethod.PaymentCode = OTIISPaymentMethod.Credit)
             Me.cboCreditCard.Enabled = (thePaymentMethod.PaymentCode = OTIISPaymentMethod.Credit)
@@ -897,6 +899,7 @@ Public Class frmReceipt
                 txtNotes.Text = aDescription.Desc
                 txtNotes.SelectAll()
             End If
+            aDescription.Dispose()
         End If
     End Sub
     Private Sub txtClient_GotFocus(ByVal sender As Object, ByVal e As System.EventArgs) Handles txtClient.GotFocus
@@ -1049,7 +1052,7 @@ Public Class frmReceipt
 
     Private Sub txtAllocated_Validated(ByVal sender As Object, ByVal e As System.EventArgs) Handles txtAllocated.Validated
         If IvBalance < 0 Then
-            NewBalance = Me.IvBalance + Allocated
+            NewBalance = Me.IvBalance + (-1 * Allocated)
         Else
             NewBalance = Me.IvBalance - Allocated
         End If
@@ -1084,7 +1087,7 @@ Public Class frmReceipt
     Private Sub txtAllocated_DoubleClick(ByVal sender As Object, ByVal e As System.EventArgs) Handles txtAllocated.DoubleClick
         txtAllocated.BackColor = Color.White
         txtAllocated.ReadOnly = False
-        If Not (NetAmount = Allocated90 + Allocated60 + Allocated + AllocatedDep) Then
+        If Not (NetAmount = Allocated90 + Allocated60 + Allocated30 + AllocatedDep) Then
             txtAllocated.Text = RoundDecimal(NetAmount - (Allocated90 + Allocated60 + Allocated30 + AllocatedDep))
         End If
     End Sub
@@ -1214,7 +1217,7 @@ Public Class frmReceipt
             If Val(aTextBox.Text.Trim) >= 0 Then
                 aTextBox.BackColor = Color.White
                 aTextBox.ReadOnly = False
-                If NetAmount <> Allocated90 + Allocated60 + Allocated + AllocatedDep Then
+                If NetAmount <> Allocated90 + Allocated60 + Allocated30 + Allocated + AllocatedDep - CurrentSite.FormatDecimalValue(aTextBox.Text.Trim) Then
                     Dim ATotalAmount As Decimal
                     Select Case CStr(aTextBox.Tag)
                         Case "30"
@@ -1446,7 +1449,7 @@ Public Class frmReceipt
                 cboPayment.Focus()
                 StatusBarPanel1.Text = "Please select payment method for this receipt"
                 Return False
-            ElseIf theSystem.GetPaymentMethod(Me.cboPayment.SelectedIndex - 1).PaymentCode = OTIISPaymentMethod.Credit AndAlso _
+            ElseIf CType(_PaymentList(Me.cboPayment.SelectedIndex - 1), PaymentMethod).PaymentCode = OTIISPaymentMethod.Credit AndAlso _
                    Me.cboCreditCard.SelectedIndex <= -1 Then
                 StatusBarPanel1.Text = "Please select credit card type for this receipt"
                 Return False
