@@ -198,7 +198,7 @@ Partial Public Class frmRecurringAllocation
             Me.txtQty.SelectAll()
             Me.txtQty.Focus()
             Return False
-        ElseIf StartDate > EndDate Then
+        ElseIf Not chkCurrent.Checked AndAlso StartDate > EndDate Then
             Me.StatusBarPanel1.Text = "Invalid value, Start Date must be prior to the End Date"
             dtpEnd.Value = dtpStart.Value.AddMonths(1).AddDays(-1)
             dtpEnd.Focus()
