@@ -69,9 +69,9 @@ Public Class frmRecurringMarkUpItem
         ' Close saves only when the entry is valid. Otherwise the form stays open with the message
         ' in the status bar.
         If ValidateEntry() Then
-            ' Val reads a leading number with a period as decimal separator, so "12.50" gives
-            ' 12.5.
-            _Item.NewPrice = Val(txtNewPrice.Text)
+            ' CDbl reads the number with the current culture's separators, as IsNumeric does in
+            ' ValidateEntry.
+            _Item.NewPrice = CDbl(txtNewPrice.Text.Trim)
             Me.Close()
             Me.Dispose()
         End If
