@@ -245,7 +245,7 @@ Public Class frmRefundReceipt
         Else
             ' Looks the client up again so that _Client matches whatever code is in the box at
             ' posting time.
-            _Client = CurrentSite.GetClientByCode(Me.txtClient.Text)
+            _Client = CurrentSite.GetClientByCode(Me.txtClient.Text.Trim.ToUpper)
             If _Client Is Nothing Then
                 StatusBarPanel1.Text = "Please select client"
                 Me.txtClient.SelectAll()
