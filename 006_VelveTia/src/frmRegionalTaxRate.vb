@@ -220,6 +220,11 @@ Public Class frmRegionalTaxRate
                 End If
             Next Ctr
         Else
+            If dtpDateTo.Value.Date < dtpDateFrom.Value.Date Then
+                StatusBarPanel1.Text = "End date cannot be earlier than effective date"
+                dtpDateTo.Focus()
+                Return False
+            End If
             If CurrentMode = 0 Then
                 ' Any rate returned for the chosen range is treated as a clash. On edit, only a
                 ' different TaxRateRef counts.
