@@ -48,9 +48,9 @@ Public Class frmRegisterPhone
             If SelectedClient Is Nothing OrElse cboContact.SelectedIndex <= -1 Then
                 Return Nothing
             Else
-                ' The combo index is used as the contact index. This holds only because
-                ' LoadContact adds contacts in GetContact(i) order.
-                Return SelectedClient.GetContact(cboContact.SelectedIndex)
+                ' The combo index is used as the index into _ContactList, which LoadContact fills
+                ' in step with the combo items.
+                Return CType(_ContactList(cboContact.SelectedIndex), Contact)
             End If
         End Get
     End Property
