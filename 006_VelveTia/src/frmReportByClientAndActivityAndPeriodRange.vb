@@ -435,6 +435,7 @@ Public Class frmReportByClientAndActivityAndPeriodRange
     ''' </summary>
     Private Sub SetUpAllParams()
         SetSiteIDParam()
+        SetCountryCodeParam()
         SetItemParam()
         SetUpClientParams()
         SetActivityGroupParam()
