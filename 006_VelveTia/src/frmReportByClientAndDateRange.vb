@@ -171,7 +171,7 @@ Public Class frmReportByClientAndDateRange
             Me.StatusBarPanel1.Text = "Please select the client"
             txtClient.Focus()
             Return False
-        ElseIf CObj(_Client) Is Nothing Then
+        ElseIf CObj(_Client) Is Nothing OrElse _Client.ClientCode <> Me.txtClient.Text.Trim Then
             Me.StatusBarPanel1.Text = "Client Not found in the system"
             txtClient.SelectAll()
             txtClient.Focus()
