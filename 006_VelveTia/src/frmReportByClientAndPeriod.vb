@@ -115,7 +115,7 @@ Public Class frmReportByClientAndPeriod
     End Sub
 
     Private Function ValidateEntry() As Boolean
-        If _Client Is Nothing Then
+        If _Client Is Nothing OrElse _Client.ClientCode.Trim <> txtClient.Text.Trim Then
             StatusBarPanel1.Text = "Client Not Found in the system"
             txtClient.SelectAll()
             txtClient.Focus()
