@@ -202,6 +202,7 @@ Public Class frmReportByCountryAndDateAndAssignTo
             ' choice.
             _User = frm.SelectedUser
         End If
+        frm.Dispose()
     End Sub
 
     Private Sub txtUserAssigned_KeyDown(ByVal sender As Object, ByVal e As System.Windows.Forms.KeyEventArgs) Handles txtUserAssigned.KeyDown
