@@ -198,6 +198,10 @@ Public Class frmReportByCountryAndPeriodRange
             StatusBarPanel1.Text = "Please select Period Code"
             cboPeriodTo.Focus()
             Return False
+        ElseIf cboPeriodFrom.SelectedIndex < cboPeriodTo.SelectedIndex Then
+            StatusBarPanel1.Text = "From Period must not be later than To Period"
+            cboPeriodFrom.Focus()
+            Return False
         Else
             Return True
         End If
