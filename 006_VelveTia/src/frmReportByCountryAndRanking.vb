@@ -57,8 +57,8 @@ Public Class frmReportByCountryAndRanking
             'include all countries
 
             cboCountry.Items.Add(objCountry.Description)
-            If objCountry.CountryCode = Globals.CurrentSite.Country.Currency.CurrencyCode Then _
-                DefaultCountryIndex = CountryCount
+            If objCountry.CountryCode = Globals.CurrentSite.Country.CountryCode Then _
+                DefaultCountryIndex = CountryCount + 1
 
         Next
 
