@@ -70,6 +70,7 @@ Public Class frmReportByGlobalIDAndPeriod
             End If
 
         End If
+        frmSelect.Dispose()
     End Sub
 
 #Region "Period Setting Methods"
