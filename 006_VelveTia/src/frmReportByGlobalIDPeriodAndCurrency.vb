@@ -95,6 +95,7 @@ Public Class frmReportByGlobalIDPeriodAndCurrency
             txtGlobalID.Text = clientSelector.SelectedGlobalClient.GlobalID
             txtGlobalClientName.Text = clientSelector.SelectedGlobalClient.Description
         End If
+        clientSelector.Dispose()
 
     End Sub
 
