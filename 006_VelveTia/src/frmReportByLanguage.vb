@@ -137,6 +137,7 @@ Public Class frmReportByLanguage
         If ValidateEntry() Then
             ' Only the selection matters here; the caller reads it back through SelectedLanguage.
             If CurrentMode = Mode.LanguageOnly Then
+                Me.DialogResult = DialogResult.OK
                 Me.Close()
             Else
                 ' Parameters are added only after validation, so the selected index is never -1
