@@ -28,7 +28,7 @@ Partial Public Class frmReportByLocationAndBillingPeriod
         ' Selecting the first location raises SelectedIndexChanged, which sets _Location to it and
         ' loads its periods; LoadPeriodCode needs _Location set before it runs.
         Call LoadLocation()
-        Call LoadPeriodCode()
+        If cboLocation.SelectedIndex > -1 Then Call LoadPeriodCode()
 
         Me.ShowDialog()
     End Sub
@@ -53,7 +53,7 @@ Partial Public Class frmReportByLocationAndBillingPeriod
             End If
         Next
 
-        If cboLocation.Items.Count > -1 Then cboLocation.SelectedIndex = 0
+        If cboLocation.Items.Count > 0 Then cboLocation.SelectedIndex = 0
     End Sub
     Private Function IsLocationInList(ByVal LocationCode As String) As Boolean
         Dim i As Integer
