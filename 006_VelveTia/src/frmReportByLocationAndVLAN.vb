@@ -136,6 +136,7 @@ Public Class frmReportByLocationAndVLAN
             If intCount = 5 Then Exit For
         Next
         If cboPeriod.Items.Count > 0 Then
+            cboPeriod.Enabled = (CurrentMode = Mode.UsageByVLAN)
             cboPeriod.SelectedIndex = 0
         Else
             ' With no billing periods the dates keep whatever values they already had.
