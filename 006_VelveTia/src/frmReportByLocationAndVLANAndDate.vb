@@ -158,9 +158,10 @@ Public Class frmReportByLocationAndVLANAndDate
             If docparam.ParamName.ToUpper = "@MegMarkUp".ToUpper Then
                 param = New DocGenLib.DocGenWebReference.DGParameter
                 param.Param = docparam.ParamName
-                ' Val reads the leading number with a period as the decimal point, e.g. "1.32"
-                ' gives 1.32.
-                param.ParamValue = Val(txtMarkUp.Text.Trim)
+                ' CDbl reads the number with the machine culture's decimal separator, and the value
+                ' is sent with a period as the decimal point, e.g. "1,32" in such a culture gives
+                ' "1.32".
+                param.ParamValue = CDbl(txtMarkUp.Text.Trim).ToString(Globalization.CultureInfo.InvariantCulture)
                 _DocParamArr.Add(param)
             End If
         Next
@@ -176,7 +177,7 @@ Public Class frmReportByLocationAndVLANAndDate
                 param = New DocGenLib.DocGenWebReference.DGParameter
                 param.Param = docparam.ParamName
                 ' The same text box feeds both the time and the meg mark-up.
-                param.ParamValue = Val(txtMarkUp.Text.Trim)
+                param.ParamValue = CDbl(txtMarkUp.Text.Trim).ToString(Globalization.CultureInfo.InvariantCulture)
                 _DocParamArr.Add(param)
             End If
         Next
@@ -216,7 +217,7 @@ Public Class frmReportByLocationAndVLANAndDate
 
         ' The VLAN is optional. Blank or whitespace is accepted, otherwise it must be exactly
         ' three characters and numeric.
-        If txtVLAN.Text.Length <> 3 Then
+        If txtVLAN.Text.Trim.Length <> 3 Then
             If txtVLAN.Text.Trim.Length = 0 Then
 
             Else
