@@ -37,9 +37,10 @@ Public Class frmReportByPeriodAndCountry
     End Sub
 
     ''' <summary>
-    ''' CurrentMode is not set here, so on a new form it keeps its default AllCountry (0).
+    ''' CurrentMode is set to ByCountry here, so no All Countries row is offered.
     ''' </summary>
     Friend Sub ShowReportByCountry(ByVal DocParamArr As ArrayList, ByVal Report As DocGenLib.DocTemplate)
+        CurrentMode = Mode.ByCountry
         _DocParamArr = DocParamArr
         _Report = Report
         Me.Text = "O.T.I.I.S - " & (_Report.DocumentTitle) & " -"
