@@ -304,6 +304,14 @@ Public Class frmReportBySiteAndClientType
             Return False
         End If
 
+        Dim I As Int32
+        For I = 0 To (_Report.DocParamInfoCount - 1)
+            If cboSite.SelectedIndex <= -1 AndAlso _Report.GetDocParamInfo(I).ParamName.ToUpper = "@SiteID".ToUpper Then
+                StatusBarPanel1.Text = "Please select a site"
+                Return False
+            End If
+        Next
+
 
         Return True
     End Function
