@@ -136,6 +136,7 @@ Partial Public Class frmReportBySiteAndDate
         If ValidateEntry() Then
             SetSiteIDParam()
             SetToDateParam()
+            SetUsernameParam()
 
             Me.DialogResult = DialogResult.OK
             Me.Close()
