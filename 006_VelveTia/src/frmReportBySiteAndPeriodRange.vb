@@ -263,6 +263,7 @@ Partial Public Class frmReportBySiteAndPeriodRange
             SetSiteIDParam()
             SetUpPeriodFromParam()
             SetUpPeriodToParam()
+            SetUpPeriodCodeParam()
             ' Tells the caller, still waiting in ShowDialog, that the parameters were added.
             Me.DialogResult = DialogResult.OK
             Me.Close()
@@ -275,7 +276,11 @@ Partial Public Class frmReportBySiteAndPeriodRange
     ''' <returns></returns>
     ''' <remarks></remarks>
     Private Function ValidateEntry() As Boolean
-        ' Only checks that each period box has a selection.
+        ' Only checks that the site box and each period box have a selection.
+        If cboSite.SelectedIndex <= -1 Then
+            StatusBarPanel1.Text = "Please select a site"
+            Return False
+        End If
         If cboPeriodTo.SelectedIndex <= -1 Then
             StatusBarPanel1.Text = "Please select a period"
             cboPeriodTo.Focus()
