@@ -119,7 +119,7 @@ Public Class frmReportBySiteAndUserAndPeriod
         ' 1 is the current user. Both lists must be filled in the same order.
         _UserList.Add(String.Empty)
         _UserList.Add(Globals.CurrentUser.Username)
-        For Each User In Globals.CurrentSite.GetAllAllocatedUsers
+        For Each User In CType(_SiteList(cboSite.SelectedIndex), OTIISSystemLib.Site).GetAllAllocatedUsers
             ' The current user is skipped here because entry 1 already holds them.
             If (Globals.CurrentUser.Username <> User.Username) And _
             User.CanUseTaskTimer And _
