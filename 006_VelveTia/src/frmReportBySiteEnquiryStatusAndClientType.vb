@@ -302,6 +302,11 @@ Public Class frmReportBySiteEnquiryStatusAndClientType
     ''' before the dialog is shown.
     ''' </summary>
     Private Function ValidateEntry() As Boolean
+        If cboSite.SelectedIndex < 0 Then
+            sbpDaterange.Text = "No active site is available"
+            Return False
+        End If
+
         If dtpFrom.Value > dtpTo.Value Then
             sbpDaterange.Text = "From Date should not be greater than To Date"
             Return False
