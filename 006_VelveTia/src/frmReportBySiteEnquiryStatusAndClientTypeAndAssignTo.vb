@@ -312,6 +312,14 @@ Public Class frmReportBySiteEnquiryStatusAndClientTypeAndAssignTo
     End Sub
 
     Private Function ValidateEntry() As Boolean
+        If cboSite.SelectedIndex < 0 Then
+            For intLoop1 As Integer = 0 To _Report.DocParamInfoCount - 1
+                If _Report.GetDocParamInfo(intLoop1).ParamName.ToUpper = "@SiteID".ToUpper Then
+                    sbpDaterange.Text = "No active site is available"
+                    Return False
+                End If
+            Next
+        End If
         Return True
     End Function
 End Class
