@@ -66,6 +66,7 @@ Public Class frmRequestDocument
 
         Dim iLoop As Integer
         Dim theCategory As Category
+        Me.cboCategory.Items.Clear()
         ' Only the first three categories are listed. Combo positions therefore match GetCategory
         ' indexes, which the SelectedIndexChanged handler relies on.
         For iLoop = 0 To DocGenSystem.CategoryCount - 1
