@@ -56,7 +56,11 @@ Public Class frmRequestInvoicePreview
         LoadLanguage()
         LoadClient()
 
-        StatusBarPanel1.Text = "No of Invoice Preview template:" & theView.Count
+        If Not theView Is Nothing Then
+            StatusBarPanel1.Text = "No of Invoice Preview template:" & theView.Count
+        Else
+            StatusBarPanel1.Text = "No of Invoice Preview template:0"
+        End If
         StatusBarPanel2.Text = "O.T.I.I.S -Report Generation-"
 
         Me.Show()
