@@ -170,6 +170,10 @@ Public Class frmRequestSiteDocument
             Me.StatusBarPanel1.Text = "Document not found in the system"
             Return False
         End If
+        If (Me.cboSite.SelectedIndex = -1) Then
+            Me.StatusBarPanel1.Text = "No site has been selected"
+            Return False
+        End If
 
 
         Return True
