@@ -275,13 +275,13 @@ Partial Public Class frmResource : Inherits System.Windows.Forms.Form
                     Call LoadItem(TagName.ToUpper.Trim, _FlatRateItem)
                 End If
             Case "WEEKEND"
-                _AfterHourRateItem = CurrentSite.GetAvailableItemByCode(txtItemWeekEnd.Text.Trim.ToUpper)
-                If _AfterHourRateItem Is Nothing Then
+                _WeekEndRateItem = CurrentSite.GetAvailableItemByCode(txtItemWeekEnd.Text.Trim.ToUpper)
+                If _WeekEndRateItem Is Nothing Then
                     StatusBarPanel1.Text = "Item Not found in the system"
                     e.Cancel = True
                     Exit Sub
                 Else
-                    Call LoadItem(TagName.ToUpper.Trim, _AfterHourRateItem)
+                    Call LoadItem(TagName.ToUpper.Trim, _WeekEndRateItem)
                 End If
             Case "COMP"
                 _CompItem = CurrentSite.GetAvailableItemByCode(txtItemComp.Text.Trim.ToUpper)
@@ -474,7 +474,7 @@ Partial Public Class frmResource : Inherits System.Windows.Forms.Form
             Return False
         End If
 
-        If _ResourceStatus = OTIISResourceStatus.Active Then
+        If _ResourceStatus = OTIISResourceStatus.Inactive Then
             ' This check runs only in edit mode, for a resource with current bookings. Answering
             ' No keeps the dialog open and saves nothing.
             If Not _Resource Is Nothing Then
