@@ -16,9 +16,9 @@ Partial Public Class frmSearchActivity
                     ' Quotes are doubled so the user text cannot end the filter literal. The
                     ' trailing % makes it a prefix match, so O'B gives Code Like 'O''B%' and blank
                     ' text matches all rows.
-                    Return "Code Like '" & txtCriteria.Text.Trim.Replace("'", "''") & "%'"
+                    Return "Code Like '" & EscapeLikeValue(txtCriteria.Text.Trim).Replace("'", "''") & "%'"
                 Case 1 'Description
-                    Return "Description Like '" & txtCriteria.Text.Trim.Replace("'", "''") & "%'"
+                    Return "Description Like '" & EscapeLikeValue(txtCriteria.Text.Trim).Replace("'", "''") & "%'"
                 Case Else
                     ' An empty RowFilter shows every row.
                     Return String.Empty
