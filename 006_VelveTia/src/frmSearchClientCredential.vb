@@ -196,14 +196,14 @@ Public Class frmSearchClientCredential
 	End Sub
 
     ''' <summary>
-    ''' CurrentMode is overwritten here, so after a search it follows the list being shown rather
+    ''' CurrentMode is overwritten by each search, so after a search it follows the list being shown rather
     ''' than how the form was opened.
     ''' </summary>
     Private Sub SearchCredentials()
         Select Case cboType.SelectedIndex
-            Case 0 : CurrentMode = Mode.SelectClientUser : SearchClientCredentials()
-            Case 1 : CurrentMode = Mode.SelectObretroUser : SearchObretroCredentials()
-            Case 2 : CurrentMode = Mode.SelectPropsectUser : SearchProspectCredentials()
+            Case 0 : SearchClientCredentials()
+            Case 1 : SearchObretroCredentials()
+            Case 2 : SearchProspectCredentials()
         End Select
     End Sub
 
@@ -218,6 +218,7 @@ Public Class frmSearchClientCredential
             Me.Cursor = Cursors.WaitCursor
             theView = Globals.theSystem.SearchClientCredential(txtCriteria.Text.Trim)
             Me.dgClientCredential.DataSource = theView
+            CurrentMode = Mode.SelectClientUser
 			StatusBarPanel1.Text = "No of user found:" & theView.Count
 			ApplyFilter()
 		Catch Ex As Exception
@@ -237,6 +238,7 @@ Public Class frmSearchClientCredential
             Me.Cursor = Cursors.WaitCursor
             theObretroView = Globals.theSystem.SearchObretroCredential(txtCriteria.Text.Trim)
             Me.dgClientCredential.DataSource = theObretroView
+            CurrentMode = Mode.SelectObretroUser
 			StatusBarPanel1.Text = "No of user found:" & theObretroView.Count
             ApplyFilter()
 		Catch Ex As Exception
@@ -256,6 +258,7 @@ Public Class frmSearchClientCredential
             Me.Cursor = Cursors.WaitCursor
             theProspectView = Globals.theSystem.SearchProspectCredential(txtCriteria.Text.Trim)
             Me.dgClientCredential.DataSource = theProspectView
+            CurrentMode = Mode.SelectPropsectUser
 			StatusBarPanel1.Text = "No of user found:" & theProspectView.Count
 			ApplyFilter()
 		Catch Ex As Exception
