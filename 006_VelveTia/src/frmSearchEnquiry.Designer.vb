@@ -174,6 +174,7 @@ Partial Public Class frmSearchEnquiry
         Me.DataGridTextBoxColumn2.Format = "d"
         Me.DataGridTextBoxColumn2.FormatInfo = Nothing
         Me.DataGridTextBoxColumn2.HeaderText = "Enquiry Date"
+        Me.DataGridTextBoxColumn2.MappingName = "EnquiryDate"
         Me.DataGridTextBoxColumn2.NullText = ""
         Me.DataGridTextBoxColumn2.ReadOnly = True
         Me.DataGridTextBoxColumn2.Width = 60
