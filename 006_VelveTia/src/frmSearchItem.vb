@@ -528,7 +528,7 @@ Public Class frmSearchItem
                 Case Is > 0
                     ' Prefix match. Single quotes are doubled for the filter syntax, so O'Brien
                     ' becomes ItemCode Like 'O''Brien%'.
-                    theView.RowFilter = " ItemCode Like '" & txtSearch.Text.Trim.Replace("'", "''") & "%'"
+                    theView.RowFilter = " ItemCode Like '" & EscapeLikeValue(txtSearch.Text.Trim.Replace("'", "''")) & "%'"
 
             End Select
         Else
@@ -536,7 +536,7 @@ Public Class frmSearchItem
                 Case 0
                     theView.RowFilter = GetStartUpFilter()
                 Case Is > 0
-                    theView.RowFilter = GetStartUpFilter() & " AND" & " ItemCode Like '" & txtSearch.Text.Trim.Replace("'", "''") & "%'"
+                    theView.RowFilter = GetStartUpFilter() & " AND" & " ItemCode Like '" & EscapeLikeValue(txtSearch.Text.Trim.Replace("'", "''")) & "%'"
 
             End Select
         End If
