@@ -91,6 +91,7 @@ Public Class frmSearchStandardDescription
         Dim i As Integer
         Dim DefaultLanIndex As Integer = -1
 
+        cboLanguage.Items.Clear()
         For Each L In theSystem.Languages
             cboLanguage.Items.Add(L.LanguageName)
             If Not _Language Is Nothing Then
@@ -133,12 +134,12 @@ Public Class frmSearchStandardDescription
             ' Single quotes are doubled so a quote typed in a box cannot end the filter string
             ' early. The keyword and code only match at the start, so "pump" finds "pump seal" but
             ' not "seal pump". The site country is filtered only when a language is picked.
-            theView.RowFilter = "StandardDesc Like '" & Replace(txtCriteria.Text, "'", "''") & "%' AND " & _
+            theView.RowFilter = "StandardDesc Like '" & EscapeLikeValue(Replace(txtCriteria.Text, "'", "''")) & "%' AND " & _
             "LanguageID=" & theLanguage.LanguageID & " AND CountryCode='" & _
              Replace(CurrentSite.Country.CountryCode, "'", "''") & "' AND " & _
             "StandardCode Like '" & Replace(txtStandardCode.Text.Trim, "'", "''") & "%'"
         Else
-            theView.RowFilter = "StandardDesc Like '" & Replace(txtCriteria.Text, "'", "''") & "%' AND " & _
+            theView.RowFilter = "StandardDesc Like '" & EscapeLikeValue(Replace(txtCriteria.Text, "'", "''")) & "%' AND " & _
                         "StandardCode Like '" & Replace(txtStandardCode.Text.Trim, "'", "''") & "%'"
         End If
         StatusBar1.Panels(0).Text = "No of Standard Description:" & theView.Count
@@ -233,7 +234,7 @@ Public Class frmSearchStandardDescription
 
     Private Function ValidateEntry() As Boolean
         'Make sure there is at least one row is selected
-        If dgStandardDescription.CurrentRowIndex = -1 Then
+        If dgStandardDescription.CurrentRowIndex = -1 OrElse dgStandardDescription.CurrentRowIndex >= theView.Count Then
             StatusBar1.Panels(0).Text = "no standard description is selected"
             dgStandardDescription.Focus()
             Return False
