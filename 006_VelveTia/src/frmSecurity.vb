@@ -212,6 +212,7 @@ Public Class frmSecurity
     End Sub
 
     Private Sub UpdateSecurityMatrix()
+        If Me.cboSecurityGroup.SelectedIndex < 0 Then Exit Sub
         'Get a reference to the security group tied to the combo box
         _Group = theSystem.GetSecurityGroup(Me.cboSecurityGroup.SelectedIndex)
 
