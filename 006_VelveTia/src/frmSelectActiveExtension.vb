@@ -9,7 +9,7 @@ Public Class frmSelectActiveExtension
 #Region "Display Active Extensions"
 	''' <summary>
 	''' Declared WithEvents so that each reassignment moves the ListChanged handler to the new
-	''' view, keeping the status count tied to the list shown.
+	''' view. The reassignment raises no event, so each one also sets the status count.
 	''' </summary>
 	Private WithEvents theView As ActiveExtensionView
 
@@ -60,6 +60,7 @@ Public Class frmSelectActiveExtension
 					theView = CurrentSite.GetAllActiveExtensions(txtSearch.Text)
 			End Select
 			dgActiveExtension.DataSource = theView
+			StatusBarPanel1.Text = "Extensions in Use/Hold:" & theView.Count
 		End If
 	End Sub
 
@@ -124,9 +125,11 @@ Public Class frmSelectActiveExtension
 	End Sub
 
 	Private Sub btnDivertion_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btnDivertion.Click
-		Dim frm As New frmCallDivertion
-		frm.MdiParent = Me.MdiParent
-		frm.ShowCallDiversion(theView.GetActiveExtension(dgActiveExtension.CurrentRowIndex))
+		If dgActiveExtension.CurrentRowIndex > -1 Then
+			Dim frm As New frmCallDivertion
+			frm.MdiParent = Me.MdiParent
+			frm.ShowCallDiversion(theView.GetActiveExtension(dgActiveExtension.CurrentRowIndex))
+		End If
 	End Sub
 #End Region
 
