@@ -74,7 +74,11 @@ Public Class frmSelectActiveSuite
         If dgActiveSuite.CurrentRowIndex > -1 Then
             Dim editForm As New frmActiveSuite
             editForm.ShowEdit(New ActiveSuite(CType(theView(dgActiveSuite.CurrentRowIndex).Row, OTIISDataSet.tblActiveSuiteRow)))
-            Me.StatusBarPanel1.Text = "Suites Occupied/On Hold:" & theView.Count
+            If CurrentMode = Mode.ReviewLease Then
+                Me.StatusBarPanel1.Text = "No of Suite Occupied:" & theView.Count
+            Else
+                Me.StatusBarPanel1.Text = "Suites Occupied/On Hold:" & theView.Count
+            End If
         End If
     End Sub
     Private Sub btnReview_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btnReview.Click
