@@ -29,7 +29,7 @@ Public Class frmSelectActivityGroup
             Dim theStr As String
             ' Single quotes are doubled so a keyword such as O'Neil becomes O''Neil and stays
             ' inside the quoted literal of the RowFilter expression.
-            Dim theKeyword As String = txtCriteria.Text.Trim.Replace("'", "''")
+            Dim theKeyword As String = EscapeLikeValue(txtCriteria.Text.Trim.Replace("'", "''"))
             Select Case cboField.SelectedIndex
                 Case 0
                     ' The trailing % makes this a starts-with match; an empty keyword leaves just
