@@ -16,6 +16,7 @@ Public Class frmSelectArchivedClient
     ''' </summary>
     Private WithEvents theView As ArchiveClientView
     Private _Client As Client
+    Private _ClosePrompted As Boolean = False
 #End Region
 #Region " Public Method "
     ' -----------------------------------------------------------------------------
@@ -51,7 +52,7 @@ Public Class frmSelectArchivedClient
     End Sub
 
     Private Sub dgClient_CurrentCellChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles dgClient.CurrentCellChanged
-        If dgClient.CurrentRowIndex <= -1 Then
+        If dgClient.CurrentRowIndex > -1 Then
             dgClient.Select(dgClient.CurrentRowIndex)
         End If
         ' Apply is enabled only while the view holds changes that are not yet applied.
@@ -305,6 +306,7 @@ Public Class frmSelectArchivedClient
                 theView.UpdateChanges()
             End If
         End If
+        _ClosePrompted = True
         Close()
         MyBase.Dispose()
     End Sub
@@ -315,7 +317,7 @@ Public Class frmSelectArchivedClient
     ''' applying the changes.
     ''' </summary>
     Private Sub frmSelectArchivedClient_Closing(ByVal sender As Object, ByVal e As System.ComponentModel.CancelEventArgs) Handles MyBase.Closing
-        If theView.HasChanges Then
+        If Not _ClosePrompted AndAlso theView.HasChanges Then
             If OTIISMessageBox.Show("Some data has been changed yet not applied, do you wish to apply changes before you close the form?", "Apply Changes", MessageBoxButtons.YesNo, MessageBoxIcon.Question, MessageBoxDefaultButton.Button2) = DialogResult.Yes Then
                 theView.UpdateChanges()
             End If
