@@ -71,9 +71,12 @@ Public Class frmSelectAvailableItem
             _ActivityGroup = _ActivityGroupList(cboActivityGroup.SelectedIndex)
             If Me.cboItemMaster.SelectedIndex > -1 Then
                 _ItemMaster = _ItemMasterList(Me.cboItemMaster.SelectedIndex)
+                If dgAvailableItem.DataSource Is Nothing Then dgAvailableItem.DataSource = theView
                 theView.SetRowItemFilter(_ItemMaster, _Country)
                 Me.StatusBarPanel1.Text = "No of Available Item: " & theView.Count
-
+            Else
+                dgAvailableItem.DataSource = Nothing
+                Me.StatusBarPanel1.Text = "No of Available Item: 0"
             End If
 
         End If
@@ -142,12 +145,13 @@ Public Class frmSelectAvailableItem
                 _ItemMaster = _ItemMasterList(i)
                 cboItemMaster.Items.Add(_ItemMaster.ItemCode)
             Next
-            ' When the group has no items, the combo is disabled and the filter is not reapplied.
+            ' When the group has no items, the combo is disabled and the grid is cleared.
             If cboItemMaster.Items.Count > 0 Then
                 cboItemMaster.Enabled = True
                 cboItemMaster.SelectedIndex = 0
             Else
                 cboItemMaster.Enabled = False
+                ApplyFilter()
             End If
         End If
     End Sub
