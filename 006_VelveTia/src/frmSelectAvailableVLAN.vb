@@ -14,7 +14,7 @@ Public Class frmSelectAvailableVLAN
     Friend Sub ShowAllVLAN()
         theView = CurrentSite.GetAllVLANs
         dgAvailableVLAN.DataSource = theView
-        StatusBar1.Panels(0).Text = "No of Available VLAN:" & theView.Count
+        StatusBar1.Panels(0).Text = "No of VLAN:" & theView.Count
         Me.ShowDialog()
     End Sub
     Friend Sub ShowVLAN()
