@@ -215,6 +215,11 @@ Public Class frmSelectBookingView
     End Sub
 
     Private Sub dtpBookingDate_ValueChanged(ByVal sender As System.Object, ByVal e As System.EventArgs)
+        Dim ABookingWeeklyRule As BookingWeeklyRule = SelectedSite.GetBookingRule(dtpBookingDate.Value.DayOfWeek)
+        If ABookingWeeklyRule Is Nothing = False Then
+            cdBookingView.TimetableSettings.WorkTimeStartHour = ABookingWeeklyRule.OpenTime.Hour
+            cdBookingView.TimetableSettings.WorkTimeEndHour = ABookingWeeklyRule.AfterTime.Hour
+        End If
         LoadBookingView()
         cdBookingView.Date = dtpBookingDate.Value
     End Sub
