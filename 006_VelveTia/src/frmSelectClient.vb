@@ -281,14 +281,15 @@ Public Class frmSelectClient
 
     Private Sub ApplySearchCriteria()
         Dim Criteria As String = String.Empty
+        Dim Keyword As String = EscapeLikeValue(txtCriteria.Text.Trim.Replace("'", "''"))
         Select Case Me.cboSearch.SelectedIndex
             ' Single quotes are doubled so that a name containing an apostrophe stays inside the
             ' filter string, and the trailing % makes this a prefix match. For example, ab'c
             ' becomes ClientCode Like 'ab''c%'. An empty keyword gives Like '%', which lists every
             ' client.
-            Case 0 : Criteria = "ClientCode Like '" + txtCriteria.Text.Trim.Replace("'", "''") + "%'"
-            Case 1 : Criteria = "CompanyName Like '" + txtCriteria.Text.Trim.Replace("'", "''") + "%'"
-            Case 2 : Criteria = "AltCompanyName Like '" + txtCriteria.Text.Trim.Replace("'", "''") + "%'"
+            Case 0 : Criteria = "ClientCode Like '" + Keyword + "%'"
+            Case 1 : Criteria = "CompanyName Like '" + Keyword + "%'"
+            Case 2 : Criteria = "AltCompanyName Like '" + Keyword + "%'"
         End Select
 
         If cboType.SelectedIndex > 0 Then
@@ -306,6 +307,7 @@ Public Class frmSelectClient
         Else
             theView = Globals.CurrentSite.GetAllClientList(Criteria)
         End If
+        cboSort_SelectedIndexChanged(cboSort, System.EventArgs.Empty)
         dgClient.DataSource = theView
 
         UpdateStatusbar()
