@@ -15,7 +15,11 @@ Public Class frmSelectCourier
         LoadCountry()
         Me.btnSelect.Focus()
         ' theView is assigned only through UpdateFilter, once LoadCountry has selected a country.
-        StatusBar1.Panels(0).Text = "No of Courier: " & theView.Count
+        If theView Is Nothing Then
+            StatusBar1.Panels(0).Text = "No of Courier: 0"
+        Else
+            StatusBar1.Panels(0).Text = "No of Courier: " & theView.Count
+        End If
         Me.Show()
     End Sub
 #End Region
@@ -63,9 +67,10 @@ Public Class frmSelectCourier
             ' combo index picks the matching Country.
             _Country = CType(_CountryList(Me.cboCountry.SelectedIndex), Country)
             ' Assigning the WithEvents field moves the ListChanged handler to the new view, so the
-            ' count follows it.
+            ' count follows its later changes; the assignment itself raises no event.
             theView = theSystem.GetAllCouriers(_Country.CountryCode, Me.txtSearch.Text.Trim)
             Me.dgCourier.DataSource = theView
+            StatusBar1.Panels(0).Text = "No of Courier: " & theView.Count
         End If
     End Sub
 #End Region
