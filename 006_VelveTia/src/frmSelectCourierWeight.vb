@@ -34,6 +34,7 @@ Partial Public Class frmSelectCourierWeight
 
     Friend Sub ShowWeightList()
         LoadCourier()
+        If Me.IsDisposed Then Exit Sub
         Me.Show()
         btnSelect.Focus()
     End Sub
