@@ -50,6 +50,7 @@ Public Class frmSelectDTManualItem
 
 
     Private Sub btnSelect_Click(ByVal sender As Object, ByVal e As System.EventArgs) Handles dgDTManualItem.DoubleClick, btnSelect.Click
+        If dgDTManualItem.CurrentRowIndex < 0 Then Exit Sub
         frm = New frmDTManualItem
         frm.MdiParent = Me.MdiParent
         ' A row with no site configuration yet is added from its master item; a configured row
