@@ -120,6 +120,7 @@ Public Class frmSelectDefaultInvoiceItem
     End Sub
 
     Private Sub btnSelect_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btnSelect.Click
+        If Me.dgDefaultItem.CurrentRowIndex < 0 Then Exit Sub
         Dim theForm As New frmDefaultInvoiceItem
 
         theForm.MdiParent = Me.MdiParent
