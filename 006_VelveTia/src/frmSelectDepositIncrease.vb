@@ -133,7 +133,7 @@ Public Class frmSelectDepositIncrease
     End Sub
 
     Private Sub btnApply_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btnApply.Click
-        theView.UpdateChanges("")
+        theView.UpdateChanges(txtNote.Text)
         ' The view is reloaded and rebound after applying, so the grid shows the stored state.
         theView = CurrentSite.GetDepositIncreaseView()
 
