@@ -70,6 +70,7 @@ Public Class frmSelectDiskUsageClient
             If OTIISMessageBox.Show("Are you sure to delete disk usage for this client?", "Delete Client Disk Usage" _
              , MessageBoxButtons.YesNo, MessageBoxIcon.Question, MessageBoxDefaultButton.Button2) = Windows.Forms.DialogResult.Yes Then
                 _Client.RemoveDiskUsageCustomDeal()
+                LoadClientDiskUsageCustomRateView()
             End If
         End If
     End Sub
