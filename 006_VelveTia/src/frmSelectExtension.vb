@@ -101,9 +101,9 @@ Public Class frmSelectExtension
             theView = _Location.GetAllExtensions
             theView.Sort = SortExpression
             dgExtension.DataSource = theView
-            ' Reselects the previous row only when the new view has at least one row after it;
-            ' e.g. row 3 is restored only if the view holds 5 or more rows.
-            If ((RowIndex > -1) AndAlso (theView.Count > RowIndex + 1)) Then
+            ' Reselects the previous row only when the new view still contains that row;
+            ' e.g. row 3 is restored only if the view holds 4 or more rows.
+            If ((RowIndex > -1) AndAlso (theView.Count > RowIndex)) Then
                 dgExtension.CurrentRowIndex = RowIndex
             End If
             StatusBarPanel1.Text = "No of Extensions (Active) : " & _Location.EnabledExtensionCount
