@@ -120,7 +120,7 @@ Partial Public Class frmSelectExtensionPool
             dgExtension.DataSource = theView
 
             '### Retain current row selection
-            If lngCurrentRowIndex > -1 AndAlso theView.Count > lngCurrentRowIndex + 1 Then
+            If lngCurrentRowIndex > -1 AndAlso theView.Count > lngCurrentRowIndex Then
                 dgExtension.CurrentRowIndex = lngCurrentRowIndex
             End If
 
