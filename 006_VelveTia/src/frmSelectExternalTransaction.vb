@@ -118,6 +118,7 @@ Public Class frmSelectExternalTransaction
 
          If _Client Is Nothing Then
             StatusBar1.Panels(0).Text = "Client not found in the System"
+            txtClientName.Text = ""
          Else
             txtClientName.Text = _Client.CompanyName
 
