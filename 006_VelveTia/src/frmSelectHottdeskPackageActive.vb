@@ -66,6 +66,8 @@ Partial Public Class frmSelectHottdeskPackageActive
     End Sub
 
     Private Sub UpdateStatus()
+        Dim SortField As String = String.Empty
+        If theView IsNot Nothing Then SortField = theView.Sort
         Select Case CurrentDataStatus
             Case DataStatus.Active
                 theView = CurrentSite.GetAllHottdeskClientPacakgeActive
@@ -76,8 +78,8 @@ Partial Public Class frmSelectHottdeskPackageActive
                 btnTerminate.Enabled = False
                 Me.Text = "O.T.I.I.S - Hottdesk Package Allocation (Allocation Only) -"
         End Select
-        dgHottdeskPackage.DataSource = theView
-        UpdateStatusbar()
+        theView.Sort = SortField
+        ApplySearchCriteria()
     End Sub
     Private Sub dgHottdeskUsers_CurrentCellChanged(ByVal sender As Object, ByVal e As System.EventArgs) Handles dgHottdeskPackage.CurrentCellChanged
         ' Highlights the whole row of the current cell. The index is -1 when the grid has no
@@ -121,6 +123,7 @@ Partial Public Class frmSelectHottdeskPackageActive
     End Sub
     Private Sub ApplySearchCriteria()
         Dim SearchCriteria As String = String.Empty
+        Dim Keyword As String = EscapeLikeValue(txtCriteria.Text.Trim.Replace("'", "''"))
         If theView Is Nothing Then Exit Sub
         Dim SortField As String = theView.Sort
         Select Case cboSearch.SelectedIndex
@@ -128,9 +131,9 @@ Partial Public Class frmSelectHottdeskPackageActive
                 ' Quotes are doubled so the keyword stays inside the filter's string literal, and
                 ' the trailing % makes this a prefix match. For example, O'Ne becomes
                 ' HottdeskUsername Like 'O''Ne%'.
-                SearchCriteria = "HottdeskUsername Like '" & txtCriteria.Text.Trim.Replace("'", "''") & "%'"
+                SearchCriteria = "HottdeskUsername Like '" & Keyword & "%'"
             Case 1  'Client ID
-                SearchCriteria = "ClientID Like '" & txtCriteria.Text.Trim.Replace("'", "''") & "%'"
+                SearchCriteria = "ClientID Like '" & Keyword & "%'"
         End Select
         If cboStatus.SelectedIndex = 0 Then
             If txtCriteria.Text.Trim.Length = 0 Then
@@ -203,7 +206,7 @@ Partial Public Class frmSelectHottdeskPackageActive
     Private Sub btnTerminate_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btnTerminate.Click
         ' Termination applies only to active packages. It is dated with the date part of the
         ' server time, not the local clock.
-        If Not cboStatus.SelectedIndex = 0 Then Exit Sub
+        If Not cboStatus.SelectedIndex = 0 OrElse dgHottdeskPackage.CurrentRowIndex < 0 Then Exit Sub
         Dim HottdeskPackage As New HottdeskClientPackageActive(CType(theView(dgHottdeskPackage.CurrentRowIndex).Row, tblHottdeskClientPackageActiveRow))
         If OTIISMessageBox.Show("This client may not be able to log in to Hottdesk after the termination. " & vbCrLf & _
             "Are you sure you want to terminate the active package?", "Terminate Active Package", MessageBoxButtons.YesNo, _
