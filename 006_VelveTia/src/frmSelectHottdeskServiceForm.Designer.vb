@@ -60,9 +60,9 @@ Partial Class frmSelectHottdeskService
                     Or System.Windows.Forms.AnchorStyles.Right), System.Windows.Forms.AnchorStyles)
         Me.dgService.DataMember = ""
         Me.dgService.HeaderForeColor = System.Drawing.SystemColors.ControlText
-        Me.dgService.Location = New System.Drawing.Point(-20, 0)
+        Me.dgService.Location = New System.Drawing.Point(0, 0)
         Me.dgService.Name = "dgService"
-        Me.dgService.Size = New System.Drawing.Size(480, 448)
+        Me.dgService.Size = New System.Drawing.Size(440, 448)
         Me.dgService.TabIndex = 5
         Me.dgService.TableStyles.AddRange(New System.Windows.Forms.DataGridTableStyle() {Me.DataGridTableStyle1})
         '
