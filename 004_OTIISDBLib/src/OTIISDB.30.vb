@@ -81,6 +81,9 @@ Partial Public Class OTIISDB
                 LogErr("SQL Error Code:" & ex.ErrorCode & " Number:" & ex.Number & " " & sdaActiveExtension.TableMappings(0).DataSetTable & ControlChars.NewLine & ex.ToString)
                 Throw ex
             End If
+        Finally
+            RemoveHandler sdaActiveSuite.RowUpdating, AddressOf sqlDataAdapter_RowUpdating
+            RemoveHandler sdaActiveSuite.RowUpdated, AddressOf sdaActiveSuite_RowUpdated
         End Try
     End Sub
 
@@ -96,6 +99,9 @@ Partial Public Class OTIISDB
                 LogErr("SQL Error Code:" & ex.ErrorCode & " Number:" & ex.Number & " " & sdaActiveExtension.TableMappings(0).DataSetTable & ControlChars.NewLine & ex.ToString)
                 Throw ex
             End If
+        Finally
+            RemoveHandler sdaActiveExtension.RowUpdating, AddressOf sqlDataAdapter_RowUpdating
+            RemoveHandler sdaActiveExtension.RowUpdated, AddressOf sdaAdapter_RowUpdatedLastOneWin
         End Try
     End Sub
 
@@ -110,6 +116,9 @@ Partial Public Class OTIISDB
             Else
                 Throw ex
             End If
+        Finally
+            RemoveHandler sdaActiveVLAN.RowUpdating, AddressOf sqlDataAdapter_RowUpdating
+            RemoveHandler sdaActiveVLAN.RowUpdated, AddressOf sdaAdapter_RowUpdatedLastOneWin
         End Try
     End Sub
 
@@ -125,6 +134,9 @@ Partial Public Class OTIISDB
                 LogErr("SQL Error Code:" & ex.ErrorCode & " Number:" & ex.Number & " tblClient" & ControlChars.NewLine & ex.ToString)
                 Throw ex
             End If
+        Finally
+            RemoveHandler sdaClient.RowUpdating, AddressOf sqlDataAdapter_RowUpdating
+            RemoveHandler sdaClient.RowUpdated, AddressOf sdaAdapter_RowUpdatedLastOneWin
         End Try
     End Sub
 
@@ -143,13 +155,23 @@ Partial Public Class OTIISDB
                 LogErr(ex.ToString)
                 Throw ex
             End If
+        Finally
+            RemoveHandler sdaUser.RowUpdating, AddressOf sqlDataAdapter_RowUpdating
+            RemoveHandler sdaUserOnSite.RowUpdating, AddressOf sqlDataAdapter_RowUpdating
+            RemoveHandler sdaUser.RowUpdated, AddressOf sdaAdapter_RowUpdatedLastOneWin
+            RemoveHandler sdaUserOnSite.RowUpdated, AddressOf sdaAdapter_RowUpdatedLastOneWin
         End Try
     End Sub
 
     Private Sub UpdateSecurityDeposit(ByVal theChanges As DataSet)
         AddHandler sdaSecurityDeposit.RowUpdating, AddressOf sqlDataAdapter_RowUpdating
         AddHandler sdaSecurityDeposit.RowUpdated, AddressOf sdaAdapter_RowUpdatedLastOneWin
-        sdaSecurityDeposit.Update(theChanges, tblSecurityDeposit)
+        Try
+            sdaSecurityDeposit.Update(theChanges, tblSecurityDeposit)
+        Finally
+            RemoveHandler sdaSecurityDeposit.RowUpdating, AddressOf sqlDataAdapter_RowUpdating
+            RemoveHandler sdaSecurityDeposit.RowUpdated, AddressOf sdaAdapter_RowUpdatedLastOneWin
+        End Try
     End Sub
 
 #End Region
