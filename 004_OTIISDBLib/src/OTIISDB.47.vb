@@ -31,7 +31,7 @@ Partial Public Class OTIISDB : Inherits ComponentModel.Component
     ''' </summary>
     Private Shared Sub RollBackTransaction(ByVal Trans As SqlTransaction, ByVal e As Exception, Optional ByVal ThrowOriginalException As Boolean = True)
         Try
-            Trans.Rollback()
+            If Not Trans Is Nothing Then Trans.Rollback()
         Catch ex As SqlException
             If Trans.Connection Is Nothing = False Then
                 Throw New Exception("An exception of type " + ex.GetType().ToString() + " was encountered while attempting to roll back the transaction.", e)
