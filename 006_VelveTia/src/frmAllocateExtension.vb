@@ -148,6 +148,7 @@ Public Class frmAllocateExtension
         If theForm.DialogResult = DialogResult.OK Then
             Me.txtExtension.Text = theForm.Extension.ExtensionNo
         End If
+        theForm.Dispose()
     End Sub
 
     ''' <summary>
@@ -195,6 +196,7 @@ Public Class frmAllocateExtension
                 txtChargeUnit.Text = ""
             End If
         End If
+        theForm.Dispose()
         txtItem.Focus()
     End Sub
 
