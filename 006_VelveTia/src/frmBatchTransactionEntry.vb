@@ -248,6 +248,7 @@ Public Class frmBatchTransactionEntry : Inherits System.Windows.Forms.Form
                 txtDescription.Text = frm.Desc
                 txtDescription.SelectAll()
             End If
+            frm.Dispose()
         End If
 
     End Sub
