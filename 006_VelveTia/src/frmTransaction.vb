@@ -460,6 +460,7 @@ Public Class frmTransaction
                 txtDescription.Text = aDescForm.Desc
                 txtDescription.SelectAll()
             End If
+            aDescForm.Dispose()
         End If
     End Sub
 
