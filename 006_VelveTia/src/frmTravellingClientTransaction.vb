@@ -369,6 +369,7 @@ Public Class frmTravellingClientTransaction
                 txtDescription.Text = fDescription.Desc
                 txtDescription.SelectAll()
             End If
+            fDescription.Dispose()
         End If
     End Sub
     Private Sub frmTravellingClientTransaction_KeyDown(ByVal sender As Object, ByVal e As System.Windows.Forms.KeyEventArgs) Handles MyBase.KeyDown
