@@ -217,6 +217,7 @@ Public Class frmSelectDepositBilled
                 txtNotes.Text = aDescFrm.Desc
                 txtNotes.SelectAll()
             End If
+            aDescFrm.Dispose()
         End If
     End Sub
 
@@ -524,7 +525,7 @@ Public Class frmSelectDepositBilled
         End If
         ' The client and item are looked up again from the text on screen. The saved bill
         ' therefore matches what is displayed, even if the cached _Client or _Item is stale.
-        _Client = CurrentSite.GetClientByCode(txtClient.Text)
+        _Client = CurrentSite.GetClientByCode(txtClient.Text.Trim)
         If _Client Is Nothing Then
             StatusBarPanel1.Text = "Client not found in the system"
             txtClient.SelectAll()
