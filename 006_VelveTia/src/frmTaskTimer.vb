@@ -762,7 +762,7 @@ Public Class frmTaskTimer
 
     Private Sub btnSearchSub_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btnSearchSub.Click
         Dim SearchingForm As New frmSearch
-        Dim TmpClient As OTIISSystemLib.Client = Globals.CurrentSite.GetClientByCode(txtClient.Text)
+        Dim TmpClient As OTIISSystemLib.Client = Globals.CurrentSite.GetClientByCode(txtClient.Text.Trim)
         If Not TmpClient Is Nothing Then
             If txtSubClient.Text.Trim.Length > 0 Then
                 SearchingForm.ShowAllSubClient(TmpClient, txtSubClient.Text.Trim)
@@ -801,6 +801,7 @@ Public Class frmTaskTimer
                 txtDescription.Text = DescriptionDialog.Desc
                 txtDescription.SelectAll()
             End If
+            DescriptionDialog.Dispose()
         End If
 
     End Sub
