@@ -189,7 +189,7 @@ Public Class frmTaskRecord
     End Sub
     Private Sub btnSearchSub_Click(ByVal sender As Object, ByVal e As System.EventArgs) Handles btnSearchSub.Click
         Dim frmSearch As frmSearch = New frmSearch
-        Dim lClient As Client = CurrentSite.GetClientByCode(txtClient.Text)
+        Dim lClient As Client = CurrentSite.GetClientByCode(txtClient.Text.Trim)
         If Not (lClient Is Nothing) Then
             If txtSubClient.Text.Trim.Length > 0 Then
                 frmSearch.ShowAllSubClient(lClient, txtSubClient.Text.Trim)
