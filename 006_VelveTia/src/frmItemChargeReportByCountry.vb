@@ -344,6 +344,11 @@ Public Class frmItemChargeReportByCountry
             StatusBarPanel1.Text = "Please select Country"
             Return False
         End If
+        If cboPeriodFrom.SelectedIndex < cboPeriodTo.SelectedIndex Then
+            StatusBarPanel1.Text = "From Period must not be later than To Period"
+            cboPeriodFrom.Focus()
+            Return False
+        End If
         Return True
     End Function
 #End Region
