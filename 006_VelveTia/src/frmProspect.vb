@@ -403,6 +403,7 @@ Public Class frmProspect
             ' _User is what SelectedUser returns, both for validation and for the new prospect.
             _User = frmSelectUser.SelectedUser
         End If
+        frmSelectUser.Dispose()
     End Sub
 
     Private Sub btnClose_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btnCancel.Click
