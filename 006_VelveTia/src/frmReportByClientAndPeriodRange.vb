@@ -187,9 +187,9 @@ Public Class frmReportByClientAndPeriodRange
         Next
     End Sub
     Private Function ValidateEntry() As Boolean
-        ' A client counts only once chosen through the search. Typing a code alone never sets
-        ' _Client.
-        If _Client Is Nothing Then
+        ' A client counts only once chosen through the search and while the box still shows its
+        ' code. Typing a code alone never sets _Client.
+        If _Client Is Nothing OrElse _Client.ClientCode <> txtClient.Text.Trim Then
             StatusBarPanel1.Text = "Client Not Found in the system"
             txtClient.SelectAll()
             txtClient.Focus()
