@@ -114,7 +114,7 @@ Public Class frmReportBySiteAndUserAndDateRange
         _UserList.Add(String.Empty)
         _UserList.Add(CurrentUser.Username)
 
-        For Each User As OTIISSystemLib.User In CurrentSite.GetAllAllocatedUsers
+        For Each User As OTIISSystemLib.User In CType(_SiteList(cboSite.SelectedIndex), OTIISSystemLib.Site).GetAllAllocatedUsers
 
             ' The current user is skipped because index 1 already holds their name.
             If CurrentUser.Username <> User.Username AndAlso User.CanUseTaskTimer AndAlso User.SecuiryGroup.GroupID <> 6 Then
