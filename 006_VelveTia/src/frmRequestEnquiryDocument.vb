@@ -40,6 +40,7 @@ Public Class frmRequestEnquiryDocument
 
     Private Sub LoadCategoryList()
         Dim myCategory As DocGenLib.Category
+        cboCategory.Items.Clear()
         For i As Integer = 0 To DocGenSystem.CategoryCount - 1
             myCategory = DocGenSystem.GetCategory(i)
             ' Only the first three categories are listed; the loop stops at the fourth, so a combo
