@@ -39,7 +39,11 @@ Partial Public Class frmRequestInvoice
         LoadClient()
         ' theView is only set by LoadView, which is reached when LoadLanguage selects the first
         ' language.
-        StatusBarPanel1.Text = "No of Invoice template:" & theView.Count
+        If Not theView Is Nothing Then
+            StatusBarPanel1.Text = "No of Invoice template:" & theView.Count
+        Else
+            StatusBarPanel1.Text = "No of Invoice template:0"
+        End If
         StatusBarPanel2.Text = "O.T.I.I.S -Report Generation-"
         Me.Show()
         cboReportRequest.Focus()
