@@ -183,7 +183,7 @@ Public Class frmSearch
             ' Apostrophes are doubled so a criterion such as O'Neil stays inside the literal:
             ' SubClientCode Like 'O''Neil%'. The match is by prefix, and the filter also restricts
             ' rows to this client's ClientID.
-            theView.RowFilter = "ClientID='" & Client.ClientID & "' AND SubClientCode Like '" & Replace(Criteria, "'", "''") & "%'"
+            theView.RowFilter = "ClientID='" & Client.ClientID & "' AND SubClientCode Like '" & EscapeLikeValue(Replace(Criteria, "'", "''")) & "%'"
         End If
         DataGrid1.DataSource = theView
         txtToday.Text = "Client: " & Client.ClientCode
