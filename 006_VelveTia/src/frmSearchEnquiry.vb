@@ -115,7 +115,7 @@ Partial Public Class frmSearchEnquiry
                         " AND SiteID = '" + CurrentSite.SiteID + "'"
             ' Single quotes are doubled so a name like O'Neil stays inside the quoted literal of
             ' the RowFilter expression.
-            Dim keyword As String = txtCriteria.Text.Trim.Replace("'", "''")
+            Dim keyword As String = EscapeLikeValue(txtCriteria.Text.Trim.Replace("'", "''"))
 
             '1: Company
             '2: Firstname
