@@ -206,6 +206,7 @@ Partial Public Class frmSelectHottdeskUser
 
     Private Sub ApplySearchCriteria()
         Dim SearchCriteria As String = String.Empty
+        Dim Keyword As String = EscapeLikeValue(txtCriteria.Text.Trim.Replace("'", "''"))
 
         '1. Construct SearchCriteria Based on c boSearch 
         ' And txtCriteria.Text Supplied by the Enduser
@@ -222,17 +223,17 @@ Partial Public Class frmSelectHottdeskUser
                     ' Single quotes are doubled so the typed text stays inside the filter's string
                     ' literal, and the trailing % makes this a prefix match. For example, O'Ne
                     ' becomes HottdeskID Like 'O''Ne%'.
-                    SearchCriteria = "HottdeskID Like '" & txtCriteria.Text.Trim.Replace("'", "''") & "%'"
+                    SearchCriteria = "HottdeskID Like '" & Keyword & "%'"
                 Case 1 ' Search by ClientID
-                    SearchCriteria = "ClientID Like '" & txtCriteria.Text.Trim.Replace("'", "''") & "%'"
+                    SearchCriteria = "ClientID Like '" & Keyword & "%'"
                 Case 2
-                    SearchCriteria = "Firstname Like '" & txtCriteria.Text.Trim.Replace("'", "''") & "%'"
+                    SearchCriteria = "Firstname Like '" & Keyword & "%'"
                 Case 3
-                    SearchCriteria = "Lastname Like '" & txtCriteria.Text.Trim.Replace("'", "''") & "%'"
+                    SearchCriteria = "Lastname Like '" & Keyword & "%'"
                 Case 4
-                    SearchCriteria = "AltFirstname Like '" & txtCriteria.Text.Trim.Replace("'", "''") & "%'"
+                    SearchCriteria = "AltFirstname Like '" & Keyword & "%'"
                 Case 5
-                    SearchCriteria = "AltLastname Like '" & txtCriteria.Text.Trim.Replace("'", "''") & "%'"
+                    SearchCriteria = "AltLastname Like '" & Keyword & "%'"
             End Select
 
             '2.2 Retrieve New View
