@@ -83,17 +83,18 @@ Public Class frmSelectUser
     Private Sub RefreshView()
         If Not theView Is Nothing Then
             Dim filter As String = ""
+            Dim keyword As String = EscapeLikeValue(txtCriteria.Text.Trim.Replace("'", "''"))
             If cboField.SelectedIndex <= 2 Then
                 Select Case cboField.SelectedIndex
                     Case 0
                         ' Quotes are doubled so a name like O'Neil stays inside the literal. The
                         ' trailing % makes this a prefix match, and an empty keyword gives '%',
                         ' which matches every row.
-                        filter = "Username Like '" & txtCriteria.Text.Trim.Replace("'", "''") & "%'"
+                        filter = "Username Like '" & keyword & "%'"
                     Case 1
-                        filter = "Firstname Like '" & txtCriteria.Text.Trim.Replace("'", "''") & "%'"
+                        filter = "Firstname Like '" & keyword & "%'"
                     Case 2
-                        filter = "Lastname Like '" & txtCriteria.Text.Trim.Replace("'", "''") & "%'"
+                        filter = "Lastname Like '" & keyword & "%'"
                 End Select
                 ' The English search fields show the English name columns.
                 SetUpLocalMapping(False)
@@ -101,9 +102,9 @@ Public Class frmSelectUser
 
                 Select Case cboField.SelectedIndex
                     Case 3
-                        filter = "AltFirstname Like '" & txtCriteria.Text.Trim.Replace("'", "''") & "%'"
+                        filter = "AltFirstname Like '" & keyword & "%'"
                     Case 4
-                        filter = "AltLastname Like '" & txtCriteria.Text.Trim.Replace("'", "''") & "%'"
+                        filter = "AltLastname Like '" & keyword & "%'"
                 End Select
                 ' The local-name fields swap the grid columns to the Alt names, so the matched
                 ' values are the ones shown.
