@@ -112,7 +112,7 @@ Partial Public Class frmSelectLoyaltyCreditPoint
         Dim strCriteria As String = String.Empty
         ' Single quotes are doubled so a keyword such as O'Brien stays inside the quoted filter
         ' literal.
-        Dim strKeyword As String = txtCriteria.Text.Trim.Replace("'", "''")
+        Dim strKeyword As String = EscapeLikeValue(txtCriteria.Text.Trim.Replace("'", "''"))
         Select Case cboSearch.SelectedIndex
             ' The trailing % makes this a prefix match. An empty keyword matches every row.
             Case 0 : strCriteria = "ClientCode Like '" & strKeyword & "%'"
@@ -129,6 +129,7 @@ Partial Public Class frmSelectLoyaltyCreditPoint
         End If
 
         theView = Globals.CurrentSite.GetAllLoyaltyCreditPoint(strCriteria)
+        cboSort_SelectedIndexChanged(cboSort, System.EventArgs.Empty)
         dgLoyaltyCredit.DataSource = theView
 
         UpdateStatusbar()
