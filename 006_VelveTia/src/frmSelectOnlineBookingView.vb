@@ -246,6 +246,11 @@ Public Class frmSelectOnlineBookingView
     ''' Bookings are reloaded for the new date before the calendar moves to it.
     ''' </summary>
     Private Sub dtpBookingDate_ValueChanged(ByVal sender As System.Object, ByVal e As System.EventArgs)
+        Dim BkRule As BookingWeeklyRule = SelectedSite.GetBookingRule(dtpBookingDate.Value.DayOfWeek)
+        If BkRule IsNot Nothing Then
+            cdOnlineBookingView.TimetableSettings.WorkTimeStartHour = BkRule.OpenTime.Hour
+            cdOnlineBookingView.TimetableSettings.WorkTimeEndHour = BkRule.AfterTime.Hour
+        End If
         LoadBookingView()
         cdOnlineBookingView.Date = dtpBookingDate.Value
     End Sub
