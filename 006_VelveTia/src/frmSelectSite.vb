@@ -52,8 +52,8 @@ Public Class frmSelectSite
     End Sub
 
     ''' <summary>
-    ''' theView is replaced on every search. Because it is declared WithEvents, this handler follows
-    ''' the new view and keeps the count current.
+    ''' theView is replaced on every search, and UpdateView sets the count. Because it is declared
+    ''' WithEvents, this handler follows the new view and keeps the count current.
     ''' </summary>
     Private Sub theView_ListChanged(ByVal sender As Object, ByVal e As System.ComponentModel.ListChangedEventArgs) Handles theView.ListChanged
         StatusBarPanel1.Text = "No of Site : " & theView.Count
@@ -162,9 +162,11 @@ Public Class frmSelectSite
         If SelectedCity Is Nothing = False Then
             theView = SelectedCity.GetAllSites(txtCriteria.Text)
             dgSite.DataSource = theView
+            StatusBarPanel1.Text = "No of Site : " & theView.Count
         ElseIf SelectedCountry Is Nothing = False Then
             theView = SelectedCountry.GetAllSites(txtCriteria.Text)
             dgSite.DataSource = theView
+            StatusBarPanel1.Text = "No of Site : " & theView.Count
         End If
     End Sub
 
