@@ -420,6 +420,8 @@ Public Class frmTerminateOfficeWizard
     Private Sub TabControl1_MouseDown(ByVal sender As System.Object, ByVal e As System.Windows.Forms.MouseEventArgs) Handles TabControl1.MouseDown
         ' Clicking a tab shows this warning. Navigation is meant to go through Back and Next.
         OTIISMessageBox.Show("Please use navigate buttons", "", MessageBoxButtons.OK, MessageBoxIcon.Exclamation, MessageBoxDefaultButton.Button1)
+        ' The current page is always the last shown tab.
+        TabControl1.SelectedIndex = TabControl1.TabCount - 1
     End Sub
 #End Region
 
@@ -616,6 +618,7 @@ Public Class frmTerminateOfficeWizard
                 txtItemName.Text = String.Empty
             End If
         End If
+        f.Dispose()
         txtItem.Focus()
     End Sub
 
