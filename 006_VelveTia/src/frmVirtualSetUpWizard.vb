@@ -500,6 +500,7 @@ Public Class frmVirtualSetUpWizard
     ''' </summary>
     Private Sub TabControl1_MouseDown(ByVal sender As Object, ByVal e As System.Windows.Forms.MouseEventArgs) Handles TabControl1.MouseDown
         ShowWarningMessage("Please use navigate buttons")
+        TabControl1.SelectedTab = _CurrentPage
     End Sub
 
     Private Sub btnCancel_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btnCancel.Click
