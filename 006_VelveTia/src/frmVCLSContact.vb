@@ -71,8 +71,11 @@ Public Class frmVCLSContact
                             outfile.Close()
                             outfile = Nothing
                         End If
-                        ' The image keeps its file open for as long as the image is alive.
-                        pbMyPhoto.Image = Image.FromFile(FileDialog.FileName, False)
+                        ' The image is read from a copy in memory, so the file is not kept open, and
+                        ' the image it replaces is released.
+                        Dim oldImage As Image = pbMyPhoto.Image
+                        pbMyPhoto.Image = Image.FromStream(New MemoryStream(File.ReadAllBytes(FileDialog.FileName)), False)
+                        If oldImage IsNot Nothing Then oldImage.Dispose()
                     End If
                 Catch ex As Exception
                     OTIISMessageBox.Show(ex.Message, "Error in Opening File", MessageBoxButtons.OK, MessageBoxIcon.Error, MessageBoxDefaultButton.Button1)
@@ -114,6 +117,7 @@ Public Class frmVCLSContact
     ''' and shown, and False keeps the dialog open.
     ''' </summary>
     Private Function UpdateVCLSData() As Boolean
+        If _Contact.MyVCLSContact Is Nothing Then Return True
         Try
 
             Me.Cursor = Cursors.WaitCursor
