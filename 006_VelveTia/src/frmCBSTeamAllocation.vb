@@ -126,12 +126,14 @@ Public Class frmCBSTeamAllocation
             If oForm.Extension.IsInUse Then
 
                 OTIISMessageBox.Show("This extension is currently in use", "Extension in Use", MessageBoxButtons.OK, MessageBoxIcon.Exclamation, MessageBoxDefaultButton.Button1)
+                oForm.Dispose()
                 Exit Sub
 
             End If
             Me.txtExtension.Text = oForm.Extension.ExtensionNo
 
         End If
+        oForm.Dispose()
 
     End Sub
 
