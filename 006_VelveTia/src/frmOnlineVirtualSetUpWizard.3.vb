@@ -197,6 +197,7 @@ Partial Public Class frmOnlineVirtualSetUpWizard
         If theForm.DialogResult = DialogResult.OK Then
             txtExtension.Text = theForm.Extension.ExtensionNo
         End If
+        theForm.Dispose()
     End Sub
 
     ''' <summary>
