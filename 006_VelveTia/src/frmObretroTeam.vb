@@ -197,8 +197,8 @@ Public Class frmObretroTeam
                 Dim aFile As FileStream = Nothing
 
                 Try
-                    ' The file is opened only to read its length, and is closed before
-                    ' Image.FromFile opens it again. The limit is 100 * 1024 = 102400 bytes.
+                    ' The file is opened only to read its length, and is closed before the
+                    ' image is read from a copy in memory. The limit is 100 * 1024 = 102400 bytes.
                     aFile = New FileStream(dlg.FileName, FileMode.Open, FileAccess.Read)
                     If aFile.Length > (100 * 1024) Then
                         OTIISMessageBox.Show("Maximum size of the image file is 100KB", "Exceed max size", _
@@ -210,7 +210,9 @@ Public Class frmObretroTeam
                         aFile = Nothing
                     End If
 
-                    pbMyPhoto.Image = Image.FromFile(dlg.FileName, False)
+                    Dim oldImage As Image = pbMyPhoto.Image
+                    pbMyPhoto.Image = Image.FromStream(New MemoryStream(File.ReadAllBytes(dlg.FileName)), False)
+                    If oldImage Is Nothing = False Then oldImage.Dispose()
 
                 Catch ex As Exception
                     OTIISMessageBox.Show(ex.Message, "Error in Opening File", _
@@ -242,6 +244,7 @@ Public Class frmObretroTeam
         If form.DialogResult = DialogResult.OK Then
             txtExtension.Text = form.Extension.ExtensionNo
         End If
+        form.Dispose()
     End Sub
 
     Private Sub txtExtension_Validating(ByVal sender As Object, ByVal e As System.ComponentModel.CancelEventArgs) Handles txtExtension.Validating
