@@ -586,13 +586,17 @@ Public Class frmContact
                         OTIISMessageBox.Show("Maximum size of the image file is 100KB", "Exceed max size", MessageBoxButtons.OK, MessageBoxIcon.Error, MessageBoxDefaultButton.Button1)
                         Exit Sub
                     End If
-                    ' The length-check stream is closed before Image.FromFile, which keeps its own
-                    ' lock on the file while the image lives.
+                    ' The length-check stream is closed before the image is read from a copy in
+                    ' memory, so the file is not kept open; the image it replaces is released.
                     If Not aFStream Is Nothing Then
                         aFStream.Close()
                         aFStream = Nothing
                     End If
-                    pbMyPhoto.Image = Image.FromFile(aFileDialog.FileName, False)
+                    Dim oldImage As Image = pbMyPhoto.Image
+                    pbMyPhoto.Image = Image.FromStream(New MemoryStream(File.ReadAllBytes(aFileDialog.FileName)), False)
+                    If Not oldImage Is Nothing Then
+                        oldImage.Dispose()
+                    End If
                 Catch ex As Exception
                     OTIISMessageBox.Show(ex.Message, "Error in Opening File", MessageBoxButtons.OK, MessageBoxIcon.Error, MessageBoxDefaultButton.Button1)
                     Exit Sub
