@@ -126,6 +126,7 @@ Public Class frmExtensionAllocation
             txtItem.Text = F.SelectedItem.ItemCode
             txtItemName.Text = F.SelectedItem.Description
         End If
+        F.Dispose()
 
         txtItem.Focus()
     End Sub
