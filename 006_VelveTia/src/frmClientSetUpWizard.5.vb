@@ -122,6 +122,7 @@ Partial Public Class frmClientSetUpWizard
         If frm.DialogResult = Windows.Forms.DialogResult.OK Then
             txtVLAN.Text = frm.VLAN.VLAN
         End If
+        frm.Dispose()
         txtVLAN.Focus()
     End Sub
 
@@ -157,6 +158,7 @@ Partial Public Class frmClientSetUpWizard
                 txtPrice.Text = ""
             End If
         End If
+        frm.Dispose()
         txtItem.Focus()
     End Sub
 
@@ -388,6 +390,7 @@ Partial Public Class frmClientSetUpWizard
     ''' </summary>
     Private Sub TabControl1_MouseDown(ByVal sender As System.Object, ByVal e As System.Windows.Forms.MouseEventArgs) Handles TabControl1.MouseDown
         ShowWarningMessage("Please use navigate buttons")
+        TabControl1.SelectedTab = _CurrentPage
     End Sub
 
     Private Sub FiniliseWizard()
