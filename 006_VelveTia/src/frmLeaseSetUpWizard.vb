@@ -668,6 +668,7 @@ Public Class frmLeaseSetUpWizard
     ''' </summary>
     Private Sub TabControl1_MouseDown(ByVal sender As Object, ByVal e As System.Windows.Forms.MouseEventArgs) Handles TabControl1.MouseDown
         Me.ShowWarningMessage("Please use navigate buttons")
+        Me.TabControl1.SelectedTab = Me._CurrentPage
     End Sub
 
     Private Sub btnCancel_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btnCancel.Click
