@@ -23,7 +23,7 @@ Partial Public Class frmOfficeClientSetupWizard
                 ' CInt rounds any remainder.
                 txtDeal1.Text = CInt(CDec(TheAuthPreApproval.DiscountRate * 100))
                 txtDeal2.Text = 0
-                txtRent3.Text = 0
+                txtDeal3.Text = 0
             End If
         End If
     End Sub
