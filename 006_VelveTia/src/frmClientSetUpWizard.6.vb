@@ -127,8 +127,9 @@ Partial Public Class frmClientSetUpWizard
 
     Private ReadOnly Property ExtPrice() As Decimal
         Get
-            ' Non-numeric text gives a price of 0.
-            Return CDec(Val(txtExtPrice.Text.Trim))
+            ' Non-numeric text gives a price of 0; otherwise the number is read using the current culture.
+            If Not IsNumeric(txtExtPrice.Text.Trim) Then Return 0
+            Return CDec(txtExtPrice.Text.Trim)
         End Get
     End Property
 
