@@ -288,7 +288,7 @@ Partial Public Class frmOfficeClientSetupWizard
     Private Function GetExpiryDate() As String
         ' The result is the month item followed by the last two characters of the year item. For
         ' example, "03" and "2027" give "0327".
-        GetExpiryDate = Format(cboMonth.Items.Item(cboMonth.SelectedIndex), "00") & Microsoft.VisualBasic.Right(cboYear.Items.Item(cboYear.SelectedIndex), 2)
+        GetExpiryDate = Format(CInt(cboMonth.Items.Item(cboMonth.SelectedIndex)), "00") & Microsoft.VisualBasic.Right(cboYear.Items.Item(cboYear.SelectedIndex), 2)
     End Function
 
     Private Sub LoadPaymentType()
@@ -738,6 +738,7 @@ Partial Public Class frmOfficeClientSetupWizard
 			SelectedSeller = sUser
 			showSelectedSeller()
 		End If
+		frmSelectSeller.Dispose()
 	End Sub
 
 	Private Sub dtpSignedDate_ValueChanged(ByVal sender As Object, ByVal e As System.EventArgs) Handles dtpSignedDate.ValueChanged
