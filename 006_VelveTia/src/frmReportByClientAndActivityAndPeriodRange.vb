@@ -244,10 +244,11 @@ Public Class frmReportByClientAndActivityAndPeriodRange
     End Sub
 
     ''' <summary>
-    ''' No client picked means an empty string, which is sent as the client parameter.
+    ''' No client picked, or a box that no longer shows the picked client's code, means an empty
+    ''' string, which is sent as the client parameter.
     ''' </summary>
     Private Function GetSelectedClientID() As String
-        If _Client Is Nothing Then
+        If _Client Is Nothing OrElse Me.txtClient.Text.Trim <> _Client.ClientCode Then
             Return String.Empty
         End If
         Return _Client.ClientID
@@ -445,12 +446,17 @@ Public Class frmReportByClientAndActivityAndPeriodRange
     End Sub
 
     ''' <summary>
-    ''' Only the site is required. Client, activity, item, periods and user may all be left at their
-    ''' defaults.
+    ''' Only the site is required, and the From period must not be later than the To period. Client,
+    ''' activity, item, periods and user may all be left at their defaults.
     ''' </summary>
     Private Function ValidateEntry() As Boolean
         If Me.cboSite.SelectedIndex <= -1 Then
             Me.StatusBarPanel1.Text = "Please select site"
+            Return False
+        End If
+        If Me.cboPeriodFrom.SelectedIndex < Me.cboPeriodTo.SelectedIndex Then
+            Me.StatusBarPanel1.Text = "From Period must not be later than To Period"
+            Me.cboPeriodFrom.Focus()
             Return False
         End If
         Return True
