@@ -277,6 +277,10 @@ Public Class frmReportByCountryAndRanking
             StatusBarPanel1.Text = "Please select valid options"
             cboPeriodFrom.Focus()
             Return False
+        ElseIf cboPeriodFrom.SelectedIndex < cboPeriodTo.SelectedIndex Then
+            StatusBarPanel1.Text = "From Period must not be later than To Period"
+            cboPeriodFrom.Focus()
+            Return False
         Else
             Return True
         End If
