@@ -202,6 +202,13 @@ Public Class frmReportByGlobalIDAndPeriod
             Return False
         End If
 
+        ' From index i is period list entry i + 1, so the From period is later when i + 1 < To index.
+        If cboPeriodFrom.SelectedIndex + 1 < cboPeriodTo.SelectedIndex Then
+            sbpReportByGlobalID.Text = "From Period must not be later than To Period"
+            cboPeriodFrom.Focus()
+            Return False
+        End If
+
         Return True
 
     End Function
