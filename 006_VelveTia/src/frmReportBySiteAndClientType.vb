@@ -304,6 +304,12 @@ Public Class frmReportBySiteAndClientType
             Return False
         End If
 
+        If cboPeriodFrom.SelectedIndex < cboPeriodTo.SelectedIndex Then
+            StatusBarPanel1.Text = "From Period must not be later than To Period"
+            cboPeriodFrom.Focus()
+            Return False
+        End If
+
         Dim I As Int32
         For I = 0 To (_Report.DocParamInfoCount - 1)
             If cboSite.SelectedIndex <= -1 AndAlso _Report.GetDocParamInfo(I).ParamName.ToUpper = "@SiteID".ToUpper Then
