@@ -276,7 +276,7 @@ Partial Public Class frmReportBySiteAndPeriodRange
     ''' <returns></returns>
     ''' <remarks></remarks>
     Private Function ValidateEntry() As Boolean
-        ' Only checks that the site box and each period box have a selection.
+        ' Checks that the site box and each period box have a selection, and the period order.
         If cboSite.SelectedIndex <= -1 Then
             StatusBarPanel1.Text = "Please select a site"
             Return False
@@ -288,6 +288,12 @@ Partial Public Class frmReportBySiteAndPeriodRange
         End If
         If cboPeriodFrom.SelectedIndex <= -1 Then
             StatusBarPanel1.Text = "Please select a period"
+            cboPeriodFrom.Focus()
+            Return False
+        End If
+        ' From index k is _PeriodList(k + 1), so the From period is later when k + 1 < To index.
+        If cboPeriodFrom.SelectedIndex + 1 < cboPeriodTo.SelectedIndex Then
+            StatusBarPanel1.Text = "From Period must not be later than To Period"
             cboPeriodFrom.Focus()
             Return False
         End If
