@@ -275,7 +275,7 @@ Public Class frmReportByLocationAndVLAN
             Return True
         End If
         'validate VLAN
-        If txtVLAN.Text.Length <> 3 Then
+        If txtVLAN.Text.Trim.Length <> 3 Then
             StatusBarPanel1.Text = "Invalid VLAN value, VLAN must be 3 digits."
             txtVLAN.SelectAll()
             txtVLAN.Focus()
