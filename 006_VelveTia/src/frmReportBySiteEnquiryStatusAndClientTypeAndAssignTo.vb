@@ -284,6 +284,7 @@ Public Class frmReportBySiteEnquiryStatusAndClientTypeAndAssignTo
             End With
             _User = frmuserselect.SelectedUser
         End If
+        frmuserselect.Dispose()
     End Sub
 
     ''' <summary>
