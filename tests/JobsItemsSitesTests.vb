@@ -83,6 +83,103 @@ Public Class JobsItemsSitesTests
         End Try
     End Sub
 
+    ''' As frmItemPrice (Edit): a base price typed with a thousands separator, OK, then File > Save.
+    <Fact>
+    Public Sub J019_BasePriceTypedWithAThousandsSeparatorIsSavedWhole()
+        Dim theSystem As New OTIISSystem("admin", "admin", False)
+        RemoveItem("TJ19P")
+        Try
+            Dim ID As String = AddItem(theSystem, "TJ19P").ItemID
+            theSystem.GetCountry("AU").AddItemPrice(ID, 10D, OTIISChargeUnit.Monthly)
+            theSystem.SaveChanges()
+            theSystem = New OTIISSystem("admin", "admin", False)
+            Const f As Reflection.BindingFlags = Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Instance
+            Type.GetType("VelveTia.Globals, VelveTia").GetProperty("_theSystem", Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Static).SetValue(Nothing, theSystem)
+            Using form As New VelveTia.frmItemPrice
+                Dim ctl As Func(Of String, Object) = Function(n) form.GetType().GetProperty(n, f).GetValue(form)
+                form.GetType().GetMethod("ShowEdit", f).Invoke(form, New Object() {theSystem.GetCountry("AU").GetItemPrice(ID)})
+                CType(ctl("txtBasePrice"), TextBox).Text = "1,250.75"
+                CType(ctl("btnOK"), Button).PerformClick()
+            End Using
+            theSystem.SaveChanges()
+            Assert.Equal(1250.75D, CDec(Scalar("SELECT BasePrice FROM tblItemPrice WHERE CountryCode='AU' AND ItemID=@p0", ID)))
+        Finally
+            RemoveItem("TJ19P")
+        End Try
+    End Sub
+
+    ''' As frmTax and frmTaxRate for Australia (a first tax with only a rate to come, a second one in force),
+    ''' then frmAddItemPrice (Add) with the tax its list shows, OK, then File > Save.
+    <Fact>
+    Public Sub J019_J036_NewPriceIsSavedWithTheTaxTheFormShows()
+        Dim theSystem As New OTIISSystem("admin", "admin", False)
+        Dim Clean As Action = Sub()
+                                  RemoveItem("TJ19T")
+                                  Scalar("DELETE FROM tblTaxRate WHERE CountryCode='AU' AND TaxCode IN (9191, 9192)")
+                                  Scalar("DELETE FROM tblTax WHERE CountryCode='AU' AND TaxCode IN (9191, 9192)")
+                              End Sub
+        Clean()
+        Try
+            Dim AU As Country = theSystem.GetCountry("AU")
+            AU.AddTax(9191, "Levy", "Levy to come", 1, False)
+            AU.GetTax("9191").AddNewTaxRate(Today.AddMonths(1), 12D, 1, 1)
+            theSystem.SaveChanges()
+            AU.AddTax(9192, "GST", "GST", 1, False)
+            AU.GetTax("9192").AddNewTaxRate(Today.AddYears(-1), 10D, 1, 1)
+            Dim ID As String = AddItem(theSystem, "TJ19T").ItemID ' its File > Save also saves the second tax
+            theSystem = New OTIISSystem("admin", "admin", False)
+            Const f As Reflection.BindingFlags = Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Instance
+            Type.GetType("VelveTia.Globals, VelveTia").GetProperty("_theSystem", Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Static).SetValue(Nothing, theSystem)
+            Using form As New VelveTia.frmAddItemPrice
+                Dim ctl As Func(Of String, Object) = Function(n) form.GetType().GetProperty(n, f).GetValue(form)
+                form.GetType().GetMethod("ShowAdd", f).Invoke(form, New Object() {theSystem.GetItemMasterByCode("TJ19T")})
+                Dim cboCountry As ComboBox = CType(ctl("cboCountry"), ComboBox), cboTax As ComboBox = CType(ctl("cboTax"), ComboBox)
+                cboCountry.SelectedIndex = cboCountry.Items.IndexOf("Australia")
+                Assert.Equal(1, cboTax.Items.Count)
+                Assert.StartsWith("GST Currently 10", cboTax.Text)
+                CType(ctl("txtBasePrice"), TextBox).Text = "80"
+                CType(ctl("btnOK"), Button).PerformClick()
+            End Using
+            theSystem.SaveChanges()
+            Assert.Equal(9192, CInt(Scalar("SELECT TaxCode FROM tblItemPrice WHERE CountryCode='AU' AND ItemID=@p0", ID)))
+        Finally
+            Clean()
+        End Try
+    End Sub
+
+    ''' As frmAllocateItemOnSite on site SYD01: an item moved to the site's list and back again, OK, then File > Save.
+    <Fact>
+    Public Sub J020_SiteKeepsItsItemsWhenAnItemIsMovedToItAndBack()
+        Dim theSystem As New OTIISSystem("admin", "admin", False)
+        RemoveItem("TJ20A") : RemoveItem("TJ20Z")
+        Try
+            Dim Zeta As ItemMaster = AddItem(theSystem, "TJ20Z"), Alpha As ItemMaster = AddItem(theSystem, "TJ20A")
+            Zeta.ItemName = "Zeta J020" : Alpha.ItemName = "Alpha J020"
+            theSystem.GetCountry("AU").AddItemPrice(Zeta.ItemID, 10D, OTIISChargeUnit.Monthly)
+            theSystem.GetCountry("AU").AddItemPrice(Alpha.ItemID, 10D, OTIISChargeUnit.Monthly)
+            theSystem.CurrentSite.SetUpAvailableItem(Zeta, 1D)
+            theSystem.SaveChanges()
+            theSystem = New OTIISSystem("admin", "admin", False)
+            Const f As Reflection.BindingFlags = Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Instance
+            Type.GetType("VelveTia.Globals, VelveTia").GetProperty("_theSystem", Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Static).SetValue(Nothing, theSystem)
+            Using form As New VelveTia.frmAllocateItemOnSite
+                Dim ctl As Func(Of String, Object) = Function(n) form.GetType().GetProperty(n, f).GetValue(form)
+                form.GetType().GetMethod("ShowEdit", f).Invoke(form, New Object() {theSystem.CurrentSite})
+                Dim LstItem As ListBox = CType(ctl("LstItem"), ListBox), LstAvailableItem As ListBox = CType(ctl("LstAvailableItem"), ListBox)
+                LstItem.SelectedIndex = LstItem.Items.IndexOf("Alpha J020")
+                CType(ctl("btnForward"), Button).PerformClick()
+                LstAvailableItem.SelectedIndex = LstAvailableItem.Items.IndexOf("Alpha J020")
+                CType(ctl("btnBack"), Button).PerformClick()
+                CType(ctl("btnOK"), Button).PerformClick()
+            End Using
+            theSystem.SaveChanges()
+            Assert.Equal(1, CInt(Scalar("SELECT COUNT(*) FROM tblAvailableItem WHERE SiteID='SYD01' AND ItemID=@p0", Zeta.ItemID)))
+            Assert.Equal(0, CInt(Scalar("SELECT COUNT(*) FROM tblAvailableItem WHERE SiteID='SYD01' AND ItemID=@p0", Alpha.ItemID)))
+        Finally
+            RemoveItem("TJ20A") : RemoveItem("TJ20Z")
+        End Try
+    End Sub
+
     Private Shared Sub RemoveSite(ByVal LocationCode As String, ByVal CompanyName As String)
         Scalar("DELETE FROM tblAvailableItem WHERE SiteID IN (SELECT SiteID FROM tblSite WHERE LocationCode=@p0)", LocationCode)
         Scalar("DELETE FROM tblSite WHERE LocationCode=@p0", LocationCode)
