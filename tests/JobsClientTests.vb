@@ -903,4 +903,176 @@ Public Class JobsClientTests
             Remove("TJ081S")
         End Try
     End Sub
+
+    ''' As frmClient's Payment tab for a client whose second contact takes the payments: the first contact is chosen
+    ''' in Payment Contact, OK and File > Save; the client opened again shows the first contact, the only one stored.
+    <Fact>
+    Public Sub J081_ChosenPaymentContactReplacesTheOldOne()
+        Remove("TJ081K")
+        Try
+            Dim theSystem As New OTIISSystem("admin", "admin", False)
+            Dim c As Client = AddClient(theSystem, "TJ081K")
+            Dim k As Contact = c.GetNewContactObject
+            k.Firstname = "Bob"
+            k.Lastname = "Ray"
+            c.AddContact(k)
+            k.IsPaymentContact = True
+            theSystem.SaveChanges()
+            Dim ann As Integer = c.GetPrimaryContact.ContactNo
+            Const f As Reflection.BindingFlags = Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Instance
+            Dim ctl As Func(Of Form, String, Object) = Function(frm, n) frm.GetType().GetProperty(n, f).GetValue(frm)
+            Dim Open = Function() As VelveTia.frmClient
+                           theSystem = New OTIISSystem("admin", "admin", False)
+                           Type.GetType("VelveTia.Globals, VelveTia").GetProperty("_theSystem", Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Static).SetValue(Nothing, theSystem)
+                           Dim frm As New VelveTia.frmClient
+                           frm.GetType().GetMethod("ShowEdit", f).Invoke(frm, New Object() {theSystem.CurrentSite.GetClientByCode("TJ081K")})
+                           CType(ctl(frm, "TabControl1"), TabControl).SelectedTab = CType(ctl(frm, "tbpPayment"), TabPage)
+                           Return frm
+                       End Function
+            Using frm As VelveTia.frmClient = Open()
+                Assert.Equal("Bob Ray", CType(ctl(frm, "cboPaymentContact"), ComboBox).Text)
+                CType(ctl(frm, "cboPaymentContact"), ComboBox).SelectedIndex = 0
+                CType(ctl(frm, "txtContactPhone"), TextBox).Text = "02 9000 0081"
+                CType(ctl(frm, "btnOK"), Button).PerformClick()
+            End Using
+            theSystem.SaveChanges()
+            Assert.Equal(1, CInt(Scalar("SELECT COUNT(*) FROM tblClientPaymentContact WHERE ClientID=@p0", c.ClientID)))
+            Assert.Equal(ann, CInt(Scalar("SELECT ContactNo FROM tblClientPaymentContact WHERE ClientID=@p0", c.ClientID)))
+            Using frm As VelveTia.frmClient = Open()
+                Assert.Equal("Ann Lee", CType(ctl(frm, "cboPaymentContact"), ComboBox).Text)
+            End Using
+        Finally
+            Scalar("DELETE FROM tblClientPaymentContact WHERE ClientID IN (SELECT ClientID FROM tblClient WHERE ClientCode='TJ081K')")
+            Remove("TJ081K")
+        End Try
+    End Sub
+
+    ''' As View Archived Client (frmSelectArchivedClient) opened twice in one session: each time the archived client
+    ''' is listed.
+    <Fact>
+    Public Sub J086_ArchivedClientIsListedEachTimeTheViewIsOpened()
+        Remove("TJ086B")
+        Try
+            AddClient(New OTIISSystem("admin", "admin", False), "TJ086B")
+            Scalar("UPDATE tblClient SET Terminated=1 WHERE ClientCode='TJ086B'")
+            Dim theSystem As New OTIISSystem("admin", "admin", False)
+            For i As Integer = 0 To 1
+                Dim v As ArchiveClientView = theSystem.CurrentSite.GetArchivedClientList
+                v.Criteria = "TJ086B"
+                v.RefreshFilter()
+                Assert.Equal(1, v.Count)
+            Next
+        Finally
+            Remove("TJ086B")
+        End Try
+    End Sub
+
+    ''' As the Client Set Up Wizard for a virtual client with a hot desk, the deal defined manually as 20% off for 3 months
+    ''' from the 1st: Create Client, Finish and File > Save give the hot desk the discount for three months, full price after.
+    <Fact>
+    Public Sub J082_WizardHotDeskDiscountLastsTheChosenMonths()
+        Dim Clean = Sub()
+                        Scalar("DELETE FROM tblHottdeskClientPackage WHERE HottdeskUsername='tj082h'")
+                        Scalar("DELETE FROM tblHottdeskClientPackageActive WHERE HottdeskUsername='tj082h'")
+                        Scalar("DELETE FROM tblClientCredential WHERE Username='tj082h'")
+                        Scalar("DELETE FROM tblPersonalCredential WHERE Username='tj082h'")
+                        Scalar("DELETE FROM tblClientPaymentOption WHERE ClientID='TJ082HSYD01'")
+                        Scalar("DELETE FROM tblHottdeskPackage WHERE ItemID='TJ8HD'")
+                        Remove("TJ082H")
+                        RemoveItems("TJ8H", 884)
+                    End Sub
+        Clean()
+        Try
+            AddItems("TJ8H", 884, "TJ8HV", 4, 200, "TJ8HD", 18, 100, "TJ8HF", 6, 99)
+            Scalar("INSERT INTO tblSiteSetUpFee (SiteID, ItemID, SetUpTypeID) VALUES ('SYD01', 'TJ8HF', 1)")
+            Scalar("INSERT INTO tblHottdeskPackage (Description, ItemID, DefaultPackage, DefaultCompUnit, Status, CountryCode) VALUES ('J082 package', 'TJ8HD', 1, 0, 1, 'AU')")
+            Dim theSystem As New OTIISSystem("admin", "admin", False)
+            Type.GetType("VelveTia.Globals, VelveTia").GetProperty("_theSystem", Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Static).SetValue(Nothing, theSystem)
+            Const f As Reflection.BindingFlags = Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Instance
+            Dim start As New Date(Today.Year, Today.Month, 1)
+            Dim messages As Integer = 0
+            Using w As New VelveTia.frmClientSetUpWizard, t As New Timer With {.Interval = 300}
+                Dim ctl As Func(Of String, Object) = Function(n) w.GetType().GetProperty(n, f).GetValue(w)
+                AddHandler t.Tick, Sub()
+                                       For Each m As Form In Application.OpenForms.Cast(Of Form).Where(Function(x) x.GetType().Name = "MessageBoxForm").ToArray()
+                                           messages += 1 : m.Close()
+                                       Next
+                                   End Sub
+                AddHandler w.Shown, Sub()
+                                        For Each b As String() In New String()() {New String() {"txtCode", "TJ082H"}, New String() {"txtCompanyName", "Wizard TJ082H"}, New String() {"txtFirstname", "Hot"}, New String() {"txtLastname", "Desk"}, New String() {"txtCredentialUsername", "tj082h"}}
+                                            CType(ctl(b(0)), TextBox).Text = b(1)
+                                        Next
+                                        CType(ctl("cboClientType"), ComboBox).SelectedIndex = 1 ' Virtual
+                                        CType(ctl("cboVirtualItem"), ComboBox).SelectedItem = "TJ8HV"
+                                        CType(ctl("dtpVirtualStart"), DateTimePicker).Value = start
+                                        CType(ctl("rbtnManual"), RadioButton).Checked = True
+                                        CType(ctl("txtDiscount"), TextBox).Text = "20"
+                                        CType(ctl("cboDiscountMonth"), ComboBox).SelectedItem = 3
+                                        CType(ctl("TabControl1"), TabControl).TabPages.Add(CType(ctl("tbpEnd"), TabPage)) ' the pages passed
+                                        CType(ctl("TabControl1"), TabControl).SelectedTab = CType(ctl("tbpEnd"), TabPage)
+                                        t.Start()
+                                        CType(ctl("btnCreateClient"), Button).PerformClick()
+                                        CType(ctl("btnNext"), Button).PerformClick()
+                                    End Sub
+                w.GetType().GetMethod("ShowForm", f, Nothing, Type.EmptyTypes, Nothing).Invoke(w, Nothing)
+            End Using
+            Assert.Equal(0, messages)
+            theSystem.SaveChanges()
+            Assert.Equal(start.AddMonths(3).AddDays(-1), CDate(Scalar("SELECT MAX(EndDate) FROM tblHottdeskClientPackage WHERE HottdeskUsername='tj082h' AND Price=80")))
+            Assert.Equal(start.AddMonths(3), CDate(Scalar("SELECT StartDate FROM tblHottdeskClientPackageActive WHERE HottdeskUsername='tj082h' AND Price=100")))
+        Finally
+            Clean()
+        End Try
+    End Sub
+
+    ''' As the Office Client Set Up Wizard without an opportunity or tenancy at a non-PCI site: a card with expiry month 03
+    ''' on the Payment page, Create and Finish, then File > Save store the expiry as 03 and the year's last two digits.
+    <Fact>
+    Public Sub J082_J083_OfficeWizardStoresTheCardExpiryMonthChosen()
+        Dim Clean = Sub()
+                        Scalar("DELETE FROM tblClientCreditCard WHERE ClientID='TJ083XSYD01'")
+                        Scalar("DELETE FROM tblClientPaymentOption WHERE ClientID='TJ083XSYD01'")
+                        Remove("TJ083X")
+                        Scalar("DELETE FROM tblCreditCard WHERE CardTypeID=83")
+                        Scalar("DELETE FROM tblNonPCICountry WHERE CountryCode='AU'")
+                    End Sub
+        Clean()
+        Try
+            Scalar("INSERT INTO tblNonPCICountry (CountryCode) VALUES ('AU')")
+            Scalar("INSERT INTO tblCreditCard (CardTypeID, Name) VALUES (83, 'Test card')")
+            Dim theSystem As New OTIISSystem("admin", "admin", False)
+            Type.GetType("VelveTia.Globals, VelveTia").GetProperty("_theSystem", Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Static).SetValue(Nothing, theSystem)
+            Const f As Reflection.BindingFlags = Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Instance
+            Dim year As String
+            Using w As New VelveTia.frmOfficeClientSetupWizard
+                Dim ctl As Func(Of String, Object) = Function(n) w.GetType().GetProperty(n, f).GetValue(w)
+                Dim [Next] As Action = Sub() CType(ctl("btnNext"), Button).PerformClick()
+                w.GetType().GetMethod("ShowWizard", f, Nothing, Type.EmptyTypes, Nothing).Invoke(w, Nothing)
+                CType(ctl("rbtnNoProspect"), RadioButton).Checked = True
+                [Next]() : [Next]() ' the tenancy page, then the client page
+                CType(ctl("txtClientCode"), TextBox).Text = "TJ083X"
+                CType(ctl("txtCompanyName"), TextBox).Text = "Office TJ083X"
+                CType(ctl("txtAddressLine1"), TextBox).Text = "3 Pitt St"
+                w.GetType().GetProperty("CurrentPage", f).SetValue(w, ctl("tbpActivationFee")) ' the contact, internet, recurring and fee pages passed
+                [Next]()
+                CType(ctl("chkReceipt"), CheckBox).Checked = False
+                CType(ctl("chkApplyPayment"), CheckBox).Checked = True
+                CType(ctl("cboPaymentType"), ComboBox).SelectedItem = "Credit card"
+                CType(ctl("txtAmount"), TextBox).Text = "100"
+                CType(ctl("txtCardNumber"), TextBox).Text = "4111111111111111"
+                CType(ctl("txtCardHolder"), TextBox).Text = "Ann Lee"
+                CType(ctl("cboMonth"), ComboBox).SelectedItem = "03"
+                CType(ctl("cboYear"), ComboBox).SelectedIndex = 1
+                year = CStr(CType(ctl("cboYear"), ComboBox).SelectedItem)
+                [Next]()
+                Assert.Same(ctl("tbpConfirm"), CType(ctl("tbcOfficeClientSetUp"), TabControl).SelectedTab)
+                CType(ctl("btnCreate"), Button).PerformClick()
+                [Next]()
+            End Using
+            theSystem.SaveChanges()
+            Assert.Equal("03" & year.Substring(2), CStr(Scalar("SELECT ExpiryDate FROM tblClientCreditCard WHERE ClientID='TJ083XSYD01'")))
+        Finally
+            Clean()
+        End Try
+    End Sub
 End Class
