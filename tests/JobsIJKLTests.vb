@@ -736,4 +736,128 @@ Public Class JobsIJKLTests
             Remove("J122")
         End Try
     End Sub
+
+    <Fact>
+    Public Sub J101_ALeaseEditedIntoAnotherClientsLeaseOfTheSuiteIsRefused()
+        Dim theSystem As OTIISSystem = Setup("J101", OTIISItemType.Suite)
+        Try
+            Dim site As Site = theSystem.CurrentSite
+            site.AddSuite("101", "Test suite", 800D, 1000D, 0D, True)
+            theSystem.SaveChanges()
+            Dim start As Date = site.GetOpenPeriod.StartDate
+            ' as frmAllocateSuite: TJ101B leases suite 101 for months 4 to 6, then TJ101A for months 1 and 2, each then File > Save
+            site.GetClientByCode("TJ101B").CreateNewlease(site.GetSuite("101"), start.AddMonths(3), start.AddMonths(6).AddDays(-1), 900D, 1000D, start.AddMonths(6), "Rent")
+            theSystem.SaveChanges()
+            site.GetClientByCode("TJ101A").CreateNewlease(site.GetSuite("101"), start, start.AddMonths(2).AddDays(-1), 900D, 1000D, start.AddMonths(2), "Rent")
+            theSystem.SaveChanges()
+            theSystem = New OTIISSystem("admin", "admin", False)
+            Const f As Reflection.BindingFlags = Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Instance
+            Type.GetType("VelveTia.Globals, VelveTia").GetProperty("_theSystem", Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Static).SetValue(Nothing, theSystem)
+            Dim a As Client = theSystem.CurrentSite.GetClientByCode("TJ101A")
+            ' frmClient's View Lease on TJ101A's lease: its end moved into TJ101B's months, then OK and File > Save
+            Dim shown As String
+            Using form As New VelveTia.frmLease
+                Dim ctl As Func(Of String, Object) = Function(n) form.GetType().GetProperty(n, f).GetValue(form)
+                form.GetType().GetMethod("ShowLease", f).Invoke(form, New Object() {New Lease(CType(a.GetAllLeases()(0).Row, OTIISDBLib.OTIISDataSet.tblLeaseRow))})
+                CType(ctl("dtpEnd"), DateTimePicker).Value = start.AddMonths(4)
+                CType(ctl("btnOK"), Button).PerformClick()
+                shown = CType(ctl("StatusBarPanel1"), StatusBarPanel).Text
+            End Using
+            theSystem.SaveChanges()
+            Assert.Equal("The Suite is allocated for the requested period and cannot be generated", shown)
+            Assert.Equal(start.AddMonths(2).AddDays(-1), CDate(Scalar("SELECT EndDate FROM tblLease WHERE SuiteNo=101 AND ClientID=@p0", a.ClientID)))
+        Finally
+            Remove("J101")
+        End Try
+    End Sub
+
+    <Fact>
+    Public Sub J101_AFixedTermAllocationKeepsItsEndWhenItsStartIsMoved()
+        Dim theSystem As OTIISSystem = Setup("J101", OTIISItemType.Suite)
+        Try
+            theSystem.CurrentSite.AddSuite("101", "Test suite", 800D, 1000D, 0D, True)
+            theSystem.SaveChanges()
+            Const f As Reflection.BindingFlags = Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Instance
+            Type.GetType("VelveTia.Globals, VelveTia").GetProperty("_theSystem", Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Static).SetValue(Nothing, theSystem)
+            Dim a As Client = theSystem.CurrentSite.GetClientByCode("TJ101A")
+            ' frmClient's Allocate Suite: suite 101, no continuous charge, no first month charge, the end three months
+            ' on, then the start a day later; OK and File > Save
+            Dim start As Date, last As Date
+            Using form As New VelveTia.frmAllocateSuite
+                Dim ctl As Func(Of String, Object) = Function(n) form.GetType().GetProperty(n, f).GetValue(form)
+                form.GetType().GetMethod("ShowAvailableSuite", f).Invoke(form, New Object() {a})
+                Dim grid As DataGrid = CType(ctl("dgSuite"), DataGrid)
+                Dim suites As SuiteView = CType(grid.DataSource, SuiteView)
+                For i As Integer = 0 To suites.Count - 1
+                    If suites.GetSuite(i).SuiteNo = "101" Then grid.CurrentRowIndex = i
+                Next
+                CType(ctl("chkCurrentLease"), CheckBox).Checked = False
+                CType(ctl("rbtnYes"), RadioButton).Checked = False
+                CType(ctl("rbtnNo"), RadioButton).Checked = True
+                Dim dtpStart As DateTimePicker = CType(ctl("dtpStart"), DateTimePicker)
+                last = dtpStart.Value.Date.AddMonths(3).AddDays(-1)
+                CType(ctl("dtpEnd"), DateTimePicker).Value = last
+                dtpStart.Value = dtpStart.Value.AddDays(1)
+                start = dtpStart.Value.Date
+                CType(ctl("btnOK"), Button).PerformClick()
+            End Using
+            theSystem.SaveChanges()
+            Assert.Equal(start, CDate(Scalar("SELECT StartDate FROM tblLease WHERE SuiteNo=101 AND ClientID=@p0", a.ClientID)))
+            Assert.Equal(last, CDate(Scalar("SELECT EndDate FROM tblLease WHERE SuiteNo=101 AND ClientID=@p0", a.ClientID)))
+        Finally
+            Remove("J101")
+        End Try
+    End Sub
+
+    <Fact>
+    Public Sub J108_ActivePackagesSearchedByUsernameStayThatUsersAfterTheStatusIsChanged()
+        Scalar("INSERT INTO tblHottdeskPackage (Description, ItemID, DefaultPackage, DefaultCompUnit, Status, CountryCode) VALUES ('J108 package', 'J108', 0, 0, 1, 'AU')")
+        Dim theSystem As OTIISSystem = Setup("J108", OTIISItemType.OneOff)
+        Try
+            Dim site As Site = theSystem.CurrentSite
+            Dim p As HottdeskPackage = Nothing
+            For i As Integer = 0 To site.HottdeskPackageCount - 1
+                If site.GetHottdeskPackage(i).ItemID = "J108" Then p = site.GetHottdeskPackage(i)
+            Next
+            ' as frmContact and frmAddHottdeskClientPackage: a contact of each client gets an account and an active
+            ' package, each then File > Save
+            For Each code As String In New String() {"TJ108A", "TJ108B"}
+                Dim k As Contact = site.GetClientByCode(code).GetNewContactObject
+                k.Firstname = "Ann"
+                k.Lastname = "Lee"
+                site.GetClientByCode(code).AddContact(k)
+                theSystem.SaveChanges()
+                k.CreatePersonalCredential(code.ToLower & ".ann", True)
+                theSystem.SaveChanges()
+                k.AddHottdeskClientPackageActive(p, site.GetOpenPeriod.StartDate, 50D)
+                theSystem.SaveChanges()
+            Next
+            ' frmMain's Hottdesk Package Allocation: search the username tj108a.ann, then Status "Allocation Only" and
+            ' back to "Active"
+            Const f As Reflection.BindingFlags = Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Instance
+            Type.GetType("VelveTia.Globals, VelveTia").GetProperty("_theSystem", Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Static).SetValue(Nothing, theSystem)
+            Dim listed As New List(Of String)
+            Using form As New VelveTia.frmSelectHottdeskPackageActive
+                Dim ctl As Func(Of String, Object) = Function(n) form.GetType().GetProperty(n, f).GetValue(form)
+                form.GetType().GetMethod("ShowClientPackageActive", f, Nothing, Type.EmptyTypes, Nothing).Invoke(form, Nothing)
+                CType(ctl("txtCriteria"), TextBox).Text = "tj108a.ann"
+                CType(ctl("btnSearch"), Button).PerformClick()
+                CType(ctl("cboStatus"), ComboBox).SelectedIndex = 1
+                CType(ctl("cboStatus"), ComboBox).SelectedIndex = 0
+                For Each r As DataRowView In CType(CType(ctl("dgHottdeskPackage"), DataGrid).DataSource, DataView)
+                    listed.Add(CStr(r("HottdeskUsername")))
+                Next
+            End Using
+            Assert.Equal(New String() {"tj108a.ann"}, listed.ToArray())
+        Finally
+            For Each t As String In New String() {"tblHottdeskClientPackage", "tblHottdeskClientPackageActive"}
+                Scalar("DELETE FROM " & t & " WHERE HottdeskUsername IN ('tj108a.ann', 'tj108b.ann')")
+            Next
+            For Each t As String In New String() {"tblClientCredential", "tblPersonalCredential"}
+                Scalar("DELETE FROM " & t & " WHERE Username IN ('tj108a.ann', 'tj108b.ann')")
+            Next
+            Scalar("DELETE FROM tblHottdeskPackage WHERE ItemID='J108'")
+            Remove("J108")
+        End Try
+    End Sub
 End Class
