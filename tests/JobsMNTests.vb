@@ -782,4 +782,127 @@ Public Class JobsMNTests
             Assert.Equal("tblRecurringCharge", CType(CType(ctl("dgTransaction"), DataGrid).DataSource, DataView).Table.TableName)
         End Using
     End Sub
+
+    ''' Edit Receipt on a receipt of 100 paying 60 of the current invoice and 40 of the deposit billed,
+    ''' for a client owing 200 on an invoice over 90 days old: frmReceipt adds the 60 back to the
+    ''' current invoice, leaves the 90-day box at 0, and OK keeps the split.
+    <Fact>
+    Public Sub J134_EditedReceiptShowsItsCurrentAndDepositAllocationsAsStored()
+        Dim open As AccountPeriod = Setup("J934").CurrentSite.GetOpenPeriod
+        Dim id As Object = Scalar("SELECT ClientID FROM tblClient WHERE ClientCode='TJ934A'")
+        Try
+            Scalar("INSERT INTO tblPaymentMethod (PaymentCode, Name) VALUES (3, 'Cheque')")
+            Scalar("INSERT INTO tblCreditCard (CardTypeID, Name) VALUES (9934, 'Test card')")
+            Scalar("INSERT INTO tblInvoice (InvoiceNo, ClientID, PeriodCode, SiteID, SubTotal, Tax, GrandTotal, BalanceRemaining, LoyaltyCredit, BalanceForwarded, LessReceipt, InvoiceDate, BalanceForwardTo, WithHeldTax, DepositBilled, Createdby, DateCreated, Journal, DepositRepaid, ReceiptFromDeposit, DepositHeld) " &
+                   "VALUES ('TJ934A-3', @p0, @p1, 'SYD01', 200, 0, 200, 200, 0, 0, 0, NOW(), 200, 0, 0, 'admin', NOW(), 0, 0, 0, 0)", id, open.GetPreviousPeriod(3).PeriodCode)
+            Dim theSystem As New OTIISSystem("admin", "admin", False)
+            Dim c As Client = theSystem.CurrentSite.GetClientByCode("TJ934A")
+            c.AddDepositBilled(theSystem.CurrentSite.GetAvailableItemByCode("J934"), 40D, open.EndDate, "Deposit")
+            c.AddReceipt(open, open.EndDate, 100D, "Paid", 60D, 0D, 0D, 0D, OTIISPaymentMethod.VisaON, "")
+            c.GetAllReceipts.GetReceipt(0).UpdateAllocatedDepositAmt(40D)
+            theSystem.SaveChanges()
+            ' Edit Receipt, Select: frmReceipt's ShowEdit, OK, File > Save
+            theSystem = New OTIISSystem("admin", "admin", False)
+            Const f As Reflection.BindingFlags = Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Instance
+            Type.GetType("VelveTia.Globals, VelveTia").GetProperty("_theSystem", Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Static).SetValue(Nothing, theSystem)
+            Using form As New VelveTia.frmReceipt
+                Dim amt As Func(Of String, Decimal) = Function(n) CDec(CType(form.GetType().GetProperty(n, f).GetValue(form), TextBox).Text)
+                form.GetType().GetMethod("ShowEdit", f).Invoke(form, New Object() {theSystem.CurrentSite.GetClientByCode("TJ934A").GetAllReceipts.GetReceipt(0)})
+                Assert.Equal({200D, 60D, 140D, 0D, 40D}, {amt("txtIvBalance"), amt("txtAllocated"), amt("txtNewBalance"), amt("txtAllocated90"), amt("txtAllocatedDep")})
+                CType(form.GetType().GetProperty("btnOK", f).GetValue(form), Button).PerformClick()
+                Assert.True(form.IsDisposed)
+            End Using
+            theSystem.SaveChanges()
+            Assert.Equal("60.00 40.00", CStr(Scalar("SELECT CONCAT(ROUND(SUM(a.AllocatedAmt), 2), ' ', ROUND((SELECT SUM(AllocatedAmt) FROM tblDepositReceipt d JOIN tblReceipt r ON r.ReceiptNo=d.ReceiptNo WHERE r.ClientID=@p0), 2)) FROM tblReceiptAllocation a JOIN tblReceipt r ON r.ReceiptNo=a.ReceiptNo WHERE r.ClientID=@p0", id)))
+        Finally
+            Scalar("DELETE FROM tblDepositReceipt WHERE ReceiptNo IN (SELECT ReceiptNo FROM tblReceipt WHERE ClientID=@p0)", id)
+            Scalar("DELETE FROM tblInvoice WHERE ClientID=@p0", id)
+            Scalar("DELETE FROM tblCreditCard WHERE CardTypeID=9934")
+            Scalar("DELETE FROM tblPaymentMethod WHERE PaymentCode=3")
+            Remove("J934")
+        End Try
+    End Sub
+
+    ''' View Credit Note, Select on a note of 100 net at 10% tax whose gross 110 is all allocated to the
+    ''' current invoice, for a client owing 200 on an invoice over 90 days old: frmCreditNote keeps the
+    ''' stored split on opening and on leaving Gross, and adds the 110 back to the current invoice.
+    <Fact>
+    Public Sub J143_EditedCreditNoteKeepsItsStoredAllocations()
+        Dim open As AccountPeriod = Setup("J943").CurrentSite.GetOpenPeriod
+        Dim id As Object = Scalar("SELECT ClientID FROM tblClient WHERE ClientCode='TJ943A'")
+        Try
+            Scalar("INSERT INTO tblInvoice (InvoiceNo, ClientID, PeriodCode, SiteID, SubTotal, Tax, GrandTotal, BalanceRemaining, LoyaltyCredit, BalanceForwarded, LessReceipt, InvoiceDate, BalanceForwardTo, WithHeldTax, DepositBilled, Createdby, DateCreated, Journal, DepositRepaid, ReceiptFromDeposit, DepositHeld) " &
+                   "VALUES ('TJ943A-3', @p0, @p1, 'SYD01', 200, 0, 200, 200, 0, 0, 0, NOW(), 200, 0, 0, 'admin', NOW(), 0, 0, 0, 0)", id, open.GetPreviousPeriod(3).PeriodCode)
+            Dim theSystem As New OTIISSystem("admin", "admin", False)
+            theSystem.CurrentSite.GetClientByCode("TJ943A").AddCreditNote(theSystem.CurrentSite.GetAvailableItemByCode("J943"), open.EndDate, 100D, 110D, 0D, 0D, 0D, "Refund")
+            theSystem.SaveChanges()
+            theSystem = New OTIISSystem("admin", "admin", False)
+            Const f As Reflection.BindingFlags = Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Instance
+            Type.GetType("VelveTia.Globals, VelveTia").GetProperty("_theSystem", Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Static).SetValue(Nothing, theSystem)
+            Using form As New VelveTia.frmCreditNote
+                Dim amt As Func(Of String, Decimal) = Function(n) CDec(CType(form.GetType().GetProperty(n, f).GetValue(form), TextBox).Text)
+                form.GetType().GetMethod("ShowEdit", f).Invoke(form, New Object() {New CreditNote(theSystem.CurrentSite.GetClientByCode("TJ943A").GetAllCurrentCreditNote()(0).Row)})
+                Assert.Equal({200D, 110D, 0D}, {amt("txtIvBalance"), amt("txtAllocated"), amt("txtAllocated90")})
+                form.GetType().GetMethod("txtGrossAmt_Validating", f).Invoke(form, New Object() {Nothing, New ComponentModel.CancelEventArgs})
+                Assert.Equal({110D, 0D}, {amt("txtAllocated"), amt("txtAllocated90")})
+            End Using
+        Finally
+            Scalar("DELETE FROM tblInvoice WHERE ClientID=@p0", id)
+            Remove("J943")
+        End Try
+    End Sub
+
+    ''' Propose Deposit Increase: the client ticked, a note typed, Apply, File > Save bills the
+    ''' increase with the note.
+    <Fact>
+    Public Sub J148_DepositIncreaseAppliedIsBilledWithTheNoteTyped()
+        Dim open As AccountPeriod = Setup("J948").CurrentSite.GetOpenPeriod
+        Dim id As Object = Scalar("SELECT ClientID FROM tblClient WHERE ClientCode='TJ948A'")
+        Try
+            Scalar("UPDATE tblItemMaster SET ItemType=@p0 WHERE ItemID='J948'", CInt(OTIISItemType.Deposit))
+            For k As Integer = 1 To 3
+                Scalar("INSERT INTO tblInvoice (InvoiceNo, ClientID, PeriodCode, SiteID, SubTotal, Tax, GrandTotal, BalanceRemaining, LoyaltyCredit, BalanceForwarded, LessReceipt, InvoiceDate, BalanceForwardTo, WithHeldTax, DepositBilled, Createdby, DateCreated, Journal, DepositRepaid, ReceiptFromDeposit, DepositHeld) " &
+                       "VALUES (@p0, @p1, @p2, 'SYD01', 300, 0, 300, 0, 0, 0, 0, NOW(), 0, 0, 0, 'admin', NOW(), 0, 0, 0, 0)", "TJ948A-" & k, id, open.GetPreviousPeriod(k).PeriodCode)
+            Next
+            Dim theSystem As New OTIISSystem("admin", "admin", False)
+            Const f As Reflection.BindingFlags = Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Instance
+            Type.GetType("VelveTia.Globals, VelveTia").GetProperty("_theSystem", Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Static).SetValue(Nothing, theSystem)
+            Using form As New VelveTia.frmSelectDepositIncrease
+                Dim ctl As Func(Of String, Object) = Function(n) form.GetType().GetProperty(n, f).GetValue(form)
+                form.GetType().GetMethod("ShowDepositIncreaseView", f).Invoke(form, Nothing)
+                CType(ctl("txtCriteria"), TextBox).Text = "TJ948A"
+                CType(ctl("btnSearch"), Button).PerformClick()
+                CType(CType(ctl("dgDepositList"), DataGrid).DataSource, DepositIncreaseView)(0)("Bill") = True
+                CType(ctl("txtNote"), TextBox).Text = "March top-up"
+                CType(ctl("btnApply"), Button).PerformClick()
+            End Using
+            theSystem.SaveChanges()
+            Assert.Equal("300.00 March top-up", CStr(Scalar("SELECT CONCAT(ROUND(BilledAmt, 2), ' ', Note) FROM tblDepositBilled WHERE ClientCode='TJ948A'")))
+        Finally
+            Scalar("DELETE FROM tblInvoice WHERE ClientID=@p0", id)
+            Remove("J948")
+        End Try
+    End Sub
+
+    ''' frmTransaction's activity search with "A*1" typed: the dialog opens on the activity whose code
+    ''' starts with those characters, and Select picks it.
+    <Fact>
+    Public Sub J123_ActivitySearchFindsACodeWithAStar()
+        Setup("J923")
+        Try
+            Scalar("UPDATE tblActivityGroup SET Code='A*1J923' WHERE ActivityID='J923'")
+            Const f As Reflection.BindingFlags = Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Instance
+            Type.GetType("VelveTia.Globals, VelveTia").GetProperty("_theSystem", Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Static).SetValue(Nothing, New OTIISSystem("admin", "admin", False))
+            Using form As New VelveTia.frmSearchActivity
+                AddHandler form.Shown, Sub()
+                                           CType(form.GetType().GetProperty("btnSelect", f).GetValue(form), Button).PerformClick()
+                                           If form.DialogResult <> DialogResult.OK Then form.Close()
+                                       End Sub
+                form.GetType().GetMethod("ShowActivityDiaglog", f).Invoke(form, New Object() {"A*1"})
+                Assert.Equal("A*1J923", CType(form.GetType().GetProperty("ActivityGroup", f).GetValue(form), ActivityGroup).ActivityCode)
+            End Using
+        Finally
+            Remove("J923")
+        End Try
+    End Sub
 End Class
