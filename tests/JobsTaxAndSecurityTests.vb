@@ -103,6 +103,42 @@ Public Class JobsTaxAndSecurityTests
         End Try
     End Sub
 
+    ''' As frmRegionalTaxRate's Add with Current unticked and an end date a month before the
+    ''' effective date, then OK and File > Save: refused, and no rate is saved.
+    <Fact>
+    Public Sub J055_RegionalTaxRateEndingBeforeItTakesEffectIsRefused()
+        Dim s As OTIISSystem = Login()
+        Try
+            s.GetCountry("AU").AddTaxRegion(906, "Job region J055")
+            s.SaveChanges()
+            s = Login()
+            s.GetCountry("AU").TaxRegions.Find(Function(x) x.Description = "Job region J055").AddRegionalTax(907, "Job regional tax J055")
+            s.SaveChanges()
+            s = Login()
+            Dim region As TaxRegion = s.GetCountry("AU").TaxRegions.Find(Function(x) x.Description = "Job region J055")
+            Const f As Reflection.BindingFlags = Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Instance
+            Type.GetType("VelveTia.Globals, VelveTia").GetProperty("_theSystem", Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Static).SetValue(Nothing, s)
+            Dim status As String
+            Using form As New VelveTia.frmRegionalTaxRate
+                Dim ctl As Func(Of String, Object) = Function(n) form.GetType().GetProperty(n, f).GetValue(form)
+                form.GetType().GetMethod("ShowAdd", f).Invoke(form, New Object() {s.GetCountry("AU"), region, region.RegionalTaxs(0)})
+                CType(ctl("chkCurrent"), CheckBox).Checked = False
+                CType(ctl("dtpDateFrom"), DateTimePicker).Value = Today
+                CType(ctl("dtpDateTo"), DateTimePicker).Value = Today.AddMonths(-1)
+                CType(ctl("txtTaxRate"), TextBox).Text = "5"
+                CType(ctl("btnOK"), Button).PerformClick()
+                status = CType(ctl("StatusBarPanel1"), StatusBarPanel).Text
+            End Using
+            s.SaveChanges()
+            Assert.Equal(0, CInt(Scalar("SELECT COUNT(*) FROM tblRegionalTaxRate r JOIN tblRegionalTax t ON t.TaxCode=r.TaxCode WHERE t.Name='Job regional tax J055'")))
+            Assert.Equal("End date cannot be earlier than effective date", status)
+        Finally
+            Scalar("DELETE FROM tblRegionalTaxRate WHERE TaxCode IN (SELECT TaxCode FROM tblRegionalTax WHERE Name='Job regional tax J055')")
+            Scalar("DELETE FROM tblRegionalTax WHERE Name='Job regional tax J055'")
+            Scalar("DELETE FROM tblTaxRegion WHERE Description='Job region J055'")
+        End Try
+    End Sub
+
     <Fact>
     Public Sub J059_CourierZoneAndWeight_AreSaved()
         Dim s As OTIISSystem = Login()
@@ -367,6 +403,54 @@ Public Class JobsTaxAndSecurityTests
                 Scalar(Sql)
             Next
             RemoveGroups("J063")
+        End Try
+    End Sub
+
+    ''' As frmInternetBillingTransaction's Add: the client picked in frmSelectClient, a charge of -5,
+    ''' OK; then again with 7.5, OK; File > Save: the -5 is refused and only the 7.5 is saved.
+    <Fact>
+    Public Sub J063_ManualChargeOfANegativeAmountIsRefusedAndAValidOneSaved()
+        RemoveClient("TJ63C")
+        Dim s As OTIISSystem = Login()
+        Try
+            AddClient(s, "TJ63C")
+            AddGroups("J063M")
+            Scalar("INSERT INTO tblItemMaster (ItemID, ItemCode, ItemName, ActivityID, ChargeType, ItemType, Discount, TaskTimer, LoyaltyCredit) VALUES ('J063M', '0J063M', 'Internet J063M', 'J063M', 1, 3, 0, 0, 0)")
+            Scalar("INSERT INTO tblAvailableItem (ItemID, CountryCode, SiteID, OffSet) VALUES ('J063M', 'AU', 'SYD01', 1)")
+            s = Login()
+            Const f As Reflection.BindingFlags = Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Instance
+            Type.GetType("VelveTia.Globals, VelveTia").GetProperty("_theSystem", Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Static).SetValue(Nothing, s)
+            Dim ctl As Func(Of Form, String, Object) = Function(frm, n) frm.GetType().GetProperty(n, f).GetValue(frm)
+            Dim statuses As New List(Of String)
+            Using t As New Timer With {.Interval = 200, .Enabled = True}
+                ' frmSelectClient: search the code, select it; one still open after Select is closed
+                AddHandler t.Tick, Sub()
+                                       For Each sel As Form In Application.OpenForms.OfType(Of VelveTia.frmSelectClient).ToArray()
+                                           If CType(ctl(sel, "txtCriteria"), TextBox).Text = "TJ63C" Then sel.Close() : Continue For
+                                           CType(ctl(sel, "txtCriteria"), TextBox).Text = "TJ63C"
+                                           CType(ctl(sel, "btnSearch"), Button).PerformClick()
+                                           CType(ctl(sel, "dgClient"), DataGrid).CurrentRowIndex = 0
+                                           CType(ctl(sel, "btnSelect"), Button).PerformClick()
+                                       Next
+                                   End Sub
+                For Each amount As String In New String() {"-5", "7.5"}
+                    Using form As New VelveTia.frmInternetBillingTransaction
+                        form.GetType().GetMethod("ShowAdd", f).Invoke(form, Nothing)
+                        CType(ctl(form, "btnSearchClient"), Button).PerformClick()
+                        CType(ctl(form, "txtChargeAmount"), TextBox).Text = amount
+                        CType(ctl(form, "btnOK"), Button).PerformClick()
+                        statuses.Add(CType(ctl(form, "StatusBarPanel1"), StatusBarPanel).Text)
+                    End Using
+                Next
+            End Using
+            s.SaveChanges()
+            Assert.Equal("7.50", CStr(Scalar("SELECT GROUP_CONCAT(ROUND(ChargeAmount, 2) ORDER BY RefNo) FROM tblExternalTransaction WHERE ClientCode='TJ63C'")))
+            Assert.Equal("Gross Amount cannot be negative value", statuses(0))
+        Finally
+            RemoveClient("TJ63C")
+            Scalar("DELETE FROM tblAvailableItem WHERE ItemID='J063M'")
+            Scalar("DELETE FROM tblItemMaster WHERE ItemID='J063M'")
+            RemoveGroups("J063M")
         End Try
     End Sub
 
