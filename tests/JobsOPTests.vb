@@ -32,11 +32,15 @@ Public Class JobsOPTests
             Dim d As New DocGenData
             If File.Exists(f) Then d.ReadXml(f, XmlReadMode.IgnoreSchema)
             If d.DocTemplate_tbl.Select("DocID=1501").Length = 0 Then
-                For Each c As Integer In New Integer() {DocGenCategoryType.Enquiry, DocGenCategoryType.ReportBySiteAndPeriod, DocGenCategoryType.Invoice, DocGenCategoryType.InvoicePreview}
+                For Each c As Integer In New Integer() {DocGenCategoryType.Enquiry, DocGenCategoryType.ReportBySiteAndPeriod, DocGenCategoryType.Invoice, DocGenCategoryType.InvoicePreview, DocGenCategoryType.ReportByLocationAndVLANAndDateRange}
                     If d.Category_tbl.Select("CategoryID=" & c).Length = 0 Then d.Category_tbl.AddCategory_tblRow(c, CType(c, DocGenCategoryType).ToString)
                 Next
                 d.DocTemplate_tbl.AddDocTemplate_tblRow(1641, "Site notice", "Notice to all tenants", "ENG", "AU", DocGenCategoryType.Enquiry, DocGenDocumentType.Letter, DocGenRequestType.SiteDocument, 1)
                 d.DocTemplate_tbl.AddDocTemplate_tblRow(1671, "Occupancy report", "Occupancy by site and period", "ENG", "AU", DocGenCategoryType.ReportBySiteAndPeriod, DocGenDocumentType.Report, DocGenRequestType.Report, 1)
+                d.DocTemplate_tbl.AddDocTemplate_tblRow(1672, "VLAN usage report", "Internet usage by location, VLAN and date", "ENG", "AU", DocGenCategoryType.ReportByLocationAndVLANAndDateRange, DocGenDocumentType.Report, DocGenRequestType.Report, 1)
+                For Each p As String In New String() {"@MegMarkUp", "@TimeMarkUp", "@VLAN", "@Bu", "@fromDate", "@toDate"}
+                    d.DocParamInfo_tbl.AddDocParamInfo_tblRow(1672, p, DocGenParamDBType.DocGenString, "tblInternetUsage", p.Substring(1))
+                Next
                 d.DocTemplate_tbl.AddDocTemplate_tblRow(1561, "Invoice", "Client invoice", "ENG", "AU", DocGenCategoryType.Invoice, DocGenDocumentType.Report, DocGenRequestType.Report, 1)
                 d.DocParamInfo_tbl.AddDocParamInfo_tblRow(1671, DocGenSystem.ParamNameSiteID, DocGenParamDBType.DocGenString, "tblSite", "SiteID")
                 d.DocParamInfo_tbl.AddDocParamInfo_tblRow(1671, DocGenSystem.ParamNamePeriodCode, DocGenParamDBType.DocGenString, "tblAccountPeriod", "PeriodCode")
@@ -98,6 +102,42 @@ Public Class JobsOPTests
         ' the stand-in's rendering of the job, which Download File fetches
         Dim store As String = If(Environment.GetEnvironmentVariable("DOCGEN_STORE"), "/tmp/docgen-store")
         Assert.Contains("@PeriodCode = " & period, File.ReadAllText(Path.Combine(store, "jobs", requestNo & ".txt")))
+    End Sub
+
+    ''' As frmRequestReport's Request on a VLAN usage report on a machine whose decimal separator is a
+    ''' comma: frmReportByLocationAndVLANAndDate's OK with its default mark-up (shown "1,32"), and the
+    ''' mark-ups reach the job as 1.32.
+    <Fact>
+    Public Sub J167_VLANReportIsRequestedWithTheMarkUpShownUnderACommaCulture()
+        Dim theSystem As New OTIISSystem("admin", "admin", False)
+        Dim sys As DocGenSystem = NewDocGen(theSystem)
+        Const f As Reflection.BindingFlags = Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Instance
+        Type.GetType("VelveTia.Globals, VelveTia").GetProperty("_theSystem", Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Static).SetValue(Nothing, theSystem)
+        Dim ctl As Func(Of Form, String, Control) = Function(frm, n) CType(frm.GetType().GetProperty(n, f).GetValue(frm), Control)
+        Dim v As DataView = sys.GetAllReportTemplates("VLAN usage", "ENG", DocGenRequestType.Report, theSystem.CurrentUser.GetReportAccessible())
+        Dim culture As Globalization.CultureInfo = Threading.Thread.CurrentThread.CurrentCulture
+        Dim shown As String = Nothing, manager As Object
+        Threading.Thread.CurrentThread.CurrentCulture = New Globalization.CultureInfo("de-DE")
+        Try
+            ' OK on the dialog; one still open after OK is closed, so that the test goes on to fail
+            Using t As New Timer With {.Interval = 200, .Enabled = True}
+                AddHandler t.Tick, Sub()
+                                       For Each frm As Form In Application.OpenForms.OfType(Of VelveTia.frmReportByLocationAndVLANAndDate).ToArray()
+                                           If shown IsNot Nothing Then frm.Close() : Continue For
+                                           shown = ctl(frm, "txtMarkUp").Text
+                                           CType(ctl(frm, "btnOK"), Button).PerformClick()
+                                       Next
+                                   End Sub
+                manager = Activator.CreateInstance(Type.GetType("VelveTia.ReportRequestManager, VelveTia"), f, Nothing, New Object() {New DocTemplate(CType(v(0).Row, DocGenData.DocTemplate_tblRow))}, Nothing)
+            End Using
+        Finally
+            Threading.Thread.CurrentThread.CurrentCulture = culture
+        End Try
+        Assert.Equal("1,32", shown)
+        Dim requestNo As String = sys.RequestReport("admin", "VLAN usage report", 1672, Now, CType(manager.GetType().GetProperty("Params", f).GetValue(manager), DGParameter()), DocGenExtensionType.doc)
+        Dim store As String = If(Environment.GetEnvironmentVariable("DOCGEN_STORE"), "/tmp/docgen-store")
+        Dim job As String() = File.ReadAllLines(Path.Combine(store, "jobs", requestNo & ".txt"))
+        Assert.Equal(New String() {"@MegMarkUp = 1.32", "@TimeMarkUp = 1.32"}, job.Where(Function(l) l.Contains("MarkUp = ")).Select(Function(l) l.Trim()).ToArray())
     End Sub
 
     <Fact>
