@@ -54,6 +54,60 @@ Public Class OtiisUpdateTests
         Assert.Equal("Error", update.CheckNewVersion())
     End Sub
 
+    ''' As frmUpdate's check page against an update server whose VersionInfo.xml carries release notes
+    ''' and whose listing has many earlier files before the setup file, so that each page is longer than
+    ''' one 10240-character read: served from a folder of their own as the stand-in serves its pages.
+    <Fact>
+    Public Sub J169_UpdateIsFoundAndSizedFromServerPagesLongerThanOneRead()
+        Dim www As String = Path.Combine(Path.GetTempPath(), Path.GetRandomFileName())
+        Dim server As Process = Nothing
+        Try
+            Directory.CreateDirectory(www)
+            File.WriteAllText(Path.Combine(www, "VersionInfo.xml"), "<?xml version=""1.0"" encoding=""utf-8""?>" & vbLf &
+                "<VersionInfo>" & vbLf & "  <tblVersion>" & vbLf & "    <Current_Version>1.0.1.0</Current_Version>" & vbLf & "  </tblVersion>" & vbLf &
+                "  <!-- Release notes" & String.Concat(Enumerable.Range(1, 400).Select(Function(i) vbLf & "    1.0.0." & i & ": fixes and small changes")) & " -->" & vbLf &
+                "</VersionInfo>" & vbLf)
+            For i As Integer = 1 To 300
+                File.WriteAllText(Path.Combine(www, "notes-1.0.0." & i & ".txt"), "fixes")
+            Next
+            File.WriteAllBytes(Path.Combine(www, "setup.exe"), New Byte(4320) {})
+            ' the stand-in's listing: date, time, size and link of each file
+            Dim listing As New Text.StringBuilder("<html><head><title>127.0.0.1 - /</title></head><body><H1>127.0.0.1 - /</H1><hr><pre>" & vbLf)
+            For Each fi As FileInfo In New DirectoryInfo(www).GetFiles().OrderBy(Function(x) x.Name, StringComparer.OrdinalIgnoreCase)
+                Dim d As Date = fi.LastWriteTime
+                listing.Append(d.ToString("MM/dd/yyyy ", Globalization.CultureInfo.InvariantCulture) & d.ToString("%h", Globalization.CultureInfo.InvariantCulture).PadLeft(2) &
+                               d.ToString(":mm tt", Globalization.CultureInfo.InvariantCulture) & " " & fi.Length.ToString().PadLeft(12) & " <A HREF=""/" & fi.Name & """>" & fi.Name & "</A><br>" & vbLf)
+            Next
+            listing.Append("</pre><hr></body></html>" & vbLf)
+            File.WriteAllText(Path.Combine(www, "index.html"), listing.ToString())
+            Assert.True(listing.Length > 10240)
+            Dim port As Integer
+            Dim free As New Sockets.TcpListener(IPAddress.Loopback, 0)
+            free.Start() : port = CType(free.LocalEndpoint, IPEndPoint).Port : free.Stop()
+            server = Process.Start(New ProcessStartInfo("python3", "-m http.server " & port & " --bind 127.0.0.1 --directory " & www) With {.UseShellExecute = False, .RedirectStandardOutput = True, .RedirectStandardError = True})
+            For i As Integer = 1 To 100
+                Try
+                    Using c As New Sockets.TcpClient("127.0.0.1", port)
+                    End Using
+                    Exit For
+                Catch ex As Sockets.SocketException
+                    Threading.Thread.Sleep(100)
+                End Try
+            Next
+            Dim update As New DownLoadUpdate
+            Dim exe As New Uri(GetType(DownLoadUpdate).Assembly.Location)
+            Globals.OTIISExeName = Uri.UnescapeDataString(New Uri(Application.StartupPath & "/").MakeRelativeUri(exe).ToString())
+            Globals.Update_FileName = "setup.exe"
+            Globals.Base_Url = "http://127.0.0.1:" & port & "/"
+            Assert.Equal("UpdateAvailable", update.CheckNewVersion())
+            Assert.True(update.GetFileSize())
+            Assert.Equal(4321, Globals.UpdateSize)
+        Finally
+            If server IsNot Nothing Then server.Kill() : server.WaitForExit()
+            Directory.Delete(www, True)
+        End Try
+    End Sub
+
     <Fact>
     Public Sub NetworkMeter_GivesTheVerdictOfTheAverageSpeed()
         Dim verdicts = {Tuple.Create(10000, "Very Slow", Otiis_Update.My.Resources.Connection_VerySlow, "#EF5656"),
