@@ -126,12 +126,14 @@ Public Class frmCBSTeamAllocation
             If oForm.Extension.IsInUse Then
 
                 OTIISMessageBox.Show("This extension is currently in use", "Extension in Use", MessageBoxButtons.OK, MessageBoxIcon.Exclamation, MessageBoxDefaultButton.Button1)
+                oForm.Dispose()
                 Exit Sub
 
             End If
             Me.txtExtension.Text = oForm.Extension.ExtensionNo
 
         End If
+        oForm.Dispose()
 
     End Sub
 
@@ -185,7 +187,7 @@ Public Class frmCBSTeamAllocation
                     _CBSTeamAllocation.EndDate = Me.dtpEndDate.Value
                 End If
                 _CBSTeamAllocation.StartDate = Me.dtpStartDate.Value
-                _CBSTeamAllocation.ExtensionNo = Me.txtExtension.Text
+                _CBSTeamAllocation.ExtensionNo = Me.txtExtension.Text.Trim()
             End If
             Me.Close()
             Me.Dispose()
@@ -198,7 +200,7 @@ Public Class frmCBSTeamAllocation
             Me.StatusBarPanel1.Text = "Please select CBS Code"
             Me.cboCBSClient.Focus()
             Return False
-        ElseIf CurrentSite.Location.GetExtension(Me.txtExtension.Text) Is Nothing Then
+        ElseIf CurrentSite.Location.GetExtension(Me.txtExtension.Text.Trim()) Is Nothing Then
             Me.StatusBarPanel1.Text = "Please select a valid Extension"
             Me.txtExtension.SelectAll()
             Me.txtExtension.Focus()

@@ -457,6 +457,9 @@ Partial Public Class frmClient
         If cboPaymentContact.SelectedIndex > -1 Then
             ' Combo indexes equal contact indexes, because LoadPaymentContact adds one item per
             ' contact in order 0 to ContactCount - 1.
+            For i As Integer = 0 To _Client.ContactCount - 1
+                If i <> cboPaymentContact.SelectedIndex Then _Client.GetContact(i).IsPaymentContact = False
+            Next i
             theCurrentContact = _Client.GetContact(cboPaymentContact.SelectedIndex)
             theCurrentContact.IsPaymentContact = True
         End If
@@ -500,7 +503,7 @@ Partial Public Class frmClient
     Private Sub UpdateClientCreditCard()
         ' For PCI countries no raw card fields are written, because card data is held as a token
         ' profile there.
-        If Globals.CurrentSite.Country.IsPCICountry Then
+        If _Client.DefaultSite.Country.IsPCICountry Then
             'Remove ClientCreditCardToken Empty Row
             _Client.RemoveEmptyClientCreditCardTokenRow()
         Else
@@ -810,8 +813,11 @@ Partial Public Class frmClient
                         End If
 
                         txtFilePath.Text = theOpenFileDialog.FileName
-                        ' Image.FromFile keeps the file locked while picLogo holds the image.
-                        picLogo.Image = Image.FromFile(theOpenFileDialog.FileName)
+                        ' The image is read from a copy in memory, so the file is not kept open,
+                        ' and the image it replaces is released.
+                        Dim oldImage As Image = picLogo.Image
+                        picLogo.Image = Image.FromStream(New MemoryStream(File.ReadAllBytes(theOpenFileDialog.FileName)))
+                        If Not oldImage Is Nothing Then oldImage.Dispose()
                     End If
                 Catch ex As Exception
                     OTIISMessageBox.Show(ex.ToString, "Error in Opening File", MessageBoxButtons.OK, MessageBoxIcon.Error, MessageBoxDefaultButton.Button1)

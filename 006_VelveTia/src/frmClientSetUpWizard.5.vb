@@ -122,6 +122,7 @@ Partial Public Class frmClientSetUpWizard
         If frm.DialogResult = Windows.Forms.DialogResult.OK Then
             txtVLAN.Text = frm.VLAN.VLAN
         End If
+        frm.Dispose()
         txtVLAN.Focus()
     End Sub
 
@@ -157,18 +158,19 @@ Partial Public Class frmClientSetUpWizard
                 txtPrice.Text = ""
             End If
         End If
+        frm.Dispose()
         txtItem.Focus()
     End Sub
 
 
-    Private Sub txtItem_Validating(ByVal sender As Object, ByVal e As System.ComponentModel.CancelEventArgs)
+    Private Sub txtItem_Validating(ByVal sender As Object, ByVal e As System.ComponentModel.CancelEventArgs) Handles txtItem.Validating
 
         If txtItem.Text.Trim.Length = 0 Then
             _SmartOfficeItem = Nothing
         Else
-            ' An item already held, for example from the search, is kept. The typed code is
-            ' looked up only when no item is held.
-            If _SmartOfficeItem Is Nothing Then
+            ' An item already held, for example from the search, is kept while the box still
+            ' shows its code. Otherwise the typed code is looked up.
+            If _SmartOfficeItem Is Nothing OrElse _SmartOfficeItem.ItemCode <> txtItem.Text.Trim Then
                 _SmartOfficeItem = CurrentSite.GetAvailableItemByCode(txtItem.Text.Trim)
             End If
             If Not (_SmartOfficeItem Is Nothing) Then
@@ -388,6 +390,7 @@ Partial Public Class frmClientSetUpWizard
     ''' </summary>
     Private Sub TabControl1_MouseDown(ByVal sender As System.Object, ByVal e As System.Windows.Forms.MouseEventArgs) Handles TabControl1.MouseDown
         ShowWarningMessage("Please use navigate buttons")
+        TabControl1.SelectedTab = _CurrentPage
     End Sub
 
     Private Sub FiniliseWizard()

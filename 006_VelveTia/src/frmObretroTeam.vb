@@ -16,6 +16,7 @@ Public Class frmObretroTeam
     Private _Group As TaskTimerGroup
     Private CurrentMode As Mode
     Private _FilePath As String
+    Private _PhotoRemoved As Boolean
 
 #End Region
 
@@ -46,13 +47,13 @@ Public Class frmObretroTeam
         txtFirstname.Text = String.Empty
         txtLastname.Text = String.Empty
         txtSiteID.Text = CurrentSite.SiteID
-        LoadUsers()
         LoadGroup()
         txtEmail.Text = String.Empty
         txtExtension.Text = String.Empty
         StatusBarPanel1.Text = String.Empty
         rtxtMessage.Text = String.Empty
         rtxtAltMessage.Text = String.Empty
+        LoadUsers()
 
         Me.Show()
 
@@ -196,8 +197,8 @@ Public Class frmObretroTeam
                 Dim aFile As FileStream = Nothing
 
                 Try
-                    ' The file is opened only to read its length, and is closed before
-                    ' Image.FromFile opens it again. The limit is 100 * 1024 = 102400 bytes.
+                    ' The file is opened only to read its length, and is closed before the
+                    ' image is read from a copy in memory. The limit is 100 * 1024 = 102400 bytes.
                     aFile = New FileStream(dlg.FileName, FileMode.Open, FileAccess.Read)
                     If aFile.Length > (100 * 1024) Then
                         OTIISMessageBox.Show("Maximum size of the image file is 100KB", "Exceed max size", _
@@ -209,7 +210,9 @@ Public Class frmObretroTeam
                         aFile = Nothing
                     End If
 
-                    pbMyPhoto.Image = Image.FromFile(dlg.FileName, False)
+                    Dim oldImage As Image = pbMyPhoto.Image
+                    pbMyPhoto.Image = Image.FromStream(New MemoryStream(File.ReadAllBytes(dlg.FileName)), False)
+                    If oldImage Is Nothing = False Then oldImage.Dispose()
 
                 Catch ex As Exception
                     OTIISMessageBox.Show(ex.Message, "Error in Opening File", _
@@ -227,8 +230,8 @@ Public Class frmObretroTeam
 
     Private Sub btnRemove_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btnRemove.Click
         If CurrentMode = Mode.Edit Then
-            ' In edit mode the record's photo is cleared at once, before OK is pressed.
-            _ObretroTeam.MyPhoto = Nothing
+            ' In edit mode the removal is noted here and applied to the record when OK is pressed.
+            _PhotoRemoved = True
         End If
         pbMyPhoto.Image = Nothing
     End Sub
@@ -241,6 +244,7 @@ Public Class frmObretroTeam
         If form.DialogResult = DialogResult.OK Then
             txtExtension.Text = form.Extension.ExtensionNo
         End If
+        form.Dispose()
     End Sub
 
     Private Sub txtExtension_Validating(ByVal sender As Object, ByVal e As System.ComponentModel.CancelEventArgs) Handles txtExtension.Validating
@@ -279,6 +283,11 @@ Public Class frmObretroTeam
         If CurrentMode = Mode.Add Then
             CurrentSite.AddObretroTeam(_User, txtEmail.Text.Trim, txtExtension.Text.Trim)
             _ObretroTeam = CurrentSite.GetObretroTeam(_User.Username)
+            _ObretroTeam.AltFirstname = txtAltFirstname.Text.Trim
+            _ObretroTeam.AltLastName = txtAltLastname.Text.Trim
+            _ObretroTeam.Firstname = txtFirstname.Text.Trim
+            _ObretroTeam.Lastname = txtLastname.Text.Trim
+            _ObretroTeam.TaskTimerGroup = SelectedGroup
             _ObretroTeam.AltPersonalMessage = rtxtAltMessage.Text
             _ObretroTeam.PersonalMessage = rtxtMessage.Text
         ElseIf CurrentMode = Mode.Edit Then
@@ -295,11 +304,13 @@ Public Class frmObretroTeam
 
         'save user image
         Try
-            ' A photo is only ever assigned here. Removing it is handled by btnRemove_Click, so an
-            ' empty picture box leaves the record's photo as it is.
+            ' A photo is assigned here. An empty picture box clears the record's photo only if
+            ' btnRemove_Click was pressed; otherwise the record's photo is left as it is.
             If Not pbMyPhoto.Image Is Nothing Then
                 Me.Cursor = Cursors.WaitCursor
                 _ObretroTeam.MyPhoto = pbMyPhoto.Image
+            ElseIf _PhotoRemoved Then
+                _ObretroTeam.MyPhoto = Nothing
             End If
 
         Catch ex As Exception

@@ -57,8 +57,8 @@ Public Class frmReportByCountryAndRanking
             'include all countries
 
             cboCountry.Items.Add(objCountry.Description)
-            If objCountry.CountryCode = Globals.CurrentSite.Country.Currency.CurrencyCode Then _
-                DefaultCountryIndex = CountryCount
+            If objCountry.CountryCode = Globals.CurrentSite.Country.CountryCode Then _
+                DefaultCountryIndex = CountryCount + 1
 
         Next
 
@@ -275,6 +275,10 @@ Public Class frmReportByCountryAndRanking
             Return False
         ElseIf cboPeriodFrom.SelectedIndex <= -1 Then
             StatusBarPanel1.Text = "Please select valid options"
+            cboPeriodFrom.Focus()
+            Return False
+        ElseIf cboPeriodFrom.SelectedIndex < cboPeriodTo.SelectedIndex Then
+            StatusBarPanel1.Text = "From Period must not be later than To Period"
             cboPeriodFrom.Focus()
             Return False
         Else

@@ -70,6 +70,7 @@ Public Class frmReportByGlobalIDAndPeriod
             End If
 
         End If
+        frmSelect.Dispose()
     End Sub
 
 #Region "Period Setting Methods"
@@ -197,6 +198,13 @@ Public Class frmReportByGlobalIDAndPeriod
 
         If cboPeriodFrom.SelectedIndex <= -1 Then
             sbpReportByGlobalID.Text = "Please select a period"
+            cboPeriodFrom.Focus()
+            Return False
+        End If
+
+        ' From index i is period list entry i + 1, so the From period is later when i + 1 < To index.
+        If cboPeriodFrom.SelectedIndex + 1 < cboPeriodTo.SelectedIndex Then
+            sbpReportByGlobalID.Text = "From Period must not be later than To Period"
             cboPeriodFrom.Focus()
             Return False
         End If

@@ -136,6 +136,7 @@ Public Class frmReportByLocationAndVLAN
             If intCount = 5 Then Exit For
         Next
         If cboPeriod.Items.Count > 0 Then
+            cboPeriod.Enabled = (CurrentMode = Mode.UsageByVLAN)
             cboPeriod.SelectedIndex = 0
         Else
             ' With no billing periods the dates keep whatever values they already had.
@@ -274,7 +275,7 @@ Public Class frmReportByLocationAndVLAN
             Return True
         End If
         'validate VLAN
-        If txtVLAN.Text.Length <> 3 Then
+        If txtVLAN.Text.Trim.Length <> 3 Then
             StatusBarPanel1.Text = "Invalid VLAN value, VLAN must be 3 digits."
             txtVLAN.SelectAll()
             txtVLAN.Focus()
