@@ -862,6 +862,16 @@ Module Globals
     End Function
 
     ''' <summary>
+    ''' Shows the picture of a file in the box, read from a copy in memory so that the file is not
+    ''' kept open, and releases the picture it replaces.
+    ''' </summary>
+    Friend Sub ShowImageFile(ByVal Box As PictureBox, ByVal FileName As String)
+        Dim oldImage As System.Drawing.Image = Box.Image
+        Box.Image = System.Drawing.Image.FromStream(New MemoryStream(File.ReadAllBytes(FileName)), False)
+        If oldImage IsNot Nothing Then oldImage.Dispose()
+    End Sub
+
+    ''' <summary>
     ''' Wraps the Like wildcard and bracket characters in brackets so that a search text matches
     ''' them literally in a RowFilter: "A*1" becomes "A[*]1".
     ''' </summary>

@@ -813,11 +813,7 @@ Partial Public Class frmClient
                         End If
 
                         txtFilePath.Text = theOpenFileDialog.FileName
-                        ' The image is read from a copy in memory, so the file is not kept open,
-                        ' and the image it replaces is released.
-                        Dim oldImage As Image = picLogo.Image
-                        picLogo.Image = Image.FromStream(New MemoryStream(File.ReadAllBytes(theOpenFileDialog.FileName)))
-                        If Not oldImage Is Nothing Then oldImage.Dispose()
+                        ShowImageFile(picLogo, theOpenFileDialog.FileName)
                     End If
                 Catch ex As Exception
                     OTIISMessageBox.Show(ex.ToString, "Error in Opening File", MessageBoxButtons.OK, MessageBoxIcon.Error, MessageBoxDefaultButton.Button1)

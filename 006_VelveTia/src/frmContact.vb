@@ -592,11 +592,7 @@ Public Class frmContact
                         aFStream.Close()
                         aFStream = Nothing
                     End If
-                    Dim oldImage As Image = pbMyPhoto.Image
-                    pbMyPhoto.Image = Image.FromStream(New MemoryStream(File.ReadAllBytes(aFileDialog.FileName)), False)
-                    If Not oldImage Is Nothing Then
-                        oldImage.Dispose()
-                    End If
+                    ShowImageFile(pbMyPhoto, aFileDialog.FileName)
                 Catch ex As Exception
                     OTIISMessageBox.Show(ex.Message, "Error in Opening File", MessageBoxButtons.OK, MessageBoxIcon.Error, MessageBoxDefaultButton.Button1)
                     Exit Sub

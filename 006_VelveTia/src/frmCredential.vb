@@ -129,11 +129,7 @@ Public Class frmCredential
                         fs = Nothing
                     End If
 
-                    Dim oldImage As Drawing.Image = pbMyPhoto.Image
-                    pbMyPhoto.Image = Drawing.Image.FromStream(New MemoryStream(File.ReadAllBytes(dlgOpen.FileName)), False)
-                    If oldImage IsNot Nothing Then
-                        oldImage.Dispose()
-                    End If
+                    ShowImageFile(pbMyPhoto, dlgOpen.FileName)
                 Catch ex As Exception
                     OTIISMessageBox.Show(ex.Message, "Error in Opening File", MessageBoxButtons.OK, MessageBoxIcon.Error, MessageBoxDefaultButton.Button1)
                 Finally

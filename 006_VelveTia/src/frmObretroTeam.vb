@@ -210,9 +210,7 @@ Public Class frmObretroTeam
                         aFile = Nothing
                     End If
 
-                    Dim oldImage As Image = pbMyPhoto.Image
-                    pbMyPhoto.Image = Image.FromStream(New MemoryStream(File.ReadAllBytes(dlg.FileName)), False)
-                    If oldImage Is Nothing = False Then oldImage.Dispose()
+                    ShowImageFile(pbMyPhoto, dlg.FileName)
 
                 Catch ex As Exception
                     OTIISMessageBox.Show(ex.Message, "Error in Opening File", _

@@ -71,11 +71,7 @@ Public Class frmVCLSContact
                             outfile.Close()
                             outfile = Nothing
                         End If
-                        ' The image is read from a copy in memory, so the file is not kept open, and
-                        ' the image it replaces is released.
-                        Dim oldImage As Image = pbMyPhoto.Image
-                        pbMyPhoto.Image = Image.FromStream(New MemoryStream(File.ReadAllBytes(FileDialog.FileName)), False)
-                        If oldImage IsNot Nothing Then oldImage.Dispose()
+                        ShowImageFile(pbMyPhoto, FileDialog.FileName)
                     End If
                 Catch ex As Exception
                     OTIISMessageBox.Show(ex.Message, "Error in Opening File", MessageBoxButtons.OK, MessageBoxIcon.Error, MessageBoxDefaultButton.Button1)
