@@ -337,30 +337,31 @@ Partial Public Class OTIISDB
         Dim FilterOfClient As String = " WHERE Terminated=0"
         Dim FilterOftblClientDepartment As String = " Where ClientID in (Select ClientID from tblClient where Terminated=0)"
 
-        sdaClient.SelectCommand.CommandText = WithoutFilter(sdaClient.SelectCommand.CommandText) & FilterOfClient
-        sdaClientDepartment.SelectCommand.CommandText = WithoutFilter(sdaClientDepartment.SelectCommand.CommandText) & FilterOftblClientDepartment
-        sdaContact.SelectCommand.CommandText = WithoutFilter(sdaContact.SelectCommand.CommandText) & FilterOftblClientDepartment ' Ok SELECT * From TblContact WHERE ClientID in (Select ClientID from tblClient where Terminated=0)
-        sdaExtensionAllocation.SelectCommand.CommandText = WithoutFilter(sdaExtensionAllocation.SelectCommand.CommandText) & FilterOftblClientDepartment ' Ok SELECT * From TblExtensionAllocation WHERE ClientID in (Select ClientID from tblClient where Terminated=0)
+        SetFilter(sdaClient, FilterOfClient)
+        SetFilter(sdaClientDepartment, FilterOftblClientDepartment)
+        SetFilter(sdaContact, FilterOftblClientDepartment) ' Ok SELECT * From TblContact WHERE ClientID in (Select ClientID from tblClient where Terminated=0)
+        SetFilter(sdaExtensionAllocation, FilterOftblClientDepartment) ' Ok SELECT * From TblExtensionAllocation WHERE ClientID in (Select ClientID from tblClient where Terminated=0)
 
     End Sub
     Private Sub LoadFilterForCBS(ByVal LocationCode As String)
         Dim FilterOfClient As String = " WHERE Terminated = 0 AND DefaultSite in (Select SiteID from tblSite where LocationCode=@LocationCode)"
         Dim FilterOftblClientDepartment As String = " WHERE ClientID in (SELECT ClientID from tblClient WHERE Terminated = 0 AND DefaultSite in (Select SiteID from tblSite where LocationCode=@LocationCode))"
         Dim FilterOfExtensionDivert As String = " WHERE ExtensionRefNo in (SELECT ExtensionRefNo From tblExtensionAllocation WHERE ClientID in (SELECT ClientID from tblClient WHERE Terminated = 0  AND DefaultSite in (Select SiteID from tblSite where LocationCode=@LocationCode)))"
-        sdaClient.SelectCommand.CommandText = WithoutFilter(sdaClient.SelectCommand.CommandText) & FilterOfClient
-        sdaContact.SelectCommand.CommandText = WithoutFilter(sdaContact.SelectCommand.CommandText) & FilterOftblClientDepartment ' Okey
+        SetFilter(sdaClient, FilterOfClient)
+        SetFilter(sdaContact, FilterOftblClientDepartment) ' Okey
 
-        sdaClientDepartment.SelectCommand.CommandText = WithoutFilter(sdaClientDepartment.SelectCommand.CommandText) & FilterOftblClientDepartment
-        sdaExtensionAllocation.SelectCommand.CommandText = WithoutFilter(sdaExtensionAllocation.SelectCommand.CommandText) & FilterOftblClientDepartment ' ok
-        sdaExtensionDivert.SelectCommand.CommandText = WithoutFilter(sdaExtensionDivert.SelectCommand.CommandText) & FilterOfExtensionDivert 'Ok
+        SetFilter(sdaClientDepartment, FilterOftblClientDepartment)
+        SetFilter(sdaExtensionAllocation, FilterOftblClientDepartment) ' ok
+        SetFilter(sdaExtensionDivert, FilterOfExtensionDivert) 'Ok
 
     End Sub
 
-    Private Function WithoutFilter(ByVal commandText As String) As String
+    Private Sub SetFilter(ByVal sda As SqlDataAdapter, ByVal Filter As String)
+        Dim commandText As String = sda.SelectCommand.CommandText
         Dim pos As Integer = InStr(1, commandText, " WHERE ", CompareMethod.Text)
-        If pos > 0 Then Return Left(commandText, pos - 1)
-        Return commandText
-    End Function
+        If pos > 0 Then commandText = Left(commandText, pos - 1)
+        sda.SelectCommand.CommandText = commandText & Filter
+    End Sub
 
     Private Sub SetLocationCodeParameter(ByVal cmd As SqlCommand, ByVal LocationCode As String)
         If cmd.Parameters.Contains("@LocationCode") Then
