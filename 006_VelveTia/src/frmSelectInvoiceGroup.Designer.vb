@@ -135,7 +135,7 @@ Partial Class frmSelectInvoiceGroup
         '
         'btnLanguage
         '
-        Me.btnLanguage.Anchor = CType((System.Windows.Forms.AnchorStyles.Bottom Or System.Windows.Forms.AnchorStyles.Right), System.Windows.Forms.AnchorStyles)
+        Me.btnLanguage.Anchor = CType((System.Windows.Forms.AnchorStyles.Bottom Or System.Windows.Forms.AnchorStyles.Left), System.Windows.Forms.AnchorStyles)
         Me.btnLanguage.Location = New System.Drawing.Point(4, 376)
         Me.btnLanguage.Name = "btnLanguage"
         Me.btnLanguage.Size = New System.Drawing.Size(120, 24)
