@@ -161,7 +161,7 @@ Public Class frmSelectItemMaster
     End Sub
 
     Private Sub LoadItemMaster()
-        If cboActivityGroup.SelectedIndex > -1 Then
+        If cboActivityGroup.SelectedIndex > -1 OrElse CurrentMode = Mode.Virtual Then
             If CurrentMode = Mode.Virtual Then
                 theView = theSystem.GetAllVirtualOfficeItemView(txtCriteria.Text)
             ElseIf CurrentMode = Mode.TaskTimerDialog Then
