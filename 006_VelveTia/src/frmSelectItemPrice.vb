@@ -99,7 +99,15 @@ Public Class frmSelectItemPrice
             Next
             ' Selecting the first item raises cboItem_SelectedIndexChanged, which fills the grid
             ' and the name box.
-            If cboItem.Items.Count > 0 Then cboItem.SelectedIndex = 0
+            If cboItem.Items.Count > 0 Then
+                cboItem.SelectedIndex = 0
+            Else
+                _ItemMaster = Nothing
+                theItemPriceView = Nothing
+                dgSelectedItem.DataSource = Nothing
+                txtItemName.Text = String.Empty
+                StatusBarPanel1.Text = String.Empty
+            End If
         End If
     End Sub
 
