@@ -105,7 +105,7 @@ Partial Public Class frmSelectJournal
                 e.ForeBrush = Brushes.Black
 
                 If intRowIndex = Me.dgJournal.CurrentRowIndex Then
-                    e.BackBrush = New SolidBrush(Color.Navy)
+                    e.BackBrush = Brushes.Navy
                     e.ForeBrush = Brushes.White
                 End If
 
@@ -203,6 +203,7 @@ Partial Public Class frmSelectJournal
 
             Me.theView = Me._Client.GetAllJournals
             Me.dgJournal.DataSource = Me.theView
+            Me.UpdateStatusbar()
         End If
 
         Me.txtClient.Focus()
@@ -249,6 +250,7 @@ Partial Public Class frmSelectJournal
                 Me.txtClientName.Text = Me._Client.CompanyName
                 Me.theView = Me._Client.GetAllJournals
                 Me.dgJournal.DataSource = Me.theView
+                Me.UpdateStatusbar()
             End If
         Else
             e.Cancel = False
@@ -297,6 +299,7 @@ Partial Public Class frmSelectJournal
             If (New Journal(CType(Me.theView.Item(Me.dgJournal.CurrentRowIndex).Row, OTIISDataSet.tblJournalRow))).CreditNoteJournalExists Then
                 OTIISMessageBox.Show("This journal cannot be modified as it linked to the credit note to offset the outstanding balance." & vbCrLf & _
                 "Please modify the credit note to update related journals", "Select Journal", MessageBoxButtons.OK, MessageBoxIcon.Information, MessageBoxDefaultButton.Button1)
+                journalForm.Dispose()
             Else
 
                 journalForm.ShowEdit(New Journal(CType(Me.theView.Item(Me.dgJournal.CurrentRowIndex).Row, OTIISDataSet.tblJournalRow)))
