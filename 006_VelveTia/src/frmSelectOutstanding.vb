@@ -41,7 +41,7 @@ Partial Public Class frmSelectOutstanding
         Me.FormatDataGrid()
         ' ApplyFilter runs again here because the call inside RefreshClientOutstandingView happens
         ' before either combo has a selection.
-        Me.ApplyFilter()
+        If Not theView Is Nothing Then Me.ApplyFilter()
 
         ' The handlers are attached only after the combos are filled and selected, so loading them
         ' does not trigger ApplyFilter.
