@@ -69,6 +69,7 @@ Partial Public Class frmSelectPINCode
             _Client = frm.Client
             txtClient.Text = frm.Client.ClientCode
             theView = _Client.GetAllPINCode
+            dgPINCode.DataSource = theView
             txtClient.Focus()
             UpdateStatusBar()
         End If
