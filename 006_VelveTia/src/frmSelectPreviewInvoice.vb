@@ -145,6 +145,7 @@ Public Class frmSelectPreviewInvoice
             _Client = CurrentSite.GetClientByCode(txtClient.Text.Trim.ToUpper)
             If _Client Is Nothing Then
                 StatusBarPanel1.Text = "Client not found in the System"
+                Exit Sub
             Else
                 txtClientName.Text = _Client.CompanyName
                 theView = CurrentSite.GetAllInvoicePreviews(_Client.ClientID)
@@ -248,10 +249,12 @@ Public Class frmSelectPreviewInvoice
         Catch wexec As Net.WebException
             CloseSplashForm()
             LogErr("Failed to save data to " & OTIISSystemLib.OTIISSystem.WebServiceDisco & vbCrLf & wexec.ToString)
-            OTIISMessageBox.Show("Could not connect to " & OTIISSystemLib.OTIISSystem.WebServiceDisco & vbCrLf & _
+            If OTIISMessageBox.Show("Could not connect to " & OTIISSystemLib.OTIISSystem.WebServiceDisco & vbCrLf & _
                   "Network issues are preventing your connection to communicate with O.T.I.I.S Web Server. " & vbCrLf & _
                   "If the problem continues to occur, contact your local support team", "Network Problem", MessageBoxButtons.RetryCancel, _
-                  MessageBoxIcon.Error, MessageBoxDefaultButton.Button1)
+                  MessageBoxIcon.Error, MessageBoxDefaultButton.Button1) = DialogResult.Retry Then
+                btnProcessPreview_Click(sender, e)
+            End If
         Catch ex As Exception
             CloseSplashForm()
             LogErr(ex.ToString)
@@ -259,6 +262,7 @@ Public Class frmSelectPreviewInvoice
         Finally
             ' Runs on every path, including success, so the splash is closed after a save.
             CloseSplashForm()
+            frmSelectClose.Dispose()
             Cursor = Cursors.Default
             Me.MdiParent.Cursor = Cursors.Default
         End Try
