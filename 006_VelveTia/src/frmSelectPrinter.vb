@@ -22,7 +22,7 @@ Partial Public Class frmSelectPrinter
     Friend Sub ShowPrinterList()
         LoadPrinters()
 
-        ShowDialog()
+        If Not IsDisposed Then ShowDialog()
     End Sub
 
     Private Sub LoadPrinters()
