@@ -321,7 +321,7 @@ Public Class frmSelectProspect
             ElseIf SelectedSite Is Nothing Then
                 theView = SelectedCity.GetAllProspects(Me.txtCriteria.Text.Trim(), Me.dtpFrom.Value.Date, dtpTo.Value.Date, SelectedEnquiryType)
             Else
-                theView = SelectedSite.GetAllProspects(Me.txtCriteria.Text, Me.dtpFrom.Value.Date, dtpTo.Value.Date, SelectedEnquiryType)
+                theView = SelectedSite.GetAllProspects(Me.txtCriteria.Text.Trim(), Me.dtpFrom.Value.Date, dtpTo.Value.Date, SelectedEnquiryType)
             End If
         Else
             theView = theSystem.GetAllProspects(Me.txtCriteria.Text.Trim(), CurrentUser, Me.dtpFrom.Value.Date, dtpTo.Value.Date, SelectedEnquiryType)
