@@ -4,6 +4,7 @@ Public Class frmSelectReceipt
     Private _Client As OTIISSystemLib.Client
     Private _Receipt As OTIISSystemLib.Receipt
     Private theView As OTIISSystemLib.ReceiptView
+    Private ReadOnly _DishonouredBrush As New SolidBrush(Color.FromArgb(255, 210, 210))
 
     Friend CurrentMode As Mode
     Friend Enum Mode
@@ -98,7 +99,7 @@ Public Class frmSelectReceipt
                 If i = e.Row Then
 
                     If theView(i).Row("Dishonoured") Then
-                        e.BackBrush = New SolidBrush(Color.FromArgb(255, 210, 210))
+                        e.BackBrush = _DishonouredBrush
                         e.ForeBrush = Brushes.Black
                     Else
                         e.BackBrush = Brushes.White
@@ -106,7 +107,7 @@ Public Class frmSelectReceipt
                     End If
 
                     If i = dgReceipt.CurrentRowIndex Then
-                        e.BackBrush = New SolidBrush(Color.Navy)
+                        e.BackBrush = Brushes.Navy
                         e.ForeBrush = Brushes.White
                     End If
                     Exit Sub
@@ -249,15 +250,14 @@ Public Class frmSelectReceipt
     End Sub
 
     ''' <summary>
-    ''' The grid is bound to a second GetAllReceipts result, not to theView. Row indexes read from
-    ''' theView elsewhere assume both calls list the same rows in the same order. Clearing the code
-    ''' shows all receipts in either mode.
+    ''' The grid is bound to theView, so row indexes read from theView elsewhere match the grid.
+    ''' Clearing the code shows all receipts in either mode.
     ''' </summary>
     Private Sub txtClient_TextChanged(ByVal sender As Object, ByVal e As System.EventArgs) Handles txtClient.TextChanged
         If Me.txtClient.Text.Trim.Length = 0 Then
             Me.txtClientName.Text = ""
             theView = Globals.CurrentSite.GetAllReceipts
-            Me.dgReceipt.DataSource = Globals.CurrentSite.GetAllReceipts
+            Me.dgReceipt.DataSource = theView
         End If
     End Sub
 
