@@ -74,7 +74,9 @@ Public Class frmSelectRegionalTaxRate
         Next
         ' Setting SelectedIndex raises SelectedIndexChanged, which loads the regions, then the
         ' taxes, then the grid. It stays 0 when the site's country has no tax region.
-        cboCountry.SelectedIndex = intSelectedIndex
+        If cboCountry.Items.Count > 0 Then
+            cboCountry.SelectedIndex = intSelectedIndex
+        End If
     End Sub
 
     Private Sub LoadRegion()
