@@ -29,7 +29,8 @@ Public Class frmSelectResource
     End Sub
     Private Sub cboResourceType_SelectedIndexChanged(ByVal sender As Object, ByVal e As System.EventArgs) Handles cboResourceType.SelectedIndexChanged
         ' Clearing the items drops the index to -1 and raises this event, so that case is skipped.
-        If Not (cboResourceType.SelectedIndex < 0) Then UpdateView()
+        ' The status list may not be filled yet on first load; that case is skipped as well.
+        If Not (cboResourceType.SelectedIndex < 0 OrElse cboStatus.SelectedIndex < 0) Then UpdateView()
     End Sub
 
     Private Sub LoadStatus()
@@ -51,6 +52,7 @@ Public Class frmSelectResource
     Private Sub UpdateView()
 
         If (cboResourceType.SelectedIndex = 0) Then
+            Me.btnAdd.Enabled = True
 
             If (cboStatus.SelectedIndex = 0) Then
                 theView = CurrentSite.GetAllResource()
