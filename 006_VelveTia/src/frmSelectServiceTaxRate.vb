@@ -28,7 +28,7 @@ Public Class frmSelectServiceTaxRate
             If cboServiceTax.SelectedIndex <= -1 Then Return Nothing
             If SelectedCountry.ServiceTaxCount = 0 Then Return Nothing
 
-            Return theSystem.GetServiceTax(cboServiceTax.SelectedIndex)
+            Return SelectedCountry.GetServiceTax(cboServiceTax.SelectedIndex)
         End Get
     End Property
 #End Region
