@@ -206,7 +206,8 @@ Public Class frmSelectSite
     ''' Returns True when one is found. Otherwise it falls through to the default of False.
     ''' </summary>
     Private Function IsAllocateItemFormOpen() As Boolean
-        For Each Chld As Form In MdiChildren
+        If MdiParent Is Nothing Then Return False
+        For Each Chld As Form In MdiParent.MdiChildren
             If TypeOf Chld Is frmAllocateItemOnSite Then Return True
         Next
     End Function
