@@ -39,7 +39,7 @@ Public Class frmSelectTaskTimerOffSet
 
         txtItemCode.Text = String.Empty
         ' The code box cannot be typed into, so an item is set only through the search dialog.
-        txtItemCode.Enabled = False
+        txtItemCode.ReadOnly = True
         txtItemName.Text = String.Empty
         Me.Cursor = Cursors.WaitCursor
         LoadCountry()
@@ -72,6 +72,11 @@ Public Class frmSelectTaskTimerOffSet
             End If
         Else
             ' "1=2" is never true, so the grid shows no rows while no country is selected.
+            If theView Is Nothing Then
+                dgTaskTimerOffSet.DataSource = Nothing
+                StatusBarPanel1.Text = "No of Task Timer Offset: 0"
+                Exit Sub
+            End If
             theView.RowFilter = "1=2"
         End If
 
