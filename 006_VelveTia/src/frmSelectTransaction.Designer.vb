@@ -282,7 +282,7 @@ Partial Public Class frmSelectTransaction
         '
         Me.DataGridTextBoxColumn6.Format = ""
         Me.DataGridTextBoxColumn6.FormatInfo = Nothing
-        Me.DataGridTextBoxColumn6.HeaderText = "Description"
+        Me.DataGridTextBoxColumn6.HeaderText = "Note"
         Me.DataGridTextBoxColumn6.MappingName = "Note"
         Me.DataGridTextBoxColumn6.NullText = ""
         Me.DataGridTextBoxColumn6.ReadOnly = True
