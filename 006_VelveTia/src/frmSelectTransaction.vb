@@ -89,8 +89,8 @@ Partial Public Class frmSelectTransaction
     Private Sub cboChargeType_SelectedIndexChanged(ByVal sender As Object, ByVal e As System.EventArgs) Handles cboChargeType.SelectedIndexChanged
         If cboChargeType.SelectedIndex > -1 Then
             ' Edit is enabled only for the first charge type, which btnSelect_Click also requires.
-            dtpFrom.Enabled = (cboChargeType.SelectedIndex = 0)
-            dtpTo.Enabled = (cboChargeType.SelectedIndex = 0)
+            dtpFrom.Enabled = (cboChargeType.SelectedIndex <> 1)
+            dtpTo.Enabled = (cboChargeType.SelectedIndex <> 1)
             btnSelect.Enabled = (cboChargeType.SelectedIndex = 0)
             UpdateView()
         End If
@@ -180,8 +180,8 @@ Partial Public Class frmSelectTransaction
         btnDelete.Enabled = (cboChargeType.SelectedIndex <> 1)
         ' This skips the query while any list is still being loaded and has no selection.
         If cboChargeType.SelectedIndex > -1 AndAlso cboActivity.SelectedIndex > -1 AndAlso cboItem.SelectedIndex > -1 Then
-            dtpFrom.Enabled = True
-            dtpTo.Enabled = True
+            dtpFrom.Enabled = (cboChargeType.SelectedIndex <> 1)
+            dtpTo.Enabled = (cboChargeType.SelectedIndex <> 1)
             Select Case cboChargeType.SelectedIndex
                 Case 0
                     UpdateConsumableView()
@@ -387,7 +387,11 @@ Partial Public Class frmSelectTransaction
 #Region " Copy to Clipboard "
 
     Private Sub btnCopy_Click(ByVal sender As Object, ByVal e As System.EventArgs) Handles btnCopy.Click
-        Globals.CopyToClipboard(theView, dgTransaction.TableStyles(0))
+        If cboChargeType.SelectedIndex = 1 Then
+            Globals.CopyToClipboard(theRecurringView, dgTransaction.TableStyles(0))
+        Else
+            Globals.CopyToClipboard(theView, dgTransaction.TableStyles(0))
+        End If
     End Sub
 
 #End Region
