@@ -112,8 +112,8 @@ Public Class frmSelectVLANAllocation
         If SearchClient.DialogResult = DialogResult.OK Then
             txtClient.Text = SearchClient.Client.ClientCode
             txtClientName.Text = SearchClient.Client.CompanyName
-            ' Narrows the loaded view instead of reloading it. theView must already be set by
-            ' LoadSmartOfficeList.
+            ' Reloads the view for the chosen client, then narrows it.
+            LoadSmartOfficeList()
             theView.RowFilter = "SiteID='" & CurrentSite.SiteID & "' AND ClientID='" & SearchClient.Client.ClientID & "'"
             txtClient.Focus()
         End If
@@ -139,6 +139,7 @@ Public Class frmSelectVLANAllocation
         If txtClient.Text.Trim.Length <= 0 Then
             ' An empty code lets focus leave and shows every allocation for the site.
             e.Cancel = False
+            LoadSmartOfficeList()
             theView.RowFilter = "SiteID='" & CurrentSite.SiteID & "'"
             Exit Sub
         Else
@@ -150,6 +151,7 @@ Public Class frmSelectVLANAllocation
                 ' Keeps focus in the box until the code is empty or known.
                 e.Cancel = True
             Else
+                LoadSmartOfficeList()
                 theView.RowFilter = "SiteID='" & CurrentSite.SiteID & "' AND ClientID='" & _Client.ClientID & "'"
                 txtClient.Text = txtClient.Text.ToUpper
                 txtClientName.Text = _Client.CompanyName
