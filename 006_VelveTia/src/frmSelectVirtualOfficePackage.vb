@@ -38,6 +38,7 @@ Public Class frmSelectVirtualOfficePackage
     End Sub
 
     Private Sub btnSelect_Click(ByVal sender As Object, ByVal e As System.EventArgs) Handles btnSelect.Click, dgVirtualOfficePackage.DoubleClick
+        If Me.dgVirtualOfficePackage.CurrentRowIndex < 0 Then Exit Sub
         Dim frmPackage As New frmVirtualOfficePackage
         frmPackage.MdiParent = Me.MdiParent
         ' The grid row index is used as the position in theView, so the grid must stay bound to
