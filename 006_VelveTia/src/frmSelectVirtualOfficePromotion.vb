@@ -247,6 +247,7 @@ Public Class frmSelectVirtualOfficePromotion
         Else
             theView.SelectedItemMaster = _ItemList(cboItem.SelectedIndex - 1)
         End If
+        StatusBar1.Text = "No of Promotion:" & theView.Count
 
     End Sub
 End Class
