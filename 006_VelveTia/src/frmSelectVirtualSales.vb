@@ -20,7 +20,7 @@ Public Class frmSelectVirtualSales
         FormatDataGrid()
         LoadCurrentSales()
 
-        ' The count is taken once, after the initial load.
+        ' The count is shown after the initial load and refreshed by each reload.
         StatusBarPanel1.Text = "No of Sales Record:" & CType(theView.Count(), String)
         Me.Show()
     End Sub
@@ -89,6 +89,7 @@ Public Class frmSelectVirtualSales
         End If
 
         dgVirtualSales.DataSource = Me.theView
+        StatusBarPanel1.Text = "No of Sales Record:" & CType(theView.Count(), String)
     End Sub
     Private Sub FormatDataGrid()
         Dim aTableStyle As DataGridTableStyle
