@@ -173,6 +173,7 @@ Public Class frmSelectWebEnquiry
     End Sub
 
     Private Sub btnNewProspect_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btnNewProspect.Click
+        If theView Is Nothing OrElse dgWebEnquiry.CurrentRowIndex <= -1 Then Return
         With New frmProspect
             .ShowAdd(New WebEnquiry(CType(theView(dgWebEnquiry.CurrentRowIndex).Row, OTIISDBLib.WebEnquiryDataSet.view_WebEnquiryRow)))
         End With
