@@ -67,12 +67,12 @@ Public Class frmServiceTaxRate
             If CurrentMode = Mode.Add Then
                 If chkCurrent.Checked = True Then
                     ' A current rate is added without an end date.
-                    _ServiceTax.AddNewTaxRate(DTFrom.Value, Val(txtRate.Text.Trim()), 1, 1)
+                    _ServiceTax.AddNewTaxRate(DTFrom.Value, CDbl(txtRate.Text.Trim()), 1, 1)
                 Else
-                    _ServiceTax.AddNewTaxRate(DTFrom.Value, DTTo.Value, Val(txtRate.Text.Trim()), 1, 1)
+                    _ServiceTax.AddNewTaxRate(DTFrom.Value, DTTo.Value, CDbl(txtRate.Text.Trim()), 1, 1)
                 End If
             Else
-                _ServiceTaxRate.TaxRate = Val(txtRate.Text.Trim)
+                _ServiceTaxRate.TaxRate = CDbl(txtRate.Text.Trim)
                 _ServiceTaxRate.DateEffective = DTFrom.Value
                 If chkCurrent.Checked Then
                     _ServiceTaxRate.SetAsCurrent()
@@ -130,7 +130,7 @@ Public Class frmServiceTaxRate
             End If
         End If
         ' This runs only after the overlap checks pass, so a date conflict is reported before bad
-        ' rate text. Val on save relies on this check, since Val reads only the leading number.
+        ' rate text. CDbl on save relies on this check, and reads the text with the same regional settings.
         If Not IsNumeric(txtRate.Text.Trim()) Then
             StatusBar1.Panels(0).Text = "Invalid value for Tax Rate"
             txtRate.Focus()
