@@ -306,6 +306,7 @@ Public Class frmSetRegionalTaxRateForItems
                 _ComboBox.MaxDropDownItems = IIf(_ComboBox.Items.Count < 8, _ComboBox.Items.Count, 8)
                 XGrid.Columns(TaxCodeName).CellEditorManager = New Xceed.Grid.Editors.ComboBoxEditor(_ComboBox)
                 XGrid.Columns(TaxCodeName).CellViewerManager = New Xceed.Grid.Viewers.ComboBoxViewer(_ComboBox)
+                RemoveHandler XGrid.DataRowTemplate.Cells(TaxCodeName).ValueChanged, AddressOf TaxCode_ValueChanged
                 AddHandler XGrid.DataRowTemplate.Cells(TaxCodeName).ValueChanged, AddressOf TaxCode_ValueChanged
             End If
         End If
