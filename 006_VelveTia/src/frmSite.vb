@@ -448,10 +448,10 @@ Public Class frmSite
             Me._Site.ActiveSite = Me.chkAccountSummary.Checked
             Me._Site.ChargeCallBilling = Me.chkCallBilling.Checked
             Me._Site.ChargeInternetBilling = Me.chkInternetBilling.Checked
-            ' The limits were already confirmed numeric and not negative. Val turns the text into
+            ' The limits were already confirmed numeric and not negative. CDbl turns the text into
             ' a number.
-            Me._Site.CallTransactionLimit = Val(Me.txtCallLimit.Text)
-            Me._Site.InternetUsageTransactionLimit = Val(Me.txtNetLimit.Text)
+            Me._Site.CallTransactionLimit = CDbl(Me.txtCallLimit.Text)
+            Me._Site.InternetUsageTransactionLimit = CDbl(Me.txtNetLimit.Text)
 
             Me._Site.HottdeskVersion = Val(Me.cboHottdeskVersion.SelectedItem)
 
@@ -526,12 +526,12 @@ Public Class frmSite
             StatusBarPanel1.Text = "Please enter Internet usage transaction limit"
             Me.txtNetLimit.Focus()
             ValidateEntry = False
-        ElseIf Not IsNumeric(Me.txtCallLimit.Text.Trim) Or Val(Me.txtCallLimit.Text) < 0 Then
+        ElseIf Not IsNumeric(Me.txtCallLimit.Text.Trim) OrElse CDbl(Me.txtCallLimit.Text) < 0 Then
             StatusBarPanel1.Text = "Please enter positive numeric value"
             Me.txtCallLimit.SelectAll()
             Me.txtCallLimit.Focus()
             Return False
-        ElseIf Not IsNumeric(Me.txtNetLimit.Text.Trim) Or Val(Me.txtNetLimit.Text) < 0 Then
+        ElseIf Not IsNumeric(Me.txtNetLimit.Text.Trim) OrElse CDbl(Me.txtNetLimit.Text) < 0 Then
             StatusBarPanel1.Text = "Please enter positive numeric value"
             Me.txtNetLimit.SelectAll()
             Me.txtNetLimit.Focus()
