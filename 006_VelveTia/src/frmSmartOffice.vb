@@ -165,9 +165,9 @@ Public Class frmSmartOffice
 
     Private Sub txtItem_Validating(ByVal sender As Object, ByVal e As System.ComponentModel.CancelEventArgs) Handles txtItem.Validating
         If txtItem.Text.Trim.Length <> 0 Then
-            ' The typed code is looked up only when no item is already held from the search
-            ' dialog.
-            If _Item Is Nothing Then
+            ' The typed code is looked up unless the item already held from the search dialog
+            ' has the same code.
+            If _Item Is Nothing OrElse _Item.ItemCode <> txtItem.Text.Trim Then
                 _Item = Globals.CurrentSite.GetAvailableItemByCode(txtItem.Text.Trim)
             End If
             If _Item Is Nothing Then
@@ -184,7 +184,7 @@ Public Class frmSmartOffice
         AdvancedFrm.ShowAdvancedOption(_SmartOffice)
         ' The advanced dialog can change the allocation, so the locks are reapplied from its
         ' state.
-        dtpEnd.Enabled = Not _SmartOffice.IsCurrent
+        dtpEnd.Enabled = Not _SmartOffice.IsCurrent AndAlso Not _SmartOffice.FirstMonthProrata
         chkCurrent.Enabled = Not _SmartOffice.FirstMonthProrata
     End Sub
 
@@ -288,7 +288,7 @@ Public Class frmSmartOffice
                 StatusBarPanel1.Text = "VLAN is not found in the system"
                 Return False
             End If
-            If _Item Is Nothing Then
+            If _Item Is Nothing OrElse _Item.ItemCode <> txtItem.Text.Trim Then
                 _Item = Globals.CurrentSite.GetAvailableItemByCode(txtItem.Text.Trim)
             End If
             If (_Item Is Nothing) Then
