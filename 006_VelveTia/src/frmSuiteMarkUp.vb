@@ -3,9 +3,9 @@ Public Class frmSuiteMarkUp
 
     Private ReadOnly Property MarkUpValue() As Decimal
         Get
-            ' Val reads only the leading number, so "12.5" gives 12.5 and empty text gives 0.
+            ' CDec reads the whole text with the current culture, as IsNumeric does, so "12.5" gives 12.5.
             ' ValidateEntry must pass before this value is used.
-            Return Val(txtMarkUp.Text)
+            Return CDec(txtMarkUp.Text.Trim())
         End Get
     End Property
     Friend Sub ShowSuiteMarkUp(ByVal Site As OTIISSystemLib.Site)
@@ -65,7 +65,7 @@ Public Class frmSuiteMarkUp
             txtMarkUp.SelectAll()
             txtMarkUp.Focus()
             Return False
-        ElseIf Val(txtMarkUp.Text.Trim()) < 0 Then
+        ElseIf CDec(txtMarkUp.Text.Trim()) < 0 Then
             sbpSuiteMarkUp.Text = "Mark up value must be positive numeric value"
             txtMarkUp.SelectAll()
             txtMarkUp.Focus()
