@@ -27,8 +27,8 @@ Public Class frmSuiteOnTenancy
         sbpSuite.Text = String.Empty
         chkExternalView.Checked = Suite.ExternalView
         ' Blocks until the dialog closes, so every field is filled before it is shown.
+        Me.ActiveControl = txtListPrice
         Me.ShowDialog()
-        txtListPrice.Focus()
     End Sub
     '=== Event Handler
     Private Sub btnOK_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btnOK.Click
