@@ -85,7 +85,7 @@ Public Class frmTaxRate
                     Me._Tax.AddNewTaxRate(Me.DTFrom.Value, Me.DTTo.Value, CDec(Val(Me.txtRate.Text.Trim)), 1, 1)
                 End If
             Else
-                Me._TaxRate.TaxRate = CDec(Val(Me.txtRate.Text.Trim))
+                Me._TaxRate.TaxRate = CDec(Me.txtRate.Text.Trim)
                 Me._TaxRate.DateEffective = Me.DTFrom.Value
                 If Me.chkCurrent.Checked Then
                     Me._TaxRate.SetAsCurrent()
@@ -147,7 +147,7 @@ Public Class frmTaxRate
         End If
 
         ' This runs after the clash checks, so a clash message shows first. btnOK_Click converts
-        ' the rate with Val only once this check passes.
+        ' the rate only once this check passes.
         If Not IsNumeric(txtRate.Text.Trim) Then
             Me.StatusBar1.Panels(0).Text = "Invalid value for Tax Rate"
             txtRate.Focus()
