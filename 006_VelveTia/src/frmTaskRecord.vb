@@ -245,9 +245,7 @@ Public Class frmTaskRecord
                 e.Cancel = True
             Else
                 If _Item.IsTaskTimerItem Then
-                    ' The record's item is set here during validation, before OK. OK assigns it
-                    ' again from _Item.
-                    _TaskRecord.Item = _Item
+                    ' The record's item is not set here; OK assigns it from _Item.
                     txtItemCode.Text = _Item.ItemCode
                     e.Cancel = False
                 Else
