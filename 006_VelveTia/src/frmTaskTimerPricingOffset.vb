@@ -123,6 +123,7 @@ Public Class frmTaskTimerPricingOffset
 			Me.txtItemName.Text = frmSearchItem.SelectedItemMaster.ItemName
 			LoadDataView()
 		End If
+		frmSearchItem.Dispose()
 	End Sub
 
 	Private Sub btnClose_Click(ByVal sender As Object, ByVal e As System.EventArgs) Handles btnClose.Click
@@ -156,9 +157,9 @@ Public Class frmTaskTimerPricingOffset
 		Me.cboCountry.DataSource = theSystem.Countries
 		Me.cboCountry.DisplayMember = "Description"
 		If TargetSite Is Nothing Then
-			Me.cboCountry.SelectedItem = CurrentSite.Country.Description
+			Me.cboCountry.SelectedIndex = Me.cboCountry.FindStringExact(CurrentSite.Country.Description)
 		Else
-			cboCountry.SelectedItem = TargetSite.Country.Description
+			cboCountry.SelectedIndex = cboCountry.FindStringExact(TargetSite.Country.Description)
 		End If
 	End Sub
 
@@ -168,7 +169,7 @@ Public Class frmTaskTimerPricingOffset
 	End Sub
 
 	Private Sub SetSelectedSite(ByVal MySite As OTIISSystemLib.Site)
-		Me.cboSite.SelectedItem = MySite.SiteName
+		Me.cboSite.SelectedIndex = Me.cboSite.FindStringExact(MySite.SiteName)
 	End Sub
 
 	Private Sub LoadDataView()
