@@ -193,11 +193,11 @@ Public Class frmTaxCode
             Return False
         End If
 
-        ' IsNumeric accepts decimals and CInt rounds them, so "3.5" becomes 4 and "0.4" becomes 0,
-        ' which is then rejected.
-        TaxCodeNumber = CInt(txtTaxCode.Text)
+        ' IsNumeric accepts decimals and they are rounded as CInt does, so "3.5" becomes 4 and "0.4"
+        ' becomes 0, which is then rejected.
+        TaxCodeNumber = Math.Round(CDbl(txtTaxCode.Text))
 
-        If TaxCodeNumber <= 0 Then
+        If TaxCodeNumber <= 0 OrElse TaxCodeNumber > Integer.MaxValue Then
             Me.StatusBar1.Panels(0).Text = "Please enter positive integer value"
             txtTaxCode.Focus()
             Return False
@@ -205,6 +205,12 @@ Public Class frmTaxCode
 
         'Validate Tax Level
         If Not IsNumeric(txtTaxLevel.Text) Then
+            Me.StatusBar1.Panels(0).Text = "Please enter positive integer value"
+            txtTaxLevel.Focus()
+            Return False
+        End If
+
+        If Math.Abs(Math.Round(CDbl(txtTaxLevel.Text))) > Integer.MaxValue Then
             Me.StatusBar1.Panels(0).Text = "Please enter positive integer value"
             txtTaxLevel.Focus()
             Return False
