@@ -104,6 +104,7 @@ Public Class frmTaxTransaction
     End Sub
 
     Private Sub txtClient_KeyDown(ByVal sender As Object, ByVal e As System.Windows.Forms.KeyEventArgs) Handles txtClient.KeyDown
+        If Not btnSearchClient.Enabled Then Exit Sub
         If e.Alt And e.KeyCode = Keys.Z Then
             btnSearchClient_Click(sender, e)
         ElseIf e.KeyCode = Keys.F5 Then
