@@ -200,11 +200,11 @@ Public Class frmUser
     Private Sub LoadTaskTimerGroup()
         Dim TaskTimerGroup As TaskTimerGroup
 
-        ' With no groups defined, the checkbox is locked and the user object's timer is switched
-        ' off at once, not when OK is pressed.
+        ' With no groups defined, the checkbox is locked and the user object's timer, if there is
+        ' a user object yet, is switched off at once, not when OK is pressed.
         If theSystem.TaskTimerGroups.Count = 0 Then
             chkTaskTimer.Enabled = False
-            _User.DisableTaskTimer()
+            If _User IsNot Nothing Then _User.DisableTaskTimer()
             Exit Sub
         End If
 
@@ -324,7 +324,7 @@ Public Class frmUser
             End If
 
             If chkTaskTimer.Checked = True Then
-                If Me.cboGroup.SelectedIndex > -1 Then
+                If Me.cboTaskTimerGroup.SelectedIndex > -1 Then
                     ' The task timer list index is passed back to theSystem.GetTaskTimerGroup, so
                     ' the combo must keep the order in which TaskTimerGroups enumerates.
                     _User.SetUpTaskTimerGroup(theSystem.GetTaskTimerGroup(Me.cboTaskTimerGroup.SelectedIndex).GroupID)
