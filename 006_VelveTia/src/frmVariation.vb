@@ -164,6 +164,7 @@ Partial Public Class frmVariation
         ' explicitly below.
         LoadActivity(idx)
         LoadCurrentInvoiceLine()
+        If cboItem.SelectedIndex > 0 Then cboItem_SelectedIndexChanged(cboItem, EventArgs.Empty)
         LoadComments()
         UpdateVariationDisplay()
         EnableButtons()
@@ -219,6 +220,9 @@ Partial Public Class frmVariation
                 lblPrevious.Text = "Invoice lines in Previous Period - Not Found"
             End If
         Catch ex As Net.WebException
+            _Invoice = Nothing
+            theInvoiceLine = Nothing
+            dgInvoiceLine.DataSource = Nothing
             Dim Msg As String = _
                 "Could not connect to " & OTIISSystemLib.OTIISSystem.WebServiceDisco & Chr(13) & Chr(10) & _
                 "Network issues are preventing your connection to communicate with O.T.I.I.S Web Server. " & Chr(13) & Chr(10) & _
@@ -227,10 +231,15 @@ Partial Public Class frmVariation
             OTIISMessageBox.Show(Msg, "Network Issue", MessageBoxButtons.OK, MessageBoxIcon.Error, MessageBoxDefaultButton.Button1)
             VelveTia.Globals.LogErr(ex.ToString)
         Catch ex As Exception
+            _Invoice = Nothing
+            theInvoiceLine = Nothing
+            dgInvoiceLine.DataSource = Nothing
             VelveTia.Globals.LogErr(ex.ToString)
             OTIISMessageBox.Show("Failed to load last month invoice line data. The server may be too busy." & Chr(13) & Chr(10) & _
                                 "If the problem continues to occur, contact your local support team", "Loading Error", _
                                  MessageBoxButtons.OK, MessageBoxIcon.Exclamation, MessageBoxDefaultButton.Button1)
+        Finally
+            Cursor = Cursors.Default
         End Try
     End Sub
 
