@@ -29,7 +29,7 @@ Public Class frmWithHoldingTaxRate
         chkCurrent.Checked = False
         DTFrom.Value = Today
         DTTo.Value = Today.AddMonths(12)
-        StatusBar1.Text = "Enter WithHolding Tax Rate Details"
+        StatusBar1.Panels(0).Text = "Enter WithHolding Tax Rate Details"
         Me.Show()
     End Sub
 
@@ -50,7 +50,7 @@ Public Class frmWithHoldingTaxRate
         Else
             DTTo.Value = WithHoldingTaxRate.DateEnd
         End If
-        StatusBar1.Text = "Enter Tax Rate Details"
+        StatusBar1.Panels(0).Text = "Enter Tax Rate Details"
         Me.Show()
     End Sub
 
