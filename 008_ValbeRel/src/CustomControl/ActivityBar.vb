@@ -65,6 +65,8 @@ Partial Public Class ActivityBar
         gp.AddArc(0, Me.Height - 5, 4, 4, 90, 90)
         gp.AddArc(0, 0, 4, 4, 180, 90)
         pe.Graphics.DrawPath(p, gp)
+        gp.Dispose()
+        p.Dispose()
     End Sub
     Public Sub Start()
         t = New Thread(AddressOf Me.Activate)
