@@ -79,7 +79,7 @@ Public Class ColorPanel
             End If
             If Not _font Is Nothing Then
                 ' The font belongs to the caller or the status bar and is not disposed here. Only
-                ' the two brushes made in this method are disposed.
+                ' the two brushes and the string format made in this method are disposed.
                 drawFont = _font
             Else
                 drawFont = sbdevent.Font
@@ -91,6 +91,7 @@ Public Class ColorPanel
             sbdevent.Graphics.DrawString(Me.Text, drawFont, txtBrush, drawRect, sf)
             txtBrush.Dispose()
             backBrush.Dispose()
+            sf.Dispose()
         End If
     End Sub
 End Class
