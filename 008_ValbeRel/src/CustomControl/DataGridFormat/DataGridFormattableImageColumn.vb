@@ -49,6 +49,7 @@ Public Class DataGridFormattableImageColumn
             g.DrawImage(img, rectFReg, rectFImg, unit1)
         End If
         g.Clip = oldRegion
+        oldRegion.Dispose()
 
     End Sub
     ''' <summary>
