@@ -5,11 +5,11 @@ Public Class TELTELIN_REGEX
     ''' </summary>
     Public Const REGEX_EMAIL As String = "^[_a-zA-Z0-9-]+(\.[_a-zA-Z0-9-]+)*@[a-zA-Z0-9-]+(\.[a-zA-Z0-9-]+)*(\.[a-zA-Z]{2,})$"
 
-    Public Const REGEX_USERNAME As String = "^[a-zA-Z0-9.]*${6,20}"
+    Public Const REGEX_USERNAME As String = "^[a-zA-Z0-9.]{6,20}$"
 
-    Public Const REGEX_PHONE As String = "^[0-9]*${5,20}"
+    Public Const REGEX_PHONE As String = "^[0-9]{5,20}$"
 
-    Public Const REGEX_MOBILE As String = "^[0-9]*${5,20}"
+    Public Const REGEX_MOBILE As String = "^[0-9]{5,20}$"
 
     Public Const REGEX_FIRSTNAME As String = "[a-zA-Z]"
 
