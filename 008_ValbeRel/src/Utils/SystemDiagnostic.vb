@@ -351,6 +351,8 @@ Namespace Utils
         Private Sub LoadSystemLocalDisk()
             Dim objCol As ManagementObjectCollection
             Dim objMgmt As ManagementObject
+            Dim dblFree As Double
+            Dim dblSize As Double
 
             ' DriveType 3 selects local fixed disks. If there are none, both disk fields stay
             ' Nothing.
@@ -368,11 +370,13 @@ Namespace Utils
             'process and Iterating the retrieved record
 
             For Each objMgmt In objCol
-                ' Each disk overwrites the previous values, so only the last disk returned is
-                ' kept, not a sum. Bytes are converted to MB rounded up, for example 1048577 bytes
+                ' Each disk adds to the running totals, so the values are a sum over all local
+                ' fixed disks. Bytes are converted to MB rounded up, for example 1048577 bytes
                 ' to 2.
-                _TotalFreeDiskSpace = Math.Ceiling(CDbl(objMgmt("FreeSpace").ToString) / 1024 / 1024)
-                _TotalDiskSpace = Math.Ceiling(CDbl(objMgmt("Size").ToString) / 1024 / 1024)
+                dblFree += CDbl(objMgmt("FreeSpace").ToString)
+                dblSize += CDbl(objMgmt("Size").ToString)
+                _TotalFreeDiskSpace = Math.Ceiling(dblFree / 1024 / 1024)
+                _TotalDiskSpace = Math.Ceiling(dblSize / 1024 / 1024)
             Next objMgmt
         End Sub
 #End Region
