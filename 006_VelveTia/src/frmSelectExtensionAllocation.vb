@@ -174,6 +174,7 @@ Public Class frmSelectExtensionAllocation
 
                 ' Keeps focus in the box until the code matches a client or the box is cleared.
                 e.Cancel = True
+                Exit Sub
             Else
                 txtDepartment.Text = _Client.Department.DepartmentCode
 

@@ -119,6 +119,7 @@ Public Class frmSelectExternalTransaction
          If _Client Is Nothing Then
             StatusBar1.Panels(0).Text = "Client not found in the System"
             txtClientName.Text = ""
+            Exit Sub
          Else
             txtClientName.Text = _Client.CompanyName
 
