@@ -277,6 +277,7 @@ Partial Public Class frmMain
                     LogErr(ex.ToString)
                     OTIISMessageBox.Show(ex.Message, "Preview Data", MessageBoxButtons.OK, MessageBoxIcon.Error, MessageBoxDefaultButton.Button1)
                 Finally
+                    invoiceCloseDate.Dispose()
                     Me.Cursor = Cursors.Default
                 End Try
             Else
