@@ -22,6 +22,9 @@ Public Class frmTaskTimer
     ''' </summary>
     Private _StopWatch_Icon_ForDataGrid As Image
     Private _TransparentImage As Image
+    Private ReadOnly _ActiveBrush As New SolidBrush(Color.FromArgb(240, 248, 255))
+    Private ReadOnly _PausedBrush As New SolidBrush(Color.FromArgb(255, 210, 210))
+    Private ReadOnly _CurrentRowBrush As New SolidBrush(Color.FromArgb(255, 250, 234))
 
     ''' <summary>
     ''' Rebuilt from the grid row whenever the selection changes. Declared WithEvents so
@@ -371,10 +374,10 @@ Public Class frmTaskTimer
             If i = e.Row Then
                 Select Case CType(theView.Item(i).Row("Status"), OTIISSystemLib.TaskTimerStatus)
                     Case OTIISSystemLib.TaskTimerStatus.Active
-                        e.BackBrush = New SolidBrush(Color.FromArgb(240, 248, 255))
+                        e.BackBrush = _ActiveBrush
                         e.ForeBrush = Brushes.Black
                     Case OTIISSystemLib.TaskTimerStatus.Paused
-                        e.BackBrush = New SolidBrush(Color.FromArgb(255, 210, 210))
+                        e.BackBrush = _PausedBrush
                         e.ForeBrush = Brushes.Black
                     Case OTIISSystemLib.TaskTimerStatus.Finished
                         e.BackBrush = Brushes.White
@@ -382,7 +385,7 @@ Public Class frmTaskTimer
                 End Select
 
                 If i = dgTaskRecord.CurrentRowIndex Then
-                    e.BackBrush = New SolidBrush(Color.FromArgb(255, 250, 234))
+                    e.BackBrush = _CurrentRowBrush
                     e.ForeBrush = Brushes.Black
                 End If
                 Exit Sub
@@ -399,11 +402,11 @@ Public Class frmTaskTimer
             If i = e.Row Then
                 Select Case CType(theView.Item(i).Row("Status"), OTIISSystemLib.TaskTimerStatus)
                     Case OTIISSystemLib.TaskTimerStatus.Active
-                        e.BackBrush = New SolidBrush(Color.FromArgb(240, 248, 255))
+                        e.BackBrush = _ActiveBrush
                         e.ForeBrush = Brushes.Black
                         e.ImageIndex = 0
                     Case OTIISSystemLib.TaskTimerStatus.Paused
-                        e.BackBrush = New SolidBrush(Color.FromArgb(255, 210, 210))
+                        e.BackBrush = _PausedBrush
                         e.ForeBrush = Brushes.Black
                         e.ImageIndex = 1
                     Case OTIISSystemLib.TaskTimerStatus.Finished
@@ -413,7 +416,7 @@ Public Class frmTaskTimer
                 End Select
 
                 If i = dgTaskRecord.CurrentRowIndex Then
-                    e.BackBrush = New SolidBrush(Color.FromArgb(255, 250, 234))
+                    e.BackBrush = _CurrentRowBrush
                     e.ForeBrush = Brushes.Black
                 End If
                 Exit Sub
