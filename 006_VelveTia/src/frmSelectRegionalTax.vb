@@ -26,7 +26,9 @@ Public Class frmSelectRegionalTax
         Next theCountry
         ' This raises SelectedIndexChanged, which loads the regions, selects "View All" and fills
         ' the grid.
-        cboCountry.SelectedIndex = SelectedIndex
+        If cboCountry.Items.Count > 0 Then
+            cboCountry.SelectedIndex = SelectedIndex
+        End If
     End Sub
 
     Private ReadOnly Property SelectedCountry() As Country
