@@ -905,4 +905,39 @@ Public Class JobsMNTests
             Remove("J923")
         End Try
     End Sub
+
+    ''' View Receipt: the client code typed and cleared, the grid sorted by Amount (largest first),
+    ''' Select on the top row: the largest receipt is opened for editing.
+    <Fact>
+    Public Sub J134_SelectOpensTheReceiptShownInTheSortedList()
+        Dim theSystem As OTIISSystem = Setup("J935")
+        Try
+            Scalar("INSERT INTO tblPaymentMethod (PaymentCode, Name) VALUES (3, 'Cheque')")
+            Scalar("INSERT INTO tblCreditCard (CardTypeID, Name) VALUES (9935, 'Test card')")
+            theSystem = New OTIISSystem("admin", "admin", False)
+            Dim open As AccountPeriod = theSystem.CurrentSite.GetOpenPeriod
+            Dim c As Client = theSystem.CurrentSite.GetClientByCode("TJ935A")
+            c.AddReceipt(open, open.EndDate.AddDays(-1), 9999D, "Largest", OTIISPaymentMethod.VisaON)
+            c.AddReceipt(open, open.EndDate, 1D, "Latest", OTIISPaymentMethod.VisaON)
+            Const f As Reflection.BindingFlags = Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Instance
+            Type.GetType("VelveTia.Globals, VelveTia").GetProperty("_theSystem", Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Static).SetValue(Nothing, theSystem)
+            Using form As New VelveTia.frmSelectReceipt
+                Dim ctl As Func(Of String, Object) = Function(n) form.GetType().GetProperty(n, f).GetValue(form)
+                form.GetType().GetMethod("ShowAllCurrentReceipt", f).Invoke(form, Nothing)
+                CType(ctl("txtClient"), TextBox).Text = "T"
+                CType(ctl("txtClient"), TextBox).Text = ""
+                Dim grid As DataGrid = CType(ctl("dgReceipt"), DataGrid)
+                CType(grid.DataSource, DataView).Sort = "AmountPaid DESC"
+                grid.CurrentRowIndex = 0
+                CType(ctl("btnSelect"), Button).PerformClick()
+                Using edit As Form = CType(ctl("frmReceipt"), Form)
+                    Assert.Equal("Largest", CType(edit.GetType().GetProperty("txtNotes", f).GetValue(edit), TextBox).Text)
+                End Using
+            End Using
+        Finally
+            Scalar("DELETE FROM tblCreditCard WHERE CardTypeID=9935")
+            Scalar("DELETE FROM tblPaymentMethod WHERE PaymentCode=3")
+            Remove("J935")
+        End Try
+    End Sub
 End Class
