@@ -139,6 +139,43 @@ Public Class JobsTaxAndSecurityTests
         End Try
     End Sub
 
+    ''' View Regional Tax Rate with the stored data, where no country has a tax region: the screen
+    ''' opens with an empty country list.
+    <Fact>
+    Public Sub J055_RegionalTaxRateScreenOpensWhenNoCountryHasATaxRegion()
+        Const f As Reflection.BindingFlags = Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Instance
+        Type.GetType("VelveTia.Globals, VelveTia").GetProperty("_theSystem", Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Static).SetValue(Nothing, Login())
+        Using form As New VelveTia.frmSelectRegionalTaxRate
+            form.GetType().GetMethod("ShowSelectRegionalTaxRate", f).Invoke(form, Nothing)
+            Assert.Equal(0, CType(form.GetType().GetProperty("cboCountry", f).GetValue(form), ComboBox).Items.Count)
+        End Using
+    End Sub
+
+    ''' View Service Tax Rate with a second country chosen: the grid lists the rates of that
+    ''' country's own service tax.
+    <Fact>
+    Public Sub J052_SecondCountrysServiceTaxShowsItsOwnRates()
+        Try
+            Scalar("INSERT INTO tblCountry (CountryCode, Description, TaxOn, CurrencyCode, InterestRate, CalcDay, CultureCode, TSPriceCalcFactor, PortalCode, DefaultLanguage, OrderIndex) VALUES ('ZZ', 'Zedland', 1, 'AUD', 0, 1, 'en-AU', 1, 2, 1, 2)")
+            Scalar("INSERT INTO tblServiceTax (TaxCode, Name, Description, CountryCode, TaxLevel) VALUES (9521, 'JS952A', 'Test', 'AU', 1)")
+            Scalar("INSERT INTO tblServiceTax (TaxCode, Name, Description, CountryCode, TaxLevel) VALUES (9522, 'JS952Z', 'Test', 'ZZ', 1)")
+            Scalar("INSERT INTO tblServiceTaxRate (TaxCode, TaxRateRef, TaxRate, DateEffective, Mutiphier) VALUES (9521, 9521, 5, '2000-01-01', 1)")
+            Scalar("INSERT INTO tblServiceTaxRate (TaxCode, TaxRateRef, TaxRate, DateEffective, Mutiphier) VALUES (9522, 9522, 7, '2000-01-01', 1)")
+            Const f As Reflection.BindingFlags = Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Instance
+            Type.GetType("VelveTia.Globals, VelveTia").GetProperty("_theSystem", Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Static).SetValue(Nothing, Login())
+            Using form As New VelveTia.frmSelectServiceTaxRate
+                Dim ctl As Func(Of String, Object) = Function(n) form.GetType().GetProperty(n, f).GetValue(form)
+                form.GetType().GetMethod("ShowTaxRate", f).Invoke(form, Nothing)
+                CType(ctl("cboCountry"), ComboBox).SelectedItem = "Zedland"
+                Assert.Equal(7D, CDec(CType(CType(ctl("dgTaxCode"), DataGrid).DataSource, DataView)(0)("TaxRate")))
+            End Using
+        Finally
+            Scalar("DELETE FROM tblServiceTaxRate WHERE TaxCode IN (9521, 9522)")
+            Scalar("DELETE FROM tblServiceTax WHERE TaxCode IN (9521, 9522)")
+            Scalar("DELETE FROM tblCountry WHERE CountryCode='ZZ'")
+        End Try
+    End Sub
+
     <Fact>
     Public Sub J059_CourierZoneAndWeight_AreSaved()
         Dim s As OTIISSystem = Login()
