@@ -11,6 +11,7 @@ Public Class frmSelectUser
     Dim CurrentMode As Mode
     Dim theView As DataView
     Dim _SelectedUser As User
+    Private ReadOnly _InactiveBrush As New SolidBrush(Color.FromArgb(255, 210, 210))
     ''' <summary>
     ''' Dialog is shown modally and hands the chosen user back through SelectedUser; the other two
     ''' modes are modeless and open an editor for the user instead.
@@ -200,7 +201,7 @@ Public Class frmSelectUser
             For c = 0 To theView.Count - 1
                 If c = e.Row Then
                     If theView.Item(c).Row.Item("Status") = 0 Then
-                        e.BackBrush = New SolidBrush(Color.FromArgb(255, 210, 210))
+                        e.BackBrush = _InactiveBrush
                         e.ForeBrush = Brushes.Black
                     Else
                         e.BackBrush = Brushes.White
@@ -209,7 +210,7 @@ Public Class frmSelectUser
                     ' Navy overrides the status colour, so the current row stays visible even on
                     ' inactive rows.
                     If c = dgUser.CurrentRowIndex Then
-                        e.BackBrush = New SolidBrush(Color.Navy)
+                        e.BackBrush = Brushes.Navy
                         e.ForeBrush = Brushes.White
                     End If
                     Exit For
