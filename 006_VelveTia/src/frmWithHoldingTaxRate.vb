@@ -63,12 +63,12 @@ Public Class frmWithHoldingTaxRate
         If ValidateEntry() Then
             If CurrentMode = Mode.Add Then
                 If chkCurrent.Checked Then
-                    _WithHoldingTax.AddNewTaxRate(DTFrom.Value, Val(txtRate.Text.Trim), 1, 1)
+                    _WithHoldingTax.AddNewTaxRate(DTFrom.Value, CDbl(txtRate.Text.Trim), 1, 1)
                 Else
-                    _WithHoldingTax.AddNewTaxRate(DTFrom.Value, DTTo.Value, Val(txtRate.Text.Trim), 1, 1)
+                    _WithHoldingTax.AddNewTaxRate(DTFrom.Value, DTTo.Value, CDbl(txtRate.Text.Trim), 1, 1)
                 End If
             Else
-                _WithHoldingTaxRate.TaxRate = Val(txtRate.Text.Trim)
+                _WithHoldingTaxRate.TaxRate = CDbl(txtRate.Text.Trim)
                 _WithHoldingTaxRate.DateEffective = DTFrom.Value
                 If chkCurrent.Checked Then
                     _WithHoldingTaxRate.SetAsCurrent()
@@ -129,7 +129,7 @@ Public Class frmWithHoldingTaxRate
         End If
 
         ' Runs after the overlap checks, so an overlap message shows before a bad rate. This
-        ' guards Val in btnOK, which would quietly turn "12abc" into 12.
+        ' guards CDbl in btnOK, which reads the text with the same regional settings.
         If Not IsNumeric(txtRate.Text.Trim) Then
             StatusBar1.Panels(0).Text = "Invalid value for Tax Rate"
             txtRate.Focus()
