@@ -132,6 +132,7 @@ Public Class frmSelectWithHoldingTaxRate
     ''' The Select button and a double-click on the grid both open the selected rate for editing.
     ''' </summary>
     Private Sub btnSelect_Click(ByVal sender As Object, ByVal e As System.EventArgs) Handles btnSelect.Click, dgWithHoldingTaxRate.DoubleClick
+        If dgWithHoldingTaxRate.CurrentRowIndex < 0 Then Exit Sub
 
 
         'declaration variables
