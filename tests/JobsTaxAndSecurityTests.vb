@@ -79,6 +79,36 @@ Public Class JobsTaxAndSecurityTests
         End Try
     End Sub
 
+    ''' As frmServiceTaxRate's Add with Current ticked and the rate 7,5 typed on a machine whose
+    ''' decimal separator is a comma, then OK and File > Save: the rate is saved as 7.5.
+    <Fact>
+    Public Sub J052_ServiceTaxRateTypedWithADecimalCommaIsSavedWhole()
+        Dim s As OTIISSystem = Login()
+        Dim culture As Globalization.CultureInfo = Threading.Thread.CurrentThread.CurrentCulture
+        Try
+            s.GetCountry("AU").AddServiceTax(s.GetCountry("AU").ServiceTaxCount + 1, "JS908", "job service tax", 1)
+            s.SaveChanges()
+            s = Login()
+            Const f As Reflection.BindingFlags = Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Instance
+            Type.GetType("VelveTia.Globals, VelveTia").GetProperty("_theSystem", Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Static).SetValue(Nothing, s)
+            Threading.Thread.CurrentThread.CurrentCulture = New Globalization.CultureInfo("de-DE")
+            Using form As New VelveTia.frmServiceTaxRate
+                Dim ctl As Func(Of String, Object) = Function(n) form.GetType().GetProperty(n, f).GetValue(form)
+                form.GetType().GetMethod("ShowAdd", f).Invoke(form, New Object() {s.GetCountry("AU").GetServiceTax(s.GetCountry("AU").ServiceTaxCount - 1)})
+                CType(ctl("chkCurrent"), CheckBox).Checked = True
+                CType(ctl("txtRate"), TextBox).Text = "7,5"
+                CType(ctl("btnOK"), Button).PerformClick()
+            End Using
+            Threading.Thread.CurrentThread.CurrentCulture = culture
+            s.SaveChanges()
+            Assert.Equal(7.5D, CDec(Scalar("SELECT TaxRate FROM tblServiceTaxRate WHERE TaxCode IN (SELECT TaxCode FROM tblServiceTax WHERE Name='JS908')")))
+        Finally
+            Threading.Thread.CurrentThread.CurrentCulture = culture
+            Scalar("DELETE FROM tblServiceTaxRate WHERE TaxCode IN (SELECT TaxCode FROM tblServiceTax WHERE Name='JS908')")
+            Scalar("DELETE FROM tblServiceTax WHERE Name='JS908'")
+        End Try
+    End Sub
+
     <Fact>
     Public Sub J053_J054_J055_TaxRegionRegionalTaxAndRate_AreSaved()
         Dim s As OTIISSystem = Login()
