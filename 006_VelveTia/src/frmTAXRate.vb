@@ -80,9 +80,9 @@ Public Class frmTaxRate
                 If chkCurrent.Checked Then
                     ' A current rate is added with no end date, so the value in DTTo is not used
                     ' here.
-                    Me._Tax.AddNewTaxRate(Me.DTFrom.Value, CDec(Val(Me.txtRate.Text.Trim)), 1, 1)
+                    Me._Tax.AddNewTaxRate(Me.DTFrom.Value, CDec(Me.txtRate.Text.Trim), 1, 1)
                 Else
-                    Me._Tax.AddNewTaxRate(Me.DTFrom.Value, Me.DTTo.Value, CDec(Val(Me.txtRate.Text.Trim)), 1, 1)
+                    Me._Tax.AddNewTaxRate(Me.DTFrom.Value, Me.DTTo.Value, CDec(Me.txtRate.Text.Trim), 1, 1)
                 End If
             Else
                 Me._TaxRate.TaxRate = CDec(Me.txtRate.Text.Trim)
