@@ -528,6 +528,7 @@ Public Class frmCreditNote
 
     Private Sub txtClient_KeyDown(ByVal sender As System.Object, ByVal e As System.Windows.Forms.KeyEventArgs) Handles txtClient.KeyDown
         ' Alt+Z and F5 both open the client search.
+        If Not btnSearchClient.Enabled Then Exit Sub
         If e.Alt And e.KeyCode = Keys.Z Then
             btnSearchClient_Click(sender, e)
             Return

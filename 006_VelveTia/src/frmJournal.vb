@@ -561,6 +561,7 @@ Partial Public Class frmJournal
 
     Private Sub txtClient_KeyDown(ByVal sender As Object, ByVal e As System.Windows.Forms.KeyEventArgs) Handles txtClient.KeyDown
         ' Alt+Z and F5 both open the client search.
+        If Not btnSearchClient.Enabled Then Exit Sub
         If e.Alt And e.KeyCode = Keys.Z Then
             btnSearchClient_Click(sender, e)
         End If

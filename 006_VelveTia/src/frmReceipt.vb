@@ -872,6 +872,7 @@ Public Class frmReceipt
     ''' Alt+Z and F5 both open the client search.
     ''' </summary>
     Private Sub txtClient_KeyDown(ByVal sender As System.Object, ByVal e As System.Windows.Forms.KeyEventArgs) Handles txtClient.KeyDown
+        If Not btnSearchClient.Enabled Then Exit Sub
         If e.Alt = True And e.KeyCode = Windows.Forms.Keys.Z Then
             Call btnSearchClient_Click(sender, e)
         End If
