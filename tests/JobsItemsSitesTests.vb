@@ -674,6 +674,23 @@ Public Class JobsItemsSitesTests
         End Try
     End Sub
 
+    ''' As frmSite (Edit) of SYD01: limits typed with a thousands separator, then OK.
+    <Fact>
+    Public Sub J030_LimitsTypedWithAThousandsSeparatorAreTakenWhole()
+        Dim theSystem As New OTIISSystem("admin", "admin", False)
+        Const f As Reflection.BindingFlags = Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Instance
+        Type.GetType("VelveTia.Globals, VelveTia").GetProperty("_theSystem", Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Static).SetValue(Nothing, theSystem)
+        Using form As New VelveTia.frmSite
+            Dim ctl As Func(Of String, Object) = Function(n) form.GetType().GetProperty(n, f).GetValue(form)
+            form.GetType().GetMethod("ShowEdit", f).Invoke(form, New Object() {theSystem.CurrentSite})
+            CType(ctl("txtCallLimit"), TextBox).Text = "1,500.50"
+            CType(ctl("txtNetLimit"), TextBox).Text = "2,000"
+            CType(ctl("btnOK"), Button).PerformClick()
+        End Using
+        Assert.Equal(1500.5D, theSystem.CurrentSite.CallTransactionLimit)
+        Assert.Equal(2000D, theSystem.CurrentSite.InternetUsageTransactionLimit)
+    End Sub
+
     ''' As frmSelectSiteContent: rows stored before the session, listed for Australia and for - View All -.
     <Fact>
     Public Sub J033_StoredSiteContentIsListed()
