@@ -414,6 +414,24 @@ Public Class JobsTaxAndSecurityTests
         Next
     End Sub
 
+    ''' As frmTaxCode (Add): a code of eleven digits, which its box allows, then OK.
+    <Fact>
+    Public Sub J047_TaxCodeTooLargeForAnIntegerIsRefusedOnOK()
+        Dim s As OTIISSystem = Login()
+        Const f As Reflection.BindingFlags = Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Instance
+        Type.GetType("VelveTia.Globals, VelveTia").GetProperty("_theSystem", Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Static).SetValue(Nothing, s)
+        Dim Count As Integer = s.TaxCount
+        Using form As New VelveTia.frmTaxCode
+            Dim ctl As Func(Of String, Object) = Function(n) form.GetType().GetProperty(n, f).GetValue(form)
+            form.GetType().GetMethod("ShowAdd", f).Invoke(form, Nothing)
+            CType(ctl("txtTaxName"), TextBox).Text = "JT047"
+            CType(ctl("txtTaxCode"), TextBox).Text = "12345678901"
+            CType(ctl("btnOK"), Button).PerformClick()
+            Assert.Equal("Please enter positive integer value", CType(ctl("StatusBar1"), StatusBar).Panels(0).Text)
+        End Using
+        Assert.Equal(Count, s.TaxCount)
+    End Sub
+
     <Fact>
     Public Sub J057_TaxAdjustments_AreAddedEditedAndDeleted()
         RemoveClient("TJ057A")
