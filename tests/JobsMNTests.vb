@@ -498,6 +498,37 @@ Public Class JobsMNTests
         End Try
     End Sub
 
+    ''' J133: frmTaskRecord (Edit), another task-timer item typed and left (Validating), then Cancel.
+    <Fact>
+    Public Sub J133_CancelledItemChangeLeavesTheTaskRecordsItem()
+        Dim theSystem As OTIISSystem = Setup("J133")
+        Try
+            Scalar("INSERT INTO tblItemMaster (ItemID, ItemCode, ItemName, ActivityID, ChargeType, ItemType, Discount, TaskTimer, LoyaltyCredit) VALUES ('J133B', 'J133B', 'Other item', 'J133', 3, 0, 0, 1, 0)")
+            Scalar("INSERT INTO tblAvailableItem (ItemID, CountryCode, SiteID) VALUES ('J133B', 'AU', 'SYD01')")
+            Dim t As Task = theSystem.CurrentUser.GetNewTaskObject(theSystem.CurrentSite)
+            t.Client = theSystem.CurrentSite.GetClientByCode("TJ133A")
+            t.Item = theSystem.CurrentSite.GetAvailableItemByCode("J133")
+            t.Start(Now) : t.Pause(Now.AddMinutes(20)) : t.CompleteTask(Now.AddMinutes(20))
+            theSystem.SaveChanges()
+            theSystem = New OTIISSystem("admin", "admin", False)
+            Const f As Reflection.BindingFlags = Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Instance
+            Type.GetType("VelveTia.Globals, VelveTia").GetProperty("_theSystem", Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Static).SetValue(Nothing, theSystem)
+            Dim r As TaskRecord = theSystem.CurrentSite.GetTaskRecord(CInt(Scalar("SELECT TaskRecordID FROM tblTaskRecord WHERE ClientCode='TJ133A'")))
+            Using form As New VelveTia.frmTaskRecord
+                form.GetType().GetMethod("ShowEdit", f).Invoke(form, New Object() {r})
+                CType(form.GetType().GetProperty("txtItemCode", f).GetValue(form), TextBox).Text = "J133B"
+                form.GetType().GetMethod("txtItem_Validating", f).Invoke(form, New Object() {Nothing, New System.ComponentModel.CancelEventArgs()})
+                CType(form.GetType().GetProperty("btnCancel", f).GetValue(form), Button).PerformClick()
+            End Using
+            Assert.Equal("J133", r.ItemCode)
+        Finally
+            Scalar("DELETE FROM tblTaskRecord WHERE ClientCode='TJ133A'")
+            Scalar("DELETE FROM tblAvailableItem WHERE ItemID='J133B'")
+            Scalar("DELETE FROM tblItemMaster WHERE ItemID='J133B'")
+            Remove("J133")
+        End Try
+    End Sub
+
     <Fact>
     Public Sub J131_GlobalMarkUpEndsTheAllocationAndGoesOnAtTheNewPrice()
         Dim theSystem As OTIISSystem = Setup("J131")
