@@ -267,6 +267,7 @@ Public Class frmTerminateOfficeWizard
         If dgVirtual.CurrentRowIndex > -1 Then
             Dim f As New frmProposedVirtualPackage
             f.ShowEdit(CType(MyPackageList(dgVirtual.CurrentRowIndex), ProposedVirtualPackage))
+            f.Dispose()
             dgVirtual.DataSource = Nothing
             dgVirtual.DataSource = Me.MyPackageList
         End If
@@ -275,6 +276,7 @@ Public Class frmTerminateOfficeWizard
     Private Sub btnAdd_Click(ByVal sender As Object, ByVal e As System.EventArgs) Handles btnAdd.Click
         Dim f As New frmProposedVirtualPackage
         f.ShowAdd(MyPackageList)
+        f.Dispose()
         dgVirtual.DataSource = Nothing
         dgVirtual.DataSource = MyPackageList
     End Sub
@@ -481,10 +483,8 @@ Public Class frmTerminateOfficeWizard
             Return False
         End If
         If _Client.ActiveSuiteCount > 0 Then
-            If OTIISMessageBox.Show("Do you wish to release all active suites?", "Release Active Suite", MessageBoxButtons.YesNo, MessageBoxIcon.Question, MessageBoxDefaultButton.Button1) = DialogResult.Yes Then
-                ' This only ever sets the box. Answering No leaves any earlier tick in place.
-                chkRelease.Checked = True
-            End If
+            ' The box follows the answer, so answering No clears any earlier tick.
+            chkRelease.Checked = (OTIISMessageBox.Show("Do you wish to release all active suites?", "Release Active Suite", MessageBoxButtons.YesNo, MessageBoxIcon.Question, MessageBoxDefaultButton.Button1) = DialogResult.Yes)
         End If
 
         ' A date on or before the end of the open period needs confirming. The default answer is
@@ -538,7 +538,7 @@ Public Class frmTerminateOfficeWizard
             txtDepositTranser.Focus()
             Return False
         End If
-        If Not IsNumeric(txtDepositTranser.Text.Trim) Then
+        If Not IsNumeric(txtDepositTranser.Text.Trim) OrElse CDec(txtDepositTranser.Text.Trim) < 0D Then
             ShowWarningMessage("Invalid value, please enter positive numeric value")
             txtDepositTranser.Focus()
             Return False
@@ -583,7 +583,9 @@ Public Class frmTerminateOfficeWizard
         Me.AllocateExtension(pNewClient)
         ' The deposit transfer is journalled against the old client in the open period, dated by
         ' server time.
-        _Client.AddJournal(Globals.CurrentSite.GetOpenPeriod, OTIISSystemLib.Globals.OTIISServerTime.Date, CDec(txtDepositTranser.Text), String.Empty, CDec(txtDepositTranser.Text), 0D, 0D, 0D, 0D, OTIISJournalType.SecurityDepositTransfer)
+        If Not chkSkipDeposit.Checked Then
+            _Client.AddJournal(Globals.CurrentSite.GetOpenPeriod, OTIISSystemLib.Globals.OTIISServerTime.Date, CDec(txtDepositTranser.Text), String.Empty, CDec(txtDepositTranser.Text), 0D, 0D, 0D, 0D, OTIISJournalType.SecurityDepositTransfer)
+        End If
     End Sub
 
     Private Sub AllocateExtension(ByVal newClient As Client)
@@ -601,7 +603,7 @@ Public Class frmTerminateOfficeWizard
     ''' </summary>
     Private Sub btnCreate_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btnCreate.Click
         TerminateClient()
-        CreateNewClient()
+        If rbtnYes.Checked Then CreateNewClient()
     End Sub
 
     Private Sub btnSearchItem_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btnSearchItem.Click
