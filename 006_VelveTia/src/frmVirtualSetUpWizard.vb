@@ -193,6 +193,7 @@ Public Class frmVirtualSetUpWizard
 
                 lblVirtualChargeUnit.Text = _VirtualItem.ChargeUnit.Description
                 lblVirtualDescription.Text = _VirtualItem.ItemName
+                txtTotalDeposit.Text = CStr(CalculateDeposit())
 
                 txtVirtualPrice.SelectAll()
                 txtVirtualPrice.Focus()
@@ -266,7 +267,12 @@ Public Class frmVirtualSetUpWizard
                 MonthlyPrice = WeeklyPrice
             ElseIf _VirtualItem.ChargeUnit.UnitCode = OTIISChargeUnit.Daily Then
 
-                ' For the daily unit the entered price becomes a monthly figure as price / 7 * 365
+                ' For the daily unit the entered price becomes a monthly figure as price * 365 / 12.
+                MonthlyPrice = CDec(WeeklyPrice * 365 / 12)
+
+            ElseIf _VirtualItem.ChargeUnit.UnitCode = OTIISChargeUnit.Weekly Then
+
+                ' For the weekly unit the entered price becomes a monthly figure as price / 7 * 365
                 ' / 12. Example: 70 gives 70 / 7 * 365 / 12 = 304.1666...
                 MonthlyPrice = CDec(WeeklyPrice / 7 * 365 / 12)
 
@@ -424,6 +430,10 @@ Public Class frmVirtualSetUpWizard
         txtTotalDeposit.Text = CStr(CalculateDeposit())
     End Sub
 
+    Private Sub txtVirtualPrice_TextChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles txtVirtualPrice.TextChanged
+        txtTotalDeposit.Text = CStr(CalculateDeposit())
+    End Sub
+
 #End Region
 
 #Region "    Navigation & Set Up Button"
@@ -495,7 +505,7 @@ Public Class frmVirtualSetUpWizard
 
 
     ''' <summary>
-    ''' Clicking a tab header only warns. Moving between pages any other way would leave
+    ''' Clicking a tab header warns and returns to the current page. Moving between pages any other way would leave
     ''' _CurrentPage and the visible tabs out of step.
     ''' </summary>
     Private Sub TabControl1_MouseDown(ByVal sender As Object, ByVal e As System.Windows.Forms.MouseEventArgs) Handles TabControl1.MouseDown
