@@ -349,6 +349,32 @@ Public Class JobsIJKLTests
     End Sub
 
     <Fact>
+    Public Sub J119_WizardDepositFollowsTheEnteredWeeklyPrice()
+        Setup("J119", OTIISItemType.VirtualOffice)
+        Scalar("UPDATE tblItemPrice SET ChargeUnit=2 WHERE ItemID='J119'")
+        Try
+            Dim theSystem As New OTIISSystem("admin", "admin", False)
+            Type.GetType("VelveTia.Globals, VelveTia").GetProperty("_theSystem", Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Static).SetValue(Nothing, theSystem)
+            Const f As Reflection.BindingFlags = Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Instance
+            Dim deposit As String = Nothing
+            ' frmSelectVirtualOfficeAllocation's New: the weekly item at 70 a week, then Next to the one-month deposit
+            Using w As New VelveTia.frmVirtualSetUpWizard
+                Dim ctl As Func(Of String, Control) = Function(n) CType(w.GetType().GetProperty(n, f).GetValue(w), Control)
+                AddHandler w.Shown, Sub()
+                                        CType(ctl("cboVirtualItem"), ComboBox).SelectedItem = "J119"
+                                        ctl("txtVirtualPrice").Text = "70"
+                                        deposit = ctl("txtTotalDeposit").Text
+                                        w.Close()
+                                    End Sub
+                w.GetType().GetMethod("ShowWizard", f).Invoke(w, New Object() {theSystem.CurrentSite.GetClientByCode("TJ119A")})
+            End Using
+            Assert.Equal("304.17", deposit)
+        Finally
+            Remove("J119")
+        End Try
+    End Sub
+
+    <Fact>
     Public Sub J095_TeamExtensionIsAllocatedAndHeld()
         Scalar("DELETE FROM tblCBSClient WHERE SiteID='SYD01' AND CBSCode='T095'")
         Scalar("INSERT INTO tblCBSClient (DepartmentCode, StartDate, SiteID, CBSCode, OrgName) VALUES ('GENERAL', '2000-01-01', 'SYD01', 'T095', 'Team')")
