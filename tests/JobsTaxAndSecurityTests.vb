@@ -315,6 +315,31 @@ Public Class JobsTaxAndSecurityTests
     End Sub
 
     <Fact>
+    Public Sub J071_AddUserWithTheTaskTimerTickedAndNoTimerGroups_IsSaved()
+        Dim s As OTIISSystem = Login()
+        Type.GetType("VelveTia.Globals, VelveTia").GetProperty("_theSystem", Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Static).SetValue(Nothing, s)
+        Const f As Reflection.BindingFlags = Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Instance
+        Try
+            ' User Management > Add User: the task timer box ticked, the details filled in, then OK and File > Save
+            Using frm As New VelveTia.frmUser
+                Dim ctl As Func(Of String, Control) = Function(n) CType(frm.GetType().GetProperty(n, f).GetValue(frm), Control)
+                frm.GetType().GetMethod("ShowAdd", f).Invoke(frm, Nothing)
+                CType(ctl("chkTaskTimer"), CheckBox).Checked = True
+                ctl("txtUsername").Text = "jobtimer"
+                ctl("txtPassword").Text = "secret9" : ctl("txtPassword2").Text = "secret9"
+                ctl("txtFirstname").Text = "Job" : ctl("txtLastname").Text = "Timer"
+                ctl("txtEmail").Text = "timer@example.test"
+                CType(ctl("btnOK"), Button).PerformClick()
+            End Using
+            s.SaveChanges()
+            Assert.Equal(1, CInt(Scalar("SELECT COUNT(*) FROM tblUser WHERE Username='jobtimer'")))
+        Finally
+            Scalar("DELETE FROM tblUserOnSite WHERE Username='jobtimer'")
+            Scalar("DELETE FROM tblUser WHERE Username='jobtimer'")
+        End Try
+    End Sub
+
+    <Fact>
     Public Sub J074_SecurityMatrix_TicksAMenuForAGroupAndLeavesTheOthersClosed()
         Dim s As OTIISSystem = Login()
         Try
