@@ -432,6 +432,33 @@ Public Class JobsOPTests
     End Sub
 
     <Fact>
+    Public Sub J152_NextClientKeepsTheChosenItemInTheGrid()
+        SetupSite()
+        Scalar("INSERT INTO tblItemMaster (ItemID, ItemCode, ItemName, ActivityID, ChargeType, ItemType, Discount, TaskTimer, LoyaltyCredit) VALUES ('J152', 'J152', 'Other item', 'J154', 0, 0, 0, 0, 0)")
+        Scalar("INSERT INTO tblItemPrice (ItemID, CountryCode, BasePrice, TaxCode, ChargeUnit, LoyaltyCreditRate) VALUES ('J152', 'AU', 50, 154, 3, 0)")
+        Scalar("INSERT INTO tblAvailableItem (ItemID, CountryCode, SiteID) VALUES ('J152', 'AU', 'TS154')")
+        Try
+            SiteWithClient("T152DA")
+            Dim theSystem As OTIISSystem = SiteWithClient("T152DB")
+            Type.GetType("VelveTia.Globals, VelveTia").GetProperty("_theSystem", Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Static).SetValue(Nothing, theSystem)
+            Const f As Reflection.BindingFlags = Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Instance
+            Dim v As VariationSummaryView = theSystem.CurrentSite.GetVariationCommentsSummary()
+            ' frmVariation on the first client, item J152 (no lines) chosen, then Next Client
+            Using frm As New VelveTia.frmVariation
+                Dim ctl As Func(Of String, Control) = Function(n) CType(frm.GetType().GetProperty(n, f).GetValue(frm), Control)
+                frm.GetType().GetMethod("ShowPreviewTransactions", f, Nothing, New Type() {GetType(VariationSummaryView), GetType(Integer), GetType(InvoicePreview)}, Nothing).Invoke(frm, New Object() {v, 0, v.GetInvoicePreview(0)})
+                CType(ctl("cboItem"), ComboBox).SelectedItem = "J152"
+                CType(ctl("btnNext"), Button).PerformClick()
+                Assert.Equal(0, CType(CType(ctl("dgPreview"), DataGrid).DataSource, DataView).Count)
+            End Using
+        Finally
+            RemoveSite()
+            Scalar("DELETE FROM tblItemPrice WHERE ItemID='J152'")
+            Scalar("DELETE FROM tblItemMaster WHERE ItemID='J152'")
+        End Try
+    End Sub
+
+    <Fact>
     Public Sub J152_J153_CommentsOnAPreviewNotYetStoredAreKeptAfterLogIn()
         SetupSite()
         Try
