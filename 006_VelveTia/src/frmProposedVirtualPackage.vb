@@ -61,6 +61,7 @@ Public Class frmProposedVirtualPackage
                 Me.txtItemName.Text = String.Empty
             End If
         End If
+        objFrmSearchItem.Dispose()
         Me.txtItem.Focus()
     End Sub
 
