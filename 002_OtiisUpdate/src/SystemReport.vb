@@ -280,19 +280,23 @@ Public Class SystemDiagnostic
         Next
     End Sub
     ''' <summary>
-    ''' DriveType=3 limits the query to local fixed disks. Each disk overwrites the previous values,
-    ''' so both totals describe the last disk returned, not a sum.
+    ''' DriveType=3 limits the query to local fixed disks. Each disk adds to the running totals,
+    ''' so both totals are a sum over all local fixed disks.
     ''' </summary>
     Private Sub LoadSystemLocalDisk()
         Dim aQuery As New ObjectQuery("select FreeSpace,Size from Win32_LogicalDisk where DriveType=3")
         Dim objMOC As ManagementObjectCollection
         Dim objMOS As New ManagementObjectSearcher(aQuery)
         objMOC = objMOS.Get()
+        Dim dblFree As Double
+        Dim dblSize As Double
         For Each objMO As ManagementObject In objMOC
             ' Bytes become megabytes, rounded up. For example, 500,000,000 bytes gives 476.84,
             ' which is stored as "477".
-            _TotalFreeDiskSpace = Math.Ceiling(CDbl(objMO("FreeSpace").ToString) / 1024 / 1024)
-            _TotalDiskSpace = Math.Ceiling(CDbl(objMO("Size").ToString) / 1024 / 1024)
+            dblFree += CDbl(objMO("FreeSpace").ToString)
+            dblSize += CDbl(objMO("Size").ToString)
+            _TotalFreeDiskSpace = Math.Ceiling(dblFree / 1024 / 1024)
+            _TotalDiskSpace = Math.Ceiling(dblSize / 1024 / 1024)
         Next
     End Sub
     Public Function CheckInternetConnection(ByVal TargetSiteURL As String) As String
@@ -333,7 +337,7 @@ Public Class SystemDiagnostic
         Return Math.Ceiling(TotalPhysicalMemory) & "MB total memory (Requires " & RequiredMB & "MB)"
     End Function
     Public Function CheckFreeDiskSpace(ByVal RequiredSpace As Decimal) As String
-        ' This uses only the last fixed disk's free space, as stored by LoadSystemLocalDisk, in
+        ' This uses the free space of all fixed disks, as summed by LoadSystemLocalDisk, in
         ' megabytes.
         If CDec(TotalFreeDiskSpace) < RequiredSpace Then
             Throw New Exception(TotalFreeDiskSpace & " MB available disk space, OTIIS requires at least " & RequiredSpace & "MB free disk space.")
