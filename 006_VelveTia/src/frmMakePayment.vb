@@ -1100,10 +1100,10 @@ Public Class frmMakePayment
         Const ADDRESS_NOT_VALID As String = "Please enter a valid address"
         Const CITY_NOT_VALID As String = "Please enter a valid city"
 
-        Dim contactNumberPattern As Regex = New Regex("^[0-9]*${5,20}")
+        Dim contactNumberPattern As Regex = New Regex("^[0-9]{5,20}$")
         Dim emailPattern As Regex = New Regex("^[_a-zA-Z0-9-]+(\.[_a-zA-Z0-9-]+)*@[a-zA-Z0-9-]+(\.[a-zA-Z0-9-]+)*(\.[a-zA-Z]{2,})$")
         Dim usernamePattern As Regex = New Regex("^[a-zA-Z0-9.]*${6,20}")
-        Dim mobileNumberPattern As Regex = New Regex("^[0-9]*${5,20}")
+        Dim mobileNumberPattern As Regex = New Regex("^[0-9]{5,20}$")
         ' Unanchored, so a name passes if it contains at least one Latin letter anywhere.
         Dim firstNamePattern As Regex = New Regex("[a-zA-Z]")
         Dim lastNamePattern As Regex = New Regex("[a-zA-Z]")

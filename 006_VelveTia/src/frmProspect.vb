@@ -526,7 +526,7 @@ Public Class frmProspect
         Dim regPhoneFormat As Regex = New Regex("^[0-9]*${5,20}")
         Dim regEmailFormat As Regex = New Regex("^[_a-zA-Z0-9-]+(\.[_a-zA-Z0-9-]+)*@[a-zA-Z0-9-]+(\.[a-zA-Z0-9-]+)*(\.[a-zA-Z]{2,})$")
         Dim regUsernameFormat As Regex = New Regex("^[a-zA-Z0-9.]*${6,20}")
-        Dim regPhoneNoFormat As Regex = New Regex("^[0-9]*${5,20}")
+        Dim regPhoneNoFormat As Regex = New Regex("^[0-9]{5,20}$")
         Dim regFirstNameFormat As Regex = New Regex("[a-zA-Z]")
         Dim regLastNameFormat As Regex = New Regex("[a-zA-Z]")
         Dim regPostCodeFormat As Regex = New Regex("[a-zA-Z]*(\d{1,10})(-\d{1,10})?$")
