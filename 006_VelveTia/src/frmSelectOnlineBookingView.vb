@@ -329,6 +329,7 @@ Public Class frmSelectOnlineBookingView
         LoadBookingView()
     End Sub
     Private Sub CreateRightClickMenu()
+        If BookingContextMenuStrip IsNot Nothing Then BookingContextMenuStrip.Dispose()
         BookingContextMenuStrip = New ContextMenuStrip()
         BookingContextMenuStrip.LayoutStyle = ToolStripLayoutStyle.StackWithOverflow
 
@@ -367,7 +368,7 @@ Public Class frmSelectOnlineBookingView
         ' Indexes 1, 2 and 4 are New Casual Booking, Repeat Casual Booking and Check Out in the
         ' new-slot menus built above. They are greyed out for normal-only resources and whenever
         ' the 30-minute slot from the clicked time is after hours, closed or a holiday.
-        If CurrentType = BookingType.NewNormalBooking OrElse Not IsBookingAfterHour(SelectedTimeSlot, SelectedTimeSlot.AddMinutes(30)) Then
+        If CurrentType = BookingType.NewNormalBooking OrElse (CurrentType = BookingType.NewCasualBooking AndAlso Not IsBookingAfterHour(SelectedTimeSlot, SelectedTimeSlot.AddMinutes(30))) Then
             BookingContextMenuStrip.Items(1).Enabled = False
             BookingContextMenuStrip.Items(2).Enabled = False
             BookingContextMenuStrip.Items(4).Enabled = False
@@ -628,6 +629,7 @@ Public Class frmSelectOnlineBookingView
             Dim DResult As DialogResult = OTIISMessageBox.Show("Are you sure you want to cancel this booking?", CancelNormalBooking, MessageBoxButtons.YesNo, MessageBoxIcon.Question, MessageBoxDefaultButton.Button2)
             If DResult = Windows.Forms.DialogResult.Yes Then
                 theSystem.DeleteBooking(SelectedBooking.RefNo, SelectedBooking, OTIISServerTime, CurrentUser.MyCredential.username)
+                LoadBookingView()
             End If
         End If
     End Sub
