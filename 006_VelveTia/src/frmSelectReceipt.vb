@@ -242,6 +242,7 @@ Public Class frmSelectReceipt
             End If
 
             Me.dgReceipt.DataSource = theView
+            Me.UpdateStatusbar()
 
         End If
 
@@ -300,6 +301,7 @@ Public Class frmSelectReceipt
                     theView = _Client.GetAllReceipts
                 End If
                 Me.dgReceipt.DataSource = theView
+                Me.UpdateStatusbar()
 
             End If
         Else
