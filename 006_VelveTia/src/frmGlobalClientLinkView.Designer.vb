@@ -192,7 +192,7 @@ Partial Class frmGlobalClientLinkView
         '
         'btnAdd
         '
-        Me.btnAdd.Anchor = (System.Windows.Forms.AnchorStyles.Bottom Or System.Windows.Forms.AnchorStyles.Right)
+        Me.btnAdd.Anchor = (System.Windows.Forms.AnchorStyles.Bottom Or System.Windows.Forms.AnchorStyles.Left)
         Me.btnAdd.DialogResult = System.Windows.Forms.DialogResult.Cancel
         Me.btnAdd.Location = New System.Drawing.Point(8, 512)
         Me.btnAdd.Name = "btnAdd"

@@ -295,7 +295,7 @@ Partial Class frmSelectOnlineSaleProspect
         '
         'btnSendActivationEmail
         '
-        Me.btnSendActivationEmail.Anchor = CType((System.Windows.Forms.AnchorStyles.Bottom Or System.Windows.Forms.AnchorStyles.Right), System.Windows.Forms.AnchorStyles)
+        Me.btnSendActivationEmail.Anchor = CType((System.Windows.Forms.AnchorStyles.Bottom Or System.Windows.Forms.AnchorStyles.Left), System.Windows.Forms.AnchorStyles)
         Me.btnSendActivationEmail.Location = New System.Drawing.Point(8, 376)
         Me.btnSendActivationEmail.Name = "btnSendActivationEmail"
         Me.btnSendActivationEmail.Size = New System.Drawing.Size(136, 24)
