@@ -804,4 +804,30 @@ Public Class JobsItemsSitesTests
             Scalar("DELETE FROM tblUserOnSite WHERE Username='tj072'") : Scalar("DELETE FROM tblUser WHERE Username='tj072'")
         End Try
     End Sub
+
+    ''' As frmSelectItemMaster (Virtual Office > Edit Virtual Office): a code typed in the search box, then Search.
+    <Fact>
+    Public Sub J035_VirtualOfficeSearchShowsOnlyMatchingItems()
+        Dim theSystem As New OTIISSystem("admin", "admin", False)
+        RemoveItem("TJ35A") : RemoveItem("TJ35B")
+        Try
+            AddItem(theSystem, "TJ35A").ItemType = OTIISItemType.VirtualOffice
+            AddItem(theSystem, "TJ35B").ItemType = OTIISItemType.VirtualOffice
+            theSystem.SaveChanges()
+            Const f As Reflection.BindingFlags = Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Instance
+            Type.GetType("VelveTia.Globals, VelveTia").GetProperty("_theSystem", Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Static).SetValue(Nothing, theSystem)
+            Using form As New VelveTia.frmSelectItemMaster
+                Dim ctl As Func(Of String, Object) = Function(n) form.GetType().GetProperty(n, f).GetValue(form)
+                form.GetType().GetMethod("ShowAllVirtualOfficeItems", f).Invoke(form, Nothing)
+                CType(ctl("txtCriteria"), TextBox).Text = "TJ35B"
+                CType(ctl("btnSearch"), Button).PerformClick()
+                Dim v As DataView = CType(CType(ctl("dgItemMaster"), DataGrid).DataSource, DataView)
+                Assert.Equal(1, v.Count)
+                Assert.Equal("TJ35B", v(0)("ItemCode"))
+            End Using
+        Finally
+            RemoveItem("TJ35A") : RemoveItem("TJ35B")
+        End Try
+    End Sub
+
 End Class
