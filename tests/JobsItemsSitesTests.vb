@@ -830,4 +830,29 @@ Public Class JobsItemsSitesTests
         End Try
     End Sub
 
+    ''' As frmSelectItemPrice: an activity group with an item chosen, then one without items.
+    <Fact>
+    Public Sub J019_GroupWithoutItemsLeavesNoItemSelected()
+        Dim theSystem As New OTIISSystem("admin", "admin", False)
+        RemoveItem("TJ19I") : RemoveItem("TJ19E")
+        Try
+            AddItem(theSystem, "TJ19I")
+            theSystem.AddActivityGroup("TJ19E", "Activity TJ19E", theSystem.GetActivityGroupByCode("TJ19I").InvoiceGroup)
+            theSystem.SaveChanges()
+            Const f As Reflection.BindingFlags = Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Instance
+            Type.GetType("VelveTia.Globals, VelveTia").GetProperty("_theSystem", Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Static).SetValue(Nothing, theSystem)
+            Using form As New VelveTia.frmSelectItemPrice
+                Dim ctl As Func(Of String, Object) = Function(n) form.GetType().GetProperty(n, f).GetValue(form)
+                form.GetType().GetMethod("ShowItemPrice", f).Invoke(form, Nothing)
+                Dim cbo As ComboBox = CType(ctl("cboActivityGroup"), ComboBox)
+                cbo.SelectedIndex = cbo.Items.IndexOf("TJ19I")
+                Assert.Equal("Item TJ19I", CType(ctl("txtItemName"), TextBox).Text)
+                cbo.SelectedIndex = cbo.Items.IndexOf("TJ19E")
+                Assert.Equal("", CType(ctl("txtItemName"), TextBox).Text)
+                Assert.Null(form.GetType().GetField("_ItemMaster", f).GetValue(form))
+            End Using
+        Finally
+            RemoveItem("TJ19I") : RemoveItem("TJ19E")
+        End Try
+    End Sub
 End Class
