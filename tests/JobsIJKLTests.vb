@@ -886,4 +886,21 @@ Public Class JobsIJKLTests
             Remove("J108")
         End Try
     End Sub
+
+    ''' As frmSelectOnlineBookingView's right click on a booking after a right click on a Saturday (closed) slot.
+    <Fact>
+    Public Sub J118_BookingMenuOpensAfterAClosedDaySlotWasClicked()
+        Dim theSystem As New OTIISSystem("admin", "admin", False)
+        Const f As Reflection.BindingFlags = Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Instance
+        Type.GetType("VelveTia.Globals, VelveTia").GetProperty("_theSystem", Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Static).SetValue(Nothing, theSystem)
+        Using form As New VelveTia.frmSelectOnlineBookingView
+            Dim t As Type = form.GetType(), ct As Reflection.FieldInfo = t.GetField("CurrentType", f)
+            t.GetField("_Site", f).SetValue(form, theSystem.CurrentSite)
+            t.GetField("_SelectedTimeSlot", f).SetValue(form, New Date(2030, 1, 5, 10, 0, 0))
+            ct.SetValue(form, [Enum].Parse(ct.FieldType, "UpdateNormalBooking"))
+            t.GetMethod("CreateRightClickMenu", f).Invoke(form, Nothing)
+            t.GetMethod("cms_Opening", f).Invoke(form, New Object() {Nothing, New ComponentModel.CancelEventArgs})
+            Assert.Equal(2, CType(t.GetField("BookingContextMenuStrip", f).GetValue(form), ContextMenuStrip).Items.Count)
+        End Using
+    End Sub
 End Class
