@@ -674,6 +674,23 @@ Public Class JobsItemsSitesTests
         End Try
     End Sub
 
+    ''' As frmSite (Edit) of SYD01: limits typed with a thousands separator, then OK.
+    <Fact>
+    Public Sub J030_LimitsTypedWithAThousandsSeparatorAreTakenWhole()
+        Dim theSystem As New OTIISSystem("admin", "admin", False)
+        Const f As Reflection.BindingFlags = Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Instance
+        Type.GetType("VelveTia.Globals, VelveTia").GetProperty("_theSystem", Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Static).SetValue(Nothing, theSystem)
+        Using form As New VelveTia.frmSite
+            Dim ctl As Func(Of String, Object) = Function(n) form.GetType().GetProperty(n, f).GetValue(form)
+            form.GetType().GetMethod("ShowEdit", f).Invoke(form, New Object() {theSystem.CurrentSite})
+            CType(ctl("txtCallLimit"), TextBox).Text = "1,500.50"
+            CType(ctl("txtNetLimit"), TextBox).Text = "2,000"
+            CType(ctl("btnOK"), Button).PerformClick()
+        End Using
+        Assert.Equal(1500.5D, theSystem.CurrentSite.CallTransactionLimit)
+        Assert.Equal(2000D, theSystem.CurrentSite.InternetUsageTransactionLimit)
+    End Sub
+
     ''' As frmSelectSiteContent: rows stored before the session, listed for Australia and for - View All -.
     <Fact>
     Public Sub J033_StoredSiteContentIsListed()
@@ -785,6 +802,57 @@ Public Class JobsItemsSitesTests
             Assert.Equal(0, CInt(Scalar("SELECT COUNT(*) FROM tblUserOnSite WHERE Username='tj072'")))
         Finally
             Scalar("DELETE FROM tblUserOnSite WHERE Username='tj072'") : Scalar("DELETE FROM tblUser WHERE Username='tj072'")
+        End Try
+    End Sub
+
+    ''' As frmSelectItemMaster (Virtual Office > Edit Virtual Office): a code typed in the search box, then Search.
+    <Fact>
+    Public Sub J035_VirtualOfficeSearchShowsOnlyMatchingItems()
+        Dim theSystem As New OTIISSystem("admin", "admin", False)
+        RemoveItem("TJ35A") : RemoveItem("TJ35B")
+        Try
+            AddItem(theSystem, "TJ35A").ItemType = OTIISItemType.VirtualOffice
+            AddItem(theSystem, "TJ35B").ItemType = OTIISItemType.VirtualOffice
+            theSystem.SaveChanges()
+            Const f As Reflection.BindingFlags = Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Instance
+            Type.GetType("VelveTia.Globals, VelveTia").GetProperty("_theSystem", Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Static).SetValue(Nothing, theSystem)
+            Using form As New VelveTia.frmSelectItemMaster
+                Dim ctl As Func(Of String, Object) = Function(n) form.GetType().GetProperty(n, f).GetValue(form)
+                form.GetType().GetMethod("ShowAllVirtualOfficeItems", f).Invoke(form, Nothing)
+                CType(ctl("txtCriteria"), TextBox).Text = "TJ35B"
+                CType(ctl("btnSearch"), Button).PerformClick()
+                Dim v As DataView = CType(CType(ctl("dgItemMaster"), DataGrid).DataSource, DataView)
+                Assert.Equal(1, v.Count)
+                Assert.Equal("TJ35B", v(0)("ItemCode"))
+            End Using
+        Finally
+            RemoveItem("TJ35A") : RemoveItem("TJ35B")
+        End Try
+    End Sub
+
+    ''' As frmSelectItemPrice: an activity group with an item chosen, then one without items.
+    <Fact>
+    Public Sub J019_GroupWithoutItemsLeavesNoItemSelected()
+        Dim theSystem As New OTIISSystem("admin", "admin", False)
+        RemoveItem("TJ19I") : RemoveItem("TJ19E")
+        Try
+            AddItem(theSystem, "TJ19I")
+            theSystem.AddActivityGroup("TJ19E", "Activity TJ19E", theSystem.GetActivityGroupByCode("TJ19I").InvoiceGroup)
+            theSystem.SaveChanges()
+            Const f As Reflection.BindingFlags = Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Instance
+            Type.GetType("VelveTia.Globals, VelveTia").GetProperty("_theSystem", Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Static).SetValue(Nothing, theSystem)
+            Using form As New VelveTia.frmSelectItemPrice
+                Dim ctl As Func(Of String, Object) = Function(n) form.GetType().GetProperty(n, f).GetValue(form)
+                form.GetType().GetMethod("ShowItemPrice", f).Invoke(form, Nothing)
+                Dim cbo As ComboBox = CType(ctl("cboActivityGroup"), ComboBox)
+                cbo.SelectedIndex = cbo.Items.IndexOf("TJ19I")
+                Assert.Equal("Item TJ19I", CType(ctl("txtItemName"), TextBox).Text)
+                cbo.SelectedIndex = cbo.Items.IndexOf("TJ19E")
+                Assert.Equal("", CType(ctl("txtItemName"), TextBox).Text)
+                Assert.Null(form.GetType().GetField("_ItemMaster", f).GetValue(form))
+            End Using
+        Finally
+            RemoveItem("TJ19I") : RemoveItem("TJ19E")
         End Try
     End Sub
 End Class

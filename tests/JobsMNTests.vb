@@ -498,6 +498,37 @@ Public Class JobsMNTests
         End Try
     End Sub
 
+    ''' J133: frmTaskRecord (Edit), another task-timer item typed and left (Validating), then Cancel.
+    <Fact>
+    Public Sub J133_CancelledItemChangeLeavesTheTaskRecordsItem()
+        Dim theSystem As OTIISSystem = Setup("J133")
+        Try
+            Scalar("INSERT INTO tblItemMaster (ItemID, ItemCode, ItemName, ActivityID, ChargeType, ItemType, Discount, TaskTimer, LoyaltyCredit) VALUES ('J133B', 'J133B', 'Other item', 'J133', 3, 0, 0, 1, 0)")
+            Scalar("INSERT INTO tblAvailableItem (ItemID, CountryCode, SiteID) VALUES ('J133B', 'AU', 'SYD01')")
+            Dim t As Task = theSystem.CurrentUser.GetNewTaskObject(theSystem.CurrentSite)
+            t.Client = theSystem.CurrentSite.GetClientByCode("TJ133A")
+            t.Item = theSystem.CurrentSite.GetAvailableItemByCode("J133")
+            t.Start(Now) : t.Pause(Now.AddMinutes(20)) : t.CompleteTask(Now.AddMinutes(20))
+            theSystem.SaveChanges()
+            theSystem = New OTIISSystem("admin", "admin", False)
+            Const f As Reflection.BindingFlags = Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Instance
+            Type.GetType("VelveTia.Globals, VelveTia").GetProperty("_theSystem", Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Static).SetValue(Nothing, theSystem)
+            Dim r As TaskRecord = theSystem.CurrentSite.GetTaskRecord(CInt(Scalar("SELECT TaskRecordID FROM tblTaskRecord WHERE ClientCode='TJ133A'")))
+            Using form As New VelveTia.frmTaskRecord
+                form.GetType().GetMethod("ShowEdit", f).Invoke(form, New Object() {r})
+                CType(form.GetType().GetProperty("txtItemCode", f).GetValue(form), TextBox).Text = "J133B"
+                form.GetType().GetMethod("txtItem_Validating", f).Invoke(form, New Object() {Nothing, New System.ComponentModel.CancelEventArgs()})
+                CType(form.GetType().GetProperty("btnCancel", f).GetValue(form), Button).PerformClick()
+            End Using
+            Assert.Equal("J133", r.ItemCode)
+        Finally
+            Scalar("DELETE FROM tblTaskRecord WHERE ClientCode='TJ133A'")
+            Scalar("DELETE FROM tblAvailableItem WHERE ItemID='J133B'")
+            Scalar("DELETE FROM tblItemMaster WHERE ItemID='J133B'")
+            Remove("J133")
+        End Try
+    End Sub
+
     <Fact>
     Public Sub J131_GlobalMarkUpEndsTheAllocationAndGoesOnAtTheNewPrice()
         Dim theSystem As OTIISSystem = Setup("J131")
@@ -903,6 +934,41 @@ Public Class JobsMNTests
             End Using
         Finally
             Remove("J923")
+        End Try
+    End Sub
+
+    ''' View Receipt: the client code typed and cleared, the grid sorted by Amount (largest first),
+    ''' Select on the top row: the largest receipt is opened for editing.
+    <Fact>
+    Public Sub J134_SelectOpensTheReceiptShownInTheSortedList()
+        Dim theSystem As OTIISSystem = Setup("J935")
+        Try
+            Scalar("INSERT INTO tblPaymentMethod (PaymentCode, Name) VALUES (3, 'Cheque')")
+            Scalar("INSERT INTO tblCreditCard (CardTypeID, Name) VALUES (9935, 'Test card')")
+            theSystem = New OTIISSystem("admin", "admin", False)
+            Dim open As AccountPeriod = theSystem.CurrentSite.GetOpenPeriod
+            Dim c As Client = theSystem.CurrentSite.GetClientByCode("TJ935A")
+            c.AddReceipt(open, open.EndDate.AddDays(-1), 9999D, "Largest", OTIISPaymentMethod.VisaON)
+            c.AddReceipt(open, open.EndDate, 1D, "Latest", OTIISPaymentMethod.VisaON)
+            Const f As Reflection.BindingFlags = Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Instance
+            Type.GetType("VelveTia.Globals, VelveTia").GetProperty("_theSystem", Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Static).SetValue(Nothing, theSystem)
+            Using form As New VelveTia.frmSelectReceipt
+                Dim ctl As Func(Of String, Object) = Function(n) form.GetType().GetProperty(n, f).GetValue(form)
+                form.GetType().GetMethod("ShowAllCurrentReceipt", f).Invoke(form, Nothing)
+                CType(ctl("txtClient"), TextBox).Text = "T"
+                CType(ctl("txtClient"), TextBox).Text = ""
+                Dim grid As DataGrid = CType(ctl("dgReceipt"), DataGrid)
+                CType(grid.DataSource, DataView).Sort = "AmountPaid DESC"
+                grid.CurrentRowIndex = 0
+                CType(ctl("btnSelect"), Button).PerformClick()
+                Using edit As Form = CType(ctl("frmReceipt"), Form)
+                    Assert.Equal("Largest", CType(edit.GetType().GetProperty("txtNotes", f).GetValue(edit), TextBox).Text)
+                End Using
+            End Using
+        Finally
+            Scalar("DELETE FROM tblCreditCard WHERE CardTypeID=9935")
+            Scalar("DELETE FROM tblPaymentMethod WHERE PaymentCode=3")
+            Remove("J935")
         End Try
     End Sub
 End Class

@@ -79,6 +79,36 @@ Public Class JobsTaxAndSecurityTests
         End Try
     End Sub
 
+    ''' As frmServiceTaxRate's Add with Current ticked and the rate 7,5 typed on a machine whose
+    ''' decimal separator is a comma, then OK and File > Save: the rate is saved as 7.5.
+    <Fact>
+    Public Sub J052_ServiceTaxRateTypedWithADecimalCommaIsSavedWhole()
+        Dim s As OTIISSystem = Login()
+        Dim culture As Globalization.CultureInfo = Threading.Thread.CurrentThread.CurrentCulture
+        Try
+            s.GetCountry("AU").AddServiceTax(s.GetCountry("AU").ServiceTaxCount + 1, "JS908", "job service tax", 1)
+            s.SaveChanges()
+            s = Login()
+            Const f As Reflection.BindingFlags = Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Instance
+            Type.GetType("VelveTia.Globals, VelveTia").GetProperty("_theSystem", Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Static).SetValue(Nothing, s)
+            Threading.Thread.CurrentThread.CurrentCulture = New Globalization.CultureInfo("de-DE")
+            Using form As New VelveTia.frmServiceTaxRate
+                Dim ctl As Func(Of String, Object) = Function(n) form.GetType().GetProperty(n, f).GetValue(form)
+                form.GetType().GetMethod("ShowAdd", f).Invoke(form, New Object() {s.GetCountry("AU").GetServiceTax(s.GetCountry("AU").ServiceTaxCount - 1)})
+                CType(ctl("chkCurrent"), CheckBox).Checked = True
+                CType(ctl("txtRate"), TextBox).Text = "7,5"
+                CType(ctl("btnOK"), Button).PerformClick()
+            End Using
+            Threading.Thread.CurrentThread.CurrentCulture = culture
+            s.SaveChanges()
+            Assert.Equal(7.5D, CDec(Scalar("SELECT TaxRate FROM tblServiceTaxRate WHERE TaxCode IN (SELECT TaxCode FROM tblServiceTax WHERE Name='JS908')")))
+        Finally
+            Threading.Thread.CurrentThread.CurrentCulture = culture
+            Scalar("DELETE FROM tblServiceTaxRate WHERE TaxCode IN (SELECT TaxCode FROM tblServiceTax WHERE Name='JS908')")
+            Scalar("DELETE FROM tblServiceTax WHERE Name='JS908'")
+        End Try
+    End Sub
+
     <Fact>
     Public Sub J053_J054_J055_TaxRegionRegionalTaxAndRate_AreSaved()
         Dim s As OTIISSystem = Login()
@@ -136,6 +166,43 @@ Public Class JobsTaxAndSecurityTests
             Scalar("DELETE FROM tblRegionalTaxRate WHERE TaxCode IN (SELECT TaxCode FROM tblRegionalTax WHERE Name='Job regional tax J055')")
             Scalar("DELETE FROM tblRegionalTax WHERE Name='Job regional tax J055'")
             Scalar("DELETE FROM tblTaxRegion WHERE Description='Job region J055'")
+        End Try
+    End Sub
+
+    ''' View Regional Tax Rate with the stored data, where no country has a tax region: the screen
+    ''' opens with an empty country list.
+    <Fact>
+    Public Sub J055_RegionalTaxRateScreenOpensWhenNoCountryHasATaxRegion()
+        Const f As Reflection.BindingFlags = Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Instance
+        Type.GetType("VelveTia.Globals, VelveTia").GetProperty("_theSystem", Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Static).SetValue(Nothing, Login())
+        Using form As New VelveTia.frmSelectRegionalTaxRate
+            form.GetType().GetMethod("ShowSelectRegionalTaxRate", f).Invoke(form, Nothing)
+            Assert.Equal(0, CType(form.GetType().GetProperty("cboCountry", f).GetValue(form), ComboBox).Items.Count)
+        End Using
+    End Sub
+
+    ''' View Service Tax Rate with a second country chosen: the grid lists the rates of that
+    ''' country's own service tax.
+    <Fact>
+    Public Sub J052_SecondCountrysServiceTaxShowsItsOwnRates()
+        Try
+            Scalar("INSERT INTO tblCountry (CountryCode, Description, TaxOn, CurrencyCode, InterestRate, CalcDay, CultureCode, TSPriceCalcFactor, PortalCode, DefaultLanguage, OrderIndex) VALUES ('ZZ', 'Zedland', 1, 'AUD', 0, 1, 'en-AU', 1, 2, 1, 2)")
+            Scalar("INSERT INTO tblServiceTax (TaxCode, Name, Description, CountryCode, TaxLevel) VALUES (9521, 'JS952A', 'Test', 'AU', 1)")
+            Scalar("INSERT INTO tblServiceTax (TaxCode, Name, Description, CountryCode, TaxLevel) VALUES (9522, 'JS952Z', 'Test', 'ZZ', 1)")
+            Scalar("INSERT INTO tblServiceTaxRate (TaxCode, TaxRateRef, TaxRate, DateEffective, Mutiphier) VALUES (9521, 9521, 5, '2000-01-01', 1)")
+            Scalar("INSERT INTO tblServiceTaxRate (TaxCode, TaxRateRef, TaxRate, DateEffective, Mutiphier) VALUES (9522, 9522, 7, '2000-01-01', 1)")
+            Const f As Reflection.BindingFlags = Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Instance
+            Type.GetType("VelveTia.Globals, VelveTia").GetProperty("_theSystem", Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Static).SetValue(Nothing, Login())
+            Using form As New VelveTia.frmSelectServiceTaxRate
+                Dim ctl As Func(Of String, Object) = Function(n) form.GetType().GetProperty(n, f).GetValue(form)
+                form.GetType().GetMethod("ShowTaxRate", f).Invoke(form, Nothing)
+                CType(ctl("cboCountry"), ComboBox).SelectedItem = "Zedland"
+                Assert.Equal(7D, CDec(CType(CType(ctl("dgTaxCode"), DataGrid).DataSource, DataView)(0)("TaxRate")))
+            End Using
+        Finally
+            Scalar("DELETE FROM tblServiceTaxRate WHERE TaxCode IN (9521, 9522)")
+            Scalar("DELETE FROM tblServiceTax WHERE TaxCode IN (9521, 9522)")
+            Scalar("DELETE FROM tblCountry WHERE CountryCode='ZZ'")
         End Try
     End Sub
 
@@ -248,6 +315,31 @@ Public Class JobsTaxAndSecurityTests
     End Sub
 
     <Fact>
+    Public Sub J071_AddUserWithTheTaskTimerTickedAndNoTimerGroups_IsSaved()
+        Dim s As OTIISSystem = Login()
+        Type.GetType("VelveTia.Globals, VelveTia").GetProperty("_theSystem", Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Static).SetValue(Nothing, s)
+        Const f As Reflection.BindingFlags = Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Instance
+        Try
+            ' User Management > Add User: the task timer box ticked, the details filled in, then OK and File > Save
+            Using frm As New VelveTia.frmUser
+                Dim ctl As Func(Of String, Control) = Function(n) CType(frm.GetType().GetProperty(n, f).GetValue(frm), Control)
+                frm.GetType().GetMethod("ShowAdd", f).Invoke(frm, Nothing)
+                CType(ctl("chkTaskTimer"), CheckBox).Checked = True
+                ctl("txtUsername").Text = "jobtimer"
+                ctl("txtPassword").Text = "secret9" : ctl("txtPassword2").Text = "secret9"
+                ctl("txtFirstname").Text = "Job" : ctl("txtLastname").Text = "Timer"
+                ctl("txtEmail").Text = "timer@example.test"
+                CType(ctl("btnOK"), Button).PerformClick()
+            End Using
+            s.SaveChanges()
+            Assert.Equal(1, CInt(Scalar("SELECT COUNT(*) FROM tblUser WHERE Username='jobtimer'")))
+        Finally
+            Scalar("DELETE FROM tblUserOnSite WHERE Username='jobtimer'")
+            Scalar("DELETE FROM tblUser WHERE Username='jobtimer'")
+        End Try
+    End Sub
+
+    <Fact>
     Public Sub J074_SecurityMatrix_TicksAMenuForAGroupAndLeavesTheOthersClosed()
         Dim s As OTIISSystem = Login()
         Try
@@ -345,6 +437,24 @@ Public Class JobsTaxAndSecurityTests
         For Each t As String In New String() {"tblTaxTransaction", "tblExternalTransaction", "tblContact", "tblAddress", "tblClient"}
             Scalar("DELETE FROM " & t & " WHERE ClientID IN (SELECT ClientID FROM tblClient WHERE ClientCode=@p0)", Code)
         Next
+    End Sub
+
+    ''' As frmTaxCode (Add): a code of eleven digits, which its box allows, then OK.
+    <Fact>
+    Public Sub J047_TaxCodeTooLargeForAnIntegerIsRefusedOnOK()
+        Dim s As OTIISSystem = Login()
+        Const f As Reflection.BindingFlags = Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Instance
+        Type.GetType("VelveTia.Globals, VelveTia").GetProperty("_theSystem", Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Static).SetValue(Nothing, s)
+        Dim Count As Integer = s.TaxCount
+        Using form As New VelveTia.frmTaxCode
+            Dim ctl As Func(Of String, Object) = Function(n) form.GetType().GetProperty(n, f).GetValue(form)
+            form.GetType().GetMethod("ShowAdd", f).Invoke(form, Nothing)
+            CType(ctl("txtTaxName"), TextBox).Text = "JT047"
+            CType(ctl("txtTaxCode"), TextBox).Text = "12345678901"
+            CType(ctl("btnOK"), Button).PerformClick()
+            Assert.Equal("Please enter positive integer value", CType(ctl("StatusBar1"), StatusBar).Panels(0).Text)
+        End Using
+        Assert.Equal(Count, s.TaxCount)
     End Sub
 
     <Fact>
