@@ -182,7 +182,7 @@ Public Class frmTaxCode
 #Region "Validate Entry function"
     Private Function ValidateEntry() As Boolean
         Dim TaxCodeNumber As Double
-        Dim TaxLevelNumber As Integer
+        Dim TaxLevelNumber As Double
         Dim aCode As Tax
         Dim aCountry As Country
 
@@ -210,15 +210,9 @@ Public Class frmTaxCode
             Return False
         End If
 
-        If Math.Abs(Math.Round(CDbl(txtTaxLevel.Text))) > Integer.MaxValue Then
-            Me.StatusBar1.Panels(0).Text = "Please enter positive integer value"
-            txtTaxLevel.Focus()
-            Return False
-        End If
+        TaxLevelNumber = Math.Round(CDbl(txtTaxLevel.Text))
 
-        TaxLevelNumber = CInt(txtTaxLevel.Text)
-
-        If TaxLevelNumber <= 0 Then
+        If TaxLevelNumber <= 0 OrElse TaxLevelNumber > Integer.MaxValue Then
             Me.StatusBar1.Panels(0).Text = "Please enter positive integer value"
             txtTaxLevel.Focus()
             Return False
