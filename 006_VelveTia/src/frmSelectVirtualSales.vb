@@ -19,9 +19,6 @@ Public Class frmSelectVirtualSales
         LoadVirtualItems()
         FormatDataGrid()
         LoadCurrentSales()
-
-        ' The count is shown after the initial load and refreshed by each reload.
-        StatusBarPanel1.Text = "No of Sales Record:" & CType(theView.Count(), String)
         Me.Show()
     End Sub
     Private Sub LoadVirtualItems()
