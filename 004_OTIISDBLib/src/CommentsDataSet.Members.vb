@@ -1,4 +1,6 @@
-' Typed DataSet pieces of CommentsDataSet that no file of the first commit holds, in the generated style.
+' Members of CommentsDataSet that no other piece holds, in the generated style: the DataSet's constructor,
+' table fields and properties, Clone, InitVars, InitClass and SchemaChanged, the row-change delegates and
+' event classes of its tables, and the rest of their DataTables and rows.
 
 Partial Public Class CommentsDataSet
     Private tabletblComments As tblCommentsDataTable

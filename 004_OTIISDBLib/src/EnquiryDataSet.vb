@@ -1,4 +1,5 @@
-' Typed DataSet pieces of EnquiryDataSet that no file of the first commit holds, in the generated style.
+' EnquiryDataSet: the typed DataSet of the tables tblEnquiry, tblEnquiry_SuiteSelection, tblEnquiry_SuiteDeal
+' and tblEnquiry_ValueAdd, with their rows and row-change events, in the generated style.
 
 <Global.System.Serializable(),  _
  Global.System.ComponentModel.DesignerCategoryAttribute("code"),  _

@@ -1,4 +1,5 @@
-' Typed DataSet pieces of FullExtensionDataSet that no file of the first commit holds, in the generated style.
+' FullExtensionDataSet: the typed DataSet of the table view_FullExtensionNumber, with its rows and row-change
+' events, in the generated style.
 
 <Global.System.Serializable(),  _
  Global.System.ComponentModel.DesignerCategoryAttribute("code"),  _

@@ -1,4 +1,5 @@
-' Typed DataSet pieces of HottdeskUserDataSet that no file of the first commit holds, in the generated style.
+' Members of HottdeskUserDataSet that no other piece holds, in the generated style: the row-change delegates
+' and event classes of its tables, and the rest of their DataTables and rows.
 
 Partial Public Class HottdeskUserDataSet
     Public Delegate Sub tblClientCredentialRowChangeEventHandler(ByVal sender As Object, ByVal e As tblClientCredentialRowChangeEvent)

@@ -1,4 +1,6 @@
-' Typed DataSet pieces of ProposedTenancyDataSet that no file of the first commit holds, in the generated style.
+' Members of ProposedTenancyDataSet that no other piece holds, in the generated style: the DataSet's InitClass
+' and SchemaChanged, the row-change delegates and event classes of its tables, and the rest of their
+' DataTables and rows.
 
 Partial Public Class ProposedTenancyDataSet
     Private Sub InitClass()

@@ -1,4 +1,5 @@
-' Typed DataSet pieces of SignUpOnlineItemDataSet that no file of the first commit holds, in the generated style.
+' SignUpOnlineItemDataSet: the typed DataSet of the tables stp_GetVOProductPriceByCity and view_SiteSetUpFee,
+' with their rows and row-change events, in the generated style.
 
 <Global.System.Serializable(),  _
  Global.System.ComponentModel.DesignerCategoryAttribute("code"),  _

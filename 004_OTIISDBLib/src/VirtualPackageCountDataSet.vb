@@ -1,4 +1,5 @@
-' Typed DataSet pieces of VirtualPackageCountDataSet that no file of the first commit holds, in the generated style.
+' VirtualPackageCountDataSet: the typed DataSet of the table view_PreviousVirtualPackageCountFactor, with its
+' rows and row-change events, in the generated style.
 
 <Global.System.Serializable(),  _
  Global.System.ComponentModel.DesignerCategoryAttribute("code"),  _

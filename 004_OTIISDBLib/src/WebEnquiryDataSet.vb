@@ -1,4 +1,5 @@
-' Typed DataSet pieces of WebEnquiryDataSet that no file of the first commit holds, in the generated style.
+' WebEnquiryDataSet: the typed DataSet of the tables view_WebEnquiry, view_WebEnquiryMyLocation and
+' view_WebEnquiryMyProduct, with their rows and row-change events, in the generated style.
 
 <Global.System.Serializable(),  _
  Global.System.ComponentModel.DesignerCategoryAttribute("code"),  _
