@@ -1,4 +1,6 @@
-' Typed DataSet pieces of OTIISDataSet that no file of the first commit holds, in the generated style.
+' Members of OTIISDataSet that no other piece holds, in the generated style: the DataSet's table
+' properties, Clone, InitVars() and SchemaChanged, most of the row-change delegates, the event classes
+' of its tables, and the rest of their DataTables and rows.
 
 Partial Public Class OTIISDataSet
     Public ReadOnly Property tblAccountPeriod() As tblAccountPeriodDataTable
