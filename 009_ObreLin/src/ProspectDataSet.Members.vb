@@ -1,7 +1,7 @@
-' Members of ProspectDataSet that its Designer pieces call or raise and no piece holds, written in
-' the generated style: the DataSet's InitClass with its tables and relations, the row-change
-' delegates and events, and the rest of view_Prospect, tblProspectFollowUpItem, tblProspectClient
-' and tblProspectAssignment with their rows.
+' Members of ProspectDataSet that its Designer files call or raise, in the generated style: the
+' DataSet's InitClass with its tables and relations, the row-change delegates and events, and the
+' rest of view_Prospect, tblProspectFollowUpItem, tblProspectClient and tblProspectAssignment with
+' their rows.
 Partial Public Class ProspectDataSet
 
     Private Sub InitClass()

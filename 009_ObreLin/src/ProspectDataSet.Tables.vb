@@ -1,4 +1,4 @@
-' The tables of ProspectDataSet that the DataSet names and no piece holds, in the generated style, with
+' The further tables of ProspectDataSet that the DataSet names, in the generated style, with
 ' the columns that its relations join on (ProspectID to tblProspectClient, PurchaseID to tblOnlinePurchase).
 Partial Public Class ProspectDataSet
 

@@ -1,4 +1,6 @@
-' Allocation-area members first written by the core developer; the allocations area owns them.
+' Further allocation members: the site's extension, VLAN, booking and resource lists, and the views,
+' PIN codes, wall ports, wireless users, team allocations, booking rules and items, D&T manual items
+' and office pre-approvals.
 
 Partial Public Class Site
 

@@ -1,4 +1,6 @@
-' Billing-area members first written by the core developer; the billing area owns them.
+' Further billing members: how payments are allocated to invoices, the receipts, journals, credit notes
+' and other transactions, a client's balances, payments and preview invoices, the site's transactions,
+' payments, preview invoices and month end, and the couriers with their zones and weights.
 
 ''' <summary>
 ''' How receipts, journals and credit notes pay invoices: each payment keeps allocation rows
