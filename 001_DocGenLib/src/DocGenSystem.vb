@@ -494,9 +494,9 @@ Public Class DocGenSystem
             Case DocGenCategoryType.ContractDocument, _
                  DocGenCategoryType.EventDocument, _
                  DocGenCategoryType.ExpatMovementDocument
-                docFolder = New DirectoryInfo(Environment.GetEnvironmentVariable("USERPROFILE") & "\My Documents\O.T.I.I.S\Documents\" & CategoryID.ToString)
+                docFolder = New DirectoryInfo(Environment.GetEnvironmentVariable("USERPROFILE") & OTIISDocDirectory & "\" & CategoryID.ToString)
             Case Else
-                docFolder = New DirectoryInfo(Environment.GetEnvironmentVariable("USERPROFILE") & "\My Documents\O.T.I.I.S\Report")
+                docFolder = New DirectoryInfo(Environment.GetEnvironmentVariable("USERPROFILE") & OTIISReportDirectory)
         End Select
 
         If Not docFolder.Exists Then
@@ -508,7 +508,7 @@ Public Class DocGenSystem
 
     Private Function GetLogFilePath() As String
         Dim docFolder As DirectoryInfo
-        docFolder = New DirectoryInfo(Environment.GetEnvironmentVariable("USERPROFILE") & "\My Documents\O.T.I.I.S\LOG\DocGen")
+        docFolder = New DirectoryInfo(Environment.GetEnvironmentVariable("USERPROFILE") & LogFileDirectory)
 
         If Not docFolder.Exists Then
             docFolder.Create()
@@ -595,7 +595,7 @@ Public Class DocGenSystem
 
         prevInvoiceFolder = _
             New DirectoryInfo(Environment.GetEnvironmentVariable("USERPROFILE") & _
-                "\My Documents\O.T.I.I.S\Preview\" & SiteID & "\" & PeriodCode & "\" & DocTemp.LanguageCode & "\" & SubFolder)
+                OTIISPreviewDirectory & "\" & SiteID & "\" & PeriodCode & "\" & DocTemp.LanguageCode & "\" & SubFolder)
 
         If Not prevInvoiceFolder.Exists Then
             prevInvoiceFolder.Create()
@@ -688,7 +688,7 @@ Public Class DocGenSystem
 
         invoiceFolder = _
             New DirectoryInfo(Environment.GetEnvironmentVariable("USERPROFILE") & _
-            "\My Documents\O.T.I.I.S\Invoices\" & SiteID & "\" & PeriodCode & "\" & DocTemp.LanguageCode & "\" & SubFolder)
+            InvoiceFileDirectory & "\" & SiteID & "\" & PeriodCode & "\" & DocTemp.LanguageCode & "\" & SubFolder)
         If Not invoiceFolder.Exists Then
             invoiceFolder.Create()
         End If
