@@ -10,7 +10,7 @@ Module InitialiseConfig
 #Region "Constants"
 
     ' consts for file name and the dataset table
-    Const CONFIFFILENAME As String = "\OTIISUpdate.xml" : Const CONFIGDATASET As String = "ConfigDataSet"
+    Const CONFIGFILENAME As String = "\OTIISUpdate.xml" : Const CONFIGDATASET As String = "ConfigDataSet"
 
     ' consts for the table and column names
     Const TBL_CONFIG As String = "tblConfig" : Const COL_CONFIG_VERSION As String = "Config_Version"
@@ -37,7 +37,7 @@ Module InitialiseConfig
 
         Try
 
-            If File.Exists(StartupPath & CONFIFFILENAME) Then
+            If File.Exists(StartupPath & CONFIGFILENAME) Then
                 Return True
             End If
 
@@ -56,7 +56,7 @@ Module InitialiseConfig
 
             ' Load the dataset from the XML document
             Dim config As New DataSet
-            config.ReadXml(StartupPath & CONFIFFILENAME)
+            config.ReadXml(StartupPath & CONFIGFILENAME)
 
             ' Are the versions the same? if so return boolean true, otherwise false
             If Application.ProductVersion = config.Tables(0).Rows(0)(COL_CONFIG_VERSION) Then
@@ -76,8 +76,8 @@ Module InitialiseConfig
         Try
 
             ' If an Old Version file exists, delete it before Creating a new file.
-            If File.Exists(StartupPath & CONFIFFILENAME) Then
-                File.Delete(StartupPath & CONFIFFILENAME)
+            If File.Exists(StartupPath & CONFIGFILENAME) Then
+                File.Delete(StartupPath & CONFIGFILENAME)
                 Return True
             Else
                 Return False
@@ -94,7 +94,7 @@ Module InitialiseConfig
         Try
 
             ' Create the object
-            Dim writer As New XmlTextWriter(StartupPath & CONFIFFILENAME, Nothing)
+            Dim writer As New XmlTextWriter(StartupPath & CONFIGFILENAME, Nothing)
 
             With writer ' Formatting attributes
 
@@ -151,7 +151,7 @@ Module InitialiseConfig
 
         'Read in the config file contents to the structure
         Dim config As New DataSet
-        config.ReadXml(StartupPath & CONFIFFILENAME)
+        config.ReadXml(StartupPath & CONFIGFILENAME)
 
         ' Load the update individual settings.
         Globals.Update_FileName = CType(config.Tables(0).Rows(0).Item(COL_UPDATE_FILENAME), String)
