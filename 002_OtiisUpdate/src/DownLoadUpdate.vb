@@ -496,7 +496,7 @@ Public Class DownLoadUpdate
     End Function
 
     Private _systemDiag As SystemDiagnostic
-    Private ReadOnly Property MySsystemDiagnostic() As SystemDiagnostic
+    Private ReadOnly Property MySystemDiagnostic() As SystemDiagnostic
         Get
             If _systemDiag Is Nothing Then
                 _systemDiag = New SystemDiagnostic()
@@ -512,7 +512,7 @@ Public Class DownLoadUpdate
     ''' <remarks>No discussion needed really</remarks>
     Public Function GetTotalDiskSpaceMB() As Integer
         Try
-            Return MySsystemDiagnostic.TotalDiskSpace
+            Return MySystemDiagnostic.TotalDiskSpace
         Catch ex As Exception
             WriteLog(ex.ToString)
             Return 0
@@ -525,7 +525,7 @@ Public Class DownLoadUpdate
     ''' <remarks>No discussion needed really</remarks>
     Public Function GetFreeDiskSpaceMB() As Integer
         Try
-            Return MySsystemDiagnostic.TotalFreeDiskSpace
+            Return MySystemDiagnostic.TotalFreeDiskSpace
         Catch ex As Exception
             WriteLog(ex.ToString)
             Return 0

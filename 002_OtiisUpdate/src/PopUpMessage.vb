@@ -14,8 +14,8 @@ Module PopUpMessage
         Globals.IconType = Icon
         Globals.PopUpMSG = Msg
 
-        Dim MF As New frmPopUp
-        MF.ShowDialog()
+        Dim popUp As New frmPopUp
+        popUp.ShowDialog()
 
     End Sub
 

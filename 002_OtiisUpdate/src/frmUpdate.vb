@@ -240,12 +240,12 @@ Public Class frmUpdate
     ''' The designer gives the pages TabIndex 0, 1 and 2, and this code uses TabIndex as the page's
     ''' position.
     ''' </summary>
-    Private Sub TabMove(ByVal TabMove As Integer)
-        If TabMove > 0 And Me.TabControl.SelectedTab.TabIndex < Me.TabControl.TabCount - 1 And Source_Net = "0" Then
+    Private Sub TabMove(ByVal Direction As Integer)
+        If Direction > 0 And Me.TabControl.SelectedTab.TabIndex < Me.TabControl.TabCount - 1 And Source_Net = "0" Then
             Me.TabControl.SelectedTab = Me.TabControl.TabPages(Me.TabControl.SelectedTab.TabIndex + 2)
-        ElseIf TabMove > 0 And Me.TabControl.SelectedTab.TabIndex < Me.TabControl.TabCount - 1 Then
+        ElseIf Direction > 0 And Me.TabControl.SelectedTab.TabIndex < Me.TabControl.TabCount - 1 Then
             Me.TabControl.SelectedTab = Me.TabControl.TabPages(Me.TabControl.SelectedTab.TabIndex + 1)
-        ElseIf TabMove < 0 And Me.TabControl.SelectedTab.TabIndex > 0 Then
+        ElseIf Direction < 0 And Me.TabControl.SelectedTab.TabIndex > 0 Then
             Me.TabControl.SelectedTab = Me.TabControl.TabPages(Me.TabControl.SelectedTab.TabIndex - 1)
         End If
 
@@ -301,10 +301,10 @@ Public Class frmUpdate
     End Sub
 
     Private Sub lnkNetworkConnection_LinkClicked(ByVal sender As System.Object, ByVal e As System.Windows.Forms.LinkLabelLinkClickedEventArgs) Handles lnkNetworkConnection.LinkClicked
-        Dim about As New frmNetworkConnection
+        Dim networkConnection As New frmNetworkConnection
 
-        about.ShowDialog(Me)
-        about.Dispose()
+        networkConnection.ShowDialog(Me)
+        networkConnection.Dispose()
     End Sub
 
 #End Region
