@@ -154,13 +154,13 @@ Public Class NetworkMeter
         ' The limits are inclusive: 0–15, 16–32, 33–64, then above. They match the band widths
         ' 54/340 ≈ 16%, 108/340 ≈ 32% and 218/340 ≈ 64%, so changing one means resizing its band.
         Select Case Speed
-            Case Is <= 15 'Very slow
+            Case Is <= NetworkSpeed.VerySlow 'Very slow
                 result = ColorVerySlow
 
-            Case Is <= 32 ' Slow
+            Case Is <= NetworkSpeed.Slow ' Slow
                 result = ColorSlow
 
-            Case Is <= 64
+            Case Is <= NetworkSpeed.Good
                 result = ColorGood
 
             Case Else

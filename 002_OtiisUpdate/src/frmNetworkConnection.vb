@@ -79,20 +79,20 @@ Public Class frmNetworkConnection
         ' Cases are tested top-down and each bound is inclusive, so exactly 32 rates Slow and only
         ' speeds above 64 rate Excellent. Zero or negative averages fall into Very Slow.
         Select Case Globals.AverageDownloadSpeed
-            Case Is <= 15 ' very slow connection
-                lblNetworkStatus.Text = "Very Slow"
+            Case Is <= NetworkSpeed.VerySlow ' very slow connection
+                lblNetworkStatus.Text = Speeds.VerySlow
                 tbNetworkStatusDescription.Text = My.Resources.Connection_VerySlow
 
-            Case Is <= 32 ' slow connection
-                lblNetworkStatus.Text = "Slow"
+            Case Is <= NetworkSpeed.Slow ' slow connection
+                lblNetworkStatus.Text = Speeds.Slow
                 tbNetworkStatusDescription.Text = My.Resources.Connection_Slow
 
-            Case Is <= 64 ' good connection
-                lblNetworkStatus.Text = "Good"
+            Case Is <= NetworkSpeed.Good ' good connection
+                lblNetworkStatus.Text = Speeds.Good
                 tbNetworkStatusDescription.Text = My.Resources.Connection_Good
 
             Case Else
-                lblNetworkStatus.Text = "Excellent !"
+                lblNetworkStatus.Text = Speeds.Excellent
                 tbNetworkStatusDescription.Text = My.Resources.Connection_Excellent
         End Select
     End Sub
