@@ -230,14 +230,14 @@ Public Class SystemDiagnostic
     End Sub
     Private Sub LoadWin32_BIOS()
         objBIOS = New ManagementObjectSearcher("SELECT * FROM Win32_BIOS")
-        Dim tmp() As String
-        Dim bios As String
+        Dim versions() As String
+        Dim version As String
         ' Every BIOSVersion entry is appended after a space, so the result starts with a space. It
         ' stays Nothing only if no entries come back.
         For Each objMgmt In objBIOS.Get
-            tmp = objMgmt("BIOSVersion")
-            For Each bios In tmp
-                _BIOSName += " " & bios
+            versions = objMgmt("BIOSVersion")
+            For Each version In versions
+                _BIOSName += " " & version
             Next
         Next
     End Sub
@@ -256,14 +256,14 @@ Public Class SystemDiagnostic
         Next
     End Sub
     Private Sub LoadOperatingSystem()
-        Dim tmp() As String
+        Dim fragment() As String
         objOS = New ManagementObjectSearcher("SELECT * FROM Win32_OperatingSystem")
         For Each objMgmt In objOS.Get()
             ' The WMI Name value is pipe-separated: field 0 is the product name and field 2 the
             ' partition. A value with fewer than three fields throws here.
-            tmp = Split(objMgmt("name").ToString, "|")
-            _OSName = tmp(0)
-            _PatitionInfo = tmp(2)
+            fragment = Split(objMgmt("name").ToString, "|")
+            _OSName = fragment(0)
+            _PatitionInfo = fragment(2)
             _OSVersion = objMgmt("version").ToString
             ' A machine with no service pack returns a null CSDVersion, so it is replaced with
             ' readable text.

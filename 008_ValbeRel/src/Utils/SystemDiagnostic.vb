@@ -46,19 +46,19 @@ Namespace Utils
         ''' </summary>
         ReadOnly Property BIOSName() As String
             Get
-                Dim Str1 As String
+                Dim result As String
 
                 If _BIOSName Is Nothing Then
                     LoadWin32_BIOS()
                 End If
 
                 Try
-                    Str1 = _BIOSName
+                    result = _BIOSName
                 Catch objException As Exception
-                    Str1 = "Unknown"
+                    result = "Unknown"
                 End Try
 
-                Return Str1
+                Return result
             End Get
         End Property
 
@@ -280,20 +280,20 @@ Namespace Utils
         End Sub
 
         Private Sub LoadWin32_BIOS()
-            Dim tmpArr As String()
-            Dim Str1 As String
+            Dim versions As String()
+            Dim version As String
 
             objBIOS = New ManagementObjectSearcher("SELECT * FROM Win32_BIOS")
 
             ' Only the first entry of the first BIOSVersion array is taken. If no row has one, the
             ' name ends up empty.
             For Each objMgmt In objBIOS.Get()
-                tmpArr = objMgmt("BIOSVersion")
-                If Not tmpArr Is Nothing Then
-                    For Each Str1 In tmpArr
-                        _BIOSName &= " " & Str1
+                versions = objMgmt("BIOSVersion")
+                If Not versions Is Nothing Then
+                    For Each version In versions
+                        _BIOSName &= " " & version
                         Exit Sub
-                    Next Str1
+                    Next version
                 End If
             Next objMgmt
 
