@@ -435,7 +435,7 @@ Public Class DownLoadUpdate
     ''' <remarks>Could introduce more error checking on that the file is infact there at this point and returns a value</remarks>
     Sub GetLocalSize()
 
-        Globals.UpdateSize = FileLen(Globals.Local_File).ToString
+        Globals.UpdateSize = FileLen(Globals.Local_File)
 
     End Sub
 
@@ -459,25 +459,23 @@ Public Class DownLoadUpdate
     ''' </remarks>
     Function LaunchUpdate() As Boolean
 
-        Dim ActiveUpdate As Process
-
         Try
 
             Select Case Globals.Source_Net
 
                 Case "1"
                     ' Launch update setup, "1" is internet update verified
-                    ActiveUpdate = Process.Start(OTIISDownloadPath)
+                    Process.Start(OTIISDownloadPath)
                     Return True
 
                 Case "0"
                     ' Launch update setup, "0" is back up textbox update
-                    ActiveUpdate = Process.Start(Globals.Local_File)
+                    Process.Start(Globals.Local_File)
                     Return True
 
                 Case "3"
                     ' Launch update setup, "3" is internet automatic update
-                    ActiveUpdate = Process.Start(OTIISDownloadPath)
+                    Process.Start(OTIISDownloadPath)
                     Return True
 
                 Case Else

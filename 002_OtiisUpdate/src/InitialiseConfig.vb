@@ -116,7 +116,7 @@ Module InitialiseConfig
                 .WriteElementString(COL_USER_AUTH, EncryptionString.EncryptStringMultiPass(CONST_USER_AUTH, 3))
                 .WriteElementString(COL_TEST_SITE, If(ConfigurationManager.AppSettings(COL_TEST_SITE), CONST_TEST_SITE))
                 .WriteElementString(COL_LOCAL_FILE, String.Empty)
-                .WriteElementString(COL_SOURCE_NET, CType(1, String))
+                .WriteElementString(COL_SOURCE_NET, "1")
 
                 ' Write the full end tags.
                 .WriteEndElement()

@@ -301,10 +301,9 @@ Public Class SystemDiagnostic
     End Sub
     Public Function CheckInternetConnection(ByVal TargetSiteURL As String) As String
         Try
-            Dim Uri As String = TargetSiteURL
             Dim req As System.Net.WebRequest
             Dim rsp As System.Net.WebResponse
-            req = System.Net.WebRequest.Create(New System.Uri(Uri))
+            req = System.Net.WebRequest.Create(New System.Uri(TargetSiteURL))
             ' The response is closed straight away to free the connection. Only reachability
             ' matters here, not the content.
             rsp = req.GetResponse()

@@ -384,10 +384,9 @@ Namespace Utils
 #Region " Public Method "
         Public Function CheckInternetConnection(ByVal TargetSiteURL As String) As String
             Try
-                Dim LoadSite As String = TargetSiteURL
                 ' An invalid or relative URL makes the Uri constructor throw, and that is reported
                 ' the same way as a network failure.
-                Dim Req As System.Net.WebRequest = System.Net.WebRequest.Create(New Uri(LoadSite))
+                Dim Req As System.Net.WebRequest = System.Net.WebRequest.Create(New Uri(TargetSiteURL))
                 Req.GetResponse().Close()
                 Return "Internet Connection has been found-"
             Catch ex As Exception
