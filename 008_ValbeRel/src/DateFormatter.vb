@@ -57,23 +57,19 @@ Public Module DateFormatter
     Public Function ConvertDateStringToDate(ByVal YYYYMMDD As String) As Date
         ' Characters 1-4 are the year, 5-6 the month and the last two the day. Non-numeric text or
         ' an impossible date throws.
-        Dim dateVal As New Date(CInt(Left(YYYYMMDD, 4)), CInt(Mid(YYYYMMDD, 5, 2)), CInt(Right(YYYYMMDD, 2)))
-        Return dateVal
+        Return New Date(CInt(Left(YYYYMMDD, 4)), CInt(Mid(YYYYMMDD, 5, 2)), CInt(Right(YYYYMMDD, 2)))
     End Function
 
     Public Function ConvertDateTimeStringDD_MM_YY_H24_mm_SSToDate(ByVal DD_MM_YY_h24_mm_SS As String) As Date
         ' Fixed positions DD-MM-YY HH:mm:SS: day 1-2, month 4-5, year 7-8, hour 10-11, minute
         ' 13-14, second 16-17. Separators are never checked, and the year is always 2000-2099.
-        Dim dateVal As New Date(CInt(Mid(DD_MM_YY_h24_mm_SS, 7, 2)) + 2000, CInt(Mid(DD_MM_YY_h24_mm_SS, 4, 2)), CInt(Left(DD_MM_YY_h24_mm_SS, 2)), CInt(Mid(DD_MM_YY_h24_mm_SS, 10, 2)), CInt(Mid(DD_MM_YY_h24_mm_SS, 13, 2)), CInt(Mid(DD_MM_YY_h24_mm_SS, 16, 2)))
-        Return dateVal
+        Return New Date(CInt(Mid(DD_MM_YY_h24_mm_SS, 7, 2)) + 2000, CInt(Mid(DD_MM_YY_h24_mm_SS, 4, 2)), CInt(Left(DD_MM_YY_h24_mm_SS, 2)), CInt(Mid(DD_MM_YY_h24_mm_SS, 10, 2)), CInt(Mid(DD_MM_YY_h24_mm_SS, 13, 2)), CInt(Mid(DD_MM_YY_h24_mm_SS, 16, 2)))
     End Function
 
 
     Public Function ConvertTimeStringH24_mm_SSToSec(ByVal H24_mm_SS As String) As Integer
-        Dim nSec As Integer
         ' For example, 01:30:15 gives 3600 + 1800 + 15 = 5415.
-        nSec = CInt(Left(H24_mm_SS, 2)) * 60 * 60 + CInt(CDbl(Mid(H24_mm_SS, 4, 2)) * 60) + CInt(Right(H24_mm_SS, 2))
-        Return nSec
+        Return CInt(Left(H24_mm_SS, 2)) * 60 * 60 + CInt(CDbl(Mid(H24_mm_SS, 4, 2)) * 60) + CInt(Right(H24_mm_SS, 2))
     End Function
 
     ''' <summary>
