@@ -1362,18 +1362,18 @@ Partial Public Class Site
         period._Row("PeriodStatus") = CInt(OTIISPeriodStatus.osClosed)
         period._Row("Processed") = True
         Dim nextStart As Date = period.EndDate.AddDays(1)
-        Dim r2 As DataRow = NewRow("tblAccountPeriod")
-        r2("SiteID") = SiteID
-        r2("PeriodCode") = nextStart.ToString("yyyyMM")
-        r2("PeriodStatus") = CInt(OTIISPeriodStatus.osOpen)
-        r2("StartDate") = nextStart
-        r2("EndDate") = nextStart.AddMonths(1).AddDays(-1)
-        r2("TransStartDate") = period.TransCloseDate.AddDays(1)
-        r2("TransCloseDate") = nextStart.AddMonths(1).AddDays(-1)
-        r2("RecStartDate") = period.RecEndDate.AddDays(1)
-        r2("RecEndDate") = period.RecEndDate.AddDays(1).AddMonths(1).AddDays(-1)
-        r2("Processed") = False
-        AddRow(r2)
+        Dim nextPeriod As DataRow = NewRow("tblAccountPeriod")
+        nextPeriod("SiteID") = SiteID
+        nextPeriod("PeriodCode") = nextStart.ToString("yyyyMM")
+        nextPeriod("PeriodStatus") = CInt(OTIISPeriodStatus.osOpen)
+        nextPeriod("StartDate") = nextStart
+        nextPeriod("EndDate") = nextStart.AddMonths(1).AddDays(-1)
+        nextPeriod("TransStartDate") = period.TransCloseDate.AddDays(1)
+        nextPeriod("TransCloseDate") = nextStart.AddMonths(1).AddDays(-1)
+        nextPeriod("RecStartDate") = period.RecEndDate.AddDays(1)
+        nextPeriod("RecEndDate") = period.RecEndDate.AddDays(1).AddMonths(1).AddDays(-1)
+        nextPeriod("Processed") = False
+        AddRow(nextPeriod)
         RaiseEvent ClosingProcessed(100)
         RaiseEvent ReadyToSaveClosedData()
         Dim changes As DataSet = Sys.Data.GetChanges()

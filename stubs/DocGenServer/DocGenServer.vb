@@ -51,10 +51,10 @@ Module DocGenServer
         Try
             Dim doc As New XmlDocument
             doc.Load(ctx.Request.InputStream)
-            Dim call1 As XmlElement = CType(doc.GetElementsByTagName("Body", SoapNS)(0).FirstChild, XmlElement)
-            op = call1.LocalName
+            Dim callElement As XmlElement = CType(doc.GetElementsByTagName("Body", SoapNS)(0).FirstChild, XmlElement)
+            op = callElement.LocalName
             ProcessQueue()
-            Dim result As Object = Invoke(op, call1)
+            Dim result As Object = Invoke(op, callElement)
             w.WriteStartElement(op & "Response", NS)
             If TypeOf result Is DataSet Then
                 w.WriteStartElement(op & "Result", NS)

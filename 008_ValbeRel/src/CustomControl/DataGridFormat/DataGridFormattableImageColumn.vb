@@ -33,10 +33,10 @@ Public Class DataGridFormattableImageColumn
         ' Every ImageList entry must be a Bitmap, or CType throws. The index must lie within the
         ' list.
         Dim img As Bitmap = CType(_ImageList.Item(e.ImageIndex), Bitmap)
-        Dim unit1 As GraphicsUnit = GraphicsUnit.Point
+        Dim unit As GraphicsUnit = GraphicsUnit.Point
         ' GetBounds takes the unit by reference and sets it to the unit of the rectangle it
         ' returns. The same variable is then passed to DrawImage.
-        Dim boundsImg As RectangleF = img.GetBounds(unit1)
+        Dim boundsImg As RectangleF = img.GetBounds(unit)
         Dim rectReg As Rectangle = Rectangle.Empty
         Dim oldRegion As Region = g.Clip
         rectReg = bounds
@@ -46,7 +46,7 @@ Public Class DataGridFormattableImageColumn
             Dim rectFImg As New RectangleF(boundsImg.X, boundsImg.Y, boundsImg.Width, boundsImg.Height)
             ' Drawn after the text, so the whole image is stretched over the cell bounds and
             ' covers the text.
-            g.DrawImage(img, rectFReg, rectFImg, unit1)
+            g.DrawImage(img, rectFReg, rectFImg, unit)
         End If
         g.Clip = oldRegion
         oldRegion.Dispose()
