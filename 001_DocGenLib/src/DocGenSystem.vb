@@ -603,7 +603,7 @@ Public Class DocGenSystem
         Return prevInvoiceFolder.FullName
     End Function
 
-    Private Const ErrMeesagePart As String = "Invoice file could not be found on Server. " & vbNewLine
+    Private Const ErrMessagePart As String = "Invoice file could not be found on Server. " & vbNewLine
     Public Function RetrievePreviewInvoice(ByVal JobID As Integer, ByVal InvoiceNo As String, _
                         ByVal SiteID As String, ByVal PeriodCode As String, _
                         ByVal DocTemplate As DocTemplate, ByVal DeletePrevious As Boolean) As String
@@ -612,20 +612,20 @@ Public Class DocGenSystem
         Dim FilePath As String = GetPreviewInvoiceFilePath(PeriodCode, SiteID, DocTemplate)
         ' The leading backslash is needed because FilePath comes back without a trailing one.
         ' Example: DocumentID 12, language "EN", invoice "A100" gives "\PREV-12-EN-A100.pdf".
-        Dim FN As String = "\PREV-" & DocTemplate.DocumentID & "-" & DocTemplate.LanguageCode & "-" & InvoiceNo & "." & DocGenExtensionType.pdf.ToString
+        Dim FileName As String = "\PREV-" & DocTemplate.DocumentID & "-" & DocTemplate.LanguageCode & "-" & InvoiceNo & "." & DocGenExtensionType.pdf.ToString
         ' The message frames the invoice number and template title between two lines of 65 dashes.
         ' It is shared by the SOAP and empty-download errors.
-        Dim ErrMsg As String = ErrMeesagePart & New String("-"c, 65) & vbNewLine & _
+        Dim ErrMsg As String = ErrMessagePart & New String("-"c, 65) & vbNewLine & _
                         "Invoice No:" & InvoiceNo & "  Invoice Template:" & DocTemplate.DocumentTitle & _
                         vbNewLine & New String("-"c, 65)
         Try
             ' An existing file is returned as-is unless DeletePrevious is set, in which case it is
             ' removed and downloaded fresh.
-            If File.Exists(FilePath & FN) Then
+            If File.Exists(FilePath & FileName) Then
                 If DeletePrevious Then
-                    File.Delete(FilePath & FN)
+                    File.Delete(FilePath & FileName)
                 Else
-                    Return FilePath & FN
+                    Return FilePath & FileName
                 End If
             End If
 
@@ -634,19 +634,19 @@ Public Class DocGenSystem
             If reportData Is Nothing Then
                 Throw New Exception(ErrMsg)
             Else
-                fs = New FileStream(FilePath & FN, FileMode.CreateNew)
+                fs = New FileStream(FilePath & FileName, FileMode.CreateNew)
                 bw = New BinaryWriter(fs)
                 bw.Write(reportData)
             End If
-            Return FilePath & FN
+            Return FilePath & FileName
         Catch SoapEx As SoapException
             Throw New FileNotFoundException(ErrMsg)
         Catch ex As Exception
             If Not fs Is Nothing Then
                 fs.Close()
             End If
-            If File.Exists(FilePath & FN) Then
-                File.Delete(FilePath & FN)
+            If File.Exists(FilePath & FileName) Then
+                File.Delete(FilePath & FileName)
             End If
             Throw ex
         Finally
@@ -702,17 +702,17 @@ Public Class DocGenSystem
         Dim bw As BinaryWriter = Nothing
         Dim FilePath As String = GetInvoiceFilePath(PeriodCode, SiteID, DocTemplate)
         ' Same naming as preview invoices but without the "PREV-" prefix, e.g. "\12-EN-A100.pdf".
-        Dim FN As String = "\" & DocTemplate.DocumentID & _
+        Dim FileName As String = "\" & DocTemplate.DocumentID & _
                         "-" & DocTemplate.LanguageCode & "-" & InvoiceNo & "." & DocGenExtensionType.pdf.ToString
-        Dim ErrMsg As String = ErrMeesagePart & New String("-"c, 65) & vbNewLine & _
+        Dim ErrMsg As String = ErrMessagePart & New String("-"c, 65) & vbNewLine & _
                         "Invoice No:" & InvoiceNo & "  Invoice Template:" & DocTemplate.DocumentTitle & _
                         vbNewLine & New String("-"c, 65)
         Try
-            If File.Exists(FilePath & FN) Then
+            If File.Exists(FilePath & FileName) Then
                 If DeletePrevious Then
-                    File.Delete(FilePath & FN)
+                    File.Delete(FilePath & FileName)
                 Else
-                    Return FilePath & FN
+                    Return FilePath & FileName
                 End If
             End If
 
@@ -720,19 +720,19 @@ Public Class DocGenSystem
             If reportData Is Nothing Then
                 Throw New Exception(ErrMsg)
             Else
-                fs = New FileStream(FilePath & FN, FileMode.CreateNew)
+                fs = New FileStream(FilePath & FileName, FileMode.CreateNew)
                 bw = New BinaryWriter(fs)
                 bw.Write(reportData)
             End If
-            Return FilePath & FN
+            Return FilePath & FileName
         Catch SoapEx As SoapException
             Throw New FileNotFoundException(ErrMsg)
         Catch ex As Exception
             If Not fs Is Nothing Then
                 fs.Close()
             End If
-            If File.Exists(FilePath & FN) Then
-                File.Delete(FilePath & FN)
+            If File.Exists(FilePath & FileName) Then
+                File.Delete(FilePath & FileName)
             End If
             Throw ex
         Finally
