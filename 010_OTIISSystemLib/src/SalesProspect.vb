@@ -171,13 +171,13 @@ Public Class Prospect
         _Row = Row
     End Sub
 
-    Private Function V(ByVal Column As String) As Object
+    Private Function ViewValue(ByVal Column As String) As Object
         If Not _Row.Table.Columns.Contains(Column) OrElse _Row.IsNull(Column) Then Return Nothing
         Return _Row(Column)
     End Function
 
-    Private Function S(ByVal Column As String) As String
-        Return CStr(IIf(V(Column) Is Nothing, String.Empty, V(Column)))
+    Private Function ViewText(ByVal Column As String) As String
+        Return CStr(IIf(ViewValue(Column) Is Nothing, String.Empty, ViewValue(Column)))
     End Function
 
     ''' <summary>The prospect's record in tblProspectClient, Nothing when the web database has none.</summary>
@@ -191,7 +191,7 @@ Public Class Prospect
         End Get
     End Property
 
-    Private Function D(ByVal Column As String) As Object
+    Private Function DetailValue(ByVal Column As String) As Object
         If Detail Is Nothing OrElse Not Detail.Table.Columns.Contains(Column) OrElse Detail.IsNull(Column) Then Return Nothing
         Return Detail(Column)
     End Function
@@ -204,13 +204,13 @@ Public Class Prospect
 
     Public ReadOnly Property ProspectID() As Integer Implements IProspect.ProspectID
         Get
-            Return V("ProspectID")
+            Return ViewValue("ProspectID")
         End Get
     End Property
 
     Public Property CompanyName() As String
         Get
-            Return S("AltCompanyName")
+            Return ViewText("AltCompanyName")
         End Get
         Set(ByVal Value As String)
             SetValue("AltCompanyName", "AltCompanyName", Value)
@@ -220,16 +220,16 @@ Public Class Prospect
 
     ''' <summary>The company name as tblProspectClient holds it (its main, not alternative, name).</summary>
     Public Function GetRowCompanyName() As String
-        Return CStr(IIf(D("CompanyName") Is Nothing, String.Empty, D("CompanyName")))
+        Return CStr(IIf(DetailValue("CompanyName") Is Nothing, String.Empty, DetailValue("CompanyName")))
     End Function
 
     Public Function GetRowAltCompanyName() As String
-        Return CStr(IIf(D("AltCompanyName") Is Nothing, CompanyName, D("AltCompanyName")))
+        Return CStr(IIf(DetailValue("AltCompanyName") Is Nothing, CompanyName, DetailValue("AltCompanyName")))
     End Function
 
     Public Property KanaCompanyName() As String
         Get
-            Return CStr(IIf(D("KanaCompanyName") Is Nothing, String.Empty, D("KanaCompanyName")))
+            Return CStr(IIf(DetailValue("KanaCompanyName") Is Nothing, String.Empty, DetailValue("KanaCompanyName")))
         End Get
         Set(ByVal Value As String)
             SetValue(Nothing, "KanaCompanyName", Value)
@@ -238,7 +238,7 @@ Public Class Prospect
 
     Public Property Salutation() As String
         Get
-            Return S("Salutation")
+            Return ViewText("Salutation")
         End Get
         Set(ByVal Value As String)
             SetValue("Salutation", "Salutation", Value)
@@ -247,7 +247,7 @@ Public Class Prospect
 
     Public Property Firstname() As String
         Get
-            Return S("AltFirstName")
+            Return ViewText("AltFirstName")
         End Get
         Set(ByVal Value As String)
             SetValue("AltFirstName", "AltFirstName", Value)
@@ -257,7 +257,7 @@ Public Class Prospect
 
     Public Property Lastname() As String
         Get
-            Return S("AltLastName")
+            Return ViewText("AltLastName")
         End Get
         Set(ByVal Value As String)
             SetValue("AltLastName", "AltLastName", Value)
@@ -274,7 +274,7 @@ Public Class Prospect
     ''' <summary>Street address, city and country: the alternative address lines 1 to 3 of the record.</summary>
     Public Property Address() As String
         Get
-            Return S("Address")
+            Return ViewText("Address")
         End Get
         Set(ByVal Value As String)
             SetValue("Address", "AltAddressLine1", Value)
@@ -283,7 +283,7 @@ Public Class Prospect
 
     Public Property City() As String
         Get
-            Return S("City")
+            Return ViewText("City")
         End Get
         Set(ByVal Value As String)
             SetValue("City", "AltAddressLine2", Value)
@@ -292,7 +292,7 @@ Public Class Prospect
 
     Public Property Country() As String
         Get
-            Return S("Country")
+            Return ViewText("Country")
         End Get
         Set(ByVal Value As String)
             SetValue("Country", "AltAddressLine3", Value)
@@ -301,7 +301,7 @@ Public Class Prospect
 
     Public Property PostCode() As String
         Get
-            Return S("PostCode")
+            Return ViewText("PostCode")
         End Get
         Set(ByVal Value As String)
             SetValue("PostCode", "PostCode", Value)
@@ -310,7 +310,7 @@ Public Class Prospect
 
     Public Property Email() As String
         Get
-            Return S("Email")
+            Return ViewText("Email")
         End Get
         Set(ByVal Value As String)
             SetValue("Email", "Email", Value)
@@ -319,7 +319,7 @@ Public Class Prospect
 
     Public Property Mobile() As String
         Get
-            Return S("Mobile")
+            Return ViewText("Mobile")
         End Get
         Set(ByVal Value As String)
             SetValue("Mobile", "Mobile", Value)
@@ -328,7 +328,7 @@ Public Class Prospect
 
     Public Property Phone() As String
         Get
-            Return CStr(IIf(D("Phone") Is Nothing, String.Empty, D("Phone")))
+            Return CStr(IIf(DetailValue("Phone") Is Nothing, String.Empty, DetailValue("Phone")))
         End Get
         Set(ByVal Value As String)
             SetValue(Nothing, "Phone", Value)
@@ -337,37 +337,37 @@ Public Class Prospect
 
     Public ReadOnly Property WebAddress() As String
         Get
-            Return CStr(IIf(D("WebAddress") Is Nothing, String.Empty, D("WebAddress")))
+            Return CStr(IIf(DetailValue("WebAddress") Is Nothing, String.Empty, DetailValue("WebAddress")))
         End Get
     End Property
 
     Public ReadOnly Property BusinessNumber() As String
         Get
-            Return CStr(IIf(D("BusinessNumber") Is Nothing, String.Empty, D("BusinessNumber")))
+            Return CStr(IIf(DetailValue("BusinessNumber") Is Nothing, String.Empty, DetailValue("BusinessNumber")))
         End Get
     End Property
 
     Public ReadOnly Property Username() As String
         Get
-            Return S("Username")
+            Return ViewText("Username")
         End Get
     End Property
 
     Public ReadOnly Property Notes() As String
         Get
-            Return S("Notes")
+            Return ViewText("Notes")
         End Get
     End Property
 
     Public ReadOnly Property CommentsFromEnquiry() As String
         Get
-            Return S("Comments")
+            Return ViewText("Comments")
         End Get
     End Property
 
     Public Property BusinessType() As BusinesssType
         Get
-            Dim r As DataRow = FirstRow("tblTypeOfBusiness", "InductryID=" & Q(D("IndustryID")))
+            Dim r As DataRow = FirstRow("tblTypeOfBusiness", "InductryID=" & Q(DetailValue("IndustryID")))
             If r Is Nothing Then Return Nothing
             Return New BusinesssType(r)
         End Get
@@ -378,7 +378,7 @@ Public Class Prospect
 
     Public Property MyLanguage() As Language
         Get
-            Return OTIISSystem.GetLanguageByID(CInt(V("LanguageID")))
+            Return OTIISSystem.GetLanguageByID(CInt(ViewValue("LanguageID")))
         End Get
         Set(ByVal Value As Language)
             SetValue("LanguageID", "LanguageID", Value.LanguageID)
@@ -387,20 +387,20 @@ Public Class Prospect
 
     Public ReadOnly Property Site() As Site
         Get
-            Return OTIISSystem.GetSite(S("SiteID"))
+            Return OTIISSystem.GetSite(ViewText("SiteID"))
         End Get
     End Property
 
     Public ReadOnly Property AssignTo() As User
         Get
-            If S("AssignTo").Length = 0 Then Return Nothing
-            Return Sys.GetUser(S("AssignTo"))
+            If ViewText("AssignTo").Length = 0 Then Return Nothing
+            Return Sys.GetUser(ViewText("AssignTo"))
         End Get
     End Property
 
     Public ReadOnly Property EnquiryStatus() As EnquiryStatus
         Get
-            Dim r As DataRow = FirstRow("tblEnquiryStatus", "EnquiryStatus=" & Q(CStr(V("Status"))))
+            Dim r As DataRow = FirstRow("tblEnquiryStatus", "EnquiryStatus=" & Q(CStr(ViewValue("Status"))))
             If r Is Nothing Then Return Nothing
             Return New EnquiryStatus(r)
         End Get
@@ -408,68 +408,68 @@ Public Class Prospect
 
     Public ReadOnly Property ProspectType() As OTIISEnquiryType
         Get
-            Return CInt(V("ClientTypeID"))
+            Return CInt(ViewValue("ClientTypeID"))
         End Get
     End Property
 
     Public ReadOnly Property EnquirySourceID() As Integer
         Get
-            Return V("EnquirySourceID")
+            Return ViewValue("EnquirySourceID")
         End Get
     End Property
 
     Public ReadOnly Property EnquirySourceDetailID() As Integer
         Get
-            Return V("EnquirySourceDetailID")
+            Return ViewValue("EnquirySourceDetailID")
         End Get
     End Property
 
     Public ReadOnly Property EnquirySourceNote() As String
         Get
-            Return S("EnquirySourceNote")
+            Return ViewText("EnquirySourceNote")
         End Get
     End Property
 
     Public ReadOnly Property NoOfPeople() As String
         Get
-            Return S("NoOfPeople")
+            Return ViewText("NoOfPeople")
         End Get
     End Property
 
     Public Function isNoOfPeopleNull() As Boolean
-        Return V("NoOfPeople") Is Nothing
+        Return ViewValue("NoOfPeople") Is Nothing
     End Function
 
     Public ReadOnly Property LeaseTerm() As Integer
         Get
-            Return V("LeaseTerm")
+            Return ViewValue("LeaseTerm")
         End Get
     End Property
 
     Public Function IsLeaseTermNull() As Boolean
-        Return V("LeaseTerm") Is Nothing
+        Return ViewValue("LeaseTerm") Is Nothing
     End Function
 
     Public ReadOnly Property StartingDateID() As Integer
         Get
-            Return V("StartingDateID")
+            Return ViewValue("StartingDateID")
         End Get
     End Property
 
     Public Function IsStartingDateIDNull() As Boolean
-        Return V("StartingDateID") Is Nothing
+        Return ViewValue("StartingDateID") Is Nothing
     End Function
 
     Public ReadOnly Property StartingDate() As Date
         Get
-            Return V("StartingDate")
+            Return ViewValue("StartingDate")
         End Get
     End Property
 
     ''' <summary>The free-trial extension and its site.</summary>
     Public ReadOnly Property ExtensionNo() As String
         Get
-            Return S("ExtensionNo")
+            Return ViewText("ExtensionNo")
         End Get
     End Property
 
@@ -481,39 +481,39 @@ Public Class Prospect
 
     Public ReadOnly Property ExtSiteID() As String
         Get
-            Return S("ExtSiteID")
+            Return ViewText("ExtSiteID")
         End Get
     End Property
 
     Public ReadOnly Property ExtSiteName() As String
         Get
-            Return S("ExtSiteName")
+            Return ViewText("ExtSiteName")
         End Get
     End Property
 
     Public ReadOnly Property FreeTrialExpiryDate() As String
         Get
-            If V("DateExpired") Is Nothing Then Return String.Empty
-            Return CDate(V("DateExpired")).ToShortDateString
+            If ViewValue("DateExpired") Is Nothing Then Return String.Empty
+            Return CDate(ViewValue("DateExpired")).ToShortDateString
         End Get
     End Property
 
     Public ReadOnly Property FreeTrialStatus() As String
         Get
-            Return S("FreeTrialStatusDesc")
+            Return ViewText("FreeTrialStatusDesc")
         End Get
     End Property
 
     Public ReadOnly Property FreeTrialStatusID() As Integer
         Get
-            Return V("FreeTrialStatus")
+            Return ViewValue("FreeTrialStatus")
         End Get
     End Property
 
     ''' <summary>The client made from the prospect; setting it records the link (tblVirtualOfficeClientCreation), saved with the data.</summary>
     Public Property ClientID() As String
         Get
-            Return S("ClientID")
+            Return ViewText("ClientID")
         End Get
         Set(ByVal Value As String)
             _Row("ClientID") = Value
@@ -592,7 +592,7 @@ Public Class Prospect
 
     ''' <summary>A new proposed tenancy of this prospect at the current site, from an online proposal if one is given.</summary>
     Public Function GetNewProposedTenancy(ByVal Proposal As OnlineProposal) As ProposedTenancy
-        Dim t As ProposedTenancy = ProposedTenancy.CreateNew(ProspectID, Sys.CurrentSite.SiteID, CInt(V("LanguageID")))
+        Dim t As ProposedTenancy = ProposedTenancy.CreateNew(ProspectID, Sys.CurrentSite.SiteID, CInt(ViewValue("LanguageID")))
         If Proposal IsNot Nothing Then
             t.ProposalNo = Proposal.ProposalNo
             t.Deal.AuthCode = Proposal.AuthCode
@@ -620,7 +620,7 @@ Public Class Prospect
     ''' <summary>Writes the changed details to tblProspectClient, and the payment and purchase set on the prospect.</summary>
     Public Sub UpdateDetails()
         If Detail IsNot Nothing Then SalesUpdateChanged(WebDB & "tblProspectClient", Detail, "ProspectID")
-        SaveOrder(ProspectID, S("SiteID"), CInt(V("LanguageID")))
+        SaveOrder(ProspectID, ViewText("SiteID"), CInt(ViewValue("LanguageID")))
         _Row.AcceptChanges()
     End Sub
 End Class

@@ -98,25 +98,25 @@ Public Class WSContact
         _Row = Row
     End Sub
 
-    Private Function V(ByVal Column As String) As String
+    Private Function ColumnText(ByVal Column As String) As String
         Return CStr(IIf(_Row.IsNull(Column), String.Empty, _Row(Column)))
     End Function
 
     Public ReadOnly Property ExtNo() As String
         Get
-            Return V("ExtNo")
+            Return ColumnText("ExtNo")
         End Get
     End Property
 
     Public ReadOnly Property Firstname() As String
         Get
-            Return V("Firstname")
+            Return ColumnText("Firstname")
         End Get
     End Property
 
     Public ReadOnly Property Surname() As String
         Get
-            Return V("Surname")
+            Return ColumnText("Surname")
         End Get
     End Property
 
@@ -134,7 +134,7 @@ Public Class WSContact
 
     Public Property Home() As String
         Get
-            Return V("Home")
+            Return ColumnText("Home")
         End Get
         Set(ByVal Value As String)
             _Row("Home") = Value
@@ -143,7 +143,7 @@ Public Class WSContact
 
     Public Property Mobile() As String
         Get
-            Return V("Mobile")
+            Return ColumnText("Mobile")
         End Get
         Set(ByVal Value As String)
             _Row("Mobile") = Value
@@ -152,7 +152,7 @@ Public Class WSContact
 
     Public Property Notes() As String
         Get
-            Return V("Notes")
+            Return ColumnText("Notes")
         End Get
         Set(ByVal Value As String)
             _Row("Notes") = Value
