@@ -435,7 +435,7 @@ Public Class DownLoadUpdate
     ''' <remarks>Could introduce more error checking on that the file is infact there at this point and returns a value</remarks>
     Sub GetLocalSize()
 
-        Globals.UpdateSize = FileLen(Globals.Local_File).ToString
+        Globals.UpdateSize = FileLen(Globals.Local_File)
 
     End Sub
 
@@ -459,25 +459,23 @@ Public Class DownLoadUpdate
     ''' </remarks>
     Function LaunchUpdate() As Boolean
 
-        Dim ActiveUpdate As Process
-
         Try
 
             Select Case Globals.Source_Net
 
                 Case "1"
                     ' Launch update setup, "1" is internet update verified
-                    ActiveUpdate = Process.Start(OTIISDownloadPath)
+                    Process.Start(OTIISDownloadPath)
                     Return True
 
                 Case "0"
                     ' Launch update setup, "0" is back up textbox update
-                    ActiveUpdate = Process.Start(Globals.Local_File)
+                    Process.Start(Globals.Local_File)
                     Return True
 
                 Case "3"
                     ' Launch update setup, "3" is internet automatic update
-                    ActiveUpdate = Process.Start(OTIISDownloadPath)
+                    Process.Start(OTIISDownloadPath)
                     Return True
 
                 Case Else
@@ -496,7 +494,7 @@ Public Class DownLoadUpdate
     End Function
 
     Private _systemDiag As SystemDiagnostic
-    Private ReadOnly Property MySsystemDiagnostic() As SystemDiagnostic
+    Private ReadOnly Property MySystemDiagnostic() As SystemDiagnostic
         Get
             If _systemDiag Is Nothing Then
                 _systemDiag = New SystemDiagnostic()
@@ -512,7 +510,7 @@ Public Class DownLoadUpdate
     ''' <remarks>No discussion needed really</remarks>
     Public Function GetTotalDiskSpaceMB() As Integer
         Try
-            Return MySsystemDiagnostic.TotalDiskSpace
+            Return MySystemDiagnostic.TotalDiskSpace
         Catch ex As Exception
             WriteLog(ex.ToString)
             Return 0
@@ -525,7 +523,7 @@ Public Class DownLoadUpdate
     ''' <remarks>No discussion needed really</remarks>
     Public Function GetFreeDiskSpaceMB() As Integer
         Try
-            Return MySsystemDiagnostic.TotalFreeDiskSpace
+            Return MySystemDiagnostic.TotalFreeDiskSpace
         Catch ex As Exception
             WriteLog(ex.ToString)
             Return 0
