@@ -1,4 +1,4 @@
-' Names the OTIISDB component uses and no file of the first commit declares: table, column, relation and
+' Names the OTIISDB component uses: table, column, relation and
 ' procedure names (each as the database or DataSet spells it), the command filters and the typed adapters.
 
 Partial Public Class OTIISDB

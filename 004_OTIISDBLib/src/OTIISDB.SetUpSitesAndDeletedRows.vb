@@ -1,13 +1,14 @@
 Imports System.Data.SqlClient
 
-' The parts of the component's set-up that no file of the first commit holds: the mappings and commands of
-' the adapters below, written from their tables in OTIISDataSet. New SQL takes its values as parameters.
+' Parts 3, 4 and 18 of the component's set-up: the mappings and commands of the adapters below (language,
+' location, site, tax and the other shared tables, and the views and tables of deleted rows), written from
+' their tables in OTIISDataSet. New SQL takes its values as parameters.
 
 Partial Public Class OTIISDB
 
     <System.Diagnostics.DebuggerStepThrough()> Private Sub InitializeComponentPart3()
         '
-        'SqlUpdateCommand8 (sdaItemPrice): the first commit's set-up gives it its text and connection only
+        'SqlUpdateCommand8 (sdaItemPrice): its parameters; InitializeComponentPart2 gives it its text and connection
         '
         Me.SqlUpdateCommand8.Parameters.AddRange(New SqlParameter() {New SqlParameter("@ItemID", SqlDbType.VarChar, 10, colItemID), New SqlParameter("@CountryCode", SqlDbType.VarChar, 2, colCountryCode), New SqlParameter("@BasePrice", SqlDbType.Money, 8, "BasePrice"), New SqlParameter("@TaxCode", SqlDbType.Int, 4, colTaxCode), New SqlParameter("@WithHoldingTax", SqlDbType.Int, 4, colWithHoldingTax), New SqlParameter("@ChargeUnit", SqlDbType.Int, 4, colChargeUnit), New SqlParameter("@LoyaltyCreditRate", SqlDbType.Money, 8, "LoyaltyCreditRate"), New SqlParameter("@ServiceTaxCode", SqlDbType.Int, 4, colServiceTaxCode), New SqlParameter("@Original_CountryCode", SqlDbType.VarChar, 2, ParameterDirection.Input, False, 0, 0, colCountryCode, DataRowVersion.Original, Nothing), New SqlParameter("@Original_ItemID", SqlDbType.VarChar, 10, ParameterDirection.Input, False, 0, 0, colItemID, DataRowVersion.Original, Nothing)})
         '

@@ -1,4 +1,5 @@
-' TableAdapters that the OTIISDB component uses and no file of the first commit holds.
+' TableAdapters that the OTIISDB component uses, for the ProposedTenancy, VOProsectClient, SignUpOnlineItem,
+' VirtualPackageCount, CBS, ExtensionFreeTrialSite and FullExtension DataSets.
 Imports System.Data.SqlClient
 
 Namespace ProposedTenancyDataSetTableAdapters
