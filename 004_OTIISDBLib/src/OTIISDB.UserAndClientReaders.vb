@@ -13,8 +13,8 @@ Partial Public Class OTIISDB
     ''' </summary>
     Private Sub ReadtblTaskTimerOffSet(ByVal ds As DataSet, ByVal SiteID As String)
         Try
-            Dim cmdReadtblContact As New SqlCommand("SELECT t.* FROM tblTaskTimerOffSet t ", MyConnection)
-            Dim datReadtblTaskTimerOffSet As New SqlDataAdapter(cmdReadtblContact)
+            Dim cmdReadtblTaskTimerOffSet As New SqlCommand("SELECT t.* FROM tblTaskTimerOffSet t ", MyConnection)
+            Dim datReadtblTaskTimerOffSet As New SqlDataAdapter(cmdReadtblTaskTimerOffSet)
 
 
             datReadtblTaskTimerOffSet.Fill(ds, tblTaskTimerOffSet)
@@ -30,8 +30,8 @@ Partial Public Class OTIISDB
     Private Sub ReadtblTax(ByVal ds As DataSet, ByVal SiteID As String)
         Try
             ' The whole tax table is loaded, the same for every site.
-            Dim cmdReadtblContact As New SqlCommand("SELECT t.* FROM tblTax t ", MyConnection)
-            Dim datReadtblTax As New SqlDataAdapter(cmdReadtblContact)
+            Dim cmdReadtblTax As New SqlCommand("SELECT t.* FROM tblTax t ", MyConnection)
+            Dim datReadtblTax As New SqlDataAdapter(cmdReadtblTax)
 
 
             datReadtblTax.Fill(ds, tblTax)
@@ -44,8 +44,8 @@ Partial Public Class OTIISDB
 
     Private Sub ReadtblTaxRate(ByVal ds As DataSet, ByVal SiteID As String)
         Try
-            Dim cmdReadtblContact As New SqlCommand("SELECT t.* FROM tblTaxRate t ", MyConnection)
-            Dim datReadtblTaxRate As New SqlDataAdapter(cmdReadtblContact)
+            Dim cmdReadtblTaxRate As New SqlCommand("SELECT t.* FROM tblTaxRate t ", MyConnection)
+            Dim datReadtblTaxRate As New SqlDataAdapter(cmdReadtblTaxRate)
 
 
             datReadtblTaxRate.Fill(ds, tblTaxRate)
@@ -58,8 +58,8 @@ Partial Public Class OTIISDB
 
     Private Sub ReadtblTaxRegion(ByVal ds As DataSet)
         Try
-            Dim cmdReadtblContact As New SqlCommand("SELECT t.* FROM tblTaxRegion t ", MyConnection)
-            Dim datReadtblTaxRegion As New SqlDataAdapter(cmdReadtblContact)
+            Dim cmdReadtblTaxRegion As New SqlCommand("SELECT t.* FROM tblTaxRegion t ", MyConnection)
+            Dim datReadtblTaxRegion As New SqlDataAdapter(cmdReadtblTaxRegion)
 
 
             datReadtblTaxRegion.Fill(ds, tblTaxRegion)
@@ -72,8 +72,8 @@ Partial Public Class OTIISDB
 
     Private Sub ReadtblWithHoldingTax(ByVal ds As DataSet, ByVal SiteID As String)
         Try
-            Dim cmdReadtblContact As New SqlCommand("SELECT t.* FROM tblWithHoldingTax t ", MyConnection)
-            Dim datReadtblWithHoldingTax As New SqlDataAdapter(cmdReadtblContact)
+            Dim cmdReadtblWithHoldingTax As New SqlCommand("SELECT t.* FROM tblWithHoldingTax t ", MyConnection)
+            Dim datReadtblWithHoldingTax As New SqlDataAdapter(cmdReadtblWithHoldingTax)
 
 
             datReadtblWithHoldingTax.Fill(ds, tblWithHoldingTax)
@@ -86,8 +86,8 @@ Partial Public Class OTIISDB
 
     Private Sub ReadtblWithHoldingTaxRate(ByVal ds As DataSet, ByVal SiteID As String)
         Try
-            Dim cmdReadtblContact As New SqlCommand("SELECT t.* FROM tblWithHoldingTaxRate t ", MyConnection)
-            Dim datReadtblWithHoldingTaxRate As New SqlDataAdapter(cmdReadtblContact)
+            Dim cmdReadtblWithHoldingTaxRate As New SqlCommand("SELECT t.* FROM tblWithHoldingTaxRate t ", MyConnection)
+            Dim datReadtblWithHoldingTaxRate As New SqlDataAdapter(cmdReadtblWithHoldingTaxRate)
 
 
             datReadtblWithHoldingTaxRate.Fill(ds, tblWithHoldingTaxRate)
@@ -103,9 +103,9 @@ Partial Public Class OTIISDB
             ' Couriers are matched through the site's CountryCode in view_Site, so every site in
             ' one country gets the same couriers. A SiteID missing from view_Site gives an empty
             ' table.
-            Dim cmdReadtblContact As New SqlCommand("Select c.* from tblCourier c INNER JOIN view_Site vs on vs.CountryCode = c.CountryCode WHERE vs.SiteID=@SiteID", SqlConnection1)
-            cmdReadtblContact.Parameters.Add(New SqlParameter("@SiteID", SiteID))
-            Dim datReadtblCourier As New SqlDataAdapter(cmdReadtblContact)
+            Dim cmdReadtblCourier As New SqlCommand("Select c.* from tblCourier c INNER JOIN view_Site vs on vs.CountryCode = c.CountryCode WHERE vs.SiteID=@SiteID", SqlConnection1)
+            cmdReadtblCourier.Parameters.Add(New SqlParameter("@SiteID", SiteID))
+            Dim datReadtblCourier As New SqlDataAdapter(cmdReadtblCourier)
 
 
             datReadtblCourier.Fill(ds, tblCourier)
@@ -121,10 +121,10 @@ Partial Public Class OTIISDB
         Try
             ' Same courier-by-country join as ReadtblCourier, so zones come only for couriers that
             ' table also holds.
-            Dim cmdReadtblContact As New SqlCommand("SELECT cz.* from tblCourierZone cz INNER JOIN tblCourier c on c.CourierCode = cz.CourierCode INNER JOIN view_Site vs on vs.CountryCode = c.CountryCode WHERE vs.SiteID=@SiteID", SqlConnection1)
-            cmdReadtblContact.Parameters.Add(New SqlParameter("@SiteID", SiteID))
+            Dim cmdReadtblCourierZone As New SqlCommand("SELECT cz.* from tblCourierZone cz INNER JOIN tblCourier c on c.CourierCode = cz.CourierCode INNER JOIN view_Site vs on vs.CountryCode = c.CountryCode WHERE vs.SiteID=@SiteID", SqlConnection1)
+            cmdReadtblCourierZone.Parameters.Add(New SqlParameter("@SiteID", SiteID))
 
-            Dim datReadtblCourierZone As New SqlDataAdapter(cmdReadtblContact)
+            Dim datReadtblCourierZone As New SqlDataAdapter(cmdReadtblCourierZone)
 
 
             datReadtblCourierZone.Fill(ds, tblCourierZone)
@@ -139,10 +139,10 @@ Partial Public Class OTIISDB
         Try
             ' Same country join as ReadtblCourier, keeping weights in step with the loaded
             ' couriers.
-            Dim cmdReadtblContact As New SqlCommand("SELECT cw.* from tblCourierWeight cw INNER JOIN tblCourier c on c.CourierCode = cw.CourierCode INNER JOIN view_Site vs on vs.CountryCode = c.CountryCode WHERE vs.SiteID=@SiteID", SqlConnection1)
-            cmdReadtblContact.Parameters.Add(New SqlParameter("@SiteID", SiteID))
+            Dim cmdReadtblCourierWeight As New SqlCommand("SELECT cw.* from tblCourierWeight cw INNER JOIN tblCourier c on c.CourierCode = cw.CourierCode INNER JOIN view_Site vs on vs.CountryCode = c.CountryCode WHERE vs.SiteID=@SiteID", SqlConnection1)
+            cmdReadtblCourierWeight.Parameters.Add(New SqlParameter("@SiteID", SiteID))
 
-            Dim datReadtblCourierWeight As New SqlDataAdapter(cmdReadtblContact)
+            Dim datReadtblCourierWeight As New SqlDataAdapter(cmdReadtblCourierWeight)
 
 
             datReadtblCourierWeight.Fill(ds, tblCourierWeight)
@@ -157,10 +157,10 @@ Partial Public Class OTIISDB
         Try
             ' Same country join as ReadtblCourier, keeping prices in step with the loaded
             ' couriers.
-            Dim cmdReadtblContact As New SqlCommand("select cp.* from tblCourierPrice cp INNER JOIN tblCourier c on c.CourierCode = cp.CourierCode INNER JOIN view_Site vs on vs.CountryCode = c.CountryCode WHERE vs.SiteID=@SiteID", SqlConnection1)
-            cmdReadtblContact.Parameters.Add(New SqlParameter("@SiteID", SiteID))
+            Dim cmdReadtblCourierPrice As New SqlCommand("select cp.* from tblCourierPrice cp INNER JOIN tblCourier c on c.CourierCode = cp.CourierCode INNER JOIN view_Site vs on vs.CountryCode = c.CountryCode WHERE vs.SiteID=@SiteID", SqlConnection1)
+            cmdReadtblCourierPrice.Parameters.Add(New SqlParameter("@SiteID", SiteID))
 
-            Dim datReadtblCourierPrice As New SqlDataAdapter(cmdReadtblContact)
+            Dim datReadtblCourierPrice As New SqlDataAdapter(cmdReadtblCourierPrice)
 
 
             datReadtblCourierPrice.Fill(ds, tblCourierPrice)
@@ -174,8 +174,8 @@ Partial Public Class OTIISDB
     Private Sub ReadtblUser(ByVal ds As DataSet, ByVal SiteID As String, ByVal Username As String)
         Try
             ' The whole user table is loaded, not only the named user.
-            Dim cmdReadtblContact As New SqlCommand("SELECT * FROM tblUser ", MyConnection)
-            Dim datReadtblUser As New SqlDataAdapter(cmdReadtblContact)
+            Dim cmdReadtblUser As New SqlCommand("SELECT * FROM tblUser ", MyConnection)
+            Dim datReadtblUser As New SqlDataAdapter(cmdReadtblUser)
 
 
             datReadtblUser.Fill(ds, tblUser)
@@ -189,9 +189,9 @@ Partial Public Class OTIISDB
     Private Sub ReadtblUserOnSite(ByVal ds As DataSet, ByVal SiteID As String, ByVal Username As String)
         Try
             ' Filtered by Username only, so this user's rows for every site are loaded.
-            Dim cmdReadtblContact As New SqlCommand("SELECT us.* FROM tblUserOnSite us WHERE (Username=@Username)", MyConnection)
-            cmdReadtblContact.Parameters.Add(New SqlParameter("@Username", Username))
-            Dim datReadtblUserOnSite As New SqlDataAdapter(cmdReadtblContact)
+            Dim cmdReadtblUserOnSite As New SqlCommand("SELECT us.* FROM tblUserOnSite us WHERE (Username=@Username)", MyConnection)
+            cmdReadtblUserOnSite.Parameters.Add(New SqlParameter("@Username", Username))
+            Dim datReadtblUserOnSite As New SqlDataAdapter(cmdReadtblUserOnSite)
 
 
             datReadtblUserOnSite.Fill(ds, tblUserOnSite)
@@ -205,8 +205,8 @@ Partial Public Class OTIISDB
 
     Private Sub ReadtblSecurityGroup(ByVal ds As DataSet, ByVal SiteID As String, ByVal Username As String)
         Try
-            Dim cmdReadtblContact As New SqlCommand("SELECT * FROM tblSecurityGroup", MyConnection)
-            Dim datReadtblSecurityGroup As New SqlDataAdapter(cmdReadtblContact)
+            Dim cmdReadtblSecurityGroup As New SqlCommand("SELECT * FROM tblSecurityGroup", MyConnection)
+            Dim datReadtblSecurityGroup As New SqlDataAdapter(cmdReadtblSecurityGroup)
 
 
             datReadtblSecurityGroup.Fill(ds, tblSecurityGroup)
@@ -224,9 +224,9 @@ Partial Public Class OTIISDB
         sSQL = "SELECT * FROM tblSecurityMatrix1"
         Try
             ' This loads every row of tblSecurityMatrix1, for all groups.
-            Dim cmdReadtblCountriesCommand As New SqlCommand(sSQL, MyConnection)
-            cmdReadtblCountriesCommand.Parameters.Add(New SqlParameter("@Username", Username))
-            Dim datReadtblSecurityMatrix1 As New SqlDataAdapter(cmdReadtblCountriesCommand)
+            Dim cmdReadtblSecurityMatrix1 As New SqlCommand(sSQL, MyConnection)
+            cmdReadtblSecurityMatrix1.Parameters.Add(New SqlParameter("@Username", Username))
+            Dim datReadtblSecurityMatrix1 As New SqlDataAdapter(cmdReadtblSecurityMatrix1)
 
             datReadtblSecurityMatrix1.Fill(ds, tblSecurityMatrix1)
 
@@ -243,9 +243,9 @@ Partial Public Class OTIISDB
         sSQL = "SELECT * FROM tblSecurityMatrix2"
         Try
             ' This loads every row of tblSecurityMatrix2, for all groups.
-            Dim cmdReadtblCountriesCommand As New SqlCommand(sSQL, MyConnection)
-            cmdReadtblCountriesCommand.Parameters.Add(New SqlParameter("@Username", Username))
-            Dim datReadtblSecurityMatrix2 As New SqlDataAdapter(cmdReadtblCountriesCommand)
+            Dim cmdReadtblSecurityMatrix2 As New SqlCommand(sSQL, MyConnection)
+            cmdReadtblSecurityMatrix2.Parameters.Add(New SqlParameter("@Username", Username))
+            Dim datReadtblSecurityMatrix2 As New SqlDataAdapter(cmdReadtblSecurityMatrix2)
 
             datReadtblSecurityMatrix2.Fill(ds, tblSecurityMatrix2)
 
@@ -261,9 +261,9 @@ Partial Public Class OTIISDB
         sSQL = "SELECT * FROM tblSecurityMatrix3"
         Try
             ' This loads every row of tblSecurityMatrix3, for all groups.
-            Dim cmdReadtblCountriesCommand As New SqlCommand(sSQL, MyConnection)
-            cmdReadtblCountriesCommand.Parameters.Add(New SqlParameter("@Username", Username))
-            Dim datReadtblSecurityMatrix3 As New SqlDataAdapter(cmdReadtblCountriesCommand)
+            Dim cmdReadtblSecurityMatrix3 As New SqlCommand(sSQL, MyConnection)
+            cmdReadtblSecurityMatrix3.Parameters.Add(New SqlParameter("@Username", Username))
+            Dim datReadtblSecurityMatrix3 As New SqlDataAdapter(cmdReadtblSecurityMatrix3)
 
             datReadtblSecurityMatrix3.Fill(ds, tblSecurityMatrix3)
 
@@ -275,8 +275,8 @@ Partial Public Class OTIISDB
 
     Private Sub ReadtblReportSecurityMatrix(ByVal ds As DataSet, ByVal SiteID As String, ByVal Username As String)
         Try
-            Dim cmdReadtblContact As New SqlCommand("SELECT * from tblReportSecurityMatrix ", MyConnection)
-            Dim datReadtblReportSecurityMatrix As New SqlDataAdapter(cmdReadtblContact)
+            Dim cmdReadtblReportSecurityMatrix As New SqlCommand("SELECT * from tblReportSecurityMatrix ", MyConnection)
+            Dim datReadtblReportSecurityMatrix As New SqlDataAdapter(cmdReadtblReportSecurityMatrix)
 
             datReadtblReportSecurityMatrix.Fill(ds, tblReportSecurityMatrix)
 
@@ -290,9 +290,9 @@ Partial Public Class OTIISDB
         Try
             ' The inner join on tblUser means a credential whose OTIISUsername has no user row is
             ' not returned.
-            Dim cmdReadtblContact As New SqlCommand("SELECT sc.* from tblObretroCredential sc INNER JOIN tblUser u on sc.OTIISUsername = u.Username WHERE u.Username=@Username", MyConnection)
-            cmdReadtblContact.Parameters.Add(New SqlParameter("@Username", Username))
-            Dim datReadtblServcopCredential As New SqlDataAdapter(cmdReadtblContact)
+            Dim cmdReadtblObretroCredential As New SqlCommand("SELECT sc.* from tblObretroCredential sc INNER JOIN tblUser u on sc.OTIISUsername = u.Username WHERE u.Username=@Username", MyConnection)
+            cmdReadtblObretroCredential.Parameters.Add(New SqlParameter("@Username", Username))
+            Dim datReadtblServcopCredential As New SqlDataAdapter(cmdReadtblObretroCredential)
 
             datReadtblServcopCredential.Fill(ds, tblObretroCredential)
 
@@ -307,10 +307,10 @@ Partial Public Class OTIISDB
     ''' </summary>
     Private Sub ReadtblActiveSuite(ByVal ds As DataSet, ByVal SiteID As String)
         Try
-            Dim cmdReadtblContact As New SqlCommand("SELECT * FROM tblActiveSuite WHERE SiteID=@SiteID", SqlConnection1)
-            cmdReadtblContact.Parameters.Add(New SqlParameter("@SiteID", SiteID))
+            Dim cmdReadtblActiveSuite As New SqlCommand("SELECT * FROM tblActiveSuite WHERE SiteID=@SiteID", SqlConnection1)
+            cmdReadtblActiveSuite.Parameters.Add(New SqlParameter("@SiteID", SiteID))
 
-            Dim datReadtblActiveSuite As New SqlDataAdapter(cmdReadtblContact)
+            Dim datReadtblActiveSuite As New SqlDataAdapter(cmdReadtblActiveSuite)
 
 
             datReadtblActiveSuite.Fill(ds, tblActiveSuite)
@@ -324,10 +324,10 @@ Partial Public Class OTIISDB
         Try
             ' Extensions are keyed by LocationCode, not SiteID, so the site is mapped to its
             ' location through tblSite. An unknown SiteID gives an empty table.
-            Dim cmdReadtblContact As New SqlCommand("SELECT ae.* FROM tblActiveExtension ae INNER JOIN tblSite s on s.LocationCode = ae.LocationCode And s.SiteID=@SiteID", SqlConnection1)
-            cmdReadtblContact.Parameters.Add(New SqlParameter("@SiteID", SiteID))
+            Dim cmdReadtblActiveExtension As New SqlCommand("SELECT ae.* FROM tblActiveExtension ae INNER JOIN tblSite s on s.LocationCode = ae.LocationCode And s.SiteID=@SiteID", SqlConnection1)
+            cmdReadtblActiveExtension.Parameters.Add(New SqlParameter("@SiteID", SiteID))
 
-            Dim datReadtblActiveExtension As New SqlDataAdapter(cmdReadtblContact)
+            Dim datReadtblActiveExtension As New SqlDataAdapter(cmdReadtblActiveExtension)
 
 
             datReadtblActiveExtension.Fill(ds, tblActiveExtension)
@@ -340,10 +340,10 @@ Partial Public Class OTIISDB
 
     Private Sub ReadtblActiveVLAN(ByVal ds As DataSet, ByVal SiteID As String)
         Try
-            Dim cmdReadtblContact As New SqlCommand("SELECT * FROM tblActiveVLAN WHERE SiteID=@SiteID", SqlConnection1)
-            cmdReadtblContact.Parameters.Add(New SqlParameter("@SiteID", SiteID))
+            Dim cmdReadtblActiveVLAN As New SqlCommand("SELECT * FROM tblActiveVLAN WHERE SiteID=@SiteID", SqlConnection1)
+            cmdReadtblActiveVLAN.Parameters.Add(New SqlParameter("@SiteID", SiteID))
 
-            Dim datReadtblActiveVLAN As New SqlDataAdapter(cmdReadtblContact)
+            Dim datReadtblActiveVLAN As New SqlDataAdapter(cmdReadtblActiveVLAN)
 
 
             datReadtblActiveVLAN.Fill(ds, tblActiveVLAN)
@@ -358,14 +358,14 @@ Partial Public Class OTIISDB
         Try
             ' Only AddressType 1 rows of non-terminated clients whose DefaultSite equals SiteID
             ' are read, which is the same client set as ReadtblClient.
-            Dim cmdReadtblContact As New SqlCommand("SELECT a.* FROM tblAddress a INNER JOIN tblClient c on c.ClientID = a.ClientID And c.Terminated=0 AND c.DefaultSite=@SiteID AND a.AddressType=1 ", SqlConnection1)
-            cmdReadtblContact.Parameters.Add(New SqlParameter("@SiteID", SiteID))
+            Dim cmdReadtblAddress As New SqlCommand("SELECT a.* FROM tblAddress a INNER JOIN tblClient c on c.ClientID = a.ClientID And c.Terminated=0 AND c.DefaultSite=@SiteID AND a.AddressType=1 ", SqlConnection1)
+            cmdReadtblAddress.Parameters.Add(New SqlParameter("@SiteID", SiteID))
 
-            Dim datReadtblAddress As New SqlDataAdapter(cmdReadtblContact)
+            Dim datReadtblAddress As New SqlDataAdapter(cmdReadtblAddress)
             ' The adapter holds this same command object, so setting the timeout after the adapter
             ' is built still applies to the Fill below. The value is in seconds, against the
             ' 30-second default.
-            cmdReadtblContact.CommandTimeout = 180
+            cmdReadtblAddress.CommandTimeout = 180
 
 
             datReadtblAddress.Fill(ds, tblAddress)
@@ -378,10 +378,10 @@ Partial Public Class OTIISDB
 
     Private Sub ReadtblAvailableItem(ByVal ds As DataSet, ByVal SiteID As String)
         Try
-            Dim cmdReadtblContact As New SqlCommand("SELECT ia.* FROM tblAvailableItem ia WHERE ia.SiteID=@SiteID", SqlConnection1)
-            cmdReadtblContact.Parameters.Add(New SqlParameter("@SiteID", SiteID))
+            Dim cmdReadtblAvailableItem As New SqlCommand("SELECT ia.* FROM tblAvailableItem ia WHERE ia.SiteID=@SiteID", SqlConnection1)
+            cmdReadtblAvailableItem.Parameters.Add(New SqlParameter("@SiteID", SiteID))
 
-            Dim datReadtblAvailableItem As New SqlDataAdapter(cmdReadtblContact)
+            Dim datReadtblAvailableItem As New SqlDataAdapter(cmdReadtblAvailableItem)
 
             datReadtblAvailableItem.Fill(ds, tblAvailableItem)
         Catch ex As Exception
@@ -391,10 +391,10 @@ Partial Public Class OTIISDB
     End Sub
     Private Sub ReadtblBookningAfterHourRule(ByVal ds As DataSet, ByVal SiteID As String)
         Try
-            Dim cmdReadtblContact As New SqlCommand("SELECT b.* FROM tblBookingAfterHourRule b WHERE b.SiteID=@SiteID", SqlConnection1)
-            cmdReadtblContact.Parameters.Add(New SqlParameter("@SiteID", SiteID))
+            Dim cmdReadtblBookingAfterHourRule As New SqlCommand("SELECT b.* FROM tblBookingAfterHourRule b WHERE b.SiteID=@SiteID", SqlConnection1)
+            cmdReadtblBookingAfterHourRule.Parameters.Add(New SqlParameter("@SiteID", SiteID))
 
-            Dim datReadtblBookingAfterHourRule As New SqlDataAdapter(cmdReadtblContact)
+            Dim datReadtblBookingAfterHourRule As New SqlDataAdapter(cmdReadtblBookingAfterHourRule)
 
 
             datReadtblBookingAfterHourRule.Fill(ds, tblBookingAfterHourRule)
@@ -407,11 +407,11 @@ Partial Public Class OTIISDB
 
     Private Sub ReadtblBookingHolidayRule(ByVal ds As DataSet, ByVal SiteID As String)
         Try
-            Dim cmdReadtblContact As New SqlCommand("SELECT b.* FROM tblBookingHolidayRule b WHERE b.SiteID=@SiteID AND CloseYear >= @Year ", SqlConnection1)
-            cmdReadtblContact.Parameters.Add(New SqlParameter("@SiteID", SiteID))
+            Dim cmdReadtblBookingHolidayRule As New SqlCommand("SELECT b.* FROM tblBookingHolidayRule b WHERE b.SiteID=@SiteID AND CloseYear >= @Year ", SqlConnection1)
+            cmdReadtblBookingHolidayRule.Parameters.Add(New SqlParameter("@SiteID", SiteID))
             ' Rules whose CloseYear is before the current year on the local clock are left out.
-            cmdReadtblContact.Parameters.Add(New SqlParameter("@Year", Now.Year))
-            Dim datReadtblBookingHolidayRule As New SqlDataAdapter(cmdReadtblContact)
+            cmdReadtblBookingHolidayRule.Parameters.Add(New SqlParameter("@Year", Now.Year))
+            Dim datReadtblBookingHolidayRule As New SqlDataAdapter(cmdReadtblBookingHolidayRule)
 
 
             datReadtblBookingHolidayRule.Fill(ds, tblBookingHolidayRule)
@@ -424,10 +424,10 @@ Partial Public Class OTIISDB
 
     Private Sub ReadtblBookingWeeklyRule(ByVal ds As DataSet, ByVal SiteID As String)
         Try
-            Dim cmdReadtblContact As New SqlCommand("SELECT b.* FROM tblBookingWeeklyRule b WHERE b.SiteID=@SiteID", SqlConnection1)
-            cmdReadtblContact.Parameters.Add(New SqlParameter("@SiteID", SiteID))
+            Dim cmdReadtblBookingWeeklyRule As New SqlCommand("SELECT b.* FROM tblBookingWeeklyRule b WHERE b.SiteID=@SiteID", SqlConnection1)
+            cmdReadtblBookingWeeklyRule.Parameters.Add(New SqlParameter("@SiteID", SiteID))
 
-            Dim datReadtblBookingWeeklyRule As New SqlDataAdapter(cmdReadtblContact)
+            Dim datReadtblBookingWeeklyRule As New SqlDataAdapter(cmdReadtblBookingWeeklyRule)
 
 
             datReadtblBookingWeeklyRule.Fill(ds, tblBookingWeeklyRule)
@@ -442,10 +442,10 @@ Partial Public Class OTIISDB
         Try
             ' This is filtered on its own SiteID column, not through tblClient, so it does not
             ' depend on client termination.
-            Dim cmdReadtblContact As New SqlCommand("SELECT c.* FROM tblCBSClient c WHERE c.SiteID=@SiteID", SqlConnection1)
-            cmdReadtblContact.Parameters.Add(New SqlParameter("@SiteID", SiteID))
+            Dim cmdReadtblCBSClient As New SqlCommand("SELECT c.* FROM tblCBSClient c WHERE c.SiteID=@SiteID", SqlConnection1)
+            cmdReadtblCBSClient.Parameters.Add(New SqlParameter("@SiteID", SiteID))
 
-            Dim datReadtblCBSClient As New SqlDataAdapter(cmdReadtblContact)
+            Dim datReadtblCBSClient As New SqlDataAdapter(cmdReadtblCBSClient)
 
 
             datReadtblCBSClient.Fill(ds, tblCBSClient)
@@ -459,10 +459,10 @@ Partial Public Class OTIISDB
     Private Sub ReadtblCBSTeamAllocation(ByVal ds As DataSet, ByVal SiteID As String)
         Try
             ' This is filtered on its own SiteID column, like tblCBSClient.
-            Dim cmdReadtblContact As New SqlCommand("SELECT c.* FROM tblCBSTeamAllocation c WHERE c.SiteID=@SiteID", SqlConnection1)
-            cmdReadtblContact.Parameters.Add(New SqlParameter("@SiteID", SiteID))
+            Dim cmdReadtblCBSTeamAllocation As New SqlCommand("SELECT c.* FROM tblCBSTeamAllocation c WHERE c.SiteID=@SiteID", SqlConnection1)
+            cmdReadtblCBSTeamAllocation.Parameters.Add(New SqlParameter("@SiteID", SiteID))
 
-            Dim datReadtblCBSTeamAllocation As New SqlDataAdapter(cmdReadtblContact)
+            Dim datReadtblCBSTeamAllocation As New SqlDataAdapter(cmdReadtblCBSTeamAllocation)
 
 
             datReadtblCBSTeamAllocation.Fill(ds, tblCBSTeamAllocation)
@@ -477,10 +477,10 @@ Partial Public Class OTIISDB
         Try
             ' Only non-terminated clients whose DefaultSite equals SiteID exactly. The client
             ' child tables below restrict to the same set.
-            Dim cmdReadtblContact As New SqlCommand("SELECT * FROM tblClient WHERE DefaultSite=@SiteID AND Terminated=0", SqlConnection1)
-            cmdReadtblContact.Parameters.Add(New SqlParameter("@SiteID", SiteID))
+            Dim cmdReadtblClient As New SqlCommand("SELECT * FROM tblClient WHERE DefaultSite=@SiteID AND Terminated=0", SqlConnection1)
+            cmdReadtblClient.Parameters.Add(New SqlParameter("@SiteID", SiteID))
 
-            Dim datReadtblClient As New SqlDataAdapter(cmdReadtblContact)
+            Dim datReadtblClient As New SqlDataAdapter(cmdReadtblClient)
 
 
             datReadtblClient.Fill(ds, tblClient)
@@ -498,11 +498,11 @@ Partial Public Class OTIISDB
             ' (yyyy-mm-dd hh:mi:ss.mmm); a string that does not convert raises a SqlException from
             ' the server. The comparison is inclusive, so a row stamped exactly at LastUpdated is
             ' returned again on the next call with that value.
-            Dim cmdReadtblContact As New SqlCommand("SELECT * FROM tblClient WHERE DefaultSite LIKE '%' + @SiteID + '%' AND Terminated=0 And ClientType <> 99   AND LastUpdated >= CONVERT(DATETIME, @LastUpdated, 121)", SqlConnection1)
-            cmdReadtblContact.Parameters.Add(New SqlParameter("@SiteID", SiteID))
-            cmdReadtblContact.Parameters.Add(New SqlParameter("@LastUpdated", LastUpdated))
+            Dim cmdReadtblClient As New SqlCommand("SELECT * FROM tblClient WHERE DefaultSite LIKE '%' + @SiteID + '%' AND Terminated=0 And ClientType <> 99   AND LastUpdated >= CONVERT(DATETIME, @LastUpdated, 121)", SqlConnection1)
+            cmdReadtblClient.Parameters.Add(New SqlParameter("@SiteID", SiteID))
+            cmdReadtblClient.Parameters.Add(New SqlParameter("@LastUpdated", LastUpdated))
 
-            Dim datReadtblClient As New SqlDataAdapter(cmdReadtblContact)
+            Dim datReadtblClient As New SqlDataAdapter(cmdReadtblClient)
 
 
             ' This fills the same tblClient table as ReadtblClient. Fill adds rows to an existing
@@ -522,11 +522,11 @@ Partial Public Class OTIISDB
             ' credential's LastUpdated, not the client's. A credential whose ClientID and
             ' ContactNo have no tblContact row is dropped by the inner join. The site and
             ' client-type rules are the same as in ReadtblClientLike.
-            Dim cmdReadtblContact As New SqlCommand("SELECT cred.ClientID, cred.ContactNo, cred.Username, pc.Password, con.Firstname, con.Lastname, con.ContactPhone, con.ContactMobile, con.ContactEmail, pc.LastUpdated from tblClientCredential cred INNER JOIN tblPersonalCredential pc on cred.Username = pc.Username  INNER JOIN tblClient cl on cred.clientid = cl.clientid  INNER JOIN tblContact con on con.ClientID = cred.ClientID and con.ContactNo = cred.ContactNo WHERE pc.Active=1 AND cl.DefaultSite Like '%' + @SiteID + '%' AND  cl.Terminated = 0 AND cl.ClientType <> 99 AND pc.LastUpdated >= CONVERT(DATETIME, @LastUpdated, 121)", SqlConnection1)
-            cmdReadtblContact.Parameters.Add(New SqlParameter("@SiteID", SiteID))
-            cmdReadtblContact.Parameters.Add(New SqlParameter("@LastUpdated", LastUpdated))
+            Dim cmdReadtblClientCredential As New SqlCommand("SELECT cred.ClientID, cred.ContactNo, cred.Username, pc.Password, con.Firstname, con.Lastname, con.ContactPhone, con.ContactMobile, con.ContactEmail, pc.LastUpdated from tblClientCredential cred INNER JOIN tblPersonalCredential pc on cred.Username = pc.Username  INNER JOIN tblClient cl on cred.clientid = cl.clientid  INNER JOIN tblContact con on con.ClientID = cred.ClientID and con.ContactNo = cred.ContactNo WHERE pc.Active=1 AND cl.DefaultSite Like '%' + @SiteID + '%' AND  cl.Terminated = 0 AND cl.ClientType <> 99 AND pc.LastUpdated >= CONVERT(DATETIME, @LastUpdated, 121)", SqlConnection1)
+            cmdReadtblClientCredential.Parameters.Add(New SqlParameter("@SiteID", SiteID))
+            cmdReadtblClientCredential.Parameters.Add(New SqlParameter("@LastUpdated", LastUpdated))
 
-            Dim datReadtblClientCredential As New SqlDataAdapter(cmdReadtblContact)
+            Dim datReadtblClientCredential As New SqlDataAdapter(cmdReadtblClientCredential)
 
 
             datReadtblClientCredential.Fill(ds, tblClientCredential)
@@ -568,10 +568,10 @@ Partial Public Class OTIISDB
         Try
             ' Terminated=0 sits in the ON clause of an inner join, so it filters like a WHERE.
             ' Only accounts of clients that ReadtblClient loads come back.
-            Dim cmdReadtblContact As New SqlCommand("SELECT cb.* FROM tblClientBankAccount cb INNER JOIN tblClient c on c.ClientID = cb.ClientID And c.Terminated=0 WHERE c.DefaultSite=@SiteID", SqlConnection1)
-            cmdReadtblContact.Parameters.Add(New SqlParameter("@SiteID", SiteID))
+            Dim cmdReadtblClientBankAccount As New SqlCommand("SELECT cb.* FROM tblClientBankAccount cb INNER JOIN tblClient c on c.ClientID = cb.ClientID And c.Terminated=0 WHERE c.DefaultSite=@SiteID", SqlConnection1)
+            cmdReadtblClientBankAccount.Parameters.Add(New SqlParameter("@SiteID", SiteID))
 
-            Dim datReadtblClientBankAccount As New SqlDataAdapter(cmdReadtblContact)
+            Dim datReadtblClientBankAccount As New SqlDataAdapter(cmdReadtblClientBankAccount)
 
 
             datReadtblClientBankAccount.Fill(ds, tblClientBankAccount)
@@ -585,10 +585,10 @@ Partial Public Class OTIISDB
     Private Sub ReadtblClientBadDebt(ByVal ds As DataSet, ByVal SiteID As String)
         Try
             ' Same client filter as ReadtblClientBankAccount.
-            Dim cmdReadtblContact As New SqlCommand("SELECT cb.* FROM tblClientBadDebt cb INNER JOIN tblClient c on c.ClientID = cb.ClientID And c.Terminated=0 WHERE c.DefaultSite=@SiteID", SqlConnection1)
-            cmdReadtblContact.Parameters.Add(New SqlParameter("@SiteID", SiteID))
+            Dim cmdReadtblClientBadDebt As New SqlCommand("SELECT cb.* FROM tblClientBadDebt cb INNER JOIN tblClient c on c.ClientID = cb.ClientID And c.Terminated=0 WHERE c.DefaultSite=@SiteID", SqlConnection1)
+            cmdReadtblClientBadDebt.Parameters.Add(New SqlParameter("@SiteID", SiteID))
 
-            Dim datReadtblClientBadDebt As New SqlDataAdapter(cmdReadtblContact)
+            Dim datReadtblClientBadDebt As New SqlDataAdapter(cmdReadtblClientBadDebt)
 
 
             datReadtblClientBadDebt.Fill(ds, tblClientBadDebt)
@@ -602,10 +602,10 @@ Partial Public Class OTIISDB
     Private Sub ReadtblClientDepartment(ByVal ds As DataSet, ByVal SiteID As String)
         Try
             ' Same client filter as ReadtblClientBankAccount.
-            Dim cmdReadtblContact As New SqlCommand("SELECT cd.* FROM tblClientDepartment cd INNER JOIN tblClient c on c.ClientID = cd.ClientID And c.Terminated=0 WHERE c.DefaultSite=@SiteID", SqlConnection1)
-            cmdReadtblContact.Parameters.Add(New SqlParameter("@SiteID", SiteID))
+            Dim cmdReadtblClientDepartment As New SqlCommand("SELECT cd.* FROM tblClientDepartment cd INNER JOIN tblClient c on c.ClientID = cd.ClientID And c.Terminated=0 WHERE c.DefaultSite=@SiteID", SqlConnection1)
+            cmdReadtblClientDepartment.Parameters.Add(New SqlParameter("@SiteID", SiteID))
 
-            Dim datReadtblClientDepartment As New SqlDataAdapter(cmdReadtblContact)
+            Dim datReadtblClientDepartment As New SqlDataAdapter(cmdReadtblClientDepartment)
 
 
             datReadtblClientDepartment.Fill(ds, tblClientDepartment)
@@ -619,10 +619,10 @@ Partial Public Class OTIISDB
     Private Sub ReadtblDiskUsageCustomRate(ByVal ds As DataSet, ByVal SiteID As String)
         Try
             ' Custom rates only for the clients that ReadtblClient loads.
-            Dim cmdReadtblContact As New SqlCommand("SELECT d.* FROM tblDiskUsageCustomRate d INNER JOIN tblClient c on c.ClientID = d.ClientID And c.Terminated=0 WHERE c.DefaultSite=@SiteID", SqlConnection1)
-            cmdReadtblContact.Parameters.Add(New SqlParameter("@SiteID", SiteID))
+            Dim cmdReadtblDiskUsageCustomRate As New SqlCommand("SELECT d.* FROM tblDiskUsageCustomRate d INNER JOIN tblClient c on c.ClientID = d.ClientID And c.Terminated=0 WHERE c.DefaultSite=@SiteID", SqlConnection1)
+            cmdReadtblDiskUsageCustomRate.Parameters.Add(New SqlParameter("@SiteID", SiteID))
 
-            Dim datReadtblDiskUsageCustomRate As New SqlDataAdapter(cmdReadtblContact)
+            Dim datReadtblDiskUsageCustomRate As New SqlDataAdapter(cmdReadtblDiskUsageCustomRate)
 
 
             datReadtblDiskUsageCustomRate.Fill(ds, tblDiskUsageCustomRate)
@@ -636,10 +636,10 @@ Partial Public Class OTIISDB
     Private Sub ReadtblClientPaymentOption(ByVal ds As DataSet, ByVal SiteID As String)
         Try
             ' Same client filter as ReadtblClientBankAccount.
-            Dim cmdReadtblContact As New SqlCommand("SELECT cp.* FROM tblClientPaymentOption cp INNER JOIN tblClient c on c.ClientID = cp.ClientID And c.Terminated=0 WHERE c.DefaultSite=@SiteID", SqlConnection1)
-            cmdReadtblContact.Parameters.Add(New SqlParameter("@SiteID", SiteID))
+            Dim cmdReadtblClientPaymentOption As New SqlCommand("SELECT cp.* FROM tblClientPaymentOption cp INNER JOIN tblClient c on c.ClientID = cp.ClientID And c.Terminated=0 WHERE c.DefaultSite=@SiteID", SqlConnection1)
+            cmdReadtblClientPaymentOption.Parameters.Add(New SqlParameter("@SiteID", SiteID))
 
-            Dim datReadtblClientPaymentOption As New SqlDataAdapter(cmdReadtblContact)
+            Dim datReadtblClientPaymentOption As New SqlDataAdapter(cmdReadtblClientPaymentOption)
 
 
             datReadtblClientPaymentOption.Fill(ds, tblClientPaymentOption)
@@ -653,10 +653,10 @@ Partial Public Class OTIISDB
     Private Sub ReadtblClientOnTravel(ByVal ds As DataSet, ByVal SiteID As String)
         Try
             ' Same client filter as ReadtblClientBankAccount.
-            Dim cmdReadtblContact As New SqlCommand("SELECT ct.* FROM tblClientOnTravel ct INNER JOIN tblClient c on c.ClientID = ct.ClientID And c.Terminated=0 WHERE c.DefaultSite=@SiteID", SqlConnection1)
-            cmdReadtblContact.Parameters.Add(New SqlParameter("@SiteID", SiteID))
+            Dim cmdReadtblClientOnTravel As New SqlCommand("SELECT ct.* FROM tblClientOnTravel ct INNER JOIN tblClient c on c.ClientID = ct.ClientID And c.Terminated=0 WHERE c.DefaultSite=@SiteID", SqlConnection1)
+            cmdReadtblClientOnTravel.Parameters.Add(New SqlParameter("@SiteID", SiteID))
 
-            Dim datReadtblClientOnTravel As New SqlDataAdapter(cmdReadtblContact)
+            Dim datReadtblClientOnTravel As New SqlDataAdapter(cmdReadtblClientOnTravel)
 
 
             datReadtblClientOnTravel.Fill(ds, tblClientOnTravel)
