@@ -405,26 +405,26 @@ Partial Public Class OTIISDB
         ds.Relations.Add(dr)
 
         'ContactNo ClientID
-        Dim ParantKeyInContact(1) As DataColumn
-        Dim ChildKeyInExtension(1) As DataColumn
+        Dim parentColumns(1) As DataColumn
+        Dim childColumns(1) As DataColumn
         ' Each array declared with bound 1 holds two columns, so ContactNo and ClientID must match
         ' as a pair. False adds no constraints, so allocation rows whose contact was not loaded
         ' stay in the table.
-        ParantKeyInContact(0) = ds.Tables(tblContact).Columns(colContactNo)
-        ParantKeyInContact(1) = ds.Tables(tblContact).Columns(colClientID)
-        ChildKeyInExtension(0) = ds.Tables(tblExtensionAllocation).Columns(colContactNo)
-        ChildKeyInExtension(1) = ds.Tables(tblExtensionAllocation).Columns(colClientID)
-        dr = New DataRelation(tblContact_tblExtensionAllocation, ParantKeyInContact, ChildKeyInExtension, False)
+        parentColumns(0) = ds.Tables(tblContact).Columns(colContactNo)
+        parentColumns(1) = ds.Tables(tblContact).Columns(colClientID)
+        childColumns(0) = ds.Tables(tblExtensionAllocation).Columns(colContactNo)
+        childColumns(1) = ds.Tables(tblExtensionAllocation).Columns(colClientID)
+        dr = New DataRelation(tblContact_tblExtensionAllocation, parentColumns, childColumns, False)
         ds.Relations.Add(dr)
 
         'tblExtension_tblExtensionAllocation
-        ParantKeyInContact(0) = ds.Tables(tblExtension).Columns(colExtensionNo)
-        ParantKeyInContact(1) = ds.Tables(tblExtension).Columns(colLocationCode)
-        ChildKeyInExtension(0) = ds.Tables(tblExtensionAllocation).Columns(colExtension)
-        ChildKeyInExtension(1) = ds.Tables(tblExtensionAllocation).Columns(colLocationCode)
+        parentColumns(0) = ds.Tables(tblExtension).Columns(colExtensionNo)
+        parentColumns(1) = ds.Tables(tblExtension).Columns(colLocationCode)
+        childColumns(0) = ds.Tables(tblExtensionAllocation).Columns(colExtension)
+        childColumns(1) = ds.Tables(tblExtensionAllocation).Columns(colLocationCode)
         ' Parent ExtensionNo pairs with the child column named by colExtension, not
         ' colExtensionNo; again no constraints are added.
-        dr = New DataRelation(tblExtension_tblExtensionAllocation, ParantKeyInContact, ChildKeyInExtension, False)
+        dr = New DataRelation(tblExtension_tblExtensionAllocation, parentColumns, childColumns, False)
         ds.Relations.Add(dr)
 
         'tblSite_tblExtensionAllocation
@@ -455,15 +455,15 @@ Partial Public Class OTIISDB
         ds.Relations.Add(dr)
 
         'tblCBSClient_tblCBTeamAllocation
-        ParantKeyInContact(0) = ds.Tables(tblCBSClient).Columns(colSiteID)
-        ParantKeyInContact(1) = ds.Tables(tblCBSClient).Columns(colCBSCode)
+        parentColumns(0) = ds.Tables(tblCBSClient).Columns(colSiteID)
+        parentColumns(1) = ds.Tables(tblCBSClient).Columns(colCBSCode)
 
 
-        ChildKeyInExtension(0) = ds.Tables(tblCBSTeamAllocation).Columns(colSiteID)
-        ChildKeyInExtension(1) = ds.Tables(tblCBSTeamAllocation).Columns(colCBSCode)
+        childColumns(0) = ds.Tables(tblCBSTeamAllocation).Columns(colSiteID)
+        childColumns(1) = ds.Tables(tblCBSTeamAllocation).Columns(colCBSCode)
         ' Two-column key, SiteID plus CBSCode, with no constraints, so team allocations without a
         ' matching CBS client stay loaded.
-        dr = New DataRelation(tblCBSTeam_tblCBSTeamAllocation, ParantKeyInContact, ChildKeyInExtension, False)
+        dr = New DataRelation(tblCBSTeam_tblCBSTeamAllocation, parentColumns, childColumns, False)
         ds.Relations.Add(dr)
 
         dr = New DataRelation(tblSite_tblCBSClient, ds.Tables(tblSite).Columns(colSiteID), ds.Tables(tblCBSClient).Columns(colSiteID))

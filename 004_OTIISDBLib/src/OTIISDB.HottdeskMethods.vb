@@ -210,21 +210,21 @@ Partial Public Class OTIISDB
 
             cmd = New SqlCommand("SELECT * FROM view_AllCredentialDetails where Username= @username", SqlConnection1)
             cmd.Parameters.Add(New SqlParameter("@Username", username))
-            Dim sda_1 As New SqlDataAdapter(cmd)
+            Dim sdaCredentialDetails As New SqlDataAdapter(cmd)
             ' The adapter holds this same command object, so the 180-second timeout set after
             ' the adapter was created still applies to the Fill below.
             cmd.CommandTimeout = 180
-            sda_1.Fill(ds, view_AllCredentialDetails)
+            sdaCredentialDetails.Fill(ds, view_AllCredentialDetails)
 
             cmd = New SqlCommand("SELECT Username, ServiceID, EndDate FROM tblHottdeskClientServiceActive where Username= @username", SqlConnection1)
             cmd.Parameters.Add(New SqlParameter("@Username", username))
-            Dim sda_3 As New SqlDataAdapter(cmd)
-            sda_3.Fill(ds, tblHottdeskClientServiceActive)
+            Dim sdaServiceActive As New SqlDataAdapter(cmd)
+            sdaServiceActive.Fill(ds, tblHottdeskClientServiceActive)
 
             cmd = New SqlCommand("SELECT * FROM view_PINCode where Username= @username", SqlConnection1)
             cmd.Parameters.Add(New SqlParameter("@Username", username))
-            Dim sda_4 As New SqlDataAdapter(cmd)
-            sda_4.Fill(ds, view_PINCode)
+            Dim sdaPINCodeView As New SqlDataAdapter(cmd)
+            sdaPINCodeView.Fill(ds, view_PINCode)
         Catch ex As Exception
             LogErr(ex.ToString)
             Throw ex

@@ -191,8 +191,8 @@ Partial Public Class OTIISDB
         Try
             Dim sqlcmd As New SqlCommand("SELECT * FROM tblTaskTimerOffSet WHERE CountryCode=@CountryCode", Me.SqlConnection1)
             sqlcmd.Parameters.Add(New SqlParameter("@CountryCode", CountryCode))
-            Dim sdaTaskTimoOffSet As New SqlDataAdapter(sqlcmd)
-            sdaTaskTimoOffSet.Fill(ds, tblTaskTimerOffSet)
+            Dim sdaTaskTimerOffSet As New SqlDataAdapter(sqlcmd)
+            sdaTaskTimerOffSet.Fill(ds, tblTaskTimerOffSet)
             Return ds
         Catch ex As Exception
             LogErr(ex.ToString)
