@@ -516,7 +516,7 @@ Partial Public Class OTIISDB
         End Try
 
 
-        Return CStr(companyId)
+        Return companyId
 
     End Function
     Public Function GetOpenAccountPeriod(ByVal siteId As String) As String

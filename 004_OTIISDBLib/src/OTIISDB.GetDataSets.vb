@@ -222,8 +222,8 @@ Partial Public Class OTIISDB
         Dim cmdLogin As SqlCommand
         Dim SiteID As String
 
-        parUser(0) = New SqlParameter("@Username", CType(username, String))
-        parUser(1) = New SqlParameter("@password", CType(password, String))
+        parUser(0) = New SqlParameter("@Username", username)
+        parUser(1) = New SqlParameter("@password", password)
         cmdLogin = New SqlCommand
         cmdLogin.Parameters.Add(parUser(0))
         cmdLogin.Parameters.Add(parUser(1))
@@ -262,8 +262,8 @@ Partial Public Class OTIISDB
         Dim cmdLogin As New SqlCommand
         Dim dbda As SqlDataAdapter
 
-        cmdLogin.Parameters.Add(New SqlParameter("@Username", CType(username, String)))
-        cmdLogin.Parameters.Add(New SqlParameter("@password", CType(password, String)))
+        cmdLogin.Parameters.Add(New SqlParameter("@Username", username))
+        cmdLogin.Parameters.Add(New SqlParameter("@password", password))
         cmdLogin.CommandText = "SELECT * FROM tblUser WHERE username=@username AND password=@password"
         cmdLogin.Connection = SqlConnection1
         cmdLogin.CommandTimeout = 180
@@ -398,8 +398,8 @@ Partial Public Class OTIISDB
         Dim cmdLogin As New SqlCommand
         Dim dbda As SqlDataAdapter
 
-        cmdLogin.Parameters.Add(New SqlParameter("@Username", CType(username, String)))
-        cmdLogin.Parameters.Add(New SqlParameter("@password", CType(password, String)))
+        cmdLogin.Parameters.Add(New SqlParameter("@Username", username))
+        cmdLogin.Parameters.Add(New SqlParameter("@password", password))
         cmdLogin.CommandText = "SELECT * FROM tblUser WHERE username=@username AND password=@password"
         cmdLogin.Connection = SqlConnection1
         cmdLogin.CommandTimeout = 180
