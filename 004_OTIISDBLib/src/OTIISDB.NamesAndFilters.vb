@@ -39,7 +39,7 @@ Partial Public Class OTIISDB
     Private _staview_ProspectOnlineProposalTableAdapter As ProposedTenancyDataSetTableAdapters.view_ProspectOnlineProposalTableAdapter
     Private _UserFilter As String
     Private Const AppName As String = "OTIISDBLib"
-    Private Const cmdAccountPeriod As String = "Account Period"
+    Private Const cmtAccountPeriod As String = "Account Period"
     Private Const cmtClientBankAccount As String = "Client Bank Account"
     Private Const cmtClientCreditCard As String = "Client Credit Card"
     Private Const cmtClientGuarantor As String = "Client Guarantor"

@@ -31,7 +31,7 @@ Partial Public Class OTIISDB
 
             '            'changes are passed to us as a dataset
             '            'we will need to update all of the tables that could possibly have changed
-            UpdateData(theChanges, Me.sdaAccountPeriod, ConcurrencyResolusion.LastOneWinPlusIgnorePK, Me.cmdAccountPeriod)
+            UpdateData(theChanges, Me.sdaAccountPeriod, ConcurrencyResolusion.LastOneWinPlusIgnorePK, Me.cmtAccountPeriod)
             ' Tables are saved strictly in this listed order, one adapter at a time. Moving a line
             ' changes when its rows reach the database relative to the others.
             UpdateData(theChanges, Me.sdaCity, ConcurrencyResolusion.LastOneWinPlusIgnorePK)
