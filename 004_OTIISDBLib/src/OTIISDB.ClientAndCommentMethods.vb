@@ -608,11 +608,11 @@ Partial Public Class OTIISDB
     ''' </summary>
     Public Function GetDTManualItemData(ByVal SiteID As String) As DataSet
         Dim ds As New DataSet
-        Dim sqlDTMaster As New SqlDataAdapter("SELECT * FROM tblDTManualItem WHERE SiteID=@SiteID", SqlConnection1)
+        Dim sqlDTItem As New SqlDataAdapter("SELECT * FROM tblDTManualItem WHERE SiteID=@SiteID", SqlConnection1)
         Try
             sdaDTManualItemMaster.Fill(ds, tblDTManualItemMaster)
-            sqlDTMaster.SelectCommand.Parameters.Add(New SqlParameter("@SiteID", SiteID))
-            sqlDTMaster.Fill(ds, tblDTManualItem)
+            sqlDTItem.SelectCommand.Parameters.Add(New SqlParameter("@SiteID", SiteID))
+            sqlDTItem.Fill(ds, tblDTManualItem)
             Return ds
         Catch ex As Exception
             LogErr(ex.ToString)
@@ -770,8 +770,8 @@ Partial Public Class OTIISDB
         Try
             Dim sqlcmd As New SqlClient.SqlCommand("SELECT * FROM tblExtension WHERE LocationCode=@LocationCode", SqlConnection1)
             sqlcmd.Parameters.Add(New SqlParameter("@LocationCode", LocationCode))
-            Dim sdaExtention As New SqlClient.SqlDataAdapter(sqlcmd)
-            sdaExtention.Fill(ds, tblExtension)
+            Dim sdaExtension As New SqlClient.SqlDataAdapter(sqlcmd)
+            sdaExtension.Fill(ds, tblExtension)
             Return ds
         Catch ex As Exception
             LogErr(ex.ToString)

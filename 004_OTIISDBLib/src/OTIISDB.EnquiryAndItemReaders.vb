@@ -490,11 +490,11 @@ Private Sub ReadOTIISClientAndDebtorDataTables(ByVal ds As DataSet, ByVal SiteID
             selInvoiceCmd.CommandText = "SELECT Top 1 * FROM tblInvoicePreview WHERE SiteID=@SiteID AND PeriodCode=@PeriodCode"
 
             selInvoiceCmd.Connection = Me.SqlConnection1
-            Dim bank_trans As SqlDataAdapter = New SqlDataAdapter(selInvoiceCmd)
+            Dim daInvoicePreview As SqlDataAdapter = New SqlDataAdapter(selInvoiceCmd)
 
             ' Fill opens the closed connection itself and closes it again afterwards. That is why
             ' no Open or Close appears here or in the Read methods.
-            bank_trans.Fill(ds, tblInvoicePreview)
+            daInvoicePreview.Fill(ds, tblInvoicePreview)
             If ds.Tables(tblInvoicePreview).Rows.Count > 0 Then
                 With ds.Tables(tblInvoicePreview).Rows(0)
                     info(0) = .Item(colCreatedby)
