@@ -2,7 +2,7 @@ Imports System.Data.SqlClient
 
 ' Parts 3, 4 and 18 of the component's set-up: the mappings and commands of the adapters below (language,
 ' location, site, tax and the other shared tables, and the views and tables of deleted rows), written from
-' their tables in OTIISDataSet. New SQL takes its values as parameters.
+' their tables in OTIISDataSet. The SQL here takes its values as parameters.
 
 Partial Public Class OTIISDB
 
