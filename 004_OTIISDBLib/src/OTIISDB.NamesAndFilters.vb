@@ -1,4 +1,4 @@
-' Names the OTIISDB component uses and no file of the first commit declares: table, column, relation and
+' Names the OTIISDB component uses: table, column, relation and
 ' procedure names (each as the database or DataSet spells it), the command filters and the typed adapters.
 
 Partial Public Class OTIISDB
@@ -39,7 +39,7 @@ Partial Public Class OTIISDB
     Private _staview_ProspectOnlineProposalTableAdapter As ProposedTenancyDataSetTableAdapters.view_ProspectOnlineProposalTableAdapter
     Private _UserFilter As String
     Private Const AppName As String = "OTIISDBLib"
-    Private Const cmdAccountPeriod As String = "Account Period"
+    Private Const cmtAccountPeriod As String = "Account Period"
     Private Const cmtClientBankAccount As String = "Client Bank Account"
     Private Const cmtClientCreditCard As String = "Client Credit Card"
     Private Const cmtClientGuarantor As String = "Client Guarantor"
