@@ -1,4 +1,4 @@
-' The designer part of frmClientSetUpWizard that the first commit lacks: it creates and places
+' The designer part of frmClientSetUpWizard: it creates and places
 ' the controls the wizard's code uses, one step per tab page (Tag = the step's index in MyPageLists).
 <Global.Microsoft.VisualBasic.CompilerServices.DesignerGenerated()> _
 Partial Class frmClientSetUpWizard

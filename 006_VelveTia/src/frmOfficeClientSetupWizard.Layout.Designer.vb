@@ -1,4 +1,4 @@
-' The designer part of frmOfficeClientSetupWizard that the first commit lacks: it creates and places
+' The designer part of frmOfficeClientSetupWizard: it creates and places
 ' the controls the wizard's code uses, one step per tab page (the code tells the pages apart by Name).
 Partial Class frmOfficeClientSetupWizard
 

@@ -1,4 +1,4 @@
-' The designer part of frmOnlineVirtualSetUpWizard that the first commit lacks: it creates and places
+' The designer part of frmOnlineVirtualSetUpWizard: it creates and places
 ' the controls the wizard's code uses, one step per tab page (Tag = the step's index in _PageList).
 <Global.Microsoft.VisualBasic.CompilerServices.DesignerGenerated()> _
 Partial Class frmOnlineVirtualSetUpWizard
