@@ -67,15 +67,15 @@ Partial Public Class frmClient
                 ' This index lookup assumes the language combo lists its items in the same order
                 ' as Languages.
                 .DefaultLanguage = Globals.theSystem.Languages(cboLanguage.SelectedIndex)
-                .ExcludeInterest = CBool(chkExcludeInterest.Checked)
-                .Suspend = CBool(chkSuspend.Checked)
-                .IsBadDebt = CBool(Me.chkBadDebt.Checked)
+                .ExcludeInterest = chkExcludeInterest.Checked
+                .Suspend = chkSuspend.Checked
+                .IsBadDebt = Me.chkBadDebt.Checked
                 .WithHoldingID = Me.txtWithHoldingID.Text
                 .TaxNumber = Me.txtTaxNumber.Text
                 ' Val reads the leading number of the selected text and CInt rounds it. For
                 ' example, "10%" gives 10, and "12.5" gives 12 because halves round to even.
                 .AffinityRate = CInt(Val(Me.cboRate.SelectedItem))
-                .IsTaxExempted = CBool(Me.chkIsTaxExempted.Checked)
+                .IsTaxExempted = Me.chkIsTaxExempted.Checked
             End With
             ' As with language, the combo position must match the system's client type order.
             _Client.ClientType = Globals.theSystem.GetClientType(Me.cboClientType.SelectedIndex)

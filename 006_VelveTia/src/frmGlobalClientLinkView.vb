@@ -20,7 +20,7 @@ Public Class frmGlobalClientLinkView
 
     Private ReadOnly Property MyGlobalClient() As OTIISSystemLib.GlobalClient
         Get
-            Return CType(_GlobalClient, OTIISSystemLib.GlobalClient)
+            Return _GlobalClient
         End Get
     End Property
 

@@ -42,7 +42,7 @@ Public Class frmProposedVLANAllocation
 
     Private ReadOnly Property Note() As String
         Get
-            Return CType(txtVLANNotes.Text, String)
+            Return txtVLANNotes.Text
         End Get
     End Property
 

@@ -425,7 +425,7 @@ Partial Public Class frmResource : Inherits System.Windows.Forms.Form
                 If _ObretroTeam Is Nothing Then
                     CurrentSite.AddResource(txtDescription.Text, _
                                             _ResourceType, _
-                                            CType(_ResourceStatus, OTIISResourceStatus), _
+                                            _ResourceStatus, _
                                             _UnitItem, _
                                             _FlatRateItem, _
                                             _WeekEndRateItem, _

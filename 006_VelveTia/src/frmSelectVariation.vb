@@ -102,7 +102,7 @@ Partial Public Class frmSelectVariation
                     Case 0  ' View All
                         theView.ClientTypeFilter = Nothing
                     Case Is > 0
-                        theView.ClientTypeFilter = Globals.theSystem.GetClientType(CInt(Me.cboClientType.SelectedIndex) - 1)
+                        theView.ClientTypeFilter = Globals.theSystem.GetClientType(Me.cboClientType.SelectedIndex - 1)
                 End Select
 
                 ' Index 0 of cboFilter is "- Show only with variance -".
