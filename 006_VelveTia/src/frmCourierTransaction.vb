@@ -699,7 +699,7 @@ Public Class frmCourierTransaction
                 End If
             Case Globals.CurrentSite.CurrencyDecimalSeparator
                 e.Handled = InStr(sender.Text, Globals.CurrentSite.CurrencyDecimalSeparator) > 0
-            Case ChrW(Keys.Back), ChrW(127), ChrW(Keys.Enter) : e.Handled = False
+            Case ChrW(Keys.Back), ChrW(KeyDelete), ChrW(Keys.Enter) : e.Handled = False
             Case Else : e.Handled = True
         End Select
         If e.Handled Then StatusBarPanel1.Text = "Please enter numeric value"

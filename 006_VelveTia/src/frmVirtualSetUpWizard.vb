@@ -820,7 +820,7 @@ Public Class frmVirtualSetUpWizard
             ' Allows only digits, Backspace, Delete (127) and spaces.
             Case Chr(Keys.D0) To Chr(Keys.D9)
                 e.Handled = False
-            Case Chr(Keys.Back), Chr(127)
+            Case Chr(Keys.Back), Chr(KeyDelete)
                 e.Handled = False
             Case " "c
                 e.Handled = False
