@@ -133,9 +133,9 @@ Public Class frmExtensionAllocation
 
     Private Sub btnAdvanced_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btnAdvanced.Click
 
-        Dim fLaCollect As New frmAdvancedOption
+        Dim fAdvancedOption As New frmAdvancedOption
 
-        fLaCollect.ShowAdvancedOption(_ExtensionAllocation)
+        fAdvancedOption.ShowAdvancedOption(_ExtensionAllocation)
         ' The advanced options may change IsCurrent or FirstMonthProrata, so the locks are read
         ' again from the allocation.
         dtpEnd.Enabled = Not _ExtensionAllocation.IsCurrent AndAlso Not _ExtensionAllocation.FirstMonthProrata

@@ -725,15 +725,15 @@ Partial Public Class frmMain
 
 
     Private Sub mnuSortInvoice_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles mnuSortInvoice.Click
-        Dim sort As New frmSelectPeriod
-        sort.ShowPeriod()
-        If sort.DialogResult = Windows.Forms.DialogResult.OK Then
+        Dim periodDialog As New frmSelectPeriod
+        periodDialog.ShowPeriod()
+        If periodDialog.DialogResult = Windows.Forms.DialogResult.OK Then
             ' The selected period is read before the dialog is disposed.
-            Dim accountingPeriod As String = sort.SelectedAccountPeriod
-            sort.Dispose()
+            Dim accountingPeriod As String = periodDialog.SelectedAccountPeriod
+            periodDialog.Dispose()
             SortInvoice(accountingPeriod)
         Else
-            sort.Dispose()
+            periodDialog.Dispose()
         End If
     End Sub
 

@@ -718,16 +718,16 @@ Public Class frmProspect
     End Function
 
     Private Sub AddProspect()
-        Dim theTrans As OTIISSystemLib.NewProspect
+        Dim theProspect As OTIISSystemLib.NewProspect
 
         If MyWebEnquiry Is Nothing Then
-            theTrans = SelectedSite.GetNewProspectObject(txtUsername.Text.ToLower, SelectedUser)
+            theProspect = SelectedSite.GetNewProspectObject(txtUsername.Text.ToLower, SelectedUser)
         Else
-            theTrans = SelectedSite.GetNewProspectObject(MyWebEnquiry, txtUsername.Text.ToLower, SelectedUser)
+            theProspect = SelectedSite.GetNewProspectObject(MyWebEnquiry, txtUsername.Text.ToLower, SelectedUser)
         End If
 
 
-        With theTrans
+        With theProspect
             .Language = SelectedLanguage
             .Address = txtAddressLine3.Text
             .City = txtAddressLine2.Text
@@ -789,7 +789,7 @@ Public Class frmProspect
         ' On failure the exception is logged and a message shown, but it is not rethrown, so the
         ' caller cannot tell a failed save from a successful one.
         Try
-            theTrans.Update()
+            theProspect.Update()
 
             OTIISMessageBox.Show("New opportunity has been created sucessfully.", "New Opportunity", MessageBoxButtons.OK, MessageBoxIcon.Information, MessageBoxDefaultButton.Button1)
 

@@ -68,11 +68,11 @@ Public Class frmSelectBillingPeriod
         If dgBillingPeriod.CurrentRowIndex > -1 AndAlso cboLocation.SelectedIndex > -1 Then
             _Location = theSystem.GetLocation(cboLocation.SelectedIndex)
 
-            Dim frmListofVacations As New frmBillingPeriod
-            frmListofVacations.MdiParent = Me.MdiParent
+            Dim frmEdit As New frmBillingPeriod
+            frmEdit.MdiParent = Me.MdiParent
             ' The grid is bound to theView, so the current row index picks the same row from the
             ' view.
-            frmListofVacations.ShowEdit(New OTIISSystemLib.BillingPeriod(CType(theView.Item(dgBillingPeriod.CurrentRowIndex).Row, _
+            frmEdit.ShowEdit(New OTIISSystemLib.BillingPeriod(CType(theView.Item(dgBillingPeriod.CurrentRowIndex).Row, _
                                                               tblBillingPeriodRow)))
         End If
     End Sub

@@ -60,13 +60,13 @@ Public Class frmSelectBookingTransaction
     End Sub
 
     Private Sub FormatDataGrid()
-        Dim TextBox As DataGridColumnStyle
+        Dim aColumnStyle As DataGridColumnStyle
         Dim MyGrid As DataGridTableStyle
         For Each MyGrid In dgTransaction.TableStyles
-            For Each TextBox In MyGrid.GridColumnStyles
-                If TypeOf TextBox Is DataGridTextBoxColumn Then
+            For Each aColumnStyle In MyGrid.GridColumnStyles
+                If TypeOf aColumnStyle Is DataGridTextBoxColumn Then
                     ' Gives the "d" and "N" column formats the site's culture.
-                    CType(TextBox, DataGridTextBoxColumn).FormatInfo = CurrentSite.CultureInfo
+                    CType(aColumnStyle, DataGridTextBoxColumn).FormatInfo = CurrentSite.CultureInfo
                 End If
             Next
         Next

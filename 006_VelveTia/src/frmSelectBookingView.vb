@@ -148,13 +148,13 @@ Public Class frmSelectBookingView
 
         LoadBaseResource()
 
-        Dim ASite As Resource
+        Dim AResource As Resource
         Dim i As Integer
         For i = 0 To ResourceList.Count - 1
-            ASite = CType(ResourceList.Item(i), Resource)
+            AResource = CType(ResourceList.Item(i), Resource)
             ' The column Id is ResourceIDDesc. AddBookingView looks columns up by
             ' BookingView.ResourceID, so the two values must match.
-            AddResource(ASite.ResourceIDDesc, ASite.Description)
+            AddResource(AResource.ResourceIDDesc, AResource.Description)
         Next
 
     End Sub

@@ -123,17 +123,17 @@ Public Class frmSelectCreditNote
                 ' With no client chosen, the site-wide count is checked; with a client, that
                 ' client's own count is checked.
                 If Globals.CurrentSite.CredtiNoteCount() <> 0 Then
-                    Dim frmMain As New frmCreditNote
-                    frmMain.MdiParent = Me.MdiParent
+                    Dim frmEdit As New frmCreditNote
+                    frmEdit.MdiParent = Me.MdiParent
                     ' The grid row index is used directly as the index into theView.
                     Dim _CreditNote As New CreditNote(Me.theView(Me.dgCreditNote.CurrentRowIndex).Row)
-                    frmMain.ShowEdit(_CreditNote)
+                    frmEdit.ShowEdit(_CreditNote)
                 End If
             ElseIf _Client.CreditNoteCount() <> 0 Then
-                Dim frmMain As New frmCreditNote
-                frmMain.MdiParent = Me.MdiParent
+                Dim frmEdit As New frmCreditNote
+                frmEdit.MdiParent = Me.MdiParent
                 Dim _CreditNote As New CreditNote(Me.theView(Me.dgCreditNote.CurrentRowIndex).Row)
-                frmMain.ShowEdit(_CreditNote)
+                frmEdit.ShowEdit(_CreditNote)
             End If
         End If
     End Sub

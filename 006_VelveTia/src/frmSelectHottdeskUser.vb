@@ -332,11 +332,11 @@ Partial Public Class frmSelectHottdeskUser
                 'Open the Contact Document of the selected user
                 '***********************************************
                 Dim theContact As Contact
-                Dim TempcontactCases As New frmContact
+                Dim contactForm As New frmContact
                 theContact = CType(theView.GetContact(dgHottdeskUser.CurrentRowIndex), Contact)
                 ' The contact screen opens inside the same MDI parent as this list.
-                TempcontactCases.MdiParent = Me.MdiParent
-                TempcontactCases.ShowEditHottdesk(theContact)
+                contactForm.MdiParent = Me.MdiParent
+                contactForm.ShowEditHottdesk(theContact)
             End If
         End If
     End Sub

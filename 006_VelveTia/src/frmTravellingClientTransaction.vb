@@ -276,37 +276,37 @@ Public Class frmTravellingClientTransaction
         txtQty.ContextMenu = New System.Windows.Forms.ContextMenu
     End Sub
     Private Sub btnSearchClient_Click(ByVal sender As Object, ByVal e As System.EventArgs) Handles btnSearchClient.Click
-        Dim fkey As New frmSelectClient
-        fkey.ShowAllTravellingClientsDialog(txtClient.Text)
-        If fkey.DialogResult = Windows.Forms.DialogResult.OK Then
-            LoadClientOnField(fkey.Client)
+        Dim fSearchClient As New frmSelectClient
+        fSearchClient.ShowAllTravellingClientsDialog(txtClient.Text)
+        If fSearchClient.DialogResult = Windows.Forms.DialogResult.OK Then
+            LoadClientOnField(fSearchClient.Client)
         End If
-        fkey.Dispose()
+        fSearchClient.Dispose()
         txtClient.Focus()
     End Sub
 
     Private Sub btnSearchItem_Click(ByVal sender As Object, ByVal e As System.EventArgs) Handles btnSearchItem.Click
-        Dim fKey As New frmSearchItem
+        Dim fSearchItem As New frmSearchItem
         Dim strFilter As String = txtItem.Text.Trim
         ' A known activity code narrows the search to that group; an unknown code falls back to
         ' all consumable items.
         If txtActivity.Text.Trim.Length > 0 Then
             _ActivityGroup = Globals.theSystem.GetActivityGroupByCode(txtActivity.Text.Trim)
             If Not _ActivityGroup Is Nothing Then
-                fKey.ShowAllConsumableItems(_ActivityGroup, strFilter)
+                fSearchItem.ShowAllConsumableItems(_ActivityGroup, strFilter)
             Else
-                fKey.ShowAllConsumableItems(strFilter)
+                fSearchItem.ShowAllConsumableItems(strFilter)
             End If
         Else
-            fKey.ShowAllConsumableItems(strFilter)
+            fSearchItem.ShowAllConsumableItems(strFilter)
         End If
-        If fKey.DialogResult = DialogResult.OK Then
+        If fSearchItem.DialogResult = DialogResult.OK Then
             ' Only the text is filled here. _Item is set when txtItem validates after focus
             ' returns to it.
-            txtItem.Text = fKey.SelectedItem.ItemCode
-            txtActivity.Text = fKey.SelectedItem.ActivityCode
+            txtItem.Text = fSearchItem.SelectedItem.ItemCode
+            txtActivity.Text = fSearchItem.SelectedItem.ActivityCode
         End If
-        fKey.Dispose()
+        fSearchItem.Dispose()
         txtItem.Focus()
     End Sub
 
@@ -325,13 +325,13 @@ Public Class frmTravellingClientTransaction
     End Sub
 
     Private Sub btnSearchSub_Click(ByVal sender As Object, ByVal e As System.EventArgs) Handles btnSearchSub.Click
-        Dim fKey As New frmSearch
+        Dim fSearchSubClient As New frmSearch
         Dim aClient As Client = SelectedClient
         If Not aClient Is Nothing Then
             If txtSubClient.Text.Trim.Length <= 0 Then
-                fKey.ShowAllSubClient(aClient)
+                fSearchSubClient.ShowAllSubClient(aClient)
             Else
-                fKey.ShowAllSubClient(aClient, txtSubClient.Text.Trim)
+                fSearchSubClient.ShowAllSubClient(aClient, txtSubClient.Text.Trim)
             End If
         Else
             StatusBarPanel1.Text = "Please select a client first"
@@ -339,11 +339,11 @@ Public Class frmTravellingClientTransaction
             txtClient.Focus()
             Return
         End If
-        If fKey.DialogResult = DialogResult.OK Then
-            _SubClient = fKey.SubClient
+        If fSearchSubClient.DialogResult = DialogResult.OK Then
+            _SubClient = fSearchSubClient.SubClient
             txtSubClient.Text = _SubClient.SubClientCode
         End If
-        fKey.Dispose()
+        fSearchSubClient.Dispose()
         txtSubClient.Focus()
     End Sub
 

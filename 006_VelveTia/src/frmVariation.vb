@@ -28,8 +28,8 @@ Partial Public Class frmVariation
             If _ActivityGroupList Is Nothing Then
                 _ActivityGroupList = New ArrayList
                 For idx As Integer = 0 To theSystem.ActivityGroupCount - 1
-                    Dim TheCode As ActivityGroup = theSystem.GetActivityGroup(idx)
-                    _ActivityGroupList.Add(TheCode)
+                    Dim anActivityGroup As ActivityGroup = theSystem.GetActivityGroup(idx)
+                    _ActivityGroupList.Add(anActivityGroup)
                 Next
             End If
             Return _ActivityGroupList
