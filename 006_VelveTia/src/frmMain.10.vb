@@ -122,7 +122,7 @@ Partial Public Class frmMain
         ResetLocking()
     End Sub
 
-    Private Sub MenuItem123_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles mnuTest.Click
+    Private Sub mnuTest_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles mnuTest.Click
         ' Each click opens a new wizard without checking for one already open.
         Dim typeFrm As New frmOfficeClientSetupWizard
         typeFrm.MdiParent = Me

@@ -55,7 +55,7 @@ Partial Public Class frmMain
 #End Region
 
 
-    Private Sub mnuAddStandardCode_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles mnuStandardCode.Click
+    Private Sub mnuStandardCode_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles mnuStandardCode.Click
         If Not (IsFormOpen(GetType(frmStandardCode))) Then
             Dim frmStandardCode As New frmStandardCode
             frmStandardCode.MdiParent = Me
@@ -73,7 +73,7 @@ Partial Public Class frmMain
     End Sub
 
 
-    Private Sub mnuTaxRate_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles mnuViewTaxRate.Click
+    Private Sub mnuViewTaxRate_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles mnuViewTaxRate.Click
         If Not (IsFormOpen(GetType(frmSelectTaxRate))) Then
             Dim frmSelectTaxRate As New frmSelectTaxRate
             frmSelectTaxRate.MdiParent = Me
@@ -360,7 +360,7 @@ Partial Public Class frmMain
         End If
     End Sub
 
-    Private Sub mnuViewBookingItemMaster_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles mnuViewBookingRules.Click
+    Private Sub mnuViewBookingRules_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles mnuViewBookingRules.Click
         ' This only shows a notice and opens nothing.
         OTIISMessageBox.Show("This menu is under construction...", "Menu under development", MessageBoxButtons.OK, MessageBoxIcon.Exclamation, MessageBoxDefaultButton.Button1)
     End Sub
@@ -599,7 +599,7 @@ Partial Public Class frmMain
 #End Region
 
 #Region "Prospect Menu Handlers"
-    Private Sub mnuAddEnquiryBook_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles mnuNewProspect.Click
+    Private Sub mnuNewProspect_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles mnuNewProspect.Click
         Dim frmP As New frmProspect
         frmP.StartPosition = FormStartPosition.CenterScreen
         frmP.ShowAdd()
@@ -781,7 +781,7 @@ Partial Public Class frmMain
 
     End Sub
 
-    Private Sub mnuViewWorkSmart_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles mnuDashboard.Click
+    Private Sub mnuDashboard_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles mnuDashboard.Click
         If Not (IsFormOpen(GetType(frmSelectPhone))) Then
 
             Dim frmPhone As New frmSelectPhone

@@ -87,7 +87,7 @@ Partial Public Class frmMain
         selectResource.ShowResource()
     End Sub
 
-    Private Sub mnuSelectBookingView_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles mnuBookingView.Click
+    Private Sub mnuBookingView_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles mnuBookingView.Click
         If Not IsFormOpen(GetType(frmSelectBookingView)) Then
             Dim selectBookingView As New frmSelectBookingView
             selectBookingView.MdiParent = Me
@@ -289,7 +289,7 @@ Partial Public Class frmMain
     End Sub
 
 
-    Private Sub mnuProcessPreviewInvoice_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles mnuPreviewInvoice.Click
+    Private Sub mnuPreviewInvoice_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles mnuPreviewInvoice.Click
         If Not IsFormOpen(GetType(frmSelectPreviewInvoice)) Then
             Dim selectPreviewInvoice As New frmSelectPreviewInvoice
             selectPreviewInvoice.MdiParent = Me
