@@ -203,7 +203,7 @@ Public Class frmAllocateExtension
     ''' <summary>
     ''' Closes and disposes the form, so it cannot be shown again.
     ''' </summary>
-    Private Sub btnCancel_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btnClose.Click
+    Private Sub btnClose_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btnClose.Click
         Me.Close()
         Me.Dispose()
     End Sub

@@ -218,7 +218,7 @@ Public Class frmAllocateItemOnSite
         ListItemArray.Clear()
         LstItem.Items.Clear()
     End Sub
-    Private Sub btnClose_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btnCancel.Click
+    Private Sub btnCancel_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btnCancel.Click
         Close()
         Dispose()
     End Sub

@@ -116,7 +116,7 @@ Partial Class frmAllocateSmartOffice
 
 #Region "VLAN Code"
 
-    Private Sub chkCurrentLease_CheckedChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles chkCurrent.CheckedChanged
+    Private Sub chkCurrent_CheckedChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles chkCurrent.CheckedChanged
         dtpEnd.Enabled = Not chkCurrent.Checked
         ' A continuous charge defaults to pro rata for the first month. Staff can still pick Yes
         ' afterwards.

@@ -199,7 +199,7 @@ Public Class frmAllocateUser
         LoadSiteAllocationList()
     End Sub
 
-    Private Sub btnClose_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btnCancel.Click
+    Private Sub btnCancel_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btnCancel.Click
         Close()
         Dispose()
     End Sub

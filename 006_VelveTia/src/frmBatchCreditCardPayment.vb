@@ -123,7 +123,7 @@ Public Class frmBatchCreditCardPayment
     End Function
 #End Region
 
-    Private Sub btnSubmit_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btnSave.Click
+    Private Sub btnSave_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btnSave.Click
 
         ' The form stays open when the user declines or lodging fails, so the batch can be sent
         ' again.

@@ -86,7 +86,7 @@ Partial Public Class frmCallForward
         End Try
     End Function
 
-    Private Sub chkEnableCallForward_CheckedChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles chktResetCallForward.CheckedChanged
+    Private Sub chktResetCallForward_CheckedChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles chktResetCallForward.CheckedChanged
         txtDestNumber.Enabled = Not chktResetCallForward.Checked
     End Sub
 

@@ -786,7 +786,7 @@ Partial Public Class frmClient
     End Sub
 
 
-    Private Sub btnIpenFile_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btnUploadFile.Click
+    Private Sub btnUploadFile_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btnUploadFile.Click
 
         Dim theOpenFileDialog As New OpenFileDialog
         theOpenFileDialog.InitialDirectory = Application.StartupPath

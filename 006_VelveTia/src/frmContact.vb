@@ -351,7 +351,7 @@ Public Class frmContact
         End Try
     End Sub
 
-    Private Sub btnNewCredential_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btnCredential.Click
+    Private Sub btnCredential_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btnCredential.Click
         ' This checks the email text box, not the saved contact.
         If txtEmail.Text.Trim.Length = 0 Then
             OTIISMessageBox.Show("Email must be entered prior to create personal credentails", "Email Not Found", MessageBoxButtons.OK, MessageBoxIcon.Exclamation, MessageBoxDefaultButton.Button1)

@@ -770,7 +770,7 @@ Public Class frmCourierTransaction
     ''' <summary>
     ''' New matters only in edit mode. In add mode the row is already new.
     ''' </summary>
-    Private Sub btnNew_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btnAdd.Click
+    Private Sub btnAdd_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btnAdd.Click
         If Me.CurrentMode = 1 Then
             ''reset mode
             Me.CurrentMode = 0

@@ -710,7 +710,7 @@ Public Class frmCreditNote
         Return NetAmount * (WithHoldingTaxRate / 100)
     End Function
 
-    Private Sub txtWithHoldingTax_TextChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles txtWithHeldTax.TextChanged
+    Private Sub txtWithHeldTax_TextChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles txtWithHeldTax.TextChanged
         ' Gross here is net plus tax minus withheld tax, with no rounding beyond the setter's
         ' floor. Net 100 at 15% tax and 5% withheld gives 110.
         GrossAmount = NetAmount + (NetAmount * TaxRate) / 100 - (NetAmount * WithHoldingTaxRate) / 100

@@ -122,7 +122,7 @@ Partial Public Class frmEnquirySuite
     ''' <summary>
     ''' Cancel writes nothing to the enquiry, so all moves made in the dialog are discarded.
     ''' </summary>
-    Private Sub btnClose_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btnCancel.Click
+    Private Sub btnCancel_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btnCancel.Click
         Me.Close()
         Me.Dispose()
     End Sub

@@ -299,7 +299,7 @@ Partial Public Class frmHottdeskPackage
         Me.LstService.Items.Clear()
     End Sub
 
-    Private Sub btnClose_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btnCancel.Click
+    Private Sub btnCancel_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btnCancel.Click
         Me.Close()
         Me.Dispose()
     End Sub

@@ -207,7 +207,7 @@ Public Class frmOfficePreApproval
 
     End Function
 
-    Private Sub txtNetAmount_KeyPress(ByVal sender As Object, ByVal e As System.Windows.Forms.KeyPressEventArgs) Handles txtDiscountRate.KeyPress
+    Private Sub txtDiscountRate_KeyPress(ByVal sender As Object, ByVal e As System.Windows.Forms.KeyPressEventArgs) Handles txtDiscountRate.KeyPress
 
         ValidateDecimalKeyPress(sender, e, True)
         ' Handled is set when ValidateDecimalKeyPress rejects the key, so the message shows only

@@ -381,7 +381,7 @@ Partial Public Class frmOnlineVirtualSetUpWizard
     ''' After the client exists, Back and Cancel are disabled so the saved client cannot be
     ''' re-entered, and Next becomes the Finish that closes the form.
     ''' </summary>
-    Private Sub btnCreateClient_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btnCreateLease.Click
+    Private Sub btnCreateLease_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btnCreateLease.Click
         
         FiniliseWizard()
 

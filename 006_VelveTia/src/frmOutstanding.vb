@@ -203,7 +203,7 @@ Public Class frmOutstanding
         MyBase.Dispose()
     End Sub
 
-    Private Sub btnNextClient_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btnNext.Click
+    Private Sub btnNext_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btnNext.Click
         ' Saves against the client still shown, so this must run before the index or _Inv changes.
         UpdateComments()
         If _CommentsUpdateFailed Then Exit Sub
@@ -223,7 +223,7 @@ Public Class frmOutstanding
     End Sub
 
 
-    Private Sub btnPrevClient_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btnPrev.Click
+    Private Sub btnPrev_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btnPrev.Click
         UpdateComments()
         If _CommentsUpdateFailed Then Exit Sub
         Dim NextIdx As Integer = CurrentIndex - 1

@@ -219,7 +219,7 @@ Partial Public Class frmPreviewProposedTenancy
     End Sub
 
 
-    Private Sub btnClose_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btnCancel.Click
+    Private Sub btnCancel_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btnCancel.Click
         ' Cancel reports DialogResult.Cancel so the caller does not proceed.
         Me.DialogResult = DialogResult.Cancel
         Me.Close()

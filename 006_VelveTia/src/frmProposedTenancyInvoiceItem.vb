@@ -130,14 +130,14 @@ Public Class frmProposedTenancyInvoiceItem
         End If
     End Sub
 
-    Private Sub txtOrderIdx_KeyPress(ByVal sender As Object, ByVal e As System.Windows.Forms.KeyPressEventArgs) Handles txtQty.KeyPress
+    Private Sub txtQty_KeyPress(ByVal sender As Object, ByVal e As System.Windows.Forms.KeyPressEventArgs) Handles txtQty.KeyPress
         ValidateIntegerKeyPress(sender, e)
         If e.Handled Then
             sbpProposedTenancyInvoiceItem.Text = "Please enter numeric value"
         End If
     End Sub
 
-    Private Sub txtPrice_KeyPress(ByVal sender As Object, ByVal e As System.Windows.Forms.KeyPressEventArgs) Handles txtListPrice.KeyPress
+    Private Sub txtListPrice_KeyPress(ByVal sender As Object, ByVal e As System.Windows.Forms.KeyPressEventArgs) Handles txtListPrice.KeyPress
         ValidateDecimalKeyPress(sender, e, False)
         If e.Handled Then
             sbpProposedTenancyInvoiceItem.Text = "Please enter numeric value"

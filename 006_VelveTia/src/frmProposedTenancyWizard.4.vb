@@ -450,7 +450,7 @@ Partial Public Class frmProposedTenancyWizard
         txtRentUp.Enabled = rbtnRentUp.Checked
     End Sub
 
-    Private Sub rbtnNoRentUp_CheckedChanged(ByVal sender As Object, ByVal e As System.EventArgs) Handles rbtnDealDefined.CheckedChanged
+    Private Sub rbtnDealDefined_CheckedChanged(ByVal sender As Object, ByVal e As System.EventArgs) Handles rbtnDealDefined.CheckedChanged
         'enable/disable deal defined text box depends on user choice
         txtDealDefined.Enabled = rbtnDealDefined.Checked
     End Sub

@@ -38,7 +38,7 @@ Public Class frmRecurringMarkUpItem
         FormatDataGrid()
     End Sub
 
-    Private Sub dgRecurringAllocationn_CurrentCellChanged(ByVal sender As Object, ByVal e As System.EventArgs) Handles dgRecurringAllocation.CurrentCellChanged
+    Private Sub dgRecurringAllocation_CurrentCellChanged(ByVal sender As Object, ByVal e As System.EventArgs) Handles dgRecurringAllocation.CurrentCellChanged
         ' Highlights the whole row. The index is -1 when the grid has no rows.
         If dgRecurringAllocation.CurrentRowIndex > -1 Then dgRecurringAllocation.Select(dgRecurringAllocation.CurrentRowIndex)
     End Sub
@@ -65,7 +65,7 @@ Public Class frmRecurringMarkUpItem
     '=============================================
     '   Events handler for Close button
     '=============================================
-    Private  Sub btnClose_Click(ByVal sender As Object, ByVal e As System.EventArgs) Handles btnCancel.Click
+    Private  Sub btnCancel_Click(ByVal sender As Object, ByVal e As System.EventArgs) Handles btnCancel.Click
         ' Close saves only when the entry is valid. Otherwise the form stays open with the message
         ' in the status bar.
         If ValidateEntry() Then

@@ -57,7 +57,7 @@ Public Class frmReportByGlobalIDAndPeriod
 #End Region
 
 #Region "Form Event Methods"
-    Private Sub btnSearch_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btnSearchClient.Click
+    Private Sub btnSearchClient_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btnSearchClient.Click
         Dim frmSelect As frmSelectGlobalClient = New frmSelectGlobalClient
         frmSelect.ShowGlobalClientDialog()
         If frmSelect.DialogResult = Windows.Forms.DialogResult.OK Then

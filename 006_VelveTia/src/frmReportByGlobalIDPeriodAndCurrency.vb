@@ -87,7 +87,7 @@ Public Class frmReportByGlobalIDPeriodAndCurrency
         End If
     End Sub
 
-    Private Sub btnSearch_Click(ByVal sender As Object, ByVal e As System.EventArgs) Handles btnSearchClient.Click
+    Private Sub btnSearchClient_Click(ByVal sender As Object, ByVal e As System.EventArgs) Handles btnSearchClient.Click
         Dim clientSelector As New frmSelectGlobalClient
         clientSelector.ShowGlobalClientDialog()
 

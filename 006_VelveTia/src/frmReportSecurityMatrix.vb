@@ -177,7 +177,7 @@ Public Class frmReportSecurityMatrix
     ''' <summary>
     ''' Closing here keeps the list moves only in the form, and the group is not saved.
     ''' </summary>
-    Private Sub btnClose_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btnCancel.Click
+    Private Sub btnCancel_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btnCancel.Click
         Me.Close()
 
         Me.Dispose()

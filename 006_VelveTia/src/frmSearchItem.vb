@@ -638,7 +638,7 @@ Public Class frmSearchItem
     ''' <summary>
     ''' Bound to the search box, not the grid; Enter reapplies the prefix filter.
     ''' </summary>
-    Private Sub dgAvailableItem_KeyDown(ByVal sender As Object, ByVal e As System.Windows.Forms.KeyEventArgs) Handles txtSearch.KeyDown
+    Private Sub txtSearch_KeyDown(ByVal sender As Object, ByVal e As System.Windows.Forms.KeyEventArgs) Handles txtSearch.KeyDown
 
         If e.KeyCode = Keys.Enter Then
             UpdateFilter()

@@ -228,7 +228,7 @@ Public Class frmSelectBatchCreditCardPayment
         End If
     End Sub
 
-    Private Sub cboCopyToClipBoard_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btnCopy.Click
+    Private Sub btnCopy_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btnCopy.Click
         CopyToClipboard(theView, dgCreditCardPayment.TableStyles(0))
     End Sub
 

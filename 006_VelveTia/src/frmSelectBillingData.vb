@@ -150,16 +150,16 @@ Public Class frmSelectBillingData
     ''' Handles SelectedIndexChanged, so switching tabs reloads the periods and applies or lifts the
     ''' two-period limit.
     ''' </summary>
-    Private Sub TabControl1_TabIndexChanged(ByVal sender As Object, ByVal e As System.EventArgs) Handles TabControl1.SelectedIndexChanged
+    Private Sub TabControl1_SelectedIndexChanged(ByVal sender As Object, ByVal e As System.EventArgs) Handles TabControl1.SelectedIndexChanged
         LoadBillingPeriod()
     End Sub
 
-    Private Sub dgBillingPeriod_CurrentCellChanged(ByVal sender As Object, ByVal e As System.EventArgs) Handles dgTransaction.CurrentCellChanged
+    Private Sub dgTransaction_CurrentCellChanged(ByVal sender As Object, ByVal e As System.EventArgs) Handles dgTransaction.CurrentCellChanged
         ' Selecting the whole row marks which row Select and Delete will act on.
         If dgTransaction.CurrentRowIndex > -1 Then dgTransaction.Select(dgTransaction.CurrentRowIndex)
     End Sub
 
-    Private Sub dgInternetUsaged_CurrentCellChanged(ByVal sender As Object, ByVal e As System.EventArgs) Handles dgInternetUsage.CurrentCellChanged
+    Private Sub dgInternetUsage_CurrentCellChanged(ByVal sender As Object, ByVal e As System.EventArgs) Handles dgInternetUsage.CurrentCellChanged
         If dgInternetUsage.CurrentRowIndex > -1 Then dgInternetUsage.Select(dgInternetUsage.CurrentRowIndex)
     End Sub
 

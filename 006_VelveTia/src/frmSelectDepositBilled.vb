@@ -110,7 +110,7 @@ Public Class frmSelectDepositBilled
 #End Region
 
 #Region "Custom Handle Event"
-    Private Sub DataGrid_CurrentCellChanged(ByVal sender As Object, ByVal e As System.EventArgs) Handles dgDepositBilled.CurrentCellChanged
+    Private Sub dgDepositBilled_CurrentCellChanged(ByVal sender As Object, ByVal e As System.EventArgs) Handles dgDepositBilled.CurrentCellChanged
 #Region "CheckModeForUpdate"
         ' Moving to another row while editing asks whether to save the loaded bill first. The
         ' entry row is then reset to Add mode either way, so the edit never carries over to the

@@ -38,7 +38,7 @@ Public Class frmSelectDiskUsageClient
 #End Region
 
 #Region " Local Events and Controls "
-    Private Sub btnCancel_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btnClose.Click
+    Private Sub btnClose_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btnClose.Click
         Me.Close()
         Me.Dispose()
     End Sub

@@ -160,7 +160,7 @@ Partial Public Class frmSelectExtensionPool
         If cboFilter.SelectedIndex > -1 Then LoadExtensionList()
     End Sub
 
-    Private Sub dgExtensionAllocation_CurrentCellChanged(ByVal sender As Object, ByVal e As System.EventArgs) Handles dgExtension.CurrentCellChanged
+    Private Sub dgExtension_CurrentCellChanged(ByVal sender As Object, ByVal e As System.EventArgs) Handles dgExtension.CurrentCellChanged
         '### Make sure only one row is highlighted
         If dgExtension.CurrentRowIndex > -1 Then
             ' Selecting the current row keeps exactly one row highlighted, so the highlight

@@ -81,7 +81,7 @@ Partial Public Class frmSelectHottdeskPackageActive
         theView.Sort = SortField
         ApplySearchCriteria()
     End Sub
-    Private Sub dgHottdeskUsers_CurrentCellChanged(ByVal sender As Object, ByVal e As System.EventArgs) Handles dgHottdeskPackage.CurrentCellChanged
+    Private Sub dgHottdeskPackage_CurrentCellChanged(ByVal sender As Object, ByVal e As System.EventArgs) Handles dgHottdeskPackage.CurrentCellChanged
         ' Highlights the whole row of the current cell. The index is -1 when the grid has no
         ' current row.
         If dgHottdeskPackage.CurrentRowIndex > -1 Then dgHottdeskPackage.Select(dgHottdeskPackage.CurrentRowIndex)

@@ -142,7 +142,7 @@ Partial Public Class frmSelectHottdeskUser
     '" Event Handler for DataGrid"
     '****************************************************
 
-    Private Sub dgHottdeskUsers_CurrentCellChanged(ByVal sender As Object, ByVal e As System.EventArgs) Handles dgHottdeskUser.CurrentCellChanged
+    Private Sub dgHottdeskUser_CurrentCellChanged(ByVal sender As Object, ByVal e As System.EventArgs) Handles dgHottdeskUser.CurrentCellChanged
         ' CurrentRowIndex is -1 when the grid has no rows. Selecting the row highlights the whole
         ' line, not just one cell.
         If dgHottdeskUser.CurrentRowIndex > -1 Then

@@ -44,7 +44,7 @@ Public Class frmSelectInterestRate
 
     End Sub
 
-    Private Sub DataGrid1_CurrentCellChanged(ByVal sender As Object, ByVal e As System.EventArgs) Handles dgCountry.CurrentCellChanged
+    Private Sub dgCountry_CurrentCellChanged(ByVal sender As Object, ByVal e As System.EventArgs) Handles dgCountry.CurrentCellChanged
         If dgCountry.CurrentRowIndex > -1 Then
             ' Highlights the whole row, so the row shown is the row Select opens.
             dgCountry.Select(dgCountry.CurrentRowIndex)

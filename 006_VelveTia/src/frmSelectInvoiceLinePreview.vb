@@ -167,7 +167,7 @@ Public Class frmSelectInvoiceLinePreview
         Me.Dispose()
     End Sub
 
-    Private Sub theInvoiceLinePreview_ListChanged(ByVal sender As Object, ByVal e As System.ComponentModel.ListChangedEventArgs) Handles theView.ListChanged
+    Private Sub theView_ListChanged(ByVal sender As Object, ByVal e As System.ComponentModel.ListChangedEventArgs) Handles theView.ListChanged
         ' Any change to the view's rows, including a new RowFilter, reloads the client's preview
         ' for the site's open period.
         _InvoicePreview = _Client.GetPreviewInvoice(CurrentSite.GetOpenPeriod)

@@ -61,7 +61,7 @@ Partial Public Class frmSelectJournal
     ''' Selects the whole row when the current cell moves, so the navy highlight and the row used by
     ''' Select and Delete stay the same.
     ''' </summary>
-    Private Sub Journals_CurrentCellChanged(ByVal sender As Object, ByVal e As System.EventArgs) Handles dgJournal.CurrentCellChanged
+    Private Sub dgJournal_CurrentCellChanged(ByVal sender As Object, ByVal e As System.EventArgs) Handles dgJournal.CurrentCellChanged
         If Me.dgJournal.CurrentRowIndex > -1 Then
             Me.dgJournal.Select(Me.dgJournal.CurrentRowIndex)
         End If

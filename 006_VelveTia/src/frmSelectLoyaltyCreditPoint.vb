@@ -77,7 +77,7 @@ Partial Public Class frmSelectLoyaltyCreditPoint
     End Sub
 
 
-    Private Sub dgClient_CurrentCellChanged(ByVal sender As Object, ByVal e As System.EventArgs) Handles dgLoyaltyCredit.CurrentCellChanged
+    Private Sub dgLoyaltyCredit_CurrentCellChanged(ByVal sender As Object, ByVal e As System.EventArgs) Handles dgLoyaltyCredit.CurrentCellChanged
         If dgLoyaltyCredit.CurrentRowIndex > -1 Then
             ' Selects the whole row so the highlight follows the current cell.
             dgLoyaltyCredit.Select(dgLoyaltyCredit.CurrentRowIndex)

@@ -38,7 +38,7 @@ Public Class frmSelectLoyaltyCreditTransaction
         Return CType(Decimal.Round(GetTotal, 2), Decimal)
     End Function
 
-    Private Sub dgClient_CurrentCellChanged(ByVal sender As Object, ByVal e As System.EventArgs) Handles dgLoyaltyCredit.CurrentCellChanged
+    Private Sub dgLoyaltyCredit_CurrentCellChanged(ByVal sender As Object, ByVal e As System.EventArgs) Handles dgLoyaltyCredit.CurrentCellChanged
         ' CurrentRowIndex is -1 when the grid has no current row.
         If Me.dgLoyaltyCredit.CurrentRowIndex > -1 Then
             Me.dgLoyaltyCredit.Select(Me.dgLoyaltyCredit.CurrentRowIndex)

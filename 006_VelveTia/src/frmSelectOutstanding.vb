@@ -142,7 +142,7 @@ Partial Public Class frmSelectOutstanding
         If cboFilter.SelectedIndex > -1 AndAlso Not theView Is Nothing Then ApplyFilter()
     End Sub
 
-    Private Sub frmOutstandting_VariationIndexChanged(ByVal idx As Integer) Handles frmOutstanding.VariationIndexChanged
+    Private Sub frmOutstanding_VariationIndexChanged(ByVal idx As Integer) Handles frmOutstanding.VariationIndexChanged
         ' The grid follows the row that the detail form moves to.
         dgComment.UnSelect(dgComment.CurrentRowIndex)
         dgComment.CurrentRowIndex = idx

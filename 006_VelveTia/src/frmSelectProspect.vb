@@ -170,7 +170,7 @@ Public Class frmSelectProspect
         CopyToClipboard(Me.theView, Me.DataGridTableStyle1)
     End Sub
 
-    Private Sub btnSignUpOnline_Click(ByVal sender As Object, ByVal e As System.EventArgs) Handles btnViewProposal.Click
+    Private Sub btnViewProposal_Click(ByVal sender As Object, ByVal e As System.EventArgs) Handles btnViewProposal.Click
         If Me.dgProspect.CurrentRowIndex <= -1 Then Exit Sub
 
         Dim theForm As New frmMakePayment

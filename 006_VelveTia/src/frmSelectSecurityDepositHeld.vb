@@ -19,7 +19,7 @@ Public Class frmSelectSecurityDepositHeld
         LoadForm()
     End Sub
 
-    Private Sub DataGrid_CurrentCellChanged(ByVal sender As Object, ByVal e As System.EventArgs) Handles dgDepositHeld.CurrentCellChanged
+    Private Sub dgDepositHeld_CurrentCellChanged(ByVal sender As Object, ByVal e As System.EventArgs) Handles dgDepositHeld.CurrentCellChanged
 
         LoadClientFromHeldView()
         ' Highlights the whole row of the current cell; skipped at -1 because there is no row to

@@ -103,7 +103,7 @@ Public Class frmSelectServiceTaxRate
 
     End Sub
 
-    Private Sub cboTax_SelectedIndexChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles cboServiceTax.SelectedIndexChanged
+    Private Sub cboServiceTax_SelectedIndexChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles cboServiceTax.SelectedIndexChanged
 
         If SelectedCountry Is Nothing Then
             dgTaxCode.DataSource = Nothing

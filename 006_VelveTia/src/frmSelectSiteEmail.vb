@@ -121,7 +121,7 @@ Public Class frmSelectSiteEmail
 		Dispose()
 	End Sub
 
-	Private Sub btnNew_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btnAdd.Click
+	Private Sub btnAdd_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btnAdd.Click
 		Dim add As New frmSiteEmail
 		add.ShowAdd(SelectedSite, SelectedAppType)
 	End Sub

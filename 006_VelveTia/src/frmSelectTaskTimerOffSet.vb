@@ -105,7 +105,7 @@ Public Class frmSelectTaskTimerOffSet
         End If
     End Sub
 
-    Private Sub txtItem_KeyDown(ByVal sender As Object, ByVal e As System.Windows.Forms.KeyEventArgs) Handles txtItemCode.KeyDown
+    Private Sub txtItemCode_KeyDown(ByVal sender As Object, ByVal e As System.Windows.Forms.KeyEventArgs) Handles txtItemCode.KeyDown
         ' Alt+Z or F5 opens the item search.
         If (e.Alt And e.KeyCode = Keys.Z) Or e.KeyCode = Keys.F5 Then
             SearchItem()

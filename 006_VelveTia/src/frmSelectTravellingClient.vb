@@ -78,7 +78,7 @@ Public Class frmSelectTravellingClient
     End Sub
 
     'Purpose:  Cancel set travelling site
-    Private Sub btnCancel_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btnClose.Click
+    Private Sub btnClose_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btnClose.Click
         Close()
         MyBase.Dispose()
     End Sub

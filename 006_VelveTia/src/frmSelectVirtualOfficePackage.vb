@@ -25,7 +25,7 @@ Public Class frmSelectVirtualOfficePackage
         Me.Show()
     End Sub
     
-    Private Sub dgVirtualOfficeProduct_CurrentCellChanged(ByVal sender As Object, ByVal e As System.EventArgs) Handles dgVirtualOfficePackage.CurrentCellChanged
+    Private Sub dgVirtualOfficePackage_CurrentCellChanged(ByVal sender As Object, ByVal e As System.EventArgs) Handles dgVirtualOfficePackage.CurrentCellChanged
         ' CurrentRowIndex is -1 when no row is current, as on an empty list.
         If Me.dgVirtualOfficePackage.CurrentRowIndex > -1 Then
             Me.dgVirtualOfficePackage.Select(Me.dgVirtualOfficePackage.CurrentRowIndex)

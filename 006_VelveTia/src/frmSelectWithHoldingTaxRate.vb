@@ -90,7 +90,7 @@ Public Class frmSelectWithHoldingTaxRate
     ''' Selects the whole row so the highlighted row is always the one that Select and a
     ''' double-click open.
     ''' </summary>
-    Private Sub DataGrid1_CurrentCellChanged(ByVal sender As Object, ByVal e As System.EventArgs) Handles dgWithHoldingTaxRate.CurrentCellChanged
+    Private Sub dgWithHoldingTaxRate_CurrentCellChanged(ByVal sender As Object, ByVal e As System.EventArgs) Handles dgWithHoldingTaxRate.CurrentCellChanged
         ' check for the row the cell is selected.
         If Me.dgWithHoldingTaxRate.CurrentRowIndex > -1 Then
             ' select this row

@@ -52,7 +52,7 @@ Public Class frmSetUpVirtualOffice
         End If
     End Sub
 
-    Private Sub DataGrid1_CurrentCellChanged(ByVal sender As Object, ByVal e As System.EventArgs) Handles dgItemPrice.CurrentCellChanged
+    Private Sub dgItemPrice_CurrentCellChanged(ByVal sender As Object, ByVal e As System.EventArgs) Handles dgItemPrice.CurrentCellChanged
         ' Selecting the whole row marks the price that Select or a double-click will open.
         If dgItemPrice.CurrentRowIndex > -1 Then dgItemPrice.Select(dgItemPrice.CurrentRowIndex)
     End Sub

@@ -87,7 +87,7 @@ Public Class frmSmartOffice
         dtpEnd.Enabled = Not _SmartOffice.FirstMonthProrata
     End Sub
 
-    Private Sub chkCurrentLease_CheckedChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles chkCurrent.CheckedChanged
+    Private Sub chkCurrent_CheckedChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles chkCurrent.CheckedChanged
         dtpEnd.Enabled = Not chkCurrent.Checked
     End Sub
 

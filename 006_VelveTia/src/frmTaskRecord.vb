@@ -183,7 +183,7 @@ Public Class frmTaskRecord
         frmSearchItem.Dispose()
         txtItemCode.Focus()
     End Sub
-    Private Sub txtItem_KeyDown(ByVal sender As Object, ByVal e As KeyEventArgs) Handles txtItemCode.KeyDown
+    Private Sub txtItemCode_KeyDown(ByVal sender As Object, ByVal e As KeyEventArgs) Handles txtItemCode.KeyDown
         If e.Alt And e.KeyCode = Keys.Z Then Call btnSearchItem_Click(sender, e)
         If e.KeyCode = Keys.F5 Then Call btnSearchItem_Click(sender, e)
     End Sub
@@ -231,7 +231,7 @@ Public Class frmTaskRecord
     Private Sub txtClient_Validated(ByVal sender As Object, ByVal e As System.EventArgs) Handles txtClient.Validated
         If Not _Client Is Nothing Then txtClient.Text = txtClient.Text.ToUpper
     End Sub
-    Private Sub txtItem_GotFocus(ByVal sender As Object, ByVal e As System.EventArgs) Handles txtItemCode.GotFocus
+    Private Sub txtItemCode_GotFocus(ByVal sender As Object, ByVal e As System.EventArgs) Handles txtItemCode.GotFocus
         If txtItemCode.Text.Trim.Length > 0 Then txtItemCode.SelectAll()
     End Sub
     Private Sub txtItem_Validating(ByVal sender As Object, ByVal e As System.ComponentModel.CancelEventArgs) Handles txtItemCode.Validating

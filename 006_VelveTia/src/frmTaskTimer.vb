@@ -1222,7 +1222,7 @@ Public Class frmTaskTimer
         End If
     End Sub
 
-    Private Sub btnFinaliseTask_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btnCloseTask.Click
+    Private Sub btnCloseTask_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btnCloseTask.Click
         If dgTaskRecord.CurrentRowIndex <= -1 Then Return
 
         _CurrentTask = New OTIISSystemLib.Task(theView.Item(dgTaskRecord.CurrentRowIndex).Row)

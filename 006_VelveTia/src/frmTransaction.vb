@@ -913,7 +913,7 @@ Public Class frmTransaction
     End Sub
 
     'Reset the form to add mode
-    Private Sub btnNew_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btnAdd.Click
+    Private Sub btnAdd_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btnAdd.Click
         ' The Reset button does nothing in add mode.
         If CurrentMode = Mode.Edit Then
             CurrentMode = Mode.Add

@@ -801,7 +801,7 @@ Public Class frmTravellingClientTransaction
         txtClient.Focus()
     End Sub
 
-    Private Sub btnNew_Click(ByVal sender As Object, ByVal e As System.EventArgs) Handles btnAdd.Click
+    Private Sub btnAdd_Click(ByVal sender As Object, ByVal e As System.EventArgs) Handles btnAdd.Click
         ' The Reset button acts only in Edit mode.
         If CurrentMode = Mode.Edit Then
             CurrentMode = Mode.Add

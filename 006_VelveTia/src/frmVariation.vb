@@ -614,7 +614,7 @@ Partial Public Class frmVariation
         MyBase.Dispose()
     End Sub
 
-    Private Sub btnNextClient_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btnNext.Click
+    Private Sub btnNext_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btnNext.Click
         ' Pending comments are saved against the current _InvoicePreview before ReLoadContents
         ' replaces it with the next client's preview.
         UpdateAllComments()
@@ -631,7 +631,7 @@ Partial Public Class frmVariation
         End If
     End Sub
 
-    Private Sub btnPrevClient_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btnPrev.Click
+    Private Sub btnPrev_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btnPrev.Click
         UpdateAllComments()
         Dim Idx As Integer = CurrentIndex - 1
         If Idx >= 0 AndAlso Idx <= CurrentView.Count - 1 Then

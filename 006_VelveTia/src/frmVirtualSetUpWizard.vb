@@ -522,7 +522,7 @@ Public Class frmVirtualSetUpWizard
     ''' then the optional sales record. On success the Back, Cancel and create buttons are shut off
     ''' and Next is the only way out, so the same membership cannot be created twice from this form.
     ''' </summary>
-    Private Sub btnCreateVirtual_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btnCreateLease.Click
+    Private Sub btnCreateLease_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btnCreateLease.Click
         If ValidateEntry() Then
 
             CreateAllVirtualOffice()
@@ -815,7 +815,7 @@ Public Class frmVirtualSetUpWizard
         Return True
     End Function
 
-    Private Sub txtVLAN_KeyPress(ByVal sender As System.Object, ByVal e As System.Windows.Forms.KeyPressEventArgs) Handles txtCardNumber.KeyPress
+    Private Sub txtCardNumber_KeyPress(ByVal sender As System.Object, ByVal e As System.Windows.Forms.KeyPressEventArgs) Handles txtCardNumber.KeyPress
         Select Case e.KeyChar
             ' Allows only digits, Backspace, Delete (127) and spaces.
             Case Chr(Keys.D0) To Chr(Keys.D9)
