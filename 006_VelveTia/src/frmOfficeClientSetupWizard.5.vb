@@ -537,7 +537,7 @@ Partial Public Class frmOfficeClientSetupWizard
                     ' charge built from the selected suites.
                     If AvailableItem.ChargeType = OTIISChargeType.OTIISRecurring AndAlso _
                     AvailableItem.ItemType <> OTIISItemType.OTIISOutgoing Then
-                        ProposedContactList.AddProposedRecurringCharge(AvailableItem, CType(SelectedProposedTenancy, ProposedTenancy).StartDate, ITM.UnitPrice, AvailableItem.CurrentPrice, ITM.Qty, ITM.Description, True)
+                        ProposedContactList.AddProposedRecurringCharge(AvailableItem, SelectedProposedTenancy.StartDate, ITM.UnitPrice, AvailableItem.CurrentPrice, ITM.Qty, ITM.Description, True)
                     End If
                 End If
             Next

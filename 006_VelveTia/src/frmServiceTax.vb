@@ -94,7 +94,7 @@ Public Class frmServiceTax
 
         Next
 
-        If CInt(Currentmode) = Mode.Add Then
+        If Currentmode = Mode.Add Then
             ' Needs at least one country. This selection also fills the suggested tax level.
             cboCountry.SelectedIndex = 0
             CurrentIndex = 0
@@ -125,7 +125,7 @@ Public Class frmServiceTax
         If Me.ValidateEntry Then
 
 
-            If CInt(Currentmode) = Mode.Add Then
+            If Currentmode = Mode.Add Then
                 theSystem.GetCountry(cboCountry.SelectedIndex).AddServiceTax(CInt(txtTaxCode.Text.Trim), txtTaxName.Text.Trim, _
                     txtDescription.Text, CInt(txtTaxLevel.Text.Trim), chkRoundDown.Checked)
             ElseIf Currentmode = Mode.Edit Then
@@ -163,7 +163,7 @@ Public Class frmServiceTax
             tempCountry = theSystem.GetCountry(cboCountry.SelectedIndex)
 
             ' The duplicate check runs only when adding, since an edit keeps the existing code.
-            If CInt(Currentmode) = Mode.Add AndAlso Not (tempCountry.GetTax(txtTaxCode.Text.Trim.ToUpper) Is Nothing) Then
+            If Currentmode = Mode.Add AndAlso Not (tempCountry.GetTax(txtTaxCode.Text.Trim.ToUpper) Is Nothing) Then
                 StatusBarPanel1.Text = "This Tax Code is already in use"
                 txtTaxCode.Focus()
                 Return False
