@@ -110,7 +110,7 @@ Partial Public Class frmBillingPeriod
     ''' </summary>
     Private Function GetStartDate(ByVal Year As Integer, ByVal Month As Integer) As Date
         Select Case Month
-            Case 1
+            Case January
                 Return New Date(Year - 1, December, JanuaryStartDay)
             Case 2 To 12
                 Return New Date(Year, Month - 1, StartDay)
@@ -121,7 +121,7 @@ Partial Public Class frmBillingPeriod
         Select Case Month
             Case 1 To 11
                 Return New Date(Year, Month, EndDay)
-            Case 12
+            Case December
                 ' December ends on the 10th, so the period starting 21 November is shorter than
                 ' the others.
                 Return New Date(Year, Month, DecebmerEndDay)

@@ -565,7 +565,7 @@ Partial Public Class frmEnquiryBook
 
     Private Sub LoadBreadDown()
         cboBreakDown.Items.Clear()
-        For i As Integer = 1 To 3
+        For i As Integer = 1 To MAXBREAKDOWN
             cboBreakDown.Items.Add(i)
         Next
 

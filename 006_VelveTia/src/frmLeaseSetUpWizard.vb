@@ -357,7 +357,7 @@ Public Class frmLeaseSetUpWizard
     Private Sub LoadBreadDown()
         Dim Index As Integer
         Me.cboBreakDown.Items.Clear()
-        For Index = 1 To 3
+        For Index = 1 To MAXBREAKDOWN
             Me.cboBreakDown.Items.Add(Index)
         Next
 

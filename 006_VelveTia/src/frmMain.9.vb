@@ -459,7 +459,7 @@ Partial Public Class frmMain
             ' checks the same 30 minutes against the local clock, and whichever trips first sets
             ' the lock flag. _LockStart can come from either clock: UpdateStartTime sets it from
             ' the clock start, and ResetLocking sets it from Now.
-            If _LockStart.AddMinutes(30) < OTIISSystemLib.Globals.OTIISServerTime Then
+            If _LockStart.AddMinutes(LOCKINGDURATION) < OTIISSystemLib.Globals.OTIISServerTime Then
                 _LockApplication = True
             End If
         Catch ex As Exception
@@ -489,7 +489,7 @@ Partial Public Class frmMain
         Try
             ' For example, 30.5 minutes since the last reset locks on this tick, but exactly 30.0
             ' does not.
-            If Now.Subtract(_LockStart).TotalMinutes > 30 And Not _LockApplication Then
+            If Now.Subtract(_LockStart).TotalMinutes > LOCKINGDURATION And Not _LockApplication Then
                 _LockApplication = True
             End If
 
