@@ -1096,10 +1096,10 @@ Public Class frmProspect
             If Not _Prospect.IsStartingDateIDNull Then
                 ' 0 and 1 match StartingDateID.Unsure and StartingDateID.Immediately; any other
                 ' value is treated as a specified date.
-                If _Prospect.StartingDateID = 0 Then
+                If _Prospect.StartingDateID = StartingDateID.Unsure Then
                     rbtnUnsure.Checked = True
                     DTStartingDate.Value = Today
-                ElseIf _Prospect.StartingDateID = 1 Then
+                ElseIf _Prospect.StartingDateID = StartingDateID.Immediately Then
                     rbtnImmediately.Checked = True
                     DTStartingDate.Value = Today
                 Else
