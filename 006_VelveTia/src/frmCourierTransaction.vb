@@ -699,7 +699,7 @@ Public Class frmCourierTransaction
                 End If
             Case Globals.CurrentSite.CurrencyDecimalSeparator
                 e.Handled = InStr(sender.Text, Globals.CurrentSite.CurrencyDecimalSeparator) > 0
-            Case ChrW(Keys.Back), ChrW(127), ChrW(Keys.Enter) : e.Handled = False
+            Case ChrW(Keys.Back), ChrW(KeyDelete), ChrW(Keys.Enter) : e.Handled = False
             Case Else : e.Handled = True
         End Select
         If e.Handled Then StatusBarPanel1.Text = "Please enter numeric value"
@@ -770,7 +770,7 @@ Public Class frmCourierTransaction
     ''' <summary>
     ''' New matters only in edit mode. In add mode the row is already new.
     ''' </summary>
-    Private Sub btnNew_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btnAdd.Click
+    Private Sub btnAdd_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btnAdd.Click
         If Me.CurrentMode = 1 Then
             ''reset mode
             Me.CurrentMode = 0

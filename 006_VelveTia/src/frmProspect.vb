@@ -406,7 +406,7 @@ Public Class frmProspect
         frmSelectUser.Dispose()
     End Sub
 
-    Private Sub btnClose_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btnCancel.Click
+    Private Sub btnCancel_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btnCancel.Click
         Me.DialogResult = DialogResult.Cancel
         Me.Close()
     End Sub
@@ -718,16 +718,16 @@ Public Class frmProspect
     End Function
 
     Private Sub AddProspect()
-        Dim theTrans As OTIISSystemLib.NewProspect
+        Dim theProspect As OTIISSystemLib.NewProspect
 
         If MyWebEnquiry Is Nothing Then
-            theTrans = SelectedSite.GetNewProspectObject(txtUsername.Text.ToLower, SelectedUser)
+            theProspect = SelectedSite.GetNewProspectObject(txtUsername.Text.ToLower, SelectedUser)
         Else
-            theTrans = SelectedSite.GetNewProspectObject(MyWebEnquiry, txtUsername.Text.ToLower, SelectedUser)
+            theProspect = SelectedSite.GetNewProspectObject(MyWebEnquiry, txtUsername.Text.ToLower, SelectedUser)
         End If
 
 
-        With theTrans
+        With theProspect
             .Language = SelectedLanguage
             .Address = txtAddressLine3.Text
             .City = txtAddressLine2.Text
@@ -789,7 +789,7 @@ Public Class frmProspect
         ' On failure the exception is logged and a message shown, but it is not rethrown, so the
         ' caller cannot tell a failed save from a successful one.
         Try
-            theTrans.Update()
+            theProspect.Update()
 
             OTIISMessageBox.Show("New opportunity has been created sucessfully.", "New Opportunity", MessageBoxButtons.OK, MessageBoxIcon.Information, MessageBoxDefaultButton.Button1)
 
@@ -1096,10 +1096,10 @@ Public Class frmProspect
             If Not _Prospect.IsStartingDateIDNull Then
                 ' 0 and 1 match StartingDateID.Unsure and StartingDateID.Immediately; any other
                 ' value is treated as a specified date.
-                If _Prospect.StartingDateID = 0 Then
+                If _Prospect.StartingDateID = StartingDateID.Unsure Then
                     rbtnUnsure.Checked = True
                     DTStartingDate.Value = Today
-                ElseIf _Prospect.StartingDateID = 1 Then
+                ElseIf _Prospect.StartingDateID = StartingDateID.Immediately Then
                     rbtnImmediately.Checked = True
                     DTStartingDate.Value = Today
                 Else
