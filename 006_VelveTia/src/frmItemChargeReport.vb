@@ -279,7 +279,7 @@ Partial Public Class frmItemChargeReport
             ' without CanUseTaskTimer and those in security group 6 are left out as well.
             If CurrentUser.Username <> User.Username Then
                 If User.CanUseTaskTimer Then
-                    If User.SecuiryGroup.GroupID <> 6 Then
+                    If User.SecuiryGroup.GroupID <> SecurityGroupId.Inquiry Then
                         _UserList.Add(User.Username)
                         cboUser.Items.Add(User.Username)
                     End If

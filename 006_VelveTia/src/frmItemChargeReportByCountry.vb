@@ -186,7 +186,7 @@ Public Class frmItemChargeReportByCountry
 
         For Each theUser As User In CurrentSite.GetAllAllocatedUsers
             ' The current user is skipped here because index 1 already holds them.
-            If CurrentUser.Username <> theUser.Username AndAlso theUser.CanUseTaskTimer AndAlso theUser.SecuiryGroup.GroupID <> 6 Then
+            If CurrentUser.Username <> theUser.Username AndAlso theUser.CanUseTaskTimer AndAlso theUser.SecuiryGroup.GroupID <> SecurityGroupId.Inquiry Then
                 _UserList.Add(theUser.Username)
                 cboUser.Items.Add(theUser.Username)
             End If

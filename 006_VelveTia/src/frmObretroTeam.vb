@@ -124,7 +124,7 @@ Public Class frmObretroTeam
             If CurrentMode = Mode.Add Then
                 ' A user is offered only if they can use the task timer, their security group ID
                 ' is not 6, and they have no team record at this site yet.
-                If (_User.CanUseTaskTimer AndAlso _User.SecuiryGroup.GroupID <> 6 _
+                If (_User.CanUseTaskTimer AndAlso _User.SecuiryGroup.GroupID <> SecurityGroupId.Inquiry _
                    AndAlso CurrentSite.GetObretroTeam(_User.Username) Is Nothing) Then
                     _UserList.Add(_User)
                     cboUser.Items.Add(_User.Username)

@@ -190,7 +190,7 @@ Public Class frmReportByClientAndActivityAndPeriodRange
             If aUser.Username <> CurrentUser.Username Then
                 ' The current user is already listed as "- Only myself -", so that user is skipped
                 ' here.
-                If aUser.CanUseTaskTimer AndAlso aUser.SecuiryGroup.GroupID <> 6 Then
+                If aUser.CanUseTaskTimer AndAlso aUser.SecuiryGroup.GroupID <> SecurityGroupId.Inquiry Then
                     _UserList.Add(aUser.Username)
                     Me.cboUser.Items.Add(aUser.Username)
                 End If

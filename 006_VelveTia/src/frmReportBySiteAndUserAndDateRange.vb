@@ -117,7 +117,7 @@ Public Class frmReportBySiteAndUserAndDateRange
         For Each User As OTIISSystemLib.User In CType(_SiteList(cboSite.SelectedIndex), OTIISSystemLib.Site).GetAllAllocatedUsers
 
             ' The current user is skipped because index 1 already holds their name.
-            If CurrentUser.Username <> User.Username AndAlso User.CanUseTaskTimer AndAlso User.SecuiryGroup.GroupID <> 6 Then
+            If CurrentUser.Username <> User.Username AndAlso User.CanUseTaskTimer AndAlso User.SecuiryGroup.GroupID <> SecurityGroupId.Inquiry Then
                 _UserList.Add(User.Username)
                 cboUser.Items.Add(User.Username)
             End If
