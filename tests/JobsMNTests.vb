@@ -318,7 +318,7 @@ Public Class JobsMNTests
         End Try
     End Sub
 
-    ''' Issue 16: two charges, a receipt allocated to them, a credit note, a card payment the gateway
+    ''' Two charges, a receipt allocated to them, a credit note, a card payment the gateway
     ''' declines, a receipt amount frmReceipt refuses; saved and read back with the client's balance.
     <Fact>
     Public Sub J134_J139_J143_ChargesReceiptCreditNoteAndDeclinedCardGiveTheBalance()
