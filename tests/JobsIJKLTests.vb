@@ -447,6 +447,41 @@ Public Class JobsIJKLTests
         End Try
     End Sub
 
+    ''' As Activate Account on an online application holding extension 097, then Register on the phone dialog it
+    ''' opens: the phone and the WorkSmart record are registered from the application.
+    <Fact>
+    Public Sub J096_ExtensionOfAnActivatedApplicationIsRegistered()
+        Dim theSystem As OTIISSystem = Setup("J097", OTIISItemType.Extension)
+        Dim site As Site = theSystem.CurrentSite
+        Scalar("INSERT INTO [TELTELIN_WEB].dbo.tblProspectClient (CompanyName, AltCompanyName, FirstName, AltFirstName, LastName, AltLastName, Email, Username, SiteID, LanguageID, DateCreated, RowGuid, ExtensionNo) VALUES ('Test J097', 'Test J097', 'Ann', 'Ann', 'Lee', 'Lee', 'ann@localhost', 'tj097.ann', 'SYD01', 1, @p0, @p1, '097')", Date.Now, Guid.NewGuid.ToString)
+        Const f As Reflection.BindingFlags = Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Instance
+        Type.GetType("VelveTia.Globals, VelveTia").GetProperty("_theSystem", Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Static).SetValue(Nothing, theSystem)
+        Try
+            Dim app As New VirtualApplication(CType(site.GetAllVOProspects("Test J097", Today.AddMonths(-1), Today.AddDays(1))(0).Row, OTIISDBLib.VOProsectClientDataSet.view_NewVOProspectClientRow))
+            ' Register, Yes to the question and OK to the message; a dialog left open is closed, so that the test goes on to fail
+            Using frm As New VelveTia.frmRegisterPhone, t As New Timer With {.Interval = 300}
+                AddHandler t.Tick, Sub()
+                                       For Each m As Form In Application.OpenForms.Cast(Of Form).Where(Function(x) x.GetType().Name = "MessageBoxForm").ToArray()
+                                           m.Controls.OfType(Of Button).First(Function(b) b.Text.Replace("&", "") = "Yes" OrElse b.Text.Replace("&", "") = "OK").PerformClick()
+                                       Next
+                                   End Sub
+                AddHandler frm.Shown, Sub()
+                                          t.Start()
+                                          CType(frm.GetType().GetProperty("btnOK", f).GetValue(frm), Button).PerformClick()
+                                          If frm.DialogResult <> DialogResult.OK Then frm.Close()
+                                      End Sub
+                frm.GetType().GetMethod("ShowRegisteredPhone", f, Nothing, New Type() {GetType(VirtualApplication)}, Nothing).Invoke(frm, New Object() {app})
+            End Using
+            Assert.True(site.IsVirtualPhoneRegistered("097"))
+            Assert.Equal("Test J097", site.GetWorkSmartOrgData("097").OrgName)
+        Finally
+            If site.IsVirtualPhoneRegistered("097") Then site.RemovePhone(site.Location.GetExtension("097"))
+            site.RemoveWorkSmartData("097")
+            Scalar("DELETE FROM [TELTELIN_WEB].dbo.tblProspectClient WHERE Username='tj097.ann'")
+            Remove("J097")
+        End Try
+    End Sub
+
     <Fact>
     Public Sub J108_J109_J115_CredentialIsCreatedFoundAndAHotDeskPackageAddedAndTerminated()
         Scalar("INSERT INTO tblHottdeskPackage (Description, ItemID, DefaultPackage, DefaultCompUnit, Status, CountryCode) VALUES ('J108 package', 'J108', 0, 0, 1, 'AU')")

@@ -288,11 +288,11 @@ Public Class frmRegisterPhone
             Cursor = Cursors.WaitCursor
 
             If OTIISMessageBox.Show("Are you sure you wish to register new VIRTUAL extension number?", "Register Virtual Phone", MessageBoxButtons.YesNo, MessageBoxIcon.Question, MessageBoxDefaultButton.Button2) = DialogResult.Yes Then
-                ' The steps run in order: Call Manager registration, then extension allocation,
-                ' then WorkSmart. An exception in a later step leaves the earlier steps done; the
+                ' The steps run in order: Call Manager registration, then extension allocation (a
+                ' client's only; a prospect's stays held for it), then WorkSmart. An exception in a later step leaves the earlier steps done; the
                 ' handler below only logs it and reports.
                 CurrentSite.RegisterVirtualPhone(MyExtension.ExtensionNo)
-                MyExtension.AllocateActiveExtension(SelectedContact)
+                If CurrentMode = Mode.Client Then MyExtension.AllocateActiveExtension(SelectedContact)
                 If chkRegWorksmart.Checked Then
                     UpdateWorkSmart()
                 End If
@@ -324,6 +324,9 @@ Public Class frmRegisterPhone
             StatusBarPanel1.Text = "Extension No " & MyExtension.ExtensionNo & " is already registered as Virtual Client Number in Call Manager at " & MyExtension.Location.Description
             Return False
         End If
+
+        ' A prospect is registered from its application, without a client or contact.
+        If CurrentMode = Mode.Prospect Then Return True
 
         If chkRegWorksmart.Checked = True AndAlso Me.SelectedClient Is Nothing Then
             txtClient.SelectAll()
