@@ -232,6 +232,31 @@ Public Class JobsTaxAndSecurityTests
         End Try
     End Sub
 
+    ''' As Edit Courier with another country chosen, then OK and File > Save: the courier is saved under that country.
+    <Fact>
+    Public Sub J059_CourierEditedIntoAnotherCountry_IsSavedThere()
+        Try
+            Scalar("INSERT INTO tblCountry (CountryCode, Description, TaxOn, CurrencyCode, InterestRate, CalcDay, CultureCode, TSPriceCalcFactor, PortalCode, DefaultLanguage, OrderIndex) VALUES ('ZZ', 'Zedland', 1, 'AUD', 0, 1, 'en-AU', 1, 2, 1, 2)")
+            Dim s As OTIISSystem = Login()
+            s.GetCountry("AU").AddCourier("Job Courier ZZ", 1.5D)
+            s.SaveChanges()
+            s = Login()
+            Const f As Reflection.BindingFlags = Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Instance
+            Type.GetType("VelveTia.Globals, VelveTia").GetProperty("_theSystem", Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Static).SetValue(Nothing, s)
+            Using form As New VelveTia.frmCourier
+                Dim ctl As Func(Of String, Object) = Function(n) form.GetType().GetProperty(n, f).GetValue(form)
+                form.GetType().GetMethod("ShowEdit", f).Invoke(form, New Object() {New Courier(CType(s.GetAllCouriers("AU", "Job Courier ZZ")(0).Row, OTIISDBLib.OTIISDataSet.tblCourierRow))})
+                CType(ctl("cboCountry"), ComboBox).SelectedItem = "Zedland"
+                CType(ctl("btnOK"), Button).PerformClick()
+            End Using
+            s.SaveChanges()
+            Assert.Equal("ZZ", CStr(Scalar("SELECT CountryCode FROM tblCourier WHERE Name='Job Courier ZZ'")))
+        Finally
+            Scalar("DELETE FROM tblCourier WHERE Name='Job Courier ZZ'")
+            Scalar("DELETE FROM tblCountry WHERE CountryCode='ZZ'")
+        End Try
+    End Sub
+
     <Fact>
     Public Sub J073_SecurityGroup_IsSaved()
         Dim s As OTIISSystem = Login()

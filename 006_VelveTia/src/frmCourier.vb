@@ -105,6 +105,7 @@ Partial Public Class frmCourier
                 Case Mode.Edit
                     Me._Courier.Name = Me.txtName.Text
                     Me._Courier.ChargeOffSet = CDec(Val(Me.txtOffset.Text.Trim))
+                    Me._Courier.Country = theSystem.GetCountry(Me.cboCountry.SelectedIndex)
             End Select
             Me.Close()
             Me.Dispose()

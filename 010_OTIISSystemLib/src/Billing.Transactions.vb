@@ -1459,10 +1459,13 @@ Partial Public Class Courier
         End Set
     End Property
 
-    Public ReadOnly Property Country() As Country
+    Public Property Country() As Country
         Get
             Return OTIISSystem.GetCountryByCode(GetStr("CountryCode"))
         End Get
+        Set(ByVal Value As Country)
+            [Set]("CountryCode", Value.CountryCode)
+        End Set
     End Property
 
     Private Function KeyFilter() As String
