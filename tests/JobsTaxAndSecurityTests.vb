@@ -133,6 +133,30 @@ Public Class JobsTaxAndSecurityTests
         End Try
     End Sub
 
+    ''' As Edit Tax Region with the name cleared, then OK: refused, and the region keeps its name.
+    <Fact>
+    Public Sub J053_TaxRegionEditedToABlankName_IsRefused()
+        Dim s As OTIISSystem = Login()
+        Try
+            s.GetCountry("AU").AddTaxRegion(908, "Job region J053")
+            s.SaveChanges()
+            s = Login()
+            Dim region As TaxRegion = s.GetCountry("AU").TaxRegions.Find(Function(x) x.Description = "Job region J053")
+            Const f As Reflection.BindingFlags = Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Instance
+            Type.GetType("VelveTia.Globals, VelveTia").GetProperty("_theSystem", Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Static).SetValue(Nothing, s)
+            Using form As New VelveTia.frmTaxRegion
+                Dim ctl As Func(Of String, Object) = Function(n) form.GetType().GetProperty(n, f).GetValue(form)
+                form.GetType().GetMethod("ShowEdit", f).Invoke(form, New Object() {region})
+                CType(ctl("txtTaxRegionName"), TextBox).Text = " "
+                CType(ctl("btnOK"), Button).PerformClick()
+                Assert.Equal("Please entery description", CType(ctl("StatusBarPanel1"), StatusBarPanel).Text)
+            End Using
+            Assert.Equal("Job region J053", region.Description)
+        Finally
+            Scalar("DELETE FROM tblTaxRegion WHERE Description='Job region J053'")
+        End Try
+    End Sub
+
     ''' As frmRegionalTaxRate's Add with Current unticked and an end date a month before the
     ''' effective date, then OK and File > Save: refused, and no rate is saved.
     <Fact>

@@ -93,18 +93,18 @@ Public Class frmTaxRegion
 
     Private Function ValidateEntry() As Boolean
 
-        ' Checks run only when adding; an edited name is saved as typed.
+        ' The country is checked only when adding; the name is checked in both modes.
         If currentmode = Mode.Add Then
             If SelectedCountry Is Nothing Then
                 statusbarpanel1.Text = "Please select country"
                 cboCountry.Focus()
                 Return False
             End If
-            If txtTaxRegionName.Text.Trim.Length = 0 Then
-                statusbarpanel1.Text = "Please entery description"
-                txtTaxRegionName.Focus()
-                Return False
-            End If
+        End If
+        If txtTaxRegionName.Text.Trim.Length = 0 Then
+            statusbarpanel1.Text = "Please entery description"
+            txtTaxRegionName.Focus()
+            Return False
         End If
         Return True
     End Function
