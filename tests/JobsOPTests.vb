@@ -369,6 +369,38 @@ Public Class JobsOPTests
         End Try
     End Sub
 
+    ''' As Request Preview Invoice with Batch Invoice request chosen, then Request: the preview template is
+    ''' requested as a batch, left pending for the queue.
+    <Fact>
+    Public Sub J150_PreviewInvoicesAreRequestedAsABatch()
+        SetupSite()
+        Try
+            Dim theSystem As OTIISSystem = SiteWithClient("T150AB")
+            theSystem.CurrentSite.GeneratePreviewInvoices(True)
+            Dim sys As DocGenSystem = NewDocGen(theSystem)
+            Const f As Reflection.BindingFlags = Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Instance
+            Type.GetType("VelveTia.Globals, VelveTia").GetProperty("_theSystem", Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Static).SetValue(Nothing, theSystem)
+            Type.GetType("VelveTia.Globals, VelveTia").GetField("_DocGenSystem", Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Static).SetValue(Nothing, sys)
+            ' the message box telling the request number is closed
+            Using main As New Form With {.IsMdiContainer = True}, frm As New VelveTia.frmRequestInvoicePreview, t As New Timer With {.Interval = 200, .Enabled = True}
+                Dim ctl As Func(Of String, Object) = Function(n) frm.GetType().GetProperty(n, f).GetValue(frm)
+                AddHandler t.Tick, Sub() Application.OpenForms.Cast(Of Form).Where(Function(x) x.Modal).ToList.ForEach(Sub(x) x.Close())
+                main.Show()
+                frm.MdiParent = main
+                frm.GetType().GetMethod("ShowInvoicePreviewList", f).Invoke(frm, Nothing)
+                CType(ctl("cboReportRequest"), ComboBox).SelectedItem = "Batch Invoice request"
+                CType(ctl("btnRequest"), Button).PerformClick()
+            End Using
+            Dim pending As String() = sys.GetBatchRequestStatusView().Cast(Of DataRowView).Where(Function(r) CStr(r("DocTitle")) = "Invoice preview").Select(Function(r) CStr(r("RequestID"))).ToArray()
+            For Each requestNo As String In pending
+                sys.CancelBatchReport(CInt(requestNo))
+            Next
+            Assert.Single(pending)
+        Finally
+            RemoveSite()
+        End Try
+    End Sub
+
     <Fact>
     Public Sub J152_J153_VariationAndOutstandingCommentsAreKeptOnThePreviewInvoice()
         SetupSite()

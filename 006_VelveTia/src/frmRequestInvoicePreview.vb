@@ -80,6 +80,7 @@ Public Class frmRequestInvoicePreview
         ' Item order must match the Case indexes in cboReportRequest_SelectedIndexChanged: index 0
         ' is single and index 1 is batch.
         cboReportRequest.Items.Add("Single Invoice request")
+        cboReportRequest.Items.Add("Batch Invoice request")
     End Sub
 
     Private Sub cboReportRequest_SelectedIndexChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles cboReportRequest.SelectedIndexChanged
