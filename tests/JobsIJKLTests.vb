@@ -724,6 +724,29 @@ Public Class JobsIJKLTests
         End Try
     End Sub
 
+    ''' As View Loyalty Credit's double-click on a client: its point transactions open, and not Add Points as well.
+    <Fact>
+    Public Sub J121_DoubleClickOnAClientOpensOnlyItsTransactions()
+        Dim theSystem As OTIISSystem = Setup("J121", OTIISItemType.OneOff)
+        Const f As Reflection.BindingFlags = Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Instance
+        Type.GetType("VelveTia.Globals, VelveTia").GetProperty("_theSystem", Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Static).SetValue(Nothing, theSystem)
+        Try
+            Using main As New Form With {.IsMdiContainer = True}, form As New VelveTia.frmSelectLoyaltyCreditPoint
+                Dim ctl As Func(Of String, Object) = Function(n) form.GetType().GetProperty(n, f).GetValue(form)
+                main.Show()
+                form.MdiParent = main
+                form.GetType().GetMethod("ShowAllLoyaltyCreditPoints", f).Invoke(form, Nothing)
+                CType(ctl("cboType"), ComboBox).SelectedIndex = 0
+                CType(ctl("txtCriteria"), TextBox).Text = "TJ121A"
+                CType(ctl("btnSearch"), Button).PerformClick()
+                GetType(Control).GetMethod("OnDoubleClick", f).Invoke(ctl("dgLoyaltyCredit"), New Object() {EventArgs.Empty})
+                Assert.Equal(New String() {"frmSelectLoyaltyCreditTransaction"}, main.MdiChildren.Where(Function(x) x IsNot form).Select(Function(x) x.GetType().Name).ToArray())
+            End Using
+        Finally
+            Remove("J121")
+        End Try
+    End Sub
+
     <Fact>
     Public Sub J122_CreateClientOpensTheWizardOnTheApplication()
         Dim theSystem As OTIISSystem = Setup("J122", OTIISItemType.Extension)

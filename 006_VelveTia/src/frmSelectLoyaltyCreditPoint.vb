@@ -159,7 +159,7 @@ Partial Public Class frmSelectLoyaltyCreditPoint
 #End Region
 
 #Region "Button Click"
-    Private Sub btnAdd_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btnAdd.Click, dgLoyaltyCredit.DoubleClick
+    Private Sub btnAdd_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btnAdd.Click
         If dgLoyaltyCredit.CurrentRowIndex > -1 Then
             With New frmLoyaltyCredit
                 .MdiParent = Me.MdiParent
