@@ -883,6 +883,45 @@ Public Class JobsMNTests
         End Try
     End Sub
 
+    ''' Enter Credit Note for an item of 10% tax and 5% withholding tax: a gross of 105 is net 100
+    ''' plus 10 tax less 5 withheld, so OK stores a net of 100 with 105 allocated, and the note
+    ''' opened for edit shows both again.
+    <Fact>
+    Public Sub J143_CreditNoteGrossLessWithheldTaxKeepsItsNet()
+        Setup("J944")
+        Try
+            Scalar("INSERT INTO tblWithHoldingTax (TaxCode, Name, Description, CountryCode, TaxLevel) VALUES (9944, 'WHT', 'Test', 'AU', 1)")
+            Scalar("INSERT INTO tblWithHoldingTaxRate (TaxRate, DateEffective, Mutiphier, CountryCode, TaxLevel, TaxCode) VALUES (5, '2000-01-01', 1, 'AU', 1, 9944)")
+            Scalar("UPDATE tblItemPrice SET WithHoldingTax=9944 WHERE ItemID='J944'")
+            Dim theSystem As New OTIISSystem("admin", "admin", False)
+            Const f As Reflection.BindingFlags = Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Instance
+            Type.GetType("VelveTia.Globals, VelveTia").GetProperty("_theSystem", Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Static).SetValue(Nothing, theSystem)
+            Using form As New VelveTia.frmCreditNote
+                Dim ctl As Func(Of String, Object) = Function(n) form.GetType().GetProperty(n, f).GetValue(form)
+                form.GetType().GetMethod("ShowAdd", f).Invoke(form, Nothing)
+                For Each b As String() In New String()() {New String() {"txtClient", "TJ944A"}, New String() {"txtItem", "J944"}, New String() {"txtGrossAmt", "105"}}
+                    CType(ctl(b(0)), TextBox).Text = b(1)
+                    form.GetType().GetMethod(b(0) & "_Validating", f).Invoke(form, New Object() {Nothing, New ComponentModel.CancelEventArgs})
+                Next
+                CType(ctl("txtNotes"), TextBox).Text = "Refund"
+                CType(ctl("btnOK"), Button).PerformClick()
+            End Using
+            theSystem.SaveChanges()
+            Assert.Equal("100.00 105.00", CStr(Scalar("SELECT CONCAT(ROUND(NetAmount, 2), ' ', ROUND((SELECT SUM(AllocatedAmt) FROM tblCreditNoteAllocation a WHERE a.CreditNoteID=n.CreditNoteID), 2)) FROM tblCreditNote n WHERE ClientCode='TJ944A'")))
+            theSystem = New OTIISSystem("admin", "admin", False)
+            Type.GetType("VelveTia.Globals, VelveTia").GetProperty("_theSystem", Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Static).SetValue(Nothing, theSystem)
+            Using form As New VelveTia.frmCreditNote
+                Dim amt As Func(Of String, Decimal) = Function(n) CDec(CType(form.GetType().GetProperty(n, f).GetValue(form), TextBox).Text)
+                form.GetType().GetMethod("ShowEdit", f).Invoke(form, New Object() {New CreditNote(theSystem.CurrentSite.GetClientByCode("TJ944A").GetAllCurrentCreditNote()(0).Row)})
+                Assert.Equal({100D, 105D}, {amt("txtNetAmount"), amt("txtGrossAmt")})
+            End Using
+        Finally
+            Scalar("DELETE FROM tblWithHoldingTaxRate WHERE TaxCode=9944")
+            Scalar("DELETE FROM tblWithHoldingTax WHERE TaxCode=9944")
+            Remove("J944")
+        End Try
+    End Sub
+
     ''' Propose Deposit Increase: the client ticked, a note typed, Apply, File > Save bills the
     ''' increase with the note.
     <Fact>

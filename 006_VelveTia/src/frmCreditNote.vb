@@ -726,29 +726,30 @@ Public Class frmCreditNote
         ' A zero or non-numeric gross leaves the net as it is.
         If GrossAmount = 0 Then Return
         If CurrentSite.Country.Currency.UseDecimal Then
-            ' Net is backed out of gross, so 115 at 15% gives 100.
-            NetAmount = Decimal.Round(GrossAmount / (1 + (TaxRate / 100)), CurrentSite.Country.Currency.DecimalPoint)
+            ' Net is backed out of gross less withheld tax, so 115 at 15% gives 100, and 110 at
+            ' 15% with 5% withheld gives 100 too.
+            NetAmount = Decimal.Round(GrossAmount / (1 + ((TaxRate - WithHoldingTaxRate) / 100)), CurrentSite.Country.Currency.DecimalPoint)
             Return
         End If
         ' Without decimals the net is rounded up, so 100 gross at 15% gives 87 rather than 86.96.
         ' UpdateGrossAmount then floors the tax to 13, which brings the gross back to 100.
-        NetAmount = Math.Ceiling(GrossAmount / (1 + (TaxRate / 100)))
+        NetAmount = Math.Ceiling(GrossAmount / (1 + ((TaxRate - WithHoldingTaxRate) / 100)))
     End Sub
 
     Private Sub UpdateGrossAmount()
         ' A zero net leaves the gross as it is.
         If NetAmount = 0 Then Return
         If CurrentSite.Country.Currency.UseDecimal Then
-            GrossAmount = NetAmount + Decimal.Round(NetAmount * (TaxRate / 100), CurrentSite.Country.Currency.DecimalPoint)
+            GrossAmount = NetAmount + Decimal.Round(NetAmount * (TaxRate / 100), CurrentSite.Country.Currency.DecimalPoint) - Decimal.Round(NetAmount * (WithHoldingTaxRate / 100), CurrentSite.Country.Currency.DecimalPoint)
             Return
         End If
         ' Example: net 87 at 15% gives tax 13.05, floored to 13, so the gross is 100.
-        GrossAmount = NetAmount + Math.Floor(NetAmount * (TaxRate / 100))
+        GrossAmount = NetAmount + Math.Floor(NetAmount * (TaxRate / 100)) - Math.Floor(NetAmount * (WithHoldingTaxRate / 100))
     End Sub
 
     Private Sub txtGrossAmt_Validating(ByVal sender As System.Object, ByVal e As System.ComponentModel.CancelEventArgs) Handles txtGrossAmt.Validating
         ' Net is derived first and gross is rebuilt from it, so the gross box ends up as net plus
-        ' rounded tax.
+        ' rounded tax less rounded withheld tax.
         UpdateNetAmount()
         UpdateGrossAmount()
 

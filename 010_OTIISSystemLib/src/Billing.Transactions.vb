@@ -288,7 +288,7 @@ Partial Public Class CreditNote
 
     Public ReadOnly Property GrossAmt() As Decimal
         Get
-            Return NetAmount + [Get]("Tax")
+            Return NetAmount + [Get]("Tax") - [Get]("WithHeldTax")
         End Get
     End Property
 
