@@ -814,6 +814,43 @@ Public Class JobsMNTests
         End Using
     End Sub
 
+    ''' Transactions Enquiry for a client with a charge and a recurring charge, charge type
+    ''' "Recurring", F6 on the recurring row: the charge's description is not changed.
+    <Fact>
+    Public Sub J127_F6OnARecurringChargeLeavesTheChargesDescription()
+        Dim theSystem As OTIISSystem = Setup("J927")
+        Try
+            Dim site As Site = theSystem.CurrentSite
+            site.AddTransaction(site.GetAvailableItemByCode("J927"), site.GetClientByCode("TJ927A"), 1, 30D, Today, "Copy", "", "")
+            theSystem.SaveChanges()
+            Scalar("INSERT INTO tblRecurringCharge (ItemID, ItemCode, ActivityID, ActivityCode, InvoiceID, InvoiceCode, ClientID, ClientCode, Unitqty, UnitCharge, BillingAmount, Note, SiteID, PeriodCode, CreatedBy, DateCreated, UpdatedBy, LastUpdated) " &
+                   "SELECT 'J927', 'J927', 'J927', 'J927', 'J927', 'J927', ClientID, ClientCode, 1, 100, 100, 'Rent', 'SYD01', @p0, 'admin', NOW(), 'admin', NOW() FROM tblClient WHERE ClientCode='TJ927A'", site.GetOpenPeriod.PeriodCode)
+            theSystem = New OTIISSystem("admin", "admin", False)
+            Const f As Reflection.BindingFlags = Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Instance
+            Type.GetType("VelveTia.Globals, VelveTia").GetProperty("_theSystem", Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Static).SetValue(Nothing, theSystem)
+            Using form As New VelveTia.frmSelectTransaction, t As New Timer With {.Interval = 300}
+                Dim ctl As Func(Of String, Object) = Function(n) form.GetType().GetProperty(n, f).GetValue(form)
+                AddHandler t.Tick, Sub()
+                                       For Each d As Form In Application.OpenForms.OfType(Of VelveTia.frmDescription).ToArray()
+                                           CType(d.GetType().GetProperty("txtDescription", f).GetValue(d), TextBox).Text = "Changed"
+                                           CType(d.GetType().GetProperty("btnOK", f).GetValue(d), Button).PerformClick()
+                                       Next
+                                   End Sub
+                t.Start()
+                form.GetType().GetMethod("ShowTransactions", f).Invoke(form, Nothing)
+                CType(ctl("txtClient"), TextBox).Text = "TJ927A"
+                form.GetType().GetMethod("txtClient_Validating", f).Invoke(form, New Object() {Nothing, New ComponentModel.CancelEventArgs})
+                Dim types As ComboBox = CType(ctl("cboChargeType"), ComboBox)
+                types.SelectedIndex = types.Items.IndexOf("Recurring")
+                CType(ctl("dgTransaction"), DataGrid).CurrentRowIndex = 0
+                form.GetType().GetMethod("dgTransaction_KeyDown", f).Invoke(form, New Object() {Nothing, New KeyEventArgs(Keys.F6)})
+            End Using
+            Assert.Equal("Copy", CStr(theSystem.CurrentSite.GetAllCurrentTransactions("TJ927A", Today, Today)(0)("Description")))
+        Finally
+            Remove("J927")
+        End Try
+    End Sub
+
     ''' Edit Receipt on a receipt of 100 paying 60 of the current invoice and 40 of the deposit billed,
     ''' for a client owing 200 on an invoice over 90 days old: frmReceipt adds the 60 back to the
     ''' current invoice, leaves the 90-day box at 0, and OK keeps the split.

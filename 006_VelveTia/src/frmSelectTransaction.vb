@@ -326,8 +326,9 @@ Partial Public Class frmSelectTransaction
 
     Private Sub dgTransaction_KeyDown(ByVal sender As Object, ByVal e As System.Windows.Forms.KeyEventArgs) Handles dgTransaction.KeyDown
         If dgTransaction.CurrentRowIndex > -1 Then
-            ' F6 edits the description of the current row through frmDescription.
-            If e.KeyCode = Keys.F6 Then
+            ' F6 edits the description of the current row through frmDescription. Recurring
+            ' charges have no description and are not in theView.
+            If e.KeyCode = Keys.F6 AndAlso cboChargeType.SelectedIndex <> 1 Then
                 Dim theTransaction As New Transaction(CType(theView(dgTransaction.CurrentRowIndex).Row, OTIISDBLib.OTIISDataSet.tblCurrentTransactionRow))
                 Dim theForm As New frmDescription
                 theForm.ShowDescription(theTransaction.Description)
