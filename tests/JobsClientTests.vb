@@ -354,6 +354,38 @@ Public Class JobsClientTests
         End Try
     End Sub
 
+    ''' As View Opportunities, Select: frmProspect's ShowEdit, the company name changed and the details
+    ''' saved (UpdateProspect): the name typed is stored.
+    <Fact>
+    Public Sub J076_EditedOpportunityIsSavedWithTheNameTyped()
+        Dim Clean = Sub() Scalar("DELETE FROM [TELTELIN_WEB].dbo.tblProspectClient WHERE Username='tj076.edit'")
+        Clean()
+        Try
+            Scalar("INSERT INTO [TELTELIN_WEB].dbo.tblProspectClient (CompanyName, AltCompanyName, FirstName, LastName, Email, Username, SiteID, LanguageID, DateCreated, ClientTypeID, Status) VALUES ('Test J076e', 'Test J076e', 'Ann', 'Lee', 'ann@j076.test', 'tj076.edit', 'SYD01', 1, @p0, 2, 1)", Date.Now)
+            Dim theSystem As New OTIISSystem("admin", "admin", False)
+            Type.GetType("VelveTia.Globals, VelveTia").GetProperty("_theSystem", Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Static).SetValue(Nothing, theSystem)
+            Dim v As ProspectView = theSystem.CurrentSite.GetAllProspects("Test J076e", Today.AddDays(-1), Today.AddDays(1), OTIISEnquiryType.VIRTUAL_OFFICE)
+            Const f As Reflection.BindingFlags = Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Instance
+            Using frm As New VelveTia.frmProspect, t As New Timer With {.Interval = 300}
+                AddHandler t.Tick, Sub()
+                                       For Each m As Form In Application.OpenForms.Cast(Of Form).Where(Function(x) x.GetType().Name = "MessageBoxForm").ToArray()
+                                           m.Close()
+                                       Next
+                                   End Sub
+                AddHandler frm.Shown, Sub()
+                                          CType(frm.GetType().GetProperty("txtCompanyName", f).GetValue(frm), TextBox).Text = "Test J076e Pty"
+                                          frm.GetType().GetMethod("UpdateProspect", f).Invoke(frm, Nothing)
+                                          frm.Close()
+                                      End Sub
+                t.Start()
+                frm.GetType().GetMethod("ShowEdit", f).Invoke(frm, New Object() {New Prospect(CType(v(0).Row, OTIISDBLib.ExtensionFreeTrialDataSet.view_AllProspectRow))})
+            End Using
+            Assert.Equal("Test J076e Pty", CStr(Scalar("SELECT CompanyName FROM [TELTELIN_WEB].dbo.tblProspectClient WHERE Username='tj076.edit'")))
+        Finally
+            Clean()
+        End Try
+    End Sub
+
     ''' As frmProposalItem's OK for the Phone Connection type, then File > Save; and frmSelectProposalItem's Reset.
     <Fact>
     Public Sub J077_ProposalItemTypeIsLinkedToAnItemAndReset()

@@ -805,6 +805,21 @@ Public Class frmProspect
         ' Errors are logged and shown, not rethrown. Finally restores the cursor on both paths.
         Try
             Cursor = Cursors.WaitCursor
+            With _Prospect
+                .MyLanguage = SelectedLanguage
+                .Address = txtAddressLine3.Text
+                .City = txtAddressLine2.Text
+                .Country = txtAddressLine1.Text
+                .CompanyName = txtCompanyName.Text
+                .Firstname = txtFirstName.Text
+                .Lastname = txtLastname.Text
+                .BusinessType = SelectedIndustry
+                .Email = txtEmail.Text
+                .Mobile = txtMobile.Text
+                .PostCode = txtPostCode.Text
+                .Salutation = cboTitle.SelectedItem
+                .Phone = txtPhoneNo.Text
+            End With
             _Prospect.UpdateDetails()
             OTIISMessageBox.Show("Opportunity data has been updated.", "Opportunity Notes", MessageBoxButtons.OK, MessageBoxIcon.Information, MessageBoxDefaultButton.Button1)
         Catch ex As Exception
