@@ -704,7 +704,7 @@ Public Class frmCreditNote
     End Function
 
     Private Function GetWithHoldingTax() As Decimal
-        If CurrentSite.ApplyWithHoldingTax Then
+        If Not CurrentSite.ApplyWithHoldingTax Then
             Return 0
         End If
         Return NetAmount * (WithHoldingTaxRate / 100)
