@@ -92,6 +92,15 @@ Public Class DatabaseTests
     End Sub
 
     <Fact>
+    Public Sub SeniorOutstandingComment_IsReadFromItsOwnTable()
+        Dim invoiceNo As String = "T" & Guid.NewGuid().ToString("N").Substring(0, 9)
+        Scalar("INSERT INTO tblCommentsOutstandingSnr (InvoiceNo, ClientID, SiteID, Comments) VALUES (@p0, 'XTST01', 'TST01', 'Senior note')", invoiceNo)
+        Dim comment As String = New OTIISDB(Conn).GetComments(invoiceNo, OTIISDB.CommentType.CommentsOutStandingSnr)
+        Scalar("DELETE FROM tblCommentsOutstandingSnr WHERE InvoiceNo=@p0", invoiceNo)
+        Assert.Equal("Senior note", comment)
+    End Sub
+
+    <Fact>
     Public Sub StoredProcedure_ReturnsItsOutputParameter()
         Dim db As New OTIISDB(Conn)
         Dim id As String = NewClient(db)

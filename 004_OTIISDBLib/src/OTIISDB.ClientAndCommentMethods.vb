@@ -213,11 +213,11 @@ Partial Public Class OTIISDB
         End Get
     End Property
 
-    Private _staCommentsOutstandingSnr As tblCommentsOutstandingTableAdapter
-    Private ReadOnly Property staCommentsOutstandingSnr() As tblCommentsOutstandingTableAdapter
+    Private _staCommentsOutstandingSnr As tblCommentsOutstandingSnrTableAdapter
+    Private ReadOnly Property staCommentsOutstandingSnr() As tblCommentsOutstandingSnrTableAdapter
         Get
             If _staCommentsOutstandingSnr Is Nothing Then
-                _staCommentsOutstandingSnr = New tblCommentsOutstandingTableAdapter
+                _staCommentsOutstandingSnr = New tblCommentsOutstandingSnrTableAdapter
                 _staCommentsOutstandingSnr.Connection = MyConnection
             End If
             Return _staCommentsOutstandingSnr
