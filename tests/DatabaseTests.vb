@@ -129,6 +129,17 @@ Public Class DatabaseTests
     End Sub
 
     <Fact>
+    Public Sub FailedRecurringChargeSave_RollsItsTransactionBack()
+        Dim db As New OTIISDB(Conn), data As New DataSet()
+        ' a quantity in words: its insert fails after the delete, and not with a SqlException
+        data.Tables.Add("tblRecurringCharge").Columns.Add("Unitqty")
+        data.Tables(0).Rows.Add("two")
+        Assert.Throws(Of FormatException)(Sub() db.SaveRecurringCharge(data, "TST01", "000000"))
+        ' the next save begins its own transaction on the same connection
+        db.SaveRecurringCharge(New OTIISDataSet(), "TST01", "000000")
+    End Sub
+
+    <Fact>
     Public Sub RefusedStatement_ReachesTheCallerAsSqlException()
         Dim db As New OTIISDB(Conn), data As New OTIISDataSet()
         Dim id As String = NewClient(db)

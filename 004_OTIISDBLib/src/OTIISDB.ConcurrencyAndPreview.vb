@@ -138,8 +138,8 @@ Partial Public Class OTIISDB
 
     ''' <summary>
     ''' Replaces all recurring charges of the site in one transaction: nothing is committed unless
-    ''' both the delete and the update succeed. A SqlException is rolled back and rethrown. The
-    ''' connection stays open afterwards.
+    ''' both the delete and the update succeed. Any error is rolled back and rethrown, a SqlException
+    ''' also logged. The connection stays open afterwards.
     ''' </summary>
     Public Sub SaveRecurringCharge(ByVal theChanges As DataSet, ByVal SiteID As String, ByVal PeriodCode As String)
 
@@ -165,6 +165,9 @@ Partial Public Class OTIISDB
 
         Catch ex As System.Data.SqlClient.SqlException
             LogSQLErr(ex)
+            RollBackTransaction(trans, ex, False)
+            Throw
+        Catch ex As Exception
             RollBackTransaction(trans, ex, False)
             Throw
 
