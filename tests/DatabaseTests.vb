@@ -59,6 +59,15 @@ Public Class DatabaseTests
     End Sub
 
     <Fact>
+    Public Sub SecondLoad_OnTheSameInstance_FiltersItsQueriesOnce()
+        Dim db As New OTIISDB(Conn)
+        db.GetDataSetForUser("admin", "admin")
+        db.GetDataSetForUser("admin", "admin")
+        ' read through adapters that each load above has given its site filter
+        Assert.True(db.GetHottdeskV2ResourceData().Tables.Contains("tblResource"))
+    End Sub
+
+    <Fact>
     Public Sub InsertedRow_GetsItsIdentityBack()
         Dim r As DataRow = SavedGroup(New OTIISDB(Conn), New OTIISDataSet(), "Inserted group")
         Assert.True(CInt(r("GlobalID")) > 0)

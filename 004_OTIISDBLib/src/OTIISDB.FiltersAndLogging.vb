@@ -381,13 +381,14 @@ Partial Public Class OTIISDB : Inherits ComponentModel.Component
     End Sub
 
     ''' <summary>
-    ''' Appends the filter to the adapter's existing SelectCommand text instead of replacing it.
-    ''' Each base SELECT must therefore end where a " WHERE ..." clause can follow. Each adapter
-    ''' should pass through here only once, because a second pass adds a second WHERE. A filter type
-    ''' with no matching Case leaves the command unchanged.
+    ''' Appends the filter to the adapter's SelectCommand text, in place of the WHERE clause an
+    ''' earlier pass left there. Each base SELECT must therefore hold no WHERE of its own and end
+    ''' where a " WHERE ..." clause can follow. A filter type with no matching Case leaves the
+    ''' command unfiltered.
     ''' </summary>
     Private Sub FilterCmdInAdapter(ByVal sqlAdapter As SqlDataAdapter, ByVal CmdFilterType As OTIISDBLib.Globals.OTIISDBCmdFilterType)
 
+        SetFilter(sqlAdapter, "")
         With sqlAdapter
 
             Select Case CmdFilterType
