@@ -59,6 +59,15 @@ Public Class DatabaseTests
     End Sub
 
     <Fact>
+    Public Sub SecondLoad_OnTheSameInstance_FiltersItsQueriesOnce()
+        Dim db As New OTIISDB(Conn)
+        db.GetDataSetForUser("admin", "admin")
+        db.GetDataSetForUser("admin", "admin")
+        ' read through adapters that each load above has given its site filter
+        Assert.True(db.GetHottdeskV2ResourceData().Tables.Contains("tblResource"))
+    End Sub
+
+    <Fact>
     Public Sub InsertedRow_GetsItsIdentityBack()
         Dim r As DataRow = SavedGroup(New OTIISDB(Conn), New OTIISDataSet(), "Inserted group")
         Assert.True(CInt(r("GlobalID")) > 0)
@@ -92,6 +101,15 @@ Public Class DatabaseTests
     End Sub
 
     <Fact>
+    Public Sub SeniorOutstandingComment_IsReadFromItsOwnTable()
+        Dim invoiceNo As String = "T" & Guid.NewGuid().ToString("N").Substring(0, 9)
+        Scalar("INSERT INTO tblCommentsOutstandingSnr (InvoiceNo, ClientID, SiteID, Comments) VALUES (@p0, 'XTST01', 'TST01', 'Senior note')", invoiceNo)
+        Dim comment As String = New OTIISDB(Conn).GetComments(invoiceNo, OTIISDB.CommentType.CommentsOutStandingSnr)
+        Scalar("DELETE FROM tblCommentsOutstandingSnr WHERE InvoiceNo=@p0", invoiceNo)
+        Assert.Equal("Senior note", comment)
+    End Sub
+
+    <Fact>
     Public Sub StoredProcedure_ReturnsItsOutputParameter()
         Dim db As New OTIISDB(Conn)
         Dim id As String = NewClient(db)
@@ -117,6 +135,17 @@ Public Class DatabaseTests
         data.tblClient.Rows.Add(twice)
         Assert.Throws(Of ElmeZo.ClientAlreadyExistException)(Sub() db.SaveChanges(data))
         Assert.Equal(0, CInt(Scalar("SELECT COUNT(*) FROM tblCity WHERE CityCode=@p0", city("CityCode"))))
+    End Sub
+
+    <Fact>
+    Public Sub FailedRecurringChargeSave_RollsItsTransactionBack()
+        Dim db As New OTIISDB(Conn), data As New DataSet()
+        ' a quantity in words: its insert fails after the delete, and not with a SqlException
+        data.Tables.Add("tblRecurringCharge").Columns.Add("Unitqty")
+        data.Tables(0).Rows.Add("two")
+        Assert.Throws(Of FormatException)(Sub() db.SaveRecurringCharge(data, "TST01", "000000"))
+        ' the next save begins its own transaction on the same connection
+        db.SaveRecurringCharge(New OTIISDataSet(), "TST01", "000000")
     End Sub
 
     <Fact>
