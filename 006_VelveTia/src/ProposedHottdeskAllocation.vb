@@ -13,7 +13,7 @@ Public Class ProposedHottdeskAllocation
 #End Region
 
 #Region "Properties"
-    Public ReadOnly Property Username() As Integer
+    Public ReadOnly Property Username() As String
         Get
             Return _Username
         End Get
@@ -55,7 +55,7 @@ Public Class ProposedHottdeskAllocation
     ''' <summary>
     ''' Open-ended membership: EndDate is "Current" and IsCurrent is True.
     ''' </summary>
-    Friend Sub New(ByVal Username As Integer, ByVal StartDate As Date, ByVal Price As Decimal)
+    Friend Sub New(ByVal Username As String, ByVal StartDate As Date, ByVal Price As Decimal)
         _Username = Username
         _StartDate = StartDate
         _Price = Price
@@ -67,7 +67,7 @@ Public Class ProposedHottdeskAllocation
     ''' Fixed-length membership ending on EndDate, stored in its default string form. IsCurrent is
     ''' False.
     ''' </summary>
-    Friend Sub New(ByVal Username As Integer, ByVal StartDate As Date, ByVal EndDate As Date, ByVal Price As Decimal)
+    Friend Sub New(ByVal Username As String, ByVal StartDate As Date, ByVal EndDate As Date, ByVal Price As Decimal)
         _Username = Username
         _StartDate = StartDate
         _Price = Price
