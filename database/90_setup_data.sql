@@ -15,7 +15,7 @@ INSERT INTO tblItemType (ItemType, Description) VALUES (1, 'Suite'), (2, 'Extens
   (15, 'Loyalty Product'), (16, 'Dedicated Desk'), (17, 'Food'), (18, 'Session'), (19, 'Card'), (20, 'Smart Serve Office Solution'),
   (21, 'Smart Office Data Connection'), (22, 'Smart Office POTS Connection'), (23, 'Smart Office Other Items'), (24, 'Smart Office Subscription Items'), (25, 'Virtual Office Coworking');
 INSERT INTO tblAffinityRate (AffinityCode, AffinityRate) VALUES (1, 0), (2, 5), (3, 10);
-INSERT INTO tblPaymentType (PaymentCode, Description) VALUES ('CC', 'Credit card');
+INSERT INTO tblPaymentType (PaymentCode, Description) VALUES ('CC', 'Credit card'), ('DD', 'Direct debit');
 INSERT INTO tblEnquiryStatus (EnquiryStatus, Description) VALUES ('1', 'Submitted');
 INSERT INTO TELTELIN_WEB.tblProspectStatus (`Status`, Description) VALUES (1, 'Submitted');
 INSERT INTO tblClientType (ClientType, Description) VALUES (1, 'Office'), (2, 'Virtual'), (3, 'Hottdesk'), (4, 'Smart Office'), (5, 'Reseller'), (6, 'In House'),

@@ -374,6 +374,34 @@ Public Class JobsIJKLTests
         End Try
     End Sub
 
+    ''' As the virtual office wizard's payment page with Direct Debit and the bank filled in, then Create and File > Save.
+    <Fact>
+    Public Sub J119_WizardDirectDebitSetsThePaymentType()
+        Setup("J119", OTIISItemType.VirtualOffice)
+        Try
+            Dim theSystem As New OTIISSystem("admin", "admin", False)
+            Type.GetType("VelveTia.Globals, VelveTia").GetProperty("_theSystem", Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Static).SetValue(Nothing, theSystem)
+            Const f As Reflection.BindingFlags = Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Instance
+            Using w As New VelveTia.frmVirtualSetUpWizard
+                Dim ctl As Func(Of String, Control) = Function(n) CType(w.GetType().GetProperty(n, f).GetValue(w), Control)
+                AddHandler w.Shown, Sub()
+                                        CType(ctl("cboPayment"), ComboBox).SelectedIndex = 1
+                                        ctl("txtBankName").Text = "Bank" : ctl("txtBSBNumber").Text = "062000"
+                                        ctl("txtAccountName").Text = "Ann Lee" : ctl("txtAccountNo").Text = "1234"
+                                        w.GetType().GetMethod("UpdatePaymentOption", f).Invoke(w, Nothing)
+                                        w.Close()
+                                    End Sub
+                w.GetType().GetMethod("ShowWizard", f).Invoke(w, New Object() {theSystem.CurrentSite.GetClientByCode("TJ119A")})
+            End Using
+            theSystem.SaveChanges()
+            Assert.Equal("DD", CStr(Scalar("SELECT PaymentCode FROM tblClientPaymentOption WHERE ClientID='TJ119ASYD01'")))
+        Finally
+            Scalar("DELETE FROM tblClientPaymentOption WHERE ClientID='TJ119ASYD01'")
+            Scalar("DELETE FROM tblClientBankAccount WHERE ClientID='TJ119ASYD01'")
+            Remove("J119")
+        End Try
+    End Sub
+
     <Fact>
     Public Sub J095_TeamExtensionIsAllocatedAndHeld()
         Scalar("DELETE FROM tblCBSClient WHERE SiteID='SYD01' AND CBSCode='T095'")

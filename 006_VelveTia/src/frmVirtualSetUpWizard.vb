@@ -657,6 +657,7 @@ Public Class frmVirtualSetUpWizard
         End If
 
         If cboPayment.SelectedIndex = VirtualPaymentOption.DirectDebit Then
+            _Client.PaymentType = theSystem.GetPaymentType("DD")
             _Client.PayInvoiceAmount = True
             _Client.BankAccountNo = txtAccountNo.Text
             _Client.AccountName = txtAccountName.Text
