@@ -1025,6 +1025,38 @@ Public Class JobsClientTests
         End Try
     End Sub
 
+    ''' As the Office Client Set Up Wizard's internet page with a tenancy proposing one IP access: a VLAN picked through
+    ''' the search, then another picked to correct it, leaves the proposal's internet item once, on the VLAN picked last.
+    <Fact>
+    Public Sub J082_OfficeWizardRepickedVLANKeepsTheProposedInternetOnce()
+        Dim Clean = Sub()
+                        Scalar("DELETE FROM tblVLAN WHERE LocationCode='SY1' AND VLAN IN ('885', '886')")
+                        RemoveItems("TJ8V", 885)
+                    End Sub
+        Clean()
+        Try
+            AddItems("TJ8V", 885, "TJ8VI", 11, 50)
+            Scalar("INSERT INTO tblVLAN (VLAN, LocationCode) VALUES ('885', 'SY1'), ('886', 'SY1')")
+            Dim theSystem As New OTIISSystem("admin", "admin", False)
+            Type.GetType("VelveTia.Globals, VelveTia").GetProperty("_theSystem", Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Static).SetValue(Nothing, theSystem)
+            Const f As Reflection.BindingFlags = Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Instance
+            Dim t As ProposedTenancy = CType(GetType(ProposedTenancy).GetMethod("CreateNew", Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Static).Invoke(Nothing, New Object() {0, "SYD01", 1}), ProposedTenancy)
+            t.InitialInvoice.AddInvoiceItem(theSystem.CurrentSite.GetAvailableItem("TJ8VI"), 50D, 1, "Internet", 1, False)
+            Using w As New VelveTia.frmOfficeClientSetupWizard
+                w.GetType().GetField("_SelectedTenancy", f).SetValue(w, t)
+                For Each vlan As String In New String() {"885", "886"}
+                    CType(w.GetType().GetProperty("txtVLAN", f).GetValue(w), TextBox).Text = vlan
+                    w.GetType().GetMethod("LoadItemFromTenancy", f).Invoke(w, Nothing) ' as SearchVLAN after the pick
+                Next
+                Dim l As ArrayList = CType(w.GetType().GetProperty("ProposedContactList", f).GetValue(w), ProposedContactView).GetAllProposedVLANAllocationList
+                Assert.Equal(1, l.Count)
+                Assert.Equal("886", CType(l(0), ProposedVLANAllocation).VLAN.VLAN)
+            End Using
+        Finally
+            Clean()
+        End Try
+    End Sub
+
     ''' As the Office Client Set Up Wizard without an opportunity or tenancy at a non-PCI site: a card with expiry month 03
     ''' on the Payment page, Create and Finish, then File > Save store the expiry as 03 and the year's last two digits.
     <Fact>

@@ -373,8 +373,8 @@ Partial Public Class frmOfficeClientSetupWizard
         SelectAvailableVLAN.ShowVLAN()
         If SelectAvailableVLAN.DialogResult = DialogResult.OK Then
             txtVLAN.Text = SelectAvailableVLAN.VLAN.VLAN
-            ' Runs on every confirmed pick, so each pick adds the proposal's internet items again
-            ' against the VLAN just chosen.
+            ' Runs on every confirmed pick. With a proposal the allocations already listed are dropped first,
+            ' so the proposal's internet items stand once, against the VLAN just chosen.
             LoadItemFromTenancy()
         End If
         txtVLAN.Focus()
@@ -382,6 +382,9 @@ Partial Public Class frmOfficeClientSetupWizard
 
     Private Sub LoadItemFromTenancy()
         If Not SelectedProposedTenancy Is Nothing Then
+            For Each Earlier As OTIISSystemLib.ProposedVLANAllocation In ProposedContactList.GetAllProposedVLANAllocationList
+                Earlier.Delete()
+            Next
             ' Only IP access and IP VPN access items become VLAN allocations. They take the
             ' proposal's unit price, with the item's current price kept alongside.
             For Each ITM As ProposedTenancyInvoiceItem In SelectedProposedTenancy.InitialInvoice.InvoiceItems
