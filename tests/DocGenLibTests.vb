@@ -88,6 +88,16 @@ Public Class DocGenLibTests
     End Sub
 
     <Fact>
+    Public Sub ServicePassword_IsNotBuiltIntoTheLibrary()
+        Dim docGenLib As Reflection.Assembly = GetType(DocGenSystem).Assembly
+        Dim password As String = CStr(docGenLib.GetType("DocGenLib.Global").GetField("WEBSERVICECREDENTIALPASSWORD", Reflection.BindingFlags.Static Or Reflection.BindingFlags.NonPublic).GetValue(Nothing))
+        Assert.NotEmpty(password)
+        ' Strings are kept in the assembly as UTF-16; Latin-1 reads each byte as one character.
+        Dim latin1 As Text.Encoding = Text.Encoding.GetEncoding(28591)
+        Assert.DoesNotContain(latin1.GetString(Text.Encoding.Unicode.GetBytes(password)), File.ReadAllText(docGenLib.Location, latin1))
+    End Sub
+
+    <Fact>
     Public Sub RequestDocument_IsCompletedInTheRequestList()
         Dim sys As DocGenSystem = NewSystem()
         Dim requestID As String = sys.RequestDocument(101, User, "C001", "Welcome aboard", Now, "Acme Pte Ltd")

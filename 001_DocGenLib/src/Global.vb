@@ -64,8 +64,8 @@ Module [Global]
         End Get
     End Property
 
-    Friend Const WEBSERVICECREDENTIALUSERNAME As String = "docgen_service"
-    Friend Const WEBSERVICECREDENTIALPASSWORD As String = "<WEB_SERVICE_PASSWORD>"
+    Friend ReadOnly WEBSERVICECREDENTIALUSERNAME As String = System.Configuration.ConfigurationManager.AppSettings("DocGenWebServiceUsername")
+    Friend ReadOnly WEBSERVICECREDENTIALPASSWORD As String = System.Configuration.ConfigurationManager.AppSettings("DocGenWebServicePassword")
 
     Private _WebServiceDisco As String
     Friend ReadOnly Property WebServiceDisco() As String
