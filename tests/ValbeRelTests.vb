@@ -91,4 +91,24 @@ Public Class ValbeRelTests
         Assert.Contains(0, seen)
         Assert.Contains(1, seen)
     End Sub
+
+    <Fact>
+    Public Sub DataGridFormatImageColumn_PaintsWithoutAnImageChosen()
+        Dim table As New DataTable()
+        table.Columns.Add("ICON")
+        table.Rows.Add("a")
+        Dim grid As New DataGrid() With {.Dock = DockStyle.Fill}
+        Dim style As New DataGridTableStyle() With {.MappingName = table.TableName}
+        Dim col As New DataGridFormattableImageColumn(0) With {.MappingName = "ICON"}
+        col.ImageList.Add(New Bitmap(16, 16))
+        style.GridColumnStyles.Add(col)
+        grid.TableStyles.Add(style)
+        Using form As New Form() With {.Size = New Size(300, 200)}, bmp As New Bitmap(300, 200)
+            form.Controls.Add(grid)
+            grid.DataSource = table
+            form.Show()
+            ' No SetCellImageFormat handler, so ImageIndex stays at -1 and no image is drawn.
+            grid.DrawToBitmap(bmp, New Rectangle(0, 0, 300, 200))
+        End Using
+    End Sub
 End Class

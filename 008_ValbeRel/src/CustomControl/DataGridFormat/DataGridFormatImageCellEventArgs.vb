@@ -83,8 +83,7 @@ Public Class DataGridFormatImageCellEventArgs
         _foreBrush = foreBrush
         _useBaseClassDrawing = False
         _NeedImage = NeedImage
-        ' -1 means no image is chosen. The image column indexes its list with this value directly,
-        ' so a handler must set a valid position.
+        ' -1 means no image is chosen, and the image column then draws none.
         _ImageIndex = -1
     End Sub
 End Class

@@ -30,8 +30,8 @@ Public Class DataGridFormattableImageColumn
             MyBase.Paint(g, bounds, source, rowNum, e.BackBrush, e.ForeBrush, alignToRight)
         End If
 
-        ' Every ImageList entry must be a Bitmap, or CType throws. The index must lie within the
-        ' list.
+        ' Every ImageList entry must be a Bitmap, or CType throws. An index of -1 draws no image.
+        If e.ImageIndex = -1 Then Return
         Dim img As Bitmap = CType(_ImageList.Item(e.ImageIndex), Bitmap)
         Dim unit As GraphicsUnit = GraphicsUnit.Point
         ' GetBounds takes the unit by reference and sets it to the unit of the rectangle it
