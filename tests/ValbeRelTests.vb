@@ -7,7 +7,7 @@ Public Class ValbeRelTests
 
     <Fact>
     Public Sub DateFormatter_ConvertsAndCountsMonths()
-        Assert.Equal("'2024-03-05 00:00:00.000'", ParseDate(New Date(2024, 3, 5, 13, 14, 15)))
+        Assert.Equal("'2024-03-05 13:14:15.000'", ParseDate(New Date(2024, 3, 5, 13, 14, 15)))
         Assert.Equal(New Date(2024, 3, 5), ConvertDateStringToDate("20240305"))
         Assert.Equal("20240305", ConvertDateToString(New Date(2024, 3, 5)))
         Assert.Equal(New Date(2024, 3, 5, 13, 14, 15), ConvertDateTimeStringDD_MM_YY_H24_mm_SSToDate("05/03/24 13:14:15"))

@@ -32,8 +32,6 @@ Public Module DateFormatter
     ''' <param name="val">DateTime to format</param>
     ''' <returns>Quoted string containing yyyy-MM-dd HH:mm:ss.fff</returns>
     Public Function ParseDate(ByVal val As Date) As String
-        ' Dropping the time part means the literal always ends in 00:00:00.000.
-        val = val.Date
         Return "'" + CStr(val.Year) + "-" + Format(val.Month, "00") + "-" + Format(val.Day, "00") + " " + _
             AddZero(Hour(val)) + ":" + _
             AddZero(Minute(val)) + ":" + _
