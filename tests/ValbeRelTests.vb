@@ -7,7 +7,7 @@ Public Class ValbeRelTests
 
     <Fact>
     Public Sub DateFormatter_ConvertsAndCountsMonths()
-        Assert.Equal("'2024-03-05 00:00:00.000'", ParseDate(New Date(2024, 3, 5, 13, 14, 15)))
+        Assert.Equal("'2024-03-05 13:14:15.000'", ParseDate(New Date(2024, 3, 5, 13, 14, 15)))
         Assert.Equal(New Date(2024, 3, 5), ConvertDateStringToDate("20240305"))
         Assert.Equal("20240305", ConvertDateToString(New Date(2024, 3, 5)))
         Assert.Equal(New Date(2024, 3, 5, 13, 14, 15), ConvertDateTimeStringDD_MM_YY_H24_mm_SSToDate("05/03/24 13:14:15"))
@@ -90,5 +90,25 @@ Public Class ValbeRelTests
         End Using
         Assert.Contains(0, seen)
         Assert.Contains(1, seen)
+    End Sub
+
+    <Fact>
+    Public Sub DataGridFormatImageColumn_PaintsWithoutAnImageChosen()
+        Dim table As New DataTable()
+        table.Columns.Add("ICON")
+        table.Rows.Add("a")
+        Dim grid As New DataGrid() With {.Dock = DockStyle.Fill}
+        Dim style As New DataGridTableStyle() With {.MappingName = table.TableName}
+        Dim col As New DataGridFormattableImageColumn(0) With {.MappingName = "ICON"}
+        col.ImageList.Add(New Bitmap(16, 16))
+        style.GridColumnStyles.Add(col)
+        grid.TableStyles.Add(style)
+        Using form As New Form() With {.Size = New Size(300, 200)}, bmp As New Bitmap(300, 200)
+            form.Controls.Add(grid)
+            grid.DataSource = table
+            form.Show()
+            ' No SetCellImageFormat handler, so ImageIndex stays at -1 and no image is drawn.
+            grid.DrawToBitmap(bmp, New Rectangle(0, 0, 300, 200))
+        End Using
     End Sub
 End Class
